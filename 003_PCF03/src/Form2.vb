@@ -1,0 +1,106 @@
+Public Class Form2
+
+    ''' <summary>
+    ''' Opened by path to PCF03.exe in the startup folder, so the file edited is that program's
+    ''' config.
+    ''' </summary>
+    Dim cAppConfig As System.Configuration.Configuration = System.Configuration.ConfigurationManager.OpenExeConfiguration(Application.StartupPath + "\" + "PCF03.exe")
+    Dim asSettings As System.Configuration.AppSettingsSection = cAppConfig.AppSettings
+
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        'ler configs
+        Call xGetConfig()
+
+    End Sub
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+
+        ' Reopened on each save so the edits apply to the file as it is now, not as it was when
+        ' the form was built.
+        cAppConfig = System.Configuration.ConfigurationManager.OpenExeConfiguration(Application.StartupPath + "\" + "PCF03.exe")
+        asSettings = cAppConfig.AppSettings
+
+        'alterar configs
+        asSettings.Settings.Item("TempFolder").Value = TextBox1.Text
+        ' Each key must already exist; Item returns Nothing for a missing key and setting Value
+        ' then throws.
+        asSettings.Settings.Item("PfxFile").Value = TextBox2.Text
+        asSettings.Settings.Item("UserID").Value = TextBox3.Text
+        asSettings.Settings.Item("Pw").Value = TextBox4.Text
+
+        ' Modified mode writes only changed entries; ForceSave makes the section be written
+        ' anyway.
+        cAppConfig.AppSettings.SectionInformation.ForceSave = True
+        cAppConfig.Save(System.Configuration.ConfigurationSaveMode.Modified)
+
+        'ler configs
+        Call xGetConfig()
+
+        MsgBox("Dados guardados na App.config", vbInformation, "")
+
+    End Sub
+
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+
+        Me.Dispose()
+
+    End Sub
+
+    Private Sub btnFolder_Click(sender As Object, e As EventArgs) Handles btnFolder.Click
+
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.Text = FolderBrowserDialog1.SelectedPath
+        End If
+
+    End Sub
+
+    Private Sub btnSign_Click(sender As Object, e As EventArgs) Handles btnSign.Click
+
+        Using od As New OpenFileDialog()
+            od.Filter = "Pfx Files (.pfx)|*.pfx"
+            od.InitialDirectory = "C:\L2000Temp"
+            If od.ShowDialog() = DialogResult.OK Then
+                TextBox2.Text = od.FileName
+            End If
+        End Using
+
+    End Sub
+
+    Function xGetConfig()
+
+        ' Without this refresh, AppSettings would return values cached before the last save.
+        System.Configuration.ConfigurationManager.RefreshSection("appSettings")
+        Dim cuConfig = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None)
+
+        Try
+            'Get values
+            Dim appSettings As Object = System.Configuration.ConfigurationManager.AppSettings
+
+            Dim value As String
+
+            value = appSettings("TempFolder")
+            ' A missing key shows placeholder text rather than an empty box.
+            If IsNothing(value) Then value = "TempFolder parameter Not found"
+            TextBox1.Text = value
+
+            value = appSettings("PfxFile")
+            If IsNothing(value) Then value = "PfxFile parameter Not found"
+            TextBox2.Text = value
+
+            value = appSettings("UserID")
+            If IsNothing(value) Then value = "UserID parameter Not found"
+            TextBox3.Text = value
+
+            value = appSettings("Pw")
+            If IsNothing(value) Then value = "Pw parameter Not found"
+            TextBox4.Text = value
+
+        Catch e As System.Configuration.ConfigurationErrorsException
+            MessageBox.Show("Error reading app settings")
+        End Try
+
+    End Function
+
+
+End Class

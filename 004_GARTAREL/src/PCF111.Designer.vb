@@ -1,0 +1,159 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PCF111
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnCancel As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnOK As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CliControl As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents sCliCode As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PCF111))
+        Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Dim Appearance4 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
+        Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel
+        Me.btnCancel = New Infragistics.Win.Misc.UltraButton
+        Me.btnOK = New Infragistics.Win.Misc.UltraButton
+        Me.CliControl = New Infragistics.Win.Misc.UltraButton
+        Me.sCliCode = New Infragistics.Win.UltraWinEditors.UltraComboEditor
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.btnNew = New Infragistics.Win.Misc.UltraButton
+        CType(Me.sCliCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'UltraLabel1
+        '
+        Appearance1.BackColor = System.Drawing.Color.RoyalBlue
+        Appearance1.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Appearance1.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
+        Appearance1.ForeColor = System.Drawing.Color.Black
+        Appearance1.Image = CType(resources.GetObject("Appearance1.Image"), Object)
+        Appearance1.TextVAlignAsString = "Middle"
+        Me.UltraLabel1.Appearance = Appearance1
+        Me.UltraLabel1.BackColorInternal = System.Drawing.Color.Silver
+        Me.UltraLabel1.BorderStyleInner = Infragistics.Win.UIElementBorderStyle.InsetSoft
+        Me.UltraLabel1.BorderStyleOuter = Infragistics.Win.UIElementBorderStyle.Raised
+        Me.UltraLabel1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UltraLabel1.ImageSize = New System.Drawing.Size(32, 32)
+        Me.UltraLabel1.InnerBorderPadding = New System.Drawing.Size(2, 2)
+        Me.UltraLabel1.Location = New System.Drawing.Point(8, 8)
+        Me.UltraLabel1.Name = "UltraLabel1"
+        Me.UltraLabel1.Size = New System.Drawing.Size(360, 48)
+        Me.UltraLabel1.TabIndex = 128
+        Me.UltraLabel1.Text = "Novo Documento para o Cliente"
+        '
+        'btnCancel
+        '
+        Appearance2.Image = CType(resources.GetObject("Appearance2.Image"), Object)
+        Me.btnCancel.Appearance = Appearance2
+        Me.btnCancel.ImageSize = New System.Drawing.Size(32, 32)
+        Me.btnCancel.Location = New System.Drawing.Point(136, 128)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.ShowOutline = False
+        Me.btnCancel.Size = New System.Drawing.Size(96, 44)
+        Me.btnCancel.TabIndex = 2
+        Me.btnCancel.Text = "Desiste"
+        '
+        'btnOK
+        '
+        Appearance3.Image = CType(resources.GetObject("Appearance3.Image"), Object)
+        Me.btnOK.Appearance = Appearance3
+        Me.btnOK.ImageSize = New System.Drawing.Size(32, 32)
+        Me.btnOK.Location = New System.Drawing.Point(24, 128)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.ShowOutline = False
+        Me.btnOK.Size = New System.Drawing.Size(96, 44)
+        Me.btnOK.TabIndex = 1
+        Me.btnOK.Text = "OK"
+        '
+        'CliControl
+        '
+        Me.CliControl.Location = New System.Drawing.Point(232, 88)
+        Me.CliControl.Name = "CliControl"
+        Me.CliControl.Size = New System.Drawing.Size(24, 21)
+        Me.CliControl.TabIndex = 187
+        Me.CliControl.TabStop = False
+        Me.CliControl.Text = "?"
+        '
+        'sCliCode
+        '
+        Me.sCliCode.AutoCompleteMode = Infragistics.Win.AutoCompleteMode.Suggest
+        Me.sCliCode.Location = New System.Drawing.Point(120, 88)
+        Me.sCliCode.Name = "sCliCode"
+        Me.sCliCode.Size = New System.Drawing.Size(104, 21)
+        Me.sCliCode.TabIndex = 0
+        '
+        'ToolTip1
+        '
+        Me.ToolTip1.AutoPopDelay = 15000
+        Me.ToolTip1.InitialDelay = 100
+        Me.ToolTip1.ReshowDelay = 100
+        Me.ToolTip1.ShowAlways = True
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(8, 176)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(64, 16)
+        Me.Label17.TabIndex = 188
+        Me.Label17.Text = "PCF111"
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'btnNew
+        '
+        Appearance4.Image = CType(resources.GetObject("Appearance4.Image"), Object)
+        Me.btnNew.Appearance = Appearance4
+        Me.btnNew.ImageSize = New System.Drawing.Size(32, 32)
+        Me.btnNew.Location = New System.Drawing.Point(248, 128)
+        Me.btnNew.Name = "btnNew"
+        Me.btnNew.ShowOutline = False
+        Me.btnNew.Size = New System.Drawing.Size(96, 44)
+        Me.btnNew.TabIndex = 197
+        Me.btnNew.Text = "Novo"
+        '
+        'PCF111
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(378, 193)
+        Me.Controls.Add(Me.btnNew)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.CliControl)
+        Me.Controls.Add(Me.sCliCode)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.UltraLabel1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.Name = "PCF111"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Lasernet 2000 - Código de Cliente"
+        CType(Me.sCliCode, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnNew As Infragistics.Win.Misc.UltraButton
+End Class

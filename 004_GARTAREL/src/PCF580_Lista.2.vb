@@ -1,0 +1,4 @@
+Partial Public Class PCF580_Lista
+    Inherits System.Windows.Forms.Form
+
+End Class

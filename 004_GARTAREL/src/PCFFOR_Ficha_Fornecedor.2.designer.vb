@@ -1,0 +1,4 @@
+Partial Class PCFFOR_Ficha_Fornecedor
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class PCFL22
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents sEmail As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents sFax As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents lblCliCity As System.Windows.Forms.Label
+    Friend WithEvents lblCliCountry As System.Windows.Forms.Label
+    Friend WithEvents sMovel As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents NicePanel2 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents UltraTabControl1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents NicePanel3 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents sPlafond As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents NicePanel5 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Margem As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents TotComIva As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Lucro As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents TotLiq As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Iva As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Custo As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents sNumber As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sPrazoPag As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents btnLocais As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents sLocal As AxPOWERCOMBOLib.AxPowerCombo
+    Friend WithEvents lblCliAddr As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents sEntregaLocal As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents btnSede As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Chart1 As Dundas.Charting.WinControl.Chart
+    Friend WithEvents sPlafInt As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents sPrazoEnt As AxPOWEREDITLib.AxPowerEdit
+End Class

@@ -1,0 +1,54 @@
+Partial Class PCFL80_Lista
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents miAddStd As System.Windows.Forms.MenuItem
+    Friend WithEvents miView As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrint As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintPos As System.Windows.Forms.MenuItem
+    Friend WithEvents miAltCli As System.Windows.Forms.MenuItem
+    Friend WithEvents miNotes As System.Windows.Forms.MenuItem
+    Friend WithEvents miTot As System.Windows.Forms.MenuItem
+    Friend WithEvents miFind As System.Windows.Forms.MenuItem
+    Friend WithEvents miSeq As System.Windows.Forms.MenuItem
+    Friend WithEvents miSeqNum As System.Windows.Forms.MenuItem
+    Friend WithEvents miSeqCli As System.Windows.Forms.MenuItem
+    Friend WithEvents miSeqDate As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem15 As System.Windows.Forms.MenuItem
+    Friend WithEvents VScroll1 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents ContextL80 As System.Windows.Forms.ContextMenu
+    Friend WithEvents miAdddeOrc As System.Windows.Forms.MenuItem
+    Friend WithEvents miDelete As System.Windows.Forms.MenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents StatusBar1 As Infragistics.Win.UltraWinStatusBar.UltraStatusBar
+    Friend WithEvents MainMenu0L As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents SubMenu1 As System.Windows.Forms.ContextMenu
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents miHeader As System.Windows.Forms.MenuItem
+    Friend WithEvents miDetails As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindEnc As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindCli As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindDate As System.Windows.Forms.MenuItem
+    Friend WithEvents SubMenu2 As System.Windows.Forms.ContextMenu
+    Friend WithEvents miFindEnc2 As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindCli2 As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindDate2 As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintEnc As System.Windows.Forms.MenuItem
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents miPrintLabels As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintLista As System.Windows.Forms.MenuItem
+    Friend WithEvents _Panel1_Fill_Panel_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents Toolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents UltraToolbarsDockArea1 As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents UltraToolbarsDockArea2 As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+End Class

@@ -1,0 +1,64 @@
+Partial Class PCFPRO_SpeedQuote_Mig
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents NicePanel2 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents NicePanel3 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Grid2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents NicePanel0 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents NicePanel1 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents sCusto As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sDesct4 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sDesc1 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sProduct As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sDesct3 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sKm As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents sDesct2 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblCliNm As System.Windows.Forms.Label
+    Friend WithEvents sPrazoEntDt As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sPrazoEnt As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents sObsExt As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sDesct1 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sUnit As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents sObsInt As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sQuant As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Grid5 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents sTotal As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveItem As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents sOrcCliCode As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents sGen As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents CliControl As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents NicePanel5 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Grid4 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents btnClearItem As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents sCli2 As Infragistics.Win.UltraWinEditors.UltraComboEditor
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents sTodos As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents sDesctGlob As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents P1 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents P2 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents P3 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents P6 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents P5 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents P4 As PureComponents.EntrySet.Controls.Label
+    Friend WithEvents sUnitCom As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+
+End Class

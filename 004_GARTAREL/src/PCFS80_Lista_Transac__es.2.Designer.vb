@@ -1,0 +1,4 @@
+Partial Class PCFS80_Lista_Transacções
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,181 @@
+Partial Public Class PCFS80_Lista_Transacções
+    Inherits System.Windows.Forms.Form
+
+    Private mSearchDate As String
+    Private mSearchClient As String
+    Private cb As Long
+    Private db As Long
+    Private rc As Integer
+    Private mUseBank As String
+    Private mBankOne As String
+    Private w_file As String
+    Private mCBAPointer As Double
+    Private mOldCHEQUE As String
+    Friend WithEvents C1Sizer1 As C1.Win.C1Sizer.C1Sizer
+    Private mBalDt As Date
+    Friend WithEvents Group6 As PureComponents.Navigator.Group
+    Friend WithEvents Group7 As PureComponents.Navigator.Group
+    Friend WithEvents Group8 As PureComponents.Navigator.Group
+    Friend WithEvents Group9 As PureComponents.Navigator.Group
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Toolbar1 As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents eBar As PureComponents.Navigator.Navigator
+    Friend WithEvents Group1 As PureComponents.Navigator.Group
+    Friend WithEvents Group2 As PureComponents.Navigator.Group
+    Friend WithEvents Group3 As PureComponents.Navigator.Group
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _Panel1_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents StatusBar1 As Infragistics.Win.UltraWinStatusBar.UltraStatusBar
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Left As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents _PCFL80_Lista_Toolbars_Dock_Area_Right As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
+    Friend WithEvents VScroll1 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents MainMenu0S As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager
+    Friend WithEvents ContextS80 As System.Windows.Forms.ContextMenu
+    Friend WithEvents miAdd As System.Windows.Forms.MenuItem
+    Friend WithEvents miDelete As System.Windows.Forms.MenuItem
+    Friend WithEvents miFind As System.Windows.Forms.MenuItem
+    Friend WithEvents miArquivo As System.Windows.Forms.MenuItem
+    Friend WithEvents miModify As System.Windows.Forms.MenuItem
+    Friend WithEvents miSelectBank As System.Windows.Forms.MenuItem
+    Friend WithEvents miTransfer As System.Windows.Forms.MenuItem
+    Friend WithEvents miFicha As System.Windows.Forms.MenuItem
+    Friend WithEvents Sep2 As System.Windows.Forms.MenuItem
+    Friend WithEvents Sep3 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
+    Friend WithEvents NicePanel1 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents sPayee As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents sValor As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents lTip As System.Windows.Forms.Label
+    Friend WithEvents sDate As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents lDate As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents sDescr As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents btnSave As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnReturn As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnCalc As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents miClose As System.Windows.Forms.MenuItem
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents BkNm1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm3 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm6 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm5 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm9 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm8 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkNm7 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm9 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm8 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm7 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm6 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm5 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm3 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents CCNm1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BKBal1 As System.Windows.Forms.Label
+    Friend WithEvents BKBal2 As System.Windows.Forms.Label
+    Friend WithEvents BkBal3 As System.Windows.Forms.Label
+    Friend WithEvents BKBal8 As System.Windows.Forms.Label
+    Friend WithEvents BkBal7 As System.Windows.Forms.Label
+    Friend WithEvents BkBal5 As System.Windows.Forms.Label
+    Friend WithEvents CCBal3 As System.Windows.Forms.Label
+    Friend WithEvents CCBal2 As System.Windows.Forms.Label
+    Friend WithEvents CCBal1 As System.Windows.Forms.Label
+    Friend WithEvents BKBal9 As System.Windows.Forms.Label
+    Friend WithEvents CCBal6 As System.Windows.Forms.Label
+    Friend WithEvents CCBal5 As System.Windows.Forms.Label
+    Friend WithEvents CCBal4 As System.Windows.Forms.Label
+    Friend WithEvents CCBal9 As System.Windows.Forms.Label
+    Friend WithEvents CCBal8 As System.Windows.Forms.Label
+    Friend WithEvents CCBal7 As System.Windows.Forms.Label
+    Friend WithEvents BkBal4 As System.Windows.Forms.Label
+    Friend WithEvents BkBal6 As System.Windows.Forms.Label
+    Friend WithEvents btnAdd1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents sSum1 As System.Windows.Forms.Label
+    Friend WithEvents sSum2 As System.Windows.Forms.Label
+    Friend WithEvents NicePanel2 As PureComponents.NicePanel.NicePanel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents sCheque1 As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents btnSearch2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnCancel2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnRecalcUltraButton1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents miSumario As System.Windows.Forms.MenuItem
+    Friend WithEvents sCalendar As Infragistics.Win.UltraWinSchedule.UltraCalendarCombo
+    Friend WithEvents miRefresh As System.Windows.Forms.MenuItem
+    Friend WithEvents Group4 As PureComponents.Navigator.Group
+    Friend WithEvents Group5 As PureComponents.Navigator.Group
+    Friend WithEvents Group10 As PureComponents.Navigator.Group
+    Friend WithEvents sChequeFind As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents sDateFind As AxPOWEREDITLib.AxPowerEdit
+    Friend WithEvents miFindCheque As System.Windows.Forms.MenuItem
+    Friend WithEvents miFindDate As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintTrans As System.Windows.Forms.MenuItem
+    Friend WithEvents miReconcileX As System.Windows.Forms.MenuItem
+    Friend WithEvents miReconcile As System.Windows.Forms.MenuItem
+    Friend WithEvents miDeleteRecon As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintExtrato As System.Windows.Forms.MenuItem
+    Friend WithEvents miReconGlobal As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrintRecon As System.Windows.Forms.MenuItem
+    Friend WithEvents BkBal10 As System.Windows.Forms.Label
+    Friend WithEvents BkNm10 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal11 As System.Windows.Forms.Label
+    Friend WithEvents BkNm11 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal12 As System.Windows.Forms.Label
+    Friend WithEvents BkNm12 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal13 As System.Windows.Forms.Label
+    Friend WithEvents BkNm13 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal14 As System.Windows.Forms.Label
+    Friend WithEvents BkNm14 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal15 As System.Windows.Forms.Label
+    Friend WithEvents BkNm15 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal16 As System.Windows.Forms.Label
+    Friend WithEvents BkNm16 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal17 As System.Windows.Forms.Label
+    Friend WithEvents BkNm17 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal18 As System.Windows.Forms.Label
+    Friend WithEvents BkNm18 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal19 As System.Windows.Forms.Label
+    Friend WithEvents BkNm19 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents BkBal20 As System.Windows.Forms.Label
+    Friend WithEvents BkNm20 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents sep1 As System.Windows.Forms.MenuItem
+    Friend WithEvents sep4 As System.Windows.Forms.MenuItem
+    Friend WithEvents miPrint As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem10 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem12 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem13 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem14 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem15 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem16 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem17 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem18 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem11 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem19 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem20 As System.Windows.Forms.MenuItem
+    Friend WithEvents Sep6 As System.Windows.Forms.MenuItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+End Class
