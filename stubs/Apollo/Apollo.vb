@@ -1,0 +1,1 @@
+' Stand-in for the outside library Apollo (see README.md, Stand-ins).

@@ -1,0 +1,1 @@
+' Stand-in for the outside library C1 (see README.md, Stand-ins).

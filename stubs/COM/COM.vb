@@ -1,0 +1,1 @@
+' Stand-in for the outside library COM (see README.md, Stand-ins).

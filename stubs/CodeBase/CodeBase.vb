@@ -1,0 +1,1 @@
+' Stand-in for the outside library CodeBase (see README.md, Stand-ins).

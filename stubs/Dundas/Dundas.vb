@@ -1,0 +1,1 @@
+' Stand-in for the outside library Dundas (see README.md, Stand-ins).

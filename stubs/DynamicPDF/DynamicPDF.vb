@@ -1,0 +1,1 @@
+' Stand-in for the outside library DynamicPDF (see README.md, Stand-ins).

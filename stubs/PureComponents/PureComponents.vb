@@ -1,0 +1,1 @@
+' Stand-in for the outside library PureComponents (see README.md, Stand-ins).

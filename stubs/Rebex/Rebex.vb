@@ -1,0 +1,1 @@
+' Stand-in for the outside library Rebex (see README.md, Stand-ins).

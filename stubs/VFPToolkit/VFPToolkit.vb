@@ -1,0 +1,1 @@
+' Stand-in for the outside library VFPToolkit (see README.md, Stand-ins).
