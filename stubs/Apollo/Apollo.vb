@@ -161,6 +161,7 @@ Namespace Apollo
         Private Shared errLevel As Integer = 2, translate As Integer, turbo As Integer, gauge As Integer, commitLvl As Integer
         Private Shared ReadOnly areas As New SortedDictionary(Of Integer, WorkArea)
         Private Shared ReadOnly tables As New Dictionary(Of String, DbfTable)
+        Private Shared ReadOnly closed As New Dictionary(Of String, DbfTable), closedStamp As New Dictionary(Of String, String)
         Private Shared cur As WorkArea
         Private Shared newFile As String, newAlias As String, newFields As List(Of DbfField)
         Private Shared ReadOnly noTag As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
@@ -180,9 +181,7 @@ Namespace Apollo
         End Function
 
         Private Shared Function Ext(file As String) As String
-            Dim n = file.Substring(Math.Max(file.LastIndexOf("\"c), file.LastIndexOf("/"c)) + 1)
-            Dim d = n.LastIndexOf("."c)
-            Return If(d < 0, "", n.Substring(d))
+            Return DbfTable.Ext(file)
         End Function
 
         Private Shared Function WithExt(file As String, e As String) As String
@@ -215,7 +214,9 @@ Namespace Apollo
         Private Shared Function OpenArea(file As String, aliasName As String, readOnlyOpen As Boolean, id As Integer) As Integer
             Dim key = KeyOf(file), t As DbfTable = Nothing
             If Not tables.TryGetValue(key, t) Then
-                t = DbfTable.Open(file, readOnlyOpen)
+                If closed.TryGetValue(key, t) AndAlso Not (IO.File.Exists(file) AndAlso t.Stamp() = closedStamp(key)) Then t = Nothing
+                closed.Remove(key)
+                If t Is Nothing Then t = DbfTable.Open(file) Else t.OpenStream()
                 tables(key) = t
             End If
             t.RefCount += 1
@@ -232,7 +233,14 @@ Namespace Apollo
             If a.T.RefCount <= 0 Then
                 a.T.CloseFiles()
                 Dim k = KeyOf(a.T.FileName)
-                If tables.ContainsKey(k) AndAlso tables(k) Is a.T Then tables.Remove(k)
+                If tables.ContainsKey(k) AndAlso tables(k) Is a.T Then
+                    tables.Remove(k)
+                    a.T.Tags.RemoveAll(Function(tg) tg.IndexFile IsNot Nothing)
+                    Try
+                        closedStamp(k) = a.T.Stamp() : closed(k) = a.T
+                    Catch ex As Exception
+                    End Try
+                End If
             End If
             If cur Is a Then cur = Nothing
         End Sub
@@ -242,7 +250,7 @@ Namespace Apollo
             Dim t As DbfTable = Nothing
             isShr = tables.TryGetValue(KeyOf(file), t)
             If isShr Then Return t
-            Return DbfTable.Open(file, False)
+            Return DbfTable.Open(file)
         End Function
 
         Private Shared Function Fld(name As String) As DbfField
@@ -739,7 +747,7 @@ Namespace Apollo
                 New DbfField With {.Name = "FIELD_DEC", .Type = "N"c, .Width = 3}}
             file = WithExt(file, ".DBF")
             DbfTable.Create(file, flds)
-            Dim t = DbfTable.Open(file, False)
+            Dim t = DbfTable.Open(file)
             For Each f In cur.T.Fields
                 Dim r = t.AppendBlank()
                 t.SetValue(r, t.Fields(0), f.Name) : t.SetValue(r, t.Fields(1), f.Type.ToString())
@@ -755,7 +763,7 @@ Namespace Apollo
             If cur Is Nothing Then Return 0
             file = WithExt(file, ".DBF")
             DbfTable.Create(file, CopyFields())
-            Dim t = DbfTable.Open(file, False)
+            Dim t = DbfTable.Open(file)
             For Each src In cur.VisibleRecs()
                 Dim r = t.AppendBlank()
                 For i = 0 To t.Fields.Count - 1

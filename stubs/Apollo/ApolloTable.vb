@@ -117,9 +117,30 @@ Namespace Apollo
             End Get
         End Property
 
+        Public Shared Function Ext(file As String) As String
+            Dim n = file.Substring(Math.Max(file.LastIndexOf("\"c), file.LastIndexOf("/"c)) + 1)
+            Dim d = n.LastIndexOf("."c)
+            Return If(d < 0, "", n.Substring(d))
+        End Function
+
         Public Shared Function BasePath(file As String) As String
-            Dim ext = Path.GetExtension(file)
-            Return If(ext = "", file, file.Substring(0, file.Length - ext.Length))
+            Return file.Substring(0, file.Length - Ext(file).Length)
+        End Function
+
+        ' Opened read/write whenever the file allows it: the program also writes through read-only opens.
+        Public Sub OpenStream()
+            Try
+                fs = New FileStream(FileName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite Or FileShare.Delete)
+            Catch ex As UnauthorizedAccessException
+                fs = New FileStream(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite Or FileShare.Delete)
+            End Try
+        End Sub
+
+        ' What a closed table is kept by: unchanged files let a later open reuse the records and keys in memory.
+        Public Function Stamp() As String
+            Dim ix = IndexPath(FileName)
+            Return New FileInfo(FileName).Length & "|" & IO.File.GetLastWriteTimeUtc(FileName).Ticks & "|" &
+                If(IO.File.Exists(ix), IO.File.GetLastWriteTimeUtc(ix).Ticks, 0)
         End Function
 
         Public Shared Function IndexPath(file As String) As String
@@ -127,13 +148,9 @@ Namespace Apollo
         End Function
 
         ' ---- files ----
-        Public Shared Function Open(file As String, readOnlyOpen As Boolean) As DbfTable
+        Public Shared Function Open(file As String) As DbfTable
             Dim t As New DbfTable With {.FileName = file}
-            Try
-                t.fs = New FileStream(file, FileMode.Open, If(readOnlyOpen, FileAccess.Read, FileAccess.ReadWrite), FileShare.ReadWrite Or FileShare.Delete)
-            Catch ex As UnauthorizedAccessException
-                t.fs = New FileStream(file, FileMode.Open, FileAccess.Read, FileShare.ReadWrite Or FileShare.Delete)
-            End Try
+            t.OpenStream()
             Dim h(31) As Byte
             t.fs.Read(h, 0, 32)
             Dim n = BitConverter.ToInt32(h, 4)
