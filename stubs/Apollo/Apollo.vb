@@ -270,7 +270,12 @@ Namespace Apollo
             If Not OnRecord() Then Return
             Dim f = Fld(name)
             If f Is Nothing Then Return
-            cur.T.SetValue(cur.Rec, f, v)
+            Try
+                cur.T.SetValue(cur.Rec, f, If(TypeOf v Is DBNull, Nothing, v))
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: put " & name & ": " & ex.Message)
+                Return
+            End Try
             cur.T.WriteRec(cur.Rec)
             cur.T.Touch(cur.Rec, f.Name)
         End Sub
@@ -282,7 +287,7 @@ Namespace Apollo
             Dim p = tok.Split("/"c, "-"c, "."c)
             If p.Length = 3 AndAlso Array.TrueForAll(p, Function(x) x.Length > 0 AndAlso IsNumeric(x)) Then
                 Dim a = CInt(p(0)), b = CInt(p(1)), c = CInt(p(2)), d, m, y As Integer
-                Select Case DateFmt
+                Select Case If(p(0).Length = 4, 1, DateFmt)
                     Case 0 : m = a : d = b : y = c
                     Case 1 : y = a : m = b : d = c
                     Case Else : d = a : m = b : y = c
@@ -409,7 +414,13 @@ Namespace Apollo
 
         Public Shared Function sx_Locate(expr As String, Optional direction As Integer = 0, Optional continueFrom As Integer = 0) As Integer
             If cur Is Nothing Then Return 0
-            Dim x = XParser.Compile(expr)
+            Dim x As XParser
+            Try
+                x = XParser.Compile(expr)
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: sx_Locate " & expr & ": " & ex.Message)
+                Return 0
+            End Try
             Dim recs = cur.VisibleRecs()
             If direction < 0 Then recs.Reverse()
             Dim start = 0
@@ -525,7 +536,12 @@ Namespace Apollo
         ' ---- filters and queries ----
         Public Shared Function sx_SetFilter(expr As String) As Short
             If cur Is Nothing Then Return 0
-            cur.Filter = If(Trim(expr) = "", Nothing, XParser.Compile(expr))
+            Try
+                cur.Filter = If(Trim(expr) = "", Nothing, XParser.Compile(expr))
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: sx_SetFilter " & expr & ": " & ex.Message)
+                Return 0
+            End Try
             Return 1
         End Function
 

@@ -63,7 +63,7 @@ Namespace Apollo
             End If
             If Char.IsDigit(c) OrElse (c = "."c AndAlso p + 1 < s.Length AndAlso Char.IsDigit(s(p + 1))) Then
                 Dim st = p
-                While p < s.Length AndAlso (Char.IsDigit(s(p)) OrElse s(p) = "."c)
+                While p < s.Length AndAlso (Char.IsDigit(s(p)) OrElse (s(p) = "."c AndAlso p + 1 < s.Length AndAlso Char.IsDigit(s(p + 1))))
                     p += 1
                 End While
                 tok = s.Substring(st, p - st) : tokKind = "n"c : Return
