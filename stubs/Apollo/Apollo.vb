@@ -134,6 +134,8 @@ Namespace Apollo
                 b = b.TrimEnd(" "c) : a = a.TrimEnd(" "c)
             ElseIf a.Length > b.Length Then
                 a = a.Substring(0, b.Length)
+            Else
+                a = a.PadRight(b.Length)
             End If
             Return Math.Sign(String.CompareOrdinal(a, b))
         End Function
@@ -314,11 +316,11 @@ Namespace Apollo
                 Case 5 : pat = "dd-MM-" & y
                 Case Else : pat = "dd/MM/" & y
             End Select
-            If d = Date.MinValue Then Return Regex(pat)
+            If d = Date.MinValue Then Return BlankDate(pat)
             Return d.ToString(pat, CultureInfo.InvariantCulture)
         End Function
 
-        Private Shared Function Regex(pat As String) As String
+        Private Shared Function BlankDate(pat As String) As String
             Dim sb As New StringBuilder()
             For Each ch In pat
                 sb.Append(If(Char.IsLetter(ch), " "c, ch))
