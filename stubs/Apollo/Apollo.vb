@@ -247,7 +247,7 @@ Namespace Apollo
             If cur Is a Then cur = Nothing
         End Sub
 
-        ' A table outside the work areas (copy/append sources and targets); close with DoneWith.
+        ' A table outside the work areas (an append source); closed by the caller unless it is open in an area.
         Private Shared Function Detached(file As String, ByRef isShr As Boolean) As DbfTable
             Dim t As DbfTable = Nothing
             isShr = tables.TryGetValue(KeyOf(file), t)

@@ -151,42 +151,51 @@ Namespace Apollo
         Public Shared Function Open(file As String) As DbfTable
             Dim t As New DbfTable With {.FileName = file}
             t.OpenStream()
+            Try
+                t.Load()
+            Catch
+                t.CloseFiles()
+                Throw
+            End Try
+            Return t
+        End Function
+
+        Private Sub Load()
             Dim h(31) As Byte
-            t.fs.Read(h, 0, 32)
+            fs.Read(h, 0, 32)
             Dim n = BitConverter.ToInt32(h, 4)
-            t.HeaderLen = BitConverter.ToUInt16(h, 8) : t.RecLen = BitConverter.ToUInt16(h, 10)
+            HeaderLen = BitConverter.ToUInt16(h, 8) : RecLen = BitConverter.ToUInt16(h, 10)
             Dim fd(31) As Byte, off = 1
-            While t.fs.Position + 32 <= t.HeaderLen
-                If t.fs.Read(fd, 0, 1) < 1 OrElse fd(0) = &HD Then Exit While
-                t.fs.Read(fd, 1, 31)
+            While fs.Position + 32 <= HeaderLen
+                If fs.Read(fd, 0, 1) < 1 OrElse fd(0) = &HD Then Exit While
+                fs.Read(fd, 1, 31)
                 Dim nm = Encoding.ASCII.GetString(fd, 0, 11)
                 Dim z = nm.IndexOf(ChrW(0)) : If z >= 0 Then nm = nm.Substring(0, z)
                 Dim f As New DbfField With {.Name = nm.Trim(), .Type = Char.ToUpperInvariant(ChrW(fd(11))), .Width = fd(16), .Dec = fd(17), .Offset = off}
                 If f.Type = "C"c Then f.Width += f.Dec * 256 : f.Dec = 0
-                t.Fields.Add(f) : off += f.Width
+                Fields.Add(f) : off += f.Width
             End While
-            If t.RecLen = 0 Then t.RecLen = off
-            Dim lfn = BasePath(file) & ".LFN"
+            If RecLen = 0 Then RecLen = off
+            Dim lfn = BasePath(FileName) & ".LFN"
             If IO.File.Exists(lfn) Then
                 Dim names = IO.File.ReadAllLines(lfn)
-                If names.Length >= t.Fields.Count Then
-                    For i = 0 To t.Fields.Count - 1
-                        t.Fields(i).Name = names(i).Trim()
+                If names.Length >= Fields.Count Then
+                    For i = 0 To Fields.Count - 1
+                        Fields(i).Name = names(i).Trim()
                     Next
                 End If
             End If
-            t.MakeMap()
-            Dim avail = CInt(Math.Max(0, (t.fs.Length - t.HeaderLen) \ t.RecLen))
+            MakeMap()
+            Dim avail = CInt(Math.Max(0, (fs.Length - HeaderLen) \ RecLen))
             n = Math.Min(n, avail)
-            t.fs.Position = t.HeaderLen
+            fs.Position = HeaderLen
             For i = 1 To n
-                Dim r(t.RecLen - 1) As Byte
-                t.fs.Read(r, 0, t.RecLen)
-                t.Recs.Add(r)
+                Dim r(RecLen - 1) As Byte
+                fs.Read(r, 0, RecLen)
+                Recs.Add(r)
             Next
-            t.LoadTags(IndexPath(file), Nothing)
-            Return t
-        End Function
+            LoadTags(IndexPath(FileName), Nothing)
+        End Sub
 
         Private Sub MakeMap()
             Map.Clear()
@@ -291,7 +300,11 @@ Namespace Apollo
             For Each ln In IO.File.ReadAllLines(file, Encoding.UTF8)
                 Dim p = ln.Split(ChrW(9))
                 If p.Length < 6 OrElse p(0) <> "TAG" Then Continue For
-                AddTag(p(1), p(2), p(3), p(4) = "1", p(5) = "1", indexFile, False)
+                Try
+                    AddTag(p(1), p(2), p(3), p(4) = "1", p(5) = "1", indexFile, False)
+                Catch ex As Exception
+                    Console.Error.WriteLine("Apollo: tag " & p(1) & " of " & file & ": " & ex.Message)
+                End Try
             Next
         End Sub
 
