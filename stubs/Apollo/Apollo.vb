@@ -134,6 +134,8 @@ Namespace Apollo
                 b = b.TrimEnd(" "c) : a = a.TrimEnd(" "c)
             ElseIf a.Length > b.Length Then
                 a = a.Substring(0, b.Length)
+            Else
+                a = a.PadRight(b.Length)
             End If
             Return Math.Sign(String.CompareOrdinal(a, b))
         End Function
@@ -161,6 +163,7 @@ Namespace Apollo
         Private Shared errLevel As Integer = 2, translate As Integer, turbo As Integer, gauge As Integer, commitLvl As Integer
         Private Shared ReadOnly areas As New SortedDictionary(Of Integer, WorkArea)
         Private Shared ReadOnly tables As New Dictionary(Of String, DbfTable)
+        Private Shared ReadOnly closed As New Dictionary(Of String, DbfTable), closedStamp As New Dictionary(Of String, String)
         Private Shared cur As WorkArea
         Private Shared newFile As String, newAlias As String, newFields As List(Of DbfField)
         Private Shared ReadOnly noTag As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
@@ -180,9 +183,7 @@ Namespace Apollo
         End Function
 
         Private Shared Function Ext(file As String) As String
-            Dim n = file.Substring(Math.Max(file.LastIndexOf("\"c), file.LastIndexOf("/"c)) + 1)
-            Dim d = n.LastIndexOf("."c)
-            Return If(d < 0, "", n.Substring(d))
+            Return DbfTable.Ext(file)
         End Function
 
         Private Shared Function WithExt(file As String, e As String) As String
@@ -215,7 +216,9 @@ Namespace Apollo
         Private Shared Function OpenArea(file As String, aliasName As String, readOnlyOpen As Boolean, id As Integer) As Integer
             Dim key = KeyOf(file), t As DbfTable = Nothing
             If Not tables.TryGetValue(key, t) Then
-                t = DbfTable.Open(file, readOnlyOpen)
+                If closed.TryGetValue(key, t) AndAlso Not (IO.File.Exists(file) AndAlso t.Stamp() = closedStamp(key)) Then t = Nothing
+                closed.Remove(key)
+                If t Is Nothing Then t = DbfTable.Open(file) Else t.OpenStream()
                 tables(key) = t
             End If
             t.RefCount += 1
@@ -232,17 +235,24 @@ Namespace Apollo
             If a.T.RefCount <= 0 Then
                 a.T.CloseFiles()
                 Dim k = KeyOf(a.T.FileName)
-                If tables.ContainsKey(k) AndAlso tables(k) Is a.T Then tables.Remove(k)
+                If tables.ContainsKey(k) AndAlso tables(k) Is a.T Then
+                    tables.Remove(k)
+                    a.T.Tags.RemoveAll(Function(tg) tg.IndexFile IsNot Nothing)
+                    Try
+                        closedStamp(k) = a.T.Stamp() : closed(k) = a.T
+                    Catch ex As Exception
+                    End Try
+                End If
             End If
             If cur Is a Then cur = Nothing
         End Sub
 
-        ' A table outside the work areas (copy/append sources and targets); close with DoneWith.
+        ' A table outside the work areas (an append source); closed by the caller unless it is open in an area.
         Private Shared Function Detached(file As String, ByRef isShr As Boolean) As DbfTable
             Dim t As DbfTable = Nothing
             isShr = tables.TryGetValue(KeyOf(file), t)
             If isShr Then Return t
-            Return DbfTable.Open(file, False)
+            Return DbfTable.Open(file)
         End Function
 
         Private Shared Function Fld(name As String) As DbfField
@@ -262,7 +272,12 @@ Namespace Apollo
             If Not OnRecord() Then Return
             Dim f = Fld(name)
             If f Is Nothing Then Return
-            cur.T.SetValue(cur.Rec, f, v)
+            Try
+                cur.T.SetValue(cur.Rec, f, If(TypeOf v Is DBNull, Nothing, v))
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: put " & name & ": " & ex.Message)
+                Return
+            End Try
             cur.T.WriteRec(cur.Rec)
             cur.T.Touch(cur.Rec, f.Name)
         End Sub
@@ -274,7 +289,7 @@ Namespace Apollo
             Dim p = tok.Split("/"c, "-"c, "."c)
             If p.Length = 3 AndAlso Array.TrueForAll(p, Function(x) x.Length > 0 AndAlso IsNumeric(x)) Then
                 Dim a = CInt(p(0)), b = CInt(p(1)), c = CInt(p(2)), d, m, y As Integer
-                Select Case DateFmt
+                Select Case If(p(0).Length = 4, 1, DateFmt)
                     Case 0 : m = a : d = b : y = c
                     Case 1 : y = a : m = b : d = c
                     Case Else : d = a : m = b : y = c
@@ -301,11 +316,11 @@ Namespace Apollo
                 Case 5 : pat = "dd-MM-" & y
                 Case Else : pat = "dd/MM/" & y
             End Select
-            If d = Date.MinValue Then Return Regex(pat)
+            If d = Date.MinValue Then Return BlankDate(pat)
             Return d.ToString(pat, CultureInfo.InvariantCulture)
         End Function
 
-        Private Shared Function Regex(pat As String) As String
+        Private Shared Function BlankDate(pat As String) As String
             Dim sb As New StringBuilder()
             For Each ch In pat
                 sb.Append(If(Char.IsLetter(ch), " "c, ch))
@@ -401,7 +416,13 @@ Namespace Apollo
 
         Public Shared Function sx_Locate(expr As String, Optional direction As Integer = 0, Optional continueFrom As Integer = 0) As Integer
             If cur Is Nothing Then Return 0
-            Dim x = XParser.Compile(expr)
+            Dim x As XParser
+            Try
+                x = XParser.Compile(expr)
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: sx_Locate " & expr & ": " & ex.Message)
+                Return 0
+            End Try
             Dim recs = cur.VisibleRecs()
             If direction < 0 Then recs.Reverse()
             Dim start = 0
@@ -517,7 +538,12 @@ Namespace Apollo
         ' ---- filters and queries ----
         Public Shared Function sx_SetFilter(expr As String) As Short
             If cur Is Nothing Then Return 0
-            cur.Filter = If(Trim(expr) = "", Nothing, XParser.Compile(expr))
+            Try
+                cur.Filter = If(Trim(expr) = "", Nothing, XParser.Compile(expr))
+            Catch ex As Exception
+                Console.Error.WriteLine("Apollo: sx_SetFilter " & expr & ": " & ex.Message)
+                Return 0
+            End Try
             Return 1
         End Function
 
@@ -739,7 +765,7 @@ Namespace Apollo
                 New DbfField With {.Name = "FIELD_DEC", .Type = "N"c, .Width = 3}}
             file = WithExt(file, ".DBF")
             DbfTable.Create(file, flds)
-            Dim t = DbfTable.Open(file, False)
+            Dim t = DbfTable.Open(file)
             For Each f In cur.T.Fields
                 Dim r = t.AppendBlank()
                 t.SetValue(r, t.Fields(0), f.Name) : t.SetValue(r, t.Fields(1), f.Type.ToString())
@@ -755,7 +781,7 @@ Namespace Apollo
             If cur Is Nothing Then Return 0
             file = WithExt(file, ".DBF")
             DbfTable.Create(file, CopyFields())
-            Dim t = DbfTable.Open(file, False)
+            Dim t = DbfTable.Open(file)
             For Each src In cur.VisibleRecs()
                 Dim r = t.AppendBlank()
                 For i = 0 To t.Fields.Count - 1
