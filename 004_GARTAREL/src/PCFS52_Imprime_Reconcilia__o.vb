@@ -15,7 +15,7 @@ Public Class PCFS52_Imprime_Reconciliação
         Dim w_swap As Object
 
         DranovikX.xUse(Dranovik1.fPCFBAN, "SHARE")
-        With Apollo.ApolloAPI
+        With New Apollo.ApolloAPI()
             .sx_SetOrder(.sx_TagArea("PCFBAN1"))
             .sx_Seek(Dranovik1.mBank)
             If .sx_Eof() <> 0 Then
@@ -54,7 +54,7 @@ Public Class PCFS52_Imprime_Reconciliação
             Dim w_swap As Object
 
             w_swap = DranovikX.xUse(Dranovik1.fPCFCBA, "SHARE")
-            With Apollo.ApolloAPI
+            With New Apollo.ApolloAPI()
                 .sx_SetOrder(.sx_TagArea("PCFCBA6"))
                 .sx_Seek(sNumber.Text)
                 If .sx_Eof() = True Then
@@ -89,7 +89,7 @@ Public Class PCFS52_Imprime_Reconciliação
         System.IO.File.Delete(w_file & ".DBF")
         System.IO.File.Delete(w_file & ".CDX")
 
-        With Apollo.ApolloAPI
+        With New Apollo.ApolloAPI()
             'Cria Ficheiro Temporario
             Dim w_fieldCount As Integer
 
@@ -130,7 +130,7 @@ Public Class PCFS52_Imprime_Reconciliação
         Dim w_company As String
 
         w_swap = DranovikX.xUse(Dranovik1.fPCFBAN, "SHARE")
-        With Apollo.ApolloAPI
+        With New Apollo.ApolloAPI()
             .sx_SetOrder(.sx_TagArea("PCFBAN1"))
             .sx_Seek(Dranovik1.mBank)
             If Not (.sx_Eof) Then
