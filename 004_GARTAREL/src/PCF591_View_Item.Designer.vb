@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class CALVALIX591_View_Item
+Partial Class PCF591_View_Item
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -55,7 +55,7 @@ Partial Class CALVALIX591_View_Item
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CALVALIX591_View_Item))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PCF591_View_Item))
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim ContainerImage1 As PureComponents.NicePanel.ContainerImage = New PureComponents.NicePanel.ContainerImage()
@@ -261,7 +261,7 @@ Partial Class CALVALIX591_View_Item
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(48, 16)
         Me.Label2.TabIndex = 422
-        Me.Label2.Text = "CALVALIX591"
+        Me.Label2.Text = "PCF591"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label11
@@ -539,14 +539,14 @@ Partial Class CALVALIX591_View_Item
         Me.sCliName.Size = New System.Drawing.Size(264, 22)
         Me.sCliName.TabIndex = 82
         '
-        'CALVALIX591_View_Item
+        'PCF591_View_Item
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(557, 376)
         Me.Controls.Add(Me.NicePanel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        Me.Name = "CALVALIX591_View_Item"
+        Me.Name = "PCF591_View_Item"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Item de Contas a Receber"
         Me.NicePanel1.ResumeLayout(False)

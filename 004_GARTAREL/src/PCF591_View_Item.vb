@@ -4,9 +4,9 @@ Imports Lasernet1
 Imports Lasernet4
 Imports LasernetX
 
-Public Class CALVALIX591_View_Item
+Public Class PCF591_View_Item
     Private w_file As String
-    Private Sub CALVALIX591_View_Item_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF591_View_Item_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         w_file = mTempFolder & "T0000REC"
         Call xLoadItemData()
     End Sub
