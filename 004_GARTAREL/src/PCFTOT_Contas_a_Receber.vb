@@ -25,8 +25,9 @@ Public Class PCFTOT_Contas_a_Receber
                     wPago(k) += sx_GetDouble("PAGO")
                     wResta(k) += sx_GetDouble("RESTA")
                 Next
-                Dim wDt As String = xx_GetDateString("VENC")
-                If Trim(wDt) <> "" AndAlso IsDate(wDt) AndAlso CDate(wDt) < Today Then
+                ' Dates read as yyyyMMdd, so the text comparison follows date order.
+                Dim wDt As String = Trim(sx_GetString("VENC"))
+                If wDt <> "" And wDt < Format(Today, "yyyyMMdd") Then
                     wVenc += sx_GetDouble("RESTA")
                 Else
                     wNVenc += sx_GetDouble("RESTA")
