@@ -30,7 +30,9 @@ Public Class PCFTAB_Referencias
             ListView1.Items.Add(it)
             sx_Skip(1)
         End While
-        sx_CloseAll()
+        sx_Close()
+        sx_Select(nPro)
+        sx_Close()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdd.Click
