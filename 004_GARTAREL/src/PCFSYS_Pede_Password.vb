@@ -25,7 +25,7 @@ Public Class PCFSYS_Pede_Password
             sOper.Focus()
             Exit Sub
         End If
-        Dim w_oper As String = Mid(sOper.Text & Space(4), 1, 4)
+        Dim w_oper As String = Mid(UCase(sOper.Text) & Space(4), 1, 4)
         Dim wPassAut As String = "", wAuth As String = ""
         XUSE(fPCFOPE, "SHARE")
         sx_SetOrder(sx_TagArea("PCFOPE"))
@@ -37,7 +37,7 @@ Public Class PCFSYS_Pede_Password
         End If
         sx_Close()
         w_password = ""
-        xPass(Mid(Trim(sPass.Text) & Space(8), 1, 8))
+        xPass(Mid(UCase(Trim(sPass.Text)) & Space(8), 1, 8))
         ' The right and the password are both required; a failed try leaves mAutorizado False.
         If wFound And wAuth = "S" And w_password = wPassAut Then
             mAutorizado = True
