@@ -1,1 +1,95 @@
-' Stand-in for the outside library Rebex (see README.md, Stand-ins).
+' Stand-in for Rebex FTP (Rebex.Net.Ftp): hands every transfer on to the FluentFTP package, so the
+' program really connects, sends, fetches, lists and deletes files on the FTP server it names.
+Imports FluentFTP
+
+Namespace Rebex.Net
+
+    Public Enum FtpTransferType
+        Ascii = 0
+        Binary = 1
+    End Enum
+
+    Public Class FtpTransferProgressChangedEventArgs
+        Inherits EventArgs
+        Public Property BytesTransferred As Long
+    End Class
+
+    Public Class FtpItem
+        Public Property Name As String
+        Public Property Length As Long
+        Public Property Modified As Date
+    End Class
+
+    Public Class FtpItemCollection
+        Inherits List(Of FtpItem)
+    End Class
+
+    Public Class Ftp
+        Private client As FtpClient
+        Private host As String, port As Integer
+        Public Property Timeout As Integer = 60000
+        Public Property Passive As Boolean = True
+        Public Property TransferType As FtpTransferType = FtpTransferType.Binary
+        Public Event TransferProgressChanged As EventHandler(Of FtpTransferProgressChangedEventArgs)
+
+        ' The connection is made by Login, when the credentials are known.
+        Public Sub Connect(serverName As String, Optional serverPort As Integer = 21)
+            host = serverName : port = serverPort
+        End Sub
+
+        Public Sub Login(userName As String, password As String)
+            client = New FtpClient(host, userName, password, port)
+            client.Config.ConnectTimeout = Timeout
+            client.Connect()
+        End Sub
+
+        Private Function Ready() As FtpClient
+            client.Config.ReadTimeout = Timeout
+            client.Config.DataConnectionConnectTimeout = Timeout
+            client.Config.DataConnectionReadTimeout = Timeout
+            client.Config.DataConnectionType = If(Passive, FtpDataConnectionType.AutoPassive, FtpDataConnectionType.AutoActive)
+            Dim dt = If(TransferType = FtpTransferType.Binary, FtpDataType.Binary, FtpDataType.ASCII)
+            client.Config.UploadDataType = dt : client.Config.DownloadDataType = dt
+            Return client
+        End Function
+
+        Private Sub Progress(p As FtpProgress)
+            RaiseEvent TransferProgressChanged(Me, New FtpTransferProgressChangedEventArgs With {.BytesTransferred = p.TransferredBytes})
+        End Sub
+
+        ' Returns the number of bytes sent.
+        Public Function PutFile(localPath As String, remotePath As String) As Long
+            Dim st = Ready().UploadFile(localPath, remotePath, FtpRemoteExists.Overwrite, False, FtpVerify.None, AddressOf Progress)
+            If st = FtpStatus.Failed Then Throw New IO.IOException("FTP: falhou o envio de " & localPath)
+            Return New IO.FileInfo(localPath).Length
+        End Function
+
+        ' Returns the number of bytes received.
+        Public Function GetFile(remotePath As String, localPath As String) As Long
+            Dim st = Ready().DownloadFile(localPath, remotePath, FtpLocalExists.Overwrite, FtpVerify.None, AddressOf Progress)
+            If st = FtpStatus.Failed Then Throw New IO.IOException("FTP: falhou a receção de " & remotePath)
+            Return New IO.FileInfo(localPath).Length
+        End Function
+
+        Public Sub DeleteFile(remotePath As String)
+            Ready().DeleteFile(remotePath)
+        End Sub
+
+        Public Sub ChangeDirectory(remotePath As String)
+            Ready().SetWorkingDirectory(remotePath)
+        End Sub
+
+        Public Function GetList() As FtpItemCollection
+            Dim l As New FtpItemCollection
+            For Each i In Ready().GetListing()
+                l.Add(New FtpItem With {.Name = i.Name, .Length = i.Size, .Modified = i.Modified})
+            Next
+            Return l
+        End Function
+
+        Public Sub Disconnect()
+            If client IsNot Nothing AndAlso client.IsConnected Then client.Disconnect()
+        End Sub
+    End Class
+
+End Namespace
