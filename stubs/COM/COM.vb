@@ -112,11 +112,18 @@ Namespace ADOX
     <ProgId("ADOX.Catalog")>
     Public Class Catalog
         Public Property ActiveConnection As Object
-        Public ReadOnly Property Tables As New List(Of Table)
+        Public ReadOnly Property Tables As New Tables
         ' Jet (.mdb) databases need Microsoft's Jet engine, which this machine does not have.
         Public Function Create(ConnectString As String) As Object
             Throw New NotSupportedException("Não é possível criar bases de dados Jet (.mdb) neste computador: " & ConnectString)
         End Function
+    End Class
+
+    Public Class Tables
+        Inherits List(Of Table)
+        Public Overloads Sub Append(Item As Object)
+            Add(CType(Item, Table))
+        End Sub
     End Class
 
     Public Class Table

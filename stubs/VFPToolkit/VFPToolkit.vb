@@ -17,20 +17,21 @@ Namespace VFPToolkit
     End Class
 
     Public NotInheritable Class vfpData
-        Private Shared current As DataView
+        Private Shared current As DataView, source As String
 
-        ' The connection only carries its connection string; the table is read when a query runs.
+        ' OLE DB connections cannot be made under Mono: the connection string is kept for the next
+        ' query, and no connection object is given back.
         Public Shared Function SqlConnect(connectionString As String) As OleDbConnection
-            Return New OleDbConnection With {.ConnectionString = connectionString}
+            source = Regex.Match(connectionString, "Data Source\s*=\s*'?([^';]+)'?", RegexOptions.IgnoreCase).Groups(1).Value
+            Return Nothing
         End Function
 
-        ' Runs "SELECT * FROM table" on the DBF named by the connection's Data Source (its folder).
+        ' Runs "SELECT * FROM table" on the DBF in the folder of the last connection's Data Source.
         Public Shared Function SqlExecute(connection As OleDbConnection, sql As String, cursorName As String) As DataView
             Dim m = Regex.Match(sql, "^\s*select\s+\*\s+from\s+(\w+)\s*$", RegexOptions.IgnoreCase)
             If Not m.Success Then Throw New NotSupportedException("SqlExecute: só ""Select * from tabela"" é suportado: " & sql)
-            Dim src = Regex.Match(connection.ConnectionString, "Data Source\s*=\s*'?([^';]+)'?", RegexOptions.IgnoreCase).Groups(1).Value
-            Dim dir = If(src.ToLowerInvariant().EndsWith(".dbf"), IO.Path.GetDirectoryName(src), src)
-            Return New DataView(DbfFile.Read(IO.Path.Combine(dir, m.Groups(1).Value & ".dbf"), cursorName))
+            Dim dir = If(source.ToLowerInvariant().EndsWith(".dbf"), source.Substring(0, source.LastIndexOfAny({"\"c, "/"c}) + 1), source.TrimEnd("\"c, "/"c) & "\")
+            Return New DataView(DbfFile.Read(dir & m.Groups(1).Value & ".dbf", cursorName))
         End Function
 
         Public Shared Sub SqlDisConnect(connection As OleDbConnection)
