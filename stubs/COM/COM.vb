@@ -73,7 +73,6 @@ End Namespace
 Namespace SMS_COMAPILib
 
     ' The SMS gateway: there is none on this machine, so every request answers with an error text.
-    <ProgId("SMS_COMAPI.SMS")>
     Public Class SMS
         Private Const NoGateway = "ERR: 001, sem gateway de SMS neste computador"
         Public Property smsFROM As String = ""

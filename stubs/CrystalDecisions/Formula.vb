@@ -9,7 +9,7 @@ Friend Class Formula
     Private p As Integer, row As DataRow, tableName As String
 
     Sub New(text As String)
-        For Each m As Match In Regex.Matches(text, "\{[^}]*\}|'[^']*'|""[^""]*""|\.(and|or|not)\.|\d+(\.\d+)?|[A-Za-z_][A-Za-z0-9_]*|<>|<=|>=|!=|[-+*/=<>(),#]", RegexOptions.IgnoreCase)
+        For Each m As Match In Regex.Matches(text, "\{[^}]*\}|'(?:[^']|'')*'|""[^""]*""|\.(and|or|not)\.|\d+(\.\d+)?|[A-Za-z_][A-Za-z0-9_]*|<>|<=|>=|!=|[-+*/=<>(),#]", RegexOptions.IgnoreCase)
             tok.Add(m.Value)
         Next
     End Sub
@@ -108,7 +108,7 @@ Friend Class Formula
         Dim s = tok(p) : p += 1
         If s = "(" Then Dim v = OrExpr() : p += 1 : Return v
         If s = "-" Then Return -CDbl(Atom())
-        If s.StartsWith("'") OrElse s.StartsWith("""") Then Return s.Substring(1, s.Length - 2)
+        If s.StartsWith("'") OrElse s.StartsWith("""") Then Return s.Substring(1, s.Length - 2).Replace("''", "'")
         If Char.IsDigit(s(0)) Then Return Double.Parse(s, CultureInfo.InvariantCulture)
         Dim name = s.Trim("{"c, "}"c)
         If Peek() = "(" Then
