@@ -321,6 +321,13 @@ End Namespace
 
 Namespace CrystalDecisions.Windows.Forms
 
+    ' A file that imports CrystalDecisions writes Windows.Forms.DialogResult.OK, meaning the Windows Forms value.
+    Public NotInheritable Class DialogResult
+        Public Const OK As System.Windows.Forms.DialogResult = System.Windows.Forms.DialogResult.OK
+        Private Sub New()
+        End Sub
+    End Class
+
     ' The report preview: shows the report's rows as text, a page being 60 lines.
     Public Class CrystalReportViewer
         Inherits UserControl

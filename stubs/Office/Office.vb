@@ -18,6 +18,10 @@ Namespace Microsoft.Office.Interop.Excel
         Public Property Visible As Boolean
         Public Property WindowState As XlWindowState = XlWindowState.xlNormal
         Public ReadOnly Property Workbooks As New Workbooks
+        ' A file that imports this namespace calls Application.DoEvents(), meaning the Windows Forms one.
+        Public Shared Sub DoEvents()
+            System.Windows.Forms.Application.DoEvents()
+        End Sub
     End Class
 
     Public Class Workbooks
@@ -62,7 +66,7 @@ Namespace Microsoft.Office.Interop.Outlook
 
     Public Class Attachments
         Inherits List(Of String)
-        Public Overloads Function Add(Source As Object, Optional Type As Object = Nothing, Optional Position As Object = Nothing, Optional DisplayName As Object = Nothing) As String
+        Public Shadows Function Add(Source As Object, Optional Type As Object = Nothing, Optional Position As Object = Nothing, Optional DisplayName As Object = Nothing) As String
             Dim f = CStr(Source)
             If Not IO.File.Exists(f) Then Throw New IO.FileNotFoundException("Outlook: o anexo não existe.", f)
             MyBase.Add(f)
