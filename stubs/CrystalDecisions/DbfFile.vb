@@ -6,11 +6,15 @@ Imports System.Text
 
 Friend Module DbfFile
 
-    ' Reads every record that is not marked deleted. Memo fields are left blank.
+    ' Reads every record that is not marked deleted, even while the program has the table open.
+    ' Memo fields are left blank.
     Friend Function Read(path As String, Optional name As String = Nothing) As DataTable
         Dim t As New DataTable(If(name, IO.Path.GetFileNameWithoutExtension(path)))
         Dim enc = Encoding.GetEncoding(1252)
-        Dim b = File.ReadAllBytes(path)
+        Dim b As Byte()
+        Using fs As New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite Or FileShare.Delete), ms As New MemoryStream
+            fs.CopyTo(ms) : b = ms.ToArray()
+        End Using
         Dim count = BitConverter.ToInt32(b, 4), hdr = BitConverter.ToUInt16(b, 8), recLen = BitConverter.ToUInt16(b, 10)
         Dim flds As New List(Of Tuple(Of String, Char, Integer, Integer, Integer))   ' name, type, offset, length, decimals
         Dim pos = 32, off = 1
