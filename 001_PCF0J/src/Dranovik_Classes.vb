@@ -2,78 +2,21 @@ Option Explicit On
 
 Imports Apollo.ApolloAPI
 
-Module Dranovik_Classes
+' Built once, in 005_PCF0N (PCF0N.vbproj compiles this file as its module SAFT1; 001 uses it from there):
+' its routines work on the globals of 005's SAFT2, so the globals that SAFT2 also declares are declared there only.
+Module SAFT1
 
-    Public mSAFT_ProgramFolder As String = ""
-    Public mSchemaFile As String = ""
-    Public mSAFTFile As String = ""
-    Public mPrgFolder As String = ""
-
-    Public mEnvironment As String = ""
-
-    'L3000
-    Public SDEFOX As Integer = 2
-    Public OPEN_EXCLUSIVE As Integer = 2
-    Public OPEN_READONLY As Integer = 1
-    Public OPEN_READWRITE As Integer = 0
-
-    Public mDecSym As String = Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator
+    Public w_password As String = ""
 
     'Ficheiros base
-    Public fPCFCNF As String = ""
-    Public fPCFCNF2 As String = ""
-    Public fNORVALIA As String = ""
-    Public fPCFFOR As String = ""
-    Public fPCFPRO As String = ""
-    Public fPCFFCT As String = ""
-    Public fPCFMOV As String = ""
-    Public fPCF999 As String = ""
     Public fPCFGIA As String = ""
     Public fPCFOPE As String = ""
     Public fPCFLOG As String = ""
 
-    Public mPath1 As String = ""  'Caminho DADOS1 (caminho alternativo)
     Public mPath3 As String = ""  'Caminho DADOS3
-    Public mPath9 As String = ""  'Caminho DADOS9
     Public mPathX As String = ""  'Caminho DADOSX
 
-    Public mTipodeCalculo As String = ""
-    Public mNodate As String = "2000-01-01"
-
-    Public mLiq As Double
-    Public mDesctAmt As Double
-    Public mIvaAmt As Double
-    Public mValComIva As Double
-    Public mDec As Integer
-    Public mGross As Double
-    Public mDesctGlobal As Double
-    Public mUnitAfterDiscount As Double
-    Public mDownTp As String
-    Public mDown As Double
-    Public mProduct As String
-    Public mEcoProd As String = ""
     Public mOper As String = ""
-    Public mNumber As String
-    Public mTotGross As Double
-    Public mTotDesct1 As Double
-    Public mTotDesct2 As Double
-    Public mTotLiq As Double
-    Public mTotIva As Double
-
-    Public Function DTOS(ByVal zdate)
-        If (Mid(zdate, 4, 2) < "01") Or (Mid(zdate, 4, 2) > "12") Then     'Valida se o mês é d 1 a 12
-            DTOS = Space(8)                                                               'Retorna a String Vazia de Espaços
-            Exit Function
-        End If
-
-        If (Mid(zdate, 7, 4) < "1900") Then     'O Series não suporta datas inferiores a 1900. Verificamos se o ano da data é inferior a 1900.
-            MsgBox("A função DTOS do L2000 não suporta datas inferiores a 1900. Zdate = " & zdate, MsgBoxStyle.Critical)
-            DTOS = Space(8)     'Não queremos que isto fique sem data. Metemos a data vazia.
-            Exit Function
-        End If
-
-        DTOS = Mid(zdate, 7, 4) & Mid(zdate, 4, 2) & Mid(zdate, 1, 2)
-    End Function
 
     Public Sub xSAFT_SetPath()
         Dim w_account As String
@@ -93,6 +36,10 @@ Module Dranovik_Classes
         fPCFMOV = mPath1 & "PCFMOV"
         fPCF999 = mPath1 & "PCF999"
         fPCFGIA = mPath1 & "PCFGIA"
+        fPCFREC = mPath1 & "PCFREC"
+        fPCFRPG = mPath1 & "PCFRPG"
+        fPCFORC = mPath1 & "PCFORC"
+        fPCFITE = mPath1 & "PCFITE"
         fPCFOPE = mPath3 & "PCFOPE"
         fPCFLOG = mPath3 & "PCFLOG"
     End Sub
@@ -220,7 +167,8 @@ XSAFT_USE_ERRO:
                                ByVal mxDesct1 As Double, ByVal mxDesct2 As Double, _
                                ByVal mxDesct3 As Double, ByVal mxDesct4 As Double, _
                                ByVal mxIvaTp As String, ByVal mxTaxaIva As Double, _
-                               ByVal mxMoeda As String, ByVal mxCambio As Double)
+                               ByVal mxMoeda As String, ByVal mxCambio As Double, _
+                               Optional ByVal mxDec As Integer = 5)
         Dim mDec
 
         '
@@ -232,7 +180,7 @@ XSAFT_USE_ERRO:
         If Trim(mxDesct2) = "" Then mxDesct2 = 0
         If Trim(mxDesct3) = "" Then mxDesct3 = 0
         If Trim(mxDesct4) = "" Then mxDesct4 = 0
-        mDec = 5
+        mDec = mxDec
         If Trim(mxMoeda) = "" Then
             mxMoeda = "EUR"
             mxCambio = 1
@@ -339,4 +287,23 @@ XSAFT_USE_ERRO:
         _Status = sx_Commit()
         _Status = sx_Close()
     End Function
+
+    Public Function xEncodeString(mString)
+
+        ' Nothing and blank or whitespace-only text come back unchanged. Trim only decides whether
+        ' to escape; leading and trailing spaces in the result are kept.
+        If Len(Trim((mString))) > 0 Then
+            ' "&" must be replaced first. Doing it later would also escape the "&" of each entity
+            ' just inserted, so "<" would end up as "&amp;lt;".
+            mString = Replace(mString, "&", "&amp;")
+            mString = Replace(mString, "<", "&lt;")
+            mString = Replace(mString, ">", "&gt;")
+            mString = Replace(mString, "'", "&apos;")
+            mString = Replace(mString, Chr(34), "&quot;")
+        End If
+
+        Return mString
+
+    End Function
+
 End Module

@@ -5,26 +5,7 @@ Imports Apollo.ApolloAPI
 Module Module1
 
     Public mGuiaNum As String = ""
-    Public w_password As String = ""
     '
-    Public Function xEncodeString(mString)
-
-        ' Nothing and blank or whitespace-only text come back unchanged. Trim only decides whether
-        ' to escape; leading and trailing spaces in the result are kept.
-        If Len(Trim((mString))) > 0 Then
-            ' "&" must be replaced first. Doing it later would also escape the "&" of each entity
-            ' just inserted, so "<" would end up as "&amp;lt;".
-            mString = Replace(mString, "&", "&amp;")
-            mString = Replace(mString, "<", "&lt;")
-            mString = Replace(mString, ">", "&gt;")
-            mString = Replace(mString, "'", "&apos;")
-            mString = Replace(mString, Chr(34), "&quot;")
-        End If
-
-        Return mString
-
-    End Function
-
     Public Function SOAPRequest_Factura()
 
         Dim mUtilizadorNome
@@ -116,21 +97,6 @@ Module Module1
                           "F_TOTLIQ DECIMAL(12, 2) " & _
                           " ) ", XTABOIF)
         MsgBox("Criou um C:\PCFFILES\DATA\PCFGIA vazio")
-    End Function
-
-    ''' <summary>
-    ''' Stored dates are eight characters of yyyyMMdd text, e.g. "20130327" reads as 27 March 2013.
-    ''' The result is a DateTime, not a string.
-    ''' </summary>
-    Public Function xx_GetDateString(mField)
-        ' An empty or all-blank field gives Nothing instead of a date.
-        If Len(Trim(sx_GetString(mField))) = 0 Then
-            xx_GetDateString = Nothing
-        Else
-            ' Any non-blank text not exactly in yyyyMMdd form, e.g. "27/03/2013", makes ParseExact
-            ' throw a FormatException.
-            xx_GetDateString = DateTime.ParseExact(sx_GetString(mField), "yyyyMMdd", Nothing)
-        End If
     End Function
 
     Public Function xLoadGuias()

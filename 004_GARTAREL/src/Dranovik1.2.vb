@@ -1,26 +1,8 @@
 Imports Apollo.ApolloAPI
 
-Partial Module Dranovik1
+Partial Module Lasernet1
 
-    Public mDec As Integer       'Casas decimais
-    Public mTotGross As Double   'Total do Bruto
-    Public mTotLiq As Double     'Total do Líquido
-    Public mTotDesct As Double   'Total dos Desconto
-    Public mTotIva As Double     'Total de Iva
-    Public mTotComIva As Double  'Total com iva
-    Public mTotCusto As Double     'Total custo
-    Public mTotLucro As Double      'Total lucro (Desconto)
-    Public mMargem As Double       'Margem
-    Public mUnitAfterDiscount As Double         'Valor unitário depois do desconto
-    Public mGross As Double                     'Valor Bruto
-    Public mLiq As Double                       'Valor Liquido
-    Public mDesctAmt As Double                  'Total do Desconto
-    Public mIvaAmt As Double                    'Total do Iva
-    Public mValComIva As Double                 'Valor com Iva
-    Public fPCFEIT As Object
-    Public fPCFENC As Object
-    Public mTipodeCalculo As String
-    Public mEscEcu As Double
+    ' (these globals are declared once, in Lasernet1.vb)
 
 
     Function xCalcEncFor(EncNum) As Object

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports Apollo.ApolloAPI
 
-Partial Module Dranovik1
+Partial Module Lasernet1
   Structure VenRec
     <VBFixedString(1)> Public delflag As String
     <VBFixedString(4)> Public A_CODE As String
@@ -15,16 +15,7 @@ Partial Module Dranovik1
     <VBFixedString(2)> Public A_DEPT As String
     <VBFixedString(6)> Public A_EXT As String
   End Structure
-  Public mType As String
-  Public mPointerG2 As Double
-  Public mDocTp As String
-  Public mNumber As String
-  Public mQuant As Double
-  Public mSAFTVersion As String
-  Public fPCFPRO, fPCFMOV, fPCFTRA As Object
-  Public mOper As String
-  Public mMov As Integer
-  Public mTermId As Object
+  ' (these globals are declared once, in Lasernet1.vb)
   Public Function xUpdatePro(mFunc, mProd, mType, mQuant, mLoc, mDocDt, xQuant, xLoc)
 
     ' Del negates the quantity to reverse the movement. Mod applies only the difference: mQuant 8

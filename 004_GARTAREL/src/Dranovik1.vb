@@ -1,9 +1,5 @@
-Partial Module Dranovik1
-    Public mPrgFolder As String
-    Public mEnvironment As String
-    Public mFunction As String
-    Public mCallFrom As String
-    Public mContrib As String
+Partial Module Lasernet1
+    ' (these globals are declared once, in Lasernet1.vb)
 
 
     ''' <summary>

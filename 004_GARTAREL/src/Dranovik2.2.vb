@@ -1,6 +1,6 @@
 Imports Apollo.ApolloAPI
 
-Partial Module Dranovik2
+Partial Module Lasernet2
 
     Public Function xFecha(ByVal mNumber)
         DranovikX.XUSE(fPCFFCT, "RW")

@@ -1,4 +1,4 @@
-Partial Module Dranovik2
+Partial Module Lasernet2
 
 #Region "Variables"
     ''' --------------------------------------------------------------------------------

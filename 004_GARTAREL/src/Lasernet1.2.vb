@@ -2,7 +2,7 @@ Partial Module Lasernet1
 
 #Region "Variáveis Dim"
 
-    Public mEscEcu As Double
+    ' (mEscEcu is declared once, in Lasernet1.vb)
 
 #End Region
 

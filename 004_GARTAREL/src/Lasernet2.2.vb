@@ -16,25 +16,7 @@ Partial Module Lasernet2
     'xReceivables
     'xInvoiced
 
-    Public zWarn
-
-    Public xPlafInt
-    Public xLetras1
-    Public xLetras2
-
-    Public xPlafond2
-    Public xPlafInt2
-    Public xTotNaoVencido2
-    Public xTotAtrazado2
-
-    Public nFactCorr As Double
-    Public nFact3060, nFact6090 As Double
-    Public nFactOver, nFactTotal As Double
-    Public nPreDatCorr As Double
-    Public nPreDat3060, nPreDat6090 As Double
-    Public nPreDatOver, nPreDatTotal, nLetras2 As Double
-
-    Public Ano1 As Object(), Ano2 As Object(), Ano3 As Object()
+    ' (these globals are declared once, in Dranovik2.vb)
 
 
     'SUBPROGRAMA

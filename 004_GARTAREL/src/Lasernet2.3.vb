@@ -37,19 +37,7 @@ Partial Module Lasernet2
     '   Admin Functions
     '------------------------------------------------------------------------------------------------------------
 
-    Public zFactLastYear As Object
-    Public zPlafond As Object
-    Public zPlafInt As Object
-    Public zTotNaoVencido As Object
-    Public zTotAtrazado As Object
-    Public zDisponivel As Object
-    Public zTotEncPendentes As Object
-    Public zTotGuias As Object
-    Public zPlafond2, zPlafInt2, zTotNaoVencido2, zTotAtrazado2, zDisponivel2, xDisponivel2 As Object
-
-    Public nLetras As Double
-
-    Public mTot2, mTot3, mTot4, mTot5, mTotT As Double
+    ' (these globals are declared once, in Dranovik2.vb)
 
     Function xComprasUltAno()
         zFactLastYear = 0.0

@@ -9,14 +9,7 @@ Imports System.Net.Mail
 
 Partial Module Lasernet2
 
-    Public zCliCode, zCliName, zContact, zVAT, zAddr, zPhone, zFax, zEmail, zRemarks As Object
-    Public zClass, zRegion, zVend, zType, zWeb As Object
-
-
-    Public xFactLastYear, xPlafond, xTotNaoVencido, xTotAtrazado, xDisponivel, xTotEncPendentes, xTotGuias, xAverage, xStatus As Object
-    Public xLetrasTotal As String
-    Public xFactCorr, xFact3060, xFact6090, xFactOver, xFactTotal, xPreDatCorr, xPreDat3060, xPreDat6090, xPreDatOver, xPreDatTotal, xTot2, xTot3, xTot4, xTot5, xTotT As String
-    Private w_file, w_file1, w_file2 As String
+    ' (these globals are declared once, in Dranovik2.vb)
 
     ''' <summary>
     ''' Creates the three empty tables. The customer table path comes from the parameter, but the

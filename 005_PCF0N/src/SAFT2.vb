@@ -58,7 +58,7 @@ Module SAFT2
     Public lCancel As Boolean = False
     Public fPCFINV As String = ""
 
-    Public mRobotDreams As Boolean
+    Public mRalneDor As Boolean
     Public mStartDate, mEndDate, mSystem As String
     Public mLiq As Double
     Public mDesctAmt, mIvaAmt, mValSemIva, mValComIva As Double
