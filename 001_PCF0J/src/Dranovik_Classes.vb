@@ -288,6 +288,31 @@ XSAFT_USE_ERRO:
         _Status = sx_Close()
     End Function
 
+    ' Date -> "yyyyMMdd", the key text of the DBF date tags (DTOS); anything that is not a date gives 8 spaces.
+    Public Function xSAFT_DTOS(ByVal zdate) As String
+        If IsDate(zdate) Then Return Format(CDate(zdate), "yyyyMMdd")
+        Return Space(8)
+    End Function
+
+    ' Signature of the PCFFCT record recno in the selected area, made as 004's xOpenSSL makes it: sets M_HASH_CODE
+    ' and M_HASH_STR (the signed text), W_PREV_HASH; returns "1" when signed, else "0".
+    Public Function xOpenSSL2(ByVal recno) As String
+        Return xAssinaRegisto(recno, "F")
+    End Function
+
+    ' The same for the quote (PCFORC) record recno in the selected area.
+    Public Function xOpenSSL3(ByVal recno) As String
+        Return xAssinaRegisto(recno, "K")
+    End Function
+
+    Private Function xAssinaRegisto(ByVal recno As Object, ByVal p As String) As String
+        sx_Go(CInt(recno))
+        M_HASH_STR = GARTAREL.Lasernet1.xStringHash(p)
+        W_PREV_HASH = GARTAREL.Lasernet1.W_PREV_HASH
+        M_HASH_CODE = GARTAREL.Lasernet1.xAssina(M_HASH_STR)
+        Return If(Len(M_HASH_CODE) > 0, "1", "0")
+    End Function
+
     Public Function xEncodeString(mString)
 
         ' Nothing and blank or whitespace-only text come back unchanged. Trim only decides whether

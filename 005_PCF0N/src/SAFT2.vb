@@ -42,6 +42,8 @@ Module SAFT2
     Public xNodate As String = "  /  /    "
     Public mEcoProd As String = ""
     Public M_HASH_CODE As String = ""
+    Public M_HASH_STR As String = ""
+    Public W_PREV_HASH As String = ""
     ''' <summary>
     ''' Read once, on first use of the module; a later culture change is not picked up.
     ''' </summary>

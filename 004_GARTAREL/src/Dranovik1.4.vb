@@ -1,0 +1,208 @@
+' Module routines that the callers use and no file of the first commit held, written from their callers and
+' from the routines beside them (xCalcDocForn, xCalcEncFor, 001's xLog, Teste_07_Open_SSL's signature).
+Imports Apollo.ApolloAPI
+
+Partial Module Lasernet1
+
+    Public Const sxFalse As Integer = 0
+
+    ' Sums one document's lines as xCalcEncFor does: sets mTotGross, mTotLiq, mTotDesct, mTotIva, mTotComIva,
+    ' mTotCusto, mTotLucro, mMargem and returns the net base of each VAT rate.
+    Private Function xSomaLinhas(ByVal fLines As Object, ByVal mTag As String, ByVal mKey As String, ByVal mKeyFields() As String, ByVal p As String, ByVal mCustoField As String) As Dictionary(Of Double, Double)
+        Dim mBases As New Dictionary(Of Double, Double)
+        mTotGross = 0 : mTotLiq = 0 : mTotDesct = 0 : mTotCusto = 0 : mTotIva = 0
+        XUSE(fLines, "SHARE")
+        sx_SetOrder(sx_TagArea(mTag))
+        sx_Seek(mKey)
+        Do While Not sx_Eof()
+            Dim mLineKey As String = ""
+            For Each f In mKeyFields : mLineKey &= sx_GetString(f) : Next
+            If RTrim(mLineKey) <> RTrim(mKey) Then Exit Do
+            Dim mxQuant = sx_GetDouble(p & "QUANT"), mxIva = sx_GetDouble(p & "IVA")
+            xCalcItem(mxQuant, sx_GetDouble(p & "UNIT"), sx_GetDouble(p & "DESCT"), sx_GetDouble(p & "DESCT2"), sx_GetDouble(p & "DESCT3"), sx_GetDouble(p & "DESCT4"), sx_GetString(p & "IVA_TP"), mxIva, sx_GetString(p & "MOEDA"), sx_GetDouble(p & "CAMBIO"))
+            mLiq = Round(mLiq, 2)
+            mTotGross = mTotGross + mGross
+            mTotLiq = mTotLiq + mLiq
+            mTotCusto = mTotCusto + mxQuant * sx_GetDouble(mCustoField)
+            mBases(mxIva) = If(mBases.ContainsKey(mxIva), mBases(mxIva), 0) + mLiq
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        For Each b In mBases : mTotIva = mTotIva + Round(b.Value * b.Key / 100, 2) : Next
+        mTotGross = Round(mTotGross, 2)
+        mTotDesct = Round(mTotGross - mTotLiq, 2)
+        mTotComIva = Round(mTotLiq + mTotIva, 2)
+        mTotLucro = mTotLiq - mTotCusto
+        mMargem = If(mTotLiq > 0, mTotLucro / mTotLiq * 100, 0)
+        Return mBases
+    End Function
+
+    ' Writes the totals to the header found by mTag/mKey: p & "TOTLIQ" holds net plus VAT (as F_TOTLIQ of
+    ' xCalcDocForn, read back as total less VAT by the lists), and each listed rate's base into p & "INCIDnn".
+    Private Sub xGravaTotais(ByVal fHeader As Object, ByVal mTag As String, ByVal mKey As String, ByVal mFields As String, ByVal p As String, ByVal mBases As Dictionary(Of Double, Double), ByVal mRates As String)
+        XUSE(fHeader, "RW")
+        sx_SetOrder(sx_TagArea(mTag))
+        sx_Seek(mKey)
+        If Not sx_Eof() Then
+            sx_Rlock(sx_RecNo())
+            For Each f In Split(mFields, ",")
+                Select Case f
+                    Case "TOTLIQ", "TOTAL" : sx_PutDouble(p & f, mTotLiq + mTotIva)
+                    Case "IVA" : sx_PutDouble(p & f, mTotIva)
+                    Case "GROSS" : sx_PutDouble(p & f, mTotGross)
+                    Case "TOTDES" : sx_PutDouble(p & f, mTotDesct)
+                    Case "TOTCUS", "TOTCUSTO" : sx_PutDouble(p & f, mTotCusto)
+                End Select
+            Next
+            For Each r In Split(mRates, ",")
+                If r <> "" Then sx_PutDouble(p & "INCID" & r, If(mBases.ContainsKey(Val(r)), mBases(Val(r)), 0))
+            Next
+            sx_Commit()
+        End If
+        sx_Close()
+    End Sub
+
+    ' Totals of a customer document (PCFFCT) from its lines in PCFMOV (type "2").
+    Public Function xCalcDocCli(ByVal DocNum)
+        Dim mBases = xSomaLinhas(fPCFMOV, "PCFMOVB", "2" & DocNum, {"A_TYPE", "A_NUMBER"}, "A_", "A_CUSTOS")
+        xGravaTotais(fPCFFCT, "PCFFCT1", DocNum, "TOTLIQ,IVA,GROSS,TOTDES,TOTCUS", "F_", mBases, "23,21,20,19,18,17,16,13,12,06,05,00")
+        Return mTotComIva
+    End Function
+
+    ' Totals of a customer order (PCFECL) from its lines in PCFICL.
+    Public Function xCalcEncCli(ByVal EncNum)
+        Dim mBases = xSomaLinhas(fPCFICL, "PCFICL5", EncNum, {"I_NUMBER"}, "I_", "I_CUSTOS")
+        xGravaTotais(fPCFECL, "PCFECL1", EncNum, "TOTAL", "E_", mBases, "")
+        Return mTotComIva
+    End Function
+
+    ' Totals of a quote (PCFORC) from its lines in PCFITE.
+    Public Function xCalcOrcCli(ByVal OrcNum)
+        Dim mBases = xSomaLinhas(fPCFITE, "PCFITE1", OrcNum, {"I_ORCAM"}, "I_", "I_CUSTO")
+        xGravaTotais(fPCFORC, "PCFORC1", OrcNum, "TOTLIQ,TOTAL,IVA,GROSS,TOTDES,TOTCUSTO", "K_", mBases, "23,13,06,00")
+        Return mTotComIva
+    End Function
+
+    ' Writes one line to the activity log PCFLOG (as 001's xLog does).
+    Public Function xLog(ByVal Accao, ByVal Objecto, ByVal Documento, ByVal Cliente, ByVal Produto, ByVal Diversos, ByVal Actividade)
+        XUSE(fPCFLOG, "RW")
+        sx_AppendBlank()
+        sx_PutDateString("H_DATE", Now.ToShortDateString)
+        sx_PutString("H_TIME", Now.ToString("HH:mm:ss"))
+        sx_PutString("H_OPER", mOper)
+        sx_PutString("H_SYST", "WIN")
+        sx_PutString("H_ACTION", Accao)
+        sx_PutString("H_OBJECT", Objecto)
+        sx_PutString("H_DOCUM", Documento)
+        sx_PutString("H_CLIFOR", Cliente)
+        sx_PutString("H_PRODUCT", Produto)
+        sx_PutString("H_MISC", Diversos)
+        sx_PutString("H_ACTV", Actividade)
+        sx_Commit()
+        sx_Close()
+    End Function
+
+    ' The text that is signed for the current record of the selected PCFFCT (p = "F") or PCFORC (p = "K") area:
+    ' date;entry date T time;series number;total with VAT;signature of the previous number of the series.
+    ' Leaves the record of the area where it was; the order is set to PCFFCT1/PCFORC1.
+    Public Function xStringHash(ByVal p As String) As String
+        Dim mRec = sx_RecNo()
+        Dim mNum As String = sx_GetString(If(p = "F", "F_NUMBER", "K_ORCAM"))
+        Dim mDt = xx_GetDateString(If(p = "F", "F_INV_DT", "K_ORC_DT"))
+        Dim mEntry = xx_GetDateString(p & "_DATE")
+        If Trim(sx_GetString(p & "_DATE")) = "" Then mEntry = mDt
+        Dim mTime As String = Trim(sx_GetString(p & "_TIME"))
+        Dim mTotal As Double = sx_GetDouble(p & "_TOTLIQ")
+        Dim mStr As String = Format(mDt, "yyyy-MM-dd") & ";" & Format(mEntry, "yyyy-MM-dd") & "T" & If(mTime = "", "00:00:00", mTime) & ";" &
+            Trim(Mid(mNum, 1, 2) & " " & Mid(mNum, 3, 1) & "/" & Mid(mNum, 4, 5)) & ";" & mTotal.ToString("0.00", Globalization.CultureInfo.InvariantCulture) & ";"
+        W_PREV_HASH = ""
+        If Val(Mid(mNum, 4, 5)) > 1 Then
+            sx_SetOrder(sx_TagArea(If(p = "F", "PCFFCT1", "PCFORC1")))
+            sx_Seek(Mid(mNum, 1, 3) & Format(Val(Mid(mNum, 4, 5)) - 1, "00000"))
+            If sx_Found() Then W_PREV_HASH = Trim(sx_GetString(p & "_HASH"))
+        End If
+        sx_Go(mRec)
+        Return mStr & W_PREV_HASH
+    End Function
+
+    ' Signs a text with the program's private key (C:\L2000Temp\L2000Pri.pem, where Teste_07_Open_SSL looks for it):
+    ' openssl SHA-1 signature, Base64 on one line. Without the key file nothing is signed and "" comes back.
+    Public Function xAssina(ByVal mTexto As String) As String
+        Dim mKey As String = "C:\L2000Temp\L2000Pri.pem"
+        If Not IO.File.Exists(mKey) Then Return ""
+        Dim mTmp As String = IO.Path.GetTempFileName()
+        Try
+            IO.File.WriteAllBytes(mTmp, IO.File.ReadAllBytes(mKey))
+            Dim psi As New ProcessStartInfo(If(IO.File.Exists("E:\OpenSSL\bin\openssl.exe"), "E:\OpenSSL\bin\openssl.exe", "openssl"), "dgst -sha1 -binary -sign """ & mTmp & """")
+            psi.UseShellExecute = False : psi.RedirectStandardInput = True : psi.RedirectStandardOutput = True
+            Using pr As Process = Process.Start(psi)
+                Dim b = Text.Encoding.GetEncoding(1252).GetBytes(mTexto)
+                pr.StandardInput.BaseStream.Write(b, 0, b.Length) : pr.StandardInput.Close()
+                Dim ms As New IO.MemoryStream : pr.StandardOutput.BaseStream.CopyTo(ms) : pr.WaitForExit()
+                Return If(pr.ExitCode = 0, Convert.ToBase64String(ms.ToArray()), "")
+            End Using
+        Catch ex As Exception
+            Return ""
+        Finally
+            IO.File.Delete(mTmp)
+        End Try
+    End Function
+
+    ' Signature of the customer document at mPointer1 in PCFFCT: sets mHashString/xHashStr (the signed text),
+    ' W_PREV_HASH (previous signature) and mHashCode; True when a signature was made.
+    Public Function xOpenSSL() As Boolean
+        XUSE(fPCFFCT, "SHARE")
+        sx_Go(mPointer1)
+        mHashString = xStringHash("F")
+        sx_Close()
+        xHashStr = mHashString
+        mHashCode = xAssina(mHashString)
+        Return Len(mHashCode) > 0
+    End Function
+
+    ' Spreads a supplier document's extra costs (F_TRANSP, F_INSUR, F_DIREITOS, F_DIVERSOS of PCFENT) over its
+    ' lines in proportion to their net value: A_CUSTOS = (line net + share) / quantity.
+    Public Function xDistribuiCustos()
+        XUSE(fPCFENT, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFENT1"))
+        sx_Seek(mForCode & mNumber)
+        If sx_Eof() Then sx_Close() : Return False
+        Dim mExtra As Double = sx_GetDouble("F_TRANSP") + sx_GetDouble("F_INSUR") + sx_GetDouble("F_DIREITOS") + sx_GetDouble("F_DIVERSOS")
+        sx_Close()
+        xCalcDocForn(mNumber)
+        Dim mBase As Double = mTotLiq
+        If mExtra = 0 Or mBase = 0 Then Return False
+        XUSE(fPCFMOV, "RW")
+        sx_SetOrder(sx_TagArea("PCFMOV1"))
+        sx_Seek("1" & mForCode & mNumber)
+        While sx_GetString("A_TYPE") = "1" And sx_GetString("A_CLIENT") = mForCode And sx_GetString("A_NUMBER") = mNumber And Not sx_Eof()
+            Dim mxQuant = sx_GetDouble("A_QUANT")
+            xCalcItem(mxQuant, sx_GetDouble("A_UNIT"), sx_GetDouble("A_DESCT"), sx_GetDouble("A_DESCT2"), sx_GetDouble("A_DESCT3"), sx_GetDouble("A_DESCT4"), sx_GetString("A_IVA_TP"), sx_GetDouble("A_IVA"), sx_GetString("A_MOEDA"), sx_GetDouble("A_CAMBIO"))
+            If mxQuant <> 0 Then
+                sx_Rlock(sx_RecNo())
+                sx_PutDouble("A_CUSTOS", Round((mLiq + mExtra * mLiq / mBase) / mxQuant, 5))
+                sx_Commit()
+            End If
+            sx_Skip(1)
+        End While
+        sx_Close()
+        xCalcDocForn(mNumber)
+        Return True
+    End Function
+
+    ' Runs a query on an ODBC source (the AS/400 warehouse); on failure the table comes back not initialised,
+    ' which is what the callers test.
+    Public Function ExecuteODBCQuery(ByVal mSQL As String, ByVal mConnString As String, ByVal mTableName As String) As DataTable
+        Dim dt As New DataTable(mTableName)
+        Try
+            Using cn As New Odbc.OdbcConnection(mConnString), da As New Odbc.OdbcDataAdapter(mSQL, cn)
+                da.Fill(dt)
+            End Using
+        Catch ex As Exception
+            dt = New DataTable(mTableName)
+            dt.BeginInit()
+        End Try
+        Return dt
+    End Function
+
+End Module
