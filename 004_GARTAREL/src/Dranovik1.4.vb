@@ -205,4 +205,85 @@ Partial Module Lasernet1
         Return dt
     End Function
 
+    ' Cuts of a bobbin: sums C_QUANT in PCFCOR, writes it to B_CORTES of the bobbin in PCFBOB and leaves the
+    ' quantity still on the bobbin (B_QTY_INI - B_CORTES) in mQtyActual. The caller's selected area is kept.
+    Public Function xCalcBob(ByVal mBobine, ByVal mProd)
+        Dim mPrev = sx_Select(0), mCortes As Double = 0
+        Dim mKeyCor As String = Left(mProd & Space(16), 16) & Left(mBobine & Space(12), 12)
+        If sx_Use(fPCFCOR, "XBOBCOR", OPEN_READONLY, SDEFOX) <> 0 Then
+            sx_SetOrder(sx_TagArea("PCFCOR1"))
+            sx_Seek(mKeyCor)
+            While sx_Eof() = 0 And sx_GetString("C_PRODUCT") & sx_GetString("C_BOBINE") = mKeyCor
+                mCortes = mCortes + sx_GetDouble("C_QUANT")
+                sx_Skip(1)
+            End While
+            sx_Close()
+        End If
+        If sx_Use(fPCFBOB, "XBOBBOB", OPEN_READWRITE, SDEFOX) <> 0 Then
+            sx_SetOrder(sx_TagArea("PCFBOB1"))
+            sx_Seek(Left(mBobine & Space(12), 12) & Left(mProd & Space(16), 16))
+            If sx_Eof() = 0 Then
+                sx_Rlock(sx_RecNo())
+                sx_PutDouble("B_CORTES", mCortes)
+                sx_Commit()
+                mQtyActual = sx_GetDouble("B_QTY_INI") - mCortes
+            End If
+            sx_Close()
+        End If
+        sx_Select(mPrev)
+        Return mQtyActual
+    End Function
+
+    ' A bobbin with nothing left leaves the stock of bobbins: its PCFBOB records are marked deleted.
+    Public Function xKill(ByVal mBobine)
+        Dim mPrev = sx_Select(0)
+        Dim mKey As String = Left(mBobine & Space(12), 12)
+        If sx_Use(fPCFBOB, "XBOBKIL", OPEN_READWRITE, SDEFOX) <> 0 Then
+            sx_SetOrder(sx_TagArea("PCFBOB1"))
+            sx_Seek(mKey)
+            While sx_Eof() = 0 And sx_GetString("B_BOBINE") = mKey
+                sx_Rlock(sx_RecNo())
+                sx_Delete()
+                sx_Commit()
+                sx_Skip(1)
+            End While
+            sx_Close()
+        End If
+        sx_Select(mPrev)
+    End Function
+
+    ' The warehouse zone of a location code (P_LOC_SUGE, 3 characters): its leading letters, the aisle
+    ' ("A12" is zone "A"); a location with no letters is its own zone.
+    Public Function xFindZona(ByVal mLocal) As String
+        Dim mLoc As String = Trim(mLocal & ""), n As Integer = 0
+        While n < Len(mLoc) AndAlso Char.IsLetter(mLoc(n)) : n += 1 : End While
+        Return If(n = 0, mLoc, Left(mLoc, n))
+    End Function
+
+    ' Blocks a request for a customer with open invoices/debit notes (F, D of PCFFCT, not closed) due more than
+    ' 90 days ago (invoice date + F_DAYS_PP): shows them and returns False; True otherwise.
+    Public Function xTestFaturasMuitoAtrasadas(ByVal mCliente, ByVal mOrigem) As Boolean
+        Dim mPrev = sx_Select(0), mLista As String = ""
+        Dim mKey As String = Left(mCliente & Space(8), 8)
+        If sx_Use(fPCFFCT, "XATRASO", OPEN_READONLY, SDEFOX) <> 0 Then
+            sx_SetOrder(sx_TagArea("PCFFCT2"))
+            sx_Seek(mKey)
+            While sx_Eof() = 0 And sx_GetString("F_CLIENT") = mKey
+                If InStr("FD", sx_GetString("F_TYPE")) > 0 And InStr("AD", sx_GetString("F_STATUS")) = 0 And Trim(sx_GetString("F_INV_DT")) <> "" Then
+                    Dim mOpen As Double = sx_GetDouble("F_TOTLIQ") - sx_GetDouble("F_RECVD")
+                    Dim mVenc As Date = DateAdd(DateInterval.Day, sx_GetDouble("F_DAYS_PP"), CDate(xx_GetDateString("F_INV_DT")))
+                    If mOpen > 0.005 And DateDiff(DateInterval.Day, mVenc, Today) > 90 Then
+                        mLista = mLista & vbCrLf & sx_GetString("F_NUMBER") & "  " & Format(mVenc, "dd/MM/yyyy") & "  " & Format(mOpen, "###,###,##0.00")
+                    End If
+                End If
+                sx_Skip(1)
+            End While
+            sx_Close()
+        End If
+        sx_Select(mPrev)
+        If mLista = "" Then Return True
+        MsgBox("Cliente " & Trim(mCliente) & " com faturas vencidas há mais de 90 dias (" & mOrigem & "):" & mLista, MsgBoxStyle.Exclamation)
+        Return False
+    End Function
+
 End Module
