@@ -286,4 +286,62 @@ Partial Module Lasernet1
         Return False
     End Function
 
+    ' Last prices of a product for a customer (or for all customers), newest first, into the temp table
+    ' mTempFolder & "F0000PRC" (NOME, DATA, DOCUM, QUANT, PREÇO, CODIGO) that the callers read: from documents
+    ' (PCFMOV type "2"), customer orders (PCFICL) and quotes (PCFITE), as ticked. Returns the number of rows.
+    Public Function xLoadUltimosPreços(ByVal mGR, ByVal mEnc, ByVal mOrc, ByVal mTodos, ByVal mCli, ByVal mCli2, ByVal mProd) As Integer
+        Dim mCliente As String = Trim(If(Trim(mCli2 & "") <> "", mCli2 & "", Mid(mCli & "", 1, 8)))
+        Dim mKey As String = Left(mProd & Space(16), 16)
+        Dim mRows As New List(Of Object())
+        Dim mFontes = {New Object() {mGR, fPCFMOV, "PCFMOV3", "A_", "A_NUMBER", "A_DATE"},
+                       New Object() {mEnc, fPCFICL, "PCFICL1", "I_", "I_NUMBER", "I_DATE"},
+                       New Object() {mOrc, fPCFITE, "PCFITE2", "I_", "I_ORCAM", "I_DATE"}}
+        For Each fo In mFontes
+            If Not CBool(fo(0)) Then Continue For
+            XUSE(fo(1), "SHARE")
+            sx_SetOrder(sx_TagArea(fo(2)))
+            sx_Seek(mKey)
+            While sx_Eof() = 0 And sx_GetString(fo(3) & "PRODUCT") = mKey
+                Dim mC As String = Trim(sx_GetString(fo(3) & "CLIENT"))
+                If (fo(3) <> "A_" OrElse sx_GetString("A_TYPE") = "2") And (CBool(mTodos) Or mC = mCliente) And Trim(sx_GetString(fo(5))) <> "" Then
+                    mRows.Add(New Object() {mC, CDate(xx_GetDateString(fo(5))), sx_GetString(fo(4)), sx_GetDouble(fo(3) & "QUANT"), sx_GetDouble(fo(3) & "UNIT")})
+                End If
+                sx_Skip(1)
+            End While
+            sx_Close()
+        Next
+        mRows.Sort(Function(a, b) CDate(b(1)).CompareTo(CDate(a(1))))
+        Dim mFile As String = mTempFolder & "F0000PRC"
+        IO.File.Delete(mFile & ".CDX")
+        sx_CreateNew(mFile & ".DBF", "Temp", SDEFOX, 6)
+        sx_CreateField("NOME", "C", 35, 0)
+        sx_CreateField("DATA", "D", 8, 0)
+        sx_CreateField("DOCUM", "C", 8, 0)
+        sx_CreateField("QUANT", "N", 14, 3)
+        sx_CreateField("PREÇO", "N", 16, 5)
+        sx_CreateField("CODIGO", "C", 8, 0)
+        sx_CreateExec()
+        sx_Close()
+        Dim mNames As New Dictionary(Of String, String)
+        XUSE(fNORVALIA, "SHARE")
+        sx_SetOrder(sx_TagArea("NORVALIA1"))
+        For Each r In mRows
+            If Not mNames.ContainsKey(r(0)) Then sx_Seek(r(0)) : mNames(r(0)) = If(sx_Found(), sx_GetString("C_NAME"), "")
+        Next
+        sx_Close()
+        sx_Use(mFile, "Temp", OPEN_EXCLUSIVE, SDEFOX)
+        For Each r In mRows
+            sx_AppendBlank()
+            sx_PutString("NOME", mNames(r(0)))
+            sx_PutDateString("DATA", CDate(r(1)).ToShortDateString)
+            sx_PutString("DOCUM", r(2))
+            sx_PutDouble("QUANT", r(3))
+            sx_PutDouble("PREÇO", r(4))
+            sx_PutString("CODIGO", r(0))
+        Next
+        sx_Commit()
+        sx_Close()
+        Return mRows.Count
+    End Function
+
 End Module
