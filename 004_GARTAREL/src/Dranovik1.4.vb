@@ -344,4 +344,14 @@ Partial Module Lasernet1
         Return mRows.Count
     End Function
 
+    ' Table price and cost of the current PCFPRO record for the quote bases of PCFCNF2 (R_ORCVEN, R_ORCCUS):
+    ' mUnit = P_UNIT (the product's only sale price); mCusto = P_PMC for "PMC", P_LAST_PRC for a last-purchase
+    ' base ("ULT..."), else P_CUSTO.
+    Public Function xDecidePreco(ByVal mBaseV, ByVal mBaseC)
+        mUnit = sx_GetDouble("P_UNIT")
+        Dim mB As String = UCase(Trim(mBaseC & ""))
+        mCusto = sx_GetDouble(If(mB Like "PMC*", "P_PMC", If(mB Like "ULT*", "P_LAST_PRC", "P_CUSTO")))
+        Return mUnit
+    End Function
+
 End Module
