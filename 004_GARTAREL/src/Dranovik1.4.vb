@@ -345,13 +345,73 @@ Partial Module Lasernet1
     End Function
 
     ' Table price and cost of the current PCFPRO record for the quote bases of PCFCNF2 (R_ORCVEN, R_ORCCUS):
-    ' mUnit = P_UNIT (the product's only sale price); mCusto = P_PMC for "PMC", P_LAST_PRC for a last-purchase
-    ' base ("ULT..."), else P_CUSTO.
+    ' a base naming a price tier ("P1".."P6") reads P_VEN1E..P_VEN6E, "PMC" P_PMC, "ULT..." P_LAST_PRC, "CUS..."
+    ' P_CUSTO; sets mUnit (sale) and mCusto (cost).
     Public Function xDecidePreco(ByVal mBaseV, ByVal mBaseC)
-        mUnit = sx_GetDouble("P_UNIT")
-        Dim mB As String = UCase(Trim(mBaseC & ""))
-        mCusto = sx_GetDouble(If(mB Like "PMC*", "P_PMC", If(mB Like "ULT*", "P_LAST_PRC", "P_CUSTO")))
+        mUnit = sx_GetDouble(xCampoPreco(mBaseV, "P_VEN1E"))
+        mCusto = sx_GetDouble(xCampoPreco(mBaseC, "P_CUSTO"))
         Return mUnit
+    End Function
+
+    Private Function xCampoPreco(ByVal mBase As Object, ByVal mDefault As String) As String
+        Dim b As String = UCase(Trim(mBase & ""))
+        For Each c In b
+            If c >= "1"c And c <= "6"c Then Return "P_VEN" & c & "E"
+        Next
+        If b Like "PMC*" Then Return "P_PMC"
+        If b Like "ULT*" Then Return "P_LAST_PRC"
+        If b Like "CUS*" Then Return "P_CUSTO"
+        Return mDefault
+    End Function
+
+    ' Recalculates the activity (product structure) at mPointerA1 of PCFEDP as the list's "Recalcula todas" does
+    ' for every one: each instruction in PCFEDI gets the price and cost of its product (xDecidePreco), the
+    ' structure E_TABELA/E_CUSTO and the activity's own product P_VEN6E/P_VEN3E get the sums.
+    Public Function xRecalcOne()
+        Dim mEst = XUSE(fPCFEDP, "RW")
+        sx_Go(mPointerA1)
+        If sx_Eof() <> 0 Then sx_CloseAll() : Return False
+        mTransformId = sx_GetString("E_ESTRUCT")
+        Dim mPro = XUSE(fPCFPRO, "RW")
+        sx_SetOrder(sx_TagArea("PCFPRO1"))
+        Dim mIns = XUSE(fPCFEDI, "RW")
+        sx_SetOrder(sx_TagArea("PCFEDI1"))
+        sx_Seek(mTransformId)
+        mTotVenda = 0 : mTotCusto = 0
+        Do While sx_GetString("I_ESTRUCT") = mTransformId And sx_Eof() = 0
+            Dim mProd = sx_GetString("I_PROD1"), mQ = sx_GetDouble("I_QUANT"), mMO As String = ""
+            mUnit = 0 : mCusto = 0
+            sx_Select(mPro)
+            sx_Seek(Trim(mProd))
+            If sx_Eof() = 0 Then
+                mMO = sx_GetString("P_MO")
+                xDecidePreco(mBaseVenda, mBaseCusto)
+            End If
+            sx_Select(mIns)
+            sx_Rlock(sx_RecNo())
+            sx_PutString("I_MO", If(mMO = "S", "O", "M"))
+            sx_PutDouble("I_UNIT", mUnit)
+            sx_PutDouble("I_CUSTO", mCusto)
+            sx_Commit()
+            mTotVenda = mTotVenda + mUnit * mQ
+            mTotCusto = mTotCusto + mCusto * mQ
+            sx_Skip(1)
+        Loop
+        sx_Select(mEst)
+        sx_Rlock(sx_RecNo())
+        sx_PutDouble("E_TABELA", mTotVenda)
+        sx_PutDouble("E_CUSTO", mTotCusto)
+        sx_Commit()
+        sx_Select(mPro)
+        sx_Seek(mTransformId)
+        If sx_Eof() = 0 Then
+            sx_Rlock(sx_RecNo())
+            sx_PutDouble("P_VEN6E", mTotVenda)
+            sx_PutDouble("P_VEN3E", mTotCusto)
+            sx_Commit()
+        End If
+        sx_CloseAll()
+        Return True
     End Function
 
 End Module
