@@ -101,6 +101,7 @@ Partial Module Lasernet2
         mTab2 = sx_GetString("O_AUTH21")
         mTab3 = sx_GetString("O_AUTH20")
         mTab4 = sx_GetString("O_AUTH05")
+        mTab5 = sx_GetString("O_AUTH05")      '"A Receber" (client accounts): the profile's one Contas a Receber right, as "Recebido"
 
         mTab6 = sx_GetString("O_AUTH02")
         mTab7 = sx_GetString("O_AUTH15")
