@@ -103,7 +103,8 @@ Partial Module Lasernet1
     End Function
 
     ' The text that is signed for the current record of the selected PCFFCT (p = "F") or PCFORC (p = "K") area:
-    ' date;entry date T time;series number;total with VAT;signature of the previous number of the series.
+    ' date;entry date T time;number as the SAF-T export writes it ("AB 7/00012");total with VAT;signature of the
+    ' previous number of the series.
     ' Leaves the record of the area where it was; the order is set to PCFFCT1/PCFORC1.
     Public Function xStringHash(ByVal p As String) As String
         Dim mRec = sx_RecNo()
@@ -114,7 +115,7 @@ Partial Module Lasernet1
         Dim mTime As String = Trim(sx_GetString(p & "_TIME"))
         Dim mTotal As Double = sx_GetDouble(p & "_TOTLIQ")
         Dim mStr As String = Format(mDt, "yyyy-MM-dd") & ";" & Format(mEntry, "yyyy-MM-dd") & "T" & If(mTime = "", "00:00:00", mTime) & ";" &
-            Trim(Mid(mNum, 1, 2) & " " & Mid(mNum, 3, 1) & "/" & Mid(mNum, 4, 5)) & ";" & mTotal.ToString("0.00", Globalization.CultureInfo.InvariantCulture) & ";"
+            Trim(Mid(mNum, 1, 2) & " " & If(Mid(mNum, 3, 1) = "-", Format(mDt, "yyyy"), Mid(mNum, 3, 1)) & "/" & Mid(mNum, 4, 5)) & ";" & mTotal.ToString("0.00", Globalization.CultureInfo.InvariantCulture) & ";"
         W_PREV_HASH = ""
         If Val(Mid(mNum, 4, 5)) > 1 Then
             sx_SetOrder(sx_TagArea(If(p = "F", "PCFFCT1", "PCFORC1")))
