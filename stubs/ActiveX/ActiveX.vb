@@ -340,7 +340,7 @@ Namespace AxGdPicturePro4
         End Function
         ' Writes a PDF with one page per image (each a JPEG, the page sized to the image at 72 dpi).
         Friend Sub WritePdf(path As String, pages As List(Of Image))
-            Dim objs As New List(Of Byte()), enc = Text.Encoding.ASCII, kids = ""
+            Dim objs As New List(Of Byte()), enc = System.Text.Encoding.ASCII, kids = ""
             Dim add = Function(o As Byte()) As Integer
                           objs.Add(o) : Return objs.Count
                       End Function
@@ -374,10 +374,10 @@ Namespace AxGdPicturePro4
         End Sub
         ' The pages of a PDF file: the JPEG image of each page where there is one (as WritePdf writes them).
         Friend Function ReadPdf(path As String) As List(Of Image)
-            Dim data = IO.File.ReadAllBytes(path), text = Text.Encoding.GetEncoding(28591).GetString(data)
+            Dim data = IO.File.ReadAllBytes(path), body = System.Text.Encoding.GetEncoding(28591).GetString(data)
             Dim pages As New List(Of Image)
-            Dim n = Text.RegularExpressions.Regex.Matches(text, "/Type\s*/Page[^s]").Count
-            For Each m As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(text, "/DCTDecode[^>]*/Length (\d+)[^>]*>>\s*stream\r?\n")
+            Dim n = System.Text.RegularExpressions.Regex.Matches(body, "/Type\s*/Page[^s]").Count
+            For Each m As System.Text.RegularExpressions.Match In System.Text.RegularExpressions.Regex.Matches(body, "/DCTDecode[^>]*/Length (\d+)[^>]*>>\s*stream\r?\n")
                 Try
                     pages.Add(New Bitmap(Image.FromStream(New IO.MemoryStream(data, m.Index + m.Length, CInt(m.Groups(1).Value)))))
                 Catch ex As Exception
