@@ -349,8 +349,8 @@ Namespace PureComponents.EntrySet.Controls
         Private m_style As EditBoxStyle
         Public Property Description As String
         Public Property HintText As String
-        Public ReadOnly Property LeftMark As New Mark
-        Public ReadOnly Property RightMark As New Mark
+        Public Property LeftMark As New Mark
+        Public Property RightMark As New Mark
         Public Property ScreenTip As ScreenTip
         Public Property StickyLabel As StickyLabel
         Public Property Style As EditBoxStyle
@@ -373,8 +373,8 @@ Namespace PureComponents.EntrySet.Controls
         Implements ISupportInitialize
         Private m_style As ComboBoxStyle
         Public Property Description As String
-        Public ReadOnly Property LeftMark As New Mark
-        Public ReadOnly Property RightMark As New Mark
+        Public Property LeftMark As New Mark
+        Public Property RightMark As New Mark
         Public Property ScreenTip As ScreenTip
         Public Property StickyLabel As StickyLabel
         Public Property TextAlign As HorizontalAlignment
@@ -1125,6 +1125,7 @@ Namespace PureComponents.NicePanel
         [Edit32]
         [Editing_Pin]
         [Edit_16]
+        [Energy_Star]
         [Envelope]
         [Excel]
         [Exclamation]
@@ -1197,6 +1198,7 @@ Namespace PureComponents.NicePanel
         [Notepad]
         [Notes]
         [Note_pad]
+        [Nothing]
         [NotSet]
         [NPSmallArrowDown]
         [ObjectArrowStart]
@@ -1395,6 +1397,7 @@ Namespace PureComponents.EntrySet
         [Flat]
         [None]
         [RaisedIn]
+        [Single]
         [Solid]
         [System]
     End Enum
