@@ -701,7 +701,7 @@ Namespace AxGdPicturePro4
         Private Sub ShowPage()
             Dim img = If(m_pages.Count = 0, Nothing, m_pages(m_page))
             m_box.Image = img
-            If m_id = 0 AndAlso img IsNot Nothing Then m_id = GdImages.Add(img)
+            If m_id = 0 AndAlso img IsNot Nothing Then m_id = GdImages.Add(New Bitmap(img))
             If m_mode = 0 Then SetZoomFactor(m_zoom) Else ZoomMode = m_mode
             Invalidate()
             RaiseEvent PageChange(Me, EventArgs.Empty)
@@ -727,7 +727,7 @@ Namespace AxGdPicturePro4
         End Function
         Public Function DisplayFromImageRef(id As Integer) As GdPicturePro4.ImagingStatus
             Dim img = GdImages.Get(id)
-            ShowPages(If(img Is Nothing, New List(Of Image), New List(Of Image) From {img}), id, "")
+            ShowPages(If(img Is Nothing, New List(Of Image), New List(Of Image) From {New Bitmap(img)}), id, "")
             Return If(img Is Nothing, GdPicturePro4.ImagingStatus.GenericError, GdPicturePro4.ImagingStatus.OK)
         End Function
         Public Function SetNativeImage(id As Integer) As GdPicturePro4.ImagingStatus
