@@ -10,9 +10,8 @@ Namespace AxPOWEREDITLib
 
     Public Class _DPowerEditEvents_KeyDownEvent
         Public keyCode As Short
-        Public shift As Short
-        Public Sub New(keyCode As Short, shift As Short)
-            Me.keyCode = keyCode : Me.shift = shift
+        Public Sub New(keyCode As Short)
+            Me.keyCode = keyCode
         End Sub
     End Class
 
@@ -65,14 +64,14 @@ Namespace AxPOWEREDITLib
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If e.KeyCode = Keys.Tab Then Return
-            Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode), CShort(CInt(e.Modifiers) >> 16))
+            Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode))
             RaiseEvent KeyDownEvent(Me, a)
             If a.keyCode = 0 Then e.Handled = True : e.SuppressKeyPress = True
         End Sub
         ' Tab leaves the box, but the forms still see it as a KeyDownEvent first.
         Protected Overrides Sub OnPreviewKeyDown(e As PreviewKeyDownEventArgs)
             MyBase.OnPreviewKeyDown(e)
-            If e.KeyCode = Keys.Tab Then RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(9, CShort(CInt(e.Modifiers) >> 16)))
+            If e.KeyCode = Keys.Tab Then RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(9))
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
@@ -277,7 +276,6 @@ Namespace GdPicturePro4
 
     Public Enum TwainState
         Closed = 1
-        SourceOpen = 4
     End Enum
 
     Public Enum TwainStatus
@@ -305,16 +303,12 @@ End Namespace
 
 Namespace AxGdPicturePro4
 
+    ' Event data of the viewer's key and mouse handlers (the forms declare such handlers without attaching them).
     Public Class __GdViewer_KeyDownControlEvent
         Public keyCode As Short
-        Public shift As Short
     End Class
 
     Public Class __GdViewer_MouseMoveControlEvent
-        Public button As Short
-        Public shift As Short
-        Public x As Single
-        Public y As Single
     End Class
 
     ' The images both controls share, by the handle the code passes between them.

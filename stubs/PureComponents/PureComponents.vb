@@ -635,7 +635,7 @@ Namespace PureComponents.Navigator
             End Get
             Set(value As String)
                 m_text = If(value, "")
-                If Group?.Navigator IsNot Nothing Then Group.Navigator.Rebuild()
+                Group?.Navigator?.RefreshNodes()
             End Set
         End Property
         Public ReadOnly Property Index As Integer
@@ -662,11 +662,11 @@ Namespace PureComponents.Navigator
         Protected Overrides Sub InsertItem(index As Integer, item As Node)
             item.Group = m_group
             MyBase.InsertItem(index, item)
-            m_group.Navigator?.Rebuild()
+            m_group.Navigator?.RefreshNodes()
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
             MyBase.RemoveItem(index)
-            m_group.Navigator?.Rebuild()
+            m_group.Navigator?.RefreshNodes()
         End Sub
     End Class
 
@@ -725,8 +725,16 @@ Namespace PureComponents.Navigator
         Private m_open As Group
         Private ReadOnly m_list As New ListBox With {.IntegralHeight = False, .BorderStyle = System.Windows.Forms.BorderStyle.None}
         Private ReadOnly m_buttons As New List(Of System.Windows.Forms.Button)
+        Private m_style As NavigatorStyle
         Public ReadOnly Property Groups As GroupCollection
         Public Property Style As NavigatorStyle
+            Get
+                Return m_style
+            End Get
+            Set(value As NavigatorStyle)
+                m_style = value : Rebuild()
+            End Set
+        End Property
         Public Property Theme As NavigatorTheme
         Public Event AfterGroupExpand(ByVal oGroup As Group)
         Public Event NodeMouseClick(ByVal e As EventArgs, ByVal oNode As Node)
@@ -739,11 +747,6 @@ Namespace PureComponents.Navigator
                                               If i >= 0 Then RaiseEvent NodeMouseClick(EventArgs.Empty, CType(m_list.Items(i), Node))
                                           End Sub
         End Sub
-        Public ReadOnly Property OpenGroup As Group
-            Get
-                Return m_open
-            End Get
-        End Property
         Friend Sub Expand(g As Group)
             If g Is m_open OrElse Not Groups.Contains(g) Then Return
             m_open = g
@@ -766,16 +769,15 @@ Namespace PureComponents.Navigator
                 m_buttons.Add(b)
                 Controls.Add(b)
             Next
+            If gs?.TreeStyle?.NodeStyle?.Font IsNot Nothing Then m_list.Font = gs.TreeStyle.NodeStyle.Font
+            RefreshNodes()
+            PerformLayout()
+        End Sub
+        Friend Sub RefreshNodes()
             m_list.BeginUpdate()
             m_list.Items.Clear()
-            If m_open IsNot Nothing Then
-                If gs?.TreeStyle?.NodeStyle?.Font IsNot Nothing Then m_list.Font = gs.TreeStyle.NodeStyle.Font
-                For Each n In m_open.Nodes
-                    m_list.Items.Add(n)
-                Next
-            End If
+            If m_open IsNot Nothing Then m_list.Items.AddRange(m_open.Nodes.ToArray())
             m_list.EndUpdate()
-            PerformLayout()
         End Sub
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
