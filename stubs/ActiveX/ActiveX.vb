@@ -61,17 +61,19 @@ Namespace AxPOWEREDITLib
             MyBase.OnTextChanged(e)
             RaiseEvent Change(Me, EventArgs.Empty)
         End Sub
+        ' With handlers attached, Tab and Enter reach them; Tab then moves on unless the handler moved the focus.
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            Dim k = keyData And Keys.KeyCode
+            If k = Keys.Tab AndAlso KeyDownEventEvent IsNot Nothing Then Return True
+            If k = Keys.Return AndAlso (KeyDownEventEvent IsNot Nothing OrElse KeyPressEventEvent IsNot Nothing) Then Return True
+            Return MyBase.IsInputKey(keyData)
+        End Function
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If e.KeyCode = Keys.Tab Then Return
             Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode))
             RaiseEvent KeyDownEvent(Me, a)
-            If a.keyCode = 0 Then e.Handled = True : e.SuppressKeyPress = True
-        End Sub
-        ' Tab leaves the box, but the forms still see it as a KeyDownEvent first.
-        Protected Overrides Sub OnPreviewKeyDown(e As PreviewKeyDownEventArgs)
-            MyBase.OnPreviewKeyDown(e)
-            If e.KeyCode = Keys.Tab Then RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(9))
+            If a.keyCode = 0 OrElse e.KeyCode = Keys.Tab OrElse e.KeyCode = Keys.Return Then e.Handled = True : e.SuppressKeyPress = (e.KeyCode = Keys.Tab OrElse a.keyCode = 0)
+            If e.KeyCode = Keys.Tab AndAlso a.keyCode <> 0 AndAlso Focused Then FindForm()?.SelectNextControl(Me, Not e.Shift, True, True, True)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
