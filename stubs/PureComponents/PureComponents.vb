@@ -687,7 +687,7 @@ Namespace PureComponents.Navigator
             End Get
             Set(value As String)
                 m_text = If(value, "")
-                Navigator?.Rebuild()
+                Navigator?.GroupTextChanged(Me)
             End Set
         End Property
         ' Expands this group in its navigator (raises AfterGroupExpand when it was not the open group).
@@ -772,6 +772,10 @@ Namespace PureComponents.Navigator
             If gs?.TreeStyle?.NodeStyle?.Font IsNot Nothing Then m_list.Font = gs.TreeStyle.NodeStyle.Font
             RefreshNodes()
             PerformLayout()
+        End Sub
+        Friend Sub GroupTextChanged(g As Group)
+            Dim i = Groups.IndexOf(g)
+            If i >= 0 AndAlso i < m_buttons.Count Then m_buttons(i).Text = g.Text
         End Sub
         Friend Sub RefreshNodes()
             m_list.BeginUpdate()
