@@ -408,6 +408,9 @@ Namespace PureComponents.EntrySet.Controls
     Public Class DatePicker
         Inherits DateTimePicker
         Implements ISupportInitialize
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         Public Property Description As String
         Public Property LeftMark As New Mark
         Public Property RightMark As New Mark
@@ -464,6 +467,9 @@ Namespace PureComponents.EntrySet.Controls
     Public Class SystemProgressBar
         Inherits ProgressBar
         Implements ISupportInitialize
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
