@@ -414,10 +414,18 @@ Namespace PureComponents.EntrySet.Controls
         Public Property Description As String
         Public Property LeftMark As New Mark
         Public Property RightMark As New Mark
-        Public Property [ReadOnly] As Boolean
         Public Property ScreenTip As ScreenTip
         Public Property StickyLabel As StickyLabel
         Public Property Style As DatePickerStyle
+        ' A read-only picker keeps its date: the user cannot open or change it.
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Not Enabled
+            End Get
+            Set(value As Boolean)
+                Enabled = Not value
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
