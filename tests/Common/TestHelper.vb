@@ -13,7 +13,7 @@ Public Module TestEnv
 
     ' The checkout's root folder (the one holding Program.slnx).
     Public Function RepoRoot() As String
-        Dim d = Path.GetDirectoryName(GetType(TestEnv).Assembly.Location)
+        Dim d = Path.GetDirectoryName(New Uri(GetType(TestEnv).Assembly.CodeBase).LocalPath)
         Do Until d Is Nothing OrElse File.Exists(Path.Combine(d, "Program.slnx"))
             d = Path.GetDirectoryName(d)
         Loop
