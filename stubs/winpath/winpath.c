@@ -21,7 +21,6 @@
 #include <sys/time.h>
 
 #define REAL(name) static __typeof__(name) *real_##name; if (!real_##name) real_##name = dlsym(RTLD_NEXT, #name)
-static unsigned drives;
 
 static int exists(const char *p) {
     REAL(faccessat);
@@ -55,13 +54,10 @@ static const char *fix(const char *p, char *out) {
     }
     if (drive) {
         int l = *drive | 32;
-        if (!(drives & (1u << (l - 'a')))) {
-            REAL(mkdir);
-            snprintf(cwd, sizeof cwd, "%s/%c", root, l);
-            real_mkdir(root, 0777);
-            real_mkdir(cwd, 0777);
-            drives |= 1u << (l - 'a');
-        }
+        REAL(mkdir);
+        snprintf(cwd, sizeof cwd, "%s/%c", root, l);   /* a drive is always there */
+        real_mkdir(root, 0777);
+        real_mkdir(cwd, 0777);
         n = snprintf(out, PATH_MAX, "%s/%c", root, l);
         rest = drive + 2;
         match = 1;
