@@ -1,10 +1,7 @@
 ' Shared test helper, linked into every tests/*.Tests project: lays the start data into a temp WINROOT (through the
 ' data writer, as the start does) and answers the modal dialogs the program opens (MsgBox, InputBox, ShowDialog)
 ' without touching the program's code, recording what each one said.
-Imports System.IO
 Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -21,7 +18,7 @@ Public Module TestEnv
     End Function
 
     ' Makes a new WINROOT beside the one the environment gives, lays the data into it, points winpath.so at it
-    ' (winpath reads WINROOT on every call) and starts answering dialogs on this thread. Returns the new root.
+    ' (winpath reads WINROOT on every call) and starts answering dialogs afresh on this thread. Returns the new root.
     Public Function NewWinRoot(Optional withData As Boolean = True) As String
         If BaseRoot Is Nothing Then BaseRoot = Environment.GetEnvironmentVariable("WINROOT")
         If String.IsNullOrEmpty(BaseRoot) OrElse Not ("" & Environment.GetEnvironmentVariable("LD_PRELOAD")).Contains("winpath") Then
@@ -42,7 +39,7 @@ Public Module TestEnv
         ' file patterns match case: settle it before WINROOT moves
         Directory.GetFiles(Path.GetTempPath(), "-")
         Environment.SetEnvironmentVariable("WINROOT", root)
-        Dialogs.Watch()
+        Dialogs.Reset() : Dialogs.Watch()
         Return root
     End Function
 End Module
@@ -95,12 +92,17 @@ Public Class Dialogs
         Tick.Start()
     End Sub
 
+    Private Shared Sub Hidden(sender As Object, e As EventArgs)
+        If Not DirectCast(sender, Form).Visible Then Ticks.Remove(DirectCast(sender, Form))
+    End Sub
+
     Private Shared Sub OnTick(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             ' answered on its second tick: Mono's ShowDialog resets DialogResult while the form is coming up
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim n As Integer
             Ticks.TryGetValue(f, n) : Ticks(f) = n + 1
+            If n = 0 Then RemoveHandler f.VisibleChanged, AddressOf Hidden : AddHandler f.VisibleChanged, AddressOf Hidden
             If n <> 1 Then Continue For
             Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Seen.Add(f.Text & " | " & If(msg IsNot Nothing, CStr(msg.GetValue(f)), Find(Of Label)(f, Function(l) l.Text <> "")?.Text))
