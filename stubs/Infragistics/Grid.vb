@@ -304,7 +304,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub New(grid As UltraGrid)
             mGrid = grid
         End Sub
-        Public Sub ScrollRowIntoView(row As UltraGridRow)
+        Public Sub ScrollRowIntoView(row As UltraGridRow, Optional region As RowScrollRegion = Nothing)
             If row IsNot Nothing AndAlso row.Index >= 0 Then mGrid.FirstDisplayedScrollingRowIndex = row.Index
         End Sub
     End Class
@@ -615,6 +615,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class CellsCollection
+        Implements IEnumerable(Of UltraGridCell)
         Private ReadOnly mRow As UltraGridRow
         Friend Sub New(row As UltraGridRow)
             mRow = row
@@ -643,6 +644,12 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return New UltraGridCell(mRow, column)
             End Get
         End Property
+        Public Function GetEnumerator() As IEnumerator(Of UltraGridCell) Implements IEnumerable(Of UltraGridCell).GetEnumerator
+            Return Enumerable.Range(0, Count).Select(Function(i) Item(i)).GetEnumerator()
+        End Function
+        Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return GetEnumerator()
+        End Function
     End Class
 
     Public Class UltraGridCell
