@@ -24,7 +24,7 @@ Namespace Infragistics.Win.UltraWinGrid.ExcelExport
                 wb = New NPOI.HSSF.UserModel.HSSFWorkbook()
             End If
             Dim sh = wb.CreateSheet("Sheet1")
-            Dim cols = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim cols = grid.VisibleColumns()
             Dim head = sh.CreateRow(0)
             For j = 0 To cols.Count - 1
                 head.CreateCell(j).SetCellValue(cols(j).HeaderText)

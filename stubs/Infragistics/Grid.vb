@@ -994,13 +994,17 @@ Namespace Infragistics.Win.UltraWinGrid
                     Case AutoFitStyle.ResizeAllColumns
                         AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
                     Case AutoFitStyle.ExtendLastColumn
-                        Dim last = Columns.GetLastColumn(DataGridViewElementStates.Visible, DataGridViewElementStates.None)
+                        Dim last = VisibleColumns().LastOrDefault()
                         If last IsNot Nothing Then last.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
                 End Select
             Finally
                 mApplying = False
             End Try
         End Sub
+
+        Friend Function VisibleColumns() As List(Of DataGridViewColumn)
+            Return Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        End Function
 
         ''' The row the grid has made current.
         Public Property ActiveRow As UltraGridRow
@@ -1012,7 +1016,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     CurrentCell = Nothing
                     Return
                 End If
-                Dim first = Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+                Dim first = VisibleColumns().FirstOrDefault()
                 If first IsNot Nothing Then CurrentCell = value.DgvRow.Cells(first.Index)
             End Set
         End Property
@@ -1084,7 +1088,7 @@ Namespace Infragistics.Win.UltraWinGrid
             AddHandler doc.BeginPrint, Sub() nextRow = 0
             AddHandler doc.PrintPage, Sub(s, pe)
                                           Dim g = pe.Graphics, b = pe.MarginBounds, y = b.Top
-                                          Dim cols = Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+                                          Dim cols = VisibleColumns()
                                           Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
                                           Dim sc = Math.Min(1.0F, b.Width / CSng(total))
                                           Dim lh = CInt(Font.GetHeight(g)) + 4

@@ -493,6 +493,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             Built = True
             For Each a In mAreas
                 a.Controls.Clear()
+                If a.Dock = DockStyle.Left OrElse a.Dock = DockStyle.Right Then a.Width = 0 Else a.Height = 0
             Next
             If Not Visible Then Return
             For Each tb In Toolbars
@@ -542,7 +543,7 @@ Namespace Infragistics.Win.UltraWinToolbars
         Private Sub AddItems(items As ToolStripItemCollection, tools As ToolsCollection, onMenu As Boolean, tb As UltraToolbar)
             For Each t In tools
                 If t.InstanceProps.IsFirstInGroup AndAlso items.Count > 0 Then
-                    items.Add(If(onMenu, CType(New ToolStripSeparator, ToolStripItem), New ToolStripSeparator))
+                    items.Add(New ToolStripSeparator)
                 End If
                 items.Add(MakeItem(t, onMenu, tb))
             Next
