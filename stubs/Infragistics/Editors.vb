@@ -41,6 +41,11 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraTextEditor
         Inherits TextBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Public Event EditorButtonClick As EventHandler(Of EditorButtonEventArgs)
         Public ReadOnly Property ButtonsRight As New EditorButtonsCollection
@@ -87,6 +92,11 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraComboEditor
         Inherits ComboBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
         Private mSync As Boolean
@@ -199,6 +209,11 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraCheckEditor
         Inherits CheckBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Public Sub New()
             mApp = New AppearanceHolder(Me)
@@ -232,6 +247,11 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' A set of option buttons made from its items; CheckedIndex is the chosen one.
     Public Class UltraOptionSet
         Inherits Panel
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
         Private mChecked As Integer = -1
@@ -324,6 +344,11 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' A date editor; Value is the Date shown.
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Public Property BorderStyle As UIElementBorderStyle
         Public Property UseOsThemes As DefaultableBoolean
@@ -386,6 +411,11 @@ Namespace Infragistics.Win.UltraWinEditors.UltraWinCalc
     ''' A number box; Value is the number typed.
     Public Class UltraCalculatorDropDown
         Inherits TextBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly mApp As AppearanceHolder
         Public ReadOnly Property Buttons As New CalculatorButtonsCollection
         Public Property CalculatorDropDownStyle As CalculatorDropDownStyle
@@ -498,6 +528,11 @@ Namespace Infragistics.Win.UltraWinScrollBar
 
     Public Class UltraScrollBar
         Inherits VScrollBar
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public ReadOnly Property ScrollBarInfo As New ScrollBarInfo
         Public Property NonAutoSize As Size
     End Class
@@ -520,6 +555,11 @@ Namespace Infragistics.Win.UltraWinSchedule
     ''' A date box with a drop-down calendar; Value is the Date chosen.
     Public Class UltraCalendarCombo
         Inherits DateTimePicker
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public ReadOnly Property DateButtons As New DateButtonsCollection
         Public Property ButtonStyle As UIElementButtonStyle
         Public Property BorderStyle As UIElementBorderStyle

@@ -1,5 +1,6 @@
 ' Stand-in for the outside library Infragistics (see README.md, Stand-ins): Infragistics.Win.UltraWinTabControl,
 ' UltraWinTabs and UltraWinStatusBar, on the Windows Forms TabControl and StatusStrip.
+Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
 Imports Infragistics.Win
@@ -128,6 +129,11 @@ Namespace Infragistics.Win.UltraWinTabControl
     ''' Tabs over pages; a tab shows its UltraTabPageControl.
     Public Class UltraTabControl
         Inherits TabControl
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private mShowing As Boolean, mPrev As UltraTab
         Public Event SelectedTabChanged As EventHandler(Of SelectedTabChangedEventArgs)
         Public ReadOnly Property Tabs As UltraTabsCollection
@@ -315,6 +321,11 @@ Namespace Infragistics.Win.UltraWinStatusBar
 
     Public Class UltraStatusBar
         Inherits StatusStrip
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private WithEvents mClock As New Timer With {.Interval = 1000}
         Public ReadOnly Property Panels As StatusPanelsCollection
         Public Property ImageTransparentColor As Color
