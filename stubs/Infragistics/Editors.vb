@@ -93,9 +93,12 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraComboEditor
         Inherits ComboBox
         Implements ISupportInitialize
+        Private mInit As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInit = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInit = False
         End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
@@ -195,7 +198,7 @@ Namespace Infragistics.Win.UltraWinEditors
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            If Not mSync Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            If Not mSync AndAlso Not mInit Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
@@ -248,9 +251,12 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraOptionSet
         Inherits Panel
         Implements ISupportInitialize
+        Private mInit As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInit = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInit = False
         End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
@@ -323,7 +329,7 @@ Namespace Infragistics.Win.UltraWinEditors
                     rb.Checked = (CInt(rb.Tag) = value)
                 Next
                 mBuilding = False
-                RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                If Not mInit Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public ReadOnly Property CheckedItem As ValueListItem

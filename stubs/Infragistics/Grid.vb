@@ -635,8 +635,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Default Public ReadOnly Property Item(index As Integer) As UltraGridCell
             Get
-                Dim dc = mRow.Grid.Columns(index)
-                Return New UltraGridCell(mRow, mRow.Grid.BandColumn(dc))
+                Dim cols = mRow.Grid.DisplayLayout.Bands(0).Columns
+                If index < cols.Count AndAlso cols(index).Col IsNot Nothing Then Return New UltraGridCell(mRow, cols(index))
+                Return New UltraGridCell(mRow, mRow.Grid.BandColumn(mRow.Grid.Columns(index)))
             End Get
         End Property
         Default Public ReadOnly Property Item(column As UltraGridColumn) As UltraGridCell
@@ -665,16 +666,23 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Property Value As Object
             Get
-                Dim v = Cell.Value
+                Dim drv = TryCast(Row.DgvRow.DataBoundItem, DataRowView)
+                Dim v = If(drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(Column.Key), drv(Column.Key), Cell.Value)
                 Return If(v Is Nothing, DBNull.Value, v)
             End Get
             Set(value As Object)
-                Cell.Value = value
+                Dim drv = TryCast(Row.DgvRow.DataBoundItem, DataRowView)
+                If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(Column.Key) Then
+                    drv(Column.Key) = If(value, DBNull.Value)
+                    Row.Grid.InvalidateRow(Row.Index)
+                Else
+                    Cell.Value = value
+                End If
             End Set
         End Property
         Public ReadOnly Property Text As String
             Get
-                Dim v = Cell.Value
+                Dim v = Value
                 If v Is Nothing OrElse IsDBNull(v) Then Return If(Column.NullText, "")
                 Dim fmt = Column.Format
                 If Not String.IsNullOrEmpty(fmt) AndAlso TypeOf v Is IFormattable Then Return DirectCast(v, IFormattable).ToString(fmt, Nothing)
@@ -926,6 +934,12 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim ds = TryCast(value, DataSet)
                     If ds IsNot Nothing AndAlso String.IsNullOrEmpty(DataMember) AndAlso ds.Tables.Count > 0 Then MyBase.DataMember = ds.Tables(0).TableName
                     MyBase.DataSource = value
+                    If value IsNot Nothing Then
+                        Dim band = DisplayLayout.Bands(0)
+                        For Each k In SourceKeys(value)
+                            If band.Columns.Find(k) Is Nothing Then band.Columns.Add(New UltraGridColumn(k))
+                        Next
+                    End If
                     LinkColumns()
                 Finally
                     mBinding = False
@@ -940,6 +954,19 @@ Namespace Infragistics.Win.UltraWinGrid
                 mLastRow = If(CurrentRow Is Nothing, -1, CurrentRow.Index)
             End Set
         End Property
+
+        ''' The column names a data source offers.
+        Private Function SourceKeys(src As Object) As IEnumerable(Of String)
+            Dim ds = TryCast(src, DataSet)
+            If ds IsNot Nothing Then src = If(String.IsNullOrEmpty(DataMember), ds.Tables(0), ds.Tables(DataMember))
+            If TypeOf src Is DataView Then src = DirectCast(src, DataView).Table
+            If TypeOf src Is DataTable Then Return DirectCast(src, DataTable).Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToList()
+            Dim tl = TryCast(src, ITypedList)
+            If tl IsNot Nothing Then Return tl.GetItemProperties(Nothing).Cast(Of PropertyDescriptor)().Select(Function(p) p.Name).ToList()
+            Dim l = TryCast(src, IList)
+            If l IsNot Nothing AndAlso l.Count > 0 AndAlso l(0) IsNot Nothing Then Return TypeDescriptor.GetProperties(l(0)).Cast(Of PropertyDescriptor)().Select(Function(p) p.Name).ToList()
+            Return New String() {}
+        End Function
 
         Private Sub LinkColumns()
             For Each dc As DataGridViewColumn In Columns
@@ -1020,6 +1047,14 @@ Namespace Infragistics.Win.UltraWinGrid
                 If first IsNot Nothing Then CurrentCell = value.DgvRow.Cells(first.Index)
             End Set
         End Property
+
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If mBinding Then Return
+            For i = e.RowIndex To Math.Min(e.RowIndex + e.RowCount, Rows.Count) - 1
+                RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(Rows(i), False))
+            Next
+        End Sub
 
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
