@@ -933,6 +933,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     Next
                     Dim ds = TryCast(value, DataSet)
                     If ds IsNot Nothing AndAlso String.IsNullOrEmpty(DataMember) AndAlso ds.Tables.Count > 0 Then MyBase.DataMember = ds.Tables(0).TableName
+                    If BindingContext Is Nothing Then BindingContext = New BindingContext
                     MyBase.DataSource = value
                     If value IsNot Nothing Then
                         Dim band = DisplayLayout.Bands(0)
@@ -1074,9 +1075,11 @@ Namespace Infragistics.Win.UltraWinGrid
             If a IsNot Nothing Then a.ApplyTo(e.CellStyle, Nothing)
         End Sub
 
+        ''' KeyDown is raised here so that Enter reaches the form's handler without moving to the next row.
+        Public Shadows Event KeyDown As KeyEventHandler
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            If e.KeyCode = Keys.Enter Then e.Handled = True
-            MyBase.OnKeyDown(e)
+            RaiseEvent KeyDown(Me, e)
+            If e.KeyCode <> Keys.Enter AndAlso Not e.Handled Then MyBase.OnKeyDown(e)
         End Sub
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
