@@ -67,14 +67,14 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public Shadows Property BorderStyle As UIElementBorderStyle
             Get
-                Return CType(Tag2, UIElementBorderStyle)
+                Return mBorder
             End Get
             Set(value As UIElementBorderStyle)
-                Tag2 = value
+                mBorder = value
                 MyBase.BorderStyle = If(value = UIElementBorderStyle.None, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
-        Private Tag2 As Integer
+        Private mBorder As UIElementBorderStyle
         Public Property Scrollbars As ScrollBars
             Get
                 Return MyBase.ScrollBars

@@ -368,6 +368,9 @@ Namespace Infragistics.Win.UltraWinGrid
             mLayout = layout
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As UltraGridBand)
+            If Count > 0 AndAlso MyBase.Item(0).Auto AndAlso Not item.Auto Then
+                RemoveAt(0) : index = Math.Min(index, Count)
+            End If
             item.Layout = mLayout
             MyBase.InsertItem(index, item)
         End Sub
@@ -375,7 +378,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Default Public Overloads ReadOnly Property Item(index As Integer) As UltraGridBand
             Get
                 While Count <= index
-                    Add(New UltraGridBand(If(Count = 0, "", "Band" & Count), Count - 1))
+                    Add(New UltraGridBand(If(Count = 0, "", "Band" & Count), Count - 1) With {.Auto = True})
                 End While
                 Return MyBase.Item(index)
             End Get
@@ -400,7 +403,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class UltraGridBand
-        Friend Layout As UltraGridLayout
+        Friend Layout As UltraGridLayout, Auto As Boolean
         Private WithEvents mOverride As New UltraGridOverride
         Public ReadOnly Property Key As String
         Public ReadOnly Property Columns As ColumnsCollection
@@ -988,7 +991,8 @@ Namespace Infragistics.Win.UltraWinGrid
             mApplying = True
             Try
                 Dim ov = DisplayLayout.Override
-                Dim bo = DisplayLayout.Bands(0).Override
+                Dim hasBand = DisplayLayout.Bands.Count > 0
+                Dim bo = If(hasBand, DisplayLayout.Bands(0).Override, New UltraGridOverride)
                 Dim upd = If(bo.AllowUpdate <> 0, bo.AllowUpdate, ov.AllowUpdate)
                 Dim del = If(bo.AllowDelete <> 0, bo.AllowDelete, ov.AllowDelete)
                 Dim add = If(bo.AllowAddNew <> 0, bo.AllowAddNew, ov.AllowAddNew)
@@ -1013,7 +1017,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 If ca IsNot Nothing Then ca.ApplyTo(DefaultCellStyle, Nothing)
                 If DisplayLayout.Appearance IsNot Nothing AndAlso Not DisplayLayout.Appearance.BackColor.IsEmpty Then BackgroundColor = DisplayLayout.Appearance.BackColor
                 Dim sortable = ov.HeaderClickAction <> HeaderClickAction.Default OrElse bo.HeaderClickAction <> HeaderClickAction.Default
-                For Each c In DisplayLayout.Bands(0).Columns
+                For Each c In If(hasBand, DisplayLayout.Bands(0).Columns, New ColumnsCollection(Nothing))
                     If c.Col Is Nothing Then Continue For
                     c.Col.SortMode = If(sortable, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
                     c.Apply()
