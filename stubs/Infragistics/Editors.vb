@@ -160,6 +160,14 @@ Namespace Infragistics.Win.UltraWinEditors
                 If value > 0 Then DropDownWidth = value
             End Set
         End Property
+        Public Shadows Property MaxDropDownItems As Integer
+            Get
+                Return MyBase.MaxDropDownItems
+            End Get
+            Set(value As Integer)
+                MyBase.MaxDropDownItems = Math.Max(1, Math.Min(100, value))
+            End Set
+        End Property
         Public ReadOnly Property TextLength As Integer
             Get
                 Return Text.Length
@@ -376,7 +384,9 @@ Namespace Infragistics.Win.UltraWinEditors
                 Return MyBase.Value.Date
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then MyBase.Value = CDate(value)
+                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then
+                    MyBase.Value = New Date(Math.Min(MaxDate.Ticks, Math.Max(MinDate.Ticks, CDate(value).Ticks)))
+                End If
             End Set
         End Property
         Public Overrides Property Text As String
@@ -583,7 +593,9 @@ Namespace Infragistics.Win.UltraWinSchedule
                 Return MyBase.Value.Date
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then MyBase.Value = CDate(value)
+                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then
+                    MyBase.Value = New Date(Math.Min(MaxDate.Ticks, Math.Max(MinDate.Ticks, CDate(value).Ticks)))
+                End If
             End Set
         End Property
         Public Overrides Property Text As String

@@ -561,11 +561,7 @@ Namespace Infragistics.Win.UltraWinToolbars
             If popup IsNot Nothing Then
                 Dim dd As ToolStripDropDownItem = If(onMenu, CType(New ToolStripMenuItem, ToolStripDropDownItem), New ToolStripDropDownButton)
                 Dim src = If(popup.Tools.Count > 0, popup, TryCast(t, PopupMenuTool))
-                dd.DropDownItems.Add(New ToolStripSeparator)
-                AddHandler dd.DropDownOpening, Sub()
-                                                   dd.DropDownItems.Clear()
-                                                   AddChildren(dd.DropDownItems, src)
-                                               End Sub
+                If src IsNot Nothing Then AddChildren(dd.DropDownItems, src)
                 item = dd
             ElseIf onMenu Then
                 Dim mi As New ToolStripMenuItem
