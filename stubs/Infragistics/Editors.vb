@@ -132,7 +132,11 @@ Namespace Infragistics.Win.UltraWinEditors
                 Return mItems
             End Get
         End Property
-        Private Sub ItemsChanged(sender As Object, e As EventArgs) Handles mItems.ListChanged
+        Private Sub ItemsChanged(sender As Object, e As ListChangedEventArgs) Handles mItems.ListChanged
+            If e.ListChangedType = ListChangedType.ItemAdded Then
+                MyBase.Items.Insert(e.NewIndex, mItems(e.NewIndex))
+                Return
+            End If
             Dim t = Text
             mSync = True
             MyBase.BeginUpdate()

@@ -494,7 +494,7 @@ Namespace Infragistics.Win
     ''' The items of a combo editor or an option set; tells its owner when they change.
     Public Class ValueListItemsCollection
         Inherits System.Collections.ObjectModel.Collection(Of ValueListItem)
-        Friend Event ListChanged As EventHandler
+        Friend Event ListChanged As EventHandler(Of System.ComponentModel.ListChangedEventArgs)
         Public Overloads Function Add(dataValue As Object, displayText As String) As ValueListItem
             Dim it As New ValueListItem(dataValue, displayText)
             Add(it)
@@ -518,25 +518,25 @@ Namespace Infragistics.Win
             Return -1
         End Function
         Friend Sub Touch()
-            RaiseEvent ListChanged(Me, EventArgs.Empty)
+            RaiseEvent ListChanged(Me, New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.Reset, -1))
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As ValueListItem)
             item.Owner = Me
             MyBase.InsertItem(index, item)
-            RaiseEvent ListChanged(Me, EventArgs.Empty)
+            RaiseEvent ListChanged(Me, New System.ComponentModel.ListChangedEventArgs(System.ComponentModel.ListChangedType.ItemAdded, index))
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
             MyBase.RemoveItem(index)
-            RaiseEvent ListChanged(Me, EventArgs.Empty)
+            Touch()
         End Sub
         Protected Overrides Sub ClearItems()
             MyBase.ClearItems()
-            RaiseEvent ListChanged(Me, EventArgs.Empty)
+            Touch()
         End Sub
         Protected Overrides Sub SetItem(index As Integer, item As ValueListItem)
             item.Owner = Me
             MyBase.SetItem(index, item)
-            RaiseEvent ListChanged(Me, EventArgs.Empty)
+            Touch()
         End Sub
     End Class
 
