@@ -1,1 +1,0 @@
-' Stand-in for the outside library C1 (see README.md, Stand-ins).
