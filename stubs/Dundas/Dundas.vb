@@ -1,1 +1,0 @@
-' Stand-in for the outside library Dundas (see README.md, Stand-ins).
