@@ -196,6 +196,7 @@ Namespace C1.Win.C1FlexGrid
         Public Property Sort As SortFlags
         Public Property DataType As Type
         Public Property ComboList As String
+        Public Property Editor As Control
         Friend _width As Integer = -1
         Friend _visible As Boolean = True
         Public Property Width As Integer
@@ -337,6 +338,9 @@ Namespace C1.Win.C1FlexGrid
         End Property
         Public Function Add() As Column
             Count += 1 : Return L(L.Count - 1)
+        End Function
+        Public Function Add(n As Integer) As Column
+            Count += n : Return L(L.Count - 1)
         End Function
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return L.GetEnumerator()
@@ -609,6 +613,9 @@ Namespace C1.Win.C1FlexGrid
             If row.Cells Is Nothing Then row.Cells = New Dictionary(Of Integer, Object)
             row.Cells(c) = s
             InvalidateCellAt(r, c)
+        End Sub
+        Public Sub SetCellStyle(r As Integer, c As Integer, styleName As String)
+            SetCellStyle(r, c, Styles(styleName))
         End Sub
         Public Function GetCellStyle(r As Integer, c As Integer) As CellStyle
             Dim row = _rows(r) : Dim o As Object = Nothing
@@ -885,6 +892,28 @@ Namespace C1.Win.C1FlexGrid
         Protected Overrides Sub OnCellValuePushed(e As DataGridViewCellValueEventArgs)
             MyBase.OnCellValuePushed(e)
             SetData(e.RowIndex + Hdr, e.ColumnIndex, e.Value)
+        End Sub
+
+        ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            Dim ed = If(e.ColumnIndex < _cols.Count, _cols(e.ColumnIndex).Editor, Nothing)
+            If ed Is Nothing OrElse e.Cancel Then Return
+            e.Cancel = True
+            Dim r = e.RowIndex + Hdr, c = e.ColumnIndex
+            Dim b = GetCellDisplayRectangle(c, e.RowIndex, False)
+            Dim p = If(ed.Parent Is Nothing, b.Location, ed.Parent.PointToClient(PointToScreen(b.Location)))
+            ed.Bounds = New Rectangle(p, New Size(Math.Max(b.Width, ed.Width), ed.Height))
+            ed.Text = GetDataDisplay(r, c)
+            ed.Visible = True : ed.BringToFront() : ed.Focus()
+            Dim done As EventHandler = Nothing
+            done = Sub(s2, e2)
+                       RemoveHandler ed.Leave, done
+                       ed.Visible = False
+                       SetData(r, c, ed.Text)
+                       RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+                   End Sub
+            AddHandler ed.Leave, done
         End Sub
 
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)

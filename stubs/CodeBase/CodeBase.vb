@@ -1,22 +1,23 @@
 ' Stand-in for the CodeBase xBase engine (code4*/d4*/f4*/date4* calls): it opens the DBF files through the
 ' Apollo stand-in's own calls (reached by name at run time), each in a work area of its own, and restores the
-' caller's current Apollo work area after every call.
+' caller's current Apollo work area after every call. A module, so that calls with and without the CodeBase.
+' prefix both reach it.
 Imports System.Reflection
 
-Public NotInheritable Class CodeBase
-    Private Shared ReadOnly Sessions As New Dictionary(Of Integer, List(Of Integer))
-    Private Shared ReadOnly Tags As New Dictionary(Of Integer, Tuple(Of Integer, Integer))
-    Private Shared ReadOnly Fields As New Dictionary(Of Integer, Tuple(Of Integer, String))
-    Private Shared _next As Integer = 1
-    Private Shared _api As Type
+Public Module CodeBase
+    Private ReadOnly Sessions As New Dictionary(Of Integer, List(Of Integer))
+    Private ReadOnly Tags As New Dictionary(Of Integer, Tuple(Of Integer, Integer))
+    Private ReadOnly Fields As New Dictionary(Of Integer, Tuple(Of Integer, String))
+    Private _next As Integer = 1
+    Private _api As Type
 
-    Private Shared Function Sx(name As String, ParamArray args As Object()) As Object
+    Private Function Sx(name As String, ParamArray args As Object()) As Object
         If _api Is Nothing Then _api = Type.GetType("Apollo.ApolloAPI, Apollo", True)
         Return _api.InvokeMember(name, BindingFlags.InvokeMethod Or BindingFlags.Public Or BindingFlags.Static, Nothing, Nothing, args)
     End Function
 
     ' Runs f with the given Apollo area current, then gives the caller's area back.
-    Private Shared Function InArea(area As Integer, f As Func(Of Object)) As Object
+    Private Function InArea(area As Integer, f As Func(Of Object)) As Object
         Dim prev = CInt(Sx("sx_Select", area))
         Try
             Return f()
@@ -25,13 +26,13 @@ Public NotInheritable Class CodeBase
         End Try
     End Function
 
-    Public Shared Function code4init() As Integer
+    Public Function code4init() As Integer
         Dim id = _next : _next += 1
         Sessions(id) = New List(Of Integer)
         Return id
     End Function
 
-    Public Shared Function code4initUndo(cb As Integer) As Integer
+    Public Function code4initUndo(cb As Integer) As Integer
         Dim areas As List(Of Integer) = Nothing
         If Not Sessions.TryGetValue(cb, areas) Then Return -1
         For Each a In areas : InArea(a, Function() Sx("sx_Close")) : Next
@@ -39,7 +40,7 @@ Public NotInheritable Class CodeBase
         Return 0
     End Function
 
-    Public Shared Function d4open(cb As Integer, fileName As String) As Integer
+    Public Function d4open(cb As Integer, fileName As String) As Integer
         Dim area = CInt(InArea(0, Function() Sx("sx_Use", fileName, "CB" & _next, 1, 2)))
         _next += 1
         If area = 0 Then Return 0
@@ -48,7 +49,7 @@ Public NotInheritable Class CodeBase
         Return area
     End Function
 
-    Public Shared Function d4tag(db As Integer, tagName As String) As Integer
+    Public Function d4tag(db As Integer, tagName As String) As Integer
         Dim n = CInt(InArea(db, Function() Sx("sx_TagArea", tagName)))
         If n = 0 Then Return 0
         Dim id = _next : _next += 1
@@ -56,14 +57,14 @@ Public NotInheritable Class CodeBase
         Return id
     End Function
 
-    Public Shared Sub d4tagSelect(db As Integer, tag As Integer)
+    Public Sub d4tagSelect(db As Integer, tag As Integer)
         Dim t As Tuple(Of Integer, Integer) = Nothing
         Dim order = If(Tags.TryGetValue(tag, t), t.Item2, 0)
         InArea(db, Function() Sx("sx_SetOrder", order))
     End Sub
 
     ' Goes to the record at the given fraction (0..1) of the table in its current order.
-    Public Shared Function d4positionSet(db As Integer, fraction As Double) As Integer
+    Public Function d4positionSet(db As Integer, fraction As Double) As Integer
         Return CInt(InArea(db, Function()
                                    Dim n = CInt(Sx("sx_Count"))
                                    Sx("sx_GoTop")
@@ -73,28 +74,28 @@ Public NotInheritable Class CodeBase
                                End Function))
     End Function
 
-    Public Shared Function d4recNo(db As Integer) As Integer
+    Public Function d4recNo(db As Integer) As Integer
         Return CInt(InArea(db, Function() Sx("sx_RecNo")))
     End Function
 
-    Public Shared Function d4field(db As Integer, fieldName As String) As Integer
+    Public Function d4field(db As Integer, fieldName As String) As Integer
         Dim id = _next : _next += 1
         Fields(id) = Tuple.Create(db, fieldName)
         Return id
     End Function
 
-    Public Shared Function f4str(field As Integer) As String
+    Public Function f4str(field As Integer) As String
         Dim f As Tuple(Of Integer, String) = Nothing
         If Not Fields.TryGetValue(field, f) Then Return ""
         Return CStr(InArea(f.Item1, Function() Sx("sx_GetString", f.Item2)))
     End Function
 
     ' Turns a DBF date string (CCYYMMDD) into the given picture (CC century, YY year, MM month, DD day).
-    Public Shared Sub date4format(source As String, ByRef result As Object, picture As String)
+    Public Sub date4format(source As String, ByRef result As Object, picture As String)
         Dim s = If(source, "").Trim()
         Dim d As Date
         If s.Length <> 8 AndAlso Date.TryParse(s, d) Then s = d.ToString("yyyyMMdd")
         s = s.PadRight(8)
         result = picture.Replace("CC", s.Substring(0, 2)).Replace("YY", s.Substring(2, 2)).Replace("MM", s.Substring(4, 2)).Replace("DD", s.Substring(6, 2))
     End Sub
-End Class
+End Module
