@@ -172,7 +172,9 @@ Namespace C1.C1Excel
                     If s.Columns.L(i).Width >= 0 Then ws.SetColumnWidth(i, Math.Min(255 * 256, TwipsToPixels(s.Columns.L(i).Width) * 256 \ 7))
                 Next
                 If s.Rows.Frozen > 0 OrElse s.Columns.Frozen > 0 Then ws.CreateFreezePane(s.Columns.Frozen, s.Rows.Frozen)
+                ws.ForceFormulaRecalculation = True
             Next
+            XLFile.Evaluate(wb)
             XLFile.Write(wb, fileName)
         End Sub
 
@@ -238,6 +240,22 @@ Namespace C1.C1Excel
             If fileName.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase) Then Return New NPOI.XSSF.UserModel.XSSFWorkbook()
             Return New NPOI.HSSF.UserModel.HSSFWorkbook()
         End Function
+        ' Stores each formula's result in the file too, so readers that take cached values see them.
+        Friend Sub Evaluate(wb As IWorkbook)
+            Dim ev = wb.GetCreationHelper().CreateFormulaEvaluator()
+            For i = 0 To wb.NumberOfSheets - 1
+                For Each row As IRow In wb.GetSheetAt(i)
+                    For Each cell In row.Cells
+                        If cell.CellType = CellType.Formula Then
+                            Try
+                                ev.EvaluateFormulaCell(cell)
+                            Catch
+                            End Try
+                        End If
+                    Next
+                Next
+            Next
+        End Sub
         Friend Sub Write(wb As IWorkbook, fileName As String)
             Dim dir = Path.GetDirectoryName(fileName)
             If dir <> "" AndAlso Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
@@ -275,7 +293,7 @@ Namespace C1.C1Excel
             Dim best As Short = NPOI.HSSF.Util.HSSFColor.Automatic.Index, d = Integer.MaxValue
             For Each kv In NPOI.HSSF.Util.HSSFColor.GetIndexHash()
                 Dim t = kv.Value.GetTriplet()
-                Dim e = (t(0) - c.R) ^ 2 + (t(1) - c.G) ^ 2 + (t(2) - c.B) ^ 2
+                Dim e = (CInt(t(0)) - c.R) ^ 2 + (CInt(t(1)) - c.G) ^ 2 + (CInt(t(2)) - c.B) ^ 2
                 If e < d Then d = CInt(e) : best = CShort(kv.Key)
             Next
             Return best

@@ -1124,6 +1124,7 @@ Namespace C1.Win.C1FlexGrid
             Dim r0 = If(inc, 0, _rows.Fixed), c0 = If(inc, 0, _cols.Fixed)
             Dim w = 0
             For Each line In t : w = Math.Max(w, line.Length) : Next
+            If w = 0 Then Return
             _redraw = False
             _rows.Count = r0 + t.Count : _cols.Count = Math.Max(c0 + w, _cols.Fixed)
             For Each row As Row In _rows.L

@@ -74,6 +74,27 @@ Public Module CodeBase
                                End Function))
     End Function
 
+    Public Function d4top(db As Integer) As Integer
+        InArea(db, Function() Sx("sx_GoTop")) : Return 0
+    End Function
+
+    Public Function d4skip(db As Integer, n As Integer) As Integer
+        Return CInt(InArea(db, Function()
+                                   Sx("sx_Skip", n)
+                                   Return If(CBool(Sx("sx_Eof")), 3, 0)
+                               End Function))
+    End Function
+
+    Public Function d4eof(db As Integer) As Integer
+        Return If(CBool(InArea(db, Function() Sx("sx_Eof"))), 1, 0)
+    End Function
+
+    Public Function d4close(db As Integer) As Integer
+        InArea(db, Function() Sx("sx_Close"))
+        For Each l In Sessions.Values : l.Remove(db) : Next
+        Return 0
+    End Function
+
     Public Function d4recNo(db As Integer) As Integer
         Return CInt(InArea(db, Function() Sx("sx_RecNo")))
     End Function

@@ -345,9 +345,15 @@ Namespace Dundas.Gauges.WinControl
             Dim c As New PointF(sq.X + side * cg.PivotPoint.X / 100, sq.Y + side * cg.PivotPoint.Y / 100)
             For Each s In cg.Scales
                 Dim rad = side * s.Radius / 100
+                For Each k In cg.Knobs.Where(Function(x) x.ScaleName = s.Name OrElse cg.Scales.Count = 1)
+                    Dim kr = side * k.Width / 200 * s.Radius / 50
+                    Using b = Brush(New RectangleF(c.X - kr, c.Y - kr, 2 * kr, 2 * kr), k.CapFillColor, k.CapFillGradientEndColor, GradientType.DiagonalLeft)
+                        g.FillEllipse(b, c.X - kr, c.Y - kr, 2 * kr, 2 * kr)
+                    End Using
+                Next
                 For Each rg In cg.Ranges.Where(Function(x) x.ScaleName = s.Name OrElse cg.Scales.Count = 1)
                     Dim a1 = AngleOf(s, rg.StartValue), a2 = AngleOf(s, rg.EndValue)
-                    Dim w = Math.Max(side * (rg.StartWidth + rg.EndWidth) / 200, 1)
+                    Dim w = Math.Max(side * (rg.StartWidth + rg.EndWidth) / 400, 1)
                     Using p As New Pen(rg.FillColor, w)
                         g.DrawArc(p, c.X - rad + w / 2, c.Y - rad + w / 2, 2 * rad - w, 2 * rad - w, a1, a2 - a1)
                     End Using
@@ -365,6 +371,14 @@ Namespace Dundas.Gauges.WinControl
                         End Using
                     Next
                 End Using
+                For Each k In cg.Knobs.Where(Function(x) x.ScaleName = s.Name OrElse cg.Scales.Count = 1)
+                    Dim kr = side * k.Width / 200 * s.Radius / 50
+                    Dim a = AngleOf(s, k.Value) * Math.PI / 180
+                    Dim mr = kr * 0.8F, m = kr * 0.12F
+                    Using b As New SolidBrush(k.MarkerFillColor)
+                        g.FillEllipse(b, CSng(c.X + mr * Math.Cos(a) - m), CSng(c.Y + mr * Math.Sin(a) - m), 2 * m, 2 * m)
+                    End Using
+                Next
                 For Each pt In cg.Pointers.Where(Function(x) x.ScaleName = s.Name OrElse cg.Scales.Count = 1)
                     Dim a = AngleOf(s, pt.Value) * Math.PI / 180
                     Using p As New Pen(pt.FillColor, Math.Max(side * pt.Width / 200, 2)) With {.EndCap = LineCap.Triangle}
@@ -372,17 +386,6 @@ Namespace Dundas.Gauges.WinControl
                     End Using
                     Dim cw = side * pt.CapWidth / 400
                     g.FillEllipse(Brushes.DimGray, c.X - cw, c.Y - cw, 2 * cw, 2 * cw)
-                Next
-                For Each k In cg.Knobs.Where(Function(x) x.ScaleName = s.Name OrElse cg.Scales.Count = 1)
-                    Dim kr = side * k.Width / 200 * s.Radius / 50
-                    Using b = Brush(New RectangleF(c.X - kr, c.Y - kr, 2 * kr, 2 * kr), k.CapFillColor, k.CapFillGradientEndColor, GradientType.DiagonalLeft)
-                        g.FillEllipse(b, c.X - kr, c.Y - kr, 2 * kr, 2 * kr)
-                    End Using
-                    Dim a = AngleOf(s, k.Value) * Math.PI / 180
-                    Dim mr = kr * 0.8F, m = kr * 0.12F
-                    Using b As New SolidBrush(k.MarkerFillColor)
-                        g.FillEllipse(b, CSng(c.X + mr * Math.Cos(a) - m), CSng(c.Y + mr * Math.Sin(a) - m), 2 * m, 2 * m)
-                    End Using
                 Next
             Next
         End Sub

@@ -561,7 +561,7 @@ Namespace FarPoint.Win.Spread
             Dim best As Short = 8, d = Double.MaxValue
             For Each kv In NPOI.HSSF.Util.HSSFColor.GetIndexHash()
                 Dim t = kv.Value.GetTriplet()
-                Dim e = (t(0) - c.R) ^ 2 + (t(1) - c.G) ^ 2 + (t(2) - c.B) ^ 2
+                Dim e = (CInt(t(0)) - c.R) ^ 2 + (CInt(t(1)) - c.G) ^ 2 + (CInt(t(2)) - c.B) ^ 2
                 If e < d Then d = e : best = CShort(kv.Key)
             Next
             Return best
@@ -749,6 +749,20 @@ Namespace FarPoint.Win.Spread
         Public Function SaveExcel(fileName As String, flags As FarPoint.Excel.ExcelSaveFlags) As Boolean
             Dim wb As IWorkbook = If(fileName.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase), CType(New NPOI.XSSF.UserModel.XSSFWorkbook(), IWorkbook), New NPOI.HSSF.UserModel.HSSFWorkbook())
             For Each s As SheetView In Sheets.L : s.ToWorkbook(wb, True) : Next
+            Dim ev = wb.GetCreationHelper().CreateFormulaEvaluator()
+            For i = 0 To wb.NumberOfSheets - 1
+                wb.GetSheetAt(i).ForceFormulaRecalculation = True
+                For Each row As IRow In wb.GetSheetAt(i)
+                    For Each cell In row.Cells
+                        If cell.CellType = NPOI.SS.UserModel.CellType.Formula Then
+                            Try
+                                ev.EvaluateFormulaCell(cell)
+                            Catch
+                            End Try
+                        End If
+                    Next
+                Next
+            Next
             Using fs As New FileStream(fileName, FileMode.Create, FileAccess.Write)
                 wb.Write(fs)
             End Using
