@@ -156,7 +156,7 @@ Namespace C1.Win.C1FlexGrid
                 Return If(Height < 0, Grid.Rows.DefaultSize, Height)
             End Get
             Set(value As Integer)
-                Height = value : Grid.ApplyRow(Me)
+                Height = value : Grid._custom += 1 : Grid.ApplyRow(Me)
             End Set
         End Property
         Public Property Visible As Boolean
@@ -164,6 +164,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _visible
             End Get
             Set(value As Boolean)
+                If Not value Then Grid._custom += 1
                 _visible = value : Grid.ApplyRow(Me)
             End Set
         End Property
@@ -204,7 +205,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _width
             End Get
             Set(value As Integer)
-                _width = value : Grid.Sync()
+                _width = value : Grid.SyncCols()
             End Set
         End Property
         Public ReadOnly Property WidthDisplay As Integer
@@ -217,7 +218,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _visible
             End Get
             Set(value As Boolean)
-                _visible = value : Grid.Sync()
+                _visible = value : Grid.SyncCols()
             End Set
         End Property
         Public Property Caption As String
@@ -227,7 +228,6 @@ Namespace C1.Win.C1FlexGrid
             End Get
             Set(value As String)
                 If Grid.Rows.Fixed > 0 Then Grid.SetData(0, _index, value) Else Name = value
-                Grid.Sync()
             End Set
         End Property
     End Class
@@ -246,7 +246,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _def
             End Get
             Set(value As Integer)
-                _def = value : Grid.Sync()
+                _def = value : Grid._custom += 1 : Grid.SyncRows(True)
             End Set
         End Property
         Public Property Fixed As Integer
@@ -267,7 +267,7 @@ Namespace C1.Win.C1FlexGrid
                 If value < 0 Then value = 0
                 If value < L.Count Then L.RemoveRange(value, L.Count - value)
                 Do While L.Count < value : L.Add(NewRow(L.Count)) : Loop
-                Grid.Sync()
+                Grid.SyncRows(False)
             End Set
         End Property
         Friend Function NewRow(i As Integer) As Row
@@ -279,13 +279,13 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
         Public Function Add() As Row
-            Dim r = NewRow(L.Count) : L.Add(r) : Grid.Sync() : Return r
+            Dim r = NewRow(L.Count) : L.Add(r) : Grid.SyncRows(False) : Return r
         End Function
         Public Function Insert(i As Integer) As Row
-            Dim r = NewRow(i) : L.Insert(i, r) : Renumber() : Grid.Sync() : Return r
+            Dim r = NewRow(i) : L.Insert(i, r) : Renumber() : Grid.SyncRows(True) : Return r
         End Function
         Public Sub Remove(i As Integer)
-            L.RemoveAt(i) : Renumber() : Grid.Sync()
+            L.RemoveAt(i) : Renumber() : Grid.SyncRows(True)
         End Sub
         Friend Sub Renumber()
             For i = 0 To L.Count - 1 : L(i)._index = i : Next
@@ -320,7 +320,7 @@ Namespace C1.Win.C1FlexGrid
                 If value < 0 Then value = 0
                 If value < L.Count Then L.RemoveRange(value, L.Count - value)
                 Do While L.Count < value : L.Add(New Column With {.Grid = Grid, ._index = L.Count}) : Loop
-                Grid.Sync()
+                Grid.SyncCols()
             End Set
         End Property
         Default Public ReadOnly Property Item(i As Integer) As Column
@@ -501,7 +501,11 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ' Columns and rows of the model are laid onto the DataGridView (skipped while Redraw is False).
         Friend Sub Sync()
+            SyncCols() : SyncRows(True)
+        End Sub
+        Friend Sub SyncCols()
             If Not _redraw OrElse _syncing Then Return
             _syncing = True
             Try
@@ -517,26 +521,46 @@ Namespace C1.Win.C1FlexGrid
                         bc.Insert(c, nc)
                     End If
                     Dim d = bc(c)
-                    d.HeaderText = If(Hdr = 1, CStr(GetData(0, c)), "")
-                    d.Width = Math.Max(If(col._width < 0, _cols.DefaultSize, col._width), 2)
-                    d.Visible = col._visible AndAlso col._width <> 0
-                    d.ReadOnly = c < _cols.Fixed OrElse Not col.AllowEditing
-                    d.Frozen = False
-                    d.AutoSizeMode = If(ExtendLastCol AndAlso c = _cols.Count - 1, DataGridViewAutoSizeColumnMode.Fill, DataGridViewAutoSizeColumnMode.NotSet)
+                    Dim ht = If(Hdr = 1, CStr(GetData(0, c)), "")
+                    If d.HeaderText <> ht Then d.HeaderText = ht
+                    Dim w = Math.Max(If(col._width < 0, _cols.DefaultSize, col._width), 2)
+                    Dim am = If(ExtendLastCol AndAlso c = _cols.Count - 1, DataGridViewAutoSizeColumnMode.Fill, DataGridViewAutoSizeColumnMode.NotSet)
+                    If d.AutoSizeMode <> am Then d.AutoSizeMode = am
+                    If am <> DataGridViewAutoSizeColumnMode.Fill AndAlso d.Width <> w Then d.Width = w
+                    Dim vis = col._visible AndAlso col._width <> 0
+                    If d.Visible <> vis Then d.Visible = vis
+                    Dim ro = c < _cols.Fixed OrElse Not col.AllowEditing
+                    If d.ReadOnly <> ro Then d.ReadOnly = ro
                 Next
                 Do While bc.Count > _cols.Count : bc.RemoveAt(bc.Count - 1) : Loop
-                ColumnHeadersVisible = Hdr = 1 AndAlso _cols.Count > 0
-                RowTemplate.Height = Math.Max(_rows.DefaultSize, 2)
+                Dim chv = Hdr = 1 AndAlso _cols.Count > 0
+                If ColumnHeadersVisible <> chv Then ColumnHeadersVisible = chv
+            Finally
+                _syncing = False
+            End Try
+            If MyBase.RowCount <> If(_cols.Count = 0, 0, Math.Max(_rows.Count - Hdr, 0)) Then SyncRows(True)
+            Invalidate()
+        End Sub
+        ' rowsMoved: rows were inserted, removed or sorted, so the per-row heights and visibility are laid again.
+        Friend Sub SyncRows(rowsMoved As Boolean)
+            If Not _redraw OrElse _syncing Then Return
+            If MyBase.ColumnCount <> _cols.Count Then SyncCols() : Return
+            _syncing = True
+            Try
+                If RowTemplate.Height <> Math.Max(_rows.DefaultSize, 2) Then RowTemplate.Height = Math.Max(_rows.DefaultSize, 2)
                 Dim n = If(_cols.Count = 0, 0, Math.Max(_rows.Count - Hdr, 0))
                 If MyBase.RowCount <> n Then
                     If n = 0 Then MyBase.Rows.Clear() Else MyBase.RowCount = n
                 End If
-                For i = 0 To n - 1 : ApplyRow(_rows(i + Hdr)) : Next
+                If rowsMoved AndAlso _custom > 0 Then
+                    For i = 0 To n - 1 : ApplyRow(_rows(i + Hdr)) : Next
+                End If
             Finally
                 _syncing = False
             End Try
             Invalidate()
         End Sub
+        Friend _custom As Integer
 
         Friend Sub ApplyRow(r As Row)
             If Not _redraw Then Return
@@ -637,7 +661,11 @@ Namespace C1.Win.C1FlexGrid
             Dim r = _rows.NewRow(index)
             Dim parts = If(item, "").Split(ControlChars.Tab)
             For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = parts(c) : Next
-            _rows.L.Insert(Math.Min(index, _rows.Count), r) : _rows.Renumber() : Sync()
+            If index >= _rows.Count Then
+                _rows.L.Add(r) : SyncRows(False)
+            Else
+                _rows.L.Insert(index, r) : _rows.Renumber() : SyncRows(True)
+            End If
         End Sub
         Public Sub RemoveItem()
             If _rows.Count > _rows.Fixed Then _rows.Remove(_rows.Count - 1)
@@ -811,7 +839,7 @@ Namespace C1.Win.C1FlexGrid
                       End Function
             body.Sort(cmp)
             _rows.L.RemoveRange(_rows.Fixed, body.Count) : _rows.L.AddRange(body) : _rows.Renumber()
-            Sync()
+            SyncRows(True)
         End Sub
         Private Shared Function CompareValues(a As Object, b As Object) As Integer
             Dim sa = If(a Is Nothing, "", a.ToString().Trim()), sb = If(b Is Nothing, "", b.ToString().Trim())
