@@ -969,11 +969,13 @@ Namespace C1.Win.C1FlexGrid
             End If
             ApplyStyle(cs, _rows(r).Style)
             ApplyStyle(cs, GetCellStyle(r, c))
-            If Styles.Focus.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Focus.BackColor
             If Styles.Highlight.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Highlight.BackColor
             If Styles.Highlight.ForeColor <> Color.Empty Then cs.SelectionForeColor = Styles.Highlight.ForeColor
-            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not Focused) Then
+            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) Then
                 cs.SelectionBackColor = cs.BackColor : cs.SelectionForeColor = cs.ForeColor
+            End If
+            If Styles.Focus.BackColor <> Color.Empty AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = c Then
+                cs.SelectionBackColor = Styles.Focus.BackColor : cs.SelectionForeColor = If(Styles.Focus.ForeColor <> Color.Empty, Styles.Focus.ForeColor, cs.ForeColor)
             End If
         End Sub
         Private Shared Sub ApplyStyle(cs As DataGridViewCellStyle, s As CellStyle)
@@ -1017,6 +1019,31 @@ Namespace C1.Win.C1FlexGrid
             _lastRange = n
             RaiseEvent RowColChange(Me, EventArgs.Empty)
         End Sub
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e) : Invalidate()
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e) : Invalidate()
+        End Sub
+        ' The grid's colours are those of its cells.
+        Public Shadows Property BackColor As Color
+            Get
+                Return DefaultCellStyle.BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Transparent Then value = SystemColors.Window
+                DefaultCellStyle.BackColor = value : MyBase.BackColor = value
+            End Set
+        End Property
+        Public Shadows Property ForeColor As Color
+            Get
+                Return DefaultCellStyle.ForeColor
+            End Get
+            Set(value As Color)
+                DefaultCellStyle.ForeColor = value : MyBase.ForeColor = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnSelectionChanged(e As EventArgs)
             MyBase.OnSelectionChanged(e)
