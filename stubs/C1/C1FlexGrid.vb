@@ -1077,6 +1077,19 @@ Namespace C1.Win.C1FlexGrid
             End If
         End Sub
 
+        ' AutoSearch: typed characters move the cursor to the first row whose cell in the current column starts with them.
+        Private _search As String = "", _searchAt As Date
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If e.Handled OrElse AutoSearch = AutoSearchEnum.None OrElse Char.IsControl(e.KeyChar) OrElse IsCurrentCellInEditMode OrElse Col < 0 Then Return
+            If (Date.Now - _searchAt).TotalSeconds > 1 Then _search = ""
+            _search &= e.KeyChar : _searchAt = Date.Now
+            Dim r0 = If(AutoSearch = AutoSearchEnum.FromTop, _rows.Fixed, Math.Max(Row, _rows.Fixed))
+            For r = r0 To _rows.Count - 1
+                If _rows(r).Visible AndAlso GetDataDisplay(r, Col).StartsWith(_search, StringComparison.CurrentCultureIgnoreCase) Then Row = r : e.Handled = True : Exit For
+            Next
+        End Sub
+
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If keyData = Keys.Enter AndAlso KeyActionEnter = KeyActionEnum.None AndAlso Not IsCurrentCellInEditMode Then
                 OnKeyDown(New KeyEventArgs(keyData)) : OnKeyPress(New KeyPressEventArgs(ChrW(13))) : Return True

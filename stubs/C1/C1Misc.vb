@@ -37,7 +37,7 @@ Namespace C1.Win.C1Sizer
             f.SuspendLayout()
             Walk(f, Sub(c)
                         Dim o As Tuple(Of Rectangle, Single) = Nothing
-                        If Not _orig.TryGetValue(c, o) OrElse c.Dock <> DockStyle.None Then Return
+                        If Not _orig.TryGetValue(c, o) OrElse c.Dock <> DockStyle.None OrElse TypeOf c Is TabPage OrElse TypeOf c Is SplitterPanel Then Return
                         Dim b = o.Item1
                         c.Bounds = New Rectangle(CInt(b.X * sx), CInt(b.Y * sy), CInt(b.Width * sx), CInt(b.Height * sy))
                         Dim fs = CSng(o.Item2 * Math.Min(sx, sy))
@@ -45,10 +45,13 @@ Namespace C1.Win.C1Sizer
                     End Sub)
             f.ResumeLayout()
         End Sub
+        ' Plain containers are entered; composite controls keep their own inner layout.
         Private Shared Sub Walk(p As Control, a As Action(Of Control))
             For Each c As Control In p.Controls
                 a(c)
-                If Not TypeOf c Is UserControl AndAlso Not TypeOf c Is DataGridView Then Walk(c, a)
+                If TypeOf c Is Panel OrElse TypeOf c Is GroupBox OrElse TypeOf c Is TabControl OrElse TypeOf c Is TabPage OrElse TypeOf c Is SplitContainer Then
+                    If Not TypeOf c Is TableLayoutPanel AndAlso Not TypeOf c Is FlowLayoutPanel Then Walk(c, a)
+                End If
             Next
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
