@@ -349,15 +349,11 @@ Namespace Dundas.Charting.WinControl
         Public Sub PrintPaint(g As Graphics, r As Rectangle)
             C.Render(g, r)
         End Sub
-        Private _hooked As PrintDocument
+        ' A document the caller gives draws through its own PrintPage handler (calling PrintPaint); one made here draws the chart.
         Private Function Doc() As PrintDocument
-            If PrintDocument Is Nothing Then PrintDocument = New PrintDocument
-            If _hooked IsNot PrintDocument Then
-                _hooked = PrintDocument
-                AddHandler PrintDocument.PrintPage, Sub(s, e)
-                                                        If e.HasMorePages Then Return
-                                                        C.Render(e.Graphics, e.MarginBounds)
-                                                    End Sub
+            If PrintDocument Is Nothing Then
+                PrintDocument = New PrintDocument
+                AddHandler PrintDocument.PrintPage, Sub(s, e) C.Render(e.Graphics, e.MarginBounds)
             End If
             Return PrintDocument
         End Function

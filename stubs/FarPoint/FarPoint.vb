@@ -177,6 +177,8 @@ Namespace FarPoint.Win.Spread
     Public Class Cell
         Friend S As SheetView, R1 As Integer, C1 As Integer, R2 As Integer, C2 As Integer
         Private Sub Each1(a As Action(Of CellData))
+            If R2 >= S.RowCount Then S.RowCount = R2 + 1
+            If C2 >= S.ColumnCount Then S.ColumnCount = C2 + 1
             For r = R1 To R2
                 For c = C1 To C2 : a(S.Data(r, c, True)) : Next
             Next
