@@ -147,7 +147,7 @@ Namespace C1.C1Excel
             Dim wb = XLFile.NewBook(fileName)
             Dim cache As New Dictionary(Of XLStyle, ICellStyle)
             For Each s As XLSheet In Sheets.L
-                Dim ws = wb.CreateSheet(If(String.IsNullOrEmpty(s.Name), "Sheet" & (wb.NumberOfSheets + 1), s.Name))
+                Dim ws = wb.CreateSheet(XLFile.SafeName(wb, s.Name))
                 For Each kv In s.Cells
                     Dim r = CInt(kv.Key >> 16), c = CInt(kv.Key And &HFFFF)
                     Dim cell = XLFile.GetCell(ws, r, c)
@@ -256,6 +256,13 @@ Namespace C1.C1Excel
                 Next
             Next
         End Sub
+        ' A sheet name Excel accepts (no \ / ? * [ ] :, at most 31 characters, unique in the book).
+        Friend Function SafeName(wb As IWorkbook, name As String) As String
+            Dim n = NPOI.SS.Util.WorkbookUtil.CreateSafeSheetName(If(String.IsNullOrWhiteSpace(name), "Sheet" & (wb.NumberOfSheets + 1), name))
+            Dim b = n, i = 2
+            Do While wb.GetSheet(n) IsNot Nothing : n = Left(b, 28) & "_" & i : i += 1 : Loop
+            Return n
+        End Function
         Friend Sub Write(wb As IWorkbook, fileName As String)
             Dim dir = Path.GetDirectoryName(fileName)
             If dir <> "" AndAlso Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
@@ -300,7 +307,7 @@ Namespace C1.C1Excel
         End Function
         Friend Sub WriteTable(fileName As String, sheetName As String, rows As List(Of Object()))
             Dim wb = NewBook(fileName)
-            Dim ws = wb.CreateSheet(sheetName)
+            Dim ws = wb.CreateSheet(SafeName(wb, sheetName))
             For r = 0 To rows.Count - 1
                 For c = 0 To rows(r).Length - 1
                     If rows(r)(c) IsNot Nothing Then SetValue(GetCell(ws, r, c), rows(r)(c))

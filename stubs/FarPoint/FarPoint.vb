@@ -509,7 +509,9 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Friend Function ToWorkbook(wb As IWorkbook, styled As Boolean) As IWorkbook
-            Dim ws = wb.CreateSheet(If(String.IsNullOrEmpty(SheetName), "Sheet1", SheetName))
+            Dim nm = NPOI.SS.Util.WorkbookUtil.CreateSafeSheetName(If(String.IsNullOrWhiteSpace(SheetName), "Sheet" & (wb.NumberOfSheets + 1), SheetName))
+            If wb.GetSheet(nm) IsNot Nothing Then nm = "Sheet" & (wb.NumberOfSheets + 1)
+            Dim ws = wb.CreateSheet(nm)
             Dim styles As New Dictionary(Of String, ICellStyle)
             For Each kv In Store
                 Dim d = kv.Value
