@@ -800,11 +800,3 @@ Namespace AxGdPicturePro4
     End Class
 
 End Namespace
-
-Namespace MSDATASRC
-
-    ' The data source type the designers cast Nothing to when they clear a PowerCombo's DataSource.
-    Public Interface DataSource
-    End Interface
-
-End Namespace
