@@ -7,7 +7,7 @@ Public Class PCF225_Delete
     Dim dataTable2 As New DataTable("Items")
 
     Private Sub PCF225_Delete_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        For Each c In New String() {"Linha", "Produto", "Nome", "Quant", "Valor"}
+        For Each c As String In New String() {"Linha", "Produto", "Nome", "Quant", "Valor"}
             dataTable2.Columns.Add(c)
         Next
         XUSE(fPCFENT, "SHARE")
@@ -58,7 +58,7 @@ Public Class PCF225_Delete
             sx_Skip(1)
         Loop
         sx_Close()
-        For Each zRec In zRecs
+        For Each zRec As Integer In zRecs
             XUSE(fPCFMOV, "RW")
             sx_Go(zRec)
             Dim oProd = Trim(sx_GetString("A_PRODUCT"))
@@ -105,7 +105,7 @@ Public Class PCF225_Delete
         Loop
         sx_Close()
 
-        For Each zEnc In zEncs
+        For Each zEnc As String In zEncs
             xCalcEncFor(zEnc)
         Next
         MsgBox("Documento eliminado!", MsgBoxStyle.Information, mSystemName)

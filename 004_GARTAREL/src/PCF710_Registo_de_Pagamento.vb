@@ -44,7 +44,7 @@ Public Class PCF710_Registo_de_Pagamento
         If Trim(sAccount.Text) = "" Then Return False
         XUSE(fPCFFOR, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFOR1"))
-        sx_Seek(Trim(sAccount.Text))
+        sx_Seek(UCase(Trim(sAccount.Text)))
         If sx_Eof() Then
             sx_Close()
             lblName.Text = xLang("Conta não existe", "Account not found", "Cuenta no existe", "???")
@@ -123,7 +123,7 @@ Public Class PCF710_Registo_de_Pagamento
         Loop
         If zValue < 0 Then zRecs.Reverse()
         Dim zLeft As Double = Math.Abs(zValue)
-        For Each r In zRecs
+        For Each r As Integer In zRecs
             If zLeft <= 0 Then Exit For
             sx_Go(r)
             Dim zPaid As Double = sx_GetDouble("P_PAID")

@@ -29,10 +29,10 @@ Public Class PCF782_Mod_Pagamento
         sAccount.Text = zConta & " - " & zName
         sDate.Text = Format(xx_GetDateString("R_ENTRY_DT"), "dd/MM/yyyy")
         sDocum.Text = oDocum
-        For i = 0 To sMethod.Items.Count - 1
+        For i As Integer = 0 To sMethod.Items.Count - 1
             If Mid(sMethod.Items(i), 1, 1) = sx_GetString("R_METHOD") Then sMethod.SelectedIndex = i
         Next
-        For i = 0 To sBank.Items.Count - 1
+        For i As Integer = 0 To sBank.Items.Count - 1
             If Trim(Split(sBank.Items(i), " - ")(0)) = oBank Then sBank.SelectedIndex = i
         Next
         sValue.Text = oValue

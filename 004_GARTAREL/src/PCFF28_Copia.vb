@@ -41,13 +41,13 @@ Public Class PCFF28_Copia
         ' The source lines are read first, field by field, then appended to the current order.
         Dim zLines As New List(Of Object())
         Dim zNames As New List(Of String)
-        For i = 1 To sx_FieldCount()
+        For i As Integer = 1 To sx_FieldCount()
             zNames.Add(sx_FieldName(i))
         Next
         sx_Seek(zFrom.PadRight(8))
         Do While sx_Eof() = 0 And Trim(sx_GetString("I_NUMBER")) = zFrom
             Dim zVals(zNames.Count - 1) As Object
-            For i = 0 To zNames.Count - 1
+            For i As Integer = 0 To zNames.Count - 1
                 Select Case sx_FieldType(zNames(i))
                     Case "N" : zVals(i) = sx_GetDouble(zNames(i))
                     Case "D" : zVals(i) = xx_GetDateString(zNames(i))
@@ -58,11 +58,11 @@ Public Class PCFF28_Copia
             zLines.Add(zVals)
             sx_Skip(1)
         Loop
-        For Each zVals In zLines
+        For Each zVals As Object() In zLines
             zLast = zLast + 1
             sx_AppendBlank()
             sx_Rlock(sx_RecNo())
-            For i = 0 To zNames.Count - 1
+            For i As Integer = 0 To zNames.Count - 1
                 Select Case sx_FieldType(zNames(i))
                     Case "N" : sx_PutDouble(zNames(i), zVals(i))
                     Case "D" : If zVals(i) <> mNodate Then sx_PutDateString(zNames(i), zVals(i))

@@ -6,7 +6,7 @@ Public Class PCFF81_Enc_Bobines
     Dim dataTable1 As New DataTable("EncBobines")
 
     Private Sub PCFF81_Enc_Bobines_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each c In New String() {"Encomenda", "Fornecedor", "Produto", "Nome", "Embala", "Data", "Prevista", "Quant", "Entregue", "Falta"}
+        For Each c As String In New String() {"Encomenda", "Fornecedor", "Produto", "Nome", "Embala", "Data", "Prevista", "Quant", "Entregue", "Falta"}
             dataTable1.Columns.Add(c)
         Next
         Dim zTot As Double = 0

@@ -9,7 +9,7 @@ Public Class PCFFOR_Conta_Corrente
     Dim zForName As String
 
     Private Sub PCFFOR_Conta_Corrente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each c In New String() {"Data", "Tipo", "Documento", "Ref", "Deb", "Cred", "Saldo"}
+        For Each c As String In New String() {"Data", "Tipo", "Documento", "Ref", "Deb", "Cred", "Saldo"}
             dataTable1.Columns.Add(c)
         Next
         If Trim(mTipoConta) = "" Then mTipoConta = "F"
@@ -93,7 +93,7 @@ Public Class PCFFOR_Conta_Corrente
 
         dataTable1.Clear()
         Dim zDeb, zCred, zBalance As Double
-        For Each zIt In zItems
+        For Each zIt As Object() In zItems
             zDeb = zDeb + zIt(4)
             zCred = zCred + zIt(5)
             zBalance = zBalance + zIt(5) - zIt(4)

@@ -13,7 +13,7 @@ Public Class PCFLOC_Google_Map
         sx_Close()
         Dim sql As New StringBuilder
         sql.Append("http://maps.google.com/maps?q=")
-        For i = 0 To 2
+        For i As Integer = 0 To 2
             If Trim(zParts(i)) <> "" Then sql.Append(Trim(zParts(i)).Replace(" ", "+") & ",+")
         Next
         If Trim(zParts(3)) <> "" Then sql.Append(Trim(zParts(3)).Replace(" ", "+"))

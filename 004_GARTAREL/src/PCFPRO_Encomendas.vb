@@ -8,7 +8,7 @@ Public Class PCFPRO_Encomendas
     Dim mProdName As String
 
     Private Sub PCFPRO_Encomendas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each c In New String() {"Tipo", "Encomenda", "Conta", "Nome", "Data", "Prevista", "Quant", "Entregue", "Falta"}
+        For Each c As String In New String() {"Tipo", "Encomenda", "Conta", "Nome", "Data", "Prevista", "Quant", "Entregue", "Falta"}
             dataTable1.Columns.Add(c)
         Next
         XUSE(fPCFPRO, "SHARE")

@@ -6,7 +6,7 @@ Public Class PCFS30_Sumario
     Dim dataTable1 As New DataTable("Sumario")
 
     Private Sub PCFS30_Sumario_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each c In New String() {"Mês", "Créditos", "Débitos", "Saldo"}
+        For Each c As String In New String() {"Mês", "Créditos", "Débitos", "Saldo"}
             dataTable1.Columns.Add(c)
         Next
         Dim zBalDt As Date = #1/1/2003#
@@ -45,7 +45,7 @@ Public Class PCFS30_Sumario
         sx_Close()
 
         Dim zCred, zDeb As Double
-        For Each kv In zMonths
+        For Each kv As KeyValuePair(Of String, Double()) In zMonths
             zBalance = zBalance + kv.Value(0) - kv.Value(1)
             zCred += kv.Value(0)
             zDeb += kv.Value(1)
