@@ -137,11 +137,9 @@ Partial Class PCF122
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(1223, 495)
-        Me.Label11.Size = New System.Drawing.Size(96, 20)
-        Me.Label11.TabIndex = 1
-        Me.Label11.Text = "PCF122"
-        Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label11.Location = New System.Drawing.Point(16, 240)
+        Me.Label11.Size = New System.Drawing.Size(240, 20)
+        Me.Label11.Text = ""
         Me.Label11.Name = "Label11"
         '
         'Label12
@@ -314,7 +312,7 @@ Partial Class PCF122
         'NicePanel4
         '
         Me.NicePanel4.Location = New System.Drawing.Point(1040, 8)
-        Me.NicePanel4.Size = New System.Drawing.Size(272, 240)
+        Me.NicePanel4.Size = New System.Drawing.Size(272, 280)
         Me.NicePanel4.HeaderText = "Totais"
         Me.NicePanel4.Name = "NicePanel4"
         '
@@ -665,6 +663,7 @@ Partial Class PCF122
         Me.NicePanel1.Controls.Add(Me.sUnit)
         Me.NicePanel2.Controls.Add(Me.Grid1)
         Me.NicePanel3.Controls.Add(Me.Grid2)
+        Me.NicePanel4.Controls.Add(Me.Label11)
         Me.NicePanel4.Controls.Add(Me.Label12)
         Me.NicePanel4.Controls.Add(Me.Label13)
         Me.NicePanel4.Controls.Add(Me.Label14)
@@ -681,7 +680,6 @@ Partial Class PCF122
         '
         Me.ClientSize = New System.Drawing.Size(1320, 704)
         Me.KeyPreview = True
-        Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.NicePanel1)
         Me.Controls.Add(Me.NicePanel2)

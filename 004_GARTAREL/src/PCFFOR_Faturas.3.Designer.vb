@@ -1386,7 +1386,7 @@ Partial Class PCFFOR_Faturas
         HeaderImage19.ClipArt = PureComponents.NicePanel.ImageClipArt.None
         HeaderImage19.Image = Nothing
         Me.NicePanel1.FooterImage = HeaderImage19
-        Me.NicePanel1.FooterText = "NORVALIA_Faturas"
+        Me.NicePanel1.FooterText = "PCFFOR_Faturas"
         Me.NicePanel1.ForeColor = System.Drawing.Color.Black
         HeaderImage20.ClipArt = PureComponents.NicePanel.ImageClipArt.Information
         HeaderImage20.Image = Nothing
