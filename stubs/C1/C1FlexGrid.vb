@@ -95,7 +95,17 @@ Namespace C1.Win.C1FlexGrid
         Friend Grid As C1FlexGrid
         Friend _index As Integer
         Public Property UserData As Object
+        Friend _style As CellStyle
         Public Property Style As CellStyle
+            Get
+                If _style Is Nothing Then _style = New CellStyle()
+                Return _style
+            End Get
+            Set(value As CellStyle)
+                _style = value
+                If Grid IsNot Nothing Then Grid.Invalidate()
+            End Set
+        End Property
         Public Property AllowEditing As Boolean = True
         Public ReadOnly Property Index As Integer
             Get
@@ -104,7 +114,6 @@ Namespace C1.Win.C1FlexGrid
         End Property
         Public ReadOnly Property StyleDisplay As CellStyle
             Get
-                If Style Is Nothing Then Style = New CellStyle()
                 Return Style
             End Get
         End Property
@@ -512,7 +521,7 @@ Namespace C1.Win.C1FlexGrid
                 Dim bc = MyBase.Columns
                 For c = 0 To _cols.Count - 1
                     Dim col = _cols(c)
-                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col.Style IsNot Nothing AndAlso col.Style.DataType Is GetType(Boolean))
+                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col._style IsNot Nothing AndAlso col._style.DataType Is GetType(Boolean))
                     Dim mk = c >= bc.Count
                     If Not mk AndAlso (TypeOf bc(c) Is DataGridViewCheckBoxColumn) <> isBool Then bc.RemoveAt(c) : mk = True
                     If mk Then
@@ -964,10 +973,10 @@ Namespace C1.Win.C1FlexGrid
             ApplyStyle(cs, Styles.Normal)
             If IsFixed(r, c) Then ApplyStyle(cs, Styles.Fixed)
             If c < _cols.Count Then
-                ApplyStyle(cs, _cols(c).Style)
+                ApplyStyle(cs, _cols(c)._style)
                 cs.Alignment = ToAlign(_cols(c).TextAlign, cs.Alignment)
             End If
-            ApplyStyle(cs, _rows(r).Style)
+            ApplyStyle(cs, _rows(r)._style)
             ApplyStyle(cs, GetCellStyle(r, c))
             If Styles.Highlight.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Highlight.BackColor
             If Styles.Highlight.ForeColor <> Color.Empty Then cs.SelectionForeColor = Styles.Highlight.ForeColor
