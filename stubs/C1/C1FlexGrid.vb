@@ -470,7 +470,16 @@ Namespace C1.Win.C1FlexGrid
         Public Property SubtotalPosition As SubtotalPositionEnum
         Public Property DrawMode As DrawModeEnum
         Public Property ShowErrors As Boolean
+        Private _border As Util.BaseControls.BorderStyleEnum = Util.BaseControls.BorderStyleEnum.Fixed3D
         Public Shadows Property BorderStyle As Util.BaseControls.BorderStyleEnum
+            Get
+                Return _border
+            End Get
+            Set(value As Util.BaseControls.BorderStyleEnum)
+                _border = value
+                MyBase.BorderStyle = If(value = Util.BaseControls.BorderStyleEnum.None, System.Windows.Forms.BorderStyle.None, If(value = Util.BaseControls.BorderStyleEnum.FixedSingle, System.Windows.Forms.BorderStyle.FixedSingle, System.Windows.Forms.BorderStyle.Fixed3D))
+            End Set
+        End Property
 
         Public Sub New()
             _rows.Grid = Me : _cols.Grid = Me : Tree.Grid = Me
@@ -540,6 +549,8 @@ Namespace C1.Win.C1FlexGrid
                     If d.Visible <> vis Then d.Visible = vis
                     Dim ro = c < _cols.Fixed OrElse Not col.AllowEditing
                     If d.ReadOnly <> ro Then d.ReadOnly = ro
+                    Dim fz = c < _cols.Fixed + _cols.Frozen
+                    If d.Frozen <> fz Then d.Frozen = fz
                 Next
                 Do While bc.Count > _cols.Count : bc.RemoveAt(bc.Count - 1) : Loop
                 Dim chv = Hdr = 1 AndAlso _cols.Count > 0
@@ -972,6 +983,8 @@ Namespace C1.Win.C1FlexGrid
             Dim cs = e.CellStyle
             ApplyStyle(cs, Styles.Normal)
             If IsFixed(r, c) Then ApplyStyle(cs, Styles.Fixed)
+            Dim v = GetData(r, c)
+            If v IsNot Nothing AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso TypeOf v Is IConvertible AndAlso Not TypeOf v Is Date Then cs.Alignment = DataGridViewContentAlignment.MiddleRight
             If c < _cols.Count Then
                 ApplyStyle(cs, _cols(c)._style)
                 cs.Alignment = ToAlign(_cols(c).TextAlign, cs.Alignment)
@@ -980,7 +993,7 @@ Namespace C1.Win.C1FlexGrid
             ApplyStyle(cs, GetCellStyle(r, c))
             If Styles.Highlight.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Highlight.BackColor
             If Styles.Highlight.ForeColor <> Color.Empty Then cs.SelectionForeColor = Styles.Highlight.ForeColor
-            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) Then
+            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) OrElse IsFixed(r, c) Then
                 cs.SelectionBackColor = cs.BackColor : cs.SelectionForeColor = cs.ForeColor
             End If
             If Styles.Focus.BackColor <> Color.Empty AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = c Then
