@@ -585,14 +585,16 @@ Namespace C1.Win.C1FlexGrid
         Friend Sub ApplyRow(r As Row)
             If Not _redraw Then Return
             Dim d = r._index - Hdr
+            Dim h = If(r.Height < 0, _rows.DefaultSize, r.Height)
+            If d < 0 AndAlso r._index = 0 AndAlso r.Height >= 0 AndAlso ColumnHeadersHeight <> Math.Max(h, 4) Then ColumnHeadersHeight = Math.Max(h, 4)
             If d < 0 OrElse d >= MyBase.RowCount Then Return
             Dim br = MyBase.Rows(d)
-            If br.Visible <> r.Visible Then
-                If Not r.Visible AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
-                br.Visible = r.Visible
+            Dim vis = r.Visible AndAlso h > 0
+            If br.Visible <> vis Then
+                If Not vis AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
+                br.Visible = vis
             End If
-            Dim h = Math.Max(If(r.Height < 0, _rows.DefaultSize, r.Height), 2)
-            If br.Height <> h Then br.Height = h
+            If vis AndAlso br.Height <> Math.Max(h, 2) Then br.Height = Math.Max(h, 2)
         End Sub
 
         Private Function IsFixed(r As Integer, c As Integer) As Boolean
