@@ -1,4 +1,4 @@
-' Stand-ins for the smaller ComponentOne pieces: C1Sizer (proportional form layout), C1SuperTooltip (tool tips),
+' Stand-ins for the smaller ComponentOne pieces: C1Sizer (proportional form layout), C1SuperTooltip (tool tips, HTML as plain text),
 ' C1Schedule (a month/week/day agenda whose appointments are kept and exported/imported as XML),
 ' C1Pdf (a page drawn with GDI+ and saved as a PDF file) and C1Zip (zip reading through System.IO.Compression).
 Imports System.ComponentModel
@@ -94,7 +94,8 @@ Namespace C1.Win.C1SuperTooltip
             container.Add(Me)
         End Sub
         Public Sub SetToolTip(c As Control, text As String)
-            _tip.SetToolTip(c, If(text, "").Replace("<br>", vbCrLf))
+            Dim t = System.Text.RegularExpressions.Regex.Replace(If(text, ""), "<br\s*/?>", vbCrLf, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            _tip.SetToolTip(c, Net.WebUtility.HtmlDecode(System.Text.RegularExpressions.Regex.Replace(t, "<[^>]+>", "")))
         End Sub
         Public Function GetToolTip(c As Control) As String
             Return _tip.GetToolTip(c)
