@@ -124,7 +124,7 @@ Namespace C1.Win.C1FlexGrid
         End Property
     End Class
 
-    Public Class Node
+    Public Class RowNode
         Friend R As Row
         Public Property Level As Integer
         Public Property Collapsed As Boolean
@@ -151,12 +151,12 @@ Namespace C1.Win.C1FlexGrid
         Friend Cells As Dictionary(Of Integer, Object)
         Friend _collapsed As Boolean
         Private _visible As Boolean = True
-        Private _node As Node
+        Private _node As RowNode
         Public Property Height As Integer = -1
         Public Property IsNode As Boolean
-        Public ReadOnly Property Node As Node
+        Public ReadOnly Property Node As RowNode
             Get
-                If _node Is Nothing Then _node = New Node With {.R = Me}
+                If _node Is Nothing Then _node = New RowNode With {.R = Me}
                 Return _node
             End Get
         End Property

@@ -174,7 +174,7 @@ Namespace FarPoint.Win.Spread
     End Class
 
     ' A cell or a block of cells: what is set goes to every cell of the block, what is read comes from its first cell.
-    Public Class Cell
+    Public Class SpreadCell
         Friend S As SheetView, R1 As Integer, C1 As Integer, R2 As Integer, C2 As Integer
         Private Sub Each1(a As Action(Of CellData))
             If R2 >= S.RowCount Then S.RowCount = R2 + 1
@@ -271,24 +271,24 @@ Namespace FarPoint.Win.Spread
         End Property
     End Class
 
-    Public Class Cells
+    Public Class SpreadCells
         Friend S As SheetView
-        Default Public ReadOnly Property Item(r As Integer, c As Integer) As Cell
+        Default Public ReadOnly Property Item(r As Integer, c As Integer) As SpreadCell
             Get
-                Return New Cell With {.S = S, .R1 = r, .C1 = c, .R2 = r, .C2 = c}
+                Return New SpreadCell With {.S = S, .R1 = r, .C1 = c, .R2 = r, .C2 = c}
             End Get
         End Property
-        Default Public ReadOnly Property Item(r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer) As Cell
+        Default Public ReadOnly Property Item(r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer) As SpreadCell
             Get
-                Return New Cell With {.S = S, .R1 = r1, .C1 = c1, .R2 = r2, .C2 = c2}
+                Return New SpreadCell With {.S = S, .R1 = r1, .C1 = c1, .R2 = r2, .C2 = c2}
             End Get
         End Property
-        Public Function [Get](r As Integer, c As Integer) As Cell
+        Public Function [Get](r As Integer, c As Integer) As SpreadCell
             Return Item(r, c)
         End Function
     End Class
 
-    Public Class Column
+    Public Class SpreadColumn
         Friend S As SheetView
         Public Property Width As Single = 60
         Public Property Label As String
@@ -300,17 +300,17 @@ Namespace FarPoint.Win.Spread
         Public Property Locked As Boolean
     End Class
 
-    Public Class Columns
+    Public Class SpreadColumns
         Friend S As SheetView
-        Friend L As New List(Of Column)
-        Public ReadOnly Property [Default] As New Column
-        Default Public ReadOnly Property Item(i As Integer) As Column
+        Friend L As New List(Of SpreadColumn)
+        Public ReadOnly Property [Default] As New SpreadColumn
+        Default Public ReadOnly Property Item(i As Integer) As SpreadColumn
             Get
-                Do While L.Count <= i : L.Add(New Column With {.S = S}) : Loop
+                Do While L.Count <= i : L.Add(New SpreadColumn With {.S = S}) : Loop
                 Return L(i)
             End Get
         End Property
-        Public Function [Get](i As Integer) As Column
+        Public Function [Get](i As Integer) As SpreadColumn
             Return Item(i)
         End Function
         Public ReadOnly Property Count As Integer
@@ -320,21 +320,21 @@ Namespace FarPoint.Win.Spread
         End Property
     End Class
 
-    Public Class Row
+    Public Class SpreadRow
         Public Property Height As Single = 20
         Public Property Visible As Boolean = True
     End Class
 
-    Public Class Rows
+    Public Class SpreadRows
         Friend S As SheetView
-        Friend L As New List(Of Row)
-        Default Public ReadOnly Property Item(i As Integer) As Row
+        Friend L As New List(Of SpreadRow)
+        Default Public ReadOnly Property Item(i As Integer) As SpreadRow
             Get
-                Do While L.Count <= i : L.Add(New Row) : Loop
+                Do While L.Count <= i : L.Add(New SpreadRow) : Loop
                 Return L(i)
             End Get
         End Property
-        Public Function [Get](i As Integer) As Row
+        Public Function [Get](i As Integer) As SpreadRow
             Return Item(i)
         End Function
         Public ReadOnly Property Count As Integer
@@ -348,7 +348,7 @@ Namespace FarPoint.Win.Spread
     Public Class HeaderArea
         Friend Owner As SheetView
         Public ReadOnly Property DefaultStyle As New StyleInfo
-        Public ReadOnly Property Columns As New Columns
+        Public ReadOnly Property Columns As New SpreadColumns
         Friend ReadOnly Labels As New Dictionary(Of Integer, String)
         Public ReadOnly Property Cells As New HeaderCells With {.H = Me}
     End Class
@@ -405,9 +405,9 @@ Namespace FarPoint.Win.Spread
         Public ReadOnly Property ColumnHeader As New HeaderArea
         Public ReadOnly Property ColumnFooter As New HeaderArea
         Public ReadOnly Property FilterBar As New HeaderArea
-        Public ReadOnly Property Cells As New Cells
-        Public ReadOnly Property Columns As New Columns
-        Public ReadOnly Property Rows As New Rows
+        Public ReadOnly Property Cells As New SpreadCells
+        Public ReadOnly Property Columns As New SpreadColumns
+        Public ReadOnly Property Rows As New SpreadRows
         Public ReadOnly Property Models As New Model.Models
         Public Sub New()
             Cells.S = Me : Columns.S = Me : Rows.S = Me : ColumnHeader.Owner = Me
