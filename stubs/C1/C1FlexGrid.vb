@@ -941,7 +941,27 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnCellValuePushed(e As DataGridViewCellValueEventArgs)
             MyBase.OnCellValuePushed(e)
+            If TypeOf MyBase.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
             SetData(e.RowIndex + Hdr, e.ColumnIndex, e.Value)
+        End Sub
+
+        ' Check boxes are toggled here (by click or space), the same way on every runtime.
+        Private Sub Toggle(d As Integer, c As Integer)
+            If d < 0 OrElse c < 0 OrElse Not TypeOf MyBase.Columns(c) Is DataGridViewCheckBoxColumn OrElse MyBase.ReadOnly OrElse MyBase.Columns(c).ReadOnly Then Return
+            If IsCurrentCellInEditMode Then CancelEdit() : EndEdit()
+            Dim r = d + Hdr, v = GetData(r, c)
+            Dim isOn = v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso v.ToString() <> "" AndAlso v.ToString() <> "0" AndAlso Not v.ToString().Equals("False", StringComparison.OrdinalIgnoreCase)
+            SetData(r, c, Not isOn)
+            InvalidateCell(c, d)
+            RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+        End Sub
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            Toggle(e.RowIndex, e.ColumnIndex)
+        End Sub
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Space AndAlso Not e.Handled AndAlso CurrentCell IsNot Nothing Then Toggle(CurrentCell.RowIndex, CurrentCell.ColumnIndex) : e.Handled = True
         End Sub
 
         ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
@@ -971,11 +991,6 @@ Namespace C1.Win.C1FlexGrid
             Dim a As New RowColEventArgs(e.RowIndex + Hdr, e.ColumnIndex)
             RaiseEvent AfterEdit(Me, a)
             RaiseEvent LeaveEdit(Me, a)
-        End Sub
-
-        Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
-            MyBase.OnCurrentCellDirtyStateChanged(e)
-            If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
