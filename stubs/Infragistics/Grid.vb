@@ -1116,7 +1116,7 @@ Namespace Infragistics.Win.UltraWinGrid
             mDownRow = -1
         End Sub
 
-        ''' Shows the rows in a print preview.
+        ''' Shows the rows as printed pages in a preview window, which can send them to a printer.
         Public Sub PrintPreview()
             PrintPreview(DisplayLayout, Nothing)
         End Sub
@@ -1128,36 +1128,60 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim info = args.DefaultLogicalPageLayoutInfo
             Dim nextRow = 0
             AddHandler doc.BeginPrint, Sub() nextRow = 0
-            AddHandler doc.PrintPage, Sub(s, pe)
-                                          Dim g = pe.Graphics, b = pe.MarginBounds, y = b.Top
-                                          Dim cols = VisibleColumns()
-                                          Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
-                                          Dim sc = Math.Min(1.0F, b.Width / CSng(total))
-                                          Dim lh = CInt(Font.GetHeight(g)) + 4
-                                          If Not String.IsNullOrEmpty(info.PageHeader) Then g.DrawString(info.PageHeader, Font, Brushes.Black, b.Left, y) : y += lh * 2
-                                          Dim x = b.Left
-                                          For Each c In cols
-                                              g.DrawString(c.HeaderText, Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
-                                              x += CInt(c.Width * sc)
-                                          Next
-                                          y += lh
-                                          g.DrawLine(Pens.Black, b.Left, y, b.Right, y)
-                                          While nextRow < Rows.Count AndAlso y + lh < b.Bottom
-                                              x = b.Left
-                                              For Each c In cols
-                                                  Dim cell = MyBase.Rows(nextRow).Cells(c.Index)
-                                                  g.DrawString(Convert.ToString(cell.FormattedValue), Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
-                                                  x += CInt(c.Width * sc)
-                                              Next
-                                              y += lh : nextRow += 1
-                                          End While
-                                          If Not String.IsNullOrEmpty(info.PageFooter) Then g.DrawString(info.PageFooter, Font, Brushes.Black, b.Left, b.Bottom)
-                                          pe.HasMorePages = nextRow < Rows.Count
-                                      End Sub
-            Using dlg As New PrintPreviewDialog With {.Document = doc}
+            AddHandler doc.PrintPage, Sub(s, pe) pe.HasMorePages = PrintRows(pe.Graphics, pe.MarginBounds, info, nextRow)
+            Using dlg As New Form With {.Text = If(doc.DocumentName, Text), .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterParent}
+                Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+                Dim bar As New ToolStrip
+                bar.Items.Add("Imprimir", Nothing, Sub()
+                                                       Try
+                                                           doc.Print()
+                                                       Catch ex As Exception
+                                                           MessageBox.Show(ex.Message, dlg.Text)
+                                                       End Try
+                                                   End Sub)
+                bar.Items.Add("Fechar", Nothing, Sub() dlg.Close())
+                Dim more = True
+                nextRow = 0
+                While more
+                    Dim bmp As New Bitmap(827, 1169)
+                    Using gr = Graphics.FromImage(bmp)
+                        gr.Clear(Color.White)
+                        more = PrintRows(gr, New Rectangle(60, 60, 707, 1049), info, nextRow)
+                    End Using
+                    pages.Controls.Add(New PictureBox With {.Image = bmp, .Size = bmp.Size, .Margin = New Padding(10)})
+                End While
+                dlg.Controls.Add(pages)
+                dlg.Controls.Add(bar)
                 dlg.ShowDialog(FindForm())
             End Using
         End Sub
+
+        ''' Draws a page of the visible columns from row nextRow on; True when rows are left for another page.
+        Private Function PrintRows(g As Graphics, b As Rectangle, info As LogicalPageLayoutInfo, ByRef nextRow As Integer) As Boolean
+            Dim cols = VisibleColumns()
+            Dim sc = Math.Min(1.0F, b.Width / CSng(Math.Max(1, cols.Sum(Function(c) c.Width))))
+            Dim lh = CInt(Font.GetHeight(g)) + 4, y = b.Top, x = b.Left
+            If Not String.IsNullOrEmpty(info.PageHeader) Then g.DrawString(info.PageHeader, Font, Brushes.Black, b.Left, y) : y += lh * 2
+            For Each c In cols
+                g.DrawString(c.HeaderText, Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
+                x += CInt(c.Width * sc)
+            Next
+            y += lh
+            g.DrawLine(Pens.Black, b.Left, y, b.Right, y)
+            Dim first = nextRow
+            While nextRow < Rows.Count AndAlso (y + lh < b.Bottom OrElse nextRow = first)
+                x = b.Left
+                For Each c In cols
+                    Dim cell = MyBase.Rows(nextRow).Cells(c.Index)
+                    Dim al = If(c.DefaultCellStyle.Alignment.ToString().EndsWith("Right"), StringAlignment.Far, StringAlignment.Near)
+                    g.DrawString(Convert.ToString(cell.FormattedValue), Font, Brushes.Black, New RectangleF(x, y, c.Width * sc - 4, lh), New StringFormat With {.Alignment = al})
+                    x += CInt(c.Width * sc)
+                Next
+                y += lh : nextRow += 1
+            End While
+            If Not String.IsNullOrEmpty(info.PageFooter) Then g.DrawString(info.PageFooter, Font, Brushes.Black, b.Left, b.Bottom)
+            Return nextRow < Rows.Count
+        End Function
     End Class
 
 End Namespace
