@@ -280,7 +280,10 @@ Namespace Infragistics.Win.UltraWinStatusBar
                 Case PanelStyle.DateTime
                     MyBase.Text = Now.ToString(If(DateTimeFormat, "g"))
                 Case PanelStyle.KeyState
-                    MyBase.Text = If(Control.IsKeyLocked(Keys.CapsLock), "CAPS", "")
+                    Try
+                        MyBase.Text = If(Control.IsKeyLocked(Keys.CapsLock), "CAPS", "")
+                    Catch
+                    End Try
             End Select
         End Sub
     End Class

@@ -491,6 +491,9 @@ Namespace Infragistics.Win.UltraWinToolbars
         Friend Sub Build()
             If mInit Then Return
             Built = True
+            For Each t In Tools
+                t.Items.Clear()
+            Next
             For Each a In mAreas
                 a.Controls.Clear()
                 If a.Dock = DockStyle.Left OrElse a.Dock = DockStyle.Right Then a.Width = 0 Else a.Height = 0
