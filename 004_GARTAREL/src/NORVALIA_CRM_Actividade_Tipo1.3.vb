@@ -296,7 +296,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
         ' Only new activities take the verification and equipment labels. They are read from
         ' the first record of PCFCNF2 and stored on the activity itself, so an edit never
         ' changes the labels an existing activity already has.
-        If Me.mSubFunction = "A" Then
+        If mSubFunction = "A" Then
             Dim nArea = LasernetX.XUSE(fPCFCNF2, "RW")
             sx_GoTop()
             ' Defaults are seeded only while R_VER1 is blank and mContrib equals this fixed

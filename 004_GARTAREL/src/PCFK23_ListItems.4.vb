@@ -1,0 +1,96 @@
+Imports Apollo.ApolloAPI
+
+' What PCFK23_ListItems calls and did not hold, written as its models PCFL23 (order lines) and PCF120
+' (document lines) do it: the tooltips, the armed action on the chosen line, and the catalogue search.
+Partial Public Class PCFK23_ListItems
+
+    Public Function xSetTooltips()
+        ToolTip1.SetToolTip(Grid1, "Use a tecla / (barra) para visualizar uma lista das opções disponíveis" + vbCrLf + _
+            "ou então carregue na tecla direita do rato para ver esse menu. " + vbCrLf + _
+            "Opcionalmente pode usar uma das teclas correspondentes às opções" + vbCrLf + _
+            "disponíveis: V=Visualiza, A= Adiciona, M=Modifica, E=Elimina," + vbCrLf + _
+            "O=Copia Orçamento, T=Totais, Z=Memoriza, N=Novo Produto")
+        ToolTip1.SetToolTip(btnPrev, "Visualiza o orçamento anterior")
+        ToolTip1.SetToolTip(btnNext, "Visualiza o orçamento seguinte")
+        ToolTip1.SetToolTip(btnAdd, "Adiciona um novo item")
+        ToolTip1.SetToolTip(btnHeader, "Visualiza o cabeçalho do orçamento")
+        ToolTip1.SetToolTip(btnPrint, "Imprime o orçamento")
+        ToolTip1.SetToolTip(btnReturn, "Sai deste ecrã")
+        ToolTip1.SetToolTip(btnNewProd, "Adiciona um novo produto à base de dados")
+    End Function
+
+    ''' Runs the action armed in mFunction on the current Grid1 line (its last column holds the line's record).
+    Public Function xDecideWhatToDo()
+        If mGridActive = True Then
+            Dim mIteRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
+            Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
+            Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
+            Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
+            If mFunction = "Modify Item" Or mFunction = "View Item" Then
+                ' PCFK25_Modify reads the line from mOrcRec, which otherwise holds the quote header.
+                Dim xOrcRec = mOrcRec
+                mOrcRec = mIteRec
+                Dim myform As New PCFK25_Modify
+                myform.ShowDialog()
+                mOrcRec = xOrcRec
+                If mFunction = "Modify Item" Then Get_PcfIte_Items()
+            End If
+            If mFunction = "Delete Item" Then
+                If MsgBox("Tem a certeza?", MsgBoxStyle.YesNo, "Elimina") = MsgBoxResult.Yes Then
+                    XUSE(fPCFITE, "RW")
+                    sx_Go(mIteRec)
+                    mNumber = sx_GetString("I_ORCAM")
+                    sx_Delete()
+                    sx_Close()
+                    xCalcOrcCli(mNumber)
+                    Get_PcfIte_Items()
+                End If
+            End If
+            If mFunction = "Memoriza Produto" Then
+                XUSE(fPCFITE, "SHARE")
+                sx_Go(mIteRec)
+                Dim cMyValue As String = sx_GetString("I_PRODUCT")
+                sx_Close()
+                System.Windows.Forms.Clipboard.SetDataObject(cMyValue)
+            End If
+        End If
+    End Function
+
+    ''' Fills Grid2 with the products whose family ("Fam"), generic reference ("Gen") or name ("Nom") starts with sProduct.
+    Public Function xOpenProd(ByVal mfilter)
+        If Trim(sProduct.Text) = "" Then
+            MsgBox("Por favor, indique a Família do Produto", MsgBoxStyle.Exclamation)
+            sProduct.Focus()
+            Exit Function
+        End If
+        DT1.Clear()
+        Dim xField As String = If(mfilter = "Gen", "P_REF_GEN", If(mfilter = "Nom", "P_NAME", "P_PRODUCT"))
+        Dim mLen = Len(Trim(sProduct.Text))
+        XUSE(fPCFPRO, "SHARE")
+        sx_SetOrder(sx_TagArea(If(mfilter = "Gen", "PCFPRO4", If(mfilter = "Nom", "PCFPRO2", "PCFPRO1"))))
+        sx_Seek(Trim(sProduct.Text))
+        Do While sx_Eof() = 0 AndAlso Mid(sx_GetString(xField), 1, mLen) = Trim(sProduct.Text)
+            Dim dRow As DataRow = DT1.NewRow()
+            dRow("Produto") = sx_GetString("P_PRODUCT")
+            dRow("Nome") = sx_GetString("P_NAME")
+            dRow("Stock") = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA")
+            For i = 1 To 6
+                dRow("Preço" & i) = sx_GetDouble("P_VEN" & i & "E")
+            Next
+            dRow("Recno") = sx_RecNo()
+            DT1.Rows.Add(dRow)
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        If DT1.Rows.Count = 0 Then
+            MsgBox("Não existem produtos para essa família", MsgBoxStyle.Information)
+            Exit Function
+        End If
+        Grid2.DataSource = DT1
+        Grid2.DisplayLayout.Override.ActiveRowAppearance.BackColor = Color.LightSteelBlue
+        Grid2.Focus()
+        Grid2.ActiveRow = Grid2.Rows(0)
+        Grid2.Rows(0).Selected = True
+    End Function
+
+End Class
