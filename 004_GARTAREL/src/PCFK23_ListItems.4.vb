@@ -74,7 +74,7 @@ Partial Public Class PCFK23_ListItems
             dRow("Produto") = sx_GetString("P_PRODUCT")
             dRow("Nome") = sx_GetString("P_NAME")
             dRow("Stock") = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA")
-            For i = 1 To 6
+            For i As Integer = 1 To 6
                 dRow("Preço" & i) = sx_GetDouble("P_VEN" & i & "E")
             Next
             dRow("Recno") = sx_RecNo()

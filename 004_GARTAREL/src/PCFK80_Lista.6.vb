@@ -8,7 +8,7 @@ Partial Public Class PCFK80_Lista
     Public Function xPrintCat()
 
         w_file = mTempFolder + "T0000PR4.mdb"
-        xCriaMDB(w_file)
+        PCFMAP_PRO_Catalogo.xCriaMDB(w_file)
 
         ' This must run after w_file is set and the file created, because it connects to w_file.
         xExtraiDados()

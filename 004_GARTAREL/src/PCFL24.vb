@@ -74,6 +74,8 @@ Partial Public Class PCFL24
     ''' </summary>
     Private mEncDt As Date
     Private mPrevDt As Date
+    ' Read from the order header on load (PCFL24.2.vb).
+    Private mPrazo As Integer, mControl As String, mAutoriza As String, mTaxa As String, mEncNum As String
     Private mPmc As Double
     ''' <summary>
     ''' Numeric fields start at 0 and mIvaTp starts as Nothing until the form sets them.

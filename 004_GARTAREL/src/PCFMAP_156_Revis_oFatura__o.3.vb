@@ -26,6 +26,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
         Dim mPrc1, mPrc2, mPrc3, mPrc4, mPrc5, mPrc6, mPrcpmc As Double
 
         Dim mCodCli, rRegCli As String
+        Dim mRapel, mPeso As Double, mRapelF, lenx As Integer, mCabo, mProdEsp, mNomeEsp As String
 
         mExclude = VB.Trim(sExclude.Text)
         btnExtract.Enabled = False

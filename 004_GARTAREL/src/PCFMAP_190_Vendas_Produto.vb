@@ -33,6 +33,7 @@ Public Class PCFMAP_190_Vendas_Produto
     Dim w_file As String
 
     Dim lCancel As Boolean = False
+    Dim x
 
     ' =====================================================================================
     Private Sub PCFMAP_190_Itens_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

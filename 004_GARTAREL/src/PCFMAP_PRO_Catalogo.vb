@@ -175,7 +175,7 @@ Public Class PCFMAP_PRO_Catalogo
     ''' Deletes any file at mFich and creates a new Jet database holding the empty table Produtos.
     ''' It always returns True.
     ''' </summary>
-    Function xCriaMDB(ByRef mFich As String)
+    Shared Function xCriaMDB(ByRef mFich As String)
         Dim conn
         Dim cat As ADOX.Catalog
         Dim cat2

@@ -7,6 +7,7 @@ Public Class PCFTAB_Tipos_Cli
     Private Tbl As New DataTable("Table")
     Dim mTblRec As Double
     Dim w_file As String
+    Dim x
 
     Private Sub PCFTAB_Tipos_Cli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         w_file = mPath1 & "PCFTIP.DBF"
