@@ -182,7 +182,7 @@ Partial Public Class PCF212_FctHdr_Mod
                 sx_PutString("F_NAME", Dranovik1.mForName)
                 ' The scheduled date is recalculated from the invoice date plus the payment days,
                 ' in the same way as the due date on load.
-                sx_PutDateString("F_SCHED_DT", DateAdd(DateInterval.Day, sPrazo.Text, sDate.Text))
+                sx_PutDateString("F_SCHED_DT", DateAdd(DateInterval.Day, CDbl(sPrazo.Text), CDate(sDate.Text)))
                 sx_PutDouble("F_CAMBIO", sCambio.Text)
                 sx_PutDouble("F_CAMBIOX", Dranovik1.mEscEcu)
                 sx_PutString("F_MOEDA", sMoeda.EditText)

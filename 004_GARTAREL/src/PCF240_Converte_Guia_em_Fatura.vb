@@ -65,7 +65,7 @@ Public Class PCF240_Converte_Guia_em_Fatura
         sForName.Text = mForName
         sGuia.Text = mNumber
         sDateInv.Text = mData
-        Dim mDateVenc = DateAdd(DateInterval.Day, mPrazo, sDateInv.Text)
+        Dim mDateVenc = DateAdd(DateInterval.Day, mPrazo, CDate(sDateInv.Text))
         sDateVenc.Text = mData
         sPrazo.Text = mPrazo
         GroupBox6.Text = "Valor em " & mMoeda
@@ -191,7 +191,7 @@ Public Class PCF240_Converte_Guia_em_Fatura
     Private Sub sPrazo_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sPrazo.Change
         Dim mDays = CInt(sPrazo.Text)
         ' The due date is the invoice date plus the days typed, so 30 days after the invoice date.
-        Dim mDate = DateAdd(DateInterval.Day, mDays, sDateInv.Text)
+        Dim mDate = DateAdd(DateInterval.Day, mDays, CDate(sDateInv.Text))
         sDateVenc.Text = mDate
         sDateVenc.Refresh()
     End Sub

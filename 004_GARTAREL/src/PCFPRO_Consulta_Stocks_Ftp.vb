@@ -127,7 +127,7 @@ S5:
         View1.Visible = True
         Dim mSound As String
         mSound = mPath9 & "transmit.avi"
-        If IO.File.Exists(mSound) Then
+        If System.IO.File.Exists(mSound) Then
             View1.Visible = True
             View1.AnimationSource = Infragistics.Win.Misc.CommonControls.AnimationType.AVI
             View1.FileName = mSound

@@ -93,6 +93,13 @@ Partial Public Class Teste_05_Word
 
     End Sub
 
+    ' "Acesso directo ao Word": opens Word (a host, made by its ProgId) with a new document.
+    Private Sub btnCreateWordDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim oWord As Object = CreateObject("Word.Application")
+        oWord.Documents.Add()
+        oWord.Visible = True
+    End Sub
+
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         ' Disposing closes the form, and this instance cannot be shown again.
         Me.Dispose()
