@@ -1,3 +1,4 @@
+Imports Lasernet.LasernetConstants
 Imports Apollo.ApolloAPI
 
 ''' <summary>
