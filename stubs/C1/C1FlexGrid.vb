@@ -95,7 +95,17 @@ Namespace C1.Win.C1FlexGrid
         Friend Grid As C1FlexGrid
         Friend _index As Integer
         Public Property UserData As Object
+        Friend _style As CellStyle
         Public Property Style As CellStyle
+            Get
+                If _style Is Nothing Then _style = New CellStyle()
+                Return _style
+            End Get
+            Set(value As CellStyle)
+                _style = value
+                If Grid IsNot Nothing Then Grid.Invalidate()
+            End Set
+        End Property
         Public Property AllowEditing As Boolean = True
         Public ReadOnly Property Index As Integer
             Get
@@ -104,7 +114,6 @@ Namespace C1.Win.C1FlexGrid
         End Property
         Public ReadOnly Property StyleDisplay As CellStyle
             Get
-                If Style Is Nothing Then Style = New CellStyle()
                 Return Style
             End Get
         End Property
@@ -115,7 +124,7 @@ Namespace C1.Win.C1FlexGrid
         End Property
     End Class
 
-    Public Class Node
+    Public Class RowNode
         Friend R As Row
         Public Property Level As Integer
         Public Property Collapsed As Boolean
@@ -142,12 +151,12 @@ Namespace C1.Win.C1FlexGrid
         Friend Cells As Dictionary(Of Integer, Object)
         Friend _collapsed As Boolean
         Private _visible As Boolean = True
-        Private _node As Node
+        Private _node As RowNode
         Public Property Height As Integer = -1
         Public Property IsNode As Boolean
-        Public ReadOnly Property Node As Node
+        Public ReadOnly Property Node As RowNode
             Get
-                If _node Is Nothing Then _node = New Node With {.R = Me}
+                If _node Is Nothing Then _node = New RowNode With {.R = Me}
                 Return _node
             End Get
         End Property
@@ -461,7 +470,16 @@ Namespace C1.Win.C1FlexGrid
         Public Property SubtotalPosition As SubtotalPositionEnum
         Public Property DrawMode As DrawModeEnum
         Public Property ShowErrors As Boolean
+        Private _border As Util.BaseControls.BorderStyleEnum = Util.BaseControls.BorderStyleEnum.Fixed3D
         Public Shadows Property BorderStyle As Util.BaseControls.BorderStyleEnum
+            Get
+                Return _border
+            End Get
+            Set(value As Util.BaseControls.BorderStyleEnum)
+                _border = value
+                MyBase.BorderStyle = If(value = Util.BaseControls.BorderStyleEnum.None, System.Windows.Forms.BorderStyle.None, If(value = Util.BaseControls.BorderStyleEnum.FixedSingle, System.Windows.Forms.BorderStyle.FixedSingle, System.Windows.Forms.BorderStyle.Fixed3D))
+            End Set
+        End Property
 
         Public Sub New()
             _rows.Grid = Me : _cols.Grid = Me : Tree.Grid = Me
@@ -512,7 +530,7 @@ Namespace C1.Win.C1FlexGrid
                 Dim bc = MyBase.Columns
                 For c = 0 To _cols.Count - 1
                     Dim col = _cols(c)
-                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col.Style IsNot Nothing AndAlso col.Style.DataType Is GetType(Boolean))
+                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col._style IsNot Nothing AndAlso col._style.DataType Is GetType(Boolean))
                     Dim mk = c >= bc.Count
                     If Not mk AndAlso (TypeOf bc(c) Is DataGridViewCheckBoxColumn) <> isBool Then bc.RemoveAt(c) : mk = True
                     If mk Then
@@ -531,6 +549,8 @@ Namespace C1.Win.C1FlexGrid
                     If d.Visible <> vis Then d.Visible = vis
                     Dim ro = c < _cols.Fixed OrElse Not col.AllowEditing
                     If d.ReadOnly <> ro Then d.ReadOnly = ro
+                    Dim fz = c < _cols.Fixed + _cols.Frozen
+                    If d.Frozen <> fz Then d.Frozen = fz
                 Next
                 Do While bc.Count > _cols.Count : bc.RemoveAt(bc.Count - 1) : Loop
                 Dim chv = Hdr = 1 AndAlso _cols.Count > 0
@@ -565,14 +585,16 @@ Namespace C1.Win.C1FlexGrid
         Friend Sub ApplyRow(r As Row)
             If Not _redraw Then Return
             Dim d = r._index - Hdr
+            Dim h = If(r.Height < 0, _rows.DefaultSize, r.Height)
+            If d < 0 AndAlso r._index = 0 AndAlso r.Height >= 0 AndAlso ColumnHeadersHeight <> Math.Max(h, 4) Then ColumnHeadersHeight = Math.Max(h, 4)
             If d < 0 OrElse d >= MyBase.RowCount Then Return
             Dim br = MyBase.Rows(d)
-            If br.Visible <> r.Visible Then
-                If Not r.Visible AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
-                br.Visible = r.Visible
+            Dim vis = r.Visible AndAlso h > 0
+            If br.Visible <> vis Then
+                If Not vis AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
+                br.Visible = vis
             End If
-            Dim h = Math.Max(If(r.Height < 0, _rows.DefaultSize, r.Height), 2)
-            If br.Height <> h Then br.Height = h
+            If vis AndAlso br.Height <> Math.Max(h, 2) Then br.Height = Math.Max(h, 2)
         End Sub
 
         Private Function IsFixed(r As Integer, c As Integer) As Boolean
@@ -919,7 +941,27 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnCellValuePushed(e As DataGridViewCellValueEventArgs)
             MyBase.OnCellValuePushed(e)
+            If TypeOf MyBase.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
             SetData(e.RowIndex + Hdr, e.ColumnIndex, e.Value)
+        End Sub
+
+        ' Check boxes are toggled here (by click or space), the same way on every runtime.
+        Private Sub Toggle(d As Integer, c As Integer)
+            If d < 0 OrElse c < 0 OrElse Not TypeOf MyBase.Columns(c) Is DataGridViewCheckBoxColumn OrElse MyBase.ReadOnly OrElse MyBase.Columns(c).ReadOnly Then Return
+            If IsCurrentCellInEditMode Then CancelEdit() : EndEdit()
+            Dim r = d + Hdr, v = GetData(r, c)
+            Dim isOn = v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso v.ToString() <> "" AndAlso v.ToString() <> "0" AndAlso Not v.ToString().Equals("False", StringComparison.OrdinalIgnoreCase)
+            SetData(r, c, Not isOn)
+            InvalidateCell(c, d)
+            RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+        End Sub
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            Toggle(e.RowIndex, e.ColumnIndex)
+        End Sub
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Space AndAlso Not e.Handled AndAlso CurrentCell IsNot Nothing Then Toggle(CurrentCell.RowIndex, CurrentCell.ColumnIndex) : e.Handled = True
         End Sub
 
         ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
@@ -951,11 +993,6 @@ Namespace C1.Win.C1FlexGrid
             RaiseEvent LeaveEdit(Me, a)
         End Sub
 
-        Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
-            MyBase.OnCurrentCellDirtyStateChanged(e)
-            If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then CommitEdit(DataGridViewDataErrorContexts.Commit)
-        End Sub
-
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
@@ -963,15 +1000,17 @@ Namespace C1.Win.C1FlexGrid
             Dim cs = e.CellStyle
             ApplyStyle(cs, Styles.Normal)
             If IsFixed(r, c) Then ApplyStyle(cs, Styles.Fixed)
+            Dim v = GetData(r, c)
+            If v IsNot Nothing AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso TypeOf v Is IConvertible AndAlso Not TypeOf v Is Date Then cs.Alignment = DataGridViewContentAlignment.MiddleRight
             If c < _cols.Count Then
-                ApplyStyle(cs, _cols(c).Style)
+                ApplyStyle(cs, _cols(c)._style)
                 cs.Alignment = ToAlign(_cols(c).TextAlign, cs.Alignment)
             End If
-            ApplyStyle(cs, _rows(r).Style)
+            ApplyStyle(cs, _rows(r)._style)
             ApplyStyle(cs, GetCellStyle(r, c))
             If Styles.Highlight.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Highlight.BackColor
             If Styles.Highlight.ForeColor <> Color.Empty Then cs.SelectionForeColor = Styles.Highlight.ForeColor
-            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) Then
+            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) OrElse IsFixed(r, c) Then
                 cs.SelectionBackColor = cs.BackColor : cs.SelectionForeColor = cs.ForeColor
             End If
             If Styles.Focus.BackColor <> Color.Empty AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = c Then
