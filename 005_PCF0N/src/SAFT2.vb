@@ -42,6 +42,8 @@ Module SAFT2
     Public xNodate As String = "  /  /    "
     Public mEcoProd As String = ""
     Public M_HASH_CODE As String = ""
+    Public M_HASH_STR As String = ""
+    Public W_PREV_HASH As String = ""
     ''' <summary>
     ''' Read once, on first use of the module; a later culture change is not picked up.
     ''' </summary>
@@ -58,7 +60,7 @@ Module SAFT2
     Public lCancel As Boolean = False
     Public fPCFINV As String = ""
 
-    Public mRobotDreams As Boolean
+    Public mRalneDor As Boolean
     Public mStartDate, mEndDate, mSystem As String
     Public mLiq As Double
     Public mDesctAmt, mIvaAmt, mValSemIva, mValComIva As Double
