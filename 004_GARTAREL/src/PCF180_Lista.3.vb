@@ -378,7 +378,7 @@ Partial Public Class PCF180_Lista
                 If xEstado = "D" Then
                     Grid1.Rows(iRow).Style = Grid1.Styles("Anuladas")
                 ElseIf mStockTp = "S" Then
-                    Grid1.Rows(iRow).Style = Grid1.Styles("Stocks")
+                    Grid1.Rows(iRow).Style = Grid1.Styles("Stock")
                 Else
                     Grid1.Rows(iRow).Style = Grid1.Styles("NoStock")
                 End If

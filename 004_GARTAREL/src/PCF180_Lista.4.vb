@@ -40,9 +40,9 @@ Partial Public Class PCF180_Lista
 			x4 = "F_TYPE $ '$'"
 		ElseIf mInvFiltro = "GR"  Then 
 			x4 = "F_TYPE $ 'G'"
-		ElseIf mInvFiltro = "Cred"  Then 
+		ElseIf mInvFiltro = "NC"  Then 
 			x4 = "F_TYPE $ 'C'"
-		ElseIf mInvFiltro = "Deb"  Then 
+		ElseIf mInvFiltro = "ND"  Then 
 			x4 = "F_TYPE $ 'D'"
 		ElseIf mInvFiltro = "FP"  Then 
 			x4 = "F_TYPE $ 'P'"
@@ -99,9 +99,9 @@ Partial Public Class PCF180_Lista
 			x4 = "F_TYPE $ '$'"
 		ElseIf mInvFiltro = "GR"  Then 
 			x4 = "F_TYPE $ 'G'"
-		ElseIf mInvFiltro = "Cred"  Then 
+		ElseIf mInvFiltro = "NC"  Then 
 			x4 = "F_TYPE $ 'C'"
-		ElseIf mInvFiltro = "Deb"  Then 
+		ElseIf mInvFiltro = "ND"  Then 
 			x4 = "F_TYPE $ 'D'"
 		ElseIf mInvFiltro = "FP"  Then 
 			x4 = "F_TYPE $ 'P'"

@@ -148,20 +148,20 @@ Partial Public Class PCF180_Lista
     ''' the entry form. The list is redrawn only after the modal form closes, so the new document
     ''' shows up.
     ''' </summary>
-    Private Sub mxAddFact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "F" : Dranovik1.mStockTp = "S"
+    Private Sub mxAddFact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaturaToolStripMenuItem.Click
+        Dranovik1.mDocTp = "F" : Dranovik1.mStockTp = "S" : Dranovik1.mFunction = "AddInv"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
 
-    Private Sub mxAddGR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "G" : Dranovik1.mStockTp = "N"
+    Private Sub mxAddGR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeRemessaToolStripMenuItem.Click
+        Dranovik1.mDocTp = "G" : Dranovik1.mStockTp = "N" : Dranovik1.mFunction = "AddGr"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
 
-    Private Sub mxAddNCDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "C" : Dranovik1.mStockTp = "S"
+    Private Sub mxAddNCDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotaDeCréditoToolStripMenuItem.Click
+        Dranovik1.mDocTp = "C" : Dranovik1.mStockTp = "S" : Dranovik1.mFunction = "AddNCDev"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
@@ -171,19 +171,19 @@ Partial Public Class PCF180_Lista
     ''' stock flag, N here against S there.
     ''' </summary>
     Private Sub mxAddNCPre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "C" : Dranovik1.mStockTp = "N"
+        Dranovik1.mDocTp = "C" : Dranovik1.mStockTp = "N" : Dranovik1.mFunction = "AddNCAcerto"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
 
-    Private Sub mxAddND_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mxAddND_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotaDeDébitoToolStripMenuItem.Click
         Dranovik1.mDocTp = "D" : Dranovik1.mStockTp = "N"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
 
-    Private Sub mxAddFP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "P" : Dranovik1.mStockTp = "N"
+    Private Sub mxAddFP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaturaProformaToolStripMenuItem.Click
+        Dranovik1.mDocTp = "P" : Dranovik1.mStockTp = "N" : Dranovik1.mFunction = "AddProforma"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
@@ -192,14 +192,14 @@ Partial Public Class PCF180_Lista
     ''' This one opens pcf110 rather than PCF111. It first sets a fixed client code and clears the
     ''' client name.
     ''' </summary>
-    Private Sub mxAddVD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mxAddVD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendaADinheiroToolStripMenuItem.Click
         Dranovik1.mCliCode = "99999999" : Dranovik1.mCliName = "" : Dranovik1.mDocTp = "$" : Dranovik1.mStockTp = "S"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New pcf110 : oInvc.ShowDialog()
         Show_Data()
     End Sub
 
-    Private Sub mxAddGT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dranovik1.mDocTp = "T" : Dranovik1.mStockTp = "N"
+    Private Sub mxAddGT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeTransporteToolStripMenuItem.Click
+        Dranovik1.mDocTp = "T" : Dranovik1.mStockTp = "N" : Dranovik1.mFunction = "AddGT"
         Dranovik1.mPointer1 = 0 : Dim oInvc As New PCF111 : oInvc.ShowDialog()
         Show_Data()
     End Sub
