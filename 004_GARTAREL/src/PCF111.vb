@@ -195,7 +195,6 @@ Public Class PCF111
         mCliName = mName
 
         ' The client code and name are set before this form is disposed and pcf110 opens modally.
-        Me.Dispose()
 
         mPointer1 = 0
 
@@ -203,6 +202,7 @@ Public Class PCF111
         Dim newClient As GARTAREL.pcf110
         newClient = New GARTAREL.pcf110()
         newClient.ShowDialog()
+        Me.Dispose()
 
 
     End Function

@@ -430,10 +430,10 @@ Partial Public Class PCF120
 
         ' This form is disposed before the header dialog opens, and the handler still runs to the
         ' end.
-        Me.Dispose()
         Dim mPCF112 As PCF112
         mPCF112 = New PCF112
         mPCF112.ShowDialog()
+        Me.Dispose()
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

@@ -108,6 +108,11 @@ Partial Class PCF122
         Me.Grid1.Location = New System.Drawing.Point(8, 32)
         Me.Grid1.Size = New System.Drawing.Size(584, 400)
         Me.Grid1.Name = "Grid1"
+        Dim UltraGridBand1 As New Infragistics.Win.UltraWinGrid.UltraGridBand("", -1)
+        For Each k As String In {"Produto", "Nome", "Stock", "Preço1", "Preço2", "Preço3", "Preço4", "Preço5", "Preço6", "Recno"}
+            UltraGridBand1.Columns.Add(New Infragistics.Win.UltraWinGrid.UltraGridColumn(k))
+        Next
+        Me.Grid1.DisplayLayout.BandsSerializer.Add(UltraGridBand1)
         '
         'Grid2
         '

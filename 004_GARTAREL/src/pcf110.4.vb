@@ -325,9 +325,9 @@ Partial Public Class pcf110
         End If
 
         ' PCF120 is shown modally, so this handler returns only after that form closes.
-        Me.Dispose()
         Dim lnfe As New PCF120
         lnfe.ShowDialog()
+        Me.Dispose()
 
     End Sub
 
