@@ -1,0 +1,170 @@
+' Sales documents (PCF180_Lista and its dialogs): each job from the login, through the list's menus and the
+' dialogs as the program joins them, checking what it leaves in the tables (PCFFCT, PCFMOV, PCFICL).
+Imports System.Windows.Forms
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Xunit
+
+Public Class SalesDocumentTests
+    Implements IDisposable
+
+    Private ReadOnly Login As PCFSYS_Login
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Login = New PCFSYS_Login
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), Seen())
+        Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "CLIENTE TESTE", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A")
+        Put(Lasernet1.fPCFPRO, "P_PRODUCT", "PROD1", "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10")
+    End Sub
+
+    Private Shared Function Seen() As String
+        Return String.Join("; ", Dialogs.Seen)
+    End Function
+
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Appends one record: field/value pairs, a "#" before a name writes a number, "=" a date.
+    Private Shared Sub Put(table As String, ParamArray fv() As String)
+        Dim a = sx_Use(table, "T" & Environment.TickCount, OPEN_READWRITE, SDEFOX)
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If fv(i).StartsWith("#") Then
+                sx_PutDouble(fv(i).Substring(1), CDbl(fv(i + 1)))
+            ElseIf fv(i).StartsWith("=") Then
+                sx_PutDateString(fv(i).Substring(1), fv(i + 1))
+            Else
+                sx_PutString(fv(i), fv(i + 1))
+            End If
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' The records of a table as "field=value" lookups.
+    Private Shared Function Rows(table As String, ParamArray fields() As String) As List(Of Dictionary(Of String, String))
+        Dim r As New List(Of Dictionary(Of String, String))
+        sx_Use(table, "R" & Environment.TickCount, OPEN_READWRITE, SDEFOX)
+        sx_GoTop()
+        Do While sx_Eof() = 0
+            r.Add(fields.ToDictionary(Function(f) f, Function(f) If(f.StartsWith("#"), CStr(sx_GetDouble(f.Substring(1))), Trim(sx_GetString(f)))))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    ' Answers the next dialogs by their form type (others are closed, as with their X button).
+    Private Shared Sub Route(ParamArray pairs() As Object)
+        For n = 1 To 15
+            Dialogs.Answer(Sub(f)
+                               For k = 0 To pairs.Length - 1 Step 2
+                                   If f.GetType() Is pairs(k) Then
+                                       Try
+                                           DirectCast(pairs(k + 1), Action(Of Form))(f)
+                                       Catch ex As Exception
+                                           Dialogs.Seen.Add(ex.ToString()) : f.Close()
+                                       End Try
+                                       Return
+                                   End If
+                               Next
+                               f.Close()
+                           End Sub)
+        Next
+    End Sub
+
+    ' A key typed on a control, as the user types it.
+    Private Shared Sub Key(c As Control, ch As Char)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {New KeyPressEventArgs(ch)})
+    End Sub
+
+    ' Mono leaves a dialog's owner disabled when the dialog disposes itself (the program's way to end its dialogs);
+    ' this stands for the re-enabling that the start is to do (see the report of this area).
+    Private Shared Sub Reenable(f As Form)
+        f.Enabled = True
+    End Sub
+
+    ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header (pcf110, OK) > lines (PCF120, key A)
+    ' > line (PCF122, Salva) > Retorna: the header and its line are in the tables, the totals by xCalcDocCli.
+    <Theory>
+    <InlineData("Fatura", "F")>
+    <InlineData("Guia de Remessa", "G")>
+    Public Sub New_document_with_a_line(item As String, type As String)
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Route(GetType(PCF111), CType(Sub(f)
+                                         DirectCast(f, PCF111).sCliCode.Text = "00000001"
+                                         DirectCast(f, PCF111).btnOK.PerformClick()
+                                     End Sub, Action(Of Form)),
+              GetType(pcf110), CType(Sub(f)
+                                         Dim d = DirectCast(f, pcf110)
+                                         If d.sProforma.Text = "" Then d.sProforma.Text = "0" ' the numeric edit box's stand-in starts empty
+                                         d.btnSave.PerformClick()
+                                     End Sub, Action(Of Form)),
+              GetType(PCF120), CType(Sub(f)
+                                         Key(DirectCast(f, PCF120).Grid1, "A"c)
+                                         Reenable(f)
+                                         DirectCast(f, PCF120).btnReturn.PerformClick()
+                                     End Sub, Action(Of Form)),
+              GetType(PCF122), CType(Sub(f)
+                                         Dim a = DirectCast(f, PCF122)
+                                         a.sProduct.Text = "PROD1" : a.sDesc1.Text = "PRODUTO UM" : a.sQuant.Text = "2" : a.sUnit.Text = "10"
+                                         a.sDesct1.Text = "0" : a.sDesct2.Text = "0" : a.sDesct3.Text = "0" : a.sDesct4.Text = "0" : a.sCusto.Text = "4"
+                                         a.sTaxaIva.EditText = "23"
+                                         a.btnSave.PerformClick()
+                                     End Sub, Action(Of Form)))
+        Key(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), "A"c)
+        f180.SubMenu3.Items.Cast(Of ToolStripItem)().First(Function(x) x.Text = item).PerformClick()
+        Dim h = Rows(Lasernet1.fPCFFCT, "F_TYPE", "F_CLIENT", "F_NUMBER", "F_STATUS", "#F_TOTLIQ", "#F_IVA")
+        Dim l = Rows(Lasernet1.fPCFMOV, "A_TYPE", "A_NUMBER", "A_PRODUCT", "#A_QUANT", "#A_UNIT")
+        Assert.True(h.Count = 1 AndAlso l.Count = 1, Seen())
+        Assert.Equal({type, "00000001", "A", "24,6", "4,6"}, {h(0)("F_TYPE"), h(0)("F_CLIENT"), h(0)("F_STATUS"), h(0)("#F_TOTLIQ"), h(0)("#F_IVA")})
+        Assert.Equal({"2", h(0)("F_NUMBER"), "PROD1", "2", "10"}, l(0).Values.ToArray())
+    End Sub
+
+    ' List > Detalhes on an open invoice > Enter > lines (PCF120): its Grid3 shows the client's open order line;
+    ' Transfere Todos makes it a line of the invoice and counts it delivered on the order.
+    <Fact>
+    Public Sub Open_order_lines_transferred_to_the_invoice()
+        Put(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", "00000001", "I_NUMBER", "ENC00001", "I_LINHA", "001", "I_PRODUCT", "PROD1",
+            "I_DESC_1", "PRODUTO UM", "#I_QUANT", "5", "#I_UNIT", "10", "#I_IVA", "23", "I_MOEDA", "EUR", "#I_CAMBIO", "1")
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
+            "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        f180.mxSeqNum.PerformClick()
+        g.Row = 1
+        Dim shown = 0
+        Route(GetType(PCF120), CType(Sub(f)
+                                         Dim w = DirectCast(f, PCF120)
+                                         shown = w.Grid3.Rows.Count - 1
+                                         w.TransfereTodosToolStripMenuItem.PerformClick()
+                                         w.btnReturn.PerformClick()
+                                     End Sub, Action(Of Form)))
+        f180.mxDetails.PerformClick()
+        Key(g, ChrW(13))
+        Assert.True(shown = 1, Seen())
+        Dim l = Rows(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT", "#A_UNIT", "A_ENCNUM", "A_ENCLIN")
+        Assert.Equal({"ZZ000001", "PROD1", "5", "10", "ENC00001", "001"}, l.Single().Values.ToArray())
+        Dim o = Rows(Lasernet1.fPCFICL, "#I_ENTREGUE", "I_STATUS", "I_DOC").Single()
+        Assert.Equal({"5", "C", "ZZ000001"}, o.Values.ToArray())
+        Assert.Equal("61,5", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
