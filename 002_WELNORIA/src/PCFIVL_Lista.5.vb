@@ -299,6 +299,7 @@ Partial Public Class PCFIVL_Lista
         mFindInd = "Mat"
         Dim mForm As New PCFINV_Find
         mForm.ShowDialog()
+        Show_Data()
     End Sub
 
     '=================================================================================================

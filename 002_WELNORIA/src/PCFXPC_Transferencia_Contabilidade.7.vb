@@ -42,7 +42,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
         Dim mSdDval, mCDate, mCashF, mCAcNum
         Dim mTransf, mClient, W_Dval, mFImport, mCManut, mOAmount, mOcontab
-        Dim mCrCntb, mContab, mRefern, mZero
+        Dim mCrCntb, mRefern, mZero
         Dim WAkontoC, WAkontoR, WAkontoP, mFBankC, mFBankR, mFBankD, WKey
         Dim mDValz, mSeqNz, mKeyz, mFchaSnzN, mFchaSnzA
         Dim mContaN, mBankN, mBankT, mFBankN, mFBankP
