@@ -45,7 +45,7 @@ Partial Public Class PCFIVL_Lista
                 Help.ShowHelp(Me, mHelpFile, HelpNavigator.Index)
             Case "miWebPage"
                 Process.Start("IExplore.exe", "www.vendor-site.example")
-            Case "miHelpReadMe"
+            Case "miHelpReadme"
                 MsgBox("Read me")
             Case "miHelpVersion"
                 Dim f As New PCFVER
@@ -115,9 +115,9 @@ Partial Public Class PCFIVL_Lista
                 mFunction = "PrintGen"
                 Dim f As New PCFUTL_Inventario
                 f.ShowDialog()
-            Case "miListDiff"
+            Case "miListDif"
                 MsgBox("Lista Diferenças ainda não está implementado", MsgBoxStyle.Critical) : Exit Sub
-            Case "miProcessa"
+            Case "miProcess"
                 MsgBox("Processa Inventário ainda não está implementado", MsgBoxStyle.Critical) : Exit Sub
             Case Else
                 ' Unmatched keys are reported with the wording chosen by xLang from its four
@@ -210,7 +210,7 @@ Partial Public Class PCFIVL_Lista
 
     End Sub
 
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         ' A right-click on an armed grid cancels the selection the same way Escape does.
         If mGridActive = True And e.Button = Windows.Forms.MouseButtons.Right Then
             mGridActive = False

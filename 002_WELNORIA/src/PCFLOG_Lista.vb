@@ -361,7 +361,7 @@ Public Class PCFLOG_Lista
                 Help.ShowHelp(Me, Lasernet1.mHelpFile, HelpNavigator.Index)
             Case "miWebPage"
                 System.Diagnostics.Process.Start("IExplore.exe", "www.vendor-homepage.example")
-            Case "miHelpReadMe"
+            Case "miHelpReadme"
                 MsgBox("Read me", MsgBoxStyle.OkOnly)
             Case "miHelpVersion"
                 Form_Version = New PCFVER
@@ -461,7 +461,7 @@ Public Class PCFLOG_Lista
         End If
 
     End Sub
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
 
         If Lasernet1.mGridActive And (e.Button = MouseButtons.Right) Then
             Lasernet1.mGridActive = False
@@ -573,7 +573,7 @@ Public Class PCFLOG_Lista
 
                 ' Every other toolbar key is handed to the shared toolbar routine with this form
                 ' as owner.
-                Lasernet1.xToolBar1Click(Toolbar1, e.Tool.Key, Nothing, Me)
+                Lasernet1.xToolBar1Click(Toolbar1, e.Tool.Key, ContextMenuStrip1, Me)
 
         End Select
 

@@ -24,7 +24,7 @@ Public Class PCFLOG_Print
         mReport = mPath8 + "CR_PCFLOG.rpt"
 
         If File.Exists(mReport) Then
-            mFilter = ""
+            mPrtFilter = ""
             mSubRep = ""
             mChangeSeq = True
             mRepName = "Lista de Actividades"

@@ -194,7 +194,7 @@ Partial Public Class PCFMNU_Menu_de_Utilitarios
         ElseIf e.Tool.Key = "miWebPage" Then
             System.Diagnostics.Process.Start("IExplore.exe", "www.produto.example")
 
-        ElseIf e.Tool.Key = "miHelpReadMe" Then
+        ElseIf e.Tool.Key = "miHelpReadme" Then
             MsgBox("Read me")
 
         ElseIf e.Tool.Key = "miHelpVersion" Then

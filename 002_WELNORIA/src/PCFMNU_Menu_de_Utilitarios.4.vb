@@ -93,7 +93,6 @@ Inherits System.Windows.Forms.Form
         sDCarg.Text = sx_GetString("R_DCARG")
 
         sBobId.Text = sx_GetString("R_BOB_ID")
-        sEcovalor.Text = sx_GetString("R_ECOPROD")
 
         sCliClose.Text = xx_GetDateString("R_MTH_CLO")
         sForClose.Text = xx_GetDateString("R_FOR_CLO")
@@ -119,6 +118,7 @@ Inherits System.Windows.Forms.Form
 
         sFormFct.Text = sx_GetString("R_FORM_FCT")
         sNib.Text = sx_GetString("R_NIB")
+        sEcovalor.Text = sx_GetString("R_ECOPROD")
         sTempNum.Text = sx_GetString("R_TEMPNUM")
         sStruNum.Text = sx_GetString("R_STRUNUM")
 
@@ -266,7 +266,7 @@ Inherits System.Windows.Forms.Form
         sOrcObraNum.Text = sx_GetString("R_ORXNUM")
         sObraNum.Text = sx_GetString("R_OBRNUM")
         sAutoMedNum.Text = sx_GetString("R_MEDNUM")
-        sTempNum.Text = sx_GetString("R_FOLIONUM")
+        sTempNum.Text = sx_GetString("R_TEMPNUM")
         sx_Close()
 
     End Function
@@ -322,7 +322,7 @@ Inherits System.Windows.Forms.Form
             sx_PutString("R_REPNUM", sReciboProvNum.Text)
             sx_PutString("R_PAGNUM", sPagamentoNum.Text)
             sx_PutString("R_DOCNUM", sDocContabNum.Text)
-            sx_PutString("R_CORTNUM", sCorteNum.Text)
+            sx_PutString("R_CORNUM", sCorteNum.Text)
             sx_PutString("R_LETNUM", sLetraNum.Text)
             sx_PutString("R_ROLONUM", sRoloNum.Text)
             sx_Commit()  'Liberta registo
@@ -426,7 +426,6 @@ Inherits System.Windows.Forms.Form
         sx_PutString("R_DCARG", sDCarg.Text)
 
         sx_PutString("R_BOB_ID", sBobId.Text)
-        sx_PutString("R_ECOPROD", sEcovalor.Text)
 
         sx_PutDateString("R_MTH_CLO", sCliClose.Text)
         sx_PutDateString("R_FOR_CLO", sForClose.Text)
@@ -457,6 +456,7 @@ Inherits System.Windows.Forms.Form
         ' Only the NIB is trimmed before it is stored. The other text fields are written exactly
         ' as typed.
         sx_PutString("R_NIB", Trim(sNib.Text))
+        sx_PutString("R_ECOPROD", sEcovalor.Text)
         sx_Commit()
         sx_Close()
 

@@ -339,7 +339,7 @@ Public Class PCFOPE_Lista
             System.Diagnostics.Process.Start("IExplore.exe", "www.productsite.example")
             Exit Sub
 
-        ElseIf e.Tool.Key = "miHelpReadMe" Then
+        ElseIf e.Tool.Key = "miHelpReadme" Then
             MsgBox("Read me", MsgBoxStyle.OkOnly)
             Exit Sub
 
@@ -490,7 +490,7 @@ Public Class PCFOPE_Lista
 
     End Sub
 
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
 
         ' A right click disarms a pending Modify or Delete, the same way as ESC.
         If mGridActive And e.Button = MouseButtons.Right Then
@@ -635,7 +635,7 @@ Public Class PCFOPE_Lista
         mReport = mPath8 + "CR_PCFOPE.rpt"
         If IO.File.Exists(mReport) Then
             ' These shared fields are set before the print dialog is created.
-            mFilter = ""
+            mPrtFilter = ""
             mSubRep = ""
             mChangeSeq = False
             mRepName = "Tabela de Contas de Lançamento"
