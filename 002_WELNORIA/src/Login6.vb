@@ -20,7 +20,6 @@ Partial Public Class Login6
     End Sub
 
     Private Sub Login6_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
-        Call MyBase.Dispose()
         Call System.Windows.Forms.Application.Exit()
     End Sub
 

@@ -59,6 +59,47 @@ Public Class WelnoriaTests
         sx_Close()
     End Function
 
+    ' A record appended to a table: field, value pairs (a Double goes in with sx_PutDouble, a Date as a date).
+    Private Shared Sub Add(table As String, ParamArray fv() As Object)
+        XUSE(table, "SHARE") : sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If TypeOf fv(i + 1) Is Double Then
+                sx_PutDouble(fv(i), fv(i + 1))
+            ElseIf TypeOf fv(i + 1) Is Date Then
+                sx_PutDateString(fv(i), fv(i + 1))
+            Else
+                sx_PutString(fv(i), fv(i + 1))
+            End If
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' A field of the first record of a table (whose key, when given, is found by the tag).
+    Private Shared Function Field(table As String, name As String, Optional tag As String = Nothing, Optional key As String = Nothing) As String
+        XUSE(table, "SHARE")
+        If tag IsNot Nothing Then sx_SetOrder(sx_TagArea(tag)) : sx_Seek(key) Else sx_GoTop()
+        Field = Trim(sx_GetString(name))
+        sx_Close()
+    End Function
+
+    ' Answers the next dialog: the action on it, then the dialog is closed unless it closed itself.
+    Private Shared Sub Answer(Of T As Form)(a As Action(Of T))
+        Dialogs.Answer(Sub(f)
+                           a(DirectCast(f, T))
+                           If Not f.IsDisposed Then f.Close()
+                       End Sub)
+    End Sub
+
+    Private Shared Sub Invoke(c As Object, method As String)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private ReadOnly Property Hub As PCFMNU_Menu_de_Utilitarios
+        Get
+            Return Lasernet1.FMNU
+        End Get
+    End Property
+
     <Fact>
     Public Sub Navigator_opens_the_operators_and_a_delete_removes_one()
         XUSE(fPCFOPE, "SHARE") : sx_AppendBlank() : sx_PutString("O_OPER", "ZZZ") : sx_PutString("O_NAME", "Apagar") : sx_Commit() : sx_Close()
@@ -72,7 +113,133 @@ Public Class WelnoriaTests
         Assert.Equal(2, ope.Grid1.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub Operators_add_a_standard_operator()
+        Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        Answer(Of PCFOPE_New)(Sub(f)
+                                  f.sOper.Text = "NOV" : f.sName.Text = "Novo Operador" : f.sPass.Text = "9999"
+                                  f.btnSave.PerformClick()
+                              End Sub)
+        ope.OperadorStandardToolStripMenuItem.PerformClick()
+        Assert.Equal("Novo Operador", Field(fPCFOPE, "O_NAME", "PCFOPE", "NOV "))
+    End Sub
+
+    <Fact>
+    Public Sub Log_purge_deletes_the_entries_before_the_date()
+        Add(fPCFLOG, "H_DATE", #1/2/2020#, "H_OPER", "ADM", "H_ACTION", "Velho")
+        Add(fPCFLOG, "H_DATE", Today, "H_OPER", "ADM", "H_ACTION", "Novo")
+        Dim log = Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
+        Answer(Of PCFLOG_Limpa)(Sub(f) f.btnClean.PerformClick())
+        log.LimpaFicheiroToolStripMenuItem.PerformClick()
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("1 registos eliminados"))
+        Assert.Equal(1, Count(fPCFLOG))
+        Assert.Equal("Novo", Field(fPCFLOG, "H_ACTION"))
+    End Sub
+
+    <Fact>
+    Public Sub Log_print_writes_the_report_table()
+        Add(fPCFLOG, "H_DATE", Today, "H_OPER", "ADM", "H_SYST", "WIN", "H_ACTION", "Entrou")
+        Dim log = Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
+        Answer(Of PCFLOG_Print)(Sub(f) f.btnPrint.PerformClick())
+        log.ImprimeListaDeActividadesToolStripMenuItem.PerformClick()
+        Assert.Equal("Entrou", Field(mTempFolder & "T0000LOG", "ACCAO"))
+    End Sub
+
+    Private Function Inventory() As PCFIVL_Lista
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_STK_INI", 5.0, "P_EPMC", 2.5)
+        Add(fPCFPRO, "P_PRODUCT", "P2", "P_NAME", "Porca", "P_STK_INI", 0.0, "P_EPMC", 1.0)
+        Return Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
+    End Function
+
+    <Fact>
+    Public Sub Inventory_generate_takes_the_products_with_stock()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Gera_Inventário)(Sub(f) f.btnGera.PerformClick())
+        inv.GeraInventárioToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(fPCFINV))
+        Assert.Equal("P1", Field(fPCFINV, "I_PRODUCT"))
+        Assert.Equal("2.5", Field(fPCFINV, "I_UNIT").Replace(",", "."))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_add_item_picks_a_product()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Add_Item)(Sub(f)
+                                       f.sProd.Text = "P1"
+                                       f.Grid1.ActiveRow = f.Grid1.Rows(0)
+                                       Invoke(f.Grid1, "OnDoubleClick")
+                                       f.sQuant.Text = "3"
+                                       f.btnSave.PerformClick()
+                                   End Sub)
+        inv.AdicionaToolStripMenuItem.PerformClick()
+        Assert.Equal("3", Field(fPCFINV, "I_QUANT", "PCFINV1", "P1"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_find_recalc_and_clear()
+        Dim inv = Inventory()
+        For Each p In {"A1", "P1", "Z9"}
+            Add(fPCFINV, "I_PRODUCT", p, "I_UNIT", 9.0)
+        Next
+        Answer(Of PCFINV_Find)(Sub(f)
+                                   f.sChave.Text = "P1"
+                                   f.btnOK.PerformClick()
+                               End Sub)
+        inv.miFindProduto.PerformClick()
+        Assert.Equal("P1", Trim(inv.Grid1.GetData(1, 1)))
+        Dialogs.Press("Yes")
+        inv.RecalculaPMCsToolStripMenuItem.PerformClick()
+        Assert.Equal("2.5", Field(fPCFINV, "I_UNIT", "PCFINV1", "P1").Replace(",", "."))
+        Assert.Equal("0", Field(fPCFINV, "I_UNIT", "PCFINV1", "A1"))
+        Dialogs.Press("Yes")
+        inv.ApagaItensDoInventárioToolStripMenuItem.PerformClick()
+        Assert.Equal(0, Count(fPCFINV))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_config_and_counters_are_saved_where_they_are_read()
+        Hub.UltraTab1.SelectedTab = Hub.UltraTab1.Tabs("Config")
+        Hub.sEcovalor.Text = "ECO01"
+        Hub.btnSaveParameters.PerformClick()
+        Assert.Equal("ECO01", Field(fPCFCNF2, "R_ECOPROD"))
+        Hub.UltraTab1.SelectedTab = Hub.UltraTab1.Tabs("Cont")
+        Assert.Equal("TMP00000", Hub.sTempNum.Text)
+        Hub.sCorteNum.Text = "COR00042"
+        Hub.btnSaveContadores.PerformClick()
+        Assert.Equal("COR00042", Field(fPCFCNF, "R_CORNUM"))
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Salvou"))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_semaphores_clean_up()
+        Add(fPCFLOK, "L_TYPE", "F", "L_DOCUM", "FAT00001")
+        Add(fPCFOPE, "O_OPER", "OUT", "O_TERMID", "T9")
+        Dialogs.Press("Yes")
+        Hub.btnSemaforos.PerformClick()
+        Assert.Equal(0, Count(fPCFLOK))
+        Assert.Equal("", Field(fPCFOPE, "O_TERMID", "PCFOPE", "OUT "))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_price_adjustment()
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_VEN1E", 10.0)
+        Answer(Of PCFPRC_Ajusta_Preços)(Sub(f)
+                                             f.sO1.Checked = True : f.sD2.Checked = True : f.sVar.Text = "10"
+                                             f.btnAjusta.PerformClick()
+                                         End Sub)
+        Dialogs.Press("Yes")
+        Hub.btnAjusta.PerformClick()
+        Assert.Equal("11", Field(fPCFPRO, "P_VEN2E"))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_opens_the_SAFT_export()
+        Hub.btnSAFT4.PerformClick()
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("SAF-T"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Timer1.Enabled = False
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Login).ToList()
             f.Dispose()
         Next
