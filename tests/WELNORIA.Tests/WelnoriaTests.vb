@@ -147,7 +147,11 @@ Public Class WelnoriaTests
     Private Function Inventory() As PCFIVL_Lista
         Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_STK_INI", 5.0, "P_EPMC", 2.5)
         Add(fPCFPRO, "P_PRODUCT", "P2", "P_NAME", "Porca", "P_STK_INI", 0.0, "P_EPMC", 1.0)
-        Return Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
+        Dim inv = Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
+        ' the list counts its rows and fills its grid when the grid is resized after loading: the user resizes it
+        inv.WindowState = FormWindowState.Normal : inv.Size = New Drawing.Size(1000, 700)
+        Assert.True(Until(Function() NumRows > 0))
+        Return inv
     End Function
 
     <Fact>
@@ -218,9 +222,56 @@ Public Class WelnoriaTests
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("SAF-T"))
     End Sub
 
+    <Fact>
+    Public Sub Inventory_modify_an_item()
+        Dim inv = Inventory()
+        Add(fPCFINV, "I_PRODUCT", "P1", "I_QUANT", 1.0, "I_DATE", Today)
+        inv.miSeqProduto.PerformClick()
+        inv.ModificaToolStripMenuItem.PerformClick()
+        inv.Grid1.Row = 1
+        Answer(Of PCFINV_Modify)(Sub(f)
+                                     f.sQuant.Text = "7"
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        Key(inv.Grid1, ChrW(13))
+        Assert.Equal(7.0, Val(Field(fPCFINV, "I_QUANT")))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_print_writes_the_report_table()
+        Dim inv = Inventory()
+        Add(fPCFINV, "I_PRODUCT", "P1", "I_NAME", "Parafuso", "I_QUANT", 4.0, "I_UNIT", 2.0)
+        Answer(Of PCFUTL_Inventario)(Sub(f)
+                                       f.sClassLen.Text = "2"
+                                       f.btnPrint.PerformClick()
+                                   End Sub)
+        inv.ImprimeToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(mTempFolder & "T0000IV1"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_products_for_the_psion()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Cria_PSIPRO)(Sub(f)
+                                         f.sRefs.Checked = False : f.sZeros.Checked = False
+                                         f.miGera.PerformClick()
+                                     End Sub)
+        inv.ProdutosParaPsionToolStripMenuItem.PerformClick()
+        Assert.Equal(2, Count(fPSIPRO))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_integrates_the_psion_counts()
+        Dim inv = Inventory()
+        Add(fPSIINV, "I_PRODUCT", "P2", "I_NAME", "Porca", "I_BARRAS", "560123", "I_QUANT", 12.0)
+        Answer(Of PCFINV_Integra_Inventário)(Sub(f) f.btnIntegra.PerformClick())
+        Dialogs.Press("Yes")
+        inv.IntegraStocksToolStripMenuItem.PerformClick()
+        Assert.Equal(12.0, Val(Field(fPCFINV, "I_QUANT", "PCFINV1", "P2")))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Timer1.Enabled = False
-        IO.File.AppendAllText("/tmp/p002t/seen.txt", Environment.StackTrace.Length & " | " & String.Join(" ; ", Dialogs.Seen) & vbLf) 'DEBUG
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Login).ToList()
             f.Dispose()
         Next
