@@ -99,6 +99,26 @@ Public Class WelnoriaTests
         Return h
     End Function
 
+    ' Clicks the menu item with this caption in the form's menus (the toolbar manager's tools show as menu items).
+    Private Shared Sub Menu(f As Form, caption As String)
+        Dim found As ToolStripItem = Nothing
+        Dim look As Action(Of ToolStripItemCollection) = Sub(items)
+                                                             For Each i As ToolStripItem In items
+                                                                 If found Is Nothing AndAlso i.Text.Replace("&", "") = caption Then found = i
+                                                                 If TypeOf i Is ToolStripDropDownItem Then look(DirectCast(i, ToolStripDropDownItem).DropDownItems)
+                                                             Next
+                                                         End Sub
+        Dim all As New List(Of Control)({f})
+        For n = 0 To Integer.MaxValue
+            If n >= all.Count Then Exit For
+            all.AddRange(all(n).Controls.Cast(Of Control)())
+        Next
+        For Each t In all.OfType(Of ToolStrip)()
+            look(t.Items)
+        Next
+        found.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub Navigator_opens_the_operators_and_a_delete_removes_one()
         XUSE(fPCFOPE, "SHARE") : sx_AppendBlank() : sx_PutString("O_OPER", "ZZZ") : sx_PutString("O_NAME", "Apagar") : sx_Commit() : sx_Close()
@@ -268,6 +288,33 @@ Public Class WelnoriaTests
         Dialogs.Press("Yes")
         inv.IntegraStocksToolStripMenuItem.PerformClick()
         Assert.Equal(12.0, Val(Field(fPCFINV, "I_QUANT", "PCFINV1", "P2")))
+    End Sub
+
+    <Fact>
+    Public Sub Operators_modify_and_profile()
+        Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        ope.ModificaToolStripMenuItem.PerformClick()
+        ope.Grid1.Row = 1
+        Answer(Of PCFOPE_Modify)(Sub(f)
+                                     f.sName.Text = "Administrador Geral"
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        Key(ope.Grid1, ChrW(13))
+        Assert.Equal("Administrador Geral", Field(fPCFOPE, "O_NAME"))
+        Answer(Of PCFOPE_Profile)(Sub(f)
+                                      f.sEmailAddr.Text = "adm@example.com"
+                                      f.btnChange.PerformClick()
+                                  End Sub)
+        Menu(ope, "O Meu Perfíl")
+        Assert.Equal("adm@example.com", Field(fPCFOPE, "O_ML_ADDR"))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_reindex_asks_then_starts_the_indexing_program()
+        ' pcfcdx.exe is a Windows program that this machine lacks: the start of it is tried and fails
+        Dialogs.Press("Yes")
+        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Hub().btnIndex.PerformClick())
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Reindexa a Base de Dados?"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
