@@ -317,6 +317,33 @@ Public Class WelnoriaTests
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Reindexa a Base de Dados?"))
     End Sub
 
+    <Fact>
+    Public Sub Hub_pdf_to_excel()
+        ' a one-page PDF with one line of text, written by hand (objects, then the cross-reference of their offsets)
+        Dim text = "BT /F1 12 Tf 72 712 Td (P1 Parafuso 2,50) Tj ET"
+        Dim objs = {"<</Type/Catalog/Pages 2 0 R>>", "<</Type/Pages/Kids[3 0 R]/Count 1>>",
+                    "<</Type/Page/Parent 2 0 R/MediaBox[0 0 612 792]/Contents 4 0 R/Resources<</Font<</F1 5 0 R>>>>>>",
+                    "<</Length " & text.Length & ">>stream" & vbLf & text & vbLf & "endstream", "<</Type/Font/Subtype/Type1/BaseFont/Helvetica>>"}
+        Dim pdf As New Text.StringBuilder("%PDF-1.4" & vbLf), offs As New List(Of Integer)
+        For i = 0 To objs.Length - 1
+            offs.Add(pdf.Length) : pdf.Append(i + 1 & " 0 obj" & vbLf & objs(i) & vbLf & "endobj" & vbLf)
+        Next
+        Dim xref = pdf.Length
+        pdf.Append("xref" & vbLf & "0 6" & vbLf & "0000000000 65535 f " & vbLf)
+        For Each o In offs
+            pdf.Append(o.ToString("0000000000") & " 00000 n " & vbLf)
+        Next
+        pdf.Append("trailer<</Size 6/Root 1 0 R>>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF")
+        File.WriteAllText(mTempFolder & "Pcf258.pdf", pdf.ToString())
+        Dialogs.Press("Yes")
+        Try
+            Hub().btnPdfToExcel.PerformClick()
+        Catch ex As ComponentModel.Win32Exception
+            ' the spreadsheet is handed to the desktop to open: this machine may have no program for it
+        End Try
+        Assert.True(File.Exists(mTempFolder & "Pcf258.xlsx"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Timer1.Enabled = False
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Login).ToList()
