@@ -10,9 +10,8 @@ Namespace AxPOWEREDITLib
 
     Public Class _DPowerEditEvents_KeyDownEvent
         Public keyCode As Short
-        Public shift As Short
-        Public Sub New(keyCode As Short, shift As Short)
-            Me.keyCode = keyCode : Me.shift = shift
+        Public Sub New(keyCode As Short)
+            Me.keyCode = keyCode
         End Sub
     End Class
 
@@ -62,17 +61,19 @@ Namespace AxPOWEREDITLib
             MyBase.OnTextChanged(e)
             RaiseEvent Change(Me, EventArgs.Empty)
         End Sub
+        ' With handlers attached, Tab and Enter reach them; Tab then moves on unless the handler moved the focus.
+        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
+            Dim k = keyData And Keys.KeyCode
+            If k = Keys.Tab AndAlso KeyDownEventEvent IsNot Nothing Then Return True
+            If k = Keys.Return AndAlso (KeyDownEventEvent IsNot Nothing OrElse KeyPressEventEvent IsNot Nothing) Then Return True
+            Return MyBase.IsInputKey(keyData)
+        End Function
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
-            If e.KeyCode = Keys.Tab Then Return
-            Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode), CShort(CInt(e.Modifiers) >> 16))
+            Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode))
             RaiseEvent KeyDownEvent(Me, a)
-            If a.keyCode = 0 Then e.Handled = True : e.SuppressKeyPress = True
-        End Sub
-        ' Tab leaves the box, but the forms still see it as a KeyDownEvent first.
-        Protected Overrides Sub OnPreviewKeyDown(e As PreviewKeyDownEventArgs)
-            MyBase.OnPreviewKeyDown(e)
-            If e.KeyCode = Keys.Tab Then RaiseEvent KeyDownEvent(Me, New _DPowerEditEvents_KeyDownEvent(9, CShort(CInt(e.Modifiers) >> 16)))
+            If a.keyCode = 0 OrElse e.KeyCode = Keys.Tab OrElse e.KeyCode = Keys.Return Then e.Handled = True : e.SuppressKeyPress = (e.KeyCode = Keys.Tab OrElse a.keyCode = 0)
+            If e.KeyCode = Keys.Tab AndAlso a.keyCode <> 0 AndAlso Focused Then FindForm()?.SelectNextControl(Me, Not e.Shift, True, True, True)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
@@ -277,7 +278,6 @@ Namespace GdPicturePro4
 
     Public Enum TwainState
         Closed = 1
-        SourceOpen = 4
     End Enum
 
     Public Enum TwainStatus
@@ -305,16 +305,12 @@ End Namespace
 
 Namespace AxGdPicturePro4
 
+    ' Event data of the viewer's key and mouse handlers (the forms declare such handlers without attaching them).
     Public Class __GdViewer_KeyDownControlEvent
         Public keyCode As Short
-        Public shift As Short
     End Class
 
     Public Class __GdViewer_MouseMoveControlEvent
-        Public button As Short
-        Public shift As Short
-        Public x As Single
-        Public y As Single
     End Class
 
     ' The images both controls share, by the handle the code passes between them.
@@ -701,7 +697,7 @@ Namespace AxGdPicturePro4
         Private Sub ShowPage()
             Dim img = If(m_pages.Count = 0, Nothing, m_pages(m_page))
             m_box.Image = img
-            If m_id = 0 AndAlso img IsNot Nothing Then m_id = GdImages.Add(img)
+            If m_id = 0 AndAlso img IsNot Nothing Then m_id = GdImages.Add(New Bitmap(img))
             If m_mode = 0 Then SetZoomFactor(m_zoom) Else ZoomMode = m_mode
             Invalidate()
             RaiseEvent PageChange(Me, EventArgs.Empty)
@@ -727,7 +723,7 @@ Namespace AxGdPicturePro4
         End Function
         Public Function DisplayFromImageRef(id As Integer) As GdPicturePro4.ImagingStatus
             Dim img = GdImages.Get(id)
-            ShowPages(If(img Is Nothing, New List(Of Image), New List(Of Image) From {img}), id, "")
+            ShowPages(If(img Is Nothing, New List(Of Image), New List(Of Image) From {New Bitmap(img)}), id, "")
             Return If(img Is Nothing, GdPicturePro4.ImagingStatus.GenericError, GdPicturePro4.ImagingStatus.OK)
         End Function
         Public Function SetNativeImage(id As Integer) As GdPicturePro4.ImagingStatus
