@@ -93,15 +93,23 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ConfigurationSavesTheFourSettings()
-        F.ConfiguraçãoToolStripMenuItem.PerformClick()
-        Dim c = Application.OpenForms.OfType(Of Form2)().Single()
-        c.TextBox1.Text = "C:\Pasta" : c.TextBox2.Text = "C:\Pasta\a.pfx" : c.TextBox3.Text = "user" : c.TextBox4.Text = "pw"
-        c.btnSave.PerformClick()
-        Dim x = XDocument.Load(Path.Combine(Application.StartupPath, "PCF03.exe.config"))
-        Dim v = x.Descendants("add").ToDictionary(Function(e) e.@key, Function(e) e.@value)
-        Assert.Equal({"C:\Pasta", "C:\Pasta\a.pfx", "user", "pw"}, {v("TempFolder"), v("PfxFile"), v("UserID"), v("Pw")})
-        Assert.True(Said("Dados guardados na App.config"))
-        c.btnExit.PerformClick()
+        ' Form2 edits the config of PCF03.exe in the startup folder, which under a test is the test host's: the
+        ' program and its config are put there for the test.
+        Dim here = Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath), cfg = Path.Combine(Application.StartupPath, "PCF03.exe.config")
+        File.Copy(Path.Combine(here, "PCF03.exe"), Path.Combine(Application.StartupPath, "PCF03.exe"), True)
+        File.Copy(Path.Combine(here, "PCF03.exe.config"), cfg, True)
+        Try
+            F.ConfiguraçãoToolStripMenuItem.PerformClick()
+            Dim c = Application.OpenForms.OfType(Of Form2)().Single()
+            c.TextBox1.Text = "C:\Pasta" : c.TextBox2.Text = "C:\Pasta\a.pfx" : c.TextBox3.Text = "user" : c.TextBox4.Text = "pw"
+            c.btnSave.PerformClick()
+            Dim v = XDocument.Load(cfg).Descendants("add").ToDictionary(Function(e) e.@key, Function(e) e.@value)
+            Assert.Equal({"C:\Pasta", "C:\Pasta\a.pfx", "user", "pw"}, {v("TempFolder"), v("PfxFile"), v("UserID"), v("Pw")})
+            Assert.True(Said("Dados guardados na App.config"))
+            c.btnExit.PerformClick()
+        Finally
+            File.Delete(cfg) : File.Delete(Path.Combine(Application.StartupPath, "PCF03.exe"))
+        End Try
     End Sub
 
     <Fact>
