@@ -1,9 +1,7 @@
 ' 003_PCF03's jobs from Form1, each through the form's own menu items and buttons.
-Imports System.IO
 Imports PCF03
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO
-Imports Xunit
 
 Public Class Form1Tests
     Implements IDisposable
