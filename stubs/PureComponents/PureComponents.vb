@@ -408,13 +408,24 @@ Namespace PureComponents.EntrySet.Controls
     Public Class DatePicker
         Inherits DateTimePicker
         Implements ISupportInitialize
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         Public Property Description As String
         Public Property LeftMark As New Mark
         Public Property RightMark As New Mark
-        Public Property [ReadOnly] As Boolean
         Public Property ScreenTip As ScreenTip
         Public Property StickyLabel As StickyLabel
         Public Property Style As DatePickerStyle
+        ' A read-only picker keeps its date: the user cannot open or change it.
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Not Enabled
+            End Get
+            Set(value As Boolean)
+                Enabled = Not value
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -464,6 +475,9 @@ Namespace PureComponents.EntrySet.Controls
     Public Class SystemProgressBar
         Inherits ProgressBar
         Implements ISupportInitialize
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
