@@ -181,3 +181,17 @@ int renameat(int d, const char *p, int d2, const char *p2) {
 int renameat2(int d, const char *p, int d2, const char *p2, unsigned f) {
     char b[PATH_MAX], c[PATH_MAX]; REAL(renameat2); return real_renameat2(d, fix(p, b), d2, fix(p2, c), f);
 }
+/* Shell("E:\...\X.exe args"): Mono runs a managed .exe as "mono X.exe"; give it the real path so that the
+   program finds its folder (its libraries and its .config) */
+int execve(const char *p, char *const argv[], char *const envp[]) {
+    char b[PATH_MAX], c[PATH_MAX], *v[256];
+    int i;
+    REAL(execve);
+    for (i = 0; argv[i] && i < 255; i++) {
+        const char *a = argv[i];
+        size_t l = strlen(a);
+        v[i] = (char *)(i == 1 && l > 7 && a[1] == ':' && !strcasecmp(a + l - 4, ".exe") ? fix(a, c) : a);
+    }
+    v[i] = NULL;
+    return real_execve(fix(p, b), v, envp);
+}
