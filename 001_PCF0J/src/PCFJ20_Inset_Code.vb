@@ -53,6 +53,11 @@ Public Class PCFJ20_Inset_Code
             sx_PutDateString("F_AT_DATE", Now.ToShortDateString())
             sx_PutString("F_AT_TIME", Now.ToShortTimeString())
             sx_Commit()
+        Else
+            sx_Close()
+            MsgBox("Falhou a actualização - não encontrou " & mGuiaNum, vbInformation)
+            Me.Dispose()
+            Exit Sub
         End If
         sx_Close()
         MsgBox("Código da AT actualizado", vbInformation)
