@@ -147,7 +147,7 @@ Namespace C1.C1Excel
             Dim wb = XLFile.NewBook(fileName)
             Dim cache As New Dictionary(Of XLStyle, ICellStyle)
             For Each s As XLSheet In Sheets.L
-                Dim ws = wb.CreateSheet(If(String.IsNullOrEmpty(s.Name), "Sheet" & (wb.NumberOfSheets + 1), s.Name))
+                Dim ws = wb.CreateSheet(XLFile.SafeName(wb, s.Name))
                 For Each kv In s.Cells
                     Dim r = CInt(kv.Key >> 16), c = CInt(kv.Key And &HFFFF)
                     Dim cell = XLFile.GetCell(ws, r, c)
@@ -172,7 +172,9 @@ Namespace C1.C1Excel
                     If s.Columns.L(i).Width >= 0 Then ws.SetColumnWidth(i, Math.Min(255 * 256, TwipsToPixels(s.Columns.L(i).Width) * 256 \ 7))
                 Next
                 If s.Rows.Frozen > 0 OrElse s.Columns.Frozen > 0 Then ws.CreateFreezePane(s.Columns.Frozen, s.Rows.Frozen)
+                ws.ForceFormulaRecalculation = True
             Next
+            XLFile.Evaluate(wb)
             XLFile.Write(wb, fileName)
         End Sub
 
@@ -238,6 +240,29 @@ Namespace C1.C1Excel
             If fileName.EndsWith(".xlsx", StringComparison.OrdinalIgnoreCase) Then Return New NPOI.XSSF.UserModel.XSSFWorkbook()
             Return New NPOI.HSSF.UserModel.HSSFWorkbook()
         End Function
+        ' Stores each formula's result in the file too, so readers that take cached values see them.
+        Friend Sub Evaluate(wb As IWorkbook)
+            Dim ev = wb.GetCreationHelper().CreateFormulaEvaluator()
+            For i = 0 To wb.NumberOfSheets - 1
+                For Each row As IRow In wb.GetSheetAt(i)
+                    For Each cell In row.Cells
+                        If cell.CellType = CellType.Formula Then
+                            Try
+                                ev.EvaluateFormulaCell(cell)
+                            Catch
+                            End Try
+                        End If
+                    Next
+                Next
+            Next
+        End Sub
+        ' A sheet name Excel accepts (no \ / ? * [ ] :, at most 31 characters, unique in the book).
+        Friend Function SafeName(wb As IWorkbook, name As String) As String
+            Dim n = NPOI.SS.Util.WorkbookUtil.CreateSafeSheetName(If(String.IsNullOrWhiteSpace(name), "Sheet" & (wb.NumberOfSheets + 1), name))
+            Dim b = n, i = 2
+            Do While wb.GetSheet(n) IsNot Nothing : n = Left(b, 28) & "_" & i : i += 1 : Loop
+            Return n
+        End Function
         Friend Sub Write(wb As IWorkbook, fileName As String)
             Dim dir = Path.GetDirectoryName(fileName)
             If dir <> "" AndAlso Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
@@ -275,14 +300,14 @@ Namespace C1.C1Excel
             Dim best As Short = NPOI.HSSF.Util.HSSFColor.Automatic.Index, d = Integer.MaxValue
             For Each kv In NPOI.HSSF.Util.HSSFColor.GetIndexHash()
                 Dim t = kv.Value.GetTriplet()
-                Dim e = (t(0) - c.R) ^ 2 + (t(1) - c.G) ^ 2 + (t(2) - c.B) ^ 2
+                Dim e = (CInt(t(0)) - c.R) ^ 2 + (CInt(t(1)) - c.G) ^ 2 + (CInt(t(2)) - c.B) ^ 2
                 If e < d Then d = CInt(e) : best = CShort(kv.Key)
             Next
             Return best
         End Function
         Friend Sub WriteTable(fileName As String, sheetName As String, rows As List(Of Object()))
             Dim wb = NewBook(fileName)
-            Dim ws = wb.CreateSheet(sheetName)
+            Dim ws = wb.CreateSheet(SafeName(wb, sheetName))
             For r = 0 To rows.Count - 1
                 For c = 0 To rows(r).Length - 1
                     If rows(r)(c) IsNot Nothing Then SetValue(GetCell(ws, r, c), rows(r)(c))

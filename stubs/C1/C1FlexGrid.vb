@@ -95,7 +95,17 @@ Namespace C1.Win.C1FlexGrid
         Friend Grid As C1FlexGrid
         Friend _index As Integer
         Public Property UserData As Object
+        Friend _style As CellStyle
         Public Property Style As CellStyle
+            Get
+                If _style Is Nothing Then _style = New CellStyle()
+                Return _style
+            End Get
+            Set(value As CellStyle)
+                _style = value
+                If Grid IsNot Nothing Then Grid.Invalidate()
+            End Set
+        End Property
         Public Property AllowEditing As Boolean = True
         Public ReadOnly Property Index As Integer
             Get
@@ -104,7 +114,6 @@ Namespace C1.Win.C1FlexGrid
         End Property
         Public ReadOnly Property StyleDisplay As CellStyle
             Get
-                If Style Is Nothing Then Style = New CellStyle()
                 Return Style
             End Get
         End Property
@@ -115,7 +124,7 @@ Namespace C1.Win.C1FlexGrid
         End Property
     End Class
 
-    Public Class Node
+    Public Class RowNode
         Friend R As Row
         Public Property Level As Integer
         Public Property Collapsed As Boolean
@@ -142,12 +151,12 @@ Namespace C1.Win.C1FlexGrid
         Friend Cells As Dictionary(Of Integer, Object)
         Friend _collapsed As Boolean
         Private _visible As Boolean = True
-        Private _node As Node
+        Private _node As RowNode
         Public Property Height As Integer = -1
         Public Property IsNode As Boolean
-        Public ReadOnly Property Node As Node
+        Public ReadOnly Property Node As RowNode
             Get
-                If _node Is Nothing Then _node = New Node With {.R = Me}
+                If _node Is Nothing Then _node = New RowNode With {.R = Me}
                 Return _node
             End Get
         End Property
@@ -156,7 +165,7 @@ Namespace C1.Win.C1FlexGrid
                 Return If(Height < 0, Grid.Rows.DefaultSize, Height)
             End Get
             Set(value As Integer)
-                Height = value : Grid.ApplyRow(Me)
+                Height = value : Grid._custom += 1 : Grid.ApplyRow(Me)
             End Set
         End Property
         Public Property Visible As Boolean
@@ -164,6 +173,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _visible
             End Get
             Set(value As Boolean)
+                If Not value Then Grid._custom += 1
                 _visible = value : Grid.ApplyRow(Me)
             End Set
         End Property
@@ -204,7 +214,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _width
             End Get
             Set(value As Integer)
-                _width = value : Grid.Sync()
+                _width = value : Grid.SyncCols()
             End Set
         End Property
         Public ReadOnly Property WidthDisplay As Integer
@@ -217,7 +227,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _visible
             End Get
             Set(value As Boolean)
-                _visible = value : Grid.Sync()
+                _visible = value : Grid.SyncCols()
             End Set
         End Property
         Public Property Caption As String
@@ -227,7 +237,6 @@ Namespace C1.Win.C1FlexGrid
             End Get
             Set(value As String)
                 If Grid.Rows.Fixed > 0 Then Grid.SetData(0, _index, value) Else Name = value
-                Grid.Sync()
             End Set
         End Property
     End Class
@@ -246,7 +255,7 @@ Namespace C1.Win.C1FlexGrid
                 Return _def
             End Get
             Set(value As Integer)
-                _def = value : Grid.Sync()
+                _def = value : Grid._custom += 1 : Grid.SyncRows(True)
             End Set
         End Property
         Public Property Fixed As Integer
@@ -267,7 +276,7 @@ Namespace C1.Win.C1FlexGrid
                 If value < 0 Then value = 0
                 If value < L.Count Then L.RemoveRange(value, L.Count - value)
                 Do While L.Count < value : L.Add(NewRow(L.Count)) : Loop
-                Grid.Sync()
+                Grid.SyncRows(False)
             End Set
         End Property
         Friend Function NewRow(i As Integer) As Row
@@ -279,13 +288,13 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
         Public Function Add() As Row
-            Dim r = NewRow(L.Count) : L.Add(r) : Grid.Sync() : Return r
+            Dim r = NewRow(L.Count) : L.Add(r) : Grid.SyncRows(False) : Return r
         End Function
         Public Function Insert(i As Integer) As Row
-            Dim r = NewRow(i) : L.Insert(i, r) : Renumber() : Grid.Sync() : Return r
+            Dim r = NewRow(i) : L.Insert(i, r) : Renumber() : Grid.SyncRows(True) : Return r
         End Function
         Public Sub Remove(i As Integer)
-            L.RemoveAt(i) : Renumber() : Grid.Sync()
+            L.RemoveAt(i) : Renumber() : Grid.SyncRows(True)
         End Sub
         Friend Sub Renumber()
             For i = 0 To L.Count - 1 : L(i)._index = i : Next
@@ -320,7 +329,7 @@ Namespace C1.Win.C1FlexGrid
                 If value < 0 Then value = 0
                 If value < L.Count Then L.RemoveRange(value, L.Count - value)
                 Do While L.Count < value : L.Add(New Column With {.Grid = Grid, ._index = L.Count}) : Loop
-                Grid.Sync()
+                Grid.SyncCols()
             End Set
         End Property
         Default Public ReadOnly Property Item(i As Integer) As Column
@@ -461,7 +470,16 @@ Namespace C1.Win.C1FlexGrid
         Public Property SubtotalPosition As SubtotalPositionEnum
         Public Property DrawMode As DrawModeEnum
         Public Property ShowErrors As Boolean
+        Private _border As Util.BaseControls.BorderStyleEnum = Util.BaseControls.BorderStyleEnum.Fixed3D
         Public Shadows Property BorderStyle As Util.BaseControls.BorderStyleEnum
+            Get
+                Return _border
+            End Get
+            Set(value As Util.BaseControls.BorderStyleEnum)
+                _border = value
+                MyBase.BorderStyle = If(value = Util.BaseControls.BorderStyleEnum.None, System.Windows.Forms.BorderStyle.None, If(value = Util.BaseControls.BorderStyleEnum.FixedSingle, System.Windows.Forms.BorderStyle.FixedSingle, System.Windows.Forms.BorderStyle.Fixed3D))
+            End Set
+        End Property
 
         Public Sub New()
             _rows.Grid = Me : _cols.Grid = Me : Tree.Grid = Me
@@ -501,14 +519,18 @@ Namespace C1.Win.C1FlexGrid
             End Set
         End Property
 
+        ' Columns and rows of the model are laid onto the DataGridView (skipped while Redraw is False).
         Friend Sub Sync()
+            SyncCols() : SyncRows(True)
+        End Sub
+        Friend Sub SyncCols()
             If Not _redraw OrElse _syncing Then Return
             _syncing = True
             Try
                 Dim bc = MyBase.Columns
                 For c = 0 To _cols.Count - 1
                     Dim col = _cols(c)
-                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col.Style IsNot Nothing AndAlso col.Style.DataType Is GetType(Boolean))
+                    Dim isBool = col.DataType Is GetType(Boolean) OrElse (col._style IsNot Nothing AndAlso col._style.DataType Is GetType(Boolean))
                     Dim mk = c >= bc.Count
                     If Not mk AndAlso (TypeOf bc(c) Is DataGridViewCheckBoxColumn) <> isBool Then bc.RemoveAt(c) : mk = True
                     If mk Then
@@ -517,38 +539,62 @@ Namespace C1.Win.C1FlexGrid
                         bc.Insert(c, nc)
                     End If
                     Dim d = bc(c)
-                    d.HeaderText = If(Hdr = 1, CStr(GetData(0, c)), "")
-                    d.Width = Math.Max(If(col._width < 0, _cols.DefaultSize, col._width), 2)
-                    d.Visible = col._visible AndAlso col._width <> 0
-                    d.ReadOnly = c < _cols.Fixed OrElse Not col.AllowEditing
-                    d.Frozen = False
-                    d.AutoSizeMode = If(ExtendLastCol AndAlso c = _cols.Count - 1, DataGridViewAutoSizeColumnMode.Fill, DataGridViewAutoSizeColumnMode.NotSet)
+                    Dim ht = If(Hdr = 1, CStr(GetData(0, c)), "")
+                    If d.HeaderText <> ht Then d.HeaderText = ht
+                    Dim w = Math.Max(If(col._width < 0, _cols.DefaultSize, col._width), 2)
+                    Dim am = If(ExtendLastCol AndAlso c = _cols.Count - 1, DataGridViewAutoSizeColumnMode.Fill, DataGridViewAutoSizeColumnMode.NotSet)
+                    If d.AutoSizeMode <> am Then d.AutoSizeMode = am
+                    If am <> DataGridViewAutoSizeColumnMode.Fill AndAlso d.Width <> w Then d.Width = w
+                    Dim vis = col._visible AndAlso col._width <> 0
+                    If d.Visible <> vis Then d.Visible = vis
+                    Dim ro = c < _cols.Fixed OrElse Not col.AllowEditing
+                    If d.ReadOnly <> ro Then d.ReadOnly = ro
+                    Dim fz = c < _cols.Fixed + _cols.Frozen
+                    If d.Frozen <> fz Then d.Frozen = fz
                 Next
                 Do While bc.Count > _cols.Count : bc.RemoveAt(bc.Count - 1) : Loop
-                ColumnHeadersVisible = Hdr = 1 AndAlso _cols.Count > 0
-                RowTemplate.Height = Math.Max(_rows.DefaultSize, 2)
+                Dim chv = Hdr = 1 AndAlso _cols.Count > 0
+                If ColumnHeadersVisible <> chv Then ColumnHeadersVisible = chv
+            Finally
+                _syncing = False
+            End Try
+            If MyBase.RowCount <> If(_cols.Count = 0, 0, Math.Max(_rows.Count - Hdr, 0)) Then SyncRows(True)
+            Invalidate()
+        End Sub
+        ' rowsMoved: rows were inserted, removed or sorted, so the per-row heights and visibility are laid again.
+        Friend Sub SyncRows(rowsMoved As Boolean)
+            If Not _redraw OrElse _syncing Then Return
+            If MyBase.ColumnCount <> _cols.Count Then SyncCols() : Return
+            _syncing = True
+            Try
+                If RowTemplate.Height <> Math.Max(_rows.DefaultSize, 2) Then RowTemplate.Height = Math.Max(_rows.DefaultSize, 2)
                 Dim n = If(_cols.Count = 0, 0, Math.Max(_rows.Count - Hdr, 0))
                 If MyBase.RowCount <> n Then
                     If n = 0 Then MyBase.Rows.Clear() Else MyBase.RowCount = n
                 End If
-                For i = 0 To n - 1 : ApplyRow(_rows(i + Hdr)) : Next
+                If rowsMoved AndAlso _custom > 0 Then
+                    For i = 0 To n - 1 : ApplyRow(_rows(i + Hdr)) : Next
+                End If
             Finally
                 _syncing = False
             End Try
             Invalidate()
         End Sub
+        Friend _custom As Integer
 
         Friend Sub ApplyRow(r As Row)
             If Not _redraw Then Return
             Dim d = r._index - Hdr
+            Dim h = If(r.Height < 0, _rows.DefaultSize, r.Height)
+            If d < 0 AndAlso r._index = 0 AndAlso r.Height >= 0 AndAlso ColumnHeadersHeight <> Math.Max(h, 4) Then ColumnHeadersHeight = Math.Max(h, 4)
             If d < 0 OrElse d >= MyBase.RowCount Then Return
             Dim br = MyBase.Rows(d)
-            If br.Visible <> r.Visible Then
-                If Not r.Visible AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
-                br.Visible = r.Visible
+            Dim vis = r.Visible AndAlso h > 0
+            If br.Visible <> vis Then
+                If Not vis AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = d Then CurrentCell = Nothing
+                br.Visible = vis
             End If
-            Dim h = Math.Max(If(r.Height < 0, _rows.DefaultSize, r.Height), 2)
-            If br.Height <> h Then br.Height = h
+            If vis AndAlso br.Height <> Math.Max(h, 2) Then br.Height = Math.Max(h, 2)
         End Sub
 
         Private Function IsFixed(r As Integer, c As Integer) As Boolean
@@ -637,7 +683,11 @@ Namespace C1.Win.C1FlexGrid
             Dim r = _rows.NewRow(index)
             Dim parts = If(item, "").Split(ControlChars.Tab)
             For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = parts(c) : Next
-            _rows.L.Insert(Math.Min(index, _rows.Count), r) : _rows.Renumber() : Sync()
+            If index >= _rows.Count Then
+                _rows.L.Add(r) : SyncRows(False)
+            Else
+                _rows.L.Insert(index, r) : _rows.Renumber() : SyncRows(True)
+            End If
         End Sub
         Public Sub RemoveItem()
             If _rows.Count > _rows.Fixed Then _rows.Remove(_rows.Count - 1)
@@ -811,7 +861,7 @@ Namespace C1.Win.C1FlexGrid
                       End Function
             body.Sort(cmp)
             _rows.L.RemoveRange(_rows.Fixed, body.Count) : _rows.L.AddRange(body) : _rows.Renumber()
-            Sync()
+            SyncRows(True)
         End Sub
         Private Shared Function CompareValues(a As Object, b As Object) As Integer
             Dim sa = If(a Is Nothing, "", a.ToString().Trim()), sb = If(b Is Nothing, "", b.ToString().Trim())
@@ -891,7 +941,27 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnCellValuePushed(e As DataGridViewCellValueEventArgs)
             MyBase.OnCellValuePushed(e)
+            If TypeOf MyBase.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
             SetData(e.RowIndex + Hdr, e.ColumnIndex, e.Value)
+        End Sub
+
+        ' Check boxes are toggled here (by click or space), the same way on every runtime.
+        Private Sub Toggle(d As Integer, c As Integer)
+            If d < 0 OrElse c < 0 OrElse Not TypeOf MyBase.Columns(c) Is DataGridViewCheckBoxColumn OrElse MyBase.ReadOnly OrElse MyBase.Columns(c).ReadOnly Then Return
+            If IsCurrentCellInEditMode Then CancelEdit() : EndEdit()
+            Dim r = d + Hdr, v = GetData(r, c)
+            Dim isOn = v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso v.ToString() <> "" AndAlso v.ToString() <> "0" AndAlso Not v.ToString().Equals("False", StringComparison.OrdinalIgnoreCase)
+            SetData(r, c, Not isOn)
+            InvalidateCell(c, d)
+            RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+        End Sub
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            Toggle(e.RowIndex, e.ColumnIndex)
+        End Sub
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Space AndAlso Not e.Handled AndAlso CurrentCell IsNot Nothing Then Toggle(CurrentCell.RowIndex, CurrentCell.ColumnIndex) : e.Handled = True
         End Sub
 
         ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
@@ -923,11 +993,6 @@ Namespace C1.Win.C1FlexGrid
             RaiseEvent LeaveEdit(Me, a)
         End Sub
 
-        Protected Overrides Sub OnCurrentCellDirtyStateChanged(e As EventArgs)
-            MyBase.OnCurrentCellDirtyStateChanged(e)
-            If IsCurrentCellDirty AndAlso TypeOf CurrentCell Is DataGridViewCheckBoxCell Then CommitEdit(DataGridViewDataErrorContexts.Commit)
-        End Sub
-
         Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
@@ -935,17 +1000,21 @@ Namespace C1.Win.C1FlexGrid
             Dim cs = e.CellStyle
             ApplyStyle(cs, Styles.Normal)
             If IsFixed(r, c) Then ApplyStyle(cs, Styles.Fixed)
+            Dim v = GetData(r, c)
+            If v IsNot Nothing AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso TypeOf v Is IConvertible AndAlso Not TypeOf v Is Date Then cs.Alignment = DataGridViewContentAlignment.MiddleRight
             If c < _cols.Count Then
-                ApplyStyle(cs, _cols(c).Style)
+                ApplyStyle(cs, _cols(c)._style)
                 cs.Alignment = ToAlign(_cols(c).TextAlign, cs.Alignment)
             End If
-            ApplyStyle(cs, _rows(r).Style)
+            ApplyStyle(cs, _rows(r)._style)
             ApplyStyle(cs, GetCellStyle(r, c))
-            If Styles.Focus.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Focus.BackColor
             If Styles.Highlight.BackColor <> Color.Empty Then cs.SelectionBackColor = Styles.Highlight.BackColor
             If Styles.Highlight.ForeColor <> Color.Empty Then cs.SelectionForeColor = Styles.Highlight.ForeColor
-            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not Focused) Then
+            If HighLight = HighLightEnum.Never OrElse (HighLight = HighLightEnum.WithFocus AndAlso Not ContainsFocus) OrElse IsFixed(r, c) Then
                 cs.SelectionBackColor = cs.BackColor : cs.SelectionForeColor = cs.ForeColor
+            End If
+            If Styles.Focus.BackColor <> Color.Empty AndAlso CurrentCell IsNot Nothing AndAlso CurrentCell.RowIndex = e.RowIndex AndAlso CurrentCell.ColumnIndex = c Then
+                cs.SelectionBackColor = Styles.Focus.BackColor : cs.SelectionForeColor = If(Styles.Focus.ForeColor <> Color.Empty, Styles.Focus.ForeColor, cs.ForeColor)
             End If
         End Sub
         Private Shared Sub ApplyStyle(cs As DataGridViewCellStyle, s As CellStyle)
@@ -990,6 +1059,31 @@ Namespace C1.Win.C1FlexGrid
             RaiseEvent RowColChange(Me, EventArgs.Empty)
         End Sub
 
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e) : Invalidate()
+        End Sub
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e) : Invalidate()
+        End Sub
+        ' The grid's colours are those of its cells.
+        Public Shadows Property BackColor As Color
+            Get
+                Return DefaultCellStyle.BackColor
+            End Get
+            Set(value As Color)
+                If value = Color.Transparent Then value = SystemColors.Window
+                DefaultCellStyle.BackColor = value : MyBase.BackColor = value
+            End Set
+        End Property
+        Public Shadows Property ForeColor As Color
+            Get
+                Return DefaultCellStyle.ForeColor
+            End Get
+            Set(value As Color)
+                DefaultCellStyle.ForeColor = value : MyBase.ForeColor = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnSelectionChanged(e As EventArgs)
             MyBase.OnSelectionChanged(e)
             RaiseEvent SelChange(Me, EventArgs.Empty)
@@ -1020,6 +1114,19 @@ Namespace C1.Win.C1FlexGrid
             If e.RowIndex >= 0 AndAlso Tree.Column = e.ColumnIndex AndAlso _rows(e.RowIndex + Hdr).IsNode Then
                 Dim n = _rows(e.RowIndex + Hdr).Node : n.Collapsed = Not n.Collapsed
             End If
+        End Sub
+
+        ' AutoSearch: typed characters move the cursor to the first row whose cell in the current column starts with them.
+        Private _search As String = "", _searchAt As Date
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If e.Handled OrElse AutoSearch = AutoSearchEnum.None OrElse Char.IsControl(e.KeyChar) OrElse IsCurrentCellInEditMode OrElse Col < 0 Then Return
+            If (Date.Now - _searchAt).TotalSeconds > 1 Then _search = ""
+            _search &= e.KeyChar : _searchAt = Date.Now
+            Dim r0 = If(AutoSearch = AutoSearchEnum.FromTop, _rows.Fixed, Math.Max(Row, _rows.Fixed))
+            For r = r0 To _rows.Count - 1
+                If _rows(r).Visible AndAlso GetDataDisplay(r, Col).StartsWith(_search, StringComparison.CurrentCultureIgnoreCase) Then Row = r : e.Handled = True : Exit For
+            Next
         End Sub
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
@@ -1124,6 +1231,7 @@ Namespace C1.Win.C1FlexGrid
             Dim r0 = If(inc, 0, _rows.Fixed), c0 = If(inc, 0, _cols.Fixed)
             Dim w = 0
             For Each line In t : w = Math.Max(w, line.Length) : Next
+            If w = 0 Then Return
             _redraw = False
             _rows.Count = r0 + t.Count : _cols.Count = Math.Max(c0 + w, _cols.Fixed)
             For Each row As Row In _rows.L

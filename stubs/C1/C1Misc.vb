@@ -1,4 +1,4 @@
-' Stand-ins for the smaller ComponentOne pieces: C1Sizer (proportional form layout), C1SuperTooltip (tool tips),
+' Stand-ins for the smaller ComponentOne pieces: C1Sizer (proportional form layout), C1SuperTooltip (tool tips, HTML as plain text),
 ' C1Schedule (a month/week/day agenda whose appointments are kept and exported/imported as XML),
 ' C1Pdf (a page drawn with GDI+ and saved as a PDF file) and C1Zip (zip reading through System.IO.Compression).
 Imports System.ComponentModel
@@ -37,7 +37,7 @@ Namespace C1.Win.C1Sizer
             f.SuspendLayout()
             Walk(f, Sub(c)
                         Dim o As Tuple(Of Rectangle, Single) = Nothing
-                        If Not _orig.TryGetValue(c, o) OrElse c.Dock <> DockStyle.None Then Return
+                        If Not _orig.TryGetValue(c, o) OrElse c.Dock <> DockStyle.None OrElse TypeOf c Is TabPage OrElse TypeOf c Is SplitterPanel Then Return
                         Dim b = o.Item1
                         c.Bounds = New Rectangle(CInt(b.X * sx), CInt(b.Y * sy), CInt(b.Width * sx), CInt(b.Height * sy))
                         Dim fs = CSng(o.Item2 * Math.Min(sx, sy))
@@ -45,10 +45,13 @@ Namespace C1.Win.C1Sizer
                     End Sub)
             f.ResumeLayout()
         End Sub
+        ' Plain containers are entered; composite controls keep their own inner layout.
         Private Shared Sub Walk(p As Control, a As Action(Of Control))
             For Each c As Control In p.Controls
                 a(c)
-                If Not TypeOf c Is UserControl AndAlso Not TypeOf c Is DataGridView Then Walk(c, a)
+                If TypeOf c Is Panel OrElse TypeOf c Is GroupBox OrElse TypeOf c Is TabControl OrElse TypeOf c Is TabPage OrElse TypeOf c Is SplitContainer Then
+                    If Not TypeOf c Is TableLayoutPanel AndAlso Not TypeOf c Is FlowLayoutPanel Then Walk(c, a)
+                End If
             Next
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -91,7 +94,8 @@ Namespace C1.Win.C1SuperTooltip
             container.Add(Me)
         End Sub
         Public Sub SetToolTip(c As Control, text As String)
-            _tip.SetToolTip(c, If(text, "").Replace("<br>", vbCrLf))
+            Dim t = System.Text.RegularExpressions.Regex.Replace(If(text, ""), "<br\s*/?>", vbCrLf, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            _tip.SetToolTip(c, Net.WebUtility.HtmlDecode(System.Text.RegularExpressions.Regex.Replace(t, "<[^>]+>", "")))
         End Sub
         Public Function GetToolTip(c As Control) As String
             Return _tip.GetToolTip(c)

@@ -67,14 +67,14 @@ Namespace Infragistics.Win.UltraWinEditors
         End Property
         Public Shadows Property BorderStyle As UIElementBorderStyle
             Get
-                Return CType(Tag2, UIElementBorderStyle)
+                Return mBorder
             End Get
             Set(value As UIElementBorderStyle)
-                Tag2 = value
+                mBorder = value
                 MyBase.BorderStyle = If(value = UIElementBorderStyle.None, Windows.Forms.BorderStyle.None, Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
-        Private Tag2 As Integer
+        Private mBorder As UIElementBorderStyle
         Public Property Scrollbars As ScrollBars
             Get
                 Return MyBase.ScrollBars
@@ -93,9 +93,12 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraComboEditor
         Inherits ComboBox
         Implements ISupportInitialize
+        Private mInit As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInit = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInit = False
         End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
@@ -129,7 +132,11 @@ Namespace Infragistics.Win.UltraWinEditors
                 Return mItems
             End Get
         End Property
-        Private Sub ItemsChanged(sender As Object, e As EventArgs) Handles mItems.ListChanged
+        Private Sub ItemsChanged(sender As Object, e As ListChangedEventArgs) Handles mItems.ListChanged
+            If e.ListChangedType = ListChangedType.ItemAdded Then
+                MyBase.Items.Insert(e.NewIndex, mItems(e.NewIndex))
+                Return
+            End If
             Dim t = Text
             mSync = True
             MyBase.BeginUpdate()
@@ -155,6 +162,14 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(value As Integer)
                 If value > 0 Then DropDownWidth = value
+            End Set
+        End Property
+        Public Shadows Property MaxDropDownItems As Integer
+            Get
+                Return MyBase.MaxDropDownItems
+            End Get
+            Set(value As Integer)
+                MyBase.MaxDropDownItems = Math.Max(1, Math.Min(100, value))
             End Set
         End Property
         Public ReadOnly Property TextLength As Integer
@@ -195,7 +210,7 @@ Namespace Infragistics.Win.UltraWinEditors
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            If Not mSync Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            If Not mSync AndAlso Not mInit Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
@@ -248,9 +263,12 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class UltraOptionSet
         Inherits Panel
         Implements ISupportInitialize
+        Private mInit As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInit = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInit = False
         End Sub
         Private ReadOnly mApp As AppearanceHolder
         Private WithEvents mItems As New ValueListItemsCollection
@@ -323,7 +341,7 @@ Namespace Infragistics.Win.UltraWinEditors
                     rb.Checked = (CInt(rb.Tag) = value)
                 Next
                 mBuilding = False
-                RaiseEvent ValueChanged(Me, EventArgs.Empty)
+                If Not mInit Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public ReadOnly Property CheckedItem As ValueListItem
@@ -370,7 +388,9 @@ Namespace Infragistics.Win.UltraWinEditors
                 Return MyBase.Value.Date
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then MyBase.Value = CDate(value)
+                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then
+                    MyBase.Value = New Date(Math.Min(MaxDate.Ticks, Math.Max(MinDate.Ticks, CDate(value).Ticks)))
+                End If
             End Set
         End Property
         Public Overrides Property Text As String
@@ -577,7 +597,9 @@ Namespace Infragistics.Win.UltraWinSchedule
                 Return MyBase.Value.Date
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then MyBase.Value = CDate(value)
+                If value IsNot Nothing AndAlso Not IsDBNull(value) AndAlso IsDate(value) Then
+                    MyBase.Value = New Date(Math.Min(MaxDate.Ticks, Math.Max(MinDate.Ticks, CDate(value).Ticks)))
+                End If
             End Set
         End Property
         Public Overrides Property Text As String

@@ -368,6 +368,9 @@ Namespace Infragistics.Win.UltraWinGrid
             mLayout = layout
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As UltraGridBand)
+            If Count > 0 AndAlso MyBase.Item(0).Auto AndAlso Not item.Auto Then
+                RemoveAt(0) : index = Math.Min(index, Count)
+            End If
             item.Layout = mLayout
             MyBase.InsertItem(index, item)
         End Sub
@@ -375,7 +378,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Default Public Overloads ReadOnly Property Item(index As Integer) As UltraGridBand
             Get
                 While Count <= index
-                    Add(New UltraGridBand(If(Count = 0, "", "Band" & Count), Count - 1))
+                    Add(New UltraGridBand(If(Count = 0, "", "Band" & Count), Count - 1) With {.Auto = True})
                 End While
                 Return MyBase.Item(index)
             End Get
@@ -400,7 +403,7 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class UltraGridBand
-        Friend Layout As UltraGridLayout
+        Friend Layout As UltraGridLayout, Auto As Boolean
         Private WithEvents mOverride As New UltraGridOverride
         Public ReadOnly Property Key As String
         Public ReadOnly Property Columns As ColumnsCollection
@@ -635,8 +638,9 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Default Public ReadOnly Property Item(index As Integer) As UltraGridCell
             Get
-                Dim dc = mRow.Grid.Columns(index)
-                Return New UltraGridCell(mRow, mRow.Grid.BandColumn(dc))
+                Dim cols = mRow.Grid.DisplayLayout.Bands(0).Columns
+                If index < cols.Count AndAlso cols(index).Col IsNot Nothing Then Return New UltraGridCell(mRow, cols(index))
+                Return New UltraGridCell(mRow, mRow.Grid.BandColumn(mRow.Grid.Columns(index)))
             End Get
         End Property
         Default Public ReadOnly Property Item(column As UltraGridColumn) As UltraGridCell
@@ -665,16 +669,23 @@ Namespace Infragistics.Win.UltraWinGrid
         End Property
         Public Property Value As Object
             Get
-                Dim v = Cell.Value
+                Dim drv = TryCast(Row.DgvRow.DataBoundItem, DataRowView)
+                Dim v = If(drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(Column.Key), drv(Column.Key), Cell.Value)
                 Return If(v Is Nothing, DBNull.Value, v)
             End Get
             Set(value As Object)
-                Cell.Value = value
+                Dim drv = TryCast(Row.DgvRow.DataBoundItem, DataRowView)
+                If drv IsNot Nothing AndAlso drv.Row.Table.Columns.Contains(Column.Key) Then
+                    drv(Column.Key) = If(value, DBNull.Value)
+                    Row.Grid.InvalidateRow(Row.Index)
+                Else
+                    Cell.Value = value
+                End If
             End Set
         End Property
         Public ReadOnly Property Text As String
             Get
-                Dim v = Cell.Value
+                Dim v = Value
                 If v Is Nothing OrElse IsDBNull(v) Then Return If(Column.NullText, "")
                 Dim fmt = Column.Format
                 If Not String.IsNullOrEmpty(fmt) AndAlso TypeOf v Is IFormattable Then Return DirectCast(v, IFormattable).ToString(fmt, Nothing)
@@ -925,7 +936,14 @@ Namespace Infragistics.Win.UltraWinGrid
                     Next
                     Dim ds = TryCast(value, DataSet)
                     If ds IsNot Nothing AndAlso String.IsNullOrEmpty(DataMember) AndAlso ds.Tables.Count > 0 Then MyBase.DataMember = ds.Tables(0).TableName
+                    If BindingContext Is Nothing Then BindingContext = New BindingContext
                     MyBase.DataSource = value
+                    If value IsNot Nothing Then
+                        Dim band = DisplayLayout.Bands(0)
+                        For Each k In SourceKeys(value)
+                            If band.Columns.Find(k) Is Nothing Then band.Columns.Add(New UltraGridColumn(k))
+                        Next
+                    End If
                     LinkColumns()
                 Finally
                     mBinding = False
@@ -940,6 +958,19 @@ Namespace Infragistics.Win.UltraWinGrid
                 mLastRow = If(CurrentRow Is Nothing, -1, CurrentRow.Index)
             End Set
         End Property
+
+        ''' The column names a data source offers.
+        Private Function SourceKeys(src As Object) As IEnumerable(Of String)
+            Dim ds = TryCast(src, DataSet)
+            If ds IsNot Nothing Then src = If(String.IsNullOrEmpty(DataMember), ds.Tables(0), ds.Tables(DataMember))
+            If TypeOf src Is DataView Then src = DirectCast(src, DataView).Table
+            If TypeOf src Is DataTable Then Return DirectCast(src, DataTable).Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToList()
+            Dim tl = TryCast(src, ITypedList)
+            If tl IsNot Nothing Then Return tl.GetItemProperties(Nothing).Cast(Of PropertyDescriptor)().Select(Function(p) p.Name).ToList()
+            Dim l = TryCast(src, IList)
+            If l IsNot Nothing AndAlso l.Count > 0 AndAlso l(0) IsNot Nothing Then Return TypeDescriptor.GetProperties(l(0)).Cast(Of PropertyDescriptor)().Select(Function(p) p.Name).ToList()
+            Return New String() {}
+        End Function
 
         Private Sub LinkColumns()
             For Each dc As DataGridViewColumn In Columns
@@ -960,7 +991,8 @@ Namespace Infragistics.Win.UltraWinGrid
             mApplying = True
             Try
                 Dim ov = DisplayLayout.Override
-                Dim bo = DisplayLayout.Bands(0).Override
+                Dim hasBand = DisplayLayout.Bands.Count > 0
+                Dim bo = If(hasBand, DisplayLayout.Bands(0).Override, New UltraGridOverride)
                 Dim upd = If(bo.AllowUpdate <> 0, bo.AllowUpdate, ov.AllowUpdate)
                 Dim del = If(bo.AllowDelete <> 0, bo.AllowDelete, ov.AllowDelete)
                 Dim add = If(bo.AllowAddNew <> 0, bo.AllowAddNew, ov.AllowAddNew)
@@ -985,7 +1017,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 If ca IsNot Nothing Then ca.ApplyTo(DefaultCellStyle, Nothing)
                 If DisplayLayout.Appearance IsNot Nothing AndAlso Not DisplayLayout.Appearance.BackColor.IsEmpty Then BackgroundColor = DisplayLayout.Appearance.BackColor
                 Dim sortable = ov.HeaderClickAction <> HeaderClickAction.Default OrElse bo.HeaderClickAction <> HeaderClickAction.Default
-                For Each c In DisplayLayout.Bands(0).Columns
+                For Each c In If(hasBand, DisplayLayout.Bands(0).Columns, New ColumnsCollection(Nothing))
                     If c.Col Is Nothing Then Continue For
                     c.Col.SortMode = If(sortable, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
                     c.Apply()
@@ -1021,6 +1053,14 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If mBinding Then Return
+            For i = e.RowIndex To Math.Min(e.RowIndex + e.RowCount, Rows.Count) - 1
+                RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(Rows(i), False))
+            Next
+        End Sub
+
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
             MyBase.OnCurrentCellChanged(e)
             Dim r = If(CurrentRow Is Nothing, -1, CurrentRow.Index)
@@ -1039,9 +1079,11 @@ Namespace Infragistics.Win.UltraWinGrid
             If a IsNot Nothing Then a.ApplyTo(e.CellStyle, Nothing)
         End Sub
 
+        ''' KeyDown is raised here so that Enter reaches the form's handler without moving to the next row.
+        Public Shadows Event KeyDown As KeyEventHandler
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
-            If e.KeyCode = Keys.Enter Then e.Handled = True
-            MyBase.OnKeyDown(e)
+            RaiseEvent KeyDown(Me, e)
+            If e.KeyCode <> Keys.Enter AndAlso Not e.Handled Then MyBase.OnKeyDown(e)
         End Sub
 
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
@@ -1074,7 +1116,7 @@ Namespace Infragistics.Win.UltraWinGrid
             mDownRow = -1
         End Sub
 
-        ''' Shows the rows in a print preview.
+        ''' Shows the rows as printed pages in a preview window, which can send them to a printer.
         Public Sub PrintPreview()
             PrintPreview(DisplayLayout, Nothing)
         End Sub
@@ -1086,36 +1128,60 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim info = args.DefaultLogicalPageLayoutInfo
             Dim nextRow = 0
             AddHandler doc.BeginPrint, Sub() nextRow = 0
-            AddHandler doc.PrintPage, Sub(s, pe)
-                                          Dim g = pe.Graphics, b = pe.MarginBounds, y = b.Top
-                                          Dim cols = VisibleColumns()
-                                          Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
-                                          Dim sc = Math.Min(1.0F, b.Width / CSng(total))
-                                          Dim lh = CInt(Font.GetHeight(g)) + 4
-                                          If Not String.IsNullOrEmpty(info.PageHeader) Then g.DrawString(info.PageHeader, Font, Brushes.Black, b.Left, y) : y += lh * 2
-                                          Dim x = b.Left
-                                          For Each c In cols
-                                              g.DrawString(c.HeaderText, Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
-                                              x += CInt(c.Width * sc)
-                                          Next
-                                          y += lh
-                                          g.DrawLine(Pens.Black, b.Left, y, b.Right, y)
-                                          While nextRow < Rows.Count AndAlso y + lh < b.Bottom
-                                              x = b.Left
-                                              For Each c In cols
-                                                  Dim cell = MyBase.Rows(nextRow).Cells(c.Index)
-                                                  g.DrawString(Convert.ToString(cell.FormattedValue), Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
-                                                  x += CInt(c.Width * sc)
-                                              Next
-                                              y += lh : nextRow += 1
-                                          End While
-                                          If Not String.IsNullOrEmpty(info.PageFooter) Then g.DrawString(info.PageFooter, Font, Brushes.Black, b.Left, b.Bottom)
-                                          pe.HasMorePages = nextRow < Rows.Count
-                                      End Sub
-            Using dlg As New PrintPreviewDialog With {.Document = doc}
+            AddHandler doc.PrintPage, Sub(s, pe) pe.HasMorePages = PrintRows(pe.Graphics, pe.MarginBounds, info, nextRow)
+            Using dlg As New Form With {.Text = If(doc.DocumentName, Text), .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterParent}
+                Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+                Dim bar As New ToolStrip
+                bar.Items.Add("Imprimir", Nothing, Sub()
+                                                       Try
+                                                           doc.Print()
+                                                       Catch ex As Exception
+                                                           MessageBox.Show(ex.Message, dlg.Text)
+                                                       End Try
+                                                   End Sub)
+                bar.Items.Add("Fechar", Nothing, Sub() dlg.Close())
+                Dim more = True
+                nextRow = 0
+                While more
+                    Dim bmp As New Bitmap(827, 1169)
+                    Using gr = Graphics.FromImage(bmp)
+                        gr.Clear(Color.White)
+                        more = PrintRows(gr, New Rectangle(60, 60, 707, 1049), info, nextRow)
+                    End Using
+                    pages.Controls.Add(New PictureBox With {.Image = bmp, .Size = bmp.Size, .Margin = New Padding(10)})
+                End While
+                dlg.Controls.Add(pages)
+                dlg.Controls.Add(bar)
                 dlg.ShowDialog(FindForm())
             End Using
         End Sub
+
+        ''' Draws a page of the visible columns from row nextRow on; True when rows are left for another page.
+        Private Function PrintRows(g As Graphics, b As Rectangle, info As LogicalPageLayoutInfo, ByRef nextRow As Integer) As Boolean
+            Dim cols = VisibleColumns()
+            Dim sc = Math.Min(1.0F, b.Width / CSng(Math.Max(1, cols.Sum(Function(c) c.Width))))
+            Dim lh = CInt(Font.GetHeight(g)) + 4, y = b.Top, x = b.Left
+            If Not String.IsNullOrEmpty(info.PageHeader) Then g.DrawString(info.PageHeader, Font, Brushes.Black, b.Left, y) : y += lh * 2
+            For Each c In cols
+                g.DrawString(c.HeaderText, Font, Brushes.Black, New RectangleF(x, y, c.Width * sc, lh))
+                x += CInt(c.Width * sc)
+            Next
+            y += lh
+            g.DrawLine(Pens.Black, b.Left, y, b.Right, y)
+            Dim first = nextRow
+            While nextRow < Rows.Count AndAlso (y + lh < b.Bottom OrElse nextRow = first)
+                x = b.Left
+                For Each c In cols
+                    Dim cell = MyBase.Rows(nextRow).Cells(c.Index)
+                    Dim al = If(c.DefaultCellStyle.Alignment.ToString().EndsWith("Right"), StringAlignment.Far, StringAlignment.Near)
+                    g.DrawString(Convert.ToString(cell.FormattedValue), Font, Brushes.Black, New RectangleF(x, y, c.Width * sc - 4, lh), New StringFormat With {.Alignment = al})
+                    x += CInt(c.Width * sc)
+                Next
+                y += lh : nextRow += 1
+            End While
+            If Not String.IsNullOrEmpty(info.PageFooter) Then g.DrawString(info.PageFooter, Font, Brushes.Black, b.Left, b.Bottom)
+            Return nextRow < Rows.Count
+        End Function
     End Class
 
 End Namespace

@@ -408,13 +408,24 @@ Namespace PureComponents.EntrySet.Controls
     Public Class DatePicker
         Inherits DateTimePicker
         Implements ISupportInitialize
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         Public Property Description As String
         Public Property LeftMark As New Mark
         Public Property RightMark As New Mark
-        Public Property [ReadOnly] As Boolean
         Public Property ScreenTip As ScreenTip
         Public Property StickyLabel As StickyLabel
         Public Property Style As DatePickerStyle
+        ' A read-only picker keeps its date: the user cannot open or change it.
+        Public Property [ReadOnly] As Boolean
+            Get
+                Return Not Enabled
+            End Get
+            Set(value As Boolean)
+                Enabled = Not value
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -464,6 +475,9 @@ Namespace PureComponents.EntrySet.Controls
     Public Class SystemProgressBar
         Inherits ProgressBar
         Implements ISupportInitialize
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -635,7 +649,7 @@ Namespace PureComponents.Navigator
             End Get
             Set(value As String)
                 m_text = If(value, "")
-                If Group?.Navigator IsNot Nothing Then Group.Navigator.Rebuild()
+                Group?.Navigator?.RefreshNodes()
             End Set
         End Property
         Public ReadOnly Property Index As Integer
@@ -662,11 +676,11 @@ Namespace PureComponents.Navigator
         Protected Overrides Sub InsertItem(index As Integer, item As Node)
             item.Group = m_group
             MyBase.InsertItem(index, item)
-            m_group.Navigator?.Rebuild()
+            m_group.Navigator?.RefreshNodes()
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
             MyBase.RemoveItem(index)
-            m_group.Navigator?.Rebuild()
+            m_group.Navigator?.RefreshNodes()
         End Sub
     End Class
 
@@ -687,7 +701,7 @@ Namespace PureComponents.Navigator
             End Get
             Set(value As String)
                 m_text = If(value, "")
-                Navigator?.Rebuild()
+                Navigator?.GroupTextChanged(Me)
             End Set
         End Property
         ' Expands this group in its navigator (raises AfterGroupExpand when it was not the open group).
@@ -725,8 +739,16 @@ Namespace PureComponents.Navigator
         Private m_open As Group
         Private ReadOnly m_list As New ListBox With {.IntegralHeight = False, .BorderStyle = System.Windows.Forms.BorderStyle.None}
         Private ReadOnly m_buttons As New List(Of System.Windows.Forms.Button)
+        Private m_style As NavigatorStyle
         Public ReadOnly Property Groups As GroupCollection
         Public Property Style As NavigatorStyle
+            Get
+                Return m_style
+            End Get
+            Set(value As NavigatorStyle)
+                m_style = value : Rebuild()
+            End Set
+        End Property
         Public Property Theme As NavigatorTheme
         Public Event AfterGroupExpand(ByVal oGroup As Group)
         Public Event NodeMouseClick(ByVal e As EventArgs, ByVal oNode As Node)
@@ -739,11 +761,6 @@ Namespace PureComponents.Navigator
                                               If i >= 0 Then RaiseEvent NodeMouseClick(EventArgs.Empty, CType(m_list.Items(i), Node))
                                           End Sub
         End Sub
-        Public ReadOnly Property OpenGroup As Group
-            Get
-                Return m_open
-            End Get
-        End Property
         Friend Sub Expand(g As Group)
             If g Is m_open OrElse Not Groups.Contains(g) Then Return
             m_open = g
@@ -766,16 +783,19 @@ Namespace PureComponents.Navigator
                 m_buttons.Add(b)
                 Controls.Add(b)
             Next
+            If gs?.TreeStyle?.NodeStyle?.Font IsNot Nothing Then m_list.Font = gs.TreeStyle.NodeStyle.Font
+            RefreshNodes()
+            PerformLayout()
+        End Sub
+        Friend Sub GroupTextChanged(g As Group)
+            Dim i = Groups.IndexOf(g)
+            If i >= 0 AndAlso i < m_buttons.Count Then m_buttons(i).Text = g.Text
+        End Sub
+        Friend Sub RefreshNodes()
             m_list.BeginUpdate()
             m_list.Items.Clear()
-            If m_open IsNot Nothing Then
-                If gs?.TreeStyle?.NodeStyle?.Font IsNot Nothing Then m_list.Font = gs.TreeStyle.NodeStyle.Font
-                For Each n In m_open.Nodes
-                    m_list.Items.Add(n)
-                Next
-            End If
+            If m_open IsNot Nothing Then m_list.Items.AddRange(m_open.Nodes.ToArray())
             m_list.EndUpdate()
-            PerformLayout()
         End Sub
         Protected Overrides Sub OnLayout(e As LayoutEventArgs)
             MyBase.OnLayout(e)
