@@ -19,6 +19,7 @@ Public Class SalesDocumentTests
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
         Login.btnEntrar.PerformClick()
         Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), Seen())
+        AddHandler Application.ThreadException, Sub(o, ev) Dialogs.Seen.Add("EXC " & ev.Exception.ToString())
         Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "CLIENTE TESTE", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A")
         Put(Lasernet1.fPCFPRO, "P_PRODUCT", "PROD1", "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10")
     End Sub
@@ -158,6 +159,36 @@ Public Class SalesDocumentTests
         Dim o = Rows(Lasernet1.fPCFICL, "#I_ENTREGUE", "I_STATUS", "I_DOC").Single()
         Assert.Equal({"5", "C", "ZZ000001"}, o.Values.ToArray())
         Assert.Equal("61,5", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+    End Sub
+
+    ' Série de Documentos (PCF129): From/To, format 1, Imprime: the series' headers and lines go to the
+    ' report's tables (F0000FCT/F0000MOV), the report opens, and each document counts one more print.
+    <Fact>
+    Public Sub Series_of_invoices_printed()
+        File.WriteAllText(Lasernet1.mPath8 & "CR_PCF170.rpt", "Table=F0000FCT" & vbLf & "Subreport=SubReport1|F0000MOV" & vbLf)
+        For Each n In {"FAT00001", "FAT00002"}
+            Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", n, "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
+                "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "12,3")
+            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", n, "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23")
+        Next
+        Dim report = ""
+        Route(GetType(PCF129_Imprime_Serie_Faturas), CType(Sub(f)
+                                                               Dim w = DirectCast(f, PCF129_Imprime_Serie_Faturas)
+                                                               w.sFrom.Text = "FAT00001" : w.sTo.Text = "FAT00002" : w.sCopias.Text = "1" : w.rbFormat1.Checked = True
+                                                               w.btnPrint.PerformClick()
+                                                               w.btnCancel.PerformClick()
+                                                           End Sub, Action(Of Form)),
+              GetType(CRPrint), CType(Sub(f)
+                                          report = Lasernet1.mReport
+                                          f.Close()
+                                      End Sub, Action(Of Form)))
+        ' The list's menu item (Imprime > Série de Documentos) is disabled in its designer and nothing enables it.
+        Assert.False(DirectCast(Lasernet1.F180, PCF180_Lista).mxPrintSerie.Enabled)
+        Call New PCF129_Imprime_Serie_Faturas().ShowDialog()
+        Assert.True(report.EndsWith("CR_PCF170.rpt"), "report " & report & ": " & Seen())
+        Assert.Equal({"FAT00001", "FAT00002"}, Rows(Lasernet1.mTempFolder & "F0000FCT", "F_NUMBER").Select(Function(r) r("F_NUMBER")).ToArray())
+        Assert.Equal(2, Rows(Lasernet1.mTempFolder & "F0000MOV", "A_NUMBER").Count)
+        Assert.Equal({"1", "1"}, Rows(Lasernet1.fPCFFCT, "#F_PRINT").Select(Function(r) r("#F_PRINT")).ToArray())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
