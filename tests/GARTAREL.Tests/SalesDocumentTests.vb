@@ -65,12 +65,12 @@ Public Class SalesDocumentTests
         Return r
     End Function
 
-    ' Answers the next dialogs by their form type (others are closed, as with their X button).
+    ' Answers the next dialogs by their form type or caption (others are closed, as with their X button).
     Private Shared Sub Route(ParamArray pairs() As Object)
         For n = 1 To 15
             Dialogs.Answer(Sub(f)
                                For k = 0 To pairs.Length - 1 Step 2
-                                   If f.GetType() Is pairs(k) Then
+                                   If f.GetType() Is pairs(k) OrElse f.Text.Equals(pairs(k)) Then
                                        Try
                                            DirectCast(pairs(k + 1), Action(Of Form))(f)
                                        Catch ex As Exception
@@ -159,6 +159,42 @@ Public Class SalesDocumentTests
         Dim o = Rows(Lasernet1.fPCFICL, "#I_ENTREGUE", "I_STATUS", "I_DOC").Single()
         Assert.Equal({"5", "C", "ZZ000001"}, o.Values.ToArray())
         Assert.Equal("61,5", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+    End Sub
+
+    ' The MsgBox of Mono (its form type is its own), answered Yes.
+    Private Shared Sub Yes(f As Form)
+        Dialogs.Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
+    End Sub
+
+    ' Lines (PCF120) of an open invoice: M + Enter on the first line > PCF124, quantity 3, Salva; E + Enter on the
+    ' second > Elimina? Yes: one line is left with its new quantity and the totals follow.
+    <Fact>
+    Public Sub Lines_modified_and_deleted()
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
+            "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
+        For Each n In {"002", "003"}
+            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", n, "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DOC_TP", "F",
+                "A_STOCK_TP", "N", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
+        Next
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        f180.mxSeqNum.PerformClick()
+        g.Row = 1
+        Route(GetType(PCF120), CType(Sub(f)
+                                         Dim w = DirectCast(f, PCF120)
+                                         w.Grid1.Row = 1 : Key(w.Grid1, "M"c) : Key(w.Grid1, ChrW(13)) : Reenable(w)
+                                         w.Grid1.Row = 2 : Key(w.Grid1, "E"c) : Key(w.Grid1, ChrW(13)) : Reenable(w)
+                                         w.btnReturn.PerformClick()
+                                     End Sub, Action(Of Form)),
+              GetType(PCF124_Modify), CType(Sub(f)
+                                                DirectCast(f, PCF124_Modify).sQuant.Text = "3"
+                                                DirectCast(f, PCF124_Modify).btnSave.PerformClick()
+                                            End Sub, Action(Of Form)),
+              "Elimina", CType(AddressOf Yes, Action(Of Form)))
+        f180.mxDetails.PerformClick()
+        Key(g, ChrW(13))
+        Assert.Equal({"002 3"}, Rows(Lasernet1.fPCFMOV, "A_LINHA", "#A_QUANT").Select(Function(r) r("A_LINHA") & " " & r("#A_QUANT")).ToArray())
+        Assert.Equal("36,9", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
     End Sub
 
     ' Série de Documentos (PCF129): From/To, format 1, Imprime: the series' headers and lines go to the
