@@ -100,6 +100,7 @@ Public Class SalesDocumentTests
     <Theory>
     <InlineData("Fatura", "F")>
     <InlineData("Guia de Remessa", "G")>
+    <InlineData("Nota de Crédito", "C")>
     Public Sub New_document_with_a_line(item As String, type As String)
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
         Route(GetType(PCF111), CType(Sub(f)
