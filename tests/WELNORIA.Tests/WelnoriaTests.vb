@@ -344,6 +344,36 @@ Public Class WelnoriaTests
         Assert.True(File.Exists(mTempFolder & "Pcf258.xlsx"))
     End Sub
 
+    <Fact>
+    Public Sub Hub_supplier_price_list_from_Excel()
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_REF_GEN", "GEN-P1", "P_VEN1E", 1.0)
+        Dim xlsx = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "Tabela.xlsx")
+        Dim wb As New NPOI.XSSF.UserModel.XSSFWorkbook, sh = wb.CreateSheet("Folha1")
+        For r = 0 To 1
+            Dim row = sh.CreateRow(r)
+            row.CreateCell(0).SetCellValue(If(r = 0, "Ref", "GEN-P1")) : row.CreateCell(1).SetCellValue(If(r = 0, "Produto", "P1"))
+            If r = 0 Then row.CreateCell(2).SetCellValue("Preco") Else row.CreateCell(2).SetCellValue(3.25)
+            row.CreateCell(3).SetCellValue(If(r = 0, "Nome", "Parafuso Inox"))
+        Next
+        Using fs = File.Create(xlsx)
+            wb.Write(fs)
+        End Using
+        Answer(Of PCFACP_Actualiza_Produtos_Excel)(Sub(f)
+                                                        ' the file dialog: the file name typed, then Open; products found by their generic reference
+                                                        Dialogs.Answer(Sub(d)
+                                                                           Dialogs.Find(Of ComboBox)(d, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = xlsx
+                                                                           Dialogs.Find(Of Button)(d, Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                                       End Sub)
+                                                        f.btnFileDialog.PerformClick()
+                                                        f.RefGen.Checked = True
+                                                        Dialogs.Press("Yes")
+                                                        f.btnActualiza.PerformClick()
+                                                    End Sub)
+        Hub().miImportaExcel.PerformClick()
+        Assert.Equal(3.25, Val(Field(fPCFPRO, "P_VEN1E")))
+        Assert.Equal("Parafuso Inox", Field(fPCFPRO, "P_NAME"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Timer1.Enabled = False
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Login).ToList()
