@@ -221,6 +221,7 @@ Partial Public Class PCFIVL_Lista
         ' Set last so that SizeChanged events raised while loading, including the maximize above,
         ' do not read the file before fPCFINV and its indexes are ready.
         mLoaded = True
+        Grid1_SizeChanged(Grid1, EventArgs.Empty) ' Mono sizes the maximised grid before mLoaded: count the rows now
 
     End Sub
 

@@ -167,11 +167,7 @@ Public Class WelnoriaTests
     Private Function Inventory() As PCFIVL_Lista
         Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_STK_INI", 5.0, "P_EPMC", 2.5)
         Add(fPCFPRO, "P_PRODUCT", "P2", "P_NAME", "Porca", "P_STK_INI", 0.0, "P_EPMC", 1.0)
-        Dim inv = Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
-        ' the list counts its rows and fills its grid when the grid is resized after loading: the user resizes it
-        inv.WindowState = FormWindowState.Normal : inv.Size = New Drawing.Size(1000, 700)
-        Assert.True(Until(Function() NumRows > 0))
-        Return inv
+        Return Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
     End Function
 
     <Fact>
