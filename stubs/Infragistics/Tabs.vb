@@ -101,6 +101,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 Items.Add(t)
             Next
             mOwner.ShowPages()
+            mOwner.SelectedTab = Me.FirstOrDefault(Function(x) x.Visible)
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As UltraTab)
             item.Owner = mOwner
