@@ -282,12 +282,14 @@ Partial Public Class PCF280_Lista
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Heavy
             Grid1.Styles.Focus.BackColor = Color.DarkSeaGreen
             mFunction = "Print Doc"
+            mGridActive = True
 
         ElseIf e.KeyChar = "E" Or e.KeyChar = "e" Then
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Heavy
             Grid1.Styles.Focus.BackColor = Color.DarkSeaGreen
             mFunction = "Delete"
+            mGridActive = True
 
         ElseIf e.KeyChar = "T" Or e.KeyChar = "t" Then
             Dim f As New PCF281_Total_Compras()
@@ -313,7 +315,7 @@ Partial Public Class PCF280_Lista
     ''' A right-click cancels an active selection with the same reset as Escape; other buttons, or
     ''' an inactive grid, leave the state unchanged.
     ''' </summary>
-    Private Sub Grid1_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub Grid1_MouseUp(sender As Object, e As MouseEventArgs) Handles Grid1.MouseUp
         If mGridActive = True And e.Button = MouseButtons.Right Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None

@@ -307,8 +307,8 @@ Partial Public Class PCF280_Lista
     ''' PCF211_Novo_Documento. mPointer1 is cleared so the dialog does not receive the last selected
     ''' row's pointer.
     ''' </summary>
-    Private Sub FaturaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaturaToolStripMenuItem1.Click
-
+    Private Sub FaturaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaturaToolStripMenuItem1.Click, FaturaToolStripMenuItem.Click
+        mFunction = "AddInv"
         mDocTp = "F"
         mStockTp = "S"
         mPointer1 = 0
@@ -317,7 +317,8 @@ Partial Public Class PCF280_Lista
         Call Show_Data()
     End Sub
 
-    Private Sub GuiaDeRemessaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeRemessaToolStripMenuItem1.Click
+    Private Sub GuiaDeRemessaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeRemessaToolStripMenuItem1.Click, GuiaDeRemessaToolStripMenuItem.Click
+        mFunction = "AddGr"
 
         mDocTp = "G"
         mStockTp = "S"
@@ -327,7 +328,8 @@ Partial Public Class PCF280_Lista
         Call Show_Data()
     End Sub
 
-    Private Sub DevoluçãoDeMaterialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DevoluçãoDeMaterialToolStripMenuItem.Click
+    Private Sub DevoluçãoDeMaterialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DevoluçãoDeMaterialToolStripMenuItem.Click, NotaDeCréditoToolStripMenuItem.Click
+        mFunction = "AddNCDev"
 
         mDocTp = "C"
         mStockTp = "S"
@@ -342,6 +344,7 @@ Partial Public Class PCF280_Lista
     ''' Same document type as returns ("C"), but with stock flag "N".
     ''' </summary>
     Private Sub AcertoDePreçosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcertoDePreçosToolStripMenuItem.Click
+        mFunction = "AddNCAcerto"
 
         mDocTp = "C"
         mStockTp = "N"
@@ -351,7 +354,7 @@ Partial Public Class PCF280_Lista
         Call Show_Data()
     End Sub
 
-    Private Sub NotaDeDébitoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotaDeDébitoToolStripMenuItem1.Click
+    Private Sub NotaDeDébitoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotaDeDébitoToolStripMenuItem1.Click, NotaDeDébitoToolStripMenuItem.Click
 
         mDocTp = "D"
         mStockTp = "S"
@@ -364,7 +367,7 @@ Partial Public Class PCF280_Lista
     ''' <summary>
     ''' Same type as the delivery note ("G"), but with stock flag "N".
     ''' </summary>
-    Private Sub PedidoDeDevolToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PedidoDeDevolToolStripMenuItem.Click
+    Private Sub PedidoDeDevolToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PedidoDeDevolToolStripMenuItem.Click, PedidoDeDevoluçãoDeMaterialToolStripMenuItem.Click
 
         mDocTp = "G"
         mStockTp = "N"
@@ -378,7 +381,8 @@ Partial Public Class PCF280_Lista
     ''' <summary>
     ''' Sets exactly the same values as GuiaDeRemessaToolStripMenuItem1_Click.
     ''' </summary>
-    Private Sub GuiaDeEntradaDeMaterialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeEntradaDeMaterialToolStripMenuItem.Click
+    Private Sub GuiaDeEntradaDeMaterialToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuiaDeEntradaDeMaterialToolStripMenuItem.Click, GuiaDeEntregaDeMaterialToolStripMenuItem.Click
+        mFunction = "AddGr"
 
         mDocTp = "G"
         mStockTp = "S"
@@ -473,7 +477,7 @@ Partial Public Class PCF280_Lista
     ''' The filter is reset to All before searching, so the search is not limited to the type shown
     ''' in the navigator.
     ''' </summary>
-    Private Sub NúmeroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NúmeroToolStripMenuItem.Click
+    Private Sub NúmeroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NúmeroToolStripMenuItem.Click, miFindEnc2.Click
         mFindInd = "Num"
         mForFiltro = "All"
         Dim Dialog As New PCFL84_Pesquisa
@@ -481,7 +485,7 @@ Partial Public Class PCF280_Lista
         Call Show_Data()
     End Sub
 
-    Private Sub FornecedorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FornecedorToolStripMenuItem.Click
+    Private Sub FornecedorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FornecedorToolStripMenuItem.Click, miFindCli2.Click
         mFindInd = "For"
         mForFiltro = "All"
         Dim Dialog As New PCFL85_Pesquisa_Cliente
@@ -490,7 +494,7 @@ Partial Public Class PCF280_Lista
     End Sub
 
 
-    Private Sub DataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataToolStripMenuItem.Click
+    Private Sub DataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataToolStripMenuItem.Click, miFindDate2.Click
         mFindInd = "Date"
         mForFiltro = "All"
         Dim Dialog As New PCFL84_Pesquisa

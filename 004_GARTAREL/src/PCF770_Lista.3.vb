@@ -336,7 +336,7 @@ Partial Public Class PCF770_Lista
 
     End Sub
 
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         ' A right-click while a function is armed cancels it, the same as Esc.
         If mGridActive And e.Button = Windows.Forms.MouseButtons.Right Then
             mGridActive = False

@@ -280,7 +280,7 @@ Partial Public Class PCF780_Lista
     End Sub
 
 
-    Private Sub Grid1_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub Grid1_MouseUp(sender As Object, e As MouseEventArgs) Handles Grid1.MouseUp
         ' A right-click disarms only when a mode is armed; otherwise it leaves the grid as it is.
         If mGridActive And e.Button = MouseButtons.Right Then
             mGridActive = False

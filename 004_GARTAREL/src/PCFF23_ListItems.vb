@@ -241,7 +241,7 @@ Public Class PCFF23_ListItems
             Grid1.Refresh()
             ' Order totals are recalculated after every reload, so changes from the add, modify
             ' and delete screens are counted.
-            Dranovik1.xCalcEncCli(mNumber)
+            Dranovik1.xCalcEncFor(mNumber)
             mLoadingGrid = False
             If Grid1.Rows.Count > 1 Then
                 Grid1.SelectionMode = C1.Win.C1FlexGrid.SelectionModeEnum.Row
@@ -513,11 +513,11 @@ Public Class PCFF23_ListItems
                 ' recalculated before the grid reloads.
                 If MsgBox("Tem a certeza?", 4, "Elimina") = MsgBoxResult.Yes Then
                     XUSE(fPCFEIT, "RW")                            'fPCFEIT
-                    sx_Go(mIclRec)                                          'fPCFEIT
+                    sx_Go(mEncRec)                                          'fPCFEIT
                     mNumber = sx_GetString("I_NUMBER")                      'fPCFEIT
                     sx_Delete()                                            'fPCFEIT
                     sx_Close()
-                    Dranovik1.xCalcEncCli(mNumber)
+                    Dranovik1.xCalcEncFor(mNumber)
                     Get_PCFEIT_Items()
                 End If
             End If
@@ -526,7 +526,7 @@ Public Class PCFF23_ListItems
 
             If mFunction = "Memoriza Produto" Then
                 XUSE(fPCFEIT, "SHARE")                            'fPCFEIT
-                sx_Go(mIclRec)                                          'fPCFEIT
+                sx_Go(mEncRec)                                          'fPCFEIT
                 Dim mCodArt As String
                 mCodArt = sx_GetString("I_PRODUCT")                      'fPCFEIT
                 sx_Close()

@@ -233,7 +233,7 @@ Public Class PCFF25_ModItem
         ' line.
         mEncRec = ApolloAPI.sx_RecNo : Call ApolloAPI.sx_Close()
         Call xGetItem(mEncRec)
-        Call xCalcEncCli(mNumber)
+        Call xCalcEncFor(mNumber)
     End Sub
 
     Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
@@ -250,7 +250,7 @@ Public Class PCFF25_ModItem
         End If
         mEncRec = ApolloAPI.sx_RecNo : Call ApolloAPI.sx_Close()
         Call xGetItem(mEncRec)
-        Call xCalcEncCli(mNumber)
+        Call xCalcEncFor(mNumber)
     End Sub
 
     Function xProtect() As Object

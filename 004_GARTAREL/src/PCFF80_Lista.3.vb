@@ -372,7 +372,7 @@ Partial Public Class PCFF80_Lista
     ''' <summary>
     ''' A right-click while a mode is armed cancels it, the same way Escape does.
     ''' </summary>
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         If mGridActive = True And e.Button = MouseButtons.Right Then
             mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None

@@ -152,7 +152,7 @@ Partial Public Class PCFFOR
         rc = CodeBase.code4initUndo(cb)
         mAfterScroll = True
     End Sub
-    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub VScroll1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VScroll1.MouseUp
         Show_Data()
     End Sub
     ''' <summary>

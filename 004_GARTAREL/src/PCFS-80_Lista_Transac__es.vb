@@ -427,7 +427,7 @@ Partial Public Class PCFS80_Lista_Transacções
     End Sub
 
 
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         ' A right click on an active grid switches it off and clears its focus and highlight
         ' marks.
         If Dranovik1.mGridActive = True And e.Button = System.Windows.Forms.MouseButtons.Right Then
