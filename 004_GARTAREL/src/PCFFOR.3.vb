@@ -159,31 +159,31 @@ Partial Public Class PCFFOR
     ''' Menu items do not run an action at once. They store it in mFunction, set mGridActive and
     ''' mark the grid in green until a row is double-clicked.
     ''' </summary>
-    Private Sub miArquivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miArquivo.Click
+    Private Sub miArquivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miArquivo.Click, ArquivoElectrónicoToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Docs" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miSeqFor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqFor.Click
+    Private Sub miSeqFor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqFor.Click, CódigoDeFornecedorToolStripMenuItem1.Click
         ' The start record is reset to 0, so the reload begins at the top of the new order rather
         ' than at a record from the old one.
         Dranovik1.mSeq = 1
         Dranovik1.mPointerP1 = 0
         Show_Data()
     End Sub
-    Private Sub miSeqNome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqNome.Click
+    Private Sub miSeqNome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqNome.Click, NomeToolStripMenuItem1.Click
         Dranovik1.mSeq = 2
         Dranovik1.mPointerP1 = 0
         Show_Data()
     End Sub
-    Private Sub miStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miStatus.Click
+    Private Sub miStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miStatus.Click, SituaçãoContaCorrenteToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Account" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miActivities_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miActivities.Click
+    Private Sub miActivities_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miActivities.Click, ActividadesCRMToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
@@ -195,27 +195,27 @@ Partial Public Class PCFFOR
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Address" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miMem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miMem.Click
+    Private Sub miMem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miMem.Click, MemorizaCódigoToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Memorize" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miFindCod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindCod.Click
+    Private Sub miFindCod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindCod.Click, CódigoDeFornecedorToolStripMenuItem.Click
         ' mFindInd tells the search dialog which field to search, and xPesquisa reloads the grid
         ' after it closes.
         Dranovik1.mFindInd = "Cod"
         xPesquisa()
     End Sub
-    Private Sub miFindName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindName.Click
+    Private Sub miFindName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindName.Click, NomeToolStripMenuItem.Click
         Dranovik1.mFindInd = "Nom"
         xPesquisa()
     End Sub
-    Private Sub miFindContrib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindContrib.Click
+    Private Sub miFindContrib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFindContrib.Click, NúmeroDeContribuinteToolStripMenuItem.Click
         Dranovik1.mFindInd = "Cont"
         xPesquisa()
     End Sub
-    Private Sub miDescobre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDescobre.Click
+    Private Sub miDescobre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDescobre.Click, DescobreParteDoNomeToolStripMenuItem.Click
         xDescobre()
     End Sub
     ''' <summary>
@@ -228,32 +228,32 @@ Partial Public Class PCFFOR
         Show_Data()
         Return True
     End Function
-    Private Sub miView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView.Click
+    Private Sub miView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miView.Click, VisualizaToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "View" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miEnc.Click
+    Private Sub miEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miEnc.Click, EncomendasToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Orders" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miFact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFact.Click
+    Private Sub miFact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFact.Click, FaturasToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Invoices" : Dranovik1.mGridActive = True
     End Sub
-    Private Sub miPrintFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miPrintFicha.Click
+    Private Sub miPrintFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miPrintFicha.Click, ImprimeToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
         Dranovik1.mFunction = "Print"
         Dranovik1.mGridActive = True
     End Sub
-    Private Sub miTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miTrans.Click
+    Private Sub miTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miTrans.Click, TransacçõesToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
@@ -266,7 +266,7 @@ Partial Public Class PCFFOR
         Dim mLabels As New PCFFOR_Labels
         mLabels.ShowDialog()
     End Sub
-    Private Sub miDesct_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDesct.Click
+    Private Sub miDesct_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDesct.Click, TabelaDeDescontosToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
@@ -279,7 +279,7 @@ Partial Public Class PCFFOR
     Private Sub PCFFOR_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Grid2.Focus()
     End Sub
-    Private Sub miDiversos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDiversos.Click
+    Private Sub miDiversos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miDiversos.Click, ContaCorrenteDeDiversosToolStripMenuItem.Click
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen

@@ -22,10 +22,10 @@ Partial Public Class PCFFOR
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
                 Lasernet1.mFunction = "Print"
                 Lasernet1.mGridActive = True
-            Case "Etiquetas para Mailings"
+            Case "Etiquetas para mailings"
                 Dim EtiquetasMailings As New NORVALIA_Labels
                 EtiquetasMailings.ShowDialog()
-            Case "Etiquetas de Endereço / Registo"
+            Case "Etiqueta de Endereço / Registo"
                 Grid2.HighLight = HighLightEnum.WithFocus
                 Grid2.FocusRect = FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen

@@ -282,7 +282,7 @@ Partial Public Class PCFS80_Lista_Transacções
             Exit Sub
         End If
 
-        If e.Tool.Key = "miPrintLista" Then
+        If e.Tool.Key = "miPrintList" Then
             Exit Sub
         End If
 
@@ -447,7 +447,6 @@ Partial Public Class PCFS80_Lista_Transacções
         ' Paging keys are handled here; every other key goes to the shared toolbar handler.
         If e.Tool.Key = "Pg Up" Then Page_Up() : Exit Sub
         If e.Tool.Key = "Pg Dn" Then Page_Down() : Exit Sub
-        Dim w_epr_open As Object
-        Dranovik1.xToolBar1Click(Toolbar1, e.Tool.Key, w_epr_open, Me)
+        Dranovik1.xToolBar1Click(Toolbar1, e.Tool.Key, ContextS80, Me)
     End Sub
 End Class
