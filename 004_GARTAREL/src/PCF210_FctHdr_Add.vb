@@ -292,7 +292,7 @@ Partial Public Class PCF210_FctHdr_Add
             sx_Close()
 
             '' PROGRAM - Create Document Lines
-            Me.Dispose()
+            Me.Hide()
             Dim mFrm As New PCF220_ListItens
             mFrm.ShowDialog()
         End If

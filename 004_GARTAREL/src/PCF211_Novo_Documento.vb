@@ -164,7 +164,7 @@ Public Class PCF211_Novo_Documento
                 mCliName = mForName
                 ' The supplier code and name are handed on through mForCode and mCliName, so they
                 ' must be set before this form goes and the header dialog opens.
-                Me.Dispose()
+                Me.Hide()
                 mPointer1 = 0
                 Dim oHdr As New PCF210_FctHdr_Add
                 oHdr.ShowDialog()

@@ -176,7 +176,7 @@ Public Class PCFF11_Nova_Encomenda
 
         ' The code and name are copied into mForCode and mCliName above, before this form is
         ' disposed.
-        Me.Dispose()
+        Me.Hide()
 
         mPointer1 = 0
 

@@ -240,7 +240,7 @@ Public Class PCFF21_EncHdr_Add
 
         ' The form is disposed before item entry opens, so only the Dranovik1 values set above
         ' carry over.
-        Dispose()
+        Hide()
 
         Dim pcfl23 = New PCFF23_ListItems
         pcfl23.ShowDialog()

@@ -1,0 +1,163 @@
+' Purchasing jobs of GARTAREL run from its start: login, the navigator group, the list, its menu item or key, the
+' dialogs; each test checks the tables after. Jobs (below) holds what the purchasing and bank tests share.
+Imports System.Reflection
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+
+Friend Module Jobs
+    ' Pumps the message loop until the condition holds (20 s at most).
+    Public Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' A fresh WINROOT, the operator's login and the navigator group that opens list T.
+    Public Function OpenList(Of T As Form)(group As String) As T
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot() : Watch()
+        AddHandler Application.ThreadException, Sub(s, e) Dialogs.Seen.Add("exception: " & e.Exception.ToString())
+        Assert.True(GARTAREL_Start.xInicializa())
+        Dim login As New PCFSYS_Login
+        login.Show()
+        login.sOper.Text = "ADM" : login.sPass.Text = "1234"
+        login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+        If GetType(T) Is GetType(PCF180_Lista) Then Return CType(CObj(Lasernet1.F180), T)
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = group).PerformClick()
+        Dim f As T = Nothing
+        Assert.True(Until(Function()
+                              f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                              Return f IsNot Nothing
+                          End Function), String.Join("; ", Dialogs.Seen))
+        Return f
+    End Function
+
+    ' Raises an event of a control as the user's action would (OnClick, OnDoubleClick, OnKeyPress ...).
+    Public Sub Raise(c As Object, onEvent As String, e As EventArgs)
+        Dim m = c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, {e.GetType()}, Nothing)
+        If m Is Nothing Then m = c.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).First(Function(x) x.Name = onEvent AndAlso x.GetParameters().Length = 1)
+        Try
+            m.Invoke(c, {e})
+        Catch ex As TargetInvocationException
+            Dialogs.Seen.Add(ex.InnerException.ToString())
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    Public Sub Click(c As Object)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Key(c As Control, ch As Char)
+        Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
+    End Sub
+
+    ' Appends a record: field, value pairs (Double values as numbers, the rest as text).
+    Public Sub AddRecord(table As String, ParamArray fv() As Object)
+        DranovikX.XUSE(table, "RW")
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If TypeOf fv(i + 1) Is Double Then sx_PutDouble(CStr(fv(i)), CDbl(fv(i + 1))) Else sx_PutString(CStr(fv(i)), CStr(fv(i + 1)))
+        Next
+        sx_Commit()
+        sx_Close()
+    End Sub
+
+    ' The records of a table that are not deleted, each as field -> text ("#" before a number field: its value).
+    Public Function Records(table As String, ParamArray fields() As String) As List(Of Dictionary(Of String, String))
+        Dim r As New List(Of Dictionary(Of String, String))
+        DranovikX.XUSE(table, "SHARE")
+        sx_SetDeleted(-1)
+        sx_GoTop()
+        Do Until sx_Eof()
+            Dim d As New Dictionary(Of String, String)
+            For Each f In fields
+                d(f) = If(f.StartsWith("#"), CStr(sx_GetDouble(f.Substring(1))), Trim(sx_GetString(f)))
+            Next
+            r.Add(d)
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    ' While debugging: every 5 s, the dialogs seen and the open forms go to the file DEBUGDUMP names.
+    Public Sub Watch()
+        Dim p = Environment.GetEnvironmentVariable("DEBUGDUMP")
+        If p Is Nothing Then Return
+        Dim main = Threading.Thread.CurrentThread, n = 0
+        Dim th As New Threading.Thread(Sub()
+                                           Do
+                                               Threading.Thread.Sleep(5000) : n += 1
+                                               If n = 8 Then main.Abort()
+                                               Try
+                                                   IO.File.WriteAllText(p, String.Join(vbLf, Dialogs.Seen) & vbLf & "--" & vbLf & String.Join(vbLf, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " modal=" & x.Modal & " vis=" & x.Visible)))
+                                               Catch
+                                               End Try
+                                           Loop
+                                       End Sub) With {.IsBackground = True}
+        th.Start()
+    End Sub
+
+    Public Sub CloseAll()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Module
+
+Public Class PurchasingTests
+    Implements IDisposable
+
+    ' Compras -> Adiciona novo Documento > Fatura -> PCF211 (supplier) -> PCF210 (header) -> PCF220 (lines) ->
+    ' Adiciona -> PCF222 (product, quantity) -> Salva: PCFENT header with the totals of its PCFMOV line.
+    <Fact>
+    Public Sub Purchase_invoice_with_a_line()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_IVA", 23.0)
+        Dialogs.Answer(Sub(d)
+                           Dim f = CType(d, PCF211_Novo_Documento)
+                           f.sForCode.Text = "F001"
+                           Dialogs.Seen.Add("a211 " & f.sForCode.Text)
+                           Try
+                               Jobs.Click(f.btnOK)
+                           Catch ex As Exception
+                               Dialogs.Seen.Add(ex.ToString())
+                           End Try
+                           Dialogs.Seen.Add("a211 done " & Lasernet1.mForCode & "/" & Lasernet1.mCliName)
+                       End Sub)
+        Dialogs.Answer(Sub(d)
+                           Dim f = CType(d, PCF210_FctHdr_Add)
+                           f.sNumber.Text = "FT 1" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                           Jobs.Click(f.btnOK)
+                       End Sub)
+        Dialogs.Press("Yes")
+        Dialogs.Answer(Sub(d)
+                           Jobs.Click(CType(d, PCF220_ListItens).btnAdd)
+                           d.Close()
+                       End Sub)
+        Dialogs.Answer(Sub(d)
+                           Dim f = CType(d, PCF222_AddItem)
+                           f.sProduct.Text = "P001"
+                           Jobs.Click(f.btnFam)
+                           Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                           f.sQuant.Text = "3"
+                           Jobs.Click(f.btnSave)
+                       End Sub)
+        Jobs.Click(l.FaturaToolStripMenuItem1)
+        Dim ent = Jobs.Records(Lasernet1.fPCFENT, "F_CLIENT", "F_NUMBER", "F_TYPE", "#F_TOTLIQ")
+        Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_CLIENT", "A_NUMBER", "A_PRODUCT", "#A_QUANT")
+        Assert.True(ent.Count = 1 And mov.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"F001", "FT 1", "F", "30"}, ent(0).Values.ToArray())
+        Assert.Equal({"F001", "FT 1", "P001", "3"}, mov.Single().Values.ToArray())
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Jobs.CloseAll()
+    End Sub
+End Class
