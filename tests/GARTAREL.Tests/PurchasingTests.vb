@@ -47,6 +47,18 @@ Friend Module Jobs
         End Try
     End Sub
 
+    ' Queues the answer to the next modal dialog, a form T; what goes wrong in it is noted with its stack.
+    Public Sub Answer(Of T As Form)(a As Action(Of T))
+        Dialogs.Answer(Sub(f)
+                           Try
+                               a(CType(f, T))
+                           Catch ex As Exception
+                               Dialogs.Seen.Add(ex.ToString())
+                               Throw
+                           End Try
+                       End Sub)
+    End Sub
+
     Public Sub Click(c As Object)
         Raise(c, "OnClick", EventArgs.Empty)
     End Sub
@@ -114,47 +126,41 @@ Public Class PurchasingTests
     Implements IDisposable
 
     ' Compras -> Adiciona novo Documento > Fatura -> PCF211 (supplier) -> PCF210 (header) -> PCF220 (lines) ->
-    ' Adiciona -> PCF222 (product, quantity) -> Salva: PCFENT header with the totals of its PCFMOV line.
+    ' Adiciona -> PCF222 (product, quantity) -> Salva -> Retorna: PCFENT with the totals of its PCFMOV line, posted in PCFPAY.
     <Fact>
     Public Sub Purchase_invoice_with_a_line()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_IVA", 23.0)
-        Dialogs.Answer(Sub(d)
-                           Dim f = CType(d, PCF211_Novo_Documento)
-                           f.sForCode.Text = "F001"
-                           Dialogs.Seen.Add("a211 " & f.sForCode.Text)
-                           Try
-                               Jobs.Click(f.btnOK)
-                           Catch ex As Exception
-                               Dialogs.Seen.Add(ex.ToString())
-                           End Try
-                           Dialogs.Seen.Add("a211 done " & Lasernet1.mForCode & "/" & Lasernet1.mCliName)
-                       End Sub)
-        Dialogs.Answer(Sub(d)
-                           Dim f = CType(d, PCF210_FctHdr_Add)
-                           f.sNumber.Text = "FT 1" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
-                           Jobs.Click(f.btnOK)
-                       End Sub)
+        Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
+                                                  f.sForCode.Text = "F001"
+                                                  Jobs.Click(f.btnOK)
+                                              End Sub)
+        Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
+                                              f.sNumber.Text = "FT 1" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              Jobs.Click(f.btnOK)
+                                          End Sub)
         Dialogs.Press("Yes")
-        Dialogs.Answer(Sub(d)
-                           Jobs.Click(CType(d, PCF220_ListItens).btnAdd)
-                           d.Close()
-                       End Sub)
-        Dialogs.Answer(Sub(d)
-                           Dim f = CType(d, PCF222_AddItem)
-                           f.sProduct.Text = "P001"
-                           Jobs.Click(f.btnFam)
-                           Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
-                           f.sQuant.Text = "3"
-                           Jobs.Click(f.btnSave)
-                       End Sub)
+        Jobs.Answer(Of PCF220_ListItens)(Sub(f)
+                                             Jobs.Click(f.btnAdd)
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        Jobs.Answer(Of PCF222_AddItem)(Sub(f)
+                                           f.sProduct.Text = "P001"
+                                           Jobs.Click(f.btnFam)
+                                           Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                           f.sQuant.Text = "3"
+                                           Jobs.Click(f.btnSave)
+                                       End Sub)
+        Dialogs.Press("Yes")
         Jobs.Click(l.FaturaToolStripMenuItem1)
-        Dim ent = Jobs.Records(Lasernet1.fPCFENT, "F_CLIENT", "F_NUMBER", "F_TYPE", "#F_TOTLIQ")
+        Dim ent = Jobs.Records(Lasernet1.fPCFENT, "F_CLIENT", "F_NUMBER", "F_TYPE", "#F_TOTLIQ", "#F_IVA", "F_CONTA", "F_STOCK_TP")
         Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_CLIENT", "A_NUMBER", "A_PRODUCT", "#A_QUANT")
         Assert.True(ent.Count = 1 And mov.Count = 1, String.Join("; ", Dialogs.Seen))
-        Assert.Equal({"F001", "FT 1", "F", "30"}, ent(0).Values.ToArray())
+        Assert.Equal({"F001", "FT 1", "F", "36,9", "6,9", "F", "S"}, ent(0).Values.ToArray())
         Assert.Equal({"F001", "FT 1", "P001", "3"}, mov.Single().Values.ToArray())
+        ' Retorna posts the invoice in accounts payable (after the question, answered Yes)
+        Assert.Equal({"F", "F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.fPCFPAY, "P_TYPE", "P_ACCOUNT", "P_DOCUM", "#P_TOTAL").Single().Values.ToArray())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
