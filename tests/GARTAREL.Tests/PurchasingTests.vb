@@ -63,6 +63,12 @@ Friend Module Jobs
         Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
+    ' A click on the toolbar tool with this key.
+    Public Sub Tool(bar As Object, key As String)
+        Dim t = bar.Tools(key)
+        bar.GetType().GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {t})
+    End Sub
+
     Public Sub Key(c As Control, ch As Char)
         Raise(c, "OnKeyPress", New KeyPressEventArgs(ch))
     End Sub
@@ -161,6 +167,24 @@ Public Class PurchasingTests
         Assert.Equal({"F001", "FT 1", "P001", "3"}, mov.Single().Values.ToArray())
         ' Retorna posts the invoice in accounts payable (after the question, answered Yes)
         Assert.Equal({"F", "F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.fPCFPAY, "P_TYPE", "P_ACCOUNT", "P_DOCUM", "#P_TOTAL").Single().Values.ToArray())
+    End Sub
+
+    ' Compras -> toolbar Forn -> PCFFOR (suppliers) -> key A -> PCFFOR_Novo -> Salva: a new PCFFOR record.
+    <Fact>
+    Public Sub New_supplier()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Jobs.Answer(Of PCFFOR)(Sub(f)
+                                   Jobs.Key(f.Grid2, "A"c)
+                                   Jobs.Tool(f.Toolbar1, "Retorna")
+                               End Sub)
+        Jobs.Answer(Of PCFFOR_Novo)(Sub(f)
+                                        f.sFornCode.Text = "F002" : f.sFornNm.Text = "FORNECEDOR DOIS" : f.sSin.Text = "500000001"
+                                        Jobs.Click(f.btnSave)
+                                    End Sub)
+        Dialogs.Press("OK")
+        Jobs.Tool(l.Toolbar1, "Forn")
+        Assert.Equal({"F002", "FORNECEDOR DOIS", "500000001", "A"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_SIN", "F_STATUS").Single().Values.ToArray())
+        Assert.Contains("Fornecedor adicionado ao ficheiro", String.Join("; ", Dialogs.Seen))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
