@@ -169,6 +169,39 @@ Public Class PurchasingTests
         Assert.Equal({"F", "F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.fPCFPAY, "P_TYPE", "P_ACCOUNT", "P_DOCUM", "#P_TOTAL").Single().Values.ToArray())
     End Sub
 
+    ' Encomendas Forn -> Adiciona Encomenda -> PCFF11 (supplier) -> PCFF21 (header) -> PCFF23 (lines) -> Adiciona ->
+    ' PCFF24 (product, quantity) -> Salva -> Retorna: PCFENC with the totals of its PCFEIT line (xCalcEncFor).
+    <Fact>
+    Public Sub Supplier_order_with_a_line()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_IVA", 23.0)
+        Jobs.Answer(Of PCFF11_Nova_Encomenda)(Sub(f)
+                                                  f.sForCode.Text = "F001"
+                                                  Jobs.Click(f.btnOK)
+                                              End Sub)
+        Jobs.Answer(Of PCFF21_EncHdr_Add)(Sub(f)
+                                              f.sPrazoPag.Text = "30" : f.sCambio.Text = "1" : f.sRound.Text = "2"
+                                              Jobs.Click(f.btnSave)
+                                          End Sub)
+        Jobs.Answer(Of PCFF23_ListItems)(Sub(f)
+                                             Jobs.Click(f.btnAdd)
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        Jobs.Answer(Of PCFF24_AddItem)(Sub(f)
+                                           f.sProduct.Text = "P001" : f.sQuant.Text = "4"
+                                           Jobs.Click(f.btnFam)
+                                           Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                           Jobs.Click(f.btnSave)
+                                       End Sub)
+        l.miAdd.PerformClick()
+        Dim enc = Jobs.Records(Lasernet1.fPCFENC, "E_SUPPLIER", "E_STATUS", "#E_TOTAL")
+        Dim eit = Jobs.Records(Lasernet1.fPCFEIT, "I_SUPPLIER", "I_PRODUCT", "#I_QUANT")
+        Assert.True(enc.Count = 1 And eit.Count = 1, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"F001", "A", "49,2"}, enc(0).Values.ToArray())
+        Assert.Equal({"F001", "P001", "4"}, eit(0).Values.ToArray())
+    End Sub
+
     ' Compras -> toolbar Forn -> PCFFOR (suppliers) -> key A -> PCFFOR_Novo -> Salva: a new PCFFOR record.
     <Fact>
     Public Sub New_supplier()
