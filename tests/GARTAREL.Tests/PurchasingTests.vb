@@ -202,6 +202,28 @@ Public Class PurchasingTests
         Assert.Equal({"F001", "P001", "4"}, eit(0).Values.ToArray())
     End Sub
 
+    ' A Pagar -> key R -> PCF710 (supplier, amount, bank) -> Salva: PCFPAG payment, paid on the open PCFPAY
+    ' document, and the bank's PCFCBA movement.
+    <Fact>
+    Public Sub Payment_of_an_open_invoice()
+        Dim l = Jobs.OpenList(Of PCF770_Lista)("A Pagar")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9)
+        Jobs.Answer(Of PCF710_Registo_de_Pagamento)(Sub(f)
+                                                        f.sAccount.Text = "F001" : f.sDocum.Text = "PG 1" : f.sValue.Text = "20"
+                                                        f.sBank.SelectedIndex = 1
+                                                        Jobs.Click(f.btnSave)
+                                                    End Sub)
+        Dialogs.Press("Yes")
+        Dialogs.Press("OK")
+        Jobs.Key(l.Grid1, "R"c)
+        Assert.True(Jobs.Records(Lasernet1.fPCFPAG, "R_ACCOUNT").Count = 1, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"F", "F001", "PG 1", "B1", "20"}, Jobs.Records(Lasernet1.fPCFPAG, "R_TYPE", "R_ACCOUNT", "R_DOCUM", "R_BANK", "#R_VALUE").Single().Values.ToArray())
+        Assert.Equal("20", Jobs.Records(Lasernet1.fPCFPAY, "#P_PAID").Single()("#P_PAID"))
+        Assert.Equal({"B1", "C", "20"}, Jobs.Records(Lasernet1.fPCFCBA, "C_BANK", "C_TYPE", "#C_AMOUNT").Single().Values.ToArray())
+    End Sub
+
     ' Compras -> toolbar Forn -> PCFFOR (suppliers) -> key A -> PCFFOR_Novo -> Salva: a new PCFFOR record.
     <Fact>
     Public Sub New_supplier()
