@@ -357,7 +357,7 @@ Partial Public Class PCF212_FctHdr_Mod
 
     Private Sub btnItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnItems.Click
         ' This form is released before the item list opens, so any unsaved edits are lost.
-        Me.Dispose()
+        Me.Hide()
         Dim m = New PCF220_ListItens
         m.ShowDialog()
     End Sub

@@ -232,7 +232,7 @@ Partial Public Class PCF220_ListItens
                                                           ByVal sender As System.Object,
                                                           ByVal e As System.EventArgs) Handles btnHeader.Click
         ' The list is closed before the header form is opened modally.
-        Me.Dispose()
+        Me.Hide()
         Dim frm212 As PCF212_FctHdr_Mod = New PCF212_FctHdr_Mod
         frm212.ShowDialog()
 

@@ -319,7 +319,7 @@ Public Class PCFF23_ListItems
 
 		' The list is closed first, so the header screen replaces it instead of opening on top of
 		' it.
-		Me.Dispose()
+		Me.Hide()
 		Dim F22 As New PCFF22_EncHdr_Mod
 		F22.ShowDialog()
 

@@ -63,7 +63,7 @@ Public Class PCFF79_Controlo_de_Encomendas
 
                 ' The report settings are all assigned above, before the form is disposed and
                 ' CRPrint is shown.
-                Me.Dispose()
+                Me.Hide()
 
                 Dim mRen As New CRPrint
                 Dim mForm As New CRPrint

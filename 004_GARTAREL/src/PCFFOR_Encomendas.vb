@@ -518,7 +518,7 @@ Public Class PCFFOR_Encomendas
 
         ' This form is disposed before the supplier record opens, so the dialog does not return
         ' here.
-        Me.Dispose()
+        Me.Hide()
 
         Dim F As New PCFFOR_Ficha_Fornecedor
         F.ShowDialog()

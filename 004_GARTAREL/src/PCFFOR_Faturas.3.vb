@@ -36,21 +36,21 @@ Partial Public Class PCFFOR_Faturas
         btnFicha.Enabled = False
         ' The button is disabled before Dispose so it cannot be clicked again while this form is
         ' being torn down.
-        Me.Dispose()
+        Me.Hide()
         Dim MF As New PCFFOR_Ficha_Fornecedor
         MF.ShowDialog()
     End Sub
 
     Private Sub btnTxn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTxn.Click
         btnCRec.Enabled = False
-        Me.Dispose()
+        Me.Hide()
         Dim MF As New PCFFOR_Transacções
         MF.ShowDialog()
     End Sub
 
     Private Sub btnCReF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCRec.Click
         btnCRec.Enabled = False
-        Me.Dispose()
+        Me.Hide()
         Dim MF As New PCFFOR_Conta_Corrente
         MF.ShowDialog()
     End Sub

@@ -174,7 +174,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
         ' The supplier screen is disposed before the next form is shown, so it does not stay open
         ' behind the dialog. Code placed after Dispose in these handlers must not use this form's
         ' controls.
-        Me.Dispose()
+        Me.Hide()
         Dim NextwForm As New PCFFOR_Faturas
         NextwForm.ShowDialog()
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
     Private Sub btnCRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCRec.Click
         ' Same order as the invoices button: close this form first, then open the next one
         ' modally.
-        Me.Dispose()
+        Me.Hide()
         ' Set before the account form is created, so anything that form reads while it is built or
         ' loaded already sees "F".
         mTipoConta = "F"
@@ -198,7 +198,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
     Private Sub btnTxn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTxn.Click
         ' Same order as the invoices button: close this form first, then open the next one
         ' modally.
-        Me.Dispose()
+        Me.Hide()
         Dim NextwForm As New PCFFOR_Transacções
         NextwForm.ShowDialog()
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
     Private Sub btnEnc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnc.Click
         ' Same order as the invoices button: close this form first, then open the next one
         ' modally.
-        Me.Dispose()
+        Me.Hide()
         Dim NextwForm As New PCFFOR_Encomendas
         NextwForm.ShowDialog()
     End Sub

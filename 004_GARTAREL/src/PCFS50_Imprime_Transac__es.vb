@@ -371,7 +371,7 @@ Public Class PCFS50_Imprime_Transacções
 
         ' The report path and options are held in Dranovik1 fields, not on this form, so they stay
         ' set after the form is disposed.
-        Me.Dispose()
+        Me.Hide()
         Dim x_vis As New CRPrint
         x_vis = New CRPrint
         x_vis.ShowDialog()

@@ -383,7 +383,7 @@ Public Class PCFS52_Imprime_Reconciliação
                 Me.Cursor = Cursors.Default
                 ' The form is disposed before the report dialog opens, so only the report remains
                 ' on screen.
-                Me.Dispose()
+                Me.Hide()
 
                 Dim psc As New CRPrint()
                 psc = New CRPrint()
