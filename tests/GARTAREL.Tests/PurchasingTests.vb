@@ -17,7 +17,7 @@ Friend Module Jobs
     ' A fresh WINROOT, the operator's login and the navigator group that opens list T.
     Public Function OpenList(Of T As Form)(group As String) As T
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
-        TestEnv.NewWinRoot() : Watch()
+        TestEnv.NewWinRoot()
         AddHandler Application.ThreadException, Sub(s, e) Dialogs.Seen.Add("exception: " & e.Exception.ToString())
         Assert.True(GARTAREL_Start.xInicializa())
         Dim login As New PCFSYS_Login
@@ -101,24 +101,6 @@ Friend Module Jobs
         sx_Close()
         Return r
     End Function
-
-    ' While debugging: every 5 s, the dialogs seen and the open forms go to the file DEBUGDUMP names.
-    Public Sub Watch()
-        Dim p = Environment.GetEnvironmentVariable("DEBUGDUMP")
-        If p Is Nothing Then Return
-        Dim main = Threading.Thread.CurrentThread, n = 0
-        Dim th As New Threading.Thread(Sub()
-                                           Do
-                                               Threading.Thread.Sleep(5000) : n += 1
-                                               If n = 8 Then main.Abort()
-                                               Try
-                                                   IO.File.WriteAllText(p, String.Join(vbLf, Dialogs.Seen) & vbLf & "--" & vbLf & String.Join(vbLf, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " modal=" & x.Modal & " vis=" & x.Visible)))
-                                               Catch
-                                               End Try
-                                           Loop
-                                       End Sub) With {.IsBackground = True}
-        th.Start()
-    End Sub
 
     Public Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
