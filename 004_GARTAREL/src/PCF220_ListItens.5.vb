@@ -103,7 +103,7 @@ Partial Public Class PCF220_ListItens
             Dranovik1.mDesct1 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT")
             Dranovik1.mDesct2 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT2")
             Dranovik1.mDesct3 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT3")
-            Dranovik1.mDesct4 = Apollo.ApolloAPI.sx_GetString("I_DESCT4")
+            Dranovik1.mDesct4 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT4")
             mIvaTp = Apollo.ApolloAPI.sx_GetString("I_IVA_TP")
             Dranovik1.mTaxaIva = Apollo.ApolloAPI.sx_GetDouble("I_IVA")
             ' An order line still at 21% VAT is charged 23% when the document date is on or after

@@ -23,7 +23,7 @@ Partial Public Class PCFFOR
                 Lasernet1.mFunction = "Print"
                 Lasernet1.mGridActive = True
             Case "Etiquetas para mailings"
-                Dim EtiquetasMailings As New NORVALIA_Labels
+                Dim EtiquetasMailings As New PCFFOR_Labels
                 EtiquetasMailings.ShowDialog()
             Case "Etiqueta de Endereço / Registo"
                 Grid2.HighLight = HighLightEnum.WithFocus

@@ -184,6 +184,39 @@ Public Class PurchasingTests
         Assert.Equal({"F001", "P001", "4"}, eit(0).Values.ToArray())
     End Sub
 
+    ' Reception of a supplier order: in a new purchase invoice's lines (PCF220) the order's pending line (Grid3) is
+    ' dragged to the document's lines: a PCFMOV line, the order line delivered (I_ENTREGUE, I_STATUS "C").
+    <Fact>
+    Public Sub Reception_of_a_supplier_order()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "E1", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR")
+        Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
+                       "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
+        Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
+                                                  f.sForCode.Text = "F001"
+                                                  Jobs.Click(f.btnOK)
+                                              End Sub)
+        Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
+                                              f.sNumber.Text = "FT 2" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              Jobs.Click(f.btnOK)
+                                          End Sub)
+        Dialogs.Press("Yes")
+        Jobs.Answer(Of PCF220_ListItens)(Sub(f)
+                                             Dim r = f.Grid3.GetRowDisplayRectangle(0, False)
+                                             Jobs.Raise(f.Grid3, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 20, r.Y + 3, 0))
+                                             Jobs.Raise(f.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        Dialogs.Press("Yes")
+        Dialogs.Press("Yes")
+        Jobs.Click(l.FaturaToolStripMenuItem1)
+        Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT")
+        Assert.True(mov.Count = 1, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"FT 2", "P001", "4"}, mov(0).Values.ToArray())
+        Assert.Equal({"4", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "#I_ENTREGUE", "I_STATUS").Single().Values.ToArray())
+    End Sub
+
     ' A Pagar -> key R -> PCF710 (supplier, amount, bank) -> Salva: PCFPAG payment, paid on the open PCFPAY
     ' document, and the bank's PCFCBA movement.
     <Fact>
