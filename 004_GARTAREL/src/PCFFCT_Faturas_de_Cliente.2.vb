@@ -60,32 +60,32 @@ Partial Public Class PCFFCT_Faturas_de_Cliente
         ' The button is disabled first so a second click cannot start another switch while this
         ' form is being disposed.
         btnFicha.Enabled = False
-        ' This form is disposed before the next screen opens, so closing that screen does not lead
-        ' back here. ShowDialog then blocks until the new screen is closed.
-        Me.Dispose()
+        ' This form is disposed when the next screen closes, so closing that screen does not lead
+        ' back here (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
         Dim nFicha = New NORVALIA_Ficha
         nFicha.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub btnGen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGen.Click
         btnGen.Enabled = False
-        Me.Dispose()
         Dim nGen = New NORVALIA_Generic_Info
         nGen.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub btnTxn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTxn.Click
         btnCRec.Enabled = False
-        Me.Dispose()
         Dim nTxn = New NORVALIA_Transacções
         nTxn.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub btnCRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCRec.Click
         btnCRec.Enabled = False
-        Me.Dispose()
         Dim nCRec = New NORVALIA_Conta_Corrente
         nCRec.ShowDialog()
+        Me.Dispose()
     End Sub
 
 
