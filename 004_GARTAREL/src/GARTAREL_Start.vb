@@ -107,6 +107,11 @@ Module GARTAREL_Start
 
     ' A primeira lista: a última usada pelo operador (PCFOPP.O_GARTAREL), senão a Faturação.
     Public Function xPrimeiraLista() As String
+        ' Mono: um diálogo que se fecha com Dispose deixa desactivados os forms por baixo
+        Dim l = Application.OpenForms.Cast(Of Form)().ToList()
+        For i = 0 To l.Count - 1
+            If Not l(i).Enabled AndAlso Not l.Skip(i + 1).Any(Function(m) m.Modal AndAlso m.Visible) Then l(i).Enabled = True
+        Next
         Dim code As String = Trim(m_next_prg)
         If Array.IndexOf(mListas, code) < 0 Then code = "PCF180"
         mOperType = "Standard"
