@@ -298,7 +298,7 @@ Partial Public Class PCFN01_Main_Ver4
                     sShipFromcountry = Trim(sx_GetString("F_LCOUNTRY"))
                 End If
 
-                sTmpCARG_DT = xx_GetDateString("F_CARG_DT")
+                sTmpCARG_DT = If(Len(Trim(sx_GetString("F_CARG_DT"))) = 0, xNodate, xx_GetDateString("F_CARG_DT"))
                 ' A date string starting "  /" is treated as no load date.
                 If Mid(sTmpCARG_DT, 1, 3) <> "  /" Then
                     sTmpCARG_HR = sx_GetString("F_CARG_HR")
@@ -313,7 +313,7 @@ Partial Public Class PCFN01_Main_Ver4
                     sCargMov = ""
                 End If
 
-                sTmpDCARG_DT = xx_GetDateString("F_DCARG_DT")
+                sTmpDCARG_DT = If(Len(Trim(sx_GetString("F_DCARG_DT"))) = 0, xNodate, xx_GetDateString("F_DCARG_DT"))
                 If Mid(sTmpDCARG_DT, 1, 3) <> "  /" Then
                     If Mid(sTmpDCARG_DT, 1, 2) = Space(2) Then
                         sDCargMov = ""

@@ -1,0 +1,94 @@
+' The jobs of PCF0N (PCFN01_Main_Ver4) through the form's own handlers, on documents of 2025 that the test writes
+' with the Apollo calls: an invoice (2 lines, 23% and 6%), a credit note, a receipt of the invoice and a quote.
+Imports System.Xml
+Imports Apollo.ApolloAPI
+Imports PCF0N
+
+Public Class SaftTests
+    Implements IDisposable
+
+    Private ReadOnly F As PCFN01_Main_Ver4
+    Private Const Data = "C:\PCFFILES\DATA\"
+    Private Shared ReadOnly Nov10 As New Date(2025, 11, 10)
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        sx_SetCentury(-1) : sx_SetDateFormat(2)
+        Rec("NORVALIA", "C_CLIENT", "00000001", "C_NAME", "Cliente Um", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_ADDR_1", "Rua A", "C_CITY", "Porto", "C_POSTAL", "4000-001")
+        Rec("PCFPRO", "P_PRODUCT", "P1", "P_NAME", "Produto Um", "P_STK_INI", 10.0, "P_EPMC", 4.0, "P_UN", "UN")
+        Rec("PCFPRO", "P_PRODUCT", "P2", "P_NAME", "Produto Dois", "P_STK_INI", 5.0, "P_EPMC", 2.0, "P_UN", "UN")
+        Doc("F", "FT-00001", 123 + 6.36, 23 + 0.36, {"P1", 2.0, 50.0, 23.0}, {"P2", 3.0, 2.0, 6.0})
+        Doc("C", "NC-00001", 24.6, 4.6, {"P1", 1.0, 20.0, 23.0})
+        Rec("PCFREC", "R_TYPE", "R", "R_RECNUM", "25000001", "R_CLIENT", "00000001", "R_ENTRY_DT", Nov10, "R_DATE", Nov10, "R_TRANSF", "D", "R_VALUE", 129.36, "R_STATUS", "B", "R_STAT_DT", Nov10, "R_SERIE", "REC25")
+        Rec("PCFRPG", "R_TYPE", "R", "R_RECNUM", "25000001", "R_CLIENT", "00000001", "R_DATE", Nov10, "R_DOC_TP", "F", "R_DOCUM", "FT-00001", "R_AMOUNT", 129.36, "R_TOTLIQ", 129.36, "R_INCID23", 100.0, "R_INCID06", 6.0, "R_DOC_DT", Nov10)
+        Rec("PCFORC", "K_ORCAM", "OR-00001", "K_CLIENT", "00000001", "K_NAME", "Cliente Um", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "10:00:00", "K_STATUS", "B", "K_STAT_DT", Nov10, "K_STAT_HR", "10:00:00", "K_OPER", "ADM", "K_GROSS", 80.0, "K_TOTLIQ", 98.4, "K_IVA", 18.4, "K_MOEDA", "EUR", "K_CAMBIO", 1.0, "K_SERIE", "ORC25")
+        Rec("PCFITE", "I_ORCAM", "OR-00001", "I_LINHA", "001", "I_PRODUCT", "P1", "I_DESC_1", "Produto Um", "I_QUANT", 4.0, "I_UNIT", 20.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_DATE", Nov10, "I_CLIENT", "00000001")
+        ' The form takes a data folder from the program's command line, here the test host's: it is given none
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            SetValue(PCF0N.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({}))
+        F = New PCFN01_Main_Ver4
+        F.Show()
+        F.cbMensal.Checked = False
+        F.sAno.SelectedIndex = F.sAno.Items.IndexOf("2025")
+    End Sub
+
+    ' Appends one record to a table of the data folder: field, value pairs (Date, Double or text).
+    Private Shared Sub Rec(table As String, ParamArray fv As Object())
+        sx_Use(Data & table, table, 0, 2)
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If TypeOf fv(i + 1) Is Date Then
+                sx_PutDateString(CStr(fv(i)), fv(i + 1))
+            ElseIf TypeOf fv(i + 1) Is Double Then
+                sx_PutDouble(CStr(fv(i)), CDbl(fv(i + 1)))
+            Else
+                sx_PutString(CStr(fv(i)), fv(i + 1))
+            End If
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' A sales document of 10/11/2025 (header in PCFFCT, lines {product, quantity, unit price, VAT %} in PCFMOV).
+    Private Shared Sub Doc(type As String, number As String, total As Double, iva As Double, ParamArray lines As Object()())
+        Rec("PCFFCT", "F_TYPE", type, "F_NUMBER", number, "F_STATUS", "B", "F_CLIENT", "00000001", "F_NAME", "Cliente Um", "F_SIN", "123456789", "F_INV_DT", Nov10, "F_DATE", Nov10, "F_TIME", "10:00:00",
+            "F_STAT_DT", Nov10, "F_STAT_HR", "10:00:00", "F_OPER", "ADM", "F_STAT_OP", "ADM", "F_TOTLIQ", total, "F_IVA", iva, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_LOCAL", "00", "F_SERIE", "FT25")
+        For n = 0 To lines.Length - 1
+            Dim l = lines(n)
+            Rec("PCFMOV", "A_TYPE", "2", "A_NUMBER", number, "A_LINHA", Format(n + 1, "000"), "A_PRODUCT", l(0), "A_DESC_1", "Produto", "A_QUANT", l(1), "A_UNIT", l(2), "A_IVA", l(3),
+                "A_IVA_TP", "+", "A_MOEDA", "EUR", "A_CAMBIO", 1.0, "A_DATE", Nov10, "A_CLIENT", "00000001", "A_STOCK_TP", "S", "A_UN", "UN")
+        Next
+    End Sub
+
+    ' The value of the first element of this name under the section (SalesInvoices, Payments ...).
+    Private Shared Function Val(x As XmlDocument, section As String, name As String) As String
+        Dim ns As New XmlNamespaceManager(x.NameTable)
+        ns.AddNamespace("s", "urn:OECD:StandardAuditFile-Tax:PT_1.04_01")
+        Return x.SelectSingleNode("//s:" & section & "/s:" & name, ns)?.InnerText
+    End Function
+
+    <Fact>
+    Public Sub Extrai_writes_the_year_and_Valida_accepts_it()
+        If File.Exists(F.sFich.Text) Then File.Delete(F.sFich.Text)
+        F.btnExtract.PerformClick()
+        Assert.True(File.Exists(F.sFich.Text), F.sLog.Text)
+        Dim x As New XmlDocument
+        x.Load(F.sFich.Text)
+        Assert.Equal("2", Val(x, "SalesInvoices", "NumberOfEntries"))
+        Assert.Equal("20", Val(x, "SalesInvoices", "TotalDebit"))
+        Assert.Equal("106", Val(x, "SalesInvoices", "TotalCredit"))
+        Assert.Equal("1", Val(x, "WorkingDocuments", "NumberOfEntries"))
+        Assert.Equal("80", Val(x, "WorkingDocuments", "TotalCredit"))
+        Assert.Equal("1", Val(x, "Payments", "NumberOfEntries"))
+        Assert.Equal("106", Val(x, "Payments", "TotalDebit"))
+        Assert.Equal("2", F.sNumDoc_Inv.Text)
+        Dialogs.Press("OK")
+        F.btnValida.PerformClick()
+        Assert.Contains("validado com SUCESSO", F.sLog.Text)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        F.Dispose()
+        sx_CloseAll()
+    End Sub
+End Class
