@@ -303,7 +303,7 @@ Partial Public Class PCFN01_Main_Ver4
                     ' seek position.
                     sx_Seek(lproduct)
 
-                    While sx_GetString("A_PRODUCT") = lproduct And sx_Eof() = 0
+                    While Trim(sx_GetString("A_PRODUCT")) = lproduct And sx_Eof() = 0
                         ' Only movements with A_STOCK_TP "S" dated up to and including 31 December
                         ' of the chosen year change the stock.
                         If (sx_GetString("A_STOCK_TP") = "S") And (CDate(Lasernet4.xx_GetDateString("A_DATE")) > ldocdate) And _

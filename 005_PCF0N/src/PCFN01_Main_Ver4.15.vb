@@ -115,4 +115,12 @@ Partial Public Class PCFN01_Main_Ver4
         xWriterBox(" ")
     End Function
 
+    ' The totals panel and its label: 002's copy holds these handlers, empty (the panel's btnOK "Continua" hides it).
+    Private Sub NicePanel2_Click(sender As Object, e As EventArgs) Handles NicePanel2.Click
+
+    End Sub
+
+    Private Sub Label7_Click(sender As Object, e As EventArgs) Handles Label7.Click
+
+    End Sub
 End Class

@@ -55,7 +55,7 @@ Public Class SaftTests
             "F_STAT_DT", Nov10, "F_STAT_HR", "10:00:00", "F_OPER", "ADM", "F_STAT_OP", "ADM", "F_TOTLIQ", total, "F_IVA", iva, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_LOCAL", "00", "F_SERIE", "FT25")
         For n = 0 To lines.Length - 1
             Dim l = lines(n)
-            Rec("PCFMOV", "A_TYPE", "2", "A_NUMBER", number, "A_LINHA", Format(n + 1, "000"), "A_PRODUCT", l(0), "A_DESC_1", "Produto", "A_QUANT", l(1), "A_UNIT", l(2), "A_IVA", l(3),
+            Rec("PCFMOV", "A_TYPE", "2", "A_DOC_TP", type, "A_NUMBER", number, "A_LINHA", Format(n + 1, "000"), "A_PRODUCT", l(0), "A_DESC_1", "Produto", "A_QUANT", l(1), "A_UNIT", l(2), "A_IVA", l(3),
                 "A_IVA_TP", "+", "A_MOEDA", "EUR", "A_CAMBIO", 1.0, "A_DATE", Nov10, "A_CLIENT", "00000001", "A_STOCK_TP", "S", "A_UN", "UN")
         Next
     End Sub
@@ -85,6 +85,109 @@ Public Class SaftTests
         Dialogs.Press("OK")
         F.btnValida.PerformClick()
         Assert.Contains("validado com SUCESSO", F.sLog.Text)
+    End Sub
+
+    ' A table's field of the record whose tag key is seeked (the first record when key is Nothing).
+    Private Shared Function Field(table As String, tag As String, key As String, fld As String) As String
+        sx_Use(If(table.Contains(":"), table, Data & table), "T", 1, 2)
+        If tag IsNot Nothing Then sx_SetOrder(sx_TagArea(tag))
+        If key Is Nothing Then sx_GoTop() Else sx_Seek(key)
+        Field = Trim(sx_GetString(fld))
+        sx_Close()
+    End Function
+
+    <Fact>
+    Public Sub Totals_panel_XML_view_and_the_log_menu()
+        F.btnExtract.PerformClick()
+        Assert.True(F.NicePanel2.Visible)
+        Assert.Equal("1", F.sNumDoc_Rec.Text)
+        For Each c As Control In {F.Label7, F.NicePanel2}
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Next
+        F.btnOK.PerformClick()
+        Assert.False(F.NicePanel2.Visible)
+        Dialogs.Press("Yes")
+        F.btnView.PerformClick()
+        Dialogs.Press("Cancel")
+        F.miPrint.PerformClick()
+        F.miPreview.PerformClick()
+        F.CopyToolStripMenuItem.PerformClick()
+        Assert.Contains("SalesInvoices", Clipboard.GetText())
+        F.LimpaVisualizaçãoToolStripMenuItem.PerformClick()
+        Assert.Equal("", F.sLog.Text)
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("XML Notepad"))
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("copiado"))
+        Assert.Equal(4, Dialogs.Seen.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Verifica_corrects_the_suppliers()
+        ' the user's certificate store, which Windows always has
+        Using st As New Security.Cryptography.X509Certificates.X509Store(Security.Cryptography.X509Certificates.StoreName.My)
+            st.Open(Security.Cryptography.X509Certificates.OpenFlags.ReadWrite)
+        End Using
+        Rec("PCFFOR", "F_SUPPLIER", "F0001", "F_NAME", "Fornecedor", "F_SIN", "501 964 843")
+        F.btnVerify.PerformClick()
+        Assert.Contains("CORRIGIDO", F.sLog.Text)
+        Assert.Equal("501964843", Field("PCFFOR", "PCFFOR1", Nothing, "F_SIN"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventario_writes_the_stock_files_and_shows_them()
+        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("excel.application").Close()
+        Dim shown As String = Nothing
+        F.btnInventory.PerformClick()
+        Assert.Equal("2025", F.sYearInv.Text)
+        F.rbPCFPRO.Checked = True
+        Dialogs.Press("OK") : Dialogs.Press("OK")
+        Dialogs.Answer(Sub(d)
+                           Dim t = DirectCast(d, PCFN20_Show_DBF)
+                           t.ToolStripButton3.PerformClick()
+                           shown = t.Label1.Text & "|" & t.Label6.Text & "|" & t.Grid1.Rows.Count
+                           Dialogs.Press("OK") : Dialogs.Press("No")
+                           t.ToolStripButton1.PerformClick()
+                           t.ToolStripButton2.PerformClick()
+                       End Sub)
+        F.btnGeraInv.PerformClick()
+        Dim docs = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim csv = File.ReadAllLines(Path.Combine(docs, "Inventario_2025_509999905.csv"))
+        Assert.Equal({"M;P1;Produto Um;P1;9;UN", "M;P2;Produto Dois;P2;2;UN"}, csv.Skip(1).ToArray())
+        Assert.Contains("<ns:ClosingStockQuantity>9</ns:ClosingStockQuantity>", File.ReadAllText(Path.Combine(docs, "Inventario_2025_509999905.xml")))
+        Assert.Equal("11|2|3", shown)
+        Assert.True(File.Exists(Path.Combine(docs, "Inventario.xls")), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    <Fact>
+    Public Sub Recalc_rewrites_the_quotes()
+        F.btnRecalc.PerformClick()
+        Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
+        Assert.Equal("80", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
+        Assert.Contains("Assinaturas digitais dos Orçamentos", F.sLog.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Company_panel_sets_the_folder_the_period_and_stops()
+        Directory.CreateDirectory("C:\PCFFILES\DATA2")
+        For Each t In Directory.GetFiles("C:\PCFFILES\DATA")
+            File.Copy(t, "C:\PCFFILES\DATA2\" & Path.GetFileName(t))
+        Next
+        F.sPath.Text = "C:\PCFFILES\DATA2"
+        GetType(Control).GetMethod("OnMouseLeave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(F.sPath, {EventArgs.Empty})
+        Assert.Equal("C:\PCFFILES\DATA2\", Field("C:\L2000Temp\PCFDIR", Nothing, Nothing, "D_PATH1"))
+        Assert.Equal("C:\PCFFILES\DATA2\PCFCNF", SAFT2.fPCFCNF)
+        F.cbMensal.Checked = True
+        Assert.Matches("SAF_509999905_\d{6}\.xml$", F.sFich.Text)
+        F.sRound.Text = "2"
+        F.btnCancel.PerformClick()
+        Assert.True(SAFT2.mStop)
+        SAFT2.mStop = False
+    End Sub
+
+    <Fact>
+    Public Sub My_Docs_and_e_Fatura_start_their_hosts()
+        F.btnMyDocuments.PerformClick()
+        F.btneFactura.PerformClick()
+        Assert.Empty(Dialogs.Seen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
