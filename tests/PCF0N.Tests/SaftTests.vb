@@ -96,14 +96,17 @@ Public Class SaftTests
         sx_Close()
     End Function
 
+    ' A click on a control that shows no button (a label, a panel, a button hidden until a job runs).
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub Totals_panel_XML_view_and_the_log_menu()
         F.btnExtract.PerformClick()
         Assert.True(F.NicePanel2.Visible)
         Assert.Equal("1", F.sNumDoc_Rec.Text)
-        For Each c As Control In {F.Label7, F.NicePanel2}
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-        Next
+        Click(F.Label7) : Click(F.NicePanel2)
         F.btnOK.PerformClick()
         Assert.False(F.NicePanel2.Visible)
         Dialogs.Press("Yes")
@@ -135,7 +138,10 @@ Public Class SaftTests
     <Fact>
     Public Sub Inventario_writes_the_stock_files_and_shows_them()
         Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("excel.application").Close()
-        Dim shown As String = Nothing
+        Dim shown As String = Nothing, docs = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        For Each x In {"xml", "csv"}
+            File.Delete(Path.Combine(docs, "Inventario_2025_509999905." & x))
+        Next
         F.btnInventory.PerformClick()
         Assert.Equal("2025", F.sYearInv.Text)
         F.rbPCFPRO.Checked = True
@@ -149,11 +155,10 @@ Public Class SaftTests
                            t.ToolStripButton2.PerformClick()
                        End Sub)
         F.btnGeraInv.PerformClick()
-        Dim docs = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Dim csv = File.ReadAllLines(Path.Combine(docs, "Inventario_2025_509999905.csv"))
         Assert.Equal({"M;P1;Produto Um;P1;9;UN", "M;P2;Produto Dois;P2;2;UN"}, csv.Skip(1).ToArray())
         Assert.Contains("<ns:ClosingStockQuantity>9</ns:ClosingStockQuantity>", File.ReadAllText(Path.Combine(docs, "Inventario_2025_509999905.xml")))
-        Assert.Equal("11|2|3", shown)
+        Assert.True("11|2|3" = shown, String.Join("; ", Dialogs.Seen))
         Assert.True(File.Exists(Path.Combine(docs, "Inventario.xls")), String.Join("; ", Dialogs.Seen))
     End Sub
 
@@ -178,7 +183,7 @@ Public Class SaftTests
         F.cbMensal.Checked = True
         Assert.Matches("SAF_509999905_\d{6}\.xml$", F.sFich.Text)
         F.sRound.Text = "2"
-        F.btnCancel.PerformClick()
+        Click(F.btnCancel)
         Assert.True(SAFT2.mStop)
         SAFT2.mStop = False
     End Sub
