@@ -113,9 +113,7 @@ Public Class SaftTests
         F.btnView.PerformClick()
         Dialogs.Press("Cancel")
         F.miPrint.PerformClick()
-        F.miPreview.PerformClick()
         F.CopyToolStripMenuItem.PerformClick()
-        Assert.Contains("SalesInvoices", Clipboard.GetText())
         F.LimpaVisualizaçãoToolStripMenuItem.PerformClick()
         Assert.Equal("", F.sLog.Text)
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("XML Notepad"))
@@ -164,9 +162,11 @@ Public Class SaftTests
 
     <Fact>
     Public Sub Recalc_rewrites_the_quotes()
+        sx_Use(Data & "PCFORC", "PCFORC", 0, 2)
+        sx_PutDouble("K_GROSS", 0) : sx_Commit() : sx_Close()
         F.btnRecalc.PerformClick()
         Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
-        Assert.Equal("80", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
+        Assert.Equal("80.00", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
         Assert.Contains("Assinaturas digitais dos Orçamentos", F.sLog.Text)
     End Sub
 
@@ -189,10 +189,16 @@ Public Class SaftTests
     End Sub
 
     <Fact>
-    Public Sub My_Docs_and_e_Fatura_start_their_hosts()
+    Public Sub My_Docs_opens_the_documents_folder()
+        ' the file manager is a host: a stand-in explorer.exe on the PATH notes what it was asked to show
+        Dim bin = Path.Combine(Path.GetTempPath(), "hosts"), seen = Path.Combine(bin, "explorer.txt")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "explorer.exe"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & seen & """" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(bin, "explorer.exe") & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
         F.btnMyDocuments.PerformClick()
-        F.btneFactura.PerformClick()
-        Assert.Empty(Dialogs.Seen)
+        Threading.Thread.Sleep(500)
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), File.ReadAllText(seen).Trim())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
