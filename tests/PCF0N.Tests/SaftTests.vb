@@ -107,6 +107,7 @@ Public Class SaftTests
         Assert.True(F.NicePanel2.Visible)
         Assert.Equal("1", F.sNumDoc_Rec.Text)
         Click(F.Label7) : Click(F.NicePanel2)
+        Assert.True(F.NicePanel2.Visible)
         F.btnOK.PerformClick()
         Assert.False(F.NicePanel2.Visible)
         Dialogs.Press("Yes")
