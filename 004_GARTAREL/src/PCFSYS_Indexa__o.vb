@@ -641,6 +641,10 @@ Public Class PCFSYS_Indexação
 
     End Function
 
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+        Me.Dispose()
+    End Sub
+
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
 
         ' Runs the whole rebuild synchronously. The click returns only after the modal completion

@@ -72,6 +72,16 @@ Public Class PCFSYS_List_Documents
             sx_Close()
 
             NicePanel1.HeaderText = "Arquivo de Documentos de Fornecedor " & mAECode
+        ElseIf mCallFrom = "E" Then
+            XUSE(fPCFENC, "SHARE")
+            sx_Go(mPointer1)
+            mAECode = sx_GetString("E_NUMBER")
+            zCliName = sx_GetString("E_NAME")
+            sx_Close()
+
+            NicePanel1.HeaderText = "Arquivo de Documentos da Encomenda a Fornecedor " & mAECode
+        ElseIf mCallFrom = "B" Then
+            NicePanel1.HeaderText = "Arquivo de Documentos Bancários"
         ElseIf mCallFrom = "X" Then
             NicePanel1.HeaderText = "Arquivo Geral de Documentos"
         Else

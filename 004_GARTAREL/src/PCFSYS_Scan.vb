@@ -515,8 +515,8 @@ TryAgain:
                 Apollo.ApolloAPI.sx_PutString("TYPE", "O")
             ElseIf Dranovik1.mCallFrom = "L" Then
                 Apollo.ApolloAPI.sx_PutString("TYPE", "L")
-            ElseIf Dranovik1.mCallFrom = "B" Then
-                Apollo.ApolloAPI.sx_PutString("TYPE", "B")
+            ElseIf Dranovik1.mCallFrom = "B" Or Dranovik1.mCallFrom = "E" Or Dranovik1.mCallFrom = "N" Then
+                Apollo.ApolloAPI.sx_PutString("TYPE", Dranovik1.mCallFrom)
             Else
                 Apollo.ApolloAPI.sx_PutString("TYPE", "X")
             End If

@@ -85,7 +85,7 @@ Public Class PCFTAB_Codigos_de_Barra
         End If
     End Sub
 
-    Private Sub Grid5_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Grid5_DoubleClick(sender As Object, e As EventArgs) Handles Grid5.DoubleClick
         ' Acts only after Modifica or Elimina has set mGridActive and mFunction.
         If mGridActive Then
             mPointer1 = Grid5.GetData(Grid5.Row, (Grid5.Cols.Count - 1))
