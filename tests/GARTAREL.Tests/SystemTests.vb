@@ -1,0 +1,96 @@
+' System screens (base tables, configuration, operators, indexing, data dictionary, registration, CRPrint):
+' each job from the login and the list's main menu, through the screen's own handlers, checking the tables or
+' files after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Xunit
+
+Public Class SystemTests
+    Implements IDisposable
+
+    Private ReadOnly Login As PCFSYS_Login
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Login = New PCFSYS_Login
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Field values of a table's live records matching a condition (all when Nothing).
+    Private Shared Function Rows(table As String, field As String, Optional cond As String = Nothing) As List(Of String)
+        Dim r As New List(Of String)
+        sx_Use(table, "Q", OPEN_READONLY, SDEFOX)
+        sx_SetDeleted(1)
+        sx_GoTop()
+        Do Until sx_Eof()
+            If cond Is Nothing OrElse sx_EvalTest(cond) <> 0 Then r.Add(Trim(sx_GetString(field)))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    ' A click on a main-menu or toolbar tool, raised by the toolbars manager as a click does.
+    Private Shared Sub Tool(manager As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager, key As String)
+        manager.GetType().GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(manager, {manager.Tools(key)})
+    End Sub
+
+    ' Raises a control's own event (OnClick, OnKeyDown ...) as Windows Forms does.
+    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ' Families: add, modify, delete from the context menu and the grid, then the print preview and its PDF.
+    <Fact>
+    Public Sub Families_add_modify_delete_and_print()
+        Dim preview As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Familias)
+                           For Each c In {"F01", "F02"}
+                               f.miAdd.PerformClick()
+                               f.sCode.Text = c : f.sName.Text = "Familia " & c
+                               Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           Next
+                           f.miMod.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           f.sName.Text = "Mudada" : Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           Dialogs.Press("Yes")
+                           f.miDel.PerformClick() : f.Grid1.Row = 2 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           Dialogs.Answer(Sub(p)
+                                              preview = Dialogs.Find(Of TextBox)(p, Function(t) True).Text
+                                              Tool(DirectCast(p, CRPrint).Toolbar3, "Email")
+                                              p.Close()
+                                          End Sub)
+                           f.miPrint.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabFam")
+        Assert.Equal({"F01"}, Rows(Lasernet1.fPCFFAM, "F_CODE"))
+        Assert.Equal({"Mudada"}, Rows(Lasernet1.fPCFFAM, "F_NAME"))
+        Assert.Contains("RepName: Tabela de Famílias", preview)
+        Assert.Contains("F01 | Mudada", preview)
+        Assert.True(IO.File.Exists(Lasernet1.mTempFolder & "CR_PCFFAM.pdf"), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
