@@ -276,9 +276,9 @@ Public Class PCFCNF
         mPath1 = sPath1 & "\"
         mPath2 = sPath2 & "\"
         mPath3 = sPath3 & "\"
-        Dim sPath4 As String
+        Dim sPath4 As String = Trim(mPath4).TrimEnd("\"c)
         mPath4 = sPath4 & "\"
-        Dim sPath6 As String
+        Dim sPath6 As String = Trim(mPath6).TrimEnd("\"c)
         mPath6 = sPath6 & "\"
         mPath8 = sPath8 & "\"
         mPath9 = sPath9 & "\"

@@ -86,6 +86,71 @@ Public Class SystemTests
         Assert.True(IO.File.Exists(Lasernet1.mTempFolder & "CR_PCFFAM.pdf"), String.Join("; ", Dialogs.Seen))
     End Sub
 
+    ' Configuration (PCFCNF) made permanent: PCFDIR gets the new reports folder and keeps the paths the screen doesn't show.
+    <Fact>
+    Public Sub Configuration_saved_in_PCFDIR()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFCNF)
+                           f.txPath8.Text = "C:\PCFFILES\PROGRAM"
+                           f.Check1.Checked = True
+                           f.btnPerm.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miUtilConfig")
+        Assert.Equal({"C:\PCFFILES\PROGRAM"}, Rows(Lasernet1.fPCFDIR, "D_PATH8"))
+        Assert.Equal({"C:\PCFFILES\CORR"}, Rows(Lasernet1.fPCFDIR, "D_PATH4"))
+        Assert.Equal({"C:\PCFFILES\RECH"}, Rows(Lasernet1.fPCFDIR, "D_PATH6"))
+        Assert.Equal("C:\PCFFILES\PROGRAM\", Lasernet1.mPath8)
+    End Sub
+
+    ' Data dictionary: lists the data folder's tables, shows the chosen table's structure and saves it.
+    <Fact>
+    Public Sub Data_dictionary_lists_tables_and_saves_a_structure()
+        Dim files As New List(Of String), fields As New List(Of String)
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFDCT_Dicionario_de_Dados)
+                           For r = 1 To f.Grid1.Rows.Count - 1 : files.Add(Trim(CStr(f.Grid1.GetData(r, 1)))) : Next
+                           f.Grid1.Row = files.IndexOf("PCFFAM") + 1
+                           For r = 1 To f.Grid2.Rows.Count - 1 : fields.Add(Trim(CStr(f.Grid2.GetData(r, 2)))) : Next
+                           f.miSaveStru.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miDataDict")
+        Assert.Contains("PCFFAM", files)
+        Assert.Equal({"F_CODE", "F_NAME"}, fields)
+        Assert.Equal({"F_CODE", "F_NAME"}, Rows(Lasernet1.fPCFDCT, "D_FLD_NAM", "D_TYPE='2' .AND. D_FILE='PCFFAM'"))
+    End Sub
+
+    ' Indexing rebuilds every tag of the program's catalogue: a table whose tag file is gone gets it back.
+    <Fact>
+    Public Sub Indexing_rebuilds_the_tags()
+        IO.File.Delete(Lasernet1.mPath1 & "PCFFAM.CDX")
+        Dim f As New PCFSYS_Indexação
+        f.Show()
+        f.UltraButton1.PerformClick()
+        Assert.Contains("F_CODE", IO.File.ReadAllText(Lasernet1.mPath1 & "PCFFAM.CDX"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Indexação completa!"))
+        f.btnReturn.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    ' Registration: with no database yet, "Cria BD" refuses a wrong activation code and creates nothing.
+    <Fact>
+    Public Sub Registration_refuses_a_wrong_activation_code()
+        IO.File.Move(Lasernet1.mPath1 & "PCFCNF.DBF", Lasernet1.mPath1 & "PCFCNF.OLD")
+        Dim cria As Boolean
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFSYS_Registo)
+                           f.sActiv.Text = "12345"
+                           f.btnCriaFich.PerformClick()
+                           cria = f.btnCriaFich.Enabled
+                           d.Close()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miRegisto")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Código de Activação Inválido."))
+        Assert.False(cria)
+        Assert.False(IO.File.Exists(Lasernet1.mPath1 & "PCFCNF.DBF"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
