@@ -21,7 +21,7 @@ Public Class BAR_Modify
     End Sub
 
     Private Sub btnConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirma.Click
-        Dim nRec As Object
+        Dim nRec As Object = mPointer1
 
         If Trim(sProd.Text) = "" Then
             MsgBox("Não adicionou entrada")
@@ -49,7 +49,7 @@ Public Class BAR_Modify
         Call sx_Seek(Trim(sProd.Text))
         ' A zero from sx_Eof means the seek found a matching key; the table is closed before each
         ' early return.
-        If sx_Eof() = 0 Then
+        If sx_Eof() = 0 And sx_RecNo() <> nRec Then
             MsgBox("Esse Cod de Produto já existe")
             Call sx_Close()
             Exit Sub
@@ -57,7 +57,7 @@ Public Class BAR_Modify
         ' Barcodes are looked up on tag PSIBAR1, product codes on PSIBAR2.
         Call sx_SetOrder(sx_TagArea("PSIBAR1"))
         Call sx_Seek(Trim(sBarras.Text))
-        If sx_Eof() = 0 Then
+        If sx_Eof() = 0 And sx_RecNo() <> nRec Then
             MsgBox("Esse Cod de Barras já existe")
             Call sx_Close()
             Exit Sub

@@ -151,6 +151,34 @@ Public Class SystemTests
         Assert.False(IO.File.Exists(Lasernet1.mPath1 & "PCFCNF.DBF"))
     End Sub
 
+    ' Barcodes: two added through BAR_Nova, one renamed through Modifica and a double-click (BAR_Modify), one deleted.
+    <Fact>
+    Public Sub Barcodes_add_modify_delete()
+        Dim nova = Sub(refe As String, barras As String)
+                       Dialogs.Answer(Sub(d)
+                                          Dim n = DirectCast(d, BAR_Nova)
+                                          n.sProd.Text = refe : n.sBarras.Text = barras : n.sNome.Text = "Produto " & refe : n.sEmbala.Text = "UN"
+                                          n.btnConfirma.PerformClick()
+                                      End Sub)
+                   End Sub
+        ' shown modeless here (the main menu shows it modal): Mono's outer modal loop never ends once a dialog
+        ' opened inside it has closed itself with Dispose
+        Dim f As New PCFTAB_Codigos_de_Barra
+        f.Show()
+        nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
+        nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
+        Dialogs.Answer(Sub(m)
+                           DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
+                           DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+                       End Sub)
+        f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+        f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+        f.btnReturn.PerformClick()
+        Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
+        Assert.Equal({"Mudado"}, Rows(Lasernet1.fPSIBAR, "B_NOME"))
+        Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
