@@ -179,6 +179,22 @@ Public Class SystemTests
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
     End Sub
 
+    ' The operator's own profile: new name, e-mail and password saved in PCFOPE (the password through xPass).
+    <Fact>
+    Public Sub Operator_profile_saved()
+        Dim pass = Rows(Lasernet1.fPCFOPE, "O_PASS", "O_OPER='ADM'")
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFOPE_Profile)
+                           f.sOperName.Text = "Administrador Novo" : f.sEmailAddr.Text = "adm@example.com" : f.sOperPass.Text = "4321"
+                           f.btnChange.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miUtilProfile")
+        Assert.Equal({"Administrador Novo"}, Rows(Lasernet1.fPCFOPE, "O_NAME", "O_OPER='ADM'"))
+        Assert.Equal({"adm@example.com"}, Rows(Lasernet1.fPCFOPE, "O_ML_ADDR", "O_OPER='ADM'"))
+        Assert.NotEqual(pass, Rows(Lasernet1.fPCFOPE, "O_PASS", "O_OPER='ADM'"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Dados do Operador foram guardados"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
