@@ -155,7 +155,7 @@ Public Class PCFOPE_New
         CodOpe = sx_GetString("R_OPER_ID")
         w_ok = True
         While w_ok = True
-            NewOpe = Mid(CStr(Val(CodOpe) + 10001), 1, 4)
+            NewOpe = Mid(CStr(Val(CodOpe) + 10001), 2, 4)
             MsgBox(NewOpe)
             If File.Exists("\pcffiles\user\F" + NewOpe + "COL.dbf") = True Then
                 CodOpe = NewOpe
@@ -172,6 +172,7 @@ Public Class PCFOPE_New
         ' The new record is locked before its fields are written, then committed and closed.
         Call sx_rlock(sx_recno())
         Call sx_putstring("O_OPER", sOper.Text)
+        Call sx_putstring("O_OPER_ID", NewOpe)
         Dranovik1.w_password = ""
         ' Passwords are padded or cut to eight characters before xPass. w_password is cleared
         ' before each call, and the stored field is then read from it.

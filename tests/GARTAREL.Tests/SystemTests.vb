@@ -36,9 +36,10 @@ Public Class SystemTests
         Dim r As New List(Of String)
         sx_Use(table, "Q", OPEN_READONLY, SDEFOX)
         sx_SetDeleted(1)
+        If cond IsNot Nothing Then sx_SetFilter(cond)
         sx_GoTop()
         Do Until sx_Eof()
-            If cond Is Nothing OrElse sx_EvalTest(cond) <> 0 Then r.Add(Trim(sx_GetString(field)))
+            r.Add(Trim(sx_GetString(field)))
             sx_Skip(1)
         Loop
         sx_Close()
@@ -193,6 +194,30 @@ Public Class SystemTests
         Assert.Equal({"adm@example.com"}, Rows(Lasernet1.fPCFOPE, "O_ML_ADDR", "O_OPER='ADM'"))
         Assert.NotEqual(pass, Rows(Lasernet1.fPCFOPE, "O_PASS", "O_OPER='ADM'"))
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Dados do Operador foram guardados"))
+    End Sub
+
+    ' New operator (PCFOPE_New, opened from WELNORIA's operator list): PCFOPE and PCFOPP records, the next id from PCFCNF
+    ' and the operator's own files copied from the F0000 templates.
+    <Fact>
+    Public Sub New_operator_added()
+        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_OPER_ID", "0001") : sx_Commit() : sx_Close()
+        For Each t In {"COL.DBF", "COL.CDX", "PHO.DBF", "PHO.CDX", "AGE.DBF", "AGE.CDX", "EXT.DBF", "EXT.CDX", "GR1.DBF", "GR2.DBF", "GR3.DBF", "GR4.DBF"}
+            If Not IO.File.Exists(Lasernet1.mPath2 & "F0000" & t) Then IO.File.WriteAllText(Lasernet1.mPath2 & "F0000" & t, t)
+        Next
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFOPE_New)
+                           f.sOper.Text = "OP2" : f.sName.Text = "Operador Dois" : f.sPass.Text = "2222" : f.sPassEnc.Text = "3333" : f.sPC.Text = "PC2"
+                           f.btnSave.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Dim n As New PCFOPE_New
+        n.ShowDialog()
+        Assert.Equal({"0002"}, Rows(Lasernet1.fPCFOPE, "O_OPER_ID", "O_OPER='OP2'"))
+        Assert.Equal({"Operador Dois"}, Rows(Lasernet1.fPCFOPE, "O_NAME", "O_OPER='OP2'"))
+        Assert.Equal({"Operador Dois"}, Rows(Lasernet1.fPCFOPP, "O_NAME", "O_OPER='OP2'"))
+        Assert.Equal({"0002"}, Rows(Lasernet1.fPCFCNF, "R_OPER_ID"))
+        Assert.True(IO.File.Exists(Lasernet1.mPath2 & "F0002COL.DBF"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Novo Operador adicionado ao sistema!"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
