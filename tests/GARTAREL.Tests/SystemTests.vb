@@ -220,6 +220,33 @@ Public Class SystemTests
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Novo Operador adicionado ao sistema!"))
     End Sub
 
+    ' Documents archive opened from the supplier-orders list (mCallFrom "E"): the order's own documents are listed.
+    <Fact>
+    Public Sub Documents_of_a_supplier_order()
+        sx_Use(Lasernet1.fPCFENC, "E", OPEN_READWRITE, SDEFOX) : sx_AppendBlank()
+        sx_PutString("E_NUMBER", "E0000007") : sx_PutString("E_NAME", "Fornecedor Um") : sx_Commit()
+        Lasernet1.mPointer1 = sx_RecNo() : sx_Close()
+        Lasernet2.xCreatePCFDOC()
+        sx_Use(Lasernet1.fPCFDOC, "D", OPEN_READWRITE, SDEFOX)
+        For Each t In {"E", "X"}
+            sx_AppendBlank() : sx_PutString("TYPE", t) : sx_PutString("ID", "E0000007") : sx_PutString("DOCNUM", "DOC" & t) : sx_Commit()
+        Next
+        sx_Close()
+        Dim header As String = Nothing, docs As New List(Of String)
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFSYS_List_Documents)
+                           header = f.NicePanel1.HeaderText
+                           Raise(f, "OnActivated", EventArgs.Empty) ' no window manager under Xvfb to activate it
+                           For r = 1 To f.Grid3.Rows.Count - 1 : docs.Add(Trim(CStr(f.Grid3.GetData(r, 1)))) : Next
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Lasernet1.mCallFrom = "E"
+        Dim l As New PCFSYS_List_Documents
+        l.ShowDialog()
+        Assert.Equal("Arquivo de Documentos da Encomenda a Fornecedor E0000007", header)
+        Assert.Equal({"DOCE"}, docs)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
