@@ -247,6 +247,35 @@ Public Class SystemTests
         Assert.Equal({"DOCE"}, docs)
     End Sub
 
+    ' Warehouses (codes A to J only) and payment methods: an entry added and modified, and one refused or deleted.
+    <Fact>
+    Public Sub Warehouses_and_payment_methods()
+        Dim save = Sub(c As AxPOWEREDITLib.AxPowerEdit, n As AxPOWEREDITLib.AxPowerEdit, code As String, name As String)
+                       c.Text = code : n.Text = name : Raise(n, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                   End Sub
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Armazens)
+                           f.mxAdd.PerformClick() : save(f.sCode, f.sName, "K", "Fora")
+                           f.mxAdd.PerformClick() : save(f.sCode, f.sName, "A", "Central")
+                           f.mxMod.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           save(f.sCode, f.sName, "A", "Central Norte")
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabWareh")
+        Assert.Equal({"Central Norte"}, Rows(Lasernet1.fPCFARM, "A_NAME"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Código de Armazém tem de ser A a J"))
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Metodos_Pag)
+                           f.miAdd.PerformClick() : save(f.sCode, f.sName, "CHQ", "Cheque")
+                           f.miAdd.PerformClick() : save(f.sCode, f.sName, "NUM", "Numerário")
+                           Dialogs.Press("Yes")
+                           f.miDel.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabMet")
+        Assert.Equal({"NUM"}, Rows(Lasernet1.fPCFMET, "C_CODE"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
