@@ -74,7 +74,7 @@ Public Class SystemTests
                            Dialogs.Answer(Sub(p)
                                               preview = Dialogs.Find(Of TextBox)(p, Function(t) True).Text
                                               Tool(DirectCast(p, CRPrint).Toolbar3, "Email")
-                                              p.Close()
+                                              p.Close() ' its X (Retorna disposes it, which Mono answers by leaving this form disabled)
                                           End Sub)
                            f.miPrint.PerformClick()
                            f.btnReturn.PerformClick()
