@@ -207,7 +207,7 @@ Public Class WelnoriaTests
         Dim h = Hub("Cont")
         Assert.False(h.UltraTabPageControl2.Enabled)
         Assert.Equal("COR00000", h.sCorteNum.Text)
-        Assert.Equal("TMP00000", h.sTempNum.Text)
+        Assert.Equal(Field(fPCFCNF2, "R_TEMPNUM"), Trim(h.sTempNum.Text))
     End Sub
 
     <Fact>
