@@ -93,4 +93,57 @@ Partial Public Class PCFK23_ListItems
         Grid2.Rows(0).Selected = True
     End Function
 
+    ' The keys, buttons and menu items of the lines (models PCFL23.3.vb Grid1_KeyPress/KeyDown, PCFL23.2.vb m1Add/m1Tot/btnAdd).
+    Private Sub Grid1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Grid1.KeyPress
+        Select Case UCase(e.KeyChar)
+            Case Chr(27)
+                mGridActive = False
+                Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
+                Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
+                Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
+            Case "/" : K23Context.Show(Me, New Point(550, 300))
+            Case Chr(13) : If mGridActive = True Then xDecideWhatToDo()
+            Case "A" : m1Add_Click(sender, e)
+            Case "V" : m1View_Click(sender, e)
+            Case "M" : m1Mod_Click(sender, e)
+            Case "E" : m1Del_Click(sender, e)
+            Case "Z" : m1Mem_Click(sender, e)
+            Case "O" : m1New_Click(sender, e)
+            Case "T" : m1Tot_Click(sender, e)
+            Case "N" : m1Prod_Click(sender, e)
+        End Select
+    End Sub
+
+    Private Sub Grid1_KeyDown(sender As Object, e As KeyEventArgs) Handles Grid1.KeyDown
+        If e.KeyValue = Keys.F7 Then
+            Call (New PCFPRO_Lista).ShowDialog()
+        ElseIf e.KeyValue = Keys.F6 Then
+            Call (New PCFFOR).ShowDialog()
+        ElseIf e.KeyValue = Keys.F5 Then
+            Call (New NORVALIA).ShowDialog()
+        End If
+    End Sub
+
+    Private Sub m1Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m1Add.Click, btnAdd.Click
+        If mStatus <> "A" Then
+            MsgBox("Orçamento encontra-se Fechado. Não pode adicionar itens", MsgBoxStyle.Information)
+            Exit Sub
+        End If
+        Call (New PCFK24_AddItem).ShowDialog()
+        Get_PcfIte_Items()
+    End Sub
+
+    Private Sub m1Tot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m1Tot.Click
+        Call (New PCFK27_Totais).ShowDialog()
+    End Sub
+
+    Private Sub Grid2_InitializeLayout(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Grid2.InitializeLayout
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.ExtendedAutoDrag
+    End Sub
+
+    Private Sub Grid2_SelectionDrag(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Grid2.SelectionDrag
+        Grid2.DoDragDrop(Grid2.Selected.Cells, DragDropEffects.Copy)
+        mRecNo = Grid2.Rows(Grid2.ActiveRow.Index).Cells("Recno").Text
+    End Sub
+
 End Class

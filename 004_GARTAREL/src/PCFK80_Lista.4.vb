@@ -311,7 +311,7 @@ Partial Public Class PCFK80_Lista
             If mGridActive Then xDecideWhatToDo()
         End If
     End Sub
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         ' A right-button release resets the same state as Esc, but only while a mode is armed.
         If mGridActive And e.Button = Windows.Forms.MouseButtons.Right Then
             mGridActive = False

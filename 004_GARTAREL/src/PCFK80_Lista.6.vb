@@ -579,7 +579,7 @@ Partial Public Class PCFK80_Lista
 
     End Sub
 
-    Private Sub mxFindNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindNum.Click
+    Private Sub mxFindNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindNum.Click, miFindEnc2.Click
 
         ' The number and date searches share PCFL84_Pesquisa. mFindInd selects which field it
         ' searches, and the status filter is cleared first.
@@ -592,7 +592,7 @@ Partial Public Class PCFK80_Lista
     End Sub
 
 
-    Private Sub mxFindCli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindCli.Click
+    Private Sub mxFindCli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindCli.Click, miFindCli2.Click
 
         mFindInd = "Cli"
         mOrcFiltro = "All"
@@ -602,7 +602,7 @@ Partial Public Class PCFK80_Lista
 
     End Sub
 
-    Private Sub mxFindData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindData.Click
+    Private Sub mxFindData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindData.Click, miFindDate2.Click
 
         mFindInd = "Date"
         mOrcFiltro = "All"

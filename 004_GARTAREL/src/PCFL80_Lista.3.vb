@@ -500,7 +500,7 @@ Partial Public Class PCFL80_Lista
         mPointer = 0
         Show_Data()
     End Sub
-    Private Sub miSeqCli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqCli.Click, mxSeqNum.Click
+    Private Sub miSeqCli_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqCli.Click, mxSeqCli.Click
         mSeq = 3
         mPointer = 0
         Show_Data()

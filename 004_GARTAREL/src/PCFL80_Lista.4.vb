@@ -59,7 +59,7 @@ Partial Class PCFL80_Lista
             Exit Sub
 
             'Data Dictionary
-        ElseIf e.Tool.Key = "miDataDict" Then
+        ElseIf e.Tool.Key = "midataDict" Then
             Dim xMod As New PCFDCT_Dicionario_de_Dados
             xMod.ShowDialog()
 

@@ -6,7 +6,7 @@ Partial Public Class PCFL80_Lista
     ''' <summary>
     ''' A right click while an action is armed cancels it and restores the inactive grid look.
     ''' </summary>
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
         If mGridActive And e.Button = MouseButtons.Right Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
