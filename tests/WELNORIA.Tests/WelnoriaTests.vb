@@ -1,0 +1,354 @@
+' The jobs of 002 (utilities): the operator logs in through Login6, the navigator (Login6's Timer1) opens each list,
+' the list's menus, keys and dialogs do the job, and the tables or files hold the result.
+Imports System.Reflection
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports WELNORIA
+
+Public Class WelnoriaTests
+    Implements IDisposable
+
+    Private ReadOnly Login As Login6
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        ' Login6 takes a first command-line argument as the data folder: the test host's own arguments are not one
+        For Each app As Object In {WELNORIA.My.MyProject.Application, PCF0N.My.MyProject.Application}
+            GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                .SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)({}))
+        Next
+        Login = New Login6
+        Login.Show()
+        Login.sOper.Text = "ADM"
+        Login.ActiveControl = Login.sOper
+        Login.ActiveControl = Login.sPass
+        Login.sPass.Text = "1234"
+        Key(Login.sPass, ChrW(13))
+        Assert.True(Until(Function() Lasernet1.FMNU IsNot Nothing AndAlso Lasernet1.FMNU.Visible AndAlso Not Login.Visible), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Pumps the message loop (Login6's timer, the forms' events) until the condition holds.
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' A key typed into a control, through its own KeyPress handlers.
+    Private Shared Sub Key(c As Control, ch As Char)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ch)})
+    End Sub
+
+    ' The list that the navigator's group opens (through Login6.Timer1).
+    Private Function Open(Of T As Form)(group As String, f As Func(Of Form)) As T
+        Dim from = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Visible AndAlso x IsNot Login)
+        Dialogs.Find(Of Button)(from, Function(b) b.Text = group).PerformClick()
+        Assert.True(Until(Function() TypeOf f() Is T AndAlso f().Visible AndAlso from.IsDisposed), String.Join("; ", Dialogs.Seen))
+        Return DirectCast(f(), T)
+    End Function
+
+    ' Records of a table (path without .DBF), counted as the program opens it.
+    Private Shared Function Count(table As String, Optional where As Func(Of Boolean) = Nothing) As Integer
+        XUSE(table, "SHARE")
+        sx_GoTop()
+        Do Until sx_Eof()
+            If where Is Nothing OrElse where() Then Count += 1
+            sx_Skip(1)
+        Loop
+        sx_Close()
+    End Function
+
+    ' A record appended to a table: field, value pairs (a Double goes in with sx_PutDouble, a Date as a date).
+    Private Shared Sub Add(table As String, ParamArray fv() As Object)
+        XUSE(table, "SHARE") : sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If TypeOf fv(i + 1) Is Double Then
+                sx_PutDouble(fv(i), fv(i + 1))
+            ElseIf TypeOf fv(i + 1) Is Date Then
+                sx_PutDateString(fv(i), fv(i + 1))
+            Else
+                sx_PutString(fv(i), fv(i + 1))
+            End If
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' A field of the first record of a table (whose key, when given, is found by the tag).
+    Private Shared Function Field(table As String, name As String, Optional tag As String = Nothing, Optional key As String = Nothing) As String
+        XUSE(table, "SHARE")
+        If tag IsNot Nothing Then sx_SetOrder(sx_TagArea(tag)) : sx_Seek(key) Else sx_GoTop()
+        Field = Trim(sx_GetString(name))
+        sx_Close()
+    End Function
+
+    ' Answers the next dialog: the action on it, then the dialog is closed unless it closed itself.
+    Private Shared Sub Answer(Of T As Form)(a As Action(Of T))
+        Dialogs.Answer(Sub(f)
+                           a(DirectCast(f, T))
+                           If Not f.IsDisposed Then f.Close()
+                       End Sub)
+    End Sub
+
+    ' The hub on one of its tabs (Util, Cont; Config and User are disabled pages).
+    Private Function Hub(Optional tab As String = "Util") As PCFMNU_Menu_de_Utilitarios
+        Dim h = DirectCast(Lasernet1.FMNU, PCFMNU_Menu_de_Utilitarios)
+        h.UltraTab1.SelectedTab = h.UltraTab1.Tabs(tab)
+        Return h
+    End Function
+
+    ' Clicks the menu item with this caption in the form's menus (the toolbar manager's tools show as menu items).
+    Private Shared Sub Menu(f As Form, caption As String)
+        Dim found As ToolStripItem = Nothing
+        Dim look As Action(Of ToolStripItemCollection) = Sub(items)
+                                                             For Each i As ToolStripItem In items
+                                                                 If found Is Nothing AndAlso i.Text.Replace("&", "") = caption Then found = i
+                                                                 If TypeOf i Is ToolStripDropDownItem Then look(DirectCast(i, ToolStripDropDownItem).DropDownItems)
+                                                             Next
+                                                         End Sub
+        Dim all As New List(Of Control)({f})
+        For n = 0 To Integer.MaxValue
+            If n >= all.Count Then Exit For
+            all.AddRange(all(n).Controls.Cast(Of Control)())
+        Next
+        For Each t In all.OfType(Of ToolStrip)()
+            look(t.Items)
+        Next
+        found.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Navigator_opens_the_operators_and_a_delete_removes_one()
+        XUSE(fPCFOPE, "SHARE") : sx_AppendBlank() : sx_PutString("O_OPER", "ZZZ") : sx_PutString("O_NAME", "Apagar") : sx_Commit() : sx_Close()
+        Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        Assert.Equal(3, ope.Grid1.Rows.Count)
+        Key(ope.Grid1, "E"c)
+        ope.Grid1.Row = Enumerable.Range(1, 2).First(Function(r) Trim(ope.Grid1.GetData(r, 2)) = "ZZZ")
+        Dialogs.Press("Yes")
+        Key(ope.Grid1, ChrW(13))
+        Assert.Equal(1, Count(fPCFOPE))
+        Assert.Equal(2, ope.Grid1.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Operators_add_a_standard_operator()
+        Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        Answer(Of PCFOPE_New)(Sub(f)
+                                  f.sOper.Text = "NOV" : f.sName.Text = "Novo Operador" : f.sPass.Text = "9999"
+                                  f.btnSave.PerformClick()
+                              End Sub)
+        ope.OperadorStandardToolStripMenuItem.PerformClick()
+        Assert.Equal("Novo Operador", Field(fPCFOPE, "O_NAME", "PCFOPE", "NOV "))
+    End Sub
+
+    <Fact>
+    Public Sub Log_purge_deletes_the_entries_before_the_date()
+        Add(fPCFLOG, "H_DATE", #1/2/2020#, "H_OPER", "ADM", "H_ACTION", "Velho")
+        Add(fPCFLOG, "H_DATE", Today, "H_OPER", "ADM", "H_ACTION", "Novo")
+        Dim log = Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
+        Answer(Of PCFLOG_Limpa)(Sub(f) f.btnClean.PerformClick())
+        log.LimpaFicheiroToolStripMenuItem.PerformClick()
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("1 registos eliminados"))
+        Assert.Equal(1, Count(fPCFLOG))
+        Assert.Equal("Novo", Field(fPCFLOG, "H_ACTION"))
+    End Sub
+
+    <Fact>
+    Public Sub Log_print_writes_the_report_table()
+        Add(fPCFLOG, "H_DATE", Today, "H_OPER", "ADM", "H_SYST", "WIN", "H_ACTION", "Entrou")
+        Dim log = Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
+        Answer(Of PCFLOG_Print)(Sub(f) f.btnPrint.PerformClick())
+        log.ImprimeListaDeActividadesToolStripMenuItem.PerformClick()
+        Assert.Equal("Entrou", Field(mTempFolder & "T0000LOG", "ACCAO"))
+    End Sub
+
+    Private Function Inventory() As PCFIVL_Lista
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_STK_INI", 5.0, "P_EPMC", 2.5)
+        Add(fPCFPRO, "P_PRODUCT", "P2", "P_NAME", "Porca", "P_STK_INI", 0.0, "P_EPMC", 1.0)
+        Dim inv = Open(Of PCFIVL_Lista)("Inventários", Function() Lasernet1.FIVL)
+        ' the list counts its rows and fills its grid when the grid is resized after loading: the user resizes it
+        inv.WindowState = FormWindowState.Normal : inv.Size = New Drawing.Size(1000, 700)
+        Assert.True(Until(Function() NumRows > 0))
+        Return inv
+    End Function
+
+    <Fact>
+    Public Sub Inventory_generate_takes_the_products_with_stock()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Gera_Inventário)(Sub(f) f.btnGera.PerformClick())
+        inv.GeraInventárioToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(fPCFINV))
+        Assert.Equal("P1", Field(fPCFINV, "I_PRODUCT"))
+        Assert.Equal(2.5, Val(Field(fPCFINV, "I_UNIT")))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_find_recalc_and_clear()
+        Dim inv = Inventory()
+        For Each p In {"A1", "P1", "Z9"}
+            Add(fPCFINV, "I_PRODUCT", p, "I_UNIT", 9.0)
+        Next
+        Answer(Of PCFINV_Find)(Sub(f)
+                                   f.sChave.Text = "P1"
+                                   f.btnOK.PerformClick()
+                               End Sub)
+        inv.miFindProduto.PerformClick()
+        Assert.Equal("P1", Trim(inv.Grid1.GetData(1, 1)))
+        Dialogs.Press("Yes")
+        inv.RecalculaPMCsToolStripMenuItem.PerformClick()
+        Assert.Equal(2.5, Val(Field(fPCFINV, "I_UNIT", "PCFINV1", "P1")))
+        Assert.Equal(0.0, Val(Field(fPCFINV, "I_UNIT", "PCFINV1", "A1")))
+        Dialogs.Press("Yes")
+        inv.ApagaItensDoInventárioToolStripMenuItem.PerformClick()
+        Assert.Equal(0, Count(fPCFINV))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_counters_tab_shows_the_counters_as_saved()
+        ' the designer keeps the Config, Counters and User pages disabled: they show the values, Salva is not offered
+        Dim h = Hub("Cont")
+        Assert.False(h.UltraTabPageControl2.Enabled)
+        Assert.Equal("COR00000", h.sCorteNum.Text)
+        Assert.Equal("TMP00000", h.sTempNum.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Hub_semaphores_clean_up()
+        Add(fPCFLOK, "L_TYPE", "F", "L_DOCUM", "FAT00001")
+        Add(fPCFOPE, "O_OPER", "OUT", "O_TERMID", "T9")
+        Dialogs.Press("Yes")
+        Hub().btnSemaforos.PerformClick()
+        Assert.Equal(0, Count(fPCFLOK))
+        Assert.Equal("", Field(fPCFOPE, "O_TERMID", "PCFOPE", "OUT "))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_price_adjustment()
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_VEN1E", 10.0)
+        Answer(Of PCFPRC_Ajusta_Preços)(Sub(f)
+                                             f.sO1.Checked = True : f.sD2.Checked = True : f.sVar.Text = "10"
+                                             f.btnAjusta.PerformClick()
+                                         End Sub)
+        Dialogs.Press("Yes")
+        Hub().btnAjusta.PerformClick()
+        Assert.Equal(11.0, Val(Field(fPCFPRO, "P_VEN2E")))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_opens_the_SAFT_export()
+        Hub().btnSAFT4.PerformClick()
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("SAF-T"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_modify_an_item()
+        Dim inv = Inventory()
+        Add(fPCFINV, "I_PRODUCT", "P1", "I_QUANT", 1.0, "I_DATE", Today)
+        inv.miSeqProduto.PerformClick()
+        inv.ModificaToolStripMenuItem.PerformClick()
+        inv.Grid1.Row = 1
+        Answer(Of PCFINV_Modify)(Sub(f)
+                                     f.sQuant.Text = "7"
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        Key(inv.Grid1, ChrW(13))
+        Assert.Equal(7.0, Val(Field(fPCFINV, "I_QUANT")))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_print_writes_the_report_table()
+        Dim inv = Inventory()
+        Add(fPCFINV, "I_PRODUCT", "P1", "I_NAME", "Parafuso", "I_QUANT", 4.0, "I_UNIT", 2.0)
+        Answer(Of PCFUTL_Inventario)(Sub(f)
+                                       f.sClassLen.Text = "2"
+                                       f.btnPrint.PerformClick()
+                                   End Sub)
+        inv.ImprimeToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(mTempFolder & "T0000IV1"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_products_for_the_psion()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Cria_PSIPRO)(Sub(f)
+                                         f.sRefs.Checked = False : f.sZeros.Checked = False
+                                         f.miGera.PerformClick()
+                                     End Sub)
+        inv.ProdutosParaPsionToolStripMenuItem.PerformClick()
+        Assert.Equal(2, Count(fPSIPRO))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_integrates_the_psion_counts()
+        Dim inv = Inventory()
+        Add(fPSIINV, "I_PRODUCT", "P2", "I_NAME", "Porca", "I_BARRAS", "560123", "I_QUANT", 12.0)
+        Answer(Of PCFINV_Integra_Inventário)(Sub(f) f.btnIntegra.PerformClick())
+        Dialogs.Press("Yes")
+        inv.IntegraStocksToolStripMenuItem.PerformClick()
+        Assert.Equal(12.0, Val(Field(fPCFINV, "I_QUANT", "PCFINV1", "P2")))
+    End Sub
+
+    <Fact>
+    Public Sub Operators_modify_and_profile()
+        Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        ope.ModificaToolStripMenuItem.PerformClick()
+        ope.Grid1.Row = 1
+        Answer(Of PCFOPE_Modify)(Sub(f)
+                                     f.sName.Text = "Administrador Geral"
+                                     f.btnSave.PerformClick()
+                                 End Sub)
+        Key(ope.Grid1, ChrW(13))
+        Assert.Equal("Administrador Geral", Field(fPCFOPE, "O_NAME"))
+        Answer(Of PCFOPE_Profile)(Sub(f)
+                                      f.sEmailAddr.Text = "adm@example.com"
+                                      f.btnChange.PerformClick()
+                                  End Sub)
+        Menu(ope, "O Meu Perfíl")
+        Assert.Equal("adm@example.com", Field(fPCFOPE, "O_ML_ADDR"))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_reindex_asks_then_starts_the_indexing_program()
+        ' pcfcdx.exe is a Windows program that this machine lacks: the start of it is tried and fails
+        Dialogs.Press("Yes")
+        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Hub().btnIndex.PerformClick())
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Reindexa a Base de Dados?"))
+    End Sub
+
+    <Fact>
+    Public Sub Hub_pdf_to_excel()
+        ' a one-page PDF with one line of text, written by hand (objects, then the cross-reference of their offsets)
+        Dim text = "BT /F1 12 Tf 72 712 Td (P1 Parafuso 2,50) Tj ET"
+        Dim objs = {"<</Type/Catalog/Pages 2 0 R>>", "<</Type/Pages/Kids[3 0 R]/Count 1>>",
+                    "<</Type/Page/Parent 2 0 R/MediaBox[0 0 612 792]/Contents 4 0 R/Resources<</Font<</F1 5 0 R>>>>>>",
+                    "<</Length " & text.Length & ">>stream" & vbLf & text & vbLf & "endstream", "<</Type/Font/Subtype/Type1/BaseFont/Helvetica>>"}
+        Dim pdf As New Text.StringBuilder("%PDF-1.4" & vbLf), offs As New List(Of Integer)
+        For i = 0 To objs.Length - 1
+            offs.Add(pdf.Length) : pdf.Append(i + 1 & " 0 obj" & vbLf & objs(i) & vbLf & "endobj" & vbLf)
+        Next
+        Dim xref = pdf.Length
+        pdf.Append("xref" & vbLf & "0 6" & vbLf & "0000000000 65535 f " & vbLf)
+        For Each o In offs
+            pdf.Append(o.ToString("0000000000") & " 00000 n " & vbLf)
+        Next
+        pdf.Append("trailer<</Size 6/Root 1 0 R>>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF")
+        File.WriteAllText(mTempFolder & "Pcf258.pdf", pdf.ToString())
+        Dialogs.Press("Yes")
+        Try
+            Hub().btnPdfToExcel.PerformClick()
+        Catch ex As ComponentModel.Win32Exception
+            ' the spreadsheet is handed to the desktop to open: this machine may have no program for it
+        End Try
+        Assert.True(File.Exists(mTempFolder & "Pcf258.xlsx"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Timer1.Enabled = False
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Login).ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
