@@ -327,7 +327,7 @@ Public Class PCFK21_OrcHdr_Add
         'Regista "log"
         Dranovik3.xLog("INICIADO", "ORÇAMENTO", Dranovik1.mNumber, Dranovik1.mCliCode, "", "", "")
         ' This form is disposed before the item list opens as a modal dialog.
-        Dispose()
+        Hide()
         ' chamada do programa
         Dim OListItems As New PCFK23_ListItems
         OListItems.ShowDialog()

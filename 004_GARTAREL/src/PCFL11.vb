@@ -205,7 +205,7 @@ Public Class PCFL11
         Lasernet1.mCliName = mCliName
         ' The dialog is disposed before the order or quote dialog opens, and the rest of this
         ' method still runs.
-        Me.Dispose()
+        Me.Hide()
         mPointer1 = 0
 
         ' For any other mModulo nothing opens, even though this dialog is already gone.

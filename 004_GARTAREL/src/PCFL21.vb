@@ -341,7 +341,7 @@ Public Class pcfL21
         xLog("ADICIONADO", "ENC CLI", Dranovik1.mNumber, Dranovik1.mCliCode, "", "", "")
 
         ' The handler keeps running after Dispose and opens PCFL23 modally.
-        Me.Dispose()
+        Me.Hide()
 
         Dim A9 As New PCFL23
 
