@@ -566,7 +566,7 @@ Public Class pcfL21
 
         ' Skips while the expected date is blank or still the mask placeholder. This handler also
         ' runs when the order date changes.
-        If Mid(T, 1, 1) = " " Or T = "__/__/____" Then
+        If Mid(T, 1, 1) = " " Or T = "__/__/____" Or T = "" Then
 
             Exit Sub
 
