@@ -1,0 +1,129 @@
+' Quotes (Orçamentos, PCFK80_Lista), from the login and the navigator: a new quote (key A: PCFL11 → PCFK21,
+' whose OK writes the header and opens the lines PCFK23 — which cannot open until its ImageList has its
+' ImageStream) and the search submenu (key P).
+Imports System.Reflection
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Xunit
+
+' What the quote and order tests share: a start with one customer and one product, the list chosen in the
+' navigator, keys given to the controls as the user types them, and table reads.
+Public Class SalesStart
+    Implements IDisposable
+    Public Const Cli As String = "C0001", Prod As String = "CABO000000000001"
+    Private ReadOnly Login As PCFSYS_Login
+
+    Public Sub New(group As String)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        RemoveHandler Application.ThreadException, AddressOf Failed
+        AddHandler Application.ThreadException, AddressOf Failed
+        Put(Lasernet1.fNORVALIA, "C_CLIENT", Cli, "C_NAME", "Cliente de Teste", "C_CLASS", "1", "C_PLAFOND", 100000)
+        Put(Lasernet1.fPCFPRO, "P_PRODUCT", Prod, "P_NAME", "Cabo de teste", "P_VEN1E", 10, "P_EPMC", 6, "P_IVA", 23, "P_IVA_TP", "+", "P_UN", "UN")
+        Login = New PCFSYS_Login
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() Lasernet1.F180 IsNot Nothing AndAlso Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = group).PerformClick()
+    End Sub
+
+    ' An exception in a form's event is kept with the dialogs seen (Mono would otherwise end the application).
+    Private Shared Sub Failed(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Dialogs.Seen.Add("exception: " & e.Exception.ToString())
+    End Sub
+
+    Public Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Appends one record (field, value, field, value ...).
+    Public Shared Sub Put(table As Object, ParamArray fv() As Object)
+        DranovikX.XUSE(table, "RW")
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            If TypeOf fv(i + 1) Is String Then sx_PutString(fv(i), fv(i + 1)) Else sx_PutDouble(fv(i), fv(i + 1))
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' The records of a table as field → trimmed text, deleted ones left out.
+    Public Shared Function Rows(table As Object, ParamArray fields() As String) As List(Of Dictionary(Of String, String))
+        Dim r As New List(Of Dictionary(Of String, String))
+        DranovikX.XUSE(table, "SHARE")
+        sx_SetDeleted(True) : sx_GoTop()
+        Do While sx_Eof() = 0
+            r.Add(fields.ToDictionary(Function(f) f, Function(f) Trim(sx_GetString(f))))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    ' A key pressed on a control: its KeyDown, then for a character its KeyPress (as Windows Forms raises them).
+    Public Shared Sub Key(c As Control, k As Keys, Optional ch As Char = Nothing)
+        Try
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)})
+            If ch <> Nothing Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyPressEventArgs(ch)})
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    Public Shared Function Num(s As String) As Double
+        Return Val(s.Replace(",", "."))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
+
+Public Class QuotesTests
+    Implements IDisposable
+    Private ReadOnly S As New SalesStart("Orçamentos")
+    Private ReadOnly FK80 As PCFK80_Lista
+
+    Public Sub New()
+        Assert.True(SalesStart.Until(Function() Lasernet1.FK80 IsNot Nothing AndAlso Lasernet1.FK80.Visible), String.Join("; ", Dialogs.Seen))
+        FK80 = Lasernet1.FK80
+    End Sub
+
+    <Fact>
+    Public Sub New_quote_header_for_the_customer()
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFK21_OrcHdr_Add).btnSave.PerformClick())
+        SalesStart.Key(FK80.Grid1, Keys.A, "A"c)
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFORC, "K_ORCAM", "K_CLIENT", "K_NAME", "K_STATUS").Single()
+        Assert.Equal({"ORC00001", SalesStart.Cli, "Cliente de Teste", "A"}, hdr.Values.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Search_submenu_items_open_the_searches()
+        Dim shown As New List(Of String)
+        For Each mi In {FK80.miFindEnc2, FK80.miFindCli2, FK80.miFindDate2}
+            Dialogs.Answer(Sub(f)
+                               shown.Add(f.GetType().Name)
+                               f.Close()
+                           End Sub)
+            mi.PerformClick()
+        Next
+        Assert.Equal({"PCFL84_Pesquisa", "PCFL85_Pesquisa_Cliente", "PCFL84_Pesquisa"}, shown.ToArray())
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        S.Dispose()
+    End Sub
+End Class
