@@ -394,7 +394,7 @@ Public Class PCFMAP_K34_Status_Orçamentos
         sx_Close()
     End Sub
 
-    Private Sub sVendCode_Enter(sender As Object, e As System.EventArgs)
+    Private Sub sVendCode_Enter(sender As Object, e As System.EventArgs) Handles sVendCode.Enter
         ' A client name left in the wide list is converted to a code on entering the salesperson
         ' field.
         If sCliCode.Width = mWid2 Then

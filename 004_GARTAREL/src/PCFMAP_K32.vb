@@ -428,7 +428,7 @@ Public Class PCFMAP_K32_Orçamentos
 
     End Sub
 
-    Private Sub sVendCode_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub sVendCode_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
         If sCliCode.Width = mWid2 Then
             xPosCli()
         End If

@@ -493,7 +493,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
 
     End Sub
 
-    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
 
         If sCliCode.Width = mWid2 Then xPosCli()
 
