@@ -1,6 +1,6 @@
 ' Quotes (Orçamentos, PCFK80_Lista), from the login and the navigator: a new quote (key A: PCFL11 → PCFK21,
 ' whose OK writes the header and opens the lines PCFK23 — which cannot open until its ImageList has its
-' ImageStream) and the search submenu (key P).
+' ImageStream), status B on the chosen quote (Muda Situação, Enter → PCFK29) and the search submenu (key P).
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -108,6 +108,20 @@ Public Class QuotesTests
         SalesStart.Key(FK80.Grid1, Keys.A, "A"c)
         Dim hdr = SalesStart.Rows(Lasernet1.fPCFORC, "K_ORCAM", "K_CLIENT", "K_NAME", "K_STATUS").Single()
         Assert.Equal({"ORC00001", SalesStart.Cli, "Cliente de Teste", "A"}, hdr.Values.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Status_B_on_the_chosen_quote_and_its_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 2)
+        FK80.mxSeqNum.PerformClick()
+        Assert.True(FK80.Grid1.Rows.Count > 1)
+        FK80.Grid1.Row = 1
+        FK80.mxStatusB.PerformClick()
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFK29_Muda_Situação).btnOK.PerformClick())
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.Equal("B", SalesStart.Rows(Lasernet1.fPCFORC, "K_STATUS").Single()("K_STATUS"))
+        Assert.Equal("B", SalesStart.Rows(Lasernet1.fPCFITE, "I_STATUS").Single()("I_STATUS"))
     End Sub
 
     <Fact>
