@@ -92,6 +92,8 @@ Partial Module Lasernet2
         rc = ApolloAPI.sx_CreateNew(w_file, "PCFOPP", SDEFOX, n_indexes)
         ApolloAPI.sx_CreateField("O_OPER", "C", 4, 0)
         ApolloAPI.sx_CreateField("O_NAME", "C", 35, 0)
+        ApolloAPI.sx_CreateField("O_PC", "C", 50, 0)
+        ApolloAPI.sx_CreateField("O_PHOTO", "C", 254, 0)
         ' Module columns are 8 characters wide, enough for the 6-character module codes written by
         ' xProfileUpd.
         ApolloAPI.sx_CreateField("O_GARTAREL", "C", 8, 0)

@@ -201,9 +201,6 @@ Public Class SystemTests
     <Fact>
     Public Sub New_operator_added()
         sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_OPER_ID", "0001") : sx_Commit() : sx_Close()
-        For Each t In {"COL.DBF", "COL.CDX", "PHO.DBF", "PHO.CDX", "AGE.DBF", "AGE.CDX", "EXT.DBF", "EXT.CDX", "GR1.DBF", "GR2.DBF", "GR3.DBF", "GR4.DBF"}
-            If Not IO.File.Exists(Lasernet1.mPath2 & "F0000" & t) Then IO.File.WriteAllText(Lasernet1.mPath2 & "F0000" & t, t)
-        Next
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFOPE_New)
                            f.sOper.Text = "OP2" : f.sName.Text = "Operador Dois" : f.sPass.Text = "2222" : f.sPassEnc.Text = "3333" : f.sPC.Text = "PC2"
