@@ -94,6 +94,7 @@ Partial Module Lasernet2
         ApolloAPI.sx_CreateField("O_NAME", "C", 35, 0)
         ApolloAPI.sx_CreateField("O_PC", "C", 50, 0)
         ApolloAPI.sx_CreateField("O_PHOTO", "C", 254, 0)
+        ApolloAPI.sx_CreateField("O_SUPP_INV", "C", 1, 0)
         ' Module columns are 8 characters wide, enough for the 6-character module codes written by
         ' xProfileUpd.
         ApolloAPI.sx_CreateField("O_GARTAREL", "C", 8, 0)
