@@ -137,6 +137,40 @@ Public Class QuotesTests
         Assert.Equal({"PCFL84_Pesquisa", "PCFL85_Pesquisa_Cliente", "PCFL84_Pesquisa"}, shown.ToArray())
     End Sub
 
+    <Fact>
+    Public Sub Lines_of_the_chosen_quote_modify_the_chosen_line()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        For q = 2 To 3
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", q, "I_UNIT", 10)
+        Next
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        FK80.MenuItem7.PerformClick()
+        Dim chosen As Integer
+        Dialogs.Answer(Sub(f)
+                           Dim k23 = DirectCast(f, PCFK23_ListItems)
+                           IO.File.AppendAllText("/tmp/a18b.log", "k23 rows " & k23.Grid1.Rows.Count & vbLf)
+                           k23.Grid1.Row = 2
+                           chosen = CInt(k23.Grid1.GetData(2, k23.Grid1.Cols.Count - 1))
+                           Dialogs.Answer(Sub(g)
+                                              IO.File.AppendAllText("/tmp/a18b.log", "k25 " & g.GetType().Name & vbLf)
+                                              DirectCast(g, PCFK25_Modify).sQuant.Text = "7"
+                                              DirectCast(g, PCFK25_Modify).btnSave.PerformClick()
+                                          End Sub)
+                           SalesStart.Key(k23.Grid1, Keys.M, "M"c)
+                           SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
+                           IO.File.AppendAllText("/tmp/a18b.log", "k23 close " & String.Join("; ", Dialogs.Seen) & vbLf)
+                           IO.File.AppendAllText("/tmp/a18b.log", "enabled " & k23.Enabled & SalesStart.Until(Function() k23.Enabled) & vbLf)
+                           k23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        IO.File.AppendAllText("/tmp/a18b.log", "back" & vbLf)
+        Dim q7 = SalesStart.Rows(Lasernet1.fPCFITE, "I_QUANT").Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray()
+        Assert.True(chosen > 0, String.Join("; ", Dialogs.Seen))
+        Assert.Equal(7, q7(chosen - 1))
+        Assert.Equal(1, q7.Count(Function(x) x = 7))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
