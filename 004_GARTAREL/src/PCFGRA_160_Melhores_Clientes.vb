@@ -746,7 +746,7 @@ Public Class PCFGRA_160_Melhores_Clientes
         End Select
     End Sub
 
-    Private Sub sPopup_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub sPopup_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles sPopup.ToolClick
         Dim mOpt As String = e.Tool.Key
 
 

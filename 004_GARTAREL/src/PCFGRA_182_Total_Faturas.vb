@@ -703,7 +703,7 @@ Public Class PCFGRA_182_Total_Faturas
     ''' Each menu key only changes a stored option; the chart is then redrawn once with all current
     ''' options.
     ''' </summary>
-    Private Sub sPopup_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
+    Private Sub sPopup_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles sPopup.ToolClick
 
 
         Select Case e.Tool.Key

@@ -381,7 +381,7 @@ Public Class PCFL32S
         sx_Close()
     End Sub
 
-    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
         If sCliCode.Width = mWid2 Then xPosCli()
     End Sub
 

@@ -948,7 +948,7 @@ Public Class PCFMAP_190_Vendas_Produto
 
     End Function
 
-    Private Sub VendControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VendControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendControl.Click
 
         ' A narrow combo holds codes and a wide one holds names. Each click toggles the mode and
         ' reloads the list to match.
@@ -985,7 +985,7 @@ Public Class PCFMAP_190_Vendas_Produto
         Call sx_Close()
 
     End Sub
-    Private Sub CliControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CliControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CliControl.Click
 
         If sCliCode.Width = mWid1 Then
 

@@ -694,13 +694,13 @@ SkipQ:
         sx_Close()
     End Sub
 
-    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
         If sCliCode.Width = mWid2 Then
             xPosCli()
         End If
     End Sub
 
-    Private Sub sMin_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sMin_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles sMin.GotFocus
         If sVendCode.Width = mWid2 Then
             xPosVend()
         End If

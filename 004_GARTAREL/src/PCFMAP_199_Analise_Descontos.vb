@@ -506,7 +506,7 @@ Public Class PCFMAP_199_Analise_Descontos
     ''' Toggles the vendor combo between the code list (narrow) and the name list (wide). Going back
     ''' to narrow first turns the typed name into a code.
     ''' </summary>
-    Private Sub VendControl_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub VendControl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VendControl.Click
 
         If sVendCode.Width = mWid1 Then
             VendControl.Location = New System.Drawing.Point(mRig, mTop2)
@@ -544,7 +544,7 @@ Public Class PCFMAP_199_Analise_Descontos
     ''' <summary>
     ''' Same toggle for the client combo. Names are listed in NORVALIA2 order.
     ''' </summary>
-    Private Sub CliControl_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CliControl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CliControl.Click
 
         If sCliCode.Width = mWid1 Then
             sCliCode.Width = mWid2
@@ -585,7 +585,7 @@ Public Class PCFMAP_199_Analise_Descontos
     ''' A name left in the wide client combo is turned back into a code before the vendor is
     ''' entered.
     ''' </summary>
-    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sVendCode_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
 
         If sCliCode.Width = mWid2 Then xPosCli()
 
