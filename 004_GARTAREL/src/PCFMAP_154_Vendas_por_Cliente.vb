@@ -102,7 +102,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         End If
         ' The form is disposed before the report opens. The report settings are left in the shared
         ' fields set above.
-        Dispose()
+        Me.Hide()
         Dim PCFMAP_154 As CRPrint = New CRPrint
         PCFMAP_154 = New CRPrint
         PCFMAP_154.ShowDialog()
