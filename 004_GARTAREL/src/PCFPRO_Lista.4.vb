@@ -6,8 +6,7 @@ Partial Public Class PCFPRO_Lista
 	Inherits System.Windows.Forms.Form
 
 	Private Sub Toolbar1_ToolClick(
-  ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) _
-  Handles Toolbar1.ToolClick
+  ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs)
 
 		' Same cleanup as Escape: clear the filters, then dispose.
 		If e.Tool.Key = "Retorna" Then

@@ -308,11 +308,11 @@ Partial Public Class PCFPRO_Lista
                 ' Shell starts the external program and returns at once; this form does not wait
                 ' for the keyboard to close.
                 Shell(mPrgFolder & "\Beldavel\Laserwin\FreeVK.exe", AppWinStyle.NormalFocus)
-            Case "PgUp"
+            Case "Pg Up"
                 Call Page_Up()
-            Case "PgDn"
+            Case "Pg Dn"
                 Call Page_Down()
-            Case "Return"
+            Case "Retorna"
                 ' Dispose closes the form and frees its controls, so nothing in this handler may
                 ' touch the form after this call.
                 Call Dispose()
@@ -335,6 +335,10 @@ Partial Public Class PCFPRO_Lista
             Case "Stocks Fábrica"
                 Dim Leon As New GARTAREL.PCFPRO_Leon()
                 Leon.ShowDialog()
+            Case "GenericProd"
+                xiGeneric_Click(sender, e)
+            Case Else
+                xToolBar1Click(Toolbar1, e.Tool.Key, ContextMenuStrip1, Me)
         End Select
     End Sub
 
