@@ -137,7 +137,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         Round(sStkAct.Text * mCustP, 2)
     End Sub
 
-    Private Sub sVend_DropDown(sender As Object, e As EventArgs)
+    Private Sub sVend_DropDown(sender As Object, e As EventArgs) Handles sVend.DropDown
         XUSE(fPCFVEN, "SHARE")
         sx_SetOrder(sx_TagArea("PCFVEN1"))
         sVend.AllHeaderCaptions = "Cod;Vendedor"

@@ -1,4 +1,5 @@
-' Products (PCFPRO_Lista and its screens), reached as the user does: login, the first list, toolbar "Prod".
+' Products (PCFPRO_Lista and its screens), reached as the user does: login, the first list, toolbar "Prod";
+' a context menu item arms the grid and a double click on the product runs it (xDecideWhatToDo).
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -8,20 +9,11 @@ Public Class ProductsTests
     Implements IDisposable
 
     Private ReadOnly Login As New PCFSYS_Login
+    Private Const Code As String = "ABC0000000000001"
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
         TestEnv.NewWinRoot()
-        Dim w As New Threading.Thread(Sub()
-                                          Do
-                                              Threading.Thread.Sleep(3000)
-                                              Try
-                                                  IO.File.AppendAllText("/tmp/a22/log.txt", Now.ToString("HH:mm:ss") & " " & String.Join("; ", Dialogs.Seen) & " || " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & If(x.Modal, "*", ""))) & vbLf)
-                                              Catch
-                                              End Try
-                                          Loop
-                                      End Sub) With {.IsBackground = True}
-        w.Start()
         Assert.True(GARTAREL_Start.xInicializa())
         Login.Show()
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
@@ -37,58 +29,69 @@ Public Class ProductsTests
         GetType(UltraToolbarsManager).GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {m.Tools(key)})
     End Sub
 
-    Private Shared Function Field(Of T)(f As Form, name As String) As T
-        Return DirectCast(f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)?.GetValue(f) _
-            , T)
-    End Function
-
-    ' Raises a control's protected event method (OnKeyPress, OnDoubleClick ...).
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
-    End Sub
-
-    ' Opens the products list from the first list's toolbar and runs the job inside it, then leaves the list.
-    Private Sub Products(job As Action(Of PCFPRO_Lista))
-        Dialogs.Answer(Sub(f)
-                           Try
-                               job(DirectCast(f, PCFPRO_Lista))
-                           Catch ex As Exception
-                               IO.File.AppendAllText("/tmp/a22/log.txt", ex.ToString & vbLf) : Throw
-                           Finally
-                               IO.File.AppendAllText("/tmp/a22/log.txt", "closing" & vbLf)
-                               If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
-                           End Try
-                       End Sub)
-        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
-    End Sub
-
     Private Shared Function Grid(l As PCFPRO_Lista) As C1.Win.C1FlexGrid.C1FlexGrid
         Return CType(l.Controls.Find("Grid2", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
     End Function
 
+    ' Opens the products list from the first list's toolbar, runs the job in it, then leaves the list
+    ' (DialogResult: a dialog that disposes itself leaves its owner disabled under Mono, and Close is then ignored).
+    Private Sub Products(job As Action(Of PCFPRO_Lista))
+        Dim err As Exception = Nothing
+        Dialogs.Answer(Sub(f)
+                           Try
+                               job(DirectCast(f, PCFPRO_Lista))
+                           Catch ex As Exception
+                               err = ex
+                           End Try
+                           If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
+    End Sub
+
+    ' Arms the grid with a context menu item and double-clicks the first product: the dialog opened gets the answer.
+    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
+        Dialogs.Answer(answer)
+        DirectCast(l.Controls.Find("Grid2", True)(0).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick()
+        Grid(l).Row = 1
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
+    End Sub
+
+    ' The new product through "Novo Produto" (main menu), then the list shows it.
+    Private Shared Sub AddProduct(l As PCFPRO_Lista)
+        Dialogs.Answer(Sub(n)
+                           Dim nv = DirectCast(n, PCFPRO_Novo)
+                           nv.sProduct.Text = Code : nv.sDescr1.Text = "Parafuso" : nv.sVen1E.Text = "2,5"
+                           Dialogs.Press("OK")
+                           nv.btnSave.PerformClick()
+                       End Sub)
+        Tool(l.MainMenuPro, "Novo Produto")
+    End Sub
+
+    Private Shared Function Field(table As Object, tag As String, key As String, fld As String) As String
+        XUSE(table, "SHARE") : sx_SetOrder(sx_TagArea(tag)) : sx_Seek(key)
+        Field = If(sx_Found(), sx_GetString(fld), Nothing)
+        sx_Close()
+    End Function
+
     <Fact>
-    Public Sub New_product_is_listed()
-        Dim rows As New List(Of String)
+    Public Sub New_product_is_listed_and_its_card_saves()
         Products(Sub(l)
-                     Dialogs.Answer(Sub(n)
-                                        Dim nv = DirectCast(n, PCFPRO_Novo)
-                                        nv.sProduct.Text = "ABC0000000000001" : nv.sDescr1.Text = "Parafuso" : nv.sVen1E.Text = "2,5"
-                                        Dialogs.Press("OK")
-                                        nv.btnSave.PerformClick()
-                                        IO.File.AppendAllText("/tmp/a22/log.txt", "saved " & nv.IsDisposed & vbLf)
-                                    End Sub)
-                     Tool(l.MainMenuPro, "Novo Produto")
-                     IO.File.AppendAllText("/tmp/a22/log.txt", "after novo" & vbLf)
-                     Dim g = Grid(l)
-                     For r = 0 To g.Rows.Count - 1
-                         Dim s = ""
-                         For c = 0 To g.Cols.Count - 1
-                             s &= "|" & CStr(g.GetData(r, c))
-                         Next
-                         rows.Add(s)
-                     Next
+                     AddProduct(l)
+                     Tool(l.Toolbar1, "Limpa")
+                     Assert.Equal(Code, Trim(Grid(l).GetData(1, 1)))
+                     Assert.Equal("Parafuso", Trim(Grid(l).GetData(1, 2)))
+                     Run(l, "xiView", Sub(f)
+                                          Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                          Assert.Equal("Parafuso", Trim(c.sName.Text))
+                                          c.sName.Text = "Parafuso M8"
+                                          Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                          c.btnSave.PerformClick()
+                                          c.btnReturn.PerformClick()
+                                      End Sub)
                  End Sub)
-        Assert.Equal("", String.Join("; ", Dialogs.Seen) & vbLf & String.Join(vbLf, rows))
+        Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
+        Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
