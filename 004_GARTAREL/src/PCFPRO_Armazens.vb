@@ -193,7 +193,7 @@ Public Class PCFPRO_Armazens
 
                     ' Locations A to J map to warehouses 1 to 10. Any other code, including blank,
                     ' goes to the no-warehouse column.
-                    Select Case sx_GetString("A_LOC")
+                    Select Case Trim(sx_GetString("A_LOC"))
                         Case "A"
                             xA_a = xA_a + mQuant
                         Case "B"

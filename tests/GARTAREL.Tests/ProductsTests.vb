@@ -51,7 +51,10 @@ Public Class ProductsTests
 
     ' Arms the grid with a context menu item and double-clicks the first product: the dialog opened gets the answer.
     Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
-        Dialogs.Answer(answer)
+        Dialogs.Answer(Sub(f)
+                           answer(f)
+                           If Not f.IsDisposed Then f.Dispose()
+                       End Sub)
         DirectCast(l.Controls.Find("Grid2", True)(0).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick()
         Grid(l).Row = 1
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
@@ -92,6 +95,42 @@ Public Class ProductsTests
                  End Sub)
         Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
         Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
+    End Sub
+
+    ' A sale of 3 at 4,5 from warehouse A this month (the test's own record of PCFMOV).
+    Private Shared Sub AddSale()
+        XUSE(Lasernet1.fPCFMOV, "RW")
+        sx_AppendBlank()
+        Dim v = {"A_PRODUCT", Code, "A_TYPE", "2", "A_NUMBER", "00000001", "A_CLIENT", "C0000001", "A_STOCK_TP", "S", "A_LOC", "A", "A_DOC_TP", "F", "A_STATUS", "C"}
+        For i = 0 To v.Length - 1 Step 2
+            sx_PutString(v(i), v(i + 1))
+        Next
+        sx_PutDateString("A_DATE", Today.ToShortDateString) : sx_PutDouble("A_QUANT", 3) : sx_PutDouble("A_UNIT", 4.5)
+        sx_Commit() : sx_Close()
+    End Sub
+
+    <Fact>
+    Public Sub Stock_per_warehouse_last_prices_and_recalc()
+        Dim stock = "", prices As DataTable = Nothing
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiArm", Sub(f) stock = DirectCast(f, PCFPRO_Armazens).sM1.Text & "/" & DirectCast(f, PCFPRO_Armazens).sA1.Text)
+                     Run(l, "xiUltimos", Sub(f) prices = CType(DirectCast(f, PCFPRO_Ultimos_Preços).Grid4.DataSource, DataTable).Copy())
+                     Dialogs.Answer(Sub(f)
+                                        Dim r = DirectCast(f, PCFPRO_Recalc)
+                                        r.sMes.Text = Today.ToString("MM") : r.sAno.Text = Today.Year.ToString
+                                        Dialogs.Press("OK")
+                                        r.btnCalcula.PerformClick()
+                                        r.Dispose()
+                                    End Sub)
+                     l.xiRecalc.PerformClick()
+                 End Sub)
+        Assert.Equal("-3/-3", stock)
+        Assert.Equal("00000001", Trim(prices.Rows(0)("Docum")))
+        Assert.Equal("Número de registos processados:1", Dialogs.Seen.Last().Split("|"c)(1).Trim())
+        XUSE(Lasernet1.fPCFSTA, "SHARE") : sx_SetOrder(sx_TagArea("PCFSTA1")) : sx_Seek("P1" & Code & Today.Year)
+        Assert.Equal(3.0, sx_GetDouble("V" & Today.ToString("MM")))
+        sx_Close()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
