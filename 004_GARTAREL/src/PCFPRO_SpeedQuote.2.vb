@@ -239,7 +239,7 @@ Partial Public Class PCFPRO_SpeedQuote
             Dim w_Row As DataRow
             w_Row = DT1.NewRow()
             w_Row("Produto") = sx_GetString("P_PRODUCT")
-            w_Row("Nome") = sx_GetString("P_NAME")
+            w_Row("Nome") = Trim(sx_GetString("P_NAME"))
             ' The stock shown is the sum of the P_STK_INI and P_STK_QUA fields.
             w_Row("Stock") = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA")
             ' For this one contributor number, all six price levels are shown multiplied by 1000.

@@ -133,6 +133,35 @@ Public Class ProductsTests
         sx_Close()
     End Sub
 
+    ' A client (the test's own record of NORVALIA) asks a quick quotation (toolbar "Orç Rápido", modeless): client code
+    ' and Enter, family and Enter, double click on the product, quantity, "Guardar Item", "Salva", Yes, confirm.
+    <Fact>
+    Public Sub Quick_quotation_writes_the_quote()
+        Products(AddressOf AddProduct)
+        XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Orç Rápido")
+        Dim q = Application.OpenForms.OfType(Of PCFPRO_SpeedQuote)().Single()
+        Dim enter = New KeyPressEventArgs(ChrW(13))
+        q.sCusto.Text = "0" : q.sPrazoEnt.Text = "0" ' a numeric PowerEdit reads 0 when blank; the edit stand-in starts it empty
+        q.sOrcCliCode.Value = "C0000001"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sOrcCliCode, {enter})
+        q.sGen.Text = "ABC"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sGen, {enter})
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.GridProds, {EventArgs.Empty})
+        q.sQuant.Text = "4"
+        q.btnSaveItem.PerformClick()
+        Dialogs.Press("Yes")
+        q.btnSave.PerformClick()
+        q.btnConfirm.PerformClick()
+        Dim num = Field(Lasernet1.fPCFORC, "PCFORC2", "C0000001", "K_ORCAM")
+        Assert.True(num IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        XUSE(Lasernet1.fPCFITE, "SHARE") : sx_SetOrder(sx_TagArea("PCFITE1")) : sx_Seek(num)
+        Assert.Equal(Code, sx_GetString("I_PRODUCT"))
+        Assert.Equal(4.0, sx_GetDouble("I_QUANT"))
+        Assert.Equal(2.5, sx_GetDouble("I_UNIT"))
+        sx_Close()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
