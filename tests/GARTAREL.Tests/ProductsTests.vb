@@ -62,9 +62,13 @@ Public Class ProductsTests
 
     ' The new product through "Novo Produto" (main menu), then the list shows it.
     Private Shared Sub AddProduct(l As PCFPRO_Lista)
+        AddProduct(l, Code, "Parafuso")
+    End Sub
+
+    Private Shared Sub AddProduct(l As PCFPRO_Lista, cod As String, name As String)
         Dialogs.Answer(Sub(n)
                            Dim nv = DirectCast(n, PCFPRO_Novo)
-                           nv.sProduct.Text = Code : nv.sDescr1.Text = "Parafuso" : nv.sVen1E.Text = "2,5"
+                           nv.sProduct.Text = cod : nv.sDescr1.Text = name : nv.sVen1E.Text = "2,5"
                            Dialogs.Press("OK")
                            nv.btnSave.PerformClick()
                        End Sub)
@@ -95,6 +99,31 @@ Public Class ProductsTests
                  End Sub)
         Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
         Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
+    End Sub
+
+    ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
+    <Fact>
+    Public Sub Search_by_name_and_by_part_of_the_name()
+        Dim found = "", filtered As New List(Of String)
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "ANILHA") : AddProduct(l, "ABC0000000000003", "Porca M8")
+                     Dialogs.Answer(Sub(f)
+                                        DirectCast(f, PCFPRO_Pesquisa).sChave.Text = "anilha"
+                                        DirectCast(f, PCFPRO_Pesquisa).btnOK.PerformClick()
+                                    End Sub)
+                     l.xiFindName.PerformClick()
+                     found = Trim(Grid(l).GetData(1, 2))
+                     Dialogs.Answer(Sub(f)
+                                        DirectCast(f, PCFPRO_Descobre).sScan.Text = "M8"
+                                        DirectCast(f, PCFPRO_Descobre).btnOK.PerformClick()
+                                    End Sub)
+                     l.xiDescobre.PerformClick()
+                     For r = 1 To Grid(l).Rows.Count - 1
+                         filtered.Add(Trim(Grid(l).GetData(r, 1)))
+                     Next
+                 End Sub)
+        Assert.Equal("ANILHA", found)
+        Assert.Equal({"ABC0000000000003"}, filtered)
     End Sub
 
     ' A sale of 3 at 4,5 from warehouse A this month (the test's own record of PCFMOV).
