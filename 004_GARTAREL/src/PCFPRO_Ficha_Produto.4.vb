@@ -278,6 +278,7 @@ Partial Public Class PCFPRO_Ficha_Produto
             Imaging1.CloseImage(nImageID)
             Viewer1.ZoomMode = ViewerZoomMode.ZoomModeFitToControl
             Viewer1.Close2Image()
+            sPhoto.Text() = mImageDirectory & "\PRO_" & Trim(mProduct) & ".jpg"
 
         End If
     End Sub

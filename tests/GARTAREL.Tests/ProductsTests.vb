@@ -101,6 +101,38 @@ Public Class ProductsTests
         Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
     End Sub
 
+    ' The card's picture: "Escolher" takes a jpg through the file dialog, "Guardar" copies it to PIMAGES\PRO_<code>.jpg
+    ' and records it in P_PHOTO, "Apagar" deletes the file and clears P_PHOTO.
+    <Fact>
+    Public Sub Card_picture_chosen_saved_and_deleted()
+        Dim pic = Path.Combine(Path.GetTempPath(), "foto.jpg"), saved = "", afterSave = "", afterDelete = "x"
+        Using b As New Drawing.Bitmap(8, 8)
+            b.Save(pic, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiView", Sub(f)
+                                          Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                          c.UltraPage2.SelectedTab = c.UltraPage2.Tabs("PNotas")
+                                          Dialogs.Answer(Sub(d)
+                                                             Dialogs.Find(Of ComboBox)(d, Function(x) x.Text = "").Text = pic
+                                                             Dialogs.Find(Of Button)(d, Function(x) x.Text = "Open").PerformClick()
+                                                         End Sub)
+                                          c.btnGetImage.PerformClick()
+                                          saved = c.sPhoto.Text
+                                          Dialogs.Press("OK")
+                                          c.btnSavePic.PerformClick()
+                                          afterSave = Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")
+                                          Assert.True(File.Exists(saved))
+                                          c.btnDeletePic.PerformClick()
+                                      End Sub)
+                 End Sub)
+        Assert.EndsWith("PRO_" & Code & ".jpg", saved)
+        Assert.Equal(saved, Trim(afterSave))
+        Assert.False(File.Exists(saved))
+        Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
+    End Sub
+
     ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
     <Fact>
     Public Sub Search_by_name_and_by_part_of_the_name()
