@@ -49,13 +49,13 @@ Public Class ProductsTests
         If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 
-    ' Arms the grid with a context menu item and double-clicks the first product: the dialog opened gets the answer.
+    ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
     Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
         Dialogs.Answer(Sub(f)
                            answer(f)
                            If Not f.IsDisposed Then f.Dispose()
                        End Sub)
-        DirectCast(l.Controls.Find("Grid2", True)(0).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick()
+        If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
         Grid(l).Row = 1
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
     End Sub
@@ -86,6 +86,8 @@ Public Class ProductsTests
         Products(Sub(l)
                      AddProduct(l)
                      Tool(l.Toolbar1, "Limpa")
+                     Tool(l.Toolbar1, "Bobines") ' the list's own handler only arms the grid: no coil table opens
+                     Assert.Empty(Application.OpenForms.OfType(Of PCFTAB_Bobines)())
                      Assert.Equal(Code, Trim(Grid(l).GetData(1, 1)))
                      Assert.Equal("Parafuso", Trim(Grid(l).GetData(1, 2)))
                      Run(l, "xiView", Sub(f)
@@ -175,7 +177,7 @@ Public Class ProductsTests
         Dim stock = "", prices As DataTable = Nothing
         Products(Sub(l)
                      AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
-                     Run(l, "xiArm", Sub(f) stock = DirectCast(f, PCFPRO_Armazens).sM1.Text & "/" & DirectCast(f, PCFPRO_Armazens).sA1.Text)
+                     Run(l, "Armazens", Sub(f) stock = DirectCast(f, PCFPRO_Armazens).sM1.Text & "/" & DirectCast(f, PCFPRO_Armazens).sA1.Text)
                      Run(l, "xiUltimos", Sub(f) prices = CType(DirectCast(f, PCFPRO_Ultimos_Preços).Grid4.DataSource, DataTable).Copy())
                      Dialogs.Answer(Sub(f)
                                         Dim r = DirectCast(f, PCFPRO_Recalc)
