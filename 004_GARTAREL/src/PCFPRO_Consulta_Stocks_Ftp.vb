@@ -423,7 +423,7 @@ L1:
         End If
     End Sub
 
-    Private Sub UltraTab1_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub UltraTab1_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles UltraTab1.SelectedTabChanged
         If UltraTab1.SelectedTab.Index = 0 Then
             btnNext.Visible = True
             btnPrev.Visible = True
