@@ -135,6 +135,20 @@ Public Class ProductsTests
         Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
     End Sub
 
+    ' The product's other screens open on it from the list's toolbar and menu, with no error.
+    <Fact>
+    Public Sub Product_screens_open_on_the_product()
+        Dim opened As New List(Of String)
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     For Each k In {"Transacções", "Orçamentos", "Bobines", "GenericProd", "xiCapacidades"}
+                         Run(l, k, Sub(f) opened.Add(f.GetType().Name))
+                     Next
+                 End Sub)
+        Assert.Equal("", String.Join("; ", Dialogs.Seen.Skip(3).Where(Function(x) Not x.Contains("|"))))
+        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades"}, opened)
+    End Sub
+
     ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
     <Fact>
     Public Sub Search_by_name_and_by_part_of_the_name()
