@@ -144,9 +144,14 @@ Public Class ProductsTests
                      For Each k In {"Transacções", "Orçamentos", "Bobines", "GenericProd", "xiCapacidades"}
                          Run(l, k, Sub(f) opened.Add(f.GetType().Name))
                      Next
+                     Dialogs.Answer(Sub(f)
+                                        opened.Add(f.GetType().Name & DirectCast(f, PCFPRO_Fabrico_Lista).Grid1.Cols.Count & DirectCast(f, PCFPRO_Fabrico_Lista).Grid2.Cols.Count)
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
                  End Sub)
         Assert.Equal("", String.Join("; ", Dialogs.Seen.Skip(3).Where(Function(x) Not x.Contains("|"))))
-        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades"}, opened)
+        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades", "PCFPRO_Fabrico_Lista68"}, opened)
     End Sub
 
     ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
