@@ -31,7 +31,17 @@ Namespace AxPOWEREDITLib
         Implements ISupportInitialize
         Public Property OcxState As Object
         Public Property NumberDigitGroupingSymbol As String
+        ' A box given a number of decimals is a numeric box: it shows zero until a value is typed or set.
+        Private mDecimals As Integer
         Public Property NumberOfDecimalDigits As Integer
+            Get
+                Return mDecimals
+            End Get
+            Set(value As Integer)
+                mDecimals = value
+                If Text = "" Then Text = Format(0, If(value > 0, "0." & New String("0"c, value), "0"))
+            End Set
+        End Property
         Public Property NumberDetectRegionalOptions As Boolean
         Public Property NumberDecimalSymbol As String
         Public Event Change As EventHandler

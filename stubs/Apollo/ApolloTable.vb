@@ -169,7 +169,7 @@ Namespace Apollo
             While fs.Position + 32 <= HeaderLen
                 If fs.Read(fd, 0, 1) < 1 OrElse fd(0) = &HD Then Exit While
                 fs.Read(fd, 1, 31)
-                Dim nm = Encoding.ASCII.GetString(fd, 0, 11)
+                Dim nm = Enc.GetString(fd, 0, 11)
                 Dim z = nm.IndexOf(ChrW(0)) : If z >= 0 Then nm = nm.Substring(0, z)
                 Dim f As New DbfField With {.Name = nm.Trim(), .Type = Char.ToUpperInvariant(ChrW(fd(11))), .Width = fd(16), .Dec = fd(17), .Offset = off}
                 If f.Type = "C"c Then f.Width += f.Dec * 256 : f.Dec = 0
@@ -225,7 +225,7 @@ Namespace Apollo
             ms.Write(h, 0, 32)
             For Each f In flds
                 Dim d(31) As Byte
-                Dim nb = Encoding.ASCII.GetBytes(f.Name.ToUpperInvariant())
+                Dim nb = Enc.GetBytes(f.Name.ToUpperInvariant())
                 Array.Copy(nb, d, Math.Min(10, nb.Length))
                 d(11) = CByte(AscW(f.Type))
                 BitConverter.GetBytes(f.Offset).CopyTo(d, 12)
