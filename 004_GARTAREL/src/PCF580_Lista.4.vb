@@ -356,7 +356,7 @@ Partial Public Class PCF580_Lista
 
         If mRecFiltro = "All" Then
             mFiltro = ""
-        ElseIf mRecFiltro = "Rec" Then
+        ElseIf mRecFiltro = "Che" Then
             mFiltro = "R_TYPE = 'R'"
         ElseIf mRecFiltro = "Let" Then
             mFiltro = "R_TYPE = 'L'"
@@ -413,7 +413,7 @@ Partial Public Class PCF580_Lista
 
         If mRecFiltro = "All" Then
             mFiltro = ""
-        ElseIf mRecFiltro = "Rec" Then
+        ElseIf mRecFiltro = "Che" Then
             mFiltro = "R_TYPE = 'R'"
         ElseIf mRecFiltro = "Let" Then
             mFiltro = "R_TYPE = 'L'"

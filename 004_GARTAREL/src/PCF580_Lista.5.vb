@@ -293,7 +293,7 @@ Partial Public Class PCF580_Lista
     End Sub
 
 
-    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp
 
 
         If mGridActive = True And e.Button = Windows.Forms.MouseButtons.Right Then

@@ -57,6 +57,7 @@ Partial Public Class PCF590_Lista
         w_file = mTempFolder + "T0000REC"
         xCriaFich()
         xExtraiDados()
+        Show_Data()
     End Sub
 
     Private Sub Grid1_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Grid1.SizeChanged
@@ -132,7 +133,7 @@ Partial Public Class PCF590_Lista
                         If Not sx_Eof() Then mCliName = sx_GetString("C_NAME")
                         sx_Select(w_area)
                         sx_Rlock(sx_RecNo())
-                        sx_PutString("R_NAME", mCliName)
+                        sx_PutString("NOME", mCliName)
                     End If
                     w_Line = vbTab + mCliCode + vbTab
                     w_Line = w_Line + mCliName + vbTab

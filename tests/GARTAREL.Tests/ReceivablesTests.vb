@@ -1,0 +1,118 @@
+' Receivables (Recebido / A Receber): each job from the login, through the navigator, the list's own
+' toolbar, menu, grid and dialogs, checking the tables or the report export after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Xunit
+
+Public Class ReceivablesTests
+    Implements IDisposable
+
+    Private ReadOnly Login As PCFSYS_Login
+    Private Const Cli As String = "C0001"
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Add(Lasernet1.fNORVALIA, "C_CLIENT", Cli, "C_NAME", "Cliente Um")
+        Add(Lasernet1.fPCFBAN, "B_CODE", "BCP", "B_NAME", "Banco Um")
+        ' an open invoice of 100 EUR, due 30 days after 01/01/2026
+        Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", Cli, "F_NAME", "",
+            "F_INV_DT", "01/01/2026", "F_DAYS_PP", "30", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
+        Login = New PCFSYS_Login
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Appends one record (field, value pairs; numbers and dates as the user types them).
+    Private Shared Sub Add(table As String, ParamArray fv() As String)
+        sx_Use(table, "T", OPEN_READWRITE, SDEFOX)
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            Select Case sx_FieldType(fv(i))
+                Case "N" : sx_PutDouble(fv(i), CDbl(fv(i + 1)))
+                Case "D" : sx_PutDateString(fv(i), fv(i + 1))
+                Case Else : sx_PutString(fv(i), fv(i + 1))
+            End Select
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' Field values of the records of a table matching a condition (all when Nothing).
+    Private Shared Function Rows(table As String, field As String, Optional cond As String = Nothing) As List(Of String)
+        Dim r As New List(Of String)
+        sx_Use(table, "Q", OPEN_READONLY, SDEFOX)
+        sx_GoTop()
+        Do Until sx_Eof()
+            If cond Is Nothing OrElse sx_EvalTest(cond) <> 0 Then r.Add(Trim(If(sx_FieldType(field) = "N", CStr(sx_GetDouble(field)), sx_GetString(field))))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Opens a list from the navigator's group header, as the user does.
+    Private Function Open(group As String) As Form
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = group).PerformClick()
+        Dim isList = If(group = "A Receber", Function() TypeOf Lasernet1.F590 Is PCF590_Lista AndAlso Lasernet1.F590.Visible,
+                                             Function() TypeOf Lasernet1.F580 Is PCF580_Lista AndAlso Lasernet1.F580.Visible)
+        Assert.True(Until(isList), String.Join("; ", Dialogs.Seen))
+        Return If(group = "A Receber", Lasernet1.F590, Lasernet1.F580)
+    End Function
+
+    ' A click on a toolbar or main-menu tool, raised by the toolbars manager as a click does.
+    Private Shared Sub Tool(manager As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager, key As String)
+        manager.GetType().GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(manager, {manager.Tools(key)})
+    End Sub
+
+    ' Raises a control's own event (OnDoubleClick, OnDragDrop ...) as Windows Forms does.
+    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_list_collects_an_invoice_through_PCF510()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim grid = f590.Grid1
+        Assert.True(Until(Function() grid.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Assert.Equal("Cliente Um", Trim(CStr(grid(1, 2))))
+        Assert.Equal({"Cliente Um"}, Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF510_Cobrança)
+                           p.sValor.Text = "100" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
+                           Dim g1 = p.Grid1, g2 = p.Grid2
+                           g2.ActiveRow = g2.Rows(0)
+                           Raise(g1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                           Raise(g1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Tool(f590.Toolbar1, "Cobrança")
+        grid.Row = 1
+        Raise(grid, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"R"}, Rows(Lasernet1.fPCFREC, "R_TYPE", "R_CLIENT='" & Cli & "'"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+        Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
