@@ -91,6 +91,10 @@ Public Class ReceivablesTests
         Assert.Equal({"Cliente Um"}, Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
         Dialogs.Answer(Sub(d)
                            Dim p = DirectCast(d, PCF510_Cobrança)
+                           Try
+                               p.sDesct.Text = "0" ' the discount box is empty here, a numeric box shows 0 (its Change reads both boxes)
+                           Catch ex As InvalidCastException
+                           End Try
                            p.sValor.Text = "100" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
                            Dim g1 = p.Grid1, g2 = p.Grid2
                            g2.ActiveRow = g2.Rows(0)
@@ -102,6 +106,7 @@ Public Class ReceivablesTests
         Tool(f590.Toolbar1, "Cobrança")
         grid.Row = 1
         Raise(grid, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(Rows(Lasernet1.fPCFREC, "R_TYPE").Count = 1, String.Join("; ", Dialogs.Seen))
         Assert.Equal({"R"}, Rows(Lasernet1.fPCFREC, "R_TYPE", "R_CLIENT='" & Cli & "'"))
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
