@@ -94,6 +94,7 @@ Partial Public Class PCF580_Lista
         Me.Refresh()
 
         mLoaded = True
+        Show_Data()
     End Sub
     Private Sub Grid1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.SizeChanged
         Dim d As Object

@@ -10,6 +10,7 @@ Public Class ReceivablesTests
     Implements IDisposable
 
     Private ReadOnly Login As PCFSYS_Login
+    Private Dbg As Threading.Timer
     Private Const Cli As String = "C0001"
 
     Public Sub New()
@@ -21,6 +22,7 @@ Public Class ReceivablesTests
         ' an open invoice of 100 EUR, due 30 days after 01/01/2026
         Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", Cli, "F_NAME", "",
             "F_INV_DT", "01/01/2026", "F_DAYS_PP", "30", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
+        Dbg = New Threading.Timer(Sub(o) IO.File.WriteAllText("/tmp/a17seen.txt", String.Join(vbLf, Dialogs.Seen.ToArray()) & vbLf & String.Join(vbLf, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " " & x.Modal & x.Visible))), Nothing, 1000, 1000)
         Login = New PCFSYS_Login
         Login.Show()
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
@@ -111,6 +113,61 @@ Public Class ReceivablesTests
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
         Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
+    End Sub
+
+    ' A receipt of the invoice above: the receipt, its link to the invoice, the invoice marked paid.
+    Private Shared Sub Paid()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00001", "R_CLIENT", Cli, "R_TYPE", "R", "R_DOCUM", "123456", "R_ENTRY_DT", "10/01/2026",
+            "R_VENC_DT", "10/01/2026", "R_VALUE", "100")
+        Add(Lasernet1.fPCFRPG, "R_RECNUM", "REC00001", "R_DOCUM", "F0000001", "R_CLIENT", Cli, "R_AMOUNT", "100")
+        sx_Use(Lasernet1.fPCFFCT, "T", OPEN_READWRITE, SDEFOX)
+        sx_GoTop() : sx_PutString("F_STATUS", "C") : sx_PutDouble("F_RECVD", 100) : sx_Commit() : sx_Close()
+    End Sub
+
+    <Fact>
+    Public Sub Receipts_list_filters_cheques_and_deletes_a_receipt_through_PCF583()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Assert.True(Until(Function() f580.Grid1.Rows.Count = 2))
+        Assert.Equal("REC00001", Trim(CStr(f580.Grid1(1, 4))))
+        Assert.Equal("Cliente Um", Trim(CStr(f580.Grid1(1, 5))))
+        Assert.Equal({"Cliente Um"}, Rows(Lasernet1.fPCFREC, "R_NAME"))
+        f580.miDel.PerformClick()
+        Dialogs.Answer(Sub(d)
+                           Dialogs.Press("Yes")
+                           DirectCast(d, PCF583_Elimina_Item_Recebido).btnDelete.PerformClick()
+                           DirectCast(d, PCF583_Elimina_Item_Recebido).btnReturn.PerformClick()
+                       End Sub)
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Empty(Rows(Lasernet1.fPCFRPG, "R_RECNUM", "!DELETED()"))
+        Assert.Empty(Rows(Lasernet1.fPCFREC, "R_RECNUM", "!DELETED()"))
+        Assert.Equal({"B"}, Rows(Lasernet1.fPCFFCT, "F_STATUS"))
+        Assert.Equal({"0"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+    End Sub
+
+    <Fact>
+    Public Sub Statement_report_exports_the_clients_documents()
+        Paid()
+        IO.File.WriteAllText(Lasernet1.mPath8 & "CR_PCF574A.rpt", "Table=T0000574" & vbLf & "Text=RepName" & vbLf)
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim out = Lasernet1.mTempFolder & "extrato.txt"
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF574_Print_CC_Clientes)
+                           p.sCliCode.Text = Cli
+                           Dialogs.Answer(Sub(c)
+                                              Dim r = DirectCast(c, CRPrint).oRpt
+                                              r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = out}
+                                              r.Export()
+                                              c.Close()
+                                          End Sub)
+                           p.btnPrint.PerformClick()
+                       End Sub)
+        Tool(f580.MainMenu05, "miExtrato")
+        Assert.True(IO.File.Exists(out), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(out)
+        Assert.True(text.Contains("F0000001"), text)
+        Assert.Contains("Cliente Um", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
