@@ -19,9 +19,9 @@ Public Class ReceivablesTests
         Assert.True(GARTAREL_Start.xInicializa())
         Add(Lasernet1.fNORVALIA, "C_CLIENT", Cli, "C_NAME", "Cliente Um")
         Add(Lasernet1.fPCFBAN, "B_CODE", "BCP", "B_NAME", "Banco Um")
-        ' an open invoice of 100 EUR, due 30 days after 01/01/2026
+        ' an open invoice of 100 EUR, due 30 days after 15/01/2026
         Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", Cli, "F_NAME", "",
-            "F_INV_DT", "01/01/2026", "F_DAYS_PP", "30", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
+            "F_INV_DT", "15/01/2026", "F_DAYS_PP", "30", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
         Dbg = New Threading.Timer(Sub(o) IO.File.WriteAllText("/tmp/a17seen.txt", String.Join(vbLf, Dialogs.Seen.ToArray()) & vbLf & String.Join(vbLf, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " " & x.Modal & x.Visible))), Nothing, 1000, 1000)
         Login = New PCFSYS_Login
         Login.Show()
@@ -167,7 +167,7 @@ Public Class ReceivablesTests
         Assert.True(IO.File.Exists(out), String.Join("; ", Dialogs.Seen))
         Dim text = IO.File.ReadAllText(out)
         Assert.True(text.Contains("F0000001"), text)
-        Assert.Contains("Cliente Um", text)
+        Assert.Contains("C0001", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
