@@ -10,7 +10,6 @@ Public Class ReceivablesTests
     Implements IDisposable
 
     Private ReadOnly Login As PCFSYS_Login
-    Private Dbg As Threading.Timer
     Private Const Cli As String = "C0001"
 
     Public Sub New()
@@ -21,8 +20,7 @@ Public Class ReceivablesTests
         Add(Lasernet1.fPCFBAN, "B_CODE", "BCP", "B_NAME", "Banco Um")
         ' an open invoice of 100 EUR, due 30 days after 15/01/2026
         Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", Cli, "F_NAME", "",
-            "F_INV_DT", "15/01/2026", "F_DAYS_PP", "30", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
-        Dbg = New Threading.Timer(Sub(o) IO.File.WriteAllText("/tmp/a17seen.txt", String.Join(vbLf, Dialogs.Seen.ToArray()) & vbLf & String.Join(vbLf, Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " " & x.Modal & x.Visible))), Nothing, 1000, 1000)
+            "F_INV_DT", "15/01/2026", "F_DAYS_PP", "30", "F_PREV_DT", "14/02/2026", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
         Login = New PCFSYS_Login
         Login.Show()
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
@@ -127,11 +125,17 @@ Public Class ReceivablesTests
     <Fact>
     Public Sub Receipts_list_filters_cheques_and_deletes_a_receipt_through_PCF583()
         Paid()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00000", "R_CLIENT", Cli, "R_TYPE", "P", "R_ENTRY_DT", "05/01/2026", "R_VALUE", "50")
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
-        Assert.True(Until(Function() f580.Grid1.Rows.Count = 2))
+        Assert.True(Until(Function() f580.Grid1.Rows.Count = 3))
+        ' navigator node "Cheques", then a page up keeps the filter
+        Dim ev = DirectCast(GetType(PureComponents.Navigator.Navigator).GetField("NodeMouseClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f580.eBar), [Delegate])
+        ev.DynamicInvoke(EventArgs.Empty, f580.eBar.Groups.SelectMany(Function(g) g.Nodes).First(Function(n) n.Text = "Cheques"))
+        Tool(f580.Toolbar1, "Pg Up")
+        Assert.Equal(2, f580.Grid1.Rows.Count)
         Assert.Equal("REC00001", Trim(CStr(f580.Grid1(1, 4))))
         Assert.Equal("Cliente Um", Trim(CStr(f580.Grid1(1, 5))))
-        Assert.Equal({"Cliente Um"}, Rows(Lasernet1.fPCFREC, "R_NAME"))
+        Assert.Equal({"Cliente Um", "Cliente Um"}, Rows(Lasernet1.fPCFREC, "R_NAME"))
         f580.miDel.PerformClick()
         Dialogs.Answer(Sub(d)
                            Dialogs.Press("Yes")
@@ -141,7 +145,7 @@ Public Class ReceivablesTests
         f580.Grid1.Row = 1
         Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
         Assert.Empty(Rows(Lasernet1.fPCFRPG, "R_RECNUM", "!DELETED()"))
-        Assert.Empty(Rows(Lasernet1.fPCFREC, "R_RECNUM", "!DELETED()"))
+        Assert.Equal({"REC00000"}, Rows(Lasernet1.fPCFREC, "R_RECNUM", "!DELETED()"))
         Assert.Equal({"B"}, Rows(Lasernet1.fPCFFCT, "F_STATUS"))
         Assert.Equal({"0"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
     End Sub
@@ -168,6 +172,27 @@ Public Class ReceivablesTests
         Dim text = IO.File.ReadAllText(out)
         Assert.True(text.Contains("F0000001"), text)
         Assert.Contains("C0001", text)
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_totals_and_credit_insurance_map_from_the_list()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim totals As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim t = DirectCast(d, PCFTOT_Contas_a_Receber)
+                           totals = String.Join("|", t.ListView1.Items(3).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(i) i.Text)) & "|" & t.lVenc.Text
+                           d.Close()
+                       End Sub)
+        Tool(f590.Toolbar1, "Totais")
+        Assert.Equal("Total|1|100,00|0,00|100,00|Vencido: 100,00     Não Vencido: 0,00", totals)
+        ' main menu "Mapa de Seguro de Crédito" opens the credit-insurance map
+        Dim seen As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           seen = d.GetType().Name
+                           d.Close()
+                       End Sub)
+        Tool(f590.MainMenu05, "miCesce")
+        Assert.Equal("PCF578_Mapa_Seguro_Credito", seen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
