@@ -195,6 +195,24 @@ Public Class ReceivablesTests
         Assert.Equal("PCF578_Mapa_Seguro_Credito", seen)
     End Sub
 
+    <Fact>
+    Public Sub Bills_account_of_the_receipts_client_keeps_its_running_balance()
+        Paid()
+        Add(Lasernet1.fPCFLET, "L_CLIENT", Cli, "L_TYPE", "L", "L_DOCUM", "LET00001", "L_ENTRY_DT", "10/01/2026", "L_VALUE", "100", "L_MODO", "EUR")
+        Add(Lasernet1.fPCFLET, "L_CLIENT", Cli, "L_TYPE", "A", "L_DOCUM", "LET00001", "L_ENTRY_DT", "20/01/2026", "L_VALUE", "40", "L_MODO", "EUR")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim shown As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           shown = d.GetType().Name
+                           d.Close()
+                       End Sub)
+        f580.miCLet.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("PCF550_Conta_Letras", shown)
+        Assert.Equal({"100", "60"}, Rows(Lasernet1.fPCFLET, "L_BALANCE"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
