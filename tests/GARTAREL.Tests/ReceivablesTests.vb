@@ -213,6 +213,23 @@ Public Class ReceivablesTests
         Assert.Equal({"100", "60"}, Rows(Lasernet1.fPCFLET, "L_BALANCE"))
     End Sub
 
+    <Fact>
+    Public Sub Receipt_modified_through_PCF581_keeps_the_notes()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF581_Modify)
+                           p.sObs.Text = "Depositado no BCP"
+                           p.btnSave.PerformClick()
+                           p.btnReturn.PerformClick()
+                       End Sub)
+        f580.miModify.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"Depositado no BCP"}, Rows(Lasernet1.fPCFREC, "R_COMM_1"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
