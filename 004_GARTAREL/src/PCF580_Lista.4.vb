@@ -94,6 +94,7 @@ Partial Public Class PCF580_Lista
         Me.Refresh()
 
         mLoaded = True
+        Show_Data()
     End Sub
     Private Sub Grid1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.SizeChanged
         Dim d As Object
@@ -356,7 +357,7 @@ Partial Public Class PCF580_Lista
 
         If mRecFiltro = "All" Then
             mFiltro = ""
-        ElseIf mRecFiltro = "Rec" Then
+        ElseIf mRecFiltro = "Che" Then
             mFiltro = "R_TYPE = 'R'"
         ElseIf mRecFiltro = "Let" Then
             mFiltro = "R_TYPE = 'L'"
@@ -413,7 +414,7 @@ Partial Public Class PCF580_Lista
 
         If mRecFiltro = "All" Then
             mFiltro = ""
-        ElseIf mRecFiltro = "Rec" Then
+        ElseIf mRecFiltro = "Che" Then
             mFiltro = "R_TYPE = 'R'"
         ElseIf mRecFiltro = "Let" Then
             mFiltro = "R_TYPE = 'L'"
