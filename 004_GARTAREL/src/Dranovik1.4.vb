@@ -195,6 +195,8 @@ Partial Module Lasernet1
     ' which is what the callers test.
     Public Function ExecuteODBCQuery(ByVal mSQL As String, ByVal mConnString As String, ByVal mTableName As String) As DataTable
         Dim dt As New DataTable(mTableName)
+        ' the AS400 is reached through the setting AS400_ODBC (this machine when unset), not the address the callers name
+        mConnString = If(Environment.GetEnvironmentVariable("AS400_ODBC"), "SYSTEM=127.0.0.1;")
         Try
             Using cn As New Odbc.OdbcConnection(mConnString), da As New Odbc.OdbcDataAdapter(mSQL, cn)
                 da.Fill(dt)

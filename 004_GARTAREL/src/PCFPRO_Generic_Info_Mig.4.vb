@@ -53,7 +53,7 @@ Partial Public Class PCFPRO_Generic_Info_Mig
 
                 GridStkFab.DataSource = Nothing
 
-                Dim mUser = If(Environment.GetEnvironmentVariable("AS400_ODBC"), "Driver={Client Access ODBC Driver (32-bit)};SYSTEM=127.0.0.1;")
+                Dim mUser = "Driver={Client Access ODBC Driver (32-bit)};SYSTEM=192.168.168.136;UID=<user>;PWD=<password>;"
 
                 Dim dsxls As New DataSet("DataSet1")
                 Dim mtable As New DataTable("Table1")

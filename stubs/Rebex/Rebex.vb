@@ -1,5 +1,6 @@
 ' Stand-in for Rebex FTP (Rebex.Net.Ftp): hands every transfer on to the FluentFTP package, so the
-' program really connects, sends, fetches, lists and deletes files on the FTP server it names.
+' program really connects, sends, fetches, lists and deletes files. The servers the code names are fixed outside
+' addresses: the setting FTP_HOST (this machine when unset) takes their place.
 Imports FluentFTP
 
 Namespace Rebex.Net
@@ -34,7 +35,7 @@ Namespace Rebex.Net
 
         ' The connection is made by Login, when the credentials are known.
         Public Sub Connect(serverName As String, Optional serverPort As Integer = 21)
-            host = serverName : port = serverPort
+            host = If(Environment.GetEnvironmentVariable("FTP_HOST"), "127.0.0.1") : port = serverPort
         End Sub
 
         Public Sub Login(userName As String, password As String)
