@@ -1,0 +1,254 @@
+' Products (PCFPRO_Lista and its screens), reached as the user does: login, the first list, toolbar "Prod";
+' a context menu item arms the grid and a double click on the product runs it (xDecideWhatToDo).
+Imports System.Reflection
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Infragistics.Win.UltraWinToolbars
+
+Public Class ProductsTests
+    Implements IDisposable
+
+    Private ReadOnly Login As New PCFSYS_Login
+    Private Const Code As String = "ABC0000000000001"
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Dim t = Stopwatch.StartNew()
+        Do Until (TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible) OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ' Clicks a toolbar tool by its key, as a click on it does.
+    Private Shared Sub Tool(m As UltraToolbarsManager, key As String)
+        GetType(UltraToolbarsManager).GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {m.Tools(key)})
+    End Sub
+
+    Private Shared Function Grid(l As PCFPRO_Lista) As C1.Win.C1FlexGrid.C1FlexGrid
+        Return CType(l.Controls.Find("Grid2", True)(0), C1.Win.C1FlexGrid.C1FlexGrid)
+    End Function
+
+    ' Opens the products list from the first list's toolbar, runs the job in it, then leaves the list
+    ' (DialogResult: a dialog that disposes itself leaves its owner disabled under Mono, and Close is then ignored).
+    Private Sub Products(job As Action(Of PCFPRO_Lista))
+        Dim err As Exception = Nothing
+        Dialogs.Answer(Sub(f)
+                           Try
+                               job(DirectCast(f, PCFPRO_Lista))
+                           Catch ex As Exception
+                               err = ex
+                           End Try
+                           If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
+    End Sub
+
+    ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
+    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
+        Dialogs.Answer(Sub(f)
+                           answer(f)
+                           If Not f.IsDisposed Then f.Dispose()
+                       End Sub)
+        If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
+        Grid(l).Row = 1
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
+    End Sub
+
+    ' The new product through "Novo Produto" (main menu), then the list shows it.
+    Private Shared Sub AddProduct(l As PCFPRO_Lista)
+        AddProduct(l, Code, "Parafuso")
+    End Sub
+
+    Private Shared Sub AddProduct(l As PCFPRO_Lista, cod As String, name As String)
+        Dialogs.Answer(Sub(n)
+                           Dim nv = DirectCast(n, PCFPRO_Novo)
+                           nv.sProduct.Text = cod : nv.sDescr1.Text = name : nv.sVen1E.Text = "2,5"
+                           Dialogs.Press("OK")
+                           nv.btnSave.PerformClick()
+                       End Sub)
+        Tool(l.MainMenuPro, "Novo Produto")
+    End Sub
+
+    Private Shared Function Field(table As Object, tag As String, key As String, fld As String) As String
+        XUSE(table, "SHARE") : sx_SetOrder(sx_TagArea(tag)) : sx_Seek(key)
+        Field = If(sx_Found(), sx_GetString(fld), Nothing)
+        sx_Close()
+    End Function
+
+    <Fact>
+    Public Sub New_product_is_listed_and_its_card_saves()
+        Products(Sub(l)
+                     AddProduct(l)
+                     Tool(l.Toolbar1, "Limpa")
+                     Tool(l.Toolbar1, "Bobines") ' the list's own handler only arms the grid: no coil table opens
+                     Assert.Empty(Application.OpenForms.OfType(Of PCFTAB_Bobines)())
+                     Assert.Equal(Code, Trim(Grid(l).GetData(1, 1)))
+                     Assert.Equal("Parafuso", Trim(Grid(l).GetData(1, 2)))
+                     Run(l, "xiView", Sub(f)
+                                          Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                          Assert.Equal("Parafuso", Trim(c.sName.Text))
+                                          c.sName.Text = "Parafuso M8"
+                                          Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                          c.btnSave.PerformClick()
+                                          c.btnReturn.PerformClick()
+                                      End Sub)
+                 End Sub)
+        Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
+        Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
+    End Sub
+
+    ' The card's picture: "Escolher" takes a jpg through the file dialog, "Guardar" copies it to PIMAGES\PRO_<code>.jpg
+    ' and records it in P_PHOTO, "Apagar" deletes the file and clears P_PHOTO.
+    <Fact>
+    Public Sub Card_picture_chosen_saved_and_deleted()
+        Dim pic = Path.Combine(Path.GetTempPath(), "foto.jpg"), saved = "", afterSave = "", afterDelete = "x"
+        Using b As New Drawing.Bitmap(8, 8)
+            b.Save(pic, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiView", Sub(f)
+                                          Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                          c.UltraPage2.SelectedTab = c.UltraPage2.Tabs("PNotas")
+                                          Dialogs.Answer(Sub(d)
+                                                             Dialogs.Find(Of ComboBox)(d, Function(x) x.Text = "").Text = pic
+                                                             Dialogs.Find(Of Button)(d, Function(x) x.Text = "Open").PerformClick()
+                                                         End Sub)
+                                          c.btnGetImage.PerformClick()
+                                          saved = c.sPhoto.Text
+                                          Dialogs.Press("OK")
+                                          c.btnSavePic.PerformClick()
+                                          afterSave = Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")
+                                          Assert.True(File.Exists(saved))
+                                          c.btnDeletePic.PerformClick()
+                                      End Sub)
+                 End Sub)
+        Assert.EndsWith("PRO_" & Code & ".jpg", saved)
+        Assert.Equal(saved, Trim(afterSave))
+        Assert.False(File.Exists(saved))
+        Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
+    End Sub
+
+    ' The product's other screens open on it from the list's toolbar and menu, with no error.
+    <Fact>
+    Public Sub Product_screens_open_on_the_product()
+        Dim opened As New List(Of String)
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     For Each k In {"Transacções", "Orçamentos", "Bobines", "GenericProd", "xiCapacidades"}
+                         Run(l, k, Sub(f) opened.Add(f.GetType().Name))
+                     Next
+                     Dialogs.Answer(Sub(f)
+                                        opened.Add(f.GetType().Name & DirectCast(f, PCFPRO_Fabrico_Lista).Grid1.Cols.Count & DirectCast(f, PCFPRO_Fabrico_Lista).Grid2.Cols.Count)
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Assert.Equal("", String.Join("; ", Dialogs.Seen.Skip(3).Where(Function(x) Not x.Contains("|"))))
+        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades", "PCFPRO_Fabrico_Lista68"}, opened)
+    End Sub
+
+    ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
+    <Fact>
+    Public Sub Search_by_name_and_by_part_of_the_name()
+        Dim found = "", filtered As New List(Of String)
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "ANILHA") : AddProduct(l, "ABC0000000000003", "Porca M8")
+                     Dialogs.Answer(Sub(f)
+                                        DirectCast(f, PCFPRO_Pesquisa).sChave.Text = "anilha"
+                                        DirectCast(f, PCFPRO_Pesquisa).btnOK.PerformClick()
+                                    End Sub)
+                     l.xiFindName.PerformClick()
+                     found = Trim(Grid(l).GetData(1, 2))
+                     Dialogs.Answer(Sub(f)
+                                        DirectCast(f, PCFPRO_Descobre).sScan.Text = "M8"
+                                        DirectCast(f, PCFPRO_Descobre).btnOK.PerformClick()
+                                    End Sub)
+                     l.xiDescobre.PerformClick()
+                     For r = 1 To Grid(l).Rows.Count - 1
+                         filtered.Add(Trim(Grid(l).GetData(r, 1)))
+                     Next
+                 End Sub)
+        Assert.Equal("ANILHA", found)
+        Assert.Equal({"ABC0000000000003"}, filtered)
+    End Sub
+
+    ' A sale of 3 at 4,5 from warehouse A this month (the test's own record of PCFMOV).
+    Private Shared Sub AddSale()
+        XUSE(Lasernet1.fPCFMOV, "RW")
+        sx_AppendBlank()
+        Dim v = {"A_PRODUCT", Code, "A_TYPE", "2", "A_NUMBER", "00000001", "A_CLIENT", "C0000001", "A_STOCK_TP", "S", "A_LOC", "A", "A_DOC_TP", "F", "A_STATUS", "C"}
+        For i = 0 To v.Length - 1 Step 2
+            sx_PutString(v(i), v(i + 1))
+        Next
+        sx_PutDateString("A_DATE", Today.ToShortDateString) : sx_PutDouble("A_QUANT", 3) : sx_PutDouble("A_UNIT", 4.5)
+        sx_Commit() : sx_Close()
+    End Sub
+
+    <Fact>
+    Public Sub Stock_per_warehouse_last_prices_and_recalc()
+        Dim stock = "", prices As DataTable = Nothing
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "Armazens", Sub(f) stock = DirectCast(f, PCFPRO_Armazens).sM1.Text & "/" & DirectCast(f, PCFPRO_Armazens).sA1.Text)
+                     Run(l, "xiUltimos", Sub(f) prices = CType(DirectCast(f, PCFPRO_Ultimos_Preços).Grid4.DataSource, DataTable).Copy())
+                     Dialogs.Answer(Sub(f)
+                                        Dim r = DirectCast(f, PCFPRO_Recalc)
+                                        r.sMes.Text = Today.ToString("MM") : r.sAno.Text = Today.Year.ToString
+                                        Dialogs.Press("OK")
+                                        r.btnCalcula.PerformClick()
+                                        r.Dispose()
+                                    End Sub)
+                     l.xiRecalc.PerformClick()
+                 End Sub)
+        Assert.Equal("-3/-3", stock)
+        Assert.Equal("00000001", Trim(prices.Rows(0)("Docum")))
+        Assert.Equal("Número de registos processados:1", Dialogs.Seen.Last().Split("|"c)(1).Trim())
+        XUSE(Lasernet1.fPCFSTA, "SHARE") : sx_SetOrder(sx_TagArea("PCFSTA1")) : sx_Seek("P1" & Code & Today.Year)
+        Assert.Equal(3.0, sx_GetDouble("V" & Today.ToString("MM")))
+        sx_Close()
+    End Sub
+
+    ' A client (the test's own record of NORVALIA) asks a quick quotation (toolbar "Orç Rápido", modeless): client code
+    ' and Enter, family and Enter, double click on the product, quantity, "Guardar Item", "Salva", Yes, confirm.
+    <Fact>
+    Public Sub Quick_quotation_writes_the_quote()
+        Products(AddressOf AddProduct)
+        XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Orç Rápido")
+        Dim q = Application.OpenForms.OfType(Of PCFPRO_SpeedQuote)().Single()
+        Dim enter = New KeyPressEventArgs(ChrW(13))
+        q.sCusto.Text = "0" : q.sPrazoEnt.Text = "0" ' a numeric PowerEdit reads 0 when blank; the edit stand-in starts it empty
+        q.sOrcCliCode.Value = "C0000001"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sOrcCliCode, {enter})
+        q.sGen.Text = "ABC"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sGen, {enter})
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.GridProds, {EventArgs.Empty})
+        q.sQuant.Text = "4"
+        q.btnSaveItem.PerformClick()
+        Dialogs.Press("Yes")
+        q.btnSave.PerformClick()
+        q.btnConfirm.PerformClick()
+        Dim num = Field(Lasernet1.fPCFORC, "PCFORC2", "C0000001", "K_ORCAM")
+        Assert.True(num IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        XUSE(Lasernet1.fPCFITE, "SHARE") : sx_SetOrder(sx_TagArea("PCFITE1")) : sx_Seek(num)
+        Assert.Equal(Code, sx_GetString("I_PRODUCT"))
+        Assert.Equal(4.0, sx_GetDouble("I_QUANT"))
+        Assert.Equal(2.5, sx_GetDouble("I_UNIT"))
+        sx_Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class

@@ -1,0 +1,240 @@
+' Receivables (Recebido / A Receber): each job from the login, through the navigator, the list's own
+' toolbar, menu, grid and dialogs, checking the tables or the report export after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports Apollo.ApolloAPI
+Imports GARTAREL
+Imports Xunit
+
+Public Class ReceivablesTests
+    Implements IDisposable
+
+    Private ReadOnly Login As PCFSYS_Login
+    Private Const Cli As String = "C0001"
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
+        TestEnv.NewWinRoot()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Add(Lasernet1.fNORVALIA, "C_CLIENT", Cli, "C_NAME", "Cliente Um")
+        Add(Lasernet1.fPCFBAN, "B_CODE", "BCP", "B_NAME", "Banco Um")
+        ' an open invoice of 100 EUR, due 30 days after 15/01/2026
+        Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000001", "F_CLIENT", Cli, "F_NAME", "",
+            "F_INV_DT", "15/01/2026", "F_DAYS_PP", "30", "F_PREV_DT", "14/02/2026", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "EUR")
+        Login = New PCFSYS_Login
+        Login.Show()
+        Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
+        Login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Appends one record (field, value pairs; numbers and dates as the user types them).
+    Private Shared Sub Add(table As String, ParamArray fv() As String)
+        sx_Use(table, "T", OPEN_READWRITE, SDEFOX)
+        sx_AppendBlank()
+        For i = 0 To fv.Length - 1 Step 2
+            Select Case sx_FieldType(fv(i))
+                Case "N" : sx_PutDouble(fv(i), CDbl(fv(i + 1)))
+                Case "D" : sx_PutDateString(fv(i), fv(i + 1))
+                Case Else : sx_PutString(fv(i), fv(i + 1))
+            End Select
+        Next
+        sx_Commit() : sx_Close()
+    End Sub
+
+    ' Field values of the records of a table matching a condition (all when Nothing).
+    Private Shared Function Rows(table As String, field As String, Optional cond As String = Nothing) As List(Of String)
+        Dim r As New List(Of String)
+        sx_Use(table, "Q", OPEN_READONLY, SDEFOX)
+        sx_GoTop()
+        Do Until sx_Eof()
+            If cond Is Nothing OrElse sx_EvalTest(cond) <> 0 Then r.Add(Trim(If(sx_FieldType(field) = "N", CStr(sx_GetDouble(field)), sx_GetString(field))))
+            sx_Skip(1)
+        Loop
+        sx_Close()
+        Return r
+    End Function
+
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Opens a list from the navigator's group header, as the user does.
+    Private Function Open(group As String) As Form
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = group).PerformClick()
+        Dim isList = If(group = "A Receber", Function() TypeOf Lasernet1.F590 Is PCF590_Lista AndAlso Lasernet1.F590.Visible,
+                                             Function() TypeOf Lasernet1.F580 Is PCF580_Lista AndAlso Lasernet1.F580.Visible)
+        Assert.True(Until(isList), String.Join("; ", Dialogs.Seen))
+        Return If(group = "A Receber", Lasernet1.F590, Lasernet1.F580)
+    End Function
+
+    ' A click on a toolbar or main-menu tool, raised by the toolbars manager as a click does.
+    Private Shared Sub Tool(manager As Infragistics.Win.UltraWinToolbars.UltraToolbarsManager, key As String)
+        manager.GetType().GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(manager, {manager.Tools(key)})
+    End Sub
+
+    ' Raises a control's own event (OnDoubleClick, OnDragDrop ...) as Windows Forms does.
+    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_list_collects_an_invoice_through_PCF510()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim grid = f590.Grid1
+        Assert.True(Until(Function() grid.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Assert.Equal("Cliente Um", Trim(CStr(grid(1, 2))))
+        Assert.Equal({"Cliente Um"}, Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF510_Cobrança)
+                           Try
+                               p.sDesct.Text = "0" ' the discount box is empty here, a numeric box shows 0 (its Change reads both boxes)
+                           Catch ex As InvalidCastException
+                           End Try
+                           p.sValor.Text = "100" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
+                           Dim g1 = p.Grid1, g2 = p.Grid2
+                           g2.ActiveRow = g2.Rows(0)
+                           Raise(g1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                           Raise(g1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Tool(f590.Toolbar1, "Cobrança")
+        grid.Row = 1
+        Raise(grid, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(Rows(Lasernet1.fPCFREC, "R_TYPE").Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"R"}, Rows(Lasernet1.fPCFREC, "R_TYPE", "R_CLIENT='" & Cli & "'"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+        Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
+    End Sub
+
+    ' A receipt of the invoice above: the receipt, its link to the invoice, the invoice marked paid.
+    Private Shared Sub Paid()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00001", "R_CLIENT", Cli, "R_TYPE", "R", "R_DOCUM", "123456", "R_ENTRY_DT", "10/01/2026",
+            "R_VENC_DT", "10/01/2026", "R_VALUE", "100")
+        Add(Lasernet1.fPCFRPG, "R_RECNUM", "REC00001", "R_DOCUM", "F0000001", "R_CLIENT", Cli, "R_AMOUNT", "100")
+        sx_Use(Lasernet1.fPCFFCT, "T", OPEN_READWRITE, SDEFOX)
+        sx_GoTop() : sx_PutString("F_STATUS", "C") : sx_PutDouble("F_RECVD", 100) : sx_Commit() : sx_Close()
+    End Sub
+
+    <Fact>
+    Public Sub Receipts_list_filters_cheques_and_deletes_a_receipt_through_PCF583()
+        Paid()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00000", "R_CLIENT", Cli, "R_TYPE", "P", "R_ENTRY_DT", "05/01/2026", "R_VALUE", "50")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Assert.True(Until(Function() f580.Grid1.Rows.Count = 3))
+        ' navigator node "Cheques", then a page up keeps the filter
+        Dim ev = DirectCast(GetType(PureComponents.Navigator.Navigator).GetField("NodeMouseClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f580.eBar), [Delegate])
+        ev.DynamicInvoke(EventArgs.Empty, f580.eBar.Groups.SelectMany(Function(g) g.Nodes).First(Function(n) n.Text = "Cheques"))
+        Tool(f580.Toolbar1, "Pg Up")
+        Assert.Equal(2, f580.Grid1.Rows.Count)
+        Assert.Equal("REC00001", Trim(CStr(f580.Grid1(1, 4))))
+        Assert.Equal("Cliente Um", Trim(CStr(f580.Grid1(1, 5))))
+        Assert.Equal({"Cliente Um", "Cliente Um"}, Rows(Lasernet1.fPCFREC, "R_NAME"))
+        f580.miDel.PerformClick()
+        Dialogs.Answer(Sub(d)
+                           Dialogs.Press("Yes")
+                           DirectCast(d, PCF583_Elimina_Item_Recebido).btnDelete.PerformClick()
+                           DirectCast(d, PCF583_Elimina_Item_Recebido).btnReturn.PerformClick()
+                       End Sub)
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Empty(Rows(Lasernet1.fPCFRPG, "R_RECNUM", "!DELETED()"))
+        Assert.Equal({"REC00000"}, Rows(Lasernet1.fPCFREC, "R_RECNUM", "!DELETED()"))
+        Assert.Equal({"B"}, Rows(Lasernet1.fPCFFCT, "F_STATUS"))
+        Assert.Equal({"0"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+    End Sub
+
+    <Fact>
+    Public Sub Statement_report_exports_the_clients_documents()
+        Paid()
+        IO.File.WriteAllText(Lasernet1.mPath8 & "CR_PCF574A.rpt", "Table=T0000574" & vbLf & "Text=RepName" & vbLf)
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim out = Lasernet1.mTempFolder & "extrato.txt"
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF574_Print_CC_Clientes)
+                           p.sCliCode.Text = Cli
+                           Dialogs.Answer(Sub(c)
+                                              Dim r = DirectCast(c, CRPrint).oRpt
+                                              r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = out}
+                                              r.Export()
+                                              c.Close()
+                                          End Sub)
+                           p.btnPrint.PerformClick()
+                       End Sub)
+        Tool(f580.MainMenu05, "miExtrato")
+        Assert.True(IO.File.Exists(out), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(out)
+        Assert.True(text.Contains("F0000001"), text)
+        Assert.Contains("C0001", text)
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_totals_and_credit_insurance_map_from_the_list()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim totals As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim t = DirectCast(d, PCFTOT_Contas_a_Receber)
+                           totals = String.Join("|", t.ListView1.Items(3).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(i) i.Text)) & "|" & t.lVenc.Text
+                           d.Close()
+                       End Sub)
+        Tool(f590.Toolbar1, "Totais")
+        Assert.Equal("Total|1|100,00|0,00|100,00|Vencido: 100,00     Não Vencido: 0,00", totals)
+        ' main menu "Mapa de Seguro de Crédito" opens the credit-insurance map
+        Dim seen As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           seen = d.GetType().Name
+                           d.Close()
+                       End Sub)
+        Tool(f590.MainMenu05, "miCesce")
+        Assert.Equal("PCF578_Mapa_Seguro_Credito", seen)
+    End Sub
+
+    <Fact>
+    Public Sub Bills_account_of_the_receipts_client_keeps_its_running_balance()
+        Paid()
+        Add(Lasernet1.fPCFLET, "L_CLIENT", Cli, "L_TYPE", "L", "L_DOCUM", "LET00001", "L_ENTRY_DT", "10/01/2026", "L_VALUE", "100", "L_MODO", "EUR")
+        Add(Lasernet1.fPCFLET, "L_CLIENT", Cli, "L_TYPE", "A", "L_DOCUM", "LET00001", "L_ENTRY_DT", "20/01/2026", "L_VALUE", "40", "L_MODO", "EUR")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim shown As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           shown = d.GetType().Name
+                           d.Close()
+                       End Sub)
+        f580.miCLet.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("PCF550_Conta_Letras", shown)
+        Assert.Equal({"100", "60"}, Rows(Lasernet1.fPCFLET, "L_BALANCE"))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_modified_through_PCF581_keeps_the_notes()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF581_Modify)
+                           p.sObs.Text = "Depositado no BCP"
+                           p.btnSave.PerformClick()
+                           p.btnReturn.PerformClick()
+                       End Sub)
+        f580.miModify.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"Depositado no BCP"}, Rows(Lasernet1.fPCFREC, "R_COMM_1"))
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Login.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        sx_CloseAll()
+    End Sub
+End Class
