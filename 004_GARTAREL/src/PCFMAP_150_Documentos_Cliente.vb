@@ -146,7 +146,7 @@ Public Class PCFMAP_150_Documentos_Cliente
         End If
         ' Report settings live in module-level variables set above, and CRPrint is shown after
         ' this form is disposed.
-        Me.Dispose()
+        Me.Hide()
         Dim mForm As New CRPrint
         mForm = New CRPrint
         mForm.ShowDialog()

@@ -86,7 +86,7 @@ Public Class PCFMAP_151_Vendas_por_Vendedor
         End If
 
 
-        Me.Dispose()
+        Me.Hide()
 
         Dim CRF As New CRPrint
         CRF = New CRPrint

@@ -106,7 +106,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            Me.Dispose()
+            Me.Hide()
 
             Dim y As New CRPrint
             Dim x As New CRPrint

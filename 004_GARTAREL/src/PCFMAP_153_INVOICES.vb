@@ -128,7 +128,7 @@ Public Class PCFMAP_153_Invoices
             Exit Sub
         End If
 
-        Me.Dispose()
+        Me.Hide()
 
         Dim CRPrint As New CRPrint
         Dim mFrm As New CRPrint

@@ -79,7 +79,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
                 End If
                 ' The form is disposed before the report dialog is shown, so nothing on this form
                 ' is used once CRPrint opens.
-                Me.Dispose()
+                Me.Hide()
                 Dim f1 As New CRPrint
                 Dim f As New CRPrint
                 f.ShowDialog()

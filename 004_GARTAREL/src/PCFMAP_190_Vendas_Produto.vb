@@ -277,7 +277,7 @@ Public Class PCFMAP_190_Vendas_Produto
 
         ' The report dialog runs after this form is gone, reading the globals set above and the
         ' temp file.
-        Me.Dispose()
+        Me.Hide()
 
         Dim f As New CRPrint
         f = New CRPrint

@@ -39,7 +39,7 @@ Public Class PCFMAP_191_Vendas_por_Grupo
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
             Else
 
-                Me.Dispose()
+                Me.Hide()
                 Dim W As New CRPrint
                 Dim mfrm As New CRPrint
                 mfrm.ShowDialog()

@@ -101,7 +101,7 @@ Public Class PCFMAP_192_Vendas_CodForn
 
             ' The form is disposed before the preview opens. The report settings stay in the
             ' shared variables set above.
-            Me.Dispose()
+            Me.Hide()
 
             Dim aa As New CRPrint
             Dim Frm As New CRPrint

@@ -68,7 +68,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
             MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
             Return
         End If
-        Dispose()
+        Me.Hide()
 
         Dim REP As New CRPrint
         REP = New CRPrint

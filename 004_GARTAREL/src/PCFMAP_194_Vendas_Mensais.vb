@@ -104,7 +104,7 @@ Public Class PCFMAP_194_Vendas_Mensais
         If Not System.IO.File.Exists(r) Then
             MsgBox("O mapa " & Lasernet1.mReport & " não existe", MsgBoxStyle.Critical)
         Else
-            Me.Dispose()
+            Me.Hide()
             Dim oPrinter As New CRPrint
             Dim oPrinter2 As New CRPrint
             oPrinter2.ShowDialog()

@@ -111,7 +111,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
         End If
         ' The report runs from the globals set above and the temp file, so the form can be
         ' disposed first.
-        Me.Dispose()
+        Me.Hide()
         Dim crt As New CRPrint
         Dim PCFP As New CRPrint
         PCFP.ShowDialog()

@@ -79,7 +79,7 @@ Public Class PCFMAP_196_Ecovalores
                 End If
                 ' The report settings are passed through the shared variables set above before
                 ' CRPrint opens.
-                Dispose() : Dim F As New CRPrint
+                Me.Hide() : Dim F As New CRPrint
                 Dim fPrint As New CRPrint
                 fPrint.ShowDialog()
             End If

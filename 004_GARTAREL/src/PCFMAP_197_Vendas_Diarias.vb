@@ -62,7 +62,7 @@ Public Class PCFMAP_197_Vendas_Diarias
             End If
 
             ' The report settings above must be assigned before CRPrint is created.
-            Call Me.Dispose()
+            Me.Hide()
             Dim CRPrint1 As New CRPrint
             Dim CRPrint As New CRPrint
             CRPrint.ShowDialog()

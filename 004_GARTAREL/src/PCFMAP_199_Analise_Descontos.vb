@@ -120,7 +120,7 @@ Public Class PCFMAP_199_Analise_Descontos
         End If
 
         ' CRPrint gets no arguments; the report is described only by the m* values set above.
-        Me.Dispose()
+        Me.Hide()
         Dim tmpPrint As New CRPrint
         Dim mCRPrint As New CRPrint
         mCRPrint.ShowDialog()

@@ -84,7 +84,7 @@ Public Class PCFMAP_250_Documentos_Fornecedor
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            Me.Dispose()
+            Me.Hide()
             Dim f As New CRPrint
             Dim fprt As New CRPrint
             fprt.ShowDialog()

@@ -95,7 +95,7 @@ Public Class PCFMAP_290_Compras_Produtos
         End If
         ' The print form is opened after this form is disposed. It reads the report settings
         ' assigned above.
-        Me.Dispose()
+        Me.Hide()
         Dim fPrint As New CRPrint
         fPrint = New CRPrint
         fPrint.ShowDialog()

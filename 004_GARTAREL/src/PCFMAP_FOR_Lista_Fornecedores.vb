@@ -79,7 +79,7 @@ Public Class PCFMAP_FOR_Lista_Fornecedores
             Exit Sub
         End If
 
-        Me.Dispose()
+        Me.Hide()
 
         frm = New CRPrint()
         frm = CType(New CRPrint(), Form)

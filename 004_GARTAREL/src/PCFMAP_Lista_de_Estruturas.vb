@@ -49,7 +49,7 @@ Public Class PCFMAP_Lista_de_Estruturas
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            Me.Dispose()
+            Me.Hide()
             Dim New_CRPrint As New CRPrint
             Dim HB_calc01 As New CRPrint()
             HB_calc01.ShowDialog()

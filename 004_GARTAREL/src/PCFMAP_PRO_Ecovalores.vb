@@ -84,7 +84,7 @@ Public Class PCFMAP_PRO_Ecovalores
                 Exit Sub
             End If
             '
-            MyBase.Dispose()
+            Me.Hide()
             '
             Dim Form As New CRPrint
             Form = New CRPrint

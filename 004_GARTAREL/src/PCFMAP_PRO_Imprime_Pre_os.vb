@@ -196,7 +196,7 @@ Public Class PCFMAP_PRO_Imprime_Preços
 
             ' The form is disposed before the report dialog opens, so no code after this line may
             ' touch its controls.
-            Call Me.Dispose()
+            Me.Hide()
 
             Dim RPT As New CRPrint
 

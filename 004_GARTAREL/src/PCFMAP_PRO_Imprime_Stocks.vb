@@ -134,7 +134,7 @@ Public Class PCFMAP_PRO_Imprime_Stocks
                 Exit Sub
             End If
 
-            Dispose()
+            Me.Hide()
             Dim w_rep = New CRPrint
             w_rep = New CRPrint
             w_rep.ShowDialog()

@@ -56,7 +56,7 @@ Public Class PCFMAP_PRO_Minimos
             MsgBox("O mapa " & mReport & " não existe", 16)
             Exit Sub
         End If
-        Dispose()
+        Me.Hide()
         Dim oPrint As New CRPrint
         oPrint = New CRPrint
         oPrint.ShowDialog()

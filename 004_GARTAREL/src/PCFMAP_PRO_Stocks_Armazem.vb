@@ -46,7 +46,7 @@ Public Class PCFMAP_PRO_Stocks_Armazem
             Else
                 ' The report settings are held in shared variables set above, so this form can be
                 ' closed before the viewer opens.
-                Me.Dispose()
+                Me.Hide()
                 Dim rpt As New CRPrint
                 Dim Crp = New CRPrint
                 Crp.ShowDialog()
