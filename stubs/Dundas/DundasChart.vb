@@ -393,7 +393,13 @@ Namespace Dundas.Charting.WinControl
             Invalidate()
         End Sub
         ' Appearance templates of the original library are not read; the chart keeps its designer look.
+        ' A template here is plain XML, <Chart><Series Name="..."/></Chart>: it adds the series it names that the chart lacks.
         Public Sub LoadTemplate(fileName As String)
+            If Not File.Exists(fileName) Then Return
+            Dim doc As New Xml.XmlDocument() : doc.Load(fileName)
+            For Each el As Xml.XmlElement In doc.GetElementsByTagName("Series")
+                If Series.FindByName(el.GetAttribute("Name")) Is Nothing Then Series.Add(el.GetAttribute("Name"))
+            Next
         End Sub
         Public Sub SaveAsImage(stream As Stream, format As Imaging.ImageFormat)
             Using bmp As New Bitmap(Math.Max(Width, 1), Math.Max(Height, 1))
