@@ -286,11 +286,11 @@ Public Class PCFLOG_Lista
             End If
         ElseIf e.Alt And e.KeyCode = Keys.O Then
         ElseIf e.Alt And e.KeyCode = Keys.A Then
-            ' The current form is disposed before the new copy is shown modally, so nothing after
-            ' this may touch Me.
-            Dispose()
+            ' The current form is disposed when the new copy, shown modally, closes (under Mono a
+            ' ShowDialog that follows a modal form's Dispose returns at once).
             Dim nextForm As PCFLOG_Lista = New PCFLOG_Lista
             nextForm.ShowDialog()
+            Dispose()
         End If
 
     End Sub

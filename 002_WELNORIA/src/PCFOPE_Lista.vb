@@ -274,10 +274,10 @@ Public Class PCFOPE_Lista
         ElseIf e.Alt = True And e.KeyCode = Keys.O Then
 
         ElseIf e.Alt = True And e.KeyCode = Keys.A Then
-            ' This form is disposed before the activity list opens as a modal dialog.
-            Dispose()
+            ' This form is disposed once the activity list, opened as a modal dialog, closes (Mono).
             Dim nextForm = New PCFLOG_Lista
             nextForm.ShowDialog()
+            Dispose()
         End If
     End Sub
 

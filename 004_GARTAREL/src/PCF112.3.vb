@@ -242,10 +242,10 @@ PULAR0:
     End Sub
 
     Private Sub btnItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItems.Click
-        ' This form is disposed before the items dialog opens, so it does not come back
-        ' afterwards.
-        Dispose()
+        ' This form is disposed when the items dialog closes, so it does not come back afterwards
+        ' (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
         Call New PCF120().ShowDialog()
+        Dispose()
 
     End Sub
 

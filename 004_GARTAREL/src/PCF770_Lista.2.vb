@@ -444,19 +444,19 @@ Partial Public Class PCF770_Lista
             End If
         Else
             If e.Alt And e.KeyCode = System.Windows.Forms.Keys.F Then
-                ' This form is disposed before the other list opens modally.
-                Me.Dispose()
+                ' This form is disposed once the other list, opened modally, closes (Mono).
                 Dim _PCF280_Lista As New PCF280_Lista
                 _PCF280_Lista.ShowDialog()
-            ElseIf e.Alt And e.KeyCode = System.Windows.Forms.Keys.E Then
                 Me.Dispose()
+            ElseIf e.Alt And e.KeyCode = System.Windows.Forms.Keys.E Then
                 Dim _PCFF80_Lista As New PCFF80_Lista
                 _PCFF80_Lista.ShowDialog()
+                Me.Dispose()
             ElseIf e.Alt And e.KeyCode = System.Windows.Forms.Keys.C Then
             ElseIf e.Alt And e.KeyCode = System.Windows.Forms.Keys.P Then
-                Me.Dispose()
                 Dim _PCF780_Lista As New PCF780_Lista
                 _PCF780_Lista.ShowDialog()
+                Me.Dispose()
             End If
         End If
 

@@ -564,22 +564,22 @@ Partial Public Class PCF780_Lista
 
         ElseIf e.Alt And e.KeyCode = Keys.F Then
 
-            ' This form is disposed before the other list opens modally.
-            Dispose()
+            ' This form is disposed once the other list, opened modally, closes (Mono).
             Dim mForm As New PCF280_Lista
             mForm.ShowDialog()
+            Dispose()
 
         ElseIf e.Alt And e.KeyCode = Keys.E Then
 
-            Dispose()
             Dim mForm As New PCFF80_Lista
             mForm.ShowDialog()
+            Dispose()
 
         ElseIf e.Alt And e.KeyCode = Keys.C Then
 
-            Dispose()
             Dim mForm As New PCF770_Lista
             mForm.ShowDialog()
+            Dispose()
 
         ElseIf e.Alt And e.KeyCode = Keys.P Then
 

@@ -476,21 +476,21 @@ Partial Public Class PCFF80_Lista
                 Exit Sub
             End If
         ElseIf e.Alt And e.KeyCode = Keys.F Then
-            Me.Dispose()
             Dim form As New PCF280_Lista
             form.ShowDialog()
+            Me.Dispose()
             Exit Sub
         ElseIf e.Alt And e.KeyCode = Keys.E Then
             Exit Sub
         ElseIf e.Alt And e.KeyCode = Keys.C Then
-            Me.Dispose()
             Dim form As New PCF770_Lista
             form.ShowDialog()
+            Me.Dispose()
             Exit Sub
         ElseIf e.Alt And e.KeyCode = Keys.P Then
-            Me.Dispose()
             Dim form As New PCF780_Lista
             form.ShowDialog()
+            Me.Dispose()
             Exit Sub
         End If
 

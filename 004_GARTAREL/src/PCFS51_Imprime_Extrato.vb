@@ -304,11 +304,11 @@ Public Class PCFS51_Imprime_Extrato
         mChangeSeq = False      ''If false Export prints serial number
         mSelectedSort = ""      ''Used by Sort Dialog to reorder mReports
         [Cursor] = Cursors.Default
-        Dispose() ''Close winform
 
         Dim w_print As CRPrint = New CRPrint()
         w_print = New CRPrint()
         w_print.ShowDialog() ''Reports are always modal, deal with result in CRPrint form.
+        Dispose() ''Close winform
 
     End Function
 End Class

@@ -910,10 +910,10 @@ Public Class PCFTAB_Descontos
     End Sub
 
     Private Sub miPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miPrint.Click
-        ' The form is disposed before the print selection form is shown.
-        Dispose()
+        ' The form is disposed once the print selection form closes (Mono).
         Dim frmMap As New PCFMAP_DES_Descontos
         frmMap.ShowDialog()
+        Dispose()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
@@ -925,9 +925,9 @@ Public Class PCFTAB_Descontos
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dispose()
         Dim frmMap As New PCFMAP_DES_Descontos
         frmMap.ShowDialog()
+        Dispose()
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
