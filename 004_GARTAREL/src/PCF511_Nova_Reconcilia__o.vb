@@ -150,11 +150,11 @@ Public Class PCF511_Nova_Reconciliação
             Call sx_Close()
             mCliCode = mCliCode
             mCliName = mCliNameFound
-            ' This dialog is disposed before the collection form opens as a modal window.
-            Me.Dispose()
+            ' This dialog is disposed once the collection form, opened as a modal window, closes (Mono).
             mPointer1 = 0
             Dim fPCF510 As New PCF510_Cobrança
             fPCF510.ShowDialog()
+            Me.Dispose()
         Else
             sx_Close()
             MsgBox("Cliente não existe", MsgBoxStyle.Exclamation)

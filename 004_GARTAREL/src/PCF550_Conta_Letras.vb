@@ -41,11 +41,11 @@ Public Class PCF550_Conta_Letras
     Private Sub btnFicha_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFicha.Click
         btnFicha.Enabled = False
 
-        ' This form is disposed before the card opens, so closing the card does not come back
-        ' here.
-        Me.Dispose()
+        ' This form is disposed when the card closes, so closing the card does not come back
+        ' here (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
         Dim NORVALIA_Ficha As New NORVALIA_Ficha
         NORVALIA_Ficha.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -246,9 +246,9 @@ Public Class PCF550_Conta_Letras
 
     Private Sub btnGen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGen.Click
         btnGen.Enabled = False
-        Me.Dispose()
         Dim NORVALIA_Generic_Info As New NORVALIA_Generic_Info
         NORVALIA_Generic_Info.ShowDialog()
+        Me.Dispose()
     End Sub
 
     Private Sub sTypes_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sTypes.ValueChanged

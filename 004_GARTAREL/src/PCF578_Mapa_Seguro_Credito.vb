@@ -59,11 +59,11 @@ Public Class PCF578_Mapa_Seguro_Credito
         MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
         Return
       End If
-      Me.Dispose()
 
       Dim wfrmCRPrint As New GARTAREL.CRPrint
       Dim f As New GARTAREL.CRPrint
       f.ShowDialog()
+      Me.Dispose()
     End If
 
   End Sub

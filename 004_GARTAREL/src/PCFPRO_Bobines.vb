@@ -395,11 +395,11 @@ Public Class PCFPRO_Bobines
 
     Private Sub btnFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFicha.Click
 
-        ' This form is disposed first, so closing the product record screen does not return to it.
-        Dispose()
+        ' This form is disposed when the product record screen closes, so it does not return to it (Mono).
 
         Dim fFicha As New PCFPRO_Ficha_Produto
         fFicha.ShowDialog()
+        Dispose()
 
     End Sub
 
@@ -464,11 +464,11 @@ Public Class PCFPRO_Bobines
 
     Private Sub btnTrans_Click(sender As Object, e As EventArgs) Handles btnTrans.Click
 
-        ' As with btnFicha, this form is closed before the transactions screen opens.
-        Me.Dispose()
+        ' As with btnFicha, this form is closed when the transactions screen closes.
 
         Dim fTrans As New PCFPRO_Transacções
         fTrans.ShowDialog()
+        Me.Dispose()
 
     End Sub
 

@@ -35,10 +35,10 @@ Public Class PCFPRO_Explode_Implode
     End Sub
 
     Private Sub btnFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFicha.Click
-        ' Closes this form before opening the record card modally.
-        Dispose()
+        ' Closes this form once the record card, opened modally, closes (Mono).
         Dim dlg As New PCFPRO_Ficha_Produto
         dlg.ShowDialog()
+        Dispose()
     End Sub
 
     Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click

@@ -25,11 +25,11 @@ Public Class PCFPRO_Fabrico_Print
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            ' All report settings are assigned before the form is disposed; the preview then runs
-            ' without this form.
-            Me.Dispose()
+            ' All report settings are assigned before the preview opens; the form is disposed when
+            ' it closes (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
             Dim Preview As New CRPrint
             Preview.ShowDialog()
+            Me.Dispose()
         End If
     End Sub
 

@@ -40,15 +40,15 @@ Public Class PCFPRO_Fabrico_Trans_Print
                 Exit Sub
             End If
 
-            ' The report reads its settings from Dranovik1, so this form can be closed before the
-            ' preview opens.
-            Me.Dispose()
+            ' The report reads its settings from Dranovik1; this form is closed when the preview
+            ' closes (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
 
             Dim prt As New CRPrint
 
             prt = New CRPrint()
 
             prt.ShowDialog()
+            Me.Dispose()
 
         End If
 

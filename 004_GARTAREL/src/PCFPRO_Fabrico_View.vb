@@ -199,12 +199,12 @@ Public Class PCFPRO_Fabrico_View
 
     Private Sub btnModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModify.Click
 
-        ' This view is disposed before the edit dialog opens.
-        Dispose()
+        ' This view is disposed when the edit dialog closes (Mono).
 
         '---> Modificação da Ficha
         Dim oModify As New PCFPRO_Fabrico_Modify
         oModify.ShowDialog()
+        Dispose()
 
     End Sub
 End Class

@@ -93,9 +93,9 @@ Partial Public Class PCFPRO_Ficha_Produto
     End Function
 
     Private Sub btnBob_Click(sender As Object, e As EventArgs) Handles btnBob.Click
-        ' This form is disposed before the other form opens, so it does not return when that
-        ' dialog closes.
-        Dispose() : Dim ShowForm As New PCFPRO_Bobines : ShowForm.ShowDialog()
+        ' This form is disposed when the other form closes, so it does not return when that
+        ' dialog closes (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
+        Dim ShowForm As New PCFPRO_Bobines : ShowForm.ShowDialog() : Dispose()
 
     End Sub
 
@@ -104,11 +104,11 @@ Partial Public Class PCFPRO_Ficha_Produto
     End Sub
 
     Private Sub btnTrans_Click(sender As Object, e As EventArgs) Handles btnTrans.Click
-        Dispose() : Dim ShowForm As New PCFPRO_Transacções : ShowForm.ShowDialog()
+        Dim ShowForm As New PCFPRO_Transacções : ShowForm.ShowDialog() : Dispose()
     End Sub
 
     Private Sub miOrcam_Click(sender As Object, e As EventArgs) Handles miOrcam.Click
-        Dispose() : Dim ShowForm As New PCFPRO_Orçamentos : ShowForm.ShowDialog()
+        Dim ShowForm As New PCFPRO_Orçamentos : ShowForm.ShowDialog() : Dispose()
     End Sub
 
     Private Sub sStkIni_Change(sender As Object, e As EventArgs) Handles sStkIni.Change

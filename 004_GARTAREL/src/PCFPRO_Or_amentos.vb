@@ -52,16 +52,16 @@ Public Class PCFPRO_Orçamentos
 
     Private Sub btnFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFicha.Click
 
-        Dispose()
         Dim xProd As New PCFPRO_Ficha_Produto
         xProd.ShowDialog()
+        Dispose()
     End Sub
 
     Private Sub btnTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTrans.Click
 
-        Dispose()
         Dim xProd As New PCFPRO_Transacções
         xProd.ShowDialog()
+        Dispose()
     End Sub
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click

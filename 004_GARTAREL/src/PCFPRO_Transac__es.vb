@@ -309,11 +309,11 @@ nxt_A:
     End Sub
 
     Private Sub btnFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFicha.Click
-        ' The form is disposed before the product card opens modally. Nothing on this form may be
-        ' used after this call.
-        Call Dispose()
+        ' The form is disposed once the product card, opened modally, closes (under Mono a
+        ' ShowDialog that follows a modal form's Dispose returns at once).
         Dim mPro As New PCFPRO_Ficha_Produto
         mPro.ShowDialog()
+        Call Dispose()
     End Sub
 
     Private Sub sSoComStock_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sSoComStock.CheckedChanged
@@ -691,9 +691,9 @@ nxt_A:
     End Function
 
     Private Sub miOrcam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miOrcam.Click
-        ' Same pattern as btnFicha: this form is disposed before the other screen opens modally.
-        Call Dispose()
+        ' Same pattern as btnFicha: this form is disposed once the other screen, opened modally, closes.
         Dim mPro As New PCFPRO_Orçamentos
         mPro.ShowDialog()
+        Call Dispose()
     End Sub
 End Class
