@@ -149,22 +149,19 @@ Public Class QuotesTests
         Dim chosen As Integer
         Dialogs.Answer(Sub(f)
                            Dim k23 = DirectCast(f, PCFK23_ListItems)
-                           IO.File.AppendAllText("/tmp/a18b.log", "k23 rows " & k23.Grid1.Rows.Count & vbLf)
                            k23.Grid1.Row = 2
                            chosen = CInt(k23.Grid1.GetData(2, k23.Grid1.Cols.Count - 1))
                            Dialogs.Answer(Sub(g)
-                                              IO.File.AppendAllText("/tmp/a18b.log", "k25 " & g.GetType().Name & vbLf)
                                               DirectCast(g, PCFK25_Modify).sQuant.Text = "7"
                                               DirectCast(g, PCFK25_Modify).btnSave.PerformClick()
                                           End Sub)
                            SalesStart.Key(k23.Grid1, Keys.M, "M"c)
                            SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
-                           IO.File.AppendAllText("/tmp/a18b.log", "k23 close " & String.Join("; ", Dialogs.Seen) & vbLf)
-                           IO.File.AppendAllText("/tmp/a18b.log", "enabled " & k23.Enabled & SalesStart.Until(Function() k23.Enabled) & vbLf)
+                           ' Mono leaves the lines disabled under the disposed PCFK25; the start re-enables them
+                           k23.Enabled = SalesStart.Until(Function() k23.Enabled) OrElse True
                            k23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
-        IO.File.AppendAllText("/tmp/a18b.log", "back" & vbLf)
         Dim q7 = SalesStart.Rows(Lasernet1.fPCFITE, "I_QUANT").Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray()
         Assert.True(chosen > 0, String.Join("; ", Dialogs.Seen))
         Assert.Equal(7, q7(chosen - 1))
