@@ -1,6 +1,6 @@
 ' Quotes (Orçamentos, PCFK80_Lista), from the login and the navigator: a new quote (key A: PCFL11 → PCFK21,
-' whose OK writes the header and opens the lines PCFK23 — which cannot open until its ImageList has its
-' ImageStream), status B on the chosen quote (Muda Situação, Enter → PCFK29) and the search submenu (key P).
+' whose OK writes the header and opens the lines PCFK23), the chosen quote's lines (V → Itens, Enter → PCFK23,
+' M and Enter on a line → PCFK25), status B on the chosen quote (Muda Situação, Enter → PCFK29) and the search submenu (key P).
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
