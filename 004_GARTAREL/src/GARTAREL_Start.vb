@@ -107,11 +107,6 @@ Module GARTAREL_Start
 
     ' A primeira lista: a última usada pelo operador (PCFOPP.O_GARTAREL), senão a Faturação.
     Public Function xPrimeiraLista() As String
-        ' Mono: um diálogo que se fecha com Dispose deixa desactivados os forms por baixo
-        Dim l = Application.OpenForms.Cast(Of Form)().ToList()
-        For i = 0 To l.Count - 1
-            If Not l(i).Enabled AndAlso Not l.Skip(i + 1).Any(Function(m) m.Modal AndAlso m.Visible) Then l(i).Enabled = True
-        Next
         Dim code As String = Trim(m_next_prg)
         If Array.IndexOf(mListas, code) < 0 Then code = "PCF180"
         mOperType = "Standard"
@@ -130,6 +125,11 @@ Module GARTAREL_Start
     ' Abre a lista pedida em m_next_prg e fecha a anterior (o Timer1_Tick do Login6).
     ' Devolve False quando já não há lista aberta nem pedida.
     Public Function xDispatch() As Boolean
+        ' Mono: um diálogo que se fecha com Dispose deixa desactivados os forms por baixo
+        Dim l = Application.OpenForms.Cast(Of Form)().ToList()
+        For i = 0 To l.Count - 1
+            If Not l(i).Enabled AndAlso Not l.Skip(i + 1).Any(Function(m) m.Modal AndAlso m.Visible) Then l(i).Enabled = True
+        Next
         Dim code As String = Trim(m_next_prg)
         If code = mCodigo AndAlso Not mLista.IsDisposed Then m_next_prg = "" : code = ""
         If code <> "" And Not xPermitido(code) Then m_next_prg = "" : code = ""

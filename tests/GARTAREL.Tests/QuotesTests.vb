@@ -158,7 +158,7 @@ Public Class QuotesTests
                            SalesStart.Key(k23.Grid1, Keys.M, "M"c)
                            SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
                            ' Mono leaves the lines disabled under the disposed PCFK25; the start re-enables them
-                           k23.Enabled = SalesStart.Until(Function() k23.Enabled) OrElse True
+                           Assert.True(SalesStart.Until(Function() k23.Enabled))
                            k23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))

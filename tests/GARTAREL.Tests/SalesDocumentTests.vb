@@ -90,9 +90,9 @@ Public Class SalesDocumentTests
     End Sub
 
     ' Mono leaves a dialog's owner disabled when the dialog disposes itself (the program's way to end its dialogs);
-    ' this stands for the re-enabling that the start is to do (see the report of this area).
+    ' the start's dispatch timer enables it again.
     Private Shared Sub Reenable(f As Form)
-        f.Enabled = True
+        Assert.True(SalesStart.Until(Function() f.Enabled))
     End Sub
 
     ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header (pcf110, OK) > lines (PCF120, key A)
