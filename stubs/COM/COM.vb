@@ -1,5 +1,5 @@
 ' Stand-in for the COM classes the program makes with CreateObject or New (Scripting.FileSystemObject,
-' WScript.Shell, the SMS gateway SMS_COMAPILib.SMS, ADOX/ADODB for Jet .mdb files, MSDATASRC). Each
+' WScript.Shell, the SMS gateway SMS_COMAPILib.SMS, ADOX/ADODB for Jet .mdb files, MSDATASRC, Word.Application). Each
 ' class carries the ProgId that CreateObject looks for. They are hosts: the SMS gateway sends nothing,
 ' WScript.Shell starts nothing, and Jet databases cannot be made on this machine.
 Imports System.IO
@@ -164,5 +164,28 @@ Namespace MSDATASRC
 
     Public Interface DataSource
     End Interface
+
+End Namespace
+
+Namespace Microsoft.Office.Interop.Word
+
+    ' Word, made by CreateObject("Word.Application"): a host that keeps the documents the program adds; it shows
+    ' nothing and saves nothing.
+    <ProgId("Word.Application")>
+    Public Class ApplicationClass
+        Public Property Visible As Boolean
+        Public ReadOnly Property Documents As New DocumentList
+
+        Public Class DocumentList
+            Inherits List(Of Doc)
+            Public Shadows Function Add() As Doc
+                Dim d As New Doc : MyBase.Add(d) : Return d
+            End Function
+        End Class
+
+        Public Class Doc
+            Public Property Content As String = ""
+        End Class
+    End Class
 
 End Namespace
