@@ -328,7 +328,7 @@ Partial Public Class NORVALIA
                     Grid2.HighLight = HighLightEnum.WithFocus
                     Grid2.FocusRect = FocusRectEnum.Solid
                     Grid2.Styles.Focus.BackColor = System.Drawing.Color.DarkSeaGreen
-                    Dranovik1.mFunction = "Memo"
+                    Dranovik1.mFunction = "Memorize"
                     Dranovik1.mGridActive = True
                     Exit Sub
                 ElseIf e.KeyChar = "Z" Or e.KeyChar = "z" Then
@@ -374,7 +374,7 @@ Partial Public Class NORVALIA
                     Exit Sub
 
                 ElseIf e.KeyChar = "R" Or e.KeyChar = "r" Then
-                    Dranovik1.mFindInd = "Sin"
+                    Dranovik1.mFindInd = "Nif"
                     xPesquisa()
                     Exit Sub
 

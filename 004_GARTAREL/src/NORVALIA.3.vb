@@ -384,7 +384,7 @@ Partial Public Class NORVALIA
         Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Always
         Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.Solid
         Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
-        mFunction = "Memos"
+        mFunction = "Memorize"
         mGridActive = True
     End Sub
 
@@ -463,7 +463,7 @@ Partial Public Class NORVALIA
     End Sub
 
     Private Sub mxFindContrib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mxFindContrib.Click
-        mFindInd = "Sin"
+        mFindInd = "Nif"
         xPesquisa()
     End Sub
 

@@ -41,7 +41,7 @@ Partial Public Class NORVALIA
                 Grid2.HighLight = HighLightEnum.WithFocus
                 Grid2.FocusRect = FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen
-                Dranovik1.mFunction = "Orç"
+                Dranovik1.mFunction = "Orc"
                 Dranovik1.mGridActive = True
 
             Case "Scanner"
@@ -196,7 +196,7 @@ Partial Public Class NORVALIA
                 Dim YFrm As NORVALIA_Labels = New NORVALIA_Labels
                 YFrm.ShowDialog()
 
-            Case "Etiquetas de Endereço / Registo"
+            Case "Etiqueta de Endereço / Registo"
                 Grid2.HighLight = HighLightEnum.WithFocus
                 Grid2.FocusRect = FocusRectEnum.Solid
                 Grid2.Styles.Focus.BackColor = Color.DarkSeaGreen

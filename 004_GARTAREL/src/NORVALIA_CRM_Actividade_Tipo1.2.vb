@@ -134,6 +134,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
 
             sCliNm.Enabled = False
 
+            mActRec = mActivRec
             xLoadActivity()
 
             xLoadClientData()
@@ -249,7 +250,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
                 sEnd.Text = mHora
                 sPlano.Checked = False
 
-            ElseIf mActivType = "REU" Then
+            ElseIf mActivType = "REN" Then
 
                 PictureBox1.Image = My.Resources.Resources.User_Group
 

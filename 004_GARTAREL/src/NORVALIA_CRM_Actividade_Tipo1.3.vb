@@ -273,7 +273,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
         If Len(Trim(Me.sVend.EditText)) = 0 Then
             mMsg = mMsg & "Técnico tem de ser entrado" & vbCrLf
         End If
-        If InStr("ASI_FOR_INS_MAN_REU_VIS", Mid(sTypeAct.EditText, 1, 3)) > 0 Then
+        If InStr("ASI_FOR_INS_MAN_REN_VIS", Mid(sTypeAct.EditText, 1, 3)) > 0 Then
             ' Start and end are compared as text. This orders correctly only when both use the
             ' same fixed-width format, e.g. "09:30" < "10:00". This check runs only for
             ' activity types whose first three letters appear in the list.

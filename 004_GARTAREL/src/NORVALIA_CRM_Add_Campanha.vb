@@ -470,7 +470,7 @@ Public Class NORVALIA_CRM_Add_Campanha
             Sx_PutDateString("C_LIMIT", sLimit.Text)
             Sx_PutString("C_CAMP_NM", sCampName.Text)
             Sx_PutString("C_TIPO_CLI", sTypeCli.EditText)
-            Sx_PutString("C_REGION", sRegion.EditText)
+            Sx_PutString("C_REGIAO", sRegion.EditText)
             Sx_PutString("C_VEND", sVend.EditText)
             Sx_PutString("C_OPER", mOper)
             Sx_PutString("C_STATUS", "A")

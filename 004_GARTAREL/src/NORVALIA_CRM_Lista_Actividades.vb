@@ -514,7 +514,7 @@ Public Class NORVALIA_CRM_Lista_Actividades
 
                 xShowActividades()
 
-            Case "Imprime Lista"
+            Case "Imprime"
                 Dim frm As New NORVALIA_CRM_Imprime_Actividades
                 frm.ShowDialog()
 

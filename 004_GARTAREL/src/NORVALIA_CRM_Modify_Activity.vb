@@ -47,7 +47,7 @@ Public Class NORVALIA_CRM_Modify_Activity
         sDescr.Focus()
 
     End Sub
-    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         Me.Dispose()
     End Sub
     Function xGetActivity()
@@ -158,7 +158,7 @@ Public Class NORVALIA_CRM_Modify_Activity
     ''' Saving requires a non-blank seller code; a code of only spaces counts as blank. K_DATE,
     ''' K_PEDE_DT, K_ENTRY_DT and K_STAT_DT all get the same value from sDate.
     ''' </summary>
-    Private Sub btnSave_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
         If Trim(sVend.EditText) = "" Then
             MsgBox("Código de Vendedor tem de ser introduzido", 48)
@@ -221,7 +221,7 @@ Public Class NORVALIA_CRM_Modify_Activity
     ''' Stepping uses the PCFMKT1 order and reloads the form, so any unsaved edits are dropped. At
     ''' the start of the file, mActivRec stays on the current record.
     ''' </summary>
-    Private Sub btnPrev_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrev_Click(sender As Object, e As EventArgs) Handles btnPrev.Click
 
         Dim FileArea
         FileArea = XUSE(fPCFMKT, "SHARE")
@@ -244,7 +244,7 @@ Public Class NORVALIA_CRM_Modify_Activity
     ''' Same as the previous-record step, but moving forward; at the end of the file the current
     ''' record is kept.
     ''' </summary>
-    Private Sub btnNext_Click(sender As Object, e As EventArgs)
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
 
         Dim FileArea
         FileArea = XUSE(fPCFMKT, "SHARE")

@@ -363,7 +363,7 @@ Public Class PCFR90_Lista_Actividades
         End If
     End Sub
 
-    Private Sub Grid4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Grid4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid4.MouseUp
         If mGridActive = True And e.Button = MouseButtons.Right Then
             mGridActive = False
             Grid4.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
