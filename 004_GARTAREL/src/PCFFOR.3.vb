@@ -344,7 +344,7 @@ Partial Public Class PCFFOR
             Case "Descobre"
                 xDescobre()
             Case "Contrib"
-                Dranovik1.mFindInd = "Sin"
+                Dranovik1.mFindInd = "Nif"
                 xPesquisa()
             Case "Activos"
                 ' Filters are index expressions on the supplier table. An empty string means no
