@@ -33,6 +33,29 @@ Public Class ReportsTests
         Assert.Contains("98,4", text) : Assert.Contains("61,5", text)
     End Sub
 
+    ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula: the sales lines of this year (A_TYPE "2", credit notes
+    ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first.
+    <Fact>
+    Public Sub Best_clients_chart()
+        Dim l = Jobs.OpenList(Of PCF180_Lista)("")
+        Dim d = Format(Today, "yyyy/MM/dd")
+        For Each r In {({"2", "F", "C001", 2.0, 50.0, 0.0}), ({"2", "C", "C001", 1.0, 20.0, 0.0}), ({"2", "F", "C002", 3.0, 100.0, 10.0}), ({"1", "F", "C001", 9.0, 99.0, 0.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", r(0), "A_DOC_TP", r(1), "A_STATUS", "C", "A_CLIENT", r(2), "A_PRODUCT", "P001",
+                           "A_NUMBER", "00000001", "A_DATE", d, "A_QUANT", r(3), "A_UNIT", r(4), "A_DESCT", r(5))
+        Next
+        Dim pts As New List(Of String)
+        Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
+                                                         Jobs.Click(f.btnCalcula)
+                                                         For Each p In f.Chart1.Series("Vendas").Points
+                                                             pts.Add(Trim(p.AxisLabel) & "=" & p.YValues(0))
+                                                         Next
+                                                         f.Close()
+                                                     End Sub)
+        Jobs.Tool(l.MainMenu01, "miGraMelhores")
+        Assert.True(pts.Count = 10, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"C002=270", "C001=80"}, pts.Take(2).ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
