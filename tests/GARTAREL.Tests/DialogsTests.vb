@@ -106,7 +106,7 @@ Public Class DialogsTests
                       End Sub,
                       Sub(f)
                           Dim a = DirectCast(f, PCF122)
-                          a.sProduct.Text = Code
+                          a.sQuant.Text = "1" : a.sProduct.Text = Code ' the numeric edit box's stand-in starts empty
                           Raise(a.sProduct, "OnKeyDown", New KeyEventArgs(Keys.Return))
                           a.sQuant.Text = "1" : a.sUnit.Text = "10"
                           a.sDesct1.Text = "0" : a.sDesct2.Text = "0" : a.sDesct3.Text = "0" : a.sDesct4.Text = "0"
@@ -120,7 +120,6 @@ Public Class DialogsTests
                                                                     pw.btnCancel.PerformClick()
                                                                 End Sub)
                           before = Col(Lasernet1.fPCFMOV, "A_PRODUCT").Count
-                          a.btnSave.Enabled = True
                           Job(AddressOf a.btnSave.PerformClick, Sub(p)
                                                                     Dim pw = DirectCast(p, PCFSYS_Pede_Password)
                                                                     pw.sOper.Text = "ADM" : pw.sPass.Text = "1234"
