@@ -43,6 +43,44 @@ Public Class CustomersTests
         If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 
+    ' "Novo Cliente" of the list's main menu writes the customer and its local 00.
+    Private Shared Sub AddCustomer(l As NORVALIA)
+        Dialogs.Answer(Sub(f)
+                           Dim n = DirectCast(f, NORVALIA_Novo)
+                           n.sCliCode.Text = Code : n.sCliNm.Text = "Cliente de Teste" : n.sSin.Text = "123456789"
+                           n.sCity.Text = "Lisboa" : n.sCountry.Text = "PORTUGAL"
+                           Dialogs.Press("OK")
+                           n.btnSave.PerformClick()
+                       End Sub)
+        Tool(l.MainMenu01, "Novo Cliente")
+    End Sub
+
+    ' The search by tax number (context menu of the list): the list starts at the customer found.
+    Private Shared Sub FindByNif(l As NORVALIA)
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, NORVALIA_Pesquisa).tbChave.Text = "123456789"
+                           DirectCast(f, NORVALIA_Pesquisa).btnOK.PerformClick()
+                       End Sub)
+        l.mxFindContrib.PerformClick()
+    End Sub
+
+    ' Arms the grid with a toolbar key and double-clicks the first row: the screen opened gets the answer.
+    Private Shared Sub Run(l As NORVALIA, key As String, answer As Action(Of Form))
+        Dim err As Exception = Nothing
+        Dialogs.Answer(Sub(f)
+                           Try
+                               answer(f)
+                           Catch ex As Exception
+                               err = ex
+                           End Try
+                           If Not f.IsDisposed Then f.Dispose()
+                       End Sub)
+        Tool(l.Toolbar1, key)
+        l.Grid2.Row = 1
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l.Grid2, {EventArgs.Empty})
+        If err IsNot Nothing Then Throw New Exception("in " & key, err)
+    End Sub
+
     Private Shared Function Field(tag As String, key As String, fld As String) As String
         XUSE(Lasernet1.fNORVALIA, "SHARE") : sx_SetOrder(sx_TagArea(tag)) : sx_Seek(key)
         Field = If(sx_Found(), Trim(sx_GetString(fld)), Nothing)
@@ -55,31 +93,16 @@ Public Class CustomersTests
     Public Sub New_customer_found_by_NIF_and_its_card_saves()
         Dim first = ""
         Customers(Sub(l)
-                      Dialogs.Answer(Sub(f)
-                                         Dim n = DirectCast(f, NORVALIA_Novo)
-                                         n.sCliCode.Text = Code : n.sCliNm.Text = "Cliente de Teste" : n.sSin.Text = "123456789"
-                                         n.sCity.Text = "Lisboa" : n.sCountry.Text = "PORTUGAL"
-                                         Dialogs.Press("OK")
-                                         n.btnSave.PerformClick()
-                                     End Sub)
-                      Tool(l.MainMenu01, "Novo Cliente")
-                      Dialogs.Answer(Sub(f)
-                                         DirectCast(f, NORVALIA_Pesquisa).tbChave.Text = "123456789"
-                                         DirectCast(f, NORVALIA_Pesquisa).btnOK.PerformClick()
-                                     End Sub)
-                      l.mxFindContrib.PerformClick()
-                      Dialogs.Answer(Sub(f)
-                                         Dim c = DirectCast(f, NORVALIA_Ficha)
-                                         first = Trim(c.sCliCode.Text)
-                                         c.btnEdita.PerformClick()
-                                         c.sCity.Text = "Porto"
-                                         Dialogs.Press("OK")
-                                         c.btnSave.PerformClick()
-                                         If Not c.IsDisposed Then c.Dispose()
-                                     End Sub)
-                      Tool(l.Toolbar1, "Ficha")
-                      l.Grid2.Row = 1
-                      GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l.Grid2, {EventArgs.Empty})
+                      AddCustomer(l)
+                      FindByNif(l)
+                      Run(l, "Ficha", Sub(f)
+                                          Dim c = DirectCast(f, NORVALIA_Ficha)
+                                          first = Trim(c.sCliCode.Text)
+                                          c.btnEdita.PerformClick()
+                                          c.sCity.Text = "Porto"
+                                          Dialogs.Press("OK")
+                                          c.btnSave.PerformClick()
+                                      End Sub)
                   End Sub)
         Assert.Equal("Nif", Lasernet1.mFindInd)
         Assert.Equal(Code, first)
