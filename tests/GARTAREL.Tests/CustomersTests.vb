@@ -110,6 +110,51 @@ Public Class CustomersTests
         Assert.Equal("Porto", Field("NORVALIA3", "123456789", "C_CITY"))
     End Sub
 
+    ' Key "CRM" and a double click open the customer's activities; "Adiciona" adds two (Tipo1 in mode "A"),
+    ' "Modifica" on the chosen row opens that one (mActivRec) and its change is saved on it alone.
+    <Fact>
+    Public Sub Activities_added_and_the_chosen_one_modified()
+        Dim chosen = 0.0, loaded = ""
+        Customers(Sub(l)
+                      AddCustomer(l)
+                      FindByNif(l)
+                      Run(l, "CRM", Sub(f)
+                                        Dim a = DirectCast(f, NORVALIA_Activities_List)
+                                        For Each s In {"Primeira", "Segunda"}
+                                            Dialogs.Answer(Sub(t)
+                                                               Dim k = DirectCast(t, NORVALIA_CRM_Actividade_Tipo1)
+                                                               k.sCliCode.Text = Code : k.sTypeAct.EditText = "VIS" : k.sVend.EditText = "01" : k.sAssunto.Text = s
+                                                               k.sStart.Text = "09:00" : k.sEnd.Text = "10:00"
+                                                               Dialogs.Press("OK")
+                                                               k.btnSave.PerformClick()
+                                                           End Sub)
+                                            a.AdToolStripMenuItem.PerformClick()
+                                        Next
+                                        Assert.Equal(2, a.Grid1.Rows.Count)
+                                        a.Grid1.ActiveRow = a.Grid1.Rows(0)
+                                        chosen = CDbl(a.Grid1.Rows(0).Cells("Recno").Text)
+                                        Dialogs.Answer(Sub(t)
+                                                           Dim k = DirectCast(t, NORVALIA_CRM_Actividade_Tipo1)
+                                                           loaded = Trim(k.sAssunto.Text)
+                                                           k.sAssunto.Text = "Alterada"
+                                                           Dialogs.Press("OK")
+                                                           k.btnSave.PerformClick()
+                                                           k.Dispose() ' after a change the form stays open on the record
+                                                       End Sub)
+                                        a.ModificaToolStripMenuItem.PerformClick()
+                                    End Sub)
+                  End Sub)
+        XUSE(Lasernet1.fPCFMKT, "SHARE")
+        sx_Go(CInt(chosen))
+        Dim now = Trim(sx_GetString("K_ASSUNTO"))
+        sx_Go(CInt(If(chosen = 1, 2, 1)))
+        Dim other = Trim(sx_GetString("K_ASSUNTO"))
+        sx_Close()
+        Assert.NotEqual("", loaded)
+        Assert.Equal("Alterada", now)
+        Assert.Equal(If(loaded = "Primeira", "Segunda", "Primeira"), other)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
