@@ -1,5 +1,6 @@
 ' Customer orders (Encomendas Cli, PCFL80_Lista), from the login and the navigator: the context menu's
-' Sequência → Cliente / Encomenda items each set their own order of the list.
+' Sequência → Cliente / Encomenda items each set their own order of the list; a new order (key A: PCFL11 → pcfL21
+' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli).
 Imports GARTAREL
 Imports Xunit
 
@@ -19,6 +20,36 @@ Public Class OrdersTests
         Assert.Equal(3, CInt(Lasernet1.mSeq))
         FL80.mxSeqNum.PerformClick()
         Assert.Equal(2, CInt(Lasernet1.mSeq))
+    End Sub
+
+    ' A, the customer, OK on the header, then A on the lines: the product's code and Enter fill the line, 3 units
+    ' saved; the order's E_TOTAL is the line's 30 plus 23% VAT.
+    <Fact>
+    Public Sub New_order_with_a_line()
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f) DirectCast(f, pcfL21).btnSave.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim l23 = DirectCast(f, PCFL23)
+                           Dialogs.Answer(Sub(g)
+                                              Dim l24 = DirectCast(g, PCFL24)
+                                              l24.sQuant.Text = "3" : l24.sProduct.Text = SalesStart.Prod
+                                              SalesStart.Key(l24.sProduct, Keys.Return)
+                                              l24.btnSave.PerformClick()
+                                          End Sub)
+                           SalesStart.Key(l23.Grid1, Keys.A, "A"c)
+                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           l23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER", "E_CLIENT", "E_TOTAL").Single()
+        Dim line = SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER", "I_PRODUCT", "I_QUANT", "I_UNIT").Single()
+        Assert.True(hdr("E_CLIENT") = SalesStart.Cli, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({hdr("E_NUMBER"), SalesStart.Prod}, {line("I_NUMBER"), line("I_PRODUCT")})
+        Assert.Equal({3.0, 10.0}, {SalesStart.Num(line("I_QUANT")), SalesStart.Num(line("I_UNIT"))})
+        Assert.Equal(36.9, SalesStart.Num(hdr("E_TOTAL")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
