@@ -168,6 +168,43 @@ Public Class QuotesTests
         Assert.Equal(1, q7.Count(Function(x) x = 7))
     End Sub
 
+    ' Copía Orçamento on the lines of an empty quote: PCFK28 takes the other quote's number and, confirmed, appends
+    ' its two lines to this one, numbered 002 and 004.
+    <Fact>
+    Public Sub Copy_another_quotes_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00008", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        For q = 2 To 3
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", q, "I_UNIT", 10)
+        Next
+        OnLines(2, Sub(k23)
+                       Dialogs.Answer(Sub(f)
+                                          DirectCast(f, PCFK28_Copia).sOrcNum.Text = "ORC00007"
+                                          DirectCast(f, PCFK28_Copia).btnOK.PerformClick()
+                                      End Sub)
+                       Dialogs.Press("Yes") : Dialogs.Press("OK")
+                       k23.m1Copia.PerformClick()
+                   End Sub)
+        Dim copied = SalesStart.Rows(Lasernet1.fPCFITE, "I_ORCAM", "I_LINHA", "I_QUANT").Where(Function(r) r("I_ORCAM") = "ORC00008").ToList()
+        Assert.True(copied.Count = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"002", "004"}, copied.Select(Function(r) r("I_LINHA")).ToArray())
+        Assert.Equal({2.0, 3.0}, copied.Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray())
+    End Sub
+
+    ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
+    Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = row
+        FK80.MenuItem7.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim k23 = DirectCast(f, PCFK23_ListItems)
+                           a(k23)
+                           Assert.True(SalesStart.Until(Function() k23.Enabled))
+                           k23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
