@@ -191,6 +191,27 @@ Public Class QuotesTests
         Assert.Equal({2.0, 3.0}, copied.Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray())
     End Sub
 
+    ' T → PCFK70 (Totais), by value, Calcula: this year's quote lines of type N summed net of discount per status
+    ' (A 20, C 27 after 10%, X 5) in the third year's column chart.
+    <Fact>
+    Public Sub Totals_of_this_years_quotes_by_status()
+        For Each l In {({"A", 2.0, 0.0}), ({"C", 3.0, 10.0}), ({"X", 1.0, 50.0})}
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_TYPE", "N", "I_DATE", Format(Today, "yyyyMMdd"), "I_STATUS", l(0),
+                           "I_QUANT", l(1), "I_UNIT", 10, "I_DESCT", l(2), "I_IVA", 23)
+        Next
+        Dim pts As Double() = Nothing
+        Dialogs.Answer(Sub(f)
+                           Dim k70 = DirectCast(f, PCFK70_Totais)
+                           k70.sCriterio.CheckedIndex = 1
+                           k70.btnOK.PerformClick()
+                           pts = k70.Chart1.Series("Default3").Points.Select(Function(p) p.YValues(0)).ToArray()
+                           k70.btnCancel.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.T, "T"c)
+        Assert.True(pts IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({20.0, 0, 27, 0, 5}, pts)
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
