@@ -212,6 +212,33 @@ Public Class QuotesTests
         Assert.Equal({20.0, 0, 27, 0, 5}, pts)
     End Sub
 
+    ' I and Enter on the chosen quote, confirmed: its totals are recalculated, F0000ORC/F0000ORI get its header and
+    ' lines, and CR_PCFK70 (exported here) shows them.
+    <Fact>
+    Public Sub Print_the_chosen_quote()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 4, "I_UNIT", 10, "I_IVA", 23)
+        Dim export = Lasernet1.mTempFolder & "K70.txt"
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.I, "I"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(export)
+        Assert.Contains("CR_PCFK70.rpt", text)
+        Assert.Contains("[F0000ORC] 1 linhas", text)
+        Assert.Contains("[F0000ORI] 1 linhas", text)
+        Assert.Contains("ORC00007", text) : Assert.Contains(SalesStart.Prod, text)
+        Assert.Equal(49.2, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFORC, "K_TOTAL").Single()("K_TOTAL")))
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
