@@ -239,6 +239,38 @@ Public Class QuotesTests
         Assert.Equal(49.2, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFORC, "K_TOTAL").Single()("K_TOTAL")))
     End Sub
 
+    ' F and Enter on the chosen quote: PCFK40, Adiciona → PCFK41, Salva: the follow-up
+    ' is written for the quote and shown in the list.
+    <Fact>
+    Public Sub Follow_up_added_to_the_chosen_quote()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "B")
+        Dim rows = 0
+        ' PCFFLU made by the list's own routines (on first use PCFK40 makes it behind a message over its Load)
+        Using k As New PCFK40_Lista_FollowUps
+            k.xCreateFlu() : k.xIndexFlu()
+        End Using
+        Dialogs.Answer(Sub(f)
+                           Dim k40 = DirectCast(f, PCFK40_Lista_FollowUps)
+                           Dialogs.Answer(Sub(g)
+                                              Dim k41 = DirectCast(g, PCFK41_Add_FollowUp)
+                                              k41.sResult.EditText = "VAI ENCOMENDAR" : k41.sObs.Text = "Liga na segunda"
+                                              k41.btnSave.PerformClick()
+                                          End Sub)
+                           Dialogs.Press("OK")
+                           k40.btnAdd.PerformClick()
+                           Assert.True(SalesStart.Until(Function() k40.Enabled))
+                           rows = k40.Grid1.Rows.Count - 1
+                           k40.btnReturn.PerformClick()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.F, "F"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(rows = 1, String.Join("; ", Dialogs.Seen))
+        Dim flu = SalesStart.Rows(Lasernet1.fPCFFLU, "F_ORCAM", "F_CLIENT", "F_OPER", "F_MEIO", "F_RESULT", "F_OBS", "F_SEGUE").Single()
+        Assert.Equal({"ORC00007", SalesStart.Cli, "ADM", "TELEFONE", "VAI ENCOMENDAR", "Liga na segunda", "N"}, flu.Values.ToArray())
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
