@@ -355,9 +355,10 @@ Sair3:
         Me.Ano2.Text = mAno2
         Me.Ano3.Text = mAno3
 
-        Me.Tot1.Text = Format((TotVen(2)), "###,###,##0") & " €"
+        ' TotVen(0) is the current year (Ano1), TotVen(2) two years back (Ano3).
+        Me.Tot1.Text = Format((TotVen(0)), "###,###,##0") & " €"
         Me.Tot2.Text = Format((TotVen(1)), "###,###,##0") & " €"
-        Me.Tot3.Text = Format((TotVen(0)), "###,###,##0") & " €"
+        Me.Tot3.Text = Format((TotVen(2)), "###,###,##0") & " €"
 
         Dim mMin, mMax As Object
         mMin = 0
@@ -419,7 +420,7 @@ Sair3:
 
         Dim Legado As String() = {mAno3, mAno2, mAno1}
 
-        Me.Chart1.Series.Item("Vendas").Points.DataBindXY(Legado, TotVen)
+        Me.Chart1.Series.Item("Vendas").Points.DataBindXY(Legado, {TotVen(2), TotVen(1), TotVen(0)})
         Me.Chart1.DataBind()
 
         Me.Chart1.Refresh()

@@ -52,6 +52,27 @@ Public Class OrdersTests
         Assert.Equal(36.9, SalesStart.Num(hdr("E_TOTAL")))
     End Sub
 
+    ' T → PCFL86: order lines of this year (to today) and of last year summed quantity × price per year, and the
+    ' open (A) lines' total as pending; each year's total is shown beside that year.
+    <Fact>
+    Public Sub Order_totals_by_year_and_pending()
+        For Each l In {({Today, "A", 3.0}), ({Today.AddYears(-1), "C", 1.0}), ({Today.AddYears(-1), "A", 0.5})}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_DATE", Format(CDate(l(0)), "yyyyMMdd"),
+                           "I_STATUS", l(1), "I_QUANT", l(2), "I_UNIT", 10)
+        Next
+        Dim shown As String() = Nothing
+        Dialogs.Answer(Sub(f)
+                           Dim l86 = DirectCast(f, PCFL86_TotEnc)
+                           shown = {l86.Ano1.Text, l86.Tot1.Text, l86.Ano2.Text, l86.Tot2.Text, l86.Ano3.Text, l86.Tot3.Text, l86.Label4.Text}
+                           shown = shown.Concat(l86.Chart1.Series("Vendas").Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0))).ToArray()
+                           l86.btnRetorna.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.T, "T"c)
+        Dim y = Today.Year
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({CStr(y), "30 €", CStr(y - 1), "15 €", CStr(y - 2), "0 €", "35,00€", (y - 2) & "=0", (y - 1) & "=15", y & "=30"}, shown)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
