@@ -73,6 +73,30 @@ Public Class OrdersTests
         Assert.Equal({CStr(y), "30 €", CStr(y - 1), "15 €", CStr(y - 2), "0 €", "35,00€", (y - 2) & "=0", (y - 1) & "=15", y & "=30"}, shown)
     End Sub
 
+    ' Lista de Itens de Encomendas → Pendentes → PCFMAP_L33, Imprime: T0000L33 holds the lines still to deliver,
+    ' valued on what is missing (5 ordered, 2 delivered: 3 × 10 + 23%); CR_PCFL33 (exported here) shows them.
+    <Fact>
+    Public Sub Pending_order_lines_report()
+        For Each l In {({5.0, 2.0}), ({3.0, 3.0})}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A",
+                           "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", l(0), "I_ENTREGUE", l(1), "I_UNIT", 10, "I_IVA", 23)
+        Next
+        Dim export = Lasernet1.mTempFolder & "L33.txt"
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFMAP_L33_Itens_Encomendas_Sel).btnPrint.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        Jobs.Tool(FL80.MainMenu0L, "miitemsPend")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "MAP_TYPE", "CLIENTE", "NOME", "#FALTA", "#TOT")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"PEN", SalesStart.Cli, "Cliente de Teste", "3", "36,9"}, rows.Single().Values.ToArray())
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("[T0000L33] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
