@@ -90,11 +90,38 @@ Public Class OrdersTests
                            f.Close()
                        End Sub)
         Jobs.Tool(FL80.MainMenu0L, "miitemsPend")
-        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "MAP_TYPE", "CLIENTE", "NOME", "#FALTA", "#TOT")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "MAP_TYPE", "CLIENTE", "NOME", "PRODUTO", "#FALTA", "#TOT")
         Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
-        Assert.Equal({"PEN", SalesStart.Cli, "Cliente de Teste", "3", "36,9"}, rows.Single().Values.ToArray())
+        Assert.Equal({"PEN", SalesStart.Cli, "Cliente de Teste", SalesStart.Prod, "3", "36,9"}, rows.Single().Values.ToArray())
         Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
         Assert.Contains("[T0000L33] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
+    ' Gestão de Pedidos → Outros (PCFL81, after its notice), Carrega → PCFL34, OK: of the open lines due by today
+    ' the one the product's stock covers (4 of 10; not 20) goes into the deliverable lines PCFPSO and the list.
+    <Fact>
+    Public Sub Deliverable_order_lines_loaded()
+        DranovikX.XUSE(Lasernet1.fPCFPRO, "RW") : Apollo.ApolloAPI.sx_GoTop() : Apollo.ApolloAPI.sx_PutDouble("P_STK_INI", 10) : Apollo.ApolloAPI.sx_Commit() : Apollo.ApolloAPI.sx_Close()
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_STATUS", "A")
+        For Each q In {4.0, 20.0}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"),
+                           "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
+        Next
+        Dim listed = 0
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim l81 = DirectCast(f, PCFL81_Podem_Ser_Entregues)
+                           Dialogs.Answer(Sub(g) DirectCast(g, PCFL34_Aguarda_Processa).btnOK.PerformClick())
+                           l81.miLoad.PerformClick()
+                           Assert.True(SalesStart.Until(Function() l81.Enabled))
+                           listed = l81.Grid2.Rows.Count - 1
+                           l81.btnReturn.PerformClick()
+                       End Sub)
+        Jobs.Tool(FL80.MainMenu0L, "miPedOther")
+        Dim ps = SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT", "P_ENCNUM", "P_ENCLIN", "P_PRODUCT", "P_QTY_PED")
+        Assert.True(ps.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({SalesStart.Cli, "ENC00001", "002", SalesStart.Prod, 4.0}, ps.Single().Values.Select(Function(v, i) If(i = 4, CObj(SalesStart.Num(v)), v)).ToArray())
+        Assert.Equal(1, listed)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
