@@ -124,6 +124,33 @@ Public Class OrdersTests
         Assert.Equal(1, listed)
     End Sub
 
+    ' I and Enter on the chosen order, confirmed: its total is recalculated from its lines and CR_PCFL70 (exported
+    ' here) shows that order and its lines only.
+    <Fact>
+    Public Sub Print_the_chosen_order()
+        For Each n In {"ENC00001", "ENC00002"}
+            SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", n, "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A")
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", n, "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23)
+        Next
+        Dim export = Lasernet1.mTempFolder & "L70.txt"
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        FL80.mxSeqNum.PerformClick()
+        FL80.Grid1.Row = 1
+        SalesStart.Key(FL80.Grid1, Keys.I, "I"c)
+        SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(export)
+        Assert.Contains("[pcfecl] 1 linhas", text) : Assert.Contains("[pcficl] 1 linhas", text)
+        Assert.Contains("ENC00001", text) : Assert.DoesNotContain("ENC00002", text)
+        Assert.Equal({24.6, 0}, SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Select(Function(r) SalesStart.Num(r("E_TOTAL"))).ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
