@@ -151,6 +151,39 @@ Public Class OrdersTests
         Assert.Equal({24.6, 0}, SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Select(Function(r) SalesStart.Num(r("E_TOTAL"))).ToArray())
     End Sub
 
+    ' The chosen order's lines (V → Detalhes, Enter → PCFL23), M and Enter on the second line → PCFL25, 7 units
+    ' saved: that line changes and the order's total follows ((2 + 7) × 10 + 23%).
+    <Fact>
+    Public Sub Modify_the_chosen_order_line()
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A", "E_DATE", Format(Today, "yyyyMMdd"))
+        For Each l In {"002", "004"}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_LINHA", l, "I_STATUS", "A",
+                           "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23, "I_IVA_TP", "+", "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"))
+        Next
+        Dim chosen As Integer
+        FL80.mxSeqNum.PerformClick()
+        FL80.Grid1.Row = 1
+        FL80.MenuItem7.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim l23 = DirectCast(f, PCFL23)
+                           l23.Grid1.Row = 2
+                           chosen = CInt(l23.Grid1.GetData(2, l23.Grid1.Cols.Count - 1))
+                           Dialogs.Answer(Sub(g)
+                                              DirectCast(g, PCFL25_Modify).sQuant.Text = "7"
+                                              DirectCast(g, PCFL25_Modify).btnSave.PerformClick()
+                                          End Sub)
+                           SalesStart.Key(l23.Grid1, Keys.M, "M"c)
+                           SalesStart.Key(l23.Grid1, Keys.Enter, ChrW(13))
+                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           l23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
+        Dim q = SalesStart.Rows(Lasernet1.fPCFICL, "I_QUANT").Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray()
+        Assert.True(chosen = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({2.0, 7.0}, q)
+        Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
