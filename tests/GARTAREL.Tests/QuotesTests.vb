@@ -271,6 +271,27 @@ Public Class QuotesTests
         Assert.Equal({"ORC00007", SalesStart.Cli, "ADM", "TELEFONE", "VAI ENCOMENDAR", "Liga na segunda", "N"}, flu.Values.ToArray())
     End Sub
 
+    ' T on the chosen quote's lines → PCFK27: gross, discount, net, VAT, total, cost and margin of its lines.
+    <Fact>
+    Public Sub Totals_of_the_chosen_quotes_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        For Each l In {({2.0, 0.0}), ({3.0, 10.0})}
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", l(0), "I_UNIT", 10,
+                           "I_DESCT", l(1), "I_IVA", 23, "I_IVA_TP", "+", "I_CUSTO", 6)
+        Next
+        Dim shown As String() = Nothing
+        OnLines(1, Sub(k23)
+                       Dialogs.Answer(Sub(f)
+                                          Dim k27 = DirectCast(f, PCFK27_Totais)
+                                          shown = {k27.TotGross.Text, k27.TotDesct.Text, k27.TotLiq.Text, k27.Iva.Text, k27.TotcomIva.Text, k27.Custo.Text, k27.Margem.Text}
+                                          k27.btnReturn.PerformClick()
+                                      End Sub)
+                       SalesStart.Key(k23.Grid1, Keys.T, "T"c)
+                   End Sub)
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"50,00", "3,00", "47,00", "10,81", "57,81", "30,00", "36,17 %"}, shown)
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
