@@ -98,13 +98,14 @@ Public Class OrdersTests
     End Sub
 
     ' Gestão de Pedidos → Outros (PCFL81, after its notice), Carrega → PCFL34, OK: of the open lines due by today
-    ' the one the product's stock covers (4 of 10; not 20) goes into the deliverable lines PCFPSO and the list.
+    ' only the one the product's stock covers (4 of 10; not 20) is listed; chosen and transferred (PCFL82) it
+    ' becomes a delivery note (PCFFCT "G" with its PCFMOV line) and a warehouse request (PCFPED), and leaves the list.
     <Fact>
-    Public Sub Deliverable_order_lines_loaded()
+    Public Sub Deliverable_order_line_sent_to_the_warehouse()
         DranovikX.XUSE(Lasernet1.fPCFPRO, "RW") : Apollo.ApolloAPI.sx_GoTop() : Apollo.ApolloAPI.sx_PutDouble("P_STK_INI", 10) : Apollo.ApolloAPI.sx_Commit() : Apollo.ApolloAPI.sx_Close()
         SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_STATUS", "A")
         For Each q In {4.0, 20.0}
-            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"),
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"), "I_LOCAL", "00",
                            "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
         Next
         Dim listed = 0
@@ -115,13 +116,33 @@ Public Class OrdersTests
                            l81.miLoad.PerformClick()
                            Assert.True(SalesStart.Until(Function() l81.Enabled))
                            listed = l81.Grid2.Rows.Count - 1
+                           ' the line chosen (Seleciona → Produto, double click), Transfere → PCFL82, OK without printing
+                           l81.Grid2.Row = 1
+                           l81.miSelLinha.PerformClick()
+                           Jobs.Raise(l81.Grid2, "OnDoubleClick", EventArgs.Empty)
+                           ' PCFL82's Load names the delivery site in a message: OK there, then OK on PCFL82
+                           Dialogs.Answer(Sub(g)
+                                              Dim l82 = DirectCast(g, PCFL82_Processa_Pedido)
+                                              Later(Function() l82.Enabled AndAlso Dialogs.Seen.Last().StartsWith("GARTAREL | Local:"),
+                                                    Sub()
+                                                        l82.sPrint.Checked = False : l82.sPrintEti.Checked = False
+                                                        l82.btnOK.PerformClick()
+                                                    End Sub)
+                                          End Sub)
+                           Dialogs.Press("OK") : Dialogs.Press("OK")
+                           l81.miGera.PerformClick()
+                           Assert.True(SalesStart.Until(Function() l81.Enabled))
                            l81.btnReturn.PerformClick()
                        End Sub)
         Jobs.Tool(FL80.MainMenu0L, "miPedOther")
-        Dim ps = SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT", "P_ENCNUM", "P_ENCLIN", "P_PRODUCT", "P_QTY_PED")
-        Assert.True(ps.Count = 1, String.Join("; ", Dialogs.Seen))
-        Assert.Equal({SalesStart.Cli, "ENC00001", "002", SalesStart.Prod, 4.0}, ps.Single().Values.Select(Function(v, i) If(i = 4, CObj(SalesStart.Num(v)), v)).ToArray())
-        Assert.Equal(1, listed)
+        Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
+        Assert.True(SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT").Count = 0, String.Join("; ", Dialogs.Seen))
+        Dim gr = SalesStart.Rows(Lasernet1.fPCFFCT, "F_TYPE", "F_CLIENT", "F_NUMBER").Single()
+        Assert.Equal({"G", SalesStart.Cli}, {gr("F_TYPE"), gr("F_CLIENT")})
+        Dim mov = SalesStart.Rows(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "A_QUANT").Single()
+        Assert.Equal({gr("F_NUMBER"), SalesStart.Prod}, {mov("A_NUMBER"), mov("A_PRODUCT")})
+        Assert.Equal(4.0, SalesStart.Num(mov("A_QUANT")))
+        Assert.Single(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT"))
     End Sub
 
     ' I and Enter on the chosen order, confirmed: its total is recalculated from its lines and CR_PCFL70 (exported
@@ -182,6 +203,16 @@ Public Class OrdersTests
         Assert.True(chosen = 2, String.Join("; ", Dialogs.Seen))
         Assert.Equal({2.0, 7.0}, q)
         Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
+    End Sub
+
+    ' Runs the action on the UI thread once the condition holds (a dialog whose Load shows a message first).
+    Private Shared Sub Later(cond As Func(Of Boolean), a As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If Not cond() Then Return
+                               t.Dispose() : a()
+                           End Sub
+        t.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
