@@ -205,6 +205,30 @@ Public Class OrdersTests
         Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
     End Sub
 
+    ' Lista de Encomendas → Pendentes → PCFL32S, Imprime: T0000L32 holds the open order only, with its ordered value
+    ' (5 × 10) and what is still to deliver (3 × 10); CR_PCFL32 (exported here) shows it.
+    <Fact>
+    Public Sub Pending_orders_report()
+        For Each o In {({"ENC00001", "A", 2.0}), ({"ENC00002", "C", 5.0})}
+            SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", o(0), "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", o(1), "E_DATE", Format(Today, "yyyyMMdd"))
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", o(0), "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", o(1), "I_QUANT", 5, "I_ENTREGUE", o(2), "I_UNIT", 10)
+        Next
+        Dim export = Lasernet1.mTempFolder & "L32.txt"
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFL32S).btnPrint.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        Jobs.Tool(FL80.MainMenu0L, "miEncPend")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L32", "NUMERO", "CLIENTE", "#VALOR", "#ACTUAL")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ENC00001", SalesStart.Cli, "50", "30"}, rows.Single().Values.ToArray())
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("[T0000L32] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
     ' Runs the action on the UI thread once the condition holds (a dialog whose Load shows a message first).
     Private Shared Sub Later(cond As Func(Of Boolean), a As Action)
         Dim t As New Timer With {.Interval = 100}
