@@ -292,6 +292,42 @@ Public Class QuotesTests
         Assert.Equal({"50,00", "3,00", "47,00", "10,81", "57,81", "30,00", "36,17 %"}, shown)
     End Sub
 
+    ' F and Enter → PCFK40, Imprime → PCFK42 (Lista de Follow Ups, from the first of last month to today), Imprime:
+    ' T0000K42C holds the follow-up of the period with its quote's name, the older one is left out; CR_PCFK42C shows it.
+    <Fact>
+    Public Sub Follow_ups_of_the_period_printed()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "B")
+        Using k As New PCFK40_Lista_FollowUps
+            k.xCreateFlu() : k.xIndexFlu()
+        End Using
+        For Each d In {Today, Today.AddDays(-70)}
+            SalesStart.Put(Lasernet1.fPCFFLU, "F_ORCAM", "ORC00007", "F_CLIENT", SalesStart.Cli, "F_DATE", Format(d, "yyyyMMdd"), "F_OPER", "ADM", "F_RESULT", "VAI ENCOMENDAR")
+        Next
+        Dim export = Lasernet1.mTempFolder & "K42.txt"
+        Dialogs.Answer(Sub(f)
+                           Dim k40 = DirectCast(f, PCFK40_Lista_FollowUps)
+                           Dialogs.Answer(Sub(g) DirectCast(g, PCFK42_Print_FollowUps).btnPrint.PerformClick())
+                           Dialogs.Press("OK")
+                           Dialogs.Answer(Sub(g)
+                                              Dim r = DirectCast(g, CRPrint).oRpt
+                                              r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                              r.Export()
+                                              g.Close()
+                                          End Sub)
+                           k40.btnPrint.PerformClick()
+                           Assert.True(SalesStart.Until(Function() k40.Enabled))
+                           k40.btnReturn.PerformClick()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.F, "F"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000K42C", "NUMERO", "CLIENTE", "NOME", "RESULT")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ORC00007", SalesStart.Cli, "Cliente de Teste", "VAI ENCOMENDAR"}, rows.Single().Values.ToArray())
+        Assert.Contains("[T0000K42C] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
