@@ -1,6 +1,8 @@
 ' Customer orders (Encomendas Cli, PCFL80_Lista), from the login and the navigator: the context menu's
 ' Sequência → Cliente / Encomenda items each set their own order of the list; a new order (key A: PCFL11 → pcfL21
-' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli).
+' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli), a line modified (PCFL25), totals
+' (T → PCFL86), printing (I → CR_PCFL70), the order and order-line lists (PCFL32S, PCFMAP_L33) and the deliverable
+' lines (PCFL81 → PCFL34 → PCFL82 warehouse request).
 Imports GARTAREL
 Imports Xunit
 

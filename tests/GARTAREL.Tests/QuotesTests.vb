@@ -1,6 +1,8 @@
 ' Quotes (Orçamentos, PCFK80_Lista), from the login and the navigator: a new quote (key A: PCFL11 → PCFK21,
 ' whose OK writes the header and opens the lines PCFK23), the chosen quote's lines (V → Itens, Enter → PCFK23,
-' M and Enter on a line → PCFK25), status B on the chosen quote (Muda Situação, Enter → PCFK29) and the search submenu (key P).
+' M and Enter on a line → PCFK25), status B on the chosen quote (Muda Situação, Enter → PCFK29), the search submenu
+' (key P), copying another quote's lines (PCFK28), totals (T → PCFK70; the lines' T → PCFK27), printing (I → CR_PCFK70)
+' and follow-ups (F → PCFK40: add through PCFK41, print through PCFK42).
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
