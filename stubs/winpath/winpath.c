@@ -99,7 +99,18 @@ static const char *fix(const char *p, char *out) {
     return out;
 }
 
+/* Mono strips the drive letter off a program's path before it starts it ("C:\\X\\Y.exe" -> "/X/Y.exe"): such a
+   path, missing here, is taken on drive C: (access, stat, open and execve: what Mono looks for and starts the program with) */
+static const char *cdrive(const char *p, char *out) {
+    char c[PATH_MAX];
+    const char *q;
+    if (!p || *p != '/' || exists(p) || strlen(p) + 3 > PATH_MAX) return p;
+    snprintf(c, sizeof c, "C:%s", p);
+    q = fix(c, out);
+    return q != c && exists(q) ? q : p;
+}
 #define W1(ret, name, P, A) ret name P { char b[PATH_MAX]; REAL(name); p = fix(p, b); return real_##name A; }
+#define WC(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = cdrive(fix(p, b), c); return real_##name A; }
 #define W2(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = fix(p, b); p2 = fix(p2, c); return real_##name A; }
 #define WOPEN(name) int name(const char *p, int f, ...) { char b[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
     va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(fix(p, b), f, m); }
@@ -116,8 +127,8 @@ W1(int, creat64, (const char *p, mode_t m), (p, m))
 W1(FILE *, fopen, (const char *p, const char *m), (p, m))
 W1(FILE *, fopen64, (const char *p, const char *m), (p, m))
 W1(FILE *, freopen, (const char *p, const char *m, FILE *s), (p, m, s))
-W1(int, stat, (const char *p, struct stat *s), (p, s))
-W1(int, stat64, (const char *p, struct stat64 *s), (p, s))
+WC(int, stat, (const char *p, struct stat *s), (p, s))
+WC(int, stat64, (const char *p, struct stat64 *s), (p, s))
 W1(int, lstat, (const char *p, struct stat *s), (p, s))
 W1(int, lstat64, (const char *p, struct stat64 *s), (p, s))
 W1(int, fstatat, (int d, const char *p, struct stat *s, int f), (d, p, s, f))
@@ -137,7 +148,7 @@ W1(int, __fxstatat64, (int v, int d, const char *p, struct stat64 *s, int f), (v
 W1(int, statx, (int d, const char *p, int f, unsigned m, struct statx *s), (d, p, f, m, s))
 W1(int, statfs, (const char *p, struct statfs *s), (p, s))
 W1(int, statvfs, (const char *p, struct statvfs *s), (p, s))
-W1(int, access, (const char *p, int m), (p, m))
+WC(int, access, (const char *p, int m), (p, m))
 W1(int, euidaccess, (const char *p, int m), (p, m))
 W1(int, faccessat, (int d, const char *p, int m, int f), (d, p, m, f))
 /* Windows' CreateDirectory callers saw the parents of "C:\\A\\B" as one name: make the missing parents too */
@@ -193,5 +204,5 @@ int execve(const char *p, char *const argv[], char *const envp[]) {
         v[i] = (char *)(i == 1 && l > 7 && a[1] == ':' && !strcasecmp(a + l - 4, ".exe") ? fix(a, c) : a);
     }
     v[i] = NULL;
-    return real_execve(fix(p, b), v, envp);
+    return real_execve(cdrive(fix(p, b), c), v, envp);
 }

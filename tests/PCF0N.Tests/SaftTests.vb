@@ -202,6 +202,20 @@ Public Class SaftTests
         Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), File.ReadAllText(seen).Trim())
     End Sub
 
+    <Fact>
+    Public Sub EFatura_starts_the_browser_at_the_portal()
+        ' the browser is a host: a stand-in msedge.exe where the code looks second (64-bit Program Files) notes its arguments
+        Dim dir = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "Program Files", "Microsoft", "Edge", "Application")
+        Dim edge = Path.Combine(dir, "msedge.exe"), seen = Path.Combine(dir, "args.txt")
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(edge, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & seen & """" & vbLf)
+        Process.Start("chmod", "+x """ & edge & """").WaitForExit()
+        F.btneFactura.PerformClick()
+        Dim t = Stopwatch.StartNew()
+        Do Until File.Exists(seen) OrElse t.ElapsedMilliseconds > 5000 : Threading.Thread.Sleep(50) : Loop
+        Assert.Equal("https://faturas.portaldasfinancas.gov.pt/home.action", File.ReadAllText(seen).Trim())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         F.Dispose()
         sx_CloseAll()
