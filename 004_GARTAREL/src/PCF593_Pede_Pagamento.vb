@@ -96,11 +96,11 @@ Public Class PCF593_Pede_Pagamento
 
         UltraLabel1.Text = Trim(mCliCode) & " - " & mCliName
 
+        ' The date is set before xValDivida, which compares the due dates with it (an empty box fails the comparison).
+        sDateMin.Text = New Date(2005, 1, 1)
         xValDivida()
         lAtrasado.Text = Format(mTotal, "###,##0.00")
 
-
-        sDateMin.Text = New Date(2005, 1, 1)
 
     End Sub
 

@@ -230,6 +230,29 @@ Public Class ReceivablesTests
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
     End Sub
 
+    ' Main menu "Pedido de Pagamento", double-click on the client's row: PCF593 shows the debt; Word builds T0000WRD
+    ' with the client's overdue invoices (the letter's texts and template are the user's files).
+    <Fact>
+    Public Sub Payment_request_letter_through_PCF593()
+        IO.File.WriteAllText(Lasernet1.mPath9 & "C1.TXT", "Exmos Senhores")
+        IO.File.WriteAllText(Lasernet1.mPath9 & "C2.TXT", "Cumprimentos")
+        IO.Directory.CreateDirectory("E:\pcf32")
+        IO.File.WriteAllText("E:\pcf32\Laser2.dot", "")
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim shown As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF593_Pede_Pagamento)
+                           shown = p.lTotal.Text
+                           p.btnWord.PerformClick()
+                       End Sub)
+        Tool(f590.MainMenu05, "miPedePag")
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(shown = "100,00", String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "NUMERO"))
+        Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "RESTA"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
