@@ -117,9 +117,9 @@ Public Class ReceivablesTests
     Private Shared Sub Paid()
         Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00001", "R_CLIENT", Cli, "R_TYPE", "R", "R_DOCUM", "123456", "R_ENTRY_DT", "10/01/2026",
             "R_VENC_DT", "10/01/2026", "R_VALUE", "100")
-        Add(Lasernet1.fPCFRPG, "R_RECNUM", "REC00001", "R_DOCUM", "F0000001", "R_CLIENT", Cli, "R_AMOUNT", "100")
+        Add(Lasernet1.fPCFRPG, "R_RECNUM", "REC00001", "R_DOCUM", "F0000001", "R_CLIENT", Cli, "R_AMOUNT", "100", "R_DATE", "10/01/2026", "R_TYPE", "R")
         sx_Use(Lasernet1.fPCFFCT, "T", OPEN_READWRITE, SDEFOX)
-        sx_GoTop() : sx_PutString("F_STATUS", "C") : sx_PutDouble("F_RECVD", 100) : sx_Commit() : sx_Close()
+        sx_GoTop() : sx_PutString("F_STATUS", "C") : sx_PutDouble("F_RECVD", 100) : sx_PutDateString("F_RECVD_DT", "10/01/2026") : sx_Commit() : sx_Close()
     End Sub
 
     <Fact>
@@ -251,6 +251,184 @@ Public Class ReceivablesTests
         Assert.True(shown = "100,00", String.Join("; ", Dialogs.Seen))
         Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "NUMERO"))
         Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "RESTA"))
+    End Sub
+
+    ' Queues the answers to a report screen (fill sets its fields and presses its print button) and to the report
+    ' (CRPrint), exported to a text file; Act opens the screen. Returns the export's text.
+    Private Shared Function Report(Of T As Form)(act As Action, fill As Action(Of T)) As String
+        Dim out = Lasernet1.mTempFolder & GetType(T).Name & ".txt"
+        Dialogs.Answer(Sub(d) fill(DirectCast(d, T)))
+        Dialogs.Answer(AddressOf Export)
+        act()
+        Assert.True(IO.File.Exists(out), String.Join("; ", Dialogs.Seen))
+        Return IO.File.ReadAllText(out)
+    End Function
+
+    ' Exports the report open in CRPrint to the temp folder (file named after the screen that opened it) and closes it.
+    Private Shared Sub Export(c As Form)
+        Dim r = DirectCast(c, CRPrint).oRpt
+        Dim screen = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f IsNot c AndAlso f.Visible)
+        r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = Lasernet1.mTempFolder & screen.GetType().Name & ".txt"}
+        r.Export()
+        c.Close()
+    End Sub
+
+    ' Contas a Receber (PCF570), aging map with freeze: the open invoice in T0000570, the client 30+ days late frozen (X).
+    <Fact>
+    Public Sub Receivables_ageing_report_freezes_late_clients()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF570_Saldos_a_Receber)(Sub() Tool(f580.MainMenu05, "miContasReceber"),
+                                                      Sub(p)
+                                                          p.sFreeze.Checked = True : p.sDias.Text = "30"
+                                                          p.btnPrint.PerformClick()
+                                                      End Sub)
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000570", "NUMERO"))
+        Assert.Contains("F0000001", text)
+        Assert.Equal({"X"}, Rows(Lasernet1.fNORVALIA, "C_STATUS"))
+    End Sub
+
+    ' Lista de Cobranças (PCF572) since January: the receipt in T0000572 and the export.
+    <Fact>
+    Public Sub Collections_list_report()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF572_Lista_de_Cobranças)(Sub() Tool(f580.MainMenu05, "miCobranças"),
+                                                        Sub(p)
+                                                            p.sDateFrom.Value = New Date(2026, 1, 1)
+                                                            p.btnPrint.PerformClick()
+                                                        End Sub)
+        Assert.Equal({"REC00001"}, Rows(Lasernet1.mTempFolder & "T0000572", "RECNUM"))
+        Assert.Contains("REC00001", text)
+    End Sub
+
+    ' Lista de Recibos (PCF573) since January: the paid invoice of the receipt in T0000573.
+    <Fact>
+    Public Sub Receipts_list_report()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF573_Lista_de_Recibos)(Sub() Tool(f580.MainMenu05, "miPrtRecibos"),
+                                                      Sub(p)
+                                                          p.sDateFrom.Value = New Date(2026, 1, 1)
+                                                          p.btnPrint.PerformClick()
+                                                      End Sub)
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000573", "DOCUM"))
+        Assert.Contains("REC00001", text)
+    End Sub
+
+    ' Saldos (PCF574, CR_PCF574B): the client's balance of the open invoice.
+    <Fact>
+    Public Sub Client_balances_report()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF574_Print_CC_Clientes)(Sub() Tool(f580.MainMenu05, "miSaldos"), Sub(p) p.btnPrint.PerformClick())
+        Assert.NotEmpty(Rows(Lasernet1.mTempFolder & "T0000574", "CLIENTE"))
+        Assert.Contains(Cli, text)
+    End Sub
+
+    ' Mapa de Comissões (PCF575) since January: Calcula, then Imprime; the paid invoice in T0000575.
+    <Fact>
+    Public Sub Collections_totals_commission_report()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF575_Print_Total_de_Cobranças)(Sub() Tool(f580.MainMenu05, "miMapTotCob"),
+                                                              Sub(p)
+                                                                  p.sDateFrom.Value = New Date(2026, 1, 1)
+                                                                  p.btnCalc.PerformClick()
+                                                                  p.btnPrint.PerformClick()
+                                                              End Sub)
+        Assert.NotEmpty(Rows(Lasernet1.mTempFolder & "T0000575", "VEND"))
+        Assert.NotEqual("", text)
+    End Sub
+
+    ' Previsão de Cobranças (PCF576): Calcula, Sumário (T0000576), then Detalhe from a new screen (T0000576A).
+    <Fact>
+    Public Sub Collections_forecast_reports()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF576_Print_Previsão_de_Cobranças)(Sub() Tool(f580.MainMenu05, "miPrevisao"),
+                                                                 Sub(p)
+                                                                     p.btnCalc.PerformClick()
+                                                                     p.btnPrintDet.PerformClick()
+                                                                     p.Close()
+                                                                 End Sub)
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000576A", "NUMERO"))
+        Assert.Contains("F0000001", text)
+    End Sub
+
+    ' Folha de Pré-datados (PCF577): a post-dated cheque due next week in T0000577.
+    <Fact>
+    Public Sub Post_dated_cheques_report()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00002", "R_CLIENT", Cli, "R_TYPE", "P", "R_DOCUM", "777777", "R_ENTRY_DT", Format(Today, "dd/MM/yyyy"),
+            "R_VENC_DT", Format(Today.AddDays(7), "dd/MM/yyyy"), "R_VALUE", "80")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF577_Lista_de_Predatados)(Sub() Tool(f580.MainMenu05, "miFolha"), Sub(p) p.btnPrint.PerformClick())
+        Assert.Equal({"777777"}, Rows(Lasernet1.mTempFolder & "T0000577", "DOCUM"))
+        Assert.Contains("777777", text)
+    End Sub
+
+    ' Mapa de Seguro de Crédito (PCF578) for January: the invoice in T0000578.
+    <Fact>
+    Public Sub Credit_insurance_map_report()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim text = Report(Of PCF578_Mapa_Seguro_Credito)(Sub() Tool(f590.MainMenu05, "miCesce"),
+                                                         Sub(p)
+                                                             p.sDateFrom.Value = New Date(2026, 1, 1) : p.sDateTo.Value = New Date(2026, 1, 31)
+                                                             p.btnPrint.PerformClick()
+                                                         End Sub)
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000578", "NUMERO"))
+        Assert.Contains("F0000001", text)
+    End Sub
+
+    ' Emite Recibo Provisório (PCF530) for the open invoice: the receipt's rows in F0000REC.
+    <Fact>
+    Public Sub Provisional_receipt_of_an_invoice()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim text = Report(Of PCF530_Recibo_Provisório)(Sub() f590.miRecProv.PerformClick(),
+                                                       Sub(p)
+                                                           p.sNumber.Text = "F0000001"
+                                                           p.btnPrint.PerformClick()
+                                                           p.btnReturn.PerformClick()
+                                                       End Sub)
+        Assert.Contains("F0000001", Rows(Lasernet1.mTempFolder & "F0000REC", "R_DOCUM"))
+        Assert.Contains("F0000001", text)
+    End Sub
+
+    ' Visualiza Detalhes (PCF591) of the invoice's row, Visualiza Recibo (PCF592) of the receipt.
+    <Fact>
+    Public Sub Invoice_and_receipt_views()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim seen As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim v = DirectCast(d, PCF591_View_Item)
+                           seen = Trim(v.sNumber.Text) & "|" & Trim(v.sCliName.Text) & "|" & Trim(v.sFalta.Text)
+                           v.btnReturn.PerformClick()
+                       End Sub)
+        f590.miView.PerformClick()
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(seen = "F0000001|Cliente Um|100,00", seen & " " & String.Join("; ", Dialogs.Seen))
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim v = DirectCast(d, PCF592_View_Item_Recebido)
+                           seen = Trim(v.sRecibo.Text) & "|" & Trim(v.sCheque.Text)
+                           v.btnReturn.PerformClick()
+                       End Sub)
+        f580.miView.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("REC00001|123456", seen)
+    End Sub
+
+    ' Exporta (PCF590 toolbar): the list written as an Excel file in the user's documents.
+    <Fact>
+    Public Sub Receivables_list_exported_to_Excel()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim file = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Contas a Receber.xls")
+        IO.File.Delete(file)
+        Dialogs.Press("OK") : Dialogs.Press("No")
+        Tool(f590.Toolbar1, "Exporta")
+        Assert.True(IO.File.Exists(file), String.Join("; ", Dialogs.Seen))
+        Assert.True(New IO.FileInfo(file).Length > 0)
+        IO.File.Delete(file)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
