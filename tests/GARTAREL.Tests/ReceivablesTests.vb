@@ -254,10 +254,13 @@ Public Class ReceivablesTests
     End Sub
 
     ' Queues the answers to a report screen (fill sets its fields and presses its print button) and to the report
-    ' (CRPrint), exported to a text file; Act opens the screen. Returns the export's text.
-    Private Shared Function Report(Of T As Form)(act As Action, fill As Action(Of T)) As String
+    ' (CRPrint), exported to a text file, after as many messages (OK) as given; Act opens the screen. Returns the export's text.
+    Private Shared Function Report(Of T As Form)(act As Action, fill As Action(Of T), Optional messages As Integer = 0) As String
         Dim out = Lasernet1.mTempFolder & GetType(T).Name & ".txt"
         Dialogs.Answer(Sub(d) fill(DirectCast(d, T)))
+        For i = 1 To messages
+            Dialogs.Press("OK")
+        Next
         Dialogs.Answer(AddressOf Export)
         act()
         Assert.True(IO.File.Exists(out), String.Join("; ", Dialogs.Seen))
@@ -281,7 +284,8 @@ Public Class ReceivablesTests
                                                       Sub(p)
                                                           p.sFreeze.Checked = True : p.sDias.Text = "30"
                                                           p.btnPrint.PerformClick()
-                                                      End Sub)
+                                                      End Sub, 1)
+        Assert.Contains("GARTAREL | Congelou 1 Clientes:" & vbCrLf & Cli, Dialogs.Seen)
         Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000570", "NUMERO"))
         Assert.Contains("F0000001", text)
         Assert.Equal({"X"}, Rows(Lasernet1.fNORVALIA, "C_STATUS"))
@@ -318,13 +322,14 @@ Public Class ReceivablesTests
     ' Saldos (PCF574, CR_PCF574B): the client's balance of the open invoice.
     <Fact>
     Public Sub Client_balances_report()
+        Add(Lasernet1.fPCFCUR, "C_CLIENT", Cli, "C_TYPE", "F", "C_DOCUM", "F0000001", "C_ENTRY_DT", "15/01/2026", "C_VALUE", "100", "C_MODO", "EUR")
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
         Dim text = Report(Of PCF574_Print_CC_Clientes)(Sub() Tool(f580.MainMenu05, "miSaldos"), Sub(p) p.btnPrint.PerformClick())
-        Assert.NotEmpty(Rows(Lasernet1.mTempFolder & "T0000574", "CLIENTE"))
+        Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000574", "VALOR"))
         Assert.Contains(Cli, text)
     End Sub
 
-    ' Mapa de Comissões (PCF575) since January: Calcula, then Imprime; the paid invoice in T0000575.
+    ' Mapa de Comissões (PCF575) since January: Calcula, then Imprime; the paid invoice counted in T0000575 (under 95 days).
     <Fact>
     Public Sub Collections_totals_commission_report()
         Paid()
@@ -335,11 +340,11 @@ Public Class ReceivablesTests
                                                                   p.btnCalc.PerformClick()
                                                                   p.btnPrint.PerformClick()
                                                               End Sub)
-        Assert.NotEmpty(Rows(Lasernet1.mTempFolder & "T0000575", "VEND"))
-        Assert.NotEqual("", text)
+        Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000575", "ACCUM1"))
+        Assert.Contains("100", text)
     End Sub
 
-    ' Previsão de Cobranças (PCF576): Calcula, Sumário (T0000576), then Detalhe from a new screen (T0000576A).
+    ' Previsão de Cobranças (PCF576): Calcula, then Detalhe: the open invoice in T0000576A.
     <Fact>
     Public Sub Collections_forecast_reports()
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
@@ -349,7 +354,7 @@ Public Class ReceivablesTests
                                                                      p.btnPrintDet.PerformClick()
                                                                      p.Close()
                                                                  End Sub)
-        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000576A", "NUMERO"))
+        Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000576A", "DOCNUM"))
         Assert.Contains("F0000001", text)
     End Sub
 
@@ -357,10 +362,10 @@ Public Class ReceivablesTests
     <Fact>
     Public Sub Post_dated_cheques_report()
         Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00002", "R_CLIENT", Cli, "R_TYPE", "P", "R_DOCUM", "777777", "R_ENTRY_DT", Format(Today, "dd/MM/yyyy"),
-            "R_VENC_DT", Format(Today.AddDays(7), "dd/MM/yyyy"), "R_VALUE", "80")
+            "R_VENC_DT", Format(Today.AddDays(7), "dd/MM/yyyy"), "R_VALUE", "80", "R_MODO", "EUR")
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
         Dim text = Report(Of PCF577_Lista_de_Predatados)(Sub() Tool(f580.MainMenu05, "miFolha"), Sub(p) p.btnPrint.PerformClick())
-        Assert.Equal({"777777"}, Rows(Lasernet1.mTempFolder & "T0000577", "DOCUM"))
+        Assert.Equal({"777777"}, Rows(Lasernet1.mTempFolder & "T0000577", "CHEQUE"))
         Assert.Contains("777777", text)
     End Sub
 
@@ -391,9 +396,9 @@ Public Class ReceivablesTests
         Assert.Contains("F0000001", text)
     End Sub
 
-    ' Visualiza Detalhes (PCF591) of the invoice's row, Visualiza Recibo (PCF592) of the receipt.
+    ' Visualiza Detalhes (PCF591) of the invoice's row; Visualiza Recibo (PCF592) of the receipt.
     <Fact>
-    Public Sub Invoice_and_receipt_views()
+    Public Sub Receivable_view_through_PCF591()
         Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
         Dim seen As String = Nothing
         Dialogs.Answer(Sub(d)
@@ -404,18 +409,23 @@ Public Class ReceivablesTests
         f590.miView.PerformClick()
         f590.Grid1.Row = 1
         Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
-        Assert.True(seen = "F0000001|Cliente Um|100,00", seen & " " & String.Join("; ", Dialogs.Seen))
+        Assert.True(seen = "F0000001|Cliente Um|100", seen & " " & String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_view_through_PCF592()
         Paid()
+        Dim seen As String = Nothing
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
         Dialogs.Answer(Sub(d)
                            Dim v = DirectCast(d, PCF592_View_Item_Recebido)
-                           seen = Trim(v.sRecibo.Text) & "|" & Trim(v.sCheque.Text)
+                           seen = Trim(v.sRecibo.Text) & "|" & Trim(v.sPagNum.Text) & "|" & Trim(v.sValue.Text)
                            v.btnReturn.PerformClick()
                        End Sub)
         f580.miView.PerformClick()
         f580.Grid1.Row = 1
         Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
-        Assert.Equal("REC00001|123456", seen)
+        Assert.Equal("REC00001|123456|100", seen)
     End Sub
 
     ' Exporta (PCF590 toolbar): the list written as an Excel file in the user's documents.
