@@ -256,7 +256,7 @@ Public Class ReceivablesTests
     ' Queues the answers to a report screen (fill sets its fields and presses its print button) and to the report
     ' (CRPrint), exported to a text file, after as many messages (OK) as given; Act opens the screen. Returns the export's text.
     Private Shared Function Report(Of T As Form)(act As Action, fill As Action(Of T), Optional messages As Integer = 0) As String
-        Dim out = Lasernet1.mTempFolder & GetType(T).Name & ".txt"
+        Dim out = Lasernet1.mTempFolder & "report.txt"
         Dialogs.Answer(Sub(d) fill(DirectCast(d, T)))
         For i = 1 To messages
             Dialogs.Press("OK")
@@ -267,11 +267,10 @@ Public Class ReceivablesTests
         Return IO.File.ReadAllText(out)
     End Function
 
-    ' Exports the report open in CRPrint to the temp folder (file named after the screen that opened it) and closes it.
+    ' Exports the report open in CRPrint to report.txt in the temp folder and closes it.
     Private Shared Sub Export(c As Form)
         Dim r = DirectCast(c, CRPrint).oRpt
-        Dim screen = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal AndAlso f IsNot c AndAlso f.Visible)
-        r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = Lasernet1.mTempFolder & screen.GetType().Name & ".txt"}
+        r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = Lasernet1.mTempFolder & "report.txt"}
         r.Export()
         c.Close()
     End Sub
@@ -437,8 +436,55 @@ Public Class ReceivablesTests
         Dialogs.Press("OK") : Dialogs.Press("No")
         Tool(f590.Toolbar1, "Exporta")
         Assert.True(IO.File.Exists(file), String.Join("; ", Dialogs.Seen))
-        Assert.True(New IO.FileInfo(file).Length > 0)
+        Dim bytes = Text.Encoding.GetEncoding(1252).GetString(IO.File.ReadAllBytes(file))
         IO.File.Delete(file)
+        Assert.Contains("Cliente Um", bytes)
+        Assert.Equal({"Criou o ficheiro. Abre o Excel?"}, Dialogs.Seen.Where(Function(x) x.StartsWith("Dranovik")).Select(Function(x) x.Split("|"c)(1).Trim()))
+    End Sub
+
+    ' Conta Corrente (PCF574, CR_PCFCCC) of the client this year: opening balance, the invoice and its receipt in T0000CCF.
+    <Fact>
+    Public Sub Client_current_account_report()
+        Add(Lasernet1.fPCFCUR, "C_CLIENT", Cli, "C_TYPE", "F", "C_DOCUM", "F0000001", "C_ENTRY_DT", "15/01/2026", "C_VALUE", "100", "C_MODO", "EUR")
+        Add(Lasernet1.fPCFCUR, "C_CLIENT", Cli, "C_TYPE", "R", "C_DOCUM", "REC00001", "C_ENTRY_DT", "20/01/2026", "C_VALUE", "40", "C_MODO", "EUR")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF574_Print_CC_Clientes)(Sub() Tool(f580.MainMenu05, "miContaCorrente"),
+                                                       Sub(p)
+                                                           p.sCliCode.SelectedIndex = 0 ' the client picked from the list
+                                                           p.btnPrint.PerformClick()
+                                                       End Sub)
+        Assert.Equal({"B|0", "F|100", "R|60"}, Rows(Lasernet1.mTempFolder & "T0000CCF", "TIPO").Zip(Rows(Lasernet1.mTempFolder & "T0000CCF", "BALANCO"), Function(a, b) a & "|" & b))
+        Assert.Contains("REC00001", text)
+    End Sub
+
+    ' Previsão de Cobranças (PCF576): Calcula, then Sumário: the overdue invoice in the overdue total of T0000576.
+    <Fact>
+    Public Sub Collections_forecast_summary_report()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim text = Report(Of PCF576_Print_Previsão_de_Cobranças)(Sub() Tool(f580.MainMenu05, "miPrevisao"),
+                                                                 Sub(p)
+                                                                     p.btnCalc.PerformClick()
+                                                                     p.btnPrintSum.PerformClick()
+                                                                     p.Close()
+                                                                 End Sub)
+        Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000576", "ACCUM0"))
+        Assert.Contains("100", text)
+    End Sub
+
+    ' Recibo (PCF580 toolbar), double-click on the receipt, Imprime on the print panel: the receipt (its cheque) in F0000REC.
+    <Fact>
+    Public Sub Receipt_printed_from_the_receipts_list()
+        Paid()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Tool(f580.Toolbar1, "Recibo")
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(f580.NicePanel1.Visible)
+        Dialogs.Answer(AddressOf Export)
+        f580.btnPrint.PerformClick()
+        Assert.Equal({"REC00001|123456"}, Rows(Lasernet1.mTempFolder & "F0000REC", "R_RECNUM").Zip(Rows(Lasernet1.mTempFolder & "F0000REC", "R_DOCUM"), Function(a, b) a & "|" & b))
+        Assert.Contains("REC00001", IO.File.ReadAllText(Lasernet1.mTempFolder & "report.txt"))
+        Assert.False(f580.NicePanel1.Visible)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
