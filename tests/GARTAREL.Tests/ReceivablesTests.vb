@@ -153,7 +153,6 @@ Public Class ReceivablesTests
     <Fact>
     Public Sub Statement_report_exports_the_clients_documents()
         Paid()
-        IO.File.WriteAllText(Lasernet1.mPath8 & "CR_PCF574A.rpt", "Table=T0000574" & vbLf & "Text=RepName" & vbLf)
         Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
         Dim out = Lasernet1.mTempFolder & "extrato.txt"
         Dialogs.Answer(Sub(d)
@@ -175,7 +174,7 @@ Public Class ReceivablesTests
     End Sub
 
     <Fact>
-    Public Sub Receivables_totals_and_credit_insurance_map_from_the_list()
+    Public Sub Receivables_totals_from_the_list()
         Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
         Dim totals As String = Nothing
         Dialogs.Answer(Sub(d)
@@ -185,14 +184,6 @@ Public Class ReceivablesTests
                        End Sub)
         Tool(f590.Toolbar1, "Totais")
         Assert.Equal("Total|1|100,00|0,00|100,00|Vencido: 100,00     Não Vencido: 0,00", totals)
-        ' main menu "Mapa de Seguro de Crédito" opens the credit-insurance map
-        Dim seen As String = Nothing
-        Dialogs.Answer(Sub(d)
-                           seen = d.GetType().Name
-                           d.Close()
-                       End Sub)
-        Tool(f590.MainMenu05, "miCesce")
-        Assert.Equal("PCF578_Mapa_Seguro_Credito", seen)
     End Sub
 
     <Fact>
@@ -368,7 +359,7 @@ Public Class ReceivablesTests
         Assert.Contains("777777", text)
     End Sub
 
-    ' Mapa de Seguro de Crédito (PCF578) for January: the invoice in T0000578.
+    ' Mapa de Seguro de Crédito (PCF578, main menu of the receivables list) for January: the invoice in T0000578.
     <Fact>
     Public Sub Credit_insurance_map_report()
         Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
