@@ -1,5 +1,6 @@
 ' Customer orders (Encomendas Cli, PCFL80_Lista), from the login and the navigator: the context menu's
-' Sequência → Cliente / Encomenda items each set their own order of the list.
+' Sequência → Cliente / Encomenda items each set their own order of the list; a new order (key A: PCFL11 → pcfL21
+' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli).
 Imports GARTAREL
 Imports Xunit
 
@@ -19,6 +20,168 @@ Public Class OrdersTests
         Assert.Equal(3, CInt(Lasernet1.mSeq))
         FL80.mxSeqNum.PerformClick()
         Assert.Equal(2, CInt(Lasernet1.mSeq))
+    End Sub
+
+    ' A, the customer, OK on the header, then A on the lines: the product's code and Enter fill the line, 3 units
+    ' saved; the order's E_TOTAL is the line's 30 plus 23% VAT.
+    <Fact>
+    Public Sub New_order_with_a_line()
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f) DirectCast(f, pcfL21).btnSave.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim l23 = DirectCast(f, PCFL23)
+                           Dialogs.Answer(Sub(g)
+                                              Dim l24 = DirectCast(g, PCFL24)
+                                              l24.sQuant.Text = "3" : l24.sProduct.Text = SalesStart.Prod
+                                              SalesStart.Key(l24.sProduct, Keys.Return)
+                                              l24.btnSave.PerformClick()
+                                          End Sub)
+                           SalesStart.Key(l23.Grid1, Keys.A, "A"c)
+                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           l23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER", "E_CLIENT", "E_TOTAL").Single()
+        Dim line = SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER", "I_PRODUCT", "I_QUANT", "I_UNIT").Single()
+        Assert.True(hdr("E_CLIENT") = SalesStart.Cli, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({hdr("E_NUMBER"), SalesStart.Prod}, {line("I_NUMBER"), line("I_PRODUCT")})
+        Assert.Equal({3.0, 10.0}, {SalesStart.Num(line("I_QUANT")), SalesStart.Num(line("I_UNIT"))})
+        Assert.Equal(36.9, SalesStart.Num(hdr("E_TOTAL")))
+    End Sub
+
+    ' T → PCFL86: order lines of this year (to today) and of last year summed quantity × price per year, and the
+    ' open (A) lines' total as pending; each year's total is shown beside that year.
+    <Fact>
+    Public Sub Order_totals_by_year_and_pending()
+        For Each l In {({Today, "A", 3.0}), ({Today.AddYears(-1), "C", 1.0}), ({Today.AddYears(-1), "A", 0.5})}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_DATE", Format(CDate(l(0)), "yyyyMMdd"),
+                           "I_STATUS", l(1), "I_QUANT", l(2), "I_UNIT", 10)
+        Next
+        Dim shown As String() = Nothing
+        Dialogs.Answer(Sub(f)
+                           Dim l86 = DirectCast(f, PCFL86_TotEnc)
+                           shown = {l86.Ano1.Text, l86.Tot1.Text, l86.Ano2.Text, l86.Tot2.Text, l86.Ano3.Text, l86.Tot3.Text, l86.Label4.Text}
+                           shown = shown.Concat(l86.Chart1.Series("Vendas").Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0))).ToArray()
+                           l86.btnRetorna.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.T, "T"c)
+        Dim y = Today.Year
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({CStr(y), "30 €", CStr(y - 1), "15 €", CStr(y - 2), "0 €", "35,00€", (y - 2) & "=0", (y - 1) & "=15", y & "=30"}, shown)
+    End Sub
+
+    ' Lista de Itens de Encomendas → Pendentes → PCFMAP_L33, Imprime: T0000L33 holds the lines still to deliver,
+    ' valued on what is missing (5 ordered, 2 delivered: 3 × 10 + 23%); CR_PCFL33 (exported here) shows them.
+    <Fact>
+    Public Sub Pending_order_lines_report()
+        For Each l In {({5.0, 2.0}), ({3.0, 3.0})}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A",
+                           "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", l(0), "I_ENTREGUE", l(1), "I_UNIT", 10, "I_IVA", 23)
+        Next
+        Dim export = Lasernet1.mTempFolder & "L33.txt"
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFMAP_L33_Itens_Encomendas_Sel).btnPrint.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        Jobs.Tool(FL80.MainMenu0L, "miitemsPend")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "MAP_TYPE", "CLIENTE", "NOME", "PRODUTO", "#FALTA", "#TOT")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"PEN", SalesStart.Cli, "Cliente de Teste", SalesStart.Prod, "3", "36,9"}, rows.Single().Values.ToArray())
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("[T0000L33] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
+    ' Gestão de Pedidos → Outros (PCFL81, after its notice), Carrega → PCFL34, OK: of the open lines due by today
+    ' the one the product's stock covers (4 of 10; not 20) goes into the deliverable lines PCFPSO and the list.
+    <Fact>
+    Public Sub Deliverable_order_lines_loaded()
+        DranovikX.XUSE(Lasernet1.fPCFPRO, "RW") : Apollo.ApolloAPI.sx_GoTop() : Apollo.ApolloAPI.sx_PutDouble("P_STK_INI", 10) : Apollo.ApolloAPI.sx_Commit() : Apollo.ApolloAPI.sx_Close()
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_STATUS", "A")
+        For Each q In {4.0, 20.0}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"),
+                           "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
+        Next
+        Dim listed = 0
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim l81 = DirectCast(f, PCFL81_Podem_Ser_Entregues)
+                           Dialogs.Answer(Sub(g) DirectCast(g, PCFL34_Aguarda_Processa).btnOK.PerformClick())
+                           l81.miLoad.PerformClick()
+                           Assert.True(SalesStart.Until(Function() l81.Enabled))
+                           listed = l81.Grid2.Rows.Count - 1
+                           l81.btnReturn.PerformClick()
+                       End Sub)
+        Jobs.Tool(FL80.MainMenu0L, "miPedOther")
+        Dim ps = SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT", "P_ENCNUM", "P_ENCLIN", "P_PRODUCT", "P_QTY_PED")
+        Assert.True(ps.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({SalesStart.Cli, "ENC00001", "002", SalesStart.Prod, 4.0}, ps.Single().Values.Select(Function(v, i) If(i = 4, CObj(SalesStart.Num(v)), v)).ToArray())
+        Assert.Equal(1, listed)
+    End Sub
+
+    ' I and Enter on the chosen order, confirmed: its total is recalculated from its lines and CR_PCFL70 (exported
+    ' here) shows that order and its lines only.
+    <Fact>
+    Public Sub Print_the_chosen_order()
+        For Each n In {"ENC00001", "ENC00002"}
+            SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", n, "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A")
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", n, "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23)
+        Next
+        Dim export = Lasernet1.mTempFolder & "L70.txt"
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        FL80.mxSeqNum.PerformClick()
+        FL80.Grid1.Row = 1
+        SalesStart.Key(FL80.Grid1, Keys.I, "I"c)
+        SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(export)
+        Assert.Contains("[pcfecl] 1 linhas", text) : Assert.Contains("[pcficl] 1 linhas", text)
+        Assert.Contains("ENC00001", text) : Assert.DoesNotContain("ENC00002", text)
+        Assert.Equal({24.6, 0}, SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Select(Function(r) SalesStart.Num(r("E_TOTAL"))).ToArray())
+    End Sub
+
+    ' The chosen order's lines (V → Detalhes, Enter → PCFL23), M and Enter on the second line → PCFL25, 7 units
+    ' saved: that line changes and the order's total follows ((2 + 7) × 10 + 23%).
+    <Fact>
+    Public Sub Modify_the_chosen_order_line()
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A", "E_DATE", Format(Today, "yyyyMMdd"))
+        For Each l In {"002", "004"}
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_LINHA", l, "I_STATUS", "A",
+                           "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23, "I_IVA_TP", "+", "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"))
+        Next
+        Dim chosen As Integer
+        FL80.mxSeqNum.PerformClick()
+        FL80.Grid1.Row = 1
+        FL80.MenuItem7.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim l23 = DirectCast(f, PCFL23)
+                           l23.Grid1.Row = 2
+                           chosen = CInt(l23.Grid1.GetData(2, l23.Grid1.Cols.Count - 1))
+                           Dialogs.Answer(Sub(g)
+                                              DirectCast(g, PCFL25_Modify).sQuant.Text = "7"
+                                              DirectCast(g, PCFL25_Modify).btnSave.PerformClick()
+                                          End Sub)
+                           SalesStart.Key(l23.Grid1, Keys.M, "M"c)
+                           SalesStart.Key(l23.Grid1, Keys.Enter, ChrW(13))
+                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           l23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
+        Dim q = SalesStart.Rows(Lasernet1.fPCFICL, "I_QUANT").Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray()
+        Assert.True(chosen = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({2.0, 7.0}, q)
+        Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -168,6 +168,144 @@ Public Class QuotesTests
         Assert.Equal(1, q7.Count(Function(x) x = 7))
     End Sub
 
+    ' Copía Orçamento on the lines of an empty quote: PCFK28 takes the other quote's number and, confirmed, appends
+    ' its two lines to this one, numbered 002 and 004.
+    <Fact>
+    Public Sub Copy_another_quotes_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00008", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        For q = 2 To 3
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", q, "I_UNIT", 10)
+        Next
+        OnLines(2, Sub(k23)
+                       Dialogs.Answer(Sub(f)
+                                          DirectCast(f, PCFK28_Copia).sOrcNum.Text = "ORC00007"
+                                          DirectCast(f, PCFK28_Copia).btnOK.PerformClick()
+                                      End Sub)
+                       Dialogs.Press("Yes") : Dialogs.Press("OK")
+                       k23.m1Copia.PerformClick()
+                   End Sub)
+        Dim copied = SalesStart.Rows(Lasernet1.fPCFITE, "I_ORCAM", "I_LINHA", "I_QUANT").Where(Function(r) r("I_ORCAM") = "ORC00008").ToList()
+        Assert.True(copied.Count = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"002", "004"}, copied.Select(Function(r) r("I_LINHA")).ToArray())
+        Assert.Equal({2.0, 3.0}, copied.Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray())
+    End Sub
+
+    ' T → PCFK70 (Totais), by value, Calcula: this year's quote lines of type N summed net of discount per status
+    ' (A 20, C 27 after 10%, X 5) in the third year's column chart.
+    <Fact>
+    Public Sub Totals_of_this_years_quotes_by_status()
+        For Each l In {({"A", 2.0, 0.0}), ({"C", 3.0, 10.0}), ({"X", 1.0, 50.0})}
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_TYPE", "N", "I_DATE", Format(Today, "yyyyMMdd"), "I_STATUS", l(0),
+                           "I_QUANT", l(1), "I_UNIT", 10, "I_DESCT", l(2), "I_IVA", 23)
+        Next
+        Dim pts As Double() = Nothing
+        Dialogs.Answer(Sub(f)
+                           Dim k70 = DirectCast(f, PCFK70_Totais)
+                           k70.sCriterio.CheckedIndex = 1
+                           k70.btnOK.PerformClick()
+                           pts = k70.Chart1.Series("Default3").Points.Select(Function(p) p.YValues(0)).ToArray()
+                           k70.btnCancel.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.T, "T"c)
+        Assert.True(pts IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({20.0, 0, 27, 0, 5}, pts)
+    End Sub
+
+    ' I and Enter on the chosen quote, confirmed: its totals are recalculated, F0000ORC/F0000ORI get its header and
+    ' lines, and CR_PCFK70 (exported here) shows them.
+    <Fact>
+    Public Sub Print_the_chosen_quote()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 4, "I_UNIT", 10, "I_IVA", 23)
+        Dim export = Lasernet1.mTempFolder & "K70.txt"
+        Dialogs.Press("OK")
+        Dialogs.Answer(Sub(f)
+                           Dim r = DirectCast(f, CRPrint).oRpt
+                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           r.Export()
+                           f.Close()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.I, "I"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = IO.File.ReadAllText(export)
+        Assert.Contains("CR_PCFK70.rpt", text)
+        Assert.Contains("[F0000ORC] 1 linhas", text)
+        Assert.Contains("[F0000ORI] 1 linhas", text)
+        Assert.Contains("ORC00007", text) : Assert.Contains(SalesStart.Prod, text)
+        Assert.Equal(49.2, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFORC, "K_TOTAL").Single()("K_TOTAL")))
+    End Sub
+
+    ' F and Enter on the chosen quote: PCFK40, Adiciona → PCFK41, Salva: the follow-up
+    ' is written for the quote and shown in the list.
+    <Fact>
+    Public Sub Follow_up_added_to_the_chosen_quote()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "B")
+        Dim rows = 0
+        ' PCFFLU made by the list's own routines (on first use PCFK40 makes it behind a message over its Load)
+        Using k As New PCFK40_Lista_FollowUps
+            k.xCreateFlu() : k.xIndexFlu()
+        End Using
+        Dialogs.Answer(Sub(f)
+                           Dim k40 = DirectCast(f, PCFK40_Lista_FollowUps)
+                           Dialogs.Answer(Sub(g)
+                                              Dim k41 = DirectCast(g, PCFK41_Add_FollowUp)
+                                              k41.sResult.EditText = "VAI ENCOMENDAR" : k41.sObs.Text = "Liga na segunda"
+                                              k41.btnSave.PerformClick()
+                                          End Sub)
+                           Dialogs.Press("OK")
+                           k40.btnAdd.PerformClick()
+                           Assert.True(SalesStart.Until(Function() k40.Enabled))
+                           rows = k40.Grid1.Rows.Count - 1
+                           k40.btnReturn.PerformClick()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.F, "F"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(rows = 1, String.Join("; ", Dialogs.Seen))
+        Dim flu = SalesStart.Rows(Lasernet1.fPCFFLU, "F_ORCAM", "F_CLIENT", "F_OPER", "F_MEIO", "F_RESULT", "F_OBS", "F_SEGUE").Single()
+        Assert.Equal({"ORC00007", SalesStart.Cli, "ADM", "TELEFONE", "VAI ENCOMENDAR", "Liga na segunda", "N"}, flu.Values.ToArray())
+    End Sub
+
+    ' T on the chosen quote's lines → PCFK27: gross, discount, net, VAT, total, cost and margin of its lines.
+    <Fact>
+    Public Sub Totals_of_the_chosen_quotes_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        For Each l In {({2.0, 0.0}), ({3.0, 10.0})}
+            SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", l(0), "I_UNIT", 10,
+                           "I_DESCT", l(1), "I_IVA", 23, "I_IVA_TP", "+", "I_CUSTO", 6)
+        Next
+        Dim shown As String() = Nothing
+        OnLines(1, Sub(k23)
+                       Dialogs.Answer(Sub(f)
+                                          Dim k27 = DirectCast(f, PCFK27_Totais)
+                                          shown = {k27.TotGross.Text, k27.TotDesct.Text, k27.TotLiq.Text, k27.Iva.Text, k27.TotcomIva.Text, k27.Custo.Text, k27.Margem.Text}
+                                          k27.btnReturn.PerformClick()
+                                      End Sub)
+                       SalesStart.Key(k23.Grid1, Keys.T, "T"c)
+                   End Sub)
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"50,00", "3,00", "47,00", "10,81", "57,81", "30,00", "36,17 %"}, shown)
+    End Sub
+
+    ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
+    Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = row
+        FK80.MenuItem7.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim k23 = DirectCast(f, PCFK23_ListItems)
+                           a(k23)
+                           Assert.True(SalesStart.Until(Function() k23.Enabled))
+                           k23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
     End Sub
