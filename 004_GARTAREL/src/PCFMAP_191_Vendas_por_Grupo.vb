@@ -191,7 +191,7 @@ Public Class PCFMAP_191_Vendas_por_Grupo
                 If mType <> "1" Then w_selected = False
             End If
             If w_selected = True Then
-                If InStr(mStatus, "AXD") > 0 Then
+                If InStr("AXD", mStatus) > 0 Then
                     w_selected = False
                 End If
             End If
@@ -232,15 +232,17 @@ Public Class PCFMAP_191_Vendas_por_Grupo
                 ' checked.
                 If sSemGrupo.Checked = False And (mGrupo = "???" Or w_subgrupo = "??") Then
                 Else
+                    ' The names are looked up first: xGetGrupoName closes its table, which leaves no area selected.
+                    Dim w_grupo_nm As String = xGetGrupoName(mGrupo, "XX"), w_subg_nm As String = xGetGrupoName(mGrupo, w_subgrupo)
                     sx_Select(CShort(w_file0))
                     sx_AppendBlank()
                     sx_PutString("CLIENTE", mCliente)
                     sx_PutString("DOCUM", mDocum)
                     sx_PutString("PRODUTO", w_produto)
                     sx_PutString("GRUPO", mGrupo)
-                    sx_PutString("GRUPO_NM", xGetGrupoName(mGrupo, "XX"))
+                    sx_PutString("GRUPO_NM", w_grupo_nm)
                     sx_PutString("SUBGRUPO", w_subgrupo)
-                    sx_PutString("SUBG_NM", xGetGrupoName(mGrupo, w_subgrupo))
+                    sx_PutString("SUBG_NM", w_subg_nm)
                     sx_PutDateString("DATA", w_date)
                     Dim w_messtring As Object
                     ' The month is zero-padded, so month 3 gives "/03", and "MES" values sort by

@@ -33,6 +33,200 @@ Public Class ReportsTests
         Assert.Contains("98,4", text) : Assert.Contains("61,5", text)
     End Sub
 
+    ' This month's sales: clients C001/C002, seller V1, families 01/02 (a product code's first two characters), products
+    ' 01001/02001 (group D01.05, supplier refs REF1/REF2); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
+    ' the annulled invoice 4 (documents in PCFFCT, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
+    Private Sub Sales()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_TYPE", "A")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C002", "C_NAME", "CLIENTE DOIS", "C_TYPE", "B")
+        Jobs.AddRecord(Lasernet1.fPCFVEN, "A_CODE", "V1", "A_NAME", "VENDEDOR UM")
+        Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "01", "F_NAME", "FAMILIA UM")
+        Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "02", "F_NAME", "FAMILIA DOIS")
+        For Each p In {({"01001", "REF1", 2.0}), ({"02001", "REF2", 0.5})}
+            Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", p(0), "P_NAME", "PRODUTO " & CStr(p(0)), "P_REF", p(1), "P_GRUPO", "D01.05", "P_WEIGHT", p(2), "P_CABO", "S")
+        Next
+        For Each r In {({"F", "00000001", "C", "C001", 100.0, 23.0}), ({"C", "00000002", "C", "C001", 20.0, 4.6}), ({"F", "00000003", "C", "C002", 50.0, 11.5}), ({"F", "00000004", "D", "C002", 999.0, 0.0})}
+            Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", r(0), "F_NUMBER", r(1), "F_STATUS", r(2), "F_CLIENT", r(3), "F_NAME", "CLIENTE " & CStr(r(3)),
+                           "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_VEND", "V1")
+        Next
+        For Each r In {({"2", "F", "00000001", "C", "C001", "01001", 2.0, 50.0}), ({"2", "C", "00000002", "C", "C001", "01001", 1.0, 20.0}), ({"2", "F", "00000003", "C", "C002", "02001", 5.0, 10.0}),
+                       ({"2", "F", "00000004", "D", "C002", "02001", 9.0, 111.0}), ({"1", "F", "00000009", "C", "C001", "01001", 7.0, 77.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", r(0), "A_DOC_TP", r(1), "A_NUMBER", r(2), "A_STATUS", r(3), "A_CLIENT", r(4), "A_PRODUCT", r(5), "A_QUANT", r(6), "A_UNIT", r(7),
+                           "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0, "A_VEND", "V1", "A_IVA", 23.0, "A_CUSTOS", 5.0, "A_ECOVALOR", 0.1, "A_DESC_1", "DESCRICAO", "A_STOCK_TP", "1")
+        Next
+    End Sub
+
+    ' PCF180_Lista's main-menu tool `key` opens report screen T; `press` sets its choices and presses Imprime; the
+    ' notices (MsgBox) are answered in order; the report CRPrint then opens is exported and its text returned.
+    Private Function Print(Of T As Form)(key As String, press As Action(Of T), ParamArray notices() As String) As String
+        Dim export = Lasernet1.mTempFolder & "R" & key & ".txt"
+        Jobs.Answer(press)
+        For Each n In notices
+            Dialogs.Press(n)
+        Next
+        Jobs.Answer(Of CRPrint)(Sub(f)
+                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                    rpt.Export()
+                                    f.Close()
+                                End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, key)
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Return File.ReadAllText(export)
+    End Function
+
+    ' The values of these fields in the temp table's records, one after another.
+    Private Function Temp(table As String, ParamArray fields() As String) As String()
+        Return Jobs.Records(Lasernet1.mTempFolder & table, fields).SelectMany(Function(x) x.Values).ToArray()
+    End Function
+
+    ' Imprime -> Lista de Documentos -> PCFMAP_150 (this month, pending and closed): one row a document, a credit
+    ' note negative, the annulled invoice left out.
+    <Fact>
+    Public Sub Documents_of_clients()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_150_Documentos_Cliente)("miPrtDocs", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"00000001", "100", "00000002", "-20", "00000003", "50"}, Temp("T0000150", "NUMERO", "#VALOR"))
+        Assert.Contains("[T0000150] 3 linhas", text)
+    End Sub
+
+    ' Imprime -> Mapa de Vendas por Vendedor -> PCFMAP_151: the documents of the month with their seller, after the
+    ' count of the records read.
+    <Fact>
+    Public Sub Sales_by_seller()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_151_Vendas_por_Vendedor)("miPrtVendedor", Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"00000001", "VENDEDOR UM", "100", "00000002", "VENDEDOR UM", "-20", "00000003", "VENDEDOR UM", "50"}, Temp("T0000151", "NUMERO", "VENDNM", "#VALOR"))
+        Assert.Contains("[T0000151] 3 linhas", text)
+    End Sub
+
+    ' Imprime -> Lista de Pesos -> PCFMAP_152 (by product, this month): each product's quantity and weight sold.
+    <Fact>
+    Public Sub Weights_by_product()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_152_Lista_de_Pesos)("miPrtPesos", Sub(f)
+                                                                         f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1) : f.sDateTo.Value = Today
+                                                                         Jobs.Click(f.btnPrint)
+                                                                     End Sub)
+        Assert.Equal({"01001", "1", "2", "02001", "5", "0,5"}, Temp("T0000152", "PRODUCT", "#QUANT", "#PESO1"))
+        Assert.Contains("[T0000152] 2 linhas", text)
+    End Sub
+
+    ' Imprime -> Lista de Faturas -> PCFMAP_153: the invoices and credit notes of the month.
+    <Fact>
+    Public Sub Invoices_list()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_153_Invoices)("miPrtInvoices", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"00000001", "100", "00000002", "-20", "00000003", "50"}, Temp("T0000153", "NUMERO", "#VALOR"))
+        Assert.Contains("[T0000153] 3 linhas", text)
+    End Sub
+
+    ' Comissões por Unidades Vendidas -> PCFMAP_155: the units of families MT and SP sold per seller (a credit note's
+    ' units taken off).
+    <Fact>
+    Public Sub Units_by_seller()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        For Each r In {({"F", "00000001", 6.0}), ({"C", "00000002", 1.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", r(0), "A_NUMBER", r(1), "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "MT001", "A_QUANT", r(2), "A_DATE", Format(Today, "yyyy/MM/dd"))
+        Next
+        Dim text = Print(Of PCFMAP_155_Unidades_por_Vendedor)("miComUnidade", Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"V1", "MT", "5"}, Temp("T0000155", "VEND", "FAM", "#QUANT"))
+        Assert.Contains("[T0000155] 1 linhas", text)
+    End Sub
+
+    ' Imprime -> Lista de Itens de Documentos -> PCFMAP_190: the sales lines of the month with their net value.
+    <Fact>
+    Public Sub Sales_by_product()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_190_Vendas_Produto)("miPrtItems", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01001", "2", "100", "01001", "-1", "-20", "02001", "5", "50"}, Temp("T0000190", "PRODUTO", "#QUANT", "#LIQ"))
+        Assert.Contains("[T0000190] 3 linhas", text)
+    End Sub
+
+    ' Imprime -> Estatísticas por Grupo -> PCFMAP_191 (sales of the year): the lines under their product's group D01
+    ' and subgroup 05.
+    <Fact>
+    Public Sub Sales_by_group()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_191_Vendas_por_Grupo)("miPrtStatGrupo", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01001", "D01", "05", "100", "01001", "D01", "05", "-20", "02001", "D01", "05", "50"}, Temp("T000019G", "PRODUTO", "GRUPO", "SUBGRUPO", "#LIQ"))
+        Assert.Contains("[T000019G] 3 linhas", text)
+    End Sub
+
+    ' Vendas por Código de Fornecedor -> PCFMAP_192 (this month, invoices, summary): the quantity and value a
+    ' supplier reference sold.
+    <Fact>
+    Public Sub Sales_by_supplier_code()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_192_Vendas_CodForn)("miVendasForn", Sub(f)
+                                                                        f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1) : f.sDateTo.Value = Today
+                                                                        Jobs.Click(f.btnPrint)
+                                                                    End Sub)
+        Assert.Equal({"REF1", "2", "100", "REF2", "5", "50"}, Temp("T0000192X", "ARTICULO", "#QUANT", "#LIQ"))
+        Assert.Contains("[T0000192X] 2 linhas", text)
+    End Sub
+
+    ' Imprime -> Vendas Mensais por Cliente -> PCFMAP_194: each client's net sales in this month's column of this year.
+    <Fact>
+    Public Sub Monthly_sales_by_client()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_194_Vendas_Mensais)("miPrtVendasMensais", Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim m = "#M" & Format(Today.Month, "00")
+        Assert.Equal({"C001 (CLIENTE UM)", "80", "C002 (CLIENTE DOIS)", "50"},
+                     Jobs.Records(Lasernet1.mTempFolder & "T0000265", "CLIENTE", "ANO", m).Where(Function(x) x("ANO") = CStr(Today.Year)).SelectMany(Function(x) {x("CLIENTE"), x(m)}).ToArray())
+        Assert.Contains("[T0000265] 6 linhas", text)
+    End Sub
+
+    ' Imprime -> Vendas por Família de Produto -> PCFMAP_195: the lines under their seller with value and profit.
+    <Fact>
+    Public Sub Sales_by_seller_and_family()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_195_Vendas_Vendedor_Familia)("miPrtVendasFamilia", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"V1    VENDEDOR UM", "01001", "100", "90", "V1    VENDEDOR UM", "01001", "-20", "-15", "V1    VENDEDOR UM", "02001", "50", "25"},
+                     Temp("T0000264", "VEND", "PRODUCT", "#VALOR", "#LUCRO"))
+        Assert.Contains("[T0000264] 3 linhas", text)
+    End Sub
+
+    ' Imprime -> Mapa de Ecovalores -> PCFMAP_196 (clients): the sales lines that carry an eco-value.
+    <Fact>
+    Public Sub Eco_values()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_196_Ecovalores)("miPrtEcovalores", Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"01001", "2", "0,1", "01001", "-1", "0,1", "02001", "5", "0,1"}, Temp("T0000196", "PRODUTO", "#QUANT", "#ECOVALOR"))
+        Assert.Contains("[T0000196] 3 linhas", text)
+    End Sub
+
+    ' Imprime -> Vendas Diárias -> PCFMAP_197: a row a day of the month; today's holds the net, VAT and total.
+    <Fact>
+    Public Sub Daily_sales()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_197_Vendas_Diarias)("miPrtVendasDiarias", Sub(f) Jobs.Click(f.btnPrint))
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000197", "XDATA", "#VALOR1", "#VALOR2", "#VALOR3")
+        Assert.Equal(Today.Day, rows.Count)
+        Assert.Equal({Format(Today, "yyyyMMdd"), "100,1", "29,9", "130"}, rows.Last().Values.ToArray())
+        Assert.Contains("[T0000197] " & Today.Day & " linhas", text)
+    End Sub
+
+    ' Imprime -> Análise de Vendas por Família -> PCFMAP_198 (1 Jan to today): each family's sales of this year.
+    <Fact>
+    Public Sub Family_analysis()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_198_Analise_Vendas_Familia)("miPrtAnaliseFam", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01", "FAMILIA UM", "80", "02", "FAMILIA DOIS", "50"}, Temp("T0000ANF", "FAMILIA", "FAM_NOME", "#ANO3_VENDA"))
+        Assert.Contains("[T0000ANF] 2 linhas", text)
+    End Sub
+
+    ' Imprime -> Mapa de Descontos -> PCFMAP_199: the sales lines of the month with price and net after discounts.
+    <Fact>
+    Public Sub Discounts_map()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = Print(Of PCFMAP_199_Analise_Descontos)("miPrtMapaDesc", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01001", "50", "100", "01001", "20", "-20", "02001", "10", "50"}, Temp("T0000190", "PRODUTO", "#UNIT2", "#LIQ"))
+        Assert.Contains("[T0000190] 3 linhas", text)
+    End Sub
+
     ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula: the sales lines of this year (A_TYPE "2", credit notes
     ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first.
     <Fact>
