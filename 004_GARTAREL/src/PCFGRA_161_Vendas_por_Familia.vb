@@ -474,7 +474,7 @@ Public Class PCFGRA_161_Vendas_por_Familia
                 mOK = False
             ElseIf (InStr(td_fcd, mDocTp) <= 0) Then
                 mOK = False
-            ElseIf (InStr(tBC, mStatus) < 0) Then
+            ElseIf (InStr(tBC, mStatus) <= 0) Then
                 mOK = False
             ElseIf sFam.EditText <> "" Then
                 ' Prefix match on the chosen family. An empty selection accepts every family.

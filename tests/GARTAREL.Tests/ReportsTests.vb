@@ -250,6 +250,60 @@ Public Class ReportsTests
         Assert.Equal({"C002=270", "C001=80"}, pts.Take(2).ToArray())
     End Sub
 
+    ' Opens a chart from PCF180_Lista (`open`), presses its Calcula (`calc`) and returns the points of series `series`
+    ' of its Chart1 as "label=value".
+    Private Function Points(Of T As Form)(open As Action(Of PCF180_Lista), calc As Action(Of T), chart As Func(Of T, Dundas.Charting.WinControl.Chart), series As String) As String()
+        Dim pts As New List(Of String)
+        Jobs.Answer(Of T)(Sub(f)
+                              calc(f)
+                              For Each p In chart(f).Series(series).Points
+                                  pts.Add(Trim(p.AxisLabel) & "=" & p.YValues(0))
+                              Next
+                              f.Close()
+                          End Sub)
+        open(CType(Lasernet1.F180, PCF180_Lista))
+        Return pts.ToArray()
+    End Function
+
+    ' Gráficos -> Vendas por Família -> PCFGRA_161, families of 2 characters -> Calcula (1 Jan to today): each family's
+    ' sales and its share, best first (the annulled invoice left out).
+    <Fact>
+    Public Sub Sales_by_family_chart()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim pts = Points(Of PCFGRA_161_Vendas_por_Familia)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraFam"),
+                                                           Sub(f)
+                                                               f.sFamLen.Text = "2"
+                                                               Jobs.Click(f.btnCalcula)
+                                                           End Sub, Function(f) f.Chart1, "Vendas")
+        Assert.Equal({"FAMILIA UM (61,54%)=80", "FAMILIA DOIS (38,46%)=50"}, pts)
+    End Sub
+
+    ' Gráficos -> Totais de Vendas -> PCFGRA_162 -> Calcula: the net sales of each month of the last three years.
+    <Fact>
+    Public Sub Sales_totals_chart()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim pts = Points(Of PCFGRA_162_Totais_de_Vendas)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraVendas"), Sub(f) Jobs.Click(f.btnCalc), Function(f) f.Chart1, "Vendas")
+        Assert.Equal(36, pts.Length)
+        Assert.EndsWith(Today.Year & "=100,1", pts(24 + Today.Month - 1))
+        Assert.Equal(100.1, pts.Sum(Function(x) CDbl(x.Split("="c)(1))), 5)
+    End Sub
+
+    ' Toolbar Vendas -> PCFGRA_181 -> Calcula: the net sales (without VAT) of the same period in each of the last three years.
+    <Fact>
+    Public Sub Total_sales_chart()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim pts = Points(Of PCFGRA_181_Total_Vendas)(Sub(l) Jobs.Tool(l.Toolbar1, "Vendas"), Sub(f) Jobs.Click(f.btnCalcula), Function(f) f.Chart1, "Vendas")
+        Assert.Equal({Today.Year - 2 & "=0", Today.Year - 1 & "=0", Today.Year & "=100,1"}, pts)
+    End Sub
+
+    ' Toolbar Totais -> PCFGRA_182 -> Calcula: the invoiced totals of the last three years.
+    <Fact>
+    Public Sub Total_invoices_chart()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim pts = Points(Of PCFGRA_182_Total_Faturas)(Sub(l) Jobs.Tool(l.Toolbar1, "Totais"), Sub(f) Jobs.Click(f.btnCalcula), Function(f) f.Chart1, "Vendas")
+        Assert.Equal({Today.Year - 2 & "=0", Today.Year - 1 & "=0", Today.Year & "=100,1"}, pts)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
