@@ -1,0 +1,129 @@
+' Purchasing reports and the modify/delete jobs of GARTAREL, run from its start (login, the navigator group, the list,
+' its menu item or key, the dialogs); each test checks the tables, the temp table the report reads and the rows the
+' report (Crystal stand-in) exports, or the file written.
+Imports GARTAREL
+
+Public Class PurchasingTests2
+    Implements IDisposable
+
+    ' Answers the report preview (CRPrint) by exporting its rows to a text file; gives the file's path.
+    Private Shared Function Export(name As String) As String
+        Dim target = Lasernet1.mTempFolder & name & ".txt"
+        Jobs.Answer(Of CRPrint)(Sub(f)
+                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = target}
+                                    rpt.Export()
+                                    f.Close()
+                                End Sub)
+        Return target
+    End Function
+
+    Private Shared Function Text(file As String) As String
+        Assert.True(IO.File.Exists(file), String.Join(vbLf, Dialogs.Seen))
+        Return IO.File.ReadAllText(file)
+    End Function
+
+    Private Shared Sub Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+    End Sub
+
+    ' A Pagar -> Imprime > Contas a Pagar -> PCF700 (unpaid, to today) -> Imprime: T0000700 holds the open document
+    ' (the paid one is left out) and the report exports it.
+    <Fact>
+    Public Sub Payables_list_report()
+        Dim l = Jobs.OpenList(Of PCF770_Lista)("A Pagar")
+        Supplier()
+        Dim d = Format(Today.AddDays(-40), "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9, "P_DATE", d, "P_VENC_DT", d)
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 2", "P_TOTAL", 50.0, "P_PAID", 50.0, "P_DATE", d, "P_VENC_DT", d, "P_DATE_PAY", d)
+        Jobs.Answer(Of PCF700_Lista_CP)(Sub(f) Jobs.Click(f.btnPrint))
+        Dim export = PurchasingTests2.Export("R700")
+        Jobs.Tool(l.MainMenu07, "miPrtPagar")
+        Assert.Equal({"F001", "FORNECEDOR UM", "FT 1", "36,9", "N/Pago", "40"}, Jobs.Records(Lasernet1.mTempFolder & "T0000700", "CONTA", "NOME", "DOCUM", "#VALOR", "SIT", "#ATRAZO").Single().Values.ToArray())
+        Assert.Contains("FT 1", Text(export))
+    End Sub
+
+    ' Compras -> key I (Imprime) -> the document -> xPrintDoc: F0000FCT/F0000MOV hold the document and its line,
+    ' CR_PCF272 exports both.
+    <Fact>
+    Public Sub Purchase_document_print()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Supplier()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
+                       "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
+        Jobs.Click(l.NúmeroToolStripMenuItem1)
+        Dim export = PurchasingTests2.Export("R272")
+        Jobs.Key(l.Grid1, "I"c)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.mTempFolder & "F0000FCT", "F_CLIENT", "F_NUMBER", "#F_TOTLIQ").Single().Values.ToArray())
+        Assert.Equal({"P001", "3"}, Jobs.Records(Lasernet1.mTempFolder & "F0000MOV", "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+        Dim t = Text(export)
+        Assert.Contains("FT 1", t) : Assert.Contains("PRODUTO UM", t)
+    End Sub
+
+    ' Encomendas Forn -> Imprime Encomenda > Português -> the order -> OK: its lines marked printed (I_MAP), F0000ENC
+    ' holds the header with its totals, CR_PCFF70 exports it with the order's lines (subreport on PCFEIT).
+    <Fact>
+    Public Sub Supplier_order_print()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_NAME", "FORNECEDOR UM", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
+        Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
+                       "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
+        Jobs.Click(l.miSeqNum)
+        Dialogs.Press("OK")
+        Dim export = PurchasingTests2.Export("RF70")
+        Jobs.Click(l.miPrintPor)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("I", Jobs.Records(Lasernet1.fPCFEIT, "I_MAP").Single()("I_MAP"))
+        Assert.Equal({"00000001", "49,2"}, Jobs.Records(Lasernet1.mTempFolder & "F0000ENC", "E_NUMBER", "#E_TOTAL").Single().Values.ToArray())
+        Dim t = Text(export)
+        Assert.Contains("ENCª A FORNECEDOR", t) : Assert.Contains("PRODUTO UM", t)
+    End Sub
+
+    ' Pagamentos -> Imprime Confirmação de Pagamento > Sem Cheque -> the payment: T0000771 holds it with the supplier's
+    ' name, the bank's name and the amount in words; CR_PCF771 exports it.
+    <Fact>
+    Public Sub Payment_confirmation_print()
+        Dim l = Jobs.OpenList(Of PCF780_Lista)("Pagamentos")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFPAG, "R_TYPE", "F", "R_ACCOUNT", "F001", "R_NAME", "FORNECEDOR UM", "R_DOCUM", "PG 1", "R_BANK", "B1",
+                       "R_METHOD", "P", "R_VALUE", 20.0, "R_ENTRY_DT", Format(Today, "yyyy/MM/dd"))
+        Jobs.Click(l.miSeqDoc)
+        Dim export = PurchasingTests2.Export("R771")
+        Jobs.Click(l.MenuItem2)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Dim r = Jobs.Records(Lasernet1.mTempFolder & "T0000771", "ACCOUNT", "NAME", "BANKNM", "#VALOR", "EXTENSO").Single()
+        Assert.Equal({"F001", "FORNECEDOR UM", "BANCO UM", "20"}, r.Values.Take(4).ToArray())
+        Assert.NotEqual("", r("EXTENSO"))
+        Assert.Contains("PG 1", Text(export))
+    End Sub
+
+    ' Encomendas Forn -> Controlo de Encomendas -> PCFF79 (this year) -> Imprime: the order line delivered for client
+    ' C001 with no sale of it to that client is listed in T0000F79 and exported.
+    <Fact>
+    Public Sub Order_control_report()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Dim d = Format(DateSerial(Today.Year, 1, 1), "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
+                       "I_QUANT", 4.0, "I_ENTREGUE", 4.0, "I_CLIENT", "C001", "I_DATE", d, "I_STATUS", "C")
+        Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", "002", "I_SUPPLIER", "F001", "I_PRODUCT", "P002", "I_DESC_1", "PRODUTO DOIS",
+                       "I_QUANT", 4.0, "I_ENTREGUE", 4.0, "I_CLIENT", "STOCK", "I_DATE", d, "I_STATUS", "C")
+        Jobs.Answer(Of PCFF79_Controlo_de_Encomendas)(Sub(f) Jobs.Click(f.btnPrint))
+        Dialogs.Press("OK")
+        Dim export = PurchasingTests2.Export("RF79")
+        Jobs.Tool(l.MainMenu0F, "miControlo")
+        Assert.Equal({"C001", "P001", "E1"}, Jobs.Records(Lasernet1.mTempFolder & "T0000F79", "CLIENT", "PRODUCT", "NUMBER").Single().Values.ToArray())
+        Assert.Contains("PRODUTO UM", Text(export))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Jobs.CloseAll()
+    End Sub
+End Class
