@@ -1209,6 +1209,9 @@ Namespace C1.Win.C1FlexGrid
         Public Sub SaveExcel(fileName As String, flags As FileFlags)
             SaveExcel(fileName, "Sheet1", flags)
         End Sub
+        Public Sub SaveExcel(fileName As String, sheetName As String)
+            SaveExcel(fileName, sheetName, FileFlags.None)
+        End Sub
         Public Sub SaveExcel(fileName As String, sheetName As String, flags As FileFlags)
             Dim inc = (flags And FileFlags.IncludeFixedCells) <> 0
             Dim cells As New List(Of Object())

@@ -123,6 +123,45 @@ Public Class PurchasingTests2
         Assert.Contains("PRODUTO UM", Text(export))
     End Sub
 
+    ' Encomendas Forn -> Encomendas Automaticas is offered to two client companies only (the demo company is told so);
+    ' PCFF50 itself: Análise -> a B16 line for the cable product short of its minimum (capacity 100 x 2) -> its packs
+    ' edited to 3 (verify step) -> Selecciona Todos -> Exporta para Excel (Virtual.xls written, opened in Excel) ->
+    ' Imprime (F0000F14, CR_PCFF14) -> Cria Enc -> Confirma: a PCFENC order to supplier 01 with the line's 300 units.
+    <Fact>
+    Public Sub Generate_supplier_orders()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "01", "F_NAME", "FORNECEDOR FABRICA", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "CABO UM", "P_CABO", "S", "P_VEN6E", 10.0)
+        Jobs.AddRecord(Lasernet1.fPCFCAP, "C_PRODUCT", "P001", "C_CAP1", 100.0, "C_MIN1", 2.0)
+        Dialogs.Press("OK")
+        Jobs.Click(l.miGera)
+        Assert.Contains("Opção disponível apenas para clientes específicos", String.Join(vbLf, Dialogs.Seen))
+        Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Virtual.xls")
+        IO.File.Delete(xls)
+        Dim g As New PCFF50_Gera_Encomenda
+        Jobs.Answer(Of PCFF50_Gera_Encomenda)(Sub(f)
+                                                  Jobs.Click(f.btnAnalise)
+                                                  Assert.Equal(2, f.Grid1.Rows.Count)
+                                                  f.Grid1.SetData(1, 14, "3")
+                                                  Jobs.Raise(f.Grid1, "OnCellEndEdit", New DataGridViewCellEventArgs(14, 0))
+                                                  f.TodosToolStripMenuItem.PerformClick()
+                                                  f.miExport.PerformClick()
+                                                  Jobs.Click(f.btnPrint) : Jobs.Click(f.btnPrtOK)
+                                                  Jobs.Click(f.btnCriaEnc) : Jobs.Click(f.btnConfirm)
+                                                  f.Close()
+                                              End Sub)
+        Dialogs.Press("OK") : Dialogs.Press("Yes")
+        Dim export = PurchasingTests2.Export("RF14")
+        Dialogs.Press("Yes") : Dialogs.Press("OK")
+        g.ShowDialog()
+        Assert.True(IO.File.Exists(xls), String.Join(vbLf, Dialogs.Seen))
+        IO.File.Delete(xls)
+        Assert.Equal({"P001", "B16", "300"}, Jobs.Records(Lasernet1.mTempFolder & "F0000F14", "PRODUTO", "EMBALA", "#QUANT_ENC").Single().Values.ToArray())
+        Assert.Contains("CABO UM", Text(export))
+        Assert.Equal({"01", "ORD00001", "A", "2760"}, Jobs.Records(Lasernet1.fPCFENC, "E_SUPPLIER", "E_NUMBER", "E_STATUS", "#E_TOTAL").Single().Values.ToArray())
+        Assert.Equal({"ORD00001", "P001", "300", "3 bobines de 16"}, Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_PRODUCT", "#I_QUANT", "I_DESC_2").Single().Values.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
