@@ -264,6 +264,14 @@ Partial Public Class PCF220_ListItens
             xLoadPendentes()
         End If
     End Sub
+    ' Transfere todos (Grid3's menu): every pending order line is added to the document in turn, as its drag would.
+    Private Sub TransfereTodosToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TransfereTodosToolStripMenuItem.Click
+        For Each r In Grid3.Rows.Select(Function(x) x.Cells("Recno3").Text).ToList()
+            mRecNo = r : mGridOrigem = "Grid3"
+            Grid1_DragDrop(Grid1, Nothing)
+        Next
+    End Sub
+
     Private Sub Grid1_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Grid1.DragOver
         ' Every drag is accepted as a copy. The source row is taken from mGridOrigem and mRecNo,
         ' not from the drag data.

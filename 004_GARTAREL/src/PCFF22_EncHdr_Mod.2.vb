@@ -153,6 +153,13 @@ Partial Public Class PCFF22_EncHdr_Mod
         NicePanel5.Visible = True
     End Sub
 
+    ' Itens: the order's lines (PCFF23), as the lines' Cabeçalho button comes here.
+    Private Sub btnItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnItems.Click
+        Me.Hide()
+        Dim F23 As New PCFF23_ListItems
+        F23.ShowDialog()
+    End Sub
+
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         NicePanel5.Visible = False
     End Sub

@@ -162,6 +162,249 @@ Public Class PurchasingTests2
         Assert.Equal({"ORD00001", "P001", "300", "3 bobines de 16"}, Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_PRODUCT", "#I_QUANT", "I_DESC_2").Single().Values.ToArray())
     End Sub
 
+    ' A purchase invoice FT 1 of supplier F001 with one line of 3 x P001 at 10.
+    Private Shared Sub Invoice()
+        Supplier()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
+                       "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
+    End Sub
+
+    ' The lines of the list's first document (Visualiza Documento > Detalhes), answered by a; the dialogs they open are
+    ' answered by those queued in after.
+    Private Shared Sub InvoiceLines(l As PCF280_Lista, a As Action(Of PCF220_ListItens), after As Action)
+        Jobs.Click(l.NúmeroToolStripMenuItem1)
+        Jobs.Answer(Of PCF220_ListItens)(Sub(f)
+                                             a(f)
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        after()
+        Jobs.Click(l.DetalhesToolStripMenuItem)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ' Compras -> Detalhes -> the line chosen -> its quantity 5 -> Salva: the PCFMOV line holds 5.
+    <Fact>
+    Public Sub Purchase_line_modified()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        InvoiceLines(l, Sub(f)
+                            f.Grid1.Row = 1
+                            f.sQuant.Text = "5"
+                            Jobs.Click(f.btnConfirm)
+                        End Sub, Sub() Dialogs.Press("OK"))
+        Assert.True(Dialogs.Seen.Any(Function(x) x.Contains("Item actualizado")), String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"P001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+    End Sub
+
+    ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone and the document's total is 0.
+    <Fact>
+    Public Sub Purchase_line_deleted()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        InvoiceLines(l, Sub(f)
+                            Jobs.Click(f.m1Del)
+                            f.Grid1.Row = 1
+                            Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                        End Sub, Sub() Dialogs.Press("Yes"))
+        Assert.True(Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT").Count = 0, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFENT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+    End Sub
+
+    ' Compras -> Elimina, the document -> PCF225 -> OK -> Yes: the document, its line and its payables item are gone.
+    <Fact>
+    Public Sub Purchase_document_deleted()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9)
+        Jobs.Click(l.NúmeroToolStripMenuItem1)
+        Jobs.Answer(Of PCF225_Delete)(Sub(f) Jobs.Click(f.btnOK))
+        Dialogs.Press("Yes")
+        Jobs.Click(l.EliminaToolStripMenuItem)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(Jobs.Records(Lasernet1.fPCFENT, "F_NUMBER").Count = 0, String.Join(vbLf, Dialogs.Seen))
+        Assert.Empty(Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER"))
+        Assert.Empty(Jobs.Records(Lasernet1.fPCFPAY, "P_DOCUM"))
+    End Sub
+
+    ' Compras -> a new invoice of F001 -> its lines (PCF220) -> Grid3's Transfere todos -> Yes to each: both pending
+    ' lines of F001's order are received (two PCFMOV lines, both order lines delivered).
+    <Fact>
+    Public Sub Transfer_all_pending_order_lines()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR")
+        For Each p In {"P001", "P002"}
+            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "P001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
+                           "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
+        Next
+        Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
+                                                  f.sForCode.Text = "F001"
+                                                  Jobs.Click(f.btnOK)
+                                              End Sub)
+        Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
+                                              f.sNumber.Text = "FT 3" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              Jobs.Click(f.btnOK)
+                                          End Sub)
+        Dialogs.Press("Yes")
+        Jobs.Answer(Of PCF220_ListItens)(Sub(f)
+                                             f.TransfereTodosToolStripMenuItem.PerformClick()
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        Dialogs.Press("Yes") : Dialogs.Press("Yes") : Dialogs.Press("Yes")
+        Jobs.Click(l.FaturaToolStripMenuItem1)
+        Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT")
+        Assert.True(mov.Count = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"FT 3", "P001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
+        Assert.Equal({"C", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "I_STATUS").Select(Function(x) x("I_STATUS")).ToArray())
+    End Sub
+
+    ' A supplier order 00000001 of F001 with lines 001 (4 x P001) and 002 (2 x P002) at 10.
+    Private Shared Sub Order()
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_NAME", "FORNECEDOR UM", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
+        For Each p In {({"001", "P001", 4.0}), ({"002", "P002", 2.0})}
+            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", p(0), "I_SUPPLIER", "F001", "I_PRODUCT", p(1), "I_DESC_1", "PRODUTO " & CStr(p(1)),
+                           "I_QUANT", p(2), "I_UNIT", 10.0, "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_STATUS", "A")
+        Next
+    End Sub
+
+    ' The lines of the list's first order (Visualiza Documento > Detalhes), answered by a; the dialogs they open are
+    ' answered by those queued in after.
+    Private Shared Sub OrderLines(l As PCFF80_Lista, a As Action(Of PCFF23_ListItems), after As Action, Optional row As Integer = 1)
+        Jobs.Click(l.miSeqNum)
+        Jobs.Answer(Of PCFF23_ListItems)(Sub(f)
+                                             a(f)
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        after()
+        Jobs.Click(l.miDetails)
+        l.Grid1.Row = row
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ' Encomendas Forn -> Detalhes -> key M on line 002 -> PCFF25 -> quantity 5 -> Salva: the line holds 5, the order's
+    ' total 90.
+    <Fact>
+    Public Sub Supplier_order_line_modified()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        OrderLines(l, Sub(f)
+                          Jobs.Key(f.Grid1, "M"c)
+                          f.Grid1.Row = 2
+                          Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                      End Sub, Sub() Jobs.Answer(Of PCFF25_ModItem)(Sub(f)
+                                                                      f.sQuant.Text = "5"
+                                                                      Jobs.Click(f.btnSave)
+                                                                  End Sub))
+        Assert.Equal({"001", "4", "002", "5"}, Jobs.Records(Lasernet1.fPCFEIT, "I_LINHA", "#I_QUANT").SelectMany(Function(x) x.Values).ToArray())
+        Assert.Equal("90", Jobs.Records(Lasernet1.fPCFENC, "#E_TOTAL").Single()("#E_TOTAL"))
+    End Sub
+
+    ' Encomendas Forn -> Detalhes -> key E on line 001 -> Yes: only line 002 is left, the order's total 20.
+    <Fact>
+    Public Sub Supplier_order_line_deleted()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        OrderLines(l, Sub(f)
+                          Jobs.Key(f.Grid1, "E"c)
+                          f.Grid1.Row = 1
+                          Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                      End Sub, Sub() Dialogs.Press("Yes"))
+        Assert.Equal({"002"}, Jobs.Records(Lasernet1.fPCFEIT, "I_LINHA").Select(Function(x) x("I_LINHA")).ToArray())
+        Assert.Equal("20", Jobs.Records(Lasernet1.fPCFENC, "#E_TOTAL").Single()("#E_TOTAL"))
+    End Sub
+
+    ' Encomendas Forn -> Detalhes of a new order 00000002 -> Copia > Encomenda -> PCFF28 (00000001) -> Yes: the two
+    ' lines of 00000001 copied to 00000002, open, numbered 001-002.
+    <Fact>
+    Public Sub Supplier_order_copied()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000002", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
+        OrderLines(l, Sub(f) f.miCopiaEnc.PerformClick(),
+                   Sub()
+                       Jobs.Answer(Of PCFF28_Copia)(Sub(f)
+                                                        f.sFromNum.Text = "00000001"
+                                                        Jobs.Click(f.btnOK)
+                                                    End Sub)
+                       Dialogs.Press("Yes") : Dialogs.Press("OK")
+                   End Sub, 2)
+        Dim copy = Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_LINHA", "I_PRODUCT", "I_STATUS").Where(Function(x) x("I_NUMBER") = "00000002").ToList()
+        Assert.True(copy.Count = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"001", "P001", "A", "002", "P002", "A"}, copy.SelectMany(Function(x) x.Values.Skip(1)).ToArray())
+        Assert.Equal("60", Jobs.Records(Lasernet1.fPCFENC, "E_NUMBER", "#E_TOTAL").Single(Function(x) x("E_NUMBER") = "00000002")("#E_TOTAL"))
+    End Sub
+
+    ' Encomendas Forn -> Visualiza Documento > Cabeçalho -> PCFF22 -> Itens: PCFF23 opens on the same order's lines.
+    <Fact>
+    Public Sub Order_header_to_its_lines()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        Dim rows = 0, title = ""
+        Jobs.Click(l.miSeqNum)
+        Jobs.Answer(Of PCFF22_EncHdr_Mod)(Sub(f) Jobs.Click(f.btnItems))
+        Jobs.Answer(Of PCFF23_ListItems)(Sub(f)
+                                             rows = f.Grid1.Rows.Count - 1 : title = f.NicePanel2.HeaderText
+                                             Jobs.Click(f.btnReturn)
+                                         End Sub)
+        Jobs.Click(l.miHeader)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(rows = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Contains("00000001", title)
+    End Sub
+
+    ' A payment PG 1 of 20 to F001 from bank B1 (its PCFCBA movement) paid on an invoice of 36,9.
+    Private Shared Sub Payment()
+        Supplier()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9, "P_PAID", 20.0)
+        Jobs.AddRecord(Lasernet1.fPCFPAG, "R_TYPE", "F", "R_ACCOUNT", "F001", "R_NAME", "FORNECEDOR UM", "R_DOCUM", "PG 1", "R_BANK", "B1",
+                       "R_METHOD", "P", "R_VALUE", 20.0, "R_ENTRY_DT", d)
+        Jobs.AddRecord(Lasernet1.fPCFCBA, "C_BANK", "B1", "C_TYPE", "C", "C_CHEQUE", "PG 1", "C_PAYEE", "F001", "C_AMOUNT", 20.0, "C_ENTRY_DT", d)
+    End Sub
+
+    ' Pagamentos -> key M, the payment -> PCF782 -> value 30 -> Salva: the payment is 30, the invoice paid 30, the bank
+    ' movement 30.
+    <Fact>
+    Public Sub Payment_modified()
+        Dim l = Jobs.OpenList(Of PCF780_Lista)("Pagamentos")
+        Payment()
+        Jobs.Click(l.miSeqDoc)
+        Jobs.Answer(Of PCF782_Mod_Pagamento)(Sub(f)
+                                                 f.sValue.Text = "30"
+                                                 Jobs.Click(f.btnSave)
+                                             End Sub)
+        Jobs.Key(l.Grid1, "M"c)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("30", Jobs.Records(Lasernet1.fPCFPAG, "#R_VALUE").Single()("#R_VALUE"))
+        Assert.Equal("30", Jobs.Records(Lasernet1.fPCFPAY, "#P_PAID").Single()("#P_PAID"))
+        Assert.Equal({"B1", "PG 1", "30"}, Jobs.Records(Lasernet1.fPCFCBA, "C_BANK", "C_CHEQUE", "#C_AMOUNT").Single().Values.ToArray())
+    End Sub
+
+    ' Pagamentos -> key E, the payment -> PCF783 -> OK -> Yes: the payment and its bank movement are gone and the
+    ' invoice is open again (paid 0).
+    <Fact>
+    Public Sub Payment_deleted()
+        Dim l = Jobs.OpenList(Of PCF780_Lista)("Pagamentos")
+        Payment()
+        Jobs.Click(l.miSeqDoc)
+        Jobs.Answer(Of PCF783_Delete_Pagamento)(Sub(f) Jobs.Click(f.btnOK))
+        Dialogs.Press("Yes") : Dialogs.Press("OK")
+        Jobs.Key(l.Grid1, "E"c)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(Jobs.Records(Lasernet1.fPCFPAG, "R_DOCUM").Count = 0, String.Join(vbLf, Dialogs.Seen))
+        Assert.Empty(Jobs.Records(Lasernet1.fPCFCBA, "C_CHEQUE"))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPAY, "#P_PAID").Single()("#P_PAID"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
