@@ -405,6 +405,60 @@ Public Class PurchasingTests2
         Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPAY, "#P_PAID").Single()("#P_PAID"))
     End Sub
 
+    ' A Pagar -> key M, the invoice -> PCF722 -> value 40, discount 2 -> Salva: the PCFPAY item holds them.
+    <Fact>
+    Public Sub Payables_item_modified()
+        Dim l = Jobs.OpenList(Of PCF770_Lista)("A Pagar")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9, "P_DATE", Format(Today, "yyyy/MM/dd"))
+        Jobs.Click(l.miSeqDoc)
+        Jobs.Answer(Of PCF722_Mod_Item)(Sub(f)
+                                            f.sValue.Text = "40" : f.sDesc.Text = "2"
+                                            Jobs.Click(f.btnSave)
+                                        End Sub)
+        Jobs.Key(l.Grid1, "M"c)
+        l.Grid1.Row = 1
+        Jobs.Key(l.Grid1, ChrW(13))
+        Assert.Equal({"FT 1", "40", "2"}, Jobs.Records(Lasernet1.fPCFPAY, "P_DOCUM", "#P_TOTAL", "#P_DISCOUNT").Single().Values.ToArray())
+    End Sub
+
+    ' A Pagar -> key E, the invoice -> PCF723 -> OK -> Yes: the PCFPAY item is gone.
+    <Fact>
+    Public Sub Payables_item_deleted()
+        Dim l = Jobs.OpenList(Of PCF770_Lista)("A Pagar")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9, "P_DATE", Format(Today, "yyyy/MM/dd"))
+        Jobs.Click(l.miSeqDoc)
+        Jobs.Answer(Of PCF723_Del_Item)(Sub(f) Jobs.Click(f.btnOK))
+        Dialogs.Press("Yes") : Dialogs.Press("OK")
+        Jobs.Key(l.Grid1, "E"c)
+        l.Grid1.Row = 1
+        Jobs.Key(l.Grid1, ChrW(13))
+        Assert.True(Jobs.Records(Lasernet1.fPCFPAY, "P_DOCUM").Count = 0, String.Join(vbLf, Dialogs.Seen))
+        Assert.Contains("Documento eliminado!", String.Join(vbLf, Dialogs.Seen))
+    End Sub
+
+    ' Encomendas Forn -> Cabeçalho -> PCFF22 -> Imprime -> OK: the order's lines marked printed and CR_PCFF70 exports
+    ' the order with its lines.
+    <Fact>
+    Public Sub Order_header_print()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        Jobs.Click(l.miSeqNum)
+        Jobs.Answer(Of PCFF22_EncHdr_Mod)(Sub(f)
+                                              Jobs.Click(f.btnPrint) : Jobs.Click(f.btnOK)
+                                              Jobs.Click(f.btnReturn)
+                                          End Sub)
+        Dialogs.Press("OK")
+        Dim export = PurchasingTests2.Export("RF22")
+        Jobs.Click(l.miHeader)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"I", "I"}, Jobs.Records(Lasernet1.fPCFEIT, "I_MAP").Select(Function(x) x("I_MAP")).ToArray())
+        Dim t = Text(export)
+        Assert.Contains("00000001", t) : Assert.Contains("PRODUTO P002", t)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
