@@ -459,6 +459,32 @@ Public Class PurchasingTests2
         Assert.Contains("00000001", t) : Assert.Contains("PRODUTO P002", t)
     End Sub
 
+    ' Compras -> Imprime > Lista de Documentos -> PCFMAP_250 (this year) -> Imprime: T0000250 holds the invoice, CR_PCF250
+    ' exports it.
+    <Fact>
+    Public Sub Purchase_documents_list()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        Jobs.Answer(Of PCFMAP_250_Documentos_Fornecedor)(Sub(f) Jobs.Click(f.btnPrint))
+        Dim export = PurchasingTests2.Export("R250")
+        Jobs.Tool(l.MainMenu02, "miPrtDocs")
+        Assert.Equal({"F001", "FT 1", "F"}, Jobs.Records(Lasernet1.mTempFolder & "T0000250", "FORN", "NUMERO", "TIPO").Single().Values.ToArray())
+        Assert.Contains("FT 1", Text(export))
+    End Sub
+
+    ' Compras -> Imprime > Compras por Produto (valores) -> PCFMAP_290 (this year) -> Imprime: T0000290 holds the
+    ' invoice's line, CR_PCF290 exports it.
+    <Fact>
+    Public Sub Purchases_by_product_list()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f) Jobs.Click(f.btnPrint))
+        Dim export = PurchasingTests2.Export("R290")
+        Jobs.Tool(l.MainMenu02, "miPrtCompras1")
+        Assert.Equal({"P001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
+        Assert.Contains("PRODUTO UM", Text(export))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
