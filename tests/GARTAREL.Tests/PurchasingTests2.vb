@@ -124,15 +124,17 @@ Public Class PurchasingTests2
     End Sub
 
     ' Encomendas Forn -> Encomendas Automaticas is offered to two client companies only (the demo company is told so);
-    ' PCFF50 itself: Análise -> a B16 line for the cable product short of its minimum (capacity 100 x 2) -> its packs
-    ' edited to 3 (verify step) -> Selecciona Todos -> Exporta para Excel (Virtual.xls written, opened in Excel) ->
+    ' PCFF50 itself: Análise -> a B16 line for the cable product short of its minimum (capacity 100 x 2, 50 in a reel,
+    ' shown by a double-click) -> its packs edited to 3 (verify step) -> Selecciona Todos -> Exporta para Excel (Virtual.xls written, opened in Excel) ->
     ' Imprime (F0000F14, CR_PCFF14) -> Cria Enc -> Confirma: a PCFENC order to supplier 01 with the line's 300 units.
     <Fact>
     Public Sub Generate_supplier_orders()
         Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
         Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "01", "F_NAME", "FORNECEDOR FABRICA", "F_STATUS", "A")
-        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "CABO UM", "P_CABO", "S", "P_VEN6E", 10.0)
-        Jobs.AddRecord(Lasernet1.fPCFCAP, "C_PRODUCT", "P001", "C_CAP1", 100.0, "C_MIN1", 2.0)
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "1001", "P_NAME", "CABO UM", "P_CABO", "S", "P_VEN6E", 10.0)
+        Jobs.AddRecord(Lasernet1.fPCFCAP, "C_PRODUCT", "1001", "C_CAP1", 100.0, "C_MIN1", 2.0)
+        Jobs.AddRecord(Lasernet1.fPCFBOB, "B_PRODUCT", "1001", "B_BOBINE", "16A", "B_QTY_INI", 50.0)
+        Dim reels = ""
         Dialogs.Press("OK")
         Jobs.Click(l.miGera)
         Assert.Contains("Opção disponível apenas para clientes específicos", String.Join(vbLf, Dialogs.Seen))
@@ -142,6 +144,9 @@ Public Class PurchasingTests2
         Jobs.Answer(Of PCFF50_Gera_Encomenda)(Sub(f)
                                                   Jobs.Click(f.btnAnalise)
                                                   Assert.Equal(2, f.Grid1.Rows.Count)
+                                                  f.Grid1.Row = 1
+                                                  Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                                  reels = f.sTotArm.Text
                                                   f.Grid1.SetData(1, 14, "3")
                                                   Jobs.Raise(f.Grid1, "OnCellEndEdit", New DataGridViewCellEventArgs(14, 0))
                                                   f.TodosToolStripMenuItem.PerformClick()
@@ -155,11 +160,12 @@ Public Class PurchasingTests2
         Dialogs.Press("Yes") : Dialogs.Press("OK")
         g.ShowDialog()
         Assert.True(IO.File.Exists(xls), String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal("50", reels)
         IO.File.Delete(xls)
-        Assert.Equal({"P001", "B16", "300"}, Jobs.Records(Lasernet1.mTempFolder & "F0000F14", "PRODUTO", "EMBALA", "#QUANT_ENC").Single().Values.ToArray())
+        Assert.Equal({"1001", "B16", "300"}, Jobs.Records(Lasernet1.mTempFolder & "F0000F14", "PRODUTO", "EMBALA", "#QUANT_ENC").Single().Values.ToArray())
         Assert.Contains("CABO UM", Text(export))
         Assert.Equal({"01", "ORD00001", "A", "2760"}, Jobs.Records(Lasernet1.fPCFENC, "E_SUPPLIER", "E_NUMBER", "E_STATUS", "#E_TOTAL").Single().Values.ToArray())
-        Assert.Equal({"ORD00001", "P001", "300", "3 bobines de 16"}, Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_PRODUCT", "#I_QUANT", "I_DESC_2").Single().Values.ToArray())
+        Assert.Equal({"ORD00001", "1001", "300", "3 bobines de 16"}, Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_PRODUCT", "#I_QUANT", "I_DESC_2").Single().Values.ToArray())
     End Sub
 
     ' A purchase invoice FT 1 of supplier F001 with one line of 3 x P001 at 10.
@@ -167,7 +173,7 @@ Public Class PurchasingTests2
         Supplier()
         Dim d = Format(Today, "yyyy/MM/dd")
         Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
-        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "1001",
                        "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
     End Sub
 
@@ -196,7 +202,7 @@ Public Class PurchasingTests2
                             Jobs.Click(f.btnConfirm)
                         End Sub, Sub() Dialogs.Press("OK"))
         Assert.True(Dialogs.Seen.Any(Function(x) x.Contains("Item actualizado")), String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"P001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+        Assert.Equal({"1001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
     End Sub
 
     ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone and the document's total is 0.
@@ -237,8 +243,8 @@ Public Class PurchasingTests2
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Supplier()
         Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR")
-        For Each p In {"P001", "P002"}
-            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "P001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
+        For Each p In {"1001", "P002"}
+            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "1001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
                            "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
         Next
         Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
@@ -258,7 +264,7 @@ Public Class PurchasingTests2
         Jobs.Click(l.FaturaToolStripMenuItem1)
         Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT")
         Assert.True(mov.Count = 2, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"FT 3", "P001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
+        Assert.Equal({"FT 3", "1001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
         Assert.Equal({"C", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "I_STATUS").Select(Function(x) x("I_STATUS")).ToArray())
     End Sub
 
@@ -266,7 +272,7 @@ Public Class PurchasingTests2
     Private Shared Sub Order()
         Supplier()
         Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_NAME", "FORNECEDOR UM", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
-        For Each p In {({"001", "P001", 4.0}), ({"002", "P002", 2.0})}
+        For Each p In {({"001", "1001", 4.0}), ({"002", "P002", 2.0})}
             Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", p(0), "I_SUPPLIER", "F001", "I_PRODUCT", p(1), "I_DESC_1", "PRODUTO " & CStr(p(1)),
                            "I_QUANT", p(2), "I_UNIT", 10.0, "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_STATUS", "A")
         Next
@@ -335,7 +341,7 @@ Public Class PurchasingTests2
                    End Sub, 2)
         Dim copy = Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_LINHA", "I_PRODUCT", "I_STATUS").Where(Function(x) x("I_NUMBER") = "00000002").ToList()
         Assert.True(copy.Count = 2, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"001", "P001", "A", "002", "P002", "A"}, copy.SelectMany(Function(x) x.Values.Skip(1)).ToArray())
+        Assert.Equal({"001", "1001", "A", "002", "P002", "A"}, copy.SelectMany(Function(x) x.Values.Skip(1)).ToArray())
         Assert.Equal("60", Jobs.Records(Lasernet1.fPCFENC, "E_NUMBER", "#E_TOTAL").Single(Function(x) x("E_NUMBER") = "00000002")("#E_TOTAL"))
     End Sub
 
@@ -481,7 +487,7 @@ Public Class PurchasingTests2
         Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f) Jobs.Click(f.btnPrint))
         Dim export = PurchasingTests2.Export("R290")
         Jobs.Tool(l.MainMenu02, "miPrtCompras1")
-        Assert.Equal({"P001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
+        Assert.Equal({"1001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
         Assert.Contains("PRODUTO UM", Text(export))
     End Sub
 
