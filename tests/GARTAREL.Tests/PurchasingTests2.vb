@@ -125,7 +125,7 @@ Public Class PurchasingTests2
 
     ' Encomendas Forn -> Encomendas Automaticas is offered to two client companies only (the demo company is told so);
     ' PCFF50 itself: Análise -> a B16 line for the cable product short of its minimum (capacity 100 x 2, 50 in a reel,
-    ' shown by a double-click) -> its packs edited to 3 (verify step) -> Selecciona Todos -> Exporta para Excel (Virtual.xls written, opened in Excel) ->
+    ' shown by a double-click) -> its packs edited to 3 and its Sel ticked (verify step) -> Exporta para Excel (Virtual.xls written, opened in Excel) ->
     ' Imprime (F0000F14, CR_PCFF14) -> Cria Enc -> Confirma: a PCFENC order to supplier 01 with the line's 300 units.
     <Fact>
     Public Sub Generate_supplier_orders()
@@ -149,7 +149,7 @@ Public Class PurchasingTests2
                                                   reels = f.sTotArm.Text
                                                   f.Grid1.SetData(1, 14, "3")
                                                   Jobs.Raise(f.Grid1, "OnCellEndEdit", New DataGridViewCellEventArgs(14, 0))
-                                                  f.TodosToolStripMenuItem.PerformClick()
+                                                  Jobs.Raise(f.Grid1, "OnCellContentClick", New DataGridViewCellEventArgs(1, 0))
                                                   f.miExport.PerformClick()
                                                   Jobs.Click(f.btnPrint) : Jobs.Click(f.btnPrtOK)
                                                   Jobs.Click(f.btnCriaEnc) : Jobs.Click(f.btnConfirm)
