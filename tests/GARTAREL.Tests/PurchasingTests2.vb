@@ -48,11 +48,7 @@ Public Class PurchasingTests2
     <Fact>
     Public Sub Purchase_document_print()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
-        Supplier()
-        Dim d = Format(Today, "yyyy/MM/dd")
-        Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
-        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
-                       "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
+        Invoice()
         Jobs.Click(l.NúmeroToolStripMenuItem1)
         Dim export = PurchasingTests2.Export("R272")
         Jobs.Key(l.Grid1, "I"c)
@@ -69,20 +65,17 @@ Public Class PurchasingTests2
     <Fact>
     Public Sub Supplier_order_print()
         Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
-        Supplier()
-        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_NAME", "FORNECEDOR UM", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
-        Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
-                       "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
+        Order()
         Jobs.Click(l.miSeqNum)
         Dialogs.Press("OK")
         Dim export = PurchasingTests2.Export("RF70")
         Jobs.Click(l.miPrintPor)
         l.Grid1.Row = 1
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
-        Assert.Equal("I", Jobs.Records(Lasernet1.fPCFEIT, "I_MAP").Single()("I_MAP"))
-        Assert.Equal({"00000001", "49,2"}, Jobs.Records(Lasernet1.mTempFolder & "F0000ENC", "E_NUMBER", "#E_TOTAL").Single().Values.ToArray())
+        Assert.Equal({"I", "I"}, Jobs.Records(Lasernet1.fPCFEIT, "I_MAP").Select(Function(x) x("I_MAP")).ToArray())
+        Assert.Equal({"00000001", "60"}, Jobs.Records(Lasernet1.mTempFolder & "F0000ENC", "E_NUMBER", "#E_TOTAL").Single().Values.ToArray())
         Dim t = Text(export)
-        Assert.Contains("ENCª A FORNECEDOR", t) : Assert.Contains("PRODUTO UM", t)
+        Assert.Contains("ENCª A FORNECEDOR", t) : Assert.Contains("PRODUTO P002", t)
     End Sub
 
     ' Pagamentos -> Imprime Confirmação de Pagamento > Sem Cheque -> the payment: T0000771 holds it with the supplier's
@@ -173,7 +166,7 @@ Public Class PurchasingTests2
         Supplier()
         Dim d = Format(Today, "yyyy/MM/dd")
         Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
-        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "1001",
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
                        "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
     End Sub
 
@@ -202,7 +195,7 @@ Public Class PurchasingTests2
                             Jobs.Click(f.btnConfirm)
                         End Sub, Sub() Dialogs.Press("OK"))
         Assert.True(Dialogs.Seen.Any(Function(x) x.Contains("Item actualizado")), String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"1001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+        Assert.Equal({"P001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
     End Sub
 
     ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone and the document's total is 0.
@@ -243,8 +236,8 @@ Public Class PurchasingTests2
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Supplier()
         Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR")
-        For Each p In {"1001", "P002"}
-            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "1001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
+        For Each p In {"P001", "P002"}
+            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "P001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
                            "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
         Next
         Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
@@ -264,7 +257,7 @@ Public Class PurchasingTests2
         Jobs.Click(l.FaturaToolStripMenuItem1)
         Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT")
         Assert.True(mov.Count = 2, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"FT 3", "1001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
+        Assert.Equal({"FT 3", "P001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
         Assert.Equal({"C", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "I_STATUS").Select(Function(x) x("I_STATUS")).ToArray())
     End Sub
 
@@ -272,7 +265,7 @@ Public Class PurchasingTests2
     Private Shared Sub Order()
         Supplier()
         Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_NAME", "FORNECEDOR UM", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0)
-        For Each p In {({"001", "1001", 4.0}), ({"002", "P002", 2.0})}
+        For Each p In {({"001", "P001", 4.0}), ({"002", "P002", 2.0})}
             Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", p(0), "I_SUPPLIER", "F001", "I_PRODUCT", p(1), "I_DESC_1", "PRODUTO " & CStr(p(1)),
                            "I_QUANT", p(2), "I_UNIT", 10.0, "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_STATUS", "A")
         Next
@@ -341,7 +334,7 @@ Public Class PurchasingTests2
                    End Sub, 2)
         Dim copy = Jobs.Records(Lasernet1.fPCFEIT, "I_NUMBER", "I_LINHA", "I_PRODUCT", "I_STATUS").Where(Function(x) x("I_NUMBER") = "00000002").ToList()
         Assert.True(copy.Count = 2, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"001", "1001", "A", "002", "P002", "A"}, copy.SelectMany(Function(x) x.Values.Skip(1)).ToArray())
+        Assert.Equal({"001", "P001", "A", "002", "P002", "A"}, copy.SelectMany(Function(x) x.Values.Skip(1)).ToArray())
         Assert.Equal("60", Jobs.Records(Lasernet1.fPCFENC, "E_NUMBER", "#E_TOTAL").Single(Function(x) x("E_NUMBER") = "00000002")("#E_TOTAL"))
     End Sub
 
@@ -487,7 +480,7 @@ Public Class PurchasingTests2
         Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f) Jobs.Click(f.btnPrint))
         Dim export = PurchasingTests2.Export("R290")
         Jobs.Tool(l.MainMenu02, "miPrtCompras1")
-        Assert.Equal({"1001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
+        Assert.Equal({"P001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
         Assert.Contains("PRODUTO UM", Text(export))
     End Sub
 
