@@ -94,7 +94,7 @@ Partial Public Class PCFS41_Reconciliação_Global
                 'adiciona os itens agui
                 cnt = cnt + 1
 
-                sx_Select(f8d_recno)
+                sx_Select(f8d)
                 sx_PutString("RECIND", "1")
                 sx_PutString("EXTRATO", sNumber.Text)
                 sx_PutDateString("EXTR_DT", sDate.Text)

@@ -1,5 +1,5 @@
 ' Bank jobs of GARTAREL from its start: Bancos -> the bank's card on the start panel -> menu items of the
-' movements grid; the tables (PCFCBA movements) after.
+' movements grid; the tables (PCFCBA movements), the prints' temp tables and report exports after.
 Imports GARTAREL
 
 Public Class BankTests
@@ -30,6 +30,146 @@ Public Class BankTests
         Dim rows = Jobs.Records(Lasernet1.fPCFCBA, "C_BANK", "C_TYPE", "C_CHEQUE", "#C_AMOUNT").Select(Function(r) String.Join("/", r.Values)).ToList()
         Assert.Equal({"B1//CH001/100", "B1/T/TR001/50", "B2/Z/TR001/50"}, rows.ToArray())
         Assert.Contains("Entrada adicionada ao ficheiro", String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Bancos with banks B1 and B2 and these movements of B1 (cheque, type, amount, days before today, reconciliation
+    ' number or ""), then a click on B1's name on the start panel: its movements grid (temp T0000BAN).
+    Private Shared Function OpenBank(ParamArray movs()() As Object) As PCFS80_Lista_Transacções
+        Jobs.OpenList(Of PCF180_Lista)("")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B2", "B_NAME", "BANCO DOIS", "B_ACCT_TP", "1")
+        For Each m In movs
+            Dim d = Format(Today.AddDays(-CInt(m(3))), "yyyy/MM/dd")
+            Jobs.AddRecord(Lasernet1.fPCFCBA, "C_BANK", "B1", "C_CHEQUE", m(0), "C_TYPE", m(1), "C_AMOUNT", CDbl(m(2)), "C_ENTRY_DT", d, "C_PAY_DT", d,
+                           "C_STATUS", If(CStr(m(4)) = "", "0", "1"), "C_EXTRATO", m(4), "C_EXTR_DT", Format(Today, "yyyy/MM/dd"))
+        Next
+        Lasernet1.m_next_prg = "PCFS80"
+        Assert.True(Jobs.Until(Function() TypeOf Lasernet1.FS80 Is PCFS80_Lista_Transacções AndAlso Lasernet1.FS80.Visible), String.Join("; ", Dialogs.Seen))
+        Dim l = DirectCast(Lasernet1.FS80, PCFS80_Lista_Transacções)
+        Jobs.Click(Dialogs.Find(Of Control)(l, Function(c) c.Name.StartsWith("BkNm") AndAlso c.Text.Contains("BANCO UM")))
+        Return l
+    End Function
+
+    ' Answers the report preview (CRPrint) by exporting the report's rows to a text file; returns that file's name.
+    Private Shared Function ExportReport() As String
+        Dim export = Lasernet1.mTempFolder & "RS5x.txt"
+        Jobs.Answer(Of CRPrint)(Sub(f)
+                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                    rpt.Export()
+                                    f.Close()
+                                End Sub)
+        Return export
+    End Function
+
+    ' Runs the action once the condition holds (checked by a timer in the message loop that is running).
+    Private Shared Sub Later(ready As Func(Of Boolean), act As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If Not ready() Then Return
+                               t.Dispose()
+                               act()
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function Rows(table As String, ParamArray fields() As String) As String()
+        Return Jobs.Records(table, fields).Select(Function(r) String.Join("/", r.Values)).ToArray()
+    End Function
+
+    ' Modifica uma Entrada, a double click on the movement, a new amount in the panel, Salva: PCFCBA's record changed.
+    <Fact>
+    Public Sub Bank_movement_modified()
+        Dim l = OpenBank({"CH001", "C", 100, 1, ""})
+        l.miModify.PerformClick()
+        l.Grid1.Row = 2
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("CH001", Trim(l.sCheque1.Text))
+        l.sValor.Text = "150" : l.sDescr.Text = "CORRIGIDO"
+        Jobs.Click(l.btnSave)
+        Assert.Equal({"CH001/C/CORRIGIDO/150"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_TYPE", "C_DESCR", "#C_AMOUNT"))
+    End Sub
+
+    ' Reconciliação > Executa Reconciliação -> PCFS40: the unreconciled movements; the first ticked, a number, Salva:
+    ' that movement reconciled under the number in PCFCBA, the other left open.
+    <Fact>
+    Public Sub Bank_reconciliation()
+        Dim l = OpenBank({"CH001", "C", 100, 2, ""}, {"CH002", "D", 250, 0, ""})
+        ' PCFS40 is up (and answered) while its Load still shows how many movements it took: the work waits for the grid
+        Jobs.Answer(Of PCFS40_Reconciliação)(Sub(f) Later(Function() f.Grid2.Rows.Count = 3, Sub()
+                                                                                                 Jobs.Raise(f.Grid2, "OnCellContentClick", New DataGridViewCellEventArgs(2, 0))
+                                                                                                 f.sNumber.Text = "R001"
+                                                                                                 Dialogs.Press("OK")
+                                                                                                 f.miSave.PerformClick()
+                                                                                             End Sub))
+        Dialogs.Press("OK")
+        l.miReconcile.PerformClick()
+        Assert.Equal({"CH001/1/R001", "CH002/0/"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_STATUS", "C_EXTRATO"))
+        Assert.Contains("Reconciliou 1 itens", String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Reconciliação Global -> PCFS41: number and date (yesterday), Executa: every open movement up to that date reconciled.
+    <Fact>
+    Public Sub Bank_global_reconciliation()
+        Dim l = OpenBank({"CH001", "C", 100, 2, ""}, {"CH002", "D", 250, 0, ""})
+        Jobs.Answer(Of PCFS41_Reconciliação_Global)(Sub(f)
+                                                         f.sNumber.Text = "G001" : f.sDate.Text = Today.AddDays(-1).ToShortDateString()
+                                                         Dialogs.Press("OK")
+                                                         Jobs.Click(f.btnSave)
+                                                     End Sub)
+        l.miReconGlobal.PerformClick()
+        Assert.Equal({"CH001/1/G001", "CH002/0/"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_STATUS", "C_EXTRATO"))
+    End Sub
+
+    ' Imprime > Lista de Transacções -> PCFS50 (today only) -> Imprime: T0000S50 holds today's movements (payments as
+    ' debits, deposits as credits), the report exports them.
+    <Fact>
+    Public Sub Bank_transactions_list_print()
+        Dim l = OpenBank({"CH000", "D", 1000, 40, ""}, {"CH001", "C", 100, 0, ""}, {"CH002", "D", 250, 0, ""})
+        Jobs.Answer(Of PCFS50_Imprime_Transacções)(Sub(f)
+                                                        f.sDateFrom.Value = Today : f.sDateTo.Value = Today
+                                                        Jobs.Click(f.btnPrint)
+                                                    End Sub)
+        Dialogs.Press("OK")
+        Dim export = ExportReport()
+        l.miPrintTrans.PerformClick()
+        Assert.Equal({"CH001/C/100/0", "CH002/D/0/250"}, Rows(Lasernet1.mTempFolder & "T0000S50", "CHEQUE", "TIPO", "#DEBITO", "#CREDITO"))
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Assert.Contains("CH002", File.ReadAllText(export))
+    End Sub
+
+    ' Imprime > Extracto de Conta -> PCFS51 (from today) -> Imprime: T0000S51 opens with the balance carried from the
+    ' older movements and runs the balance through today's.
+    <Fact>
+    Public Sub Bank_statement_print()
+        Dim l = OpenBank({"CH000", "D", 1000, 40, ""}, {"CH001", "C", 100, 0, ""}, {"CH002", "D", 250, 0, ""})
+        Jobs.Answer(Of PCFS51_Imprime_Extrato)(Sub(f)
+                                                    f.sStart.Value = Today
+                                                    Jobs.Click(f.btnPrint)
+                                                End Sub)
+        Dialogs.Press("OK")
+        Dim export = ExportReport()
+        l.miPrintExtrato.PerformClick()
+        Assert.Equal({"B/1000", "C/900", "D/1150"}, Rows(Lasernet1.mTempFolder & "T0000S51", "TIPO", "#SALDO"))
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Assert.Contains("1150", File.ReadAllText(export))
+    End Sub
+
+    ' Imprime > Reconciliação Bancária -> PCFS52 (number R001) -> Imprime: T0000S52 holds that reconciliation's movements.
+    <Fact>
+    Public Sub Bank_reconciliation_print()
+        Dim l = OpenBank({"CH001", "C", 100, 1, "R001"}, {"CH002", "D", 250, 0, "R001"}, {"CH003", "C", 70, 0, ""})
+        Jobs.Answer(Of PCFS52_Imprime_Reconciliação)(Sub(f)
+                                                          f.sNumber.Text = "R001"
+                                                          Jobs.Click(f.btnPrint)
+                                                      End Sub)
+        Dialogs.Press("OK")
+        Dim export = ExportReport()
+        l.miPrintRecon.PerformClick()
+        Assert.Equal({"CH001/R001/100/0", "CH002/R001/0/250"}, Rows(Lasernet1.mTempFolder & "T0000S52", "CHEQUE", "EXTRATO", "#DEBITO", "#CREDITO").OrderBy(Function(x) x).ToArray())
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Assert.Contains("CH001", File.ReadAllText(export))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
