@@ -107,9 +107,9 @@ Public Class SuppliersTests
     Public Sub Supplier_orders_and_their_print()
         Dim l = Start()
         Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
-                       "I_QUANT", 4.0, "I_UNIT", 10.0, "I_STATUS", "A", "I_DATE", Format(Today, "yyyy/MM/dd"))
+                       "I_QUANT", 4.0, "I_UNIT", 10.0, "I_STATUS", "A", "I_DATE", Format(Today, "yyyy/MM/dd"), "I_PREVISTA", Format(Today, "yyyy/MM/dd"))
         Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E0", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P002", "I_DESC_1", "PRODUTO DOIS",
-                       "I_QUANT", 2.0, "I_ENTREGUE", 2.0, "I_UNIT", 5.0, "I_STATUS", "C", "I_DATE", Format(Today, "yyyy/MM/dd"))
+                       "I_QUANT", 2.0, "I_ENTREGUE", 2.0, "I_UNIT", 5.0, "I_STATUS", "C", "I_DATE", Format(Today, "yyyy/MM/dd"), "I_PREVISTA", Format(Today, "yyyy/MM/dd"))
         Dim shown As String() = Nothing, export = ""
         Suppliers(l, Sub(f) OnSupplier(Of PCFFOR_Encomendas)(f, Sub() Jobs.Click(f.EncomendasToolStripMenuItem),
                                                                Sub(s)
@@ -131,7 +131,7 @@ Public Class SuppliersTests
         Jobs.AddRecord(Lasernet1.fPCFPAG, "R_TYPE", "F", "R_ACCOUNT", "F001", "R_DOCUM", "PG 1", "R_VALUE", 100.0, "R_ENTRY_DT", Format(Today, "yyyy/MM/dd"))
         Dim shown As String() = Nothing
         Suppliers(l, Sub(f) OnSupplier(Of PCFFOR_Conta_Corrente)(f, Sub() Jobs.Click(f.SituaçãoContaCorrenteToolStripMenuItem),
-                                                                   Sub(s) shown = CType(s.Grid1.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("Documento") & "/" & r("Saldo")).ToArray()))
+                                                                   Sub(s) shown = Cells(s.Grid1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow), "Documento", "Saldo")))
         Assert.Equal({"FT 1/123,00", "PG 1/23,00"}, shown)
     End Sub
 
