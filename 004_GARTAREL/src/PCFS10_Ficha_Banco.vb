@@ -131,6 +131,8 @@ Public Class PCFS10_Ficha_Banco
             Exit Function
         Else
             ' In add mode, saving is refused when a record already matches mBank.
+            ' A new account is sought (and saved) under the code typed in.
+            If mAddModify = "A" Then mBank = sCode.Text
             If mAddModify = "A" Then
                 XUSE(fPCFBAN, "RW")
                 sx_SetOrder(sx_TagArea("PCFBAN1"))

@@ -78,6 +78,21 @@ Public Class BankTests
         Return Jobs.Records(table, fields).Select(Function(r) String.Join("/", r.Values)).ToArray()
     End Function
 
+    ' Fecha Conta, Nova Conta on the start panel -> PCFS10 (code, name, account type, opening balance) -> Salva: the new
+    ' PCFBAN record with what was typed.
+    <Fact>
+    Public Sub Bank_new_account()
+        Dim l = OpenBank()
+        Jobs.Click(l.miClose)
+        Jobs.Answer(Of PCFS10_Ficha_Banco)(Sub(f)
+                                               f.sCode.Text = "B3" : f.sName.Text = "BANCO TRES" : f.sAcctTp.EditText = "1"
+                                               f.sBalInit.Text = "500" : f.sBalDt.Text = Today.ToShortDateString()
+                                               Jobs.Click(f.btnSave)
+                                           End Sub)
+        Jobs.Click(l.btnAdd1)
+        Assert.Equal({"B1/BANCO UM/0", "B2/BANCO DOIS/0", "B3/BANCO TRES/500"}, Rows(Lasernet1.fPCFBAN, "B_CODE", "B_NAME", "#B_BAL_INIT"))
+    End Sub
+
     ' Modifica uma Entrada, a double click on the movement, a new amount in the panel, Salva: PCFCBA's record changed.
     <Fact>
     Public Sub Bank_movement_modified()
