@@ -156,7 +156,7 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
             sx_PutString("A_CLIENT", Space(8))
             sx_PutString("A_PRODUCT", mProduct)
             sx_PutString("A_DESC_1", mDescr)
-            sx_PutDouble("A_QUANT", mQuant * sQuant.Text)
+            sx_PutDouble("A_QUANT", mQuant) ' the grid already holds the quantity times sQuant
             sx_PutDouble("A_UNIT", mUnit)
             sx_PutDouble("A_IVA", "0")
             sx_PutString("A_IVA_TP", "+")
@@ -178,7 +178,8 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
             sx_PutString("A_UPROG", "W/TRF")
 
             'Actualizar stock
-            xUpdatePro("Add", mProduct, mStock, mQuant * sQuant.Text, mLoc, mDate, 0, "")
+            xUpdatePro("Add", mProduct, mStock, mQuant, mLoc, mDate, 0, "")
+            sx_Select(mMov) ' xUpdatePro closes the product table it opened
             sx_Commit()
         Next
         sx_Commit()

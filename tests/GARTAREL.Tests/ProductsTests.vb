@@ -244,6 +244,57 @@ Public Class ProductsTests
         sx_Close()
     End Sub
 
+    ' A structure (toolbar "Compostos", "Adiciona"): products of family ABC listed, the screw dragged into the components,
+    ' the kit onto the output; then "Aplica Transformação" on it for 2 kits: the screws go out of stock, the kits come in.
+    <Fact>
+    Public Sub Structure_created_and_applied_moves_stock()
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
+                     Dialogs.Answer(Sub(f)
+                                        Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
+                                                           nw.sNomeEstrutura.Text = "Kit de parafusos"
+                                                           nw.sProduct.Text = "ABC"
+                                                           Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
+                                                           Dialogs.Press("OK")
+                                                           nw.btnApply.PerformClick()
+                                                       End Sub)
+                                        fl.btnAdd.PerformClick()
+                                        Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
+                                        Dialogs.Answer(Sub(a)
+                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
+                                                           Dialogs.Press("OK")
+                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
+                                                       End Sub)
+                                        fl.btnCria.PerformClick() : fl.Grid1.Row = 1
+                                        Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Assert.Equal("Kit de parafusos", Trim(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_DESCR")))
+        Assert.Equal(-2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+        XUSE(Lasernet1.fPCFMOV, "SHARE")
+        Assert.Equal(2, sx_RecCount())
+        sx_GoTop()
+        Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
+        sx_Close()
+    End Sub
+
+    Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    ' Drags row r of an UltraGrid onto a control: the grid's row becomes active, then the target gets DragOver and DragDrop.
+    Private Shared Sub Drop(g As Infragistics.Win.UltraWinGrid.UltraGrid, r As Integer, target As Control)
+        g.ActiveRow = g.Rows(r)
+        Dim e As New DragEventArgs(New DataObject(), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        Invoke(target, "OnDragOver", e) : Invoke(target, "OnDragDrop", e)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
