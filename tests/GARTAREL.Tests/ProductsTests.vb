@@ -50,13 +50,13 @@ Public Class ProductsTests
     End Sub
 
     ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
-    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
+    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form), Optional row As Integer = 1)
         Dialogs.Answer(Sub(f)
                            answer(f)
                            If Not f.IsDisposed Then f.Dispose()
                        End Sub)
         If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
-        Grid(l).Row = 1
+        Grid(l).Row = row
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
     End Sub
 
@@ -282,6 +282,26 @@ Public Class ProductsTests
         sx_GoTop()
         Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
         sx_Close()
+    End Sub
+
+    ' A kit made of two screws (the test's own record of PCFEDI): "Explosão" on the kit lists the screws and the kit's
+    ' value, "Implosão" on the screw lists the kit.
+    <Fact>
+    Public Sub Explode_and_implode_a_structure()
+        Dim comps = "", used = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000000", "Kit") : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fPCFEDI, "RW") : sx_AppendBlank()
+                     sx_PutString("I_ESTRUCT", "ABC0000000000000") : sx_PutString("I_PROD1", Code) : sx_PutDouble("I_QUANT", 2) : sx_PutDouble("I_UNIT", 2.5)
+                     sx_Commit() : sx_Close()
+                     Run(l, "xiExplode", Sub(f)
+                                             Dim x = DirectCast(f, PCFPRO_Explode_Implode), r = CType(x.UltraGrid1.DataSource, DataTable).Rows(0)
+                                             comps = Trim(r("Produto")) & " " & Trim(r("Nome")) & " " & r("Quant") & " " & x.sTotal.Text
+                                         End Sub)
+                     Run(l, "xiimplode", Sub(f) used = Trim(CType(DirectCast(f, PCFPRO_Explode_Implode).UltraGrid1.DataSource, DataTable).Rows(0)("Nome")), 2)
+                 End Sub)
+        Assert.Equal(Code & " Parafuso 2,000 5,00000", comps)
+        Assert.Equal("Kit", used)
     End Sub
 
     Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
