@@ -304,6 +304,32 @@ Public Class ProductsTests
         Assert.Equal("Kit", used)
     End Sub
 
+    ' "Actualiza Pesos": the weights file PESOS.DBF in the data folder (the test's own) is loaded; "Actualiza" writes the
+    ' copper and total weights into the product whose supplier reference starts with the file's code.
+    <Fact>
+    Public Sub Weights_file_updates_the_product()
+        Dim found = ""
+        Products(Sub(l)
+                     AddProduct(l)
+                     XUSE(Lasernet1.fPCFPRO, "RW") : sx_GoTop() : sx_PutString("P_REF", "R1234-X") : sx_Commit() : sx_Close()
+                     sx_CreateNew(Lasernet1.mPath1 & "PESOS.DBF", "PESOS", SDEFOX, 5)
+                     sx_CreateField("CODE", "C", 5, 0) : sx_CreateField("NOME", "C", 30, 0) : sx_CreateField("COBRE", "N", 12, 3)
+                     sx_CreateField("PESO", "N", 12, 3) : sx_CreateField("P_CODE", "C", 16, 0)
+                     sx_CreateExec() : sx_AppendBlank() : sx_PutString("CODE", "R1234") : sx_PutDouble("COBRE", 1.5) : sx_PutDouble("PESO", 2)
+                     sx_Commit() : sx_Close()
+                     Dialogs.Answer(Sub(f)
+                                        Dim p = DirectCast(f, PCFPRO_ActualizaPesos)
+                                        p.btnLoad.PerformClick() : p.btnActualiza.PerformClick()
+                                        found = Trim(p.Grid1.GetData(1, 2))
+                                        p.Dispose()
+                                    End Sub)
+                     l.xiActualizaPesos.PerformClick()
+                 End Sub)
+        Assert.Equal(Code, found)
+        Assert.Equal(1.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_WEIGHT")))
+        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_WEIGHT2")))
+    End Sub
+
     Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
