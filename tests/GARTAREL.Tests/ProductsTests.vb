@@ -330,6 +330,23 @@ Public Class ProductsTests
         Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_WEIGHT2")))
     End Sub
 
+    ' "Capacidades": two coil sizes with their capacities and minimum units, "Salva", Yes: the capacities are kept in
+    ' PCFCAP and the product's minimum stock becomes their sum (2 x 500 + 1 x 1000).
+    <Fact>
+    Public Sub Capacities_saved_set_the_minimum_stock()
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiCapacidades", Sub(f)
+                                                 Dim c = DirectCast(f, PCFPRO_Capacidades)
+                                                 c.sCap1.Text = "500" : c.sMin1.Text = "2" : c.sCap2.Text = "1000" : c.sMin2.Text = "1"
+                                                 Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                                 c.btnSave.PerformClick()
+                                             End Sub)
+                 End Sub)
+        Assert.Equal(500.0, Val(Field(Lasernet1.fPCFCAP, "PCFCAP1", Code, "C_CAP1")))
+        Assert.Equal(2000.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_STK_MIN")))
+    End Sub
+
     Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
