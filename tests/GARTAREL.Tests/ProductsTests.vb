@@ -347,8 +347,31 @@ Public Class ProductsTests
         Assert.Equal(2000.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_STK_MIN")))
     End Sub
 
+    ' "Stocks Fábrica" (PCFPRO_Leon): the generic references are built into PCFTAB ("X") from the products on first
+    ' use; choosing the generic lists its products with a supplier reference, choosing one shows it.
+    <Fact>
+    Public Sub Factory_stocks_screen_lists_generic_products()
+        Dim gens = "", name = ""
+        Products(Sub(l)
+                     AddProduct(l)
+                     XUSE(Lasernet1.fPCFPRO, "RW") : sx_GoTop() : sx_PutString("P_REF_GEN", "GEN1") : sx_PutString("P_REF", "R1234") : sx_Commit() : sx_Close()
+                     Dialogs.Answer(Sub(f)
+                                        Dim x = DirectCast(f, PCFPRO_Leon)
+                                        gens = String.Join(",", x.sGen.Items.Cast(Of Object)().Select(Function(i) Trim(i.ToString())))
+                                        x.sGen.SelectedIndex = 0 : Invoke(x.sGen, "OnSelectionChangeCommitted", EventArgs.Empty)
+                                        x.cbProd.SelectedIndex = 0 : Invoke(x.cbProd, "OnSelectionChangeCommitted", EventArgs.Empty)
+                                        name = x.sProdName.Text
+                                        x.btnGetData.PerformClick() : x.btnReturn.PerformClick()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Stocks Fábrica")
+                 End Sub)
+        Assert.Equal("GEN1", gens)
+        Assert.Equal("Parafuso", name)
+        Assert.Equal("GEN1", Trim(Field(Lasernet1.fPCFTAB, "PCFTAB1", "X", "T_CODE")))
+    End Sub
+
     Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
 
     ' Drags row r of an UltraGrid onto a control: the grid's row becomes active, then the target gets DragOver and DragDrop.
