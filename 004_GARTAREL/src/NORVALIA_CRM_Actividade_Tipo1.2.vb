@@ -113,6 +113,8 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
 
             xCliCode.Visible = False
             sLocal.Text = "00"
+            ' The type the caller's tool chose (global mActivType: Telefonema -> TEL ...); the form's own field shadows it.
+            sTypeAct.EditText = Lasernet1.mActivType
             xSetActivity()
             Label3.Visible = False
 

@@ -28,19 +28,39 @@ Public Class CustomersTests
         GetType(UltraToolbarsManager).GetMethod("ClickTool", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m, {m.Tools(key)})
     End Sub
 
-    ' Opens the customers list from the first list's toolbar and runs the job in it.
-    Private Sub Customers(job As Action(Of NORVALIA))
+    ' Opens the screen of a key of the first list's toolbar (Clientes, CRM, Agenda ...) and runs the job in it.
+    Private Shared Sub Open(Of T As Form)(key As String, job As Action(Of T))
         Dim err As Exception = Nothing
         Dialogs.Answer(Sub(f)
                            Try
-                               job(DirectCast(f, NORVALIA))
+                               job(DirectCast(f, T))
                            Catch ex As Exception
                                err = ex
                            End Try
                            If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
                        End Sub)
-        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Clientes")
+        If key = "Actividades" Then Lasernet1.xToolBar1Click(Nothing, key, Nothing, Nothing) Else Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, key)
         If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
+    End Sub
+
+    Private Sub Customers(job As Action(Of NORVALIA))
+        Open("Clientes", job)
+    End Sub
+
+    ' Queues the answer to the next modal dialog, a form T (its errors are noted in Dialogs.Seen).
+    Private Shared Sub Answer(Of T As Form)(a As Action(Of T))
+        Jobs.Answer(a)
+    End Sub
+
+    ' The customer and its local 00, as "Novo Cliente" writes them.
+    Private Shared Sub Customer()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana")
+        Jobs.AddRecord(Lasernet1.fPCFALT, "A_CLIENT", Code, "A_LOCAL", "00", "A_NAME", "Cliente de Teste", "A_LOC_NM", "LOCAL 00")
+    End Sub
+
+    Private Shared Sub DoubleClick(c As Control, row As Integer)
+        CallByName(c, "Row", CallType.Let, row)
+        Jobs.Raise(c, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
     ' "Novo Cliente" of the list's main menu writes the customer and its local 00.
@@ -153,6 +173,111 @@ Public Class CustomersTests
         Assert.NotEqual("", loaded)
         Assert.Equal("Alterada", now)
         Assert.Equal(If(loaded = "Primeira", "Segunda", "Primeira"), other)
+    End Sub
+
+    ' CRM (toolbar) -> Telefonema -> Tipo1 in mode "A" with type TEL -> Guardar; "Completo" and a double click on
+    ' the row set its state to C.
+    <Fact>
+    Public Sub CRM_phone_call_added_and_completed()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFTAB, "T_TABELA", "K", "T_CODE", "TEL", "T_DESCR", "Telefonema")
+        Dim rows = 0
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Actividade_Tipo1)(Sub(k)
+                                                                                                       k.sCliCode.Text = Code : k.sVend.EditText = "01" : k.sAssunto.Text = "Ligar"
+                                                                                                       k.sStart.Text = "09:00" : k.sEnd.Text = "10:00"
+                                                                                                       Dialogs.Press("OK")
+                                                                                                       k.btnSave.PerformClick()
+                                                                                                       If Not k.IsDisposed Then k.Dispose()
+                                                                                                   End Sub)
+                                                          Tool(l.Toolbar1, "Telefonema")
+                                                          rows = l.Grid1.Rows.Count - 1
+                                                          l.miCompleto.PerformClick()
+                                                          DoubleClick(l.Grid1, 1)
+                                                      End Sub)
+        Assert.True(rows = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({Code, "TEL", "Ligar", "C"}, Jobs.Records(Lasernet1.fPCFMKT, "K_CLIENT", "K_TYPE_ACT", "K_ASSUNTO", "K_STATUS").Single().Values.ToArray())
+    End Sub
+
+    ' CRM -> Campanhas -> Adiciona: Extrai picks the customers, Gera writes the campaign, its items and one activity
+    ' per customer; Visualiza and a double click show the campaign with its items; Lista prints the campaigns.
+    <Fact>
+    Public Sub Campaign_generated_viewed_and_listed()
+        Customer()
+        Dim items = 0, export = Lasernet1.mTempFolder & "RCAM.txt"
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+            Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
+                Answer(Of NORVALIA_CRM_Add_Campanha)(Sub(a)
+                    a.sCampName.Text = "Primavera" : a.sVend.EditText = "01" : a.sCompras.Text = "0"
+                    Dialogs.Press("OK")
+                    a.btnExtract.PerformClick()
+                    Dialogs.Press("Yes") : Dialogs.Press("OK")
+                    a.btnGera.PerformClick()
+                    a.btnReturn.PerformClick()
+                End Sub)
+                c.btnAdd.PerformClick()
+                Answer(Of NORVALIA_CRM_View_Campanha)(Sub(v)
+                    items = v.Grid1.Rows.Count - 1
+                    v.btnReturn.PerformClick()
+                End Sub)
+                c.btnView.PerformClick()
+                DoubleClick(c.Grid1, 1)
+                Answer(Of NORVALIA_CRM_Imprime_Campanhas)(Sub(p) p.btnPrint.PerformClick())
+                Answer(Of CRPrint)(Sub(f)
+                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                    rpt.Export()
+                    f.Close()
+                End Sub)
+                c.btnPrintLista.PerformClick()
+                c.btnReturn.PerformClick()
+            End Sub)
+            Tool(l.Toolbar1, "Campanhas")
+        End Sub)
+        Assert.True(items = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"CA-00001", "Primavera", "1"}, Jobs.Records(Lasernet1.fPCFCAM, "C_CAMPANHA", "C_CAMP_NM", "#C_ITEMS").Single().Values.ToArray())
+        Assert.Equal({"CA-00001", Code, "Ana"}, Jobs.Records(Lasernet1.fPCFCAI, "C_CAMPANHA", "C_CLIENT", "C_CONTACT").Single().Values.ToArray())
+        Assert.Equal({Code, "CA-00001", "ACT00001", "B"}, Jobs.Records(Lasernet1.fPCFMKT, "K_CLIENT", "K_CAMPANHA", "K_NUMBER", "K_STATUS").Single().Values.ToArray())
+        Assert.Contains("Primavera", File.ReadAllText(export))
+    End Sub
+
+    ' Agenda (toolbar): an appointment entered is kept in the operator's file by Guardar and shown on the next opening.
+    <Fact>
+    Public Sub Agenda_appointment_saved_and_shown_again()
+        Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a)
+                                                   a.C1Schedule1.DataStorage.Appointments.Add(New C1.C1Schedule.Appointment With {.Subject = "Visita", .Start = Today.AddHours(9), .End = Today.AddHours(10)})
+                                                   a.btnSave.PerformClick()
+                                               End Sub)
+        Dim seen = ""
+        Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a) seen = a.C1Schedule1.DataStorage.Appointments.Single().Subject)
+        Assert.Equal("Visita", seen)
+    End Sub
+
+    ' Actividades -> PCFR90 -> Actividade Rápida (PCFR55): a product dragged in as component, the new code and name
+    ' -> Guardar writes the structure (PCFEDP, E_TIPO X), its line (PCFEDI) and the new product at the component's price.
+    <Fact>
+    Public Sub Quick_activity_saved_with_its_product()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
+        Dim act = "ACT0000000000001"
+        Dim shown = 0
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+            Answer(Of PCFR55_Actividade_Rapida)(Sub(q)
+                q.sProduct.Text = "P0"
+                q.btnFam.PerformClick()
+                Jobs.Raise(q.NicePanel2, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                q.sQ1.Text = "2"
+                q.sProd.Text = act : q.sName.Text = "Montagem"
+                Dialogs.Press("OK") : Dialogs.Press("OK")
+                q.btnSaveActivity.PerformClick()
+                q.btnCancelModPrc.PerformClick()
+            End Sub)
+            l.miActRapida.PerformClick()
+            shown = l.Grid4.Rows.Count - 1
+        End Sub)
+        Assert.Equal({"X", act, "Montagem", "20"}, Jobs.Records(Lasernet1.fPCFEDP, "E_TIPO", "E_ESTRUCT", "E_NAME", "#E_TABELA").Single().Values.ToArray())
+        Assert.Equal({act, "P001", "2", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
+        Assert.Contains(Jobs.Records(Lasernet1.fPCFPRO, "P_PRODUCT", "#P_VEN1E", "#P_VEN2E"), Function(r) r.Values.SequenceEqual({act, "20", "12"}))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
