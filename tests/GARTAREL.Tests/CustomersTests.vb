@@ -54,8 +54,13 @@ Public Class CustomersTests
 
     ' The customer and its local 00, as "Novo Cliente" writes them.
     Private Shared Sub Customer()
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana", "C_VEND", "01")
         Jobs.AddRecord(Lasernet1.fPCFALT, "A_CLIENT", Code, "A_LOCAL", "00", "A_NAME", "Cliente de Teste", "A_LOC_NM", "LOCAL 00")
+    End Sub
+
+    ' Mono leaves a form disabled under a dialog that disposed itself; the start's dispatch timer enables it again.
+    Private Shared Sub Enabled(f As Form)
+        Assert.True(Jobs.Until(Function() f.Enabled))
     End Sub
 
     Private Shared Sub DoubleClick(c As Control, row As Integer)
@@ -216,12 +221,14 @@ Public Class CustomersTests
                     a.btnReturn.PerformClick()
                 End Sub)
                 c.btnAdd.PerformClick()
+                Enabled(c)
                 Answer(Of NORVALIA_CRM_View_Campanha)(Sub(v)
                     items = v.Grid1.Rows.Count - 1
                     v.btnReturn.PerformClick()
                 End Sub)
                 c.btnView.PerformClick()
                 DoubleClick(c.Grid1, 1)
+                Enabled(c)
                 Answer(Of NORVALIA_CRM_Imprime_Campanhas)(Sub(p) p.btnPrint.PerformClick())
                 Answer(Of CRPrint)(Sub(f)
                     Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
@@ -231,6 +238,7 @@ Public Class CustomersTests
                     f.Close()
                 End Sub)
                 c.btnPrintLista.PerformClick()
+                Enabled(c)
                 c.btnReturn.PerformClick()
             End Sub)
             Tool(l.Toolbar1, "Campanhas")
