@@ -135,6 +135,10 @@ Public Class PCFR55_Actividade_Rapida
         sC3.MaxLength = mProdlen
         sC4.MaxLength = mProdlen
         sC5.MaxLength = mProdlen
+        ' Quantities, prices and totals are numeric boxes (their ActiveX state made them so): blank reads as 0.
+        For Each zBox As AxPOWEREDITLib.AxPowerEdit In {sQ1, sQ2, sQ3, sQ4, sQ5, sP1, sP2, sP3, sP4, sP5, sU1, sU2, sU3, sU4, sU5, sVendaTot, sCustoTot}
+            zBox.NumberOfDecimalDigits = mDec
+        Next
         mLoading = False
 
     End Sub

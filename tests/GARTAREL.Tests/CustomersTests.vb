@@ -268,7 +268,6 @@ Public Class CustomersTests
     Public Sub Quick_activity_saved_with_its_product()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
         Dim act = "ACT0000000000001"
-        Dim shown = 0
         Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
             Answer(Of PCFR55_Actividade_Rapida)(Sub(q)
                 q.sProduct.Text = "P0"
@@ -281,9 +280,10 @@ Public Class CustomersTests
                 q.btnCancelModPrc.PerformClick()
             End Sub)
             l.miActRapida.PerformClick()
-            shown = l.Grid4.Rows.Count - 1
         End Sub)
-        Assert.Equal({"X", act, "Montagem", "20"}, Jobs.Records(Lasernet1.fPCFEDP, "E_TIPO", "E_ESTRUCT", "E_NAME", "#E_TABELA").Single().Values.ToArray())
+        Dim edp = Jobs.Records(Lasernet1.fPCFEDP, "E_TIPO", "E_ESTRUCT", "E_NAME", "#E_TABELA")
+        Assert.True(edp.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"X", act, "Montagem", "20"}, edp(0).Values.ToArray())
         Assert.Equal({act, "P001", "2", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
         Assert.Contains(Jobs.Records(Lasernet1.fPCFPRO, "P_PRODUCT", "#P_VEN1E", "#P_VEN2E"), Function(r) r.Values.SequenceEqual({act, "20", "12"}))
     End Sub
