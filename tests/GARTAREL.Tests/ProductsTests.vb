@@ -50,13 +50,13 @@ Public Class ProductsTests
     End Sub
 
     ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
-    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form))
+    Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form), Optional row As Integer = 1)
         Dialogs.Answer(Sub(f)
                            answer(f)
                            If Not f.IsDisposed Then f.Dispose()
                        End Sub)
         If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
-        Grid(l).Row = 1
+        Grid(l).Row = row
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grid(l), {EventArgs.Empty})
     End Sub
 
@@ -242,6 +242,143 @@ Public Class ProductsTests
         Assert.Equal(4.0, sx_GetDouble("I_QUANT"))
         Assert.Equal(2.5, sx_GetDouble("I_UNIT"))
         sx_Close()
+    End Sub
+
+    ' A structure (toolbar "Compostos", "Adiciona"): products of family ABC listed, the screw dragged into the components,
+    ' the kit onto the output; then "Aplica Transformação" on it for 2 kits: the screws go out of stock, the kits come in.
+    <Fact>
+    Public Sub Structure_created_and_applied_moves_stock()
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
+                     Dialogs.Answer(Sub(f)
+                                        Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
+                                                           nw.sNomeEstrutura.Text = "Kit de parafusos"
+                                                           nw.sProduct.Text = "ABC"
+                                                           Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
+                                                           Dialogs.Press("OK")
+                                                           nw.btnApply.PerformClick()
+                                                       End Sub)
+                                        fl.btnAdd.PerformClick()
+                                        Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
+                                        Dialogs.Answer(Sub(a)
+                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
+                                                           Dialogs.Press("OK")
+                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
+                                                       End Sub)
+                                        fl.btnCria.PerformClick() : fl.Grid1.Row = 1
+                                        Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Assert.Equal("Kit de parafusos", Trim(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_DESCR")))
+        Assert.Equal(-2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+        XUSE(Lasernet1.fPCFMOV, "SHARE")
+        Assert.Equal(2, sx_RecCount())
+        sx_GoTop()
+        Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
+        sx_Close()
+    End Sub
+
+    ' A kit made of two screws (the test's own record of PCFEDI): "Explosão" on the kit lists the screws and the kit's
+    ' value, "Implosão" on the screw lists the kit.
+    <Fact>
+    Public Sub Explode_and_implode_a_structure()
+        Dim comps = "", used = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000000", "Kit") : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fPCFEDI, "RW") : sx_AppendBlank()
+                     sx_PutString("I_ESTRUCT", "ABC0000000000000") : sx_PutString("I_PROD1", Code) : sx_PutDouble("I_QUANT", 2) : sx_PutDouble("I_UNIT", 2.5)
+                     sx_Commit() : sx_Close()
+                     Run(l, "xiExplode", Sub(f)
+                                             Dim x = DirectCast(f, PCFPRO_Explode_Implode), r = CType(x.UltraGrid1.DataSource, DataTable).Rows(0)
+                                             comps = Trim(r("Produto")) & " " & Trim(r("Nome")) & " " & r("Quant") & " " & x.sTotal.Text
+                                         End Sub)
+                     Run(l, "xiimplode", Sub(f) used = Trim(CType(DirectCast(f, PCFPRO_Explode_Implode).UltraGrid1.DataSource, DataTable).Rows(0)("Nome")), 2)
+                 End Sub)
+        Assert.Equal(Code & " Parafuso 2,000 5,00000", comps)
+        Assert.Equal("Kit", used)
+    End Sub
+
+    ' "Actualiza Pesos": the weights file PESOS.DBF in the data folder (the test's own) is loaded; "Actualiza" writes the
+    ' copper and total weights into the product whose supplier reference starts with the file's code.
+    <Fact>
+    Public Sub Weights_file_updates_the_product()
+        Dim found = ""
+        Products(Sub(l)
+                     AddProduct(l)
+                     XUSE(Lasernet1.fPCFPRO, "RW") : sx_GoTop() : sx_PutString("P_REF", "R1234-X") : sx_Commit() : sx_Close()
+                     sx_CreateNew(Lasernet1.mPath1 & "PESOS.DBF", "PESOS", SDEFOX, 5)
+                     sx_CreateField("CODE", "C", 5, 0) : sx_CreateField("NOME", "C", 30, 0) : sx_CreateField("COBRE", "N", 12, 3)
+                     sx_CreateField("PESO", "N", 12, 3) : sx_CreateField("P_CODE", "C", 16, 0)
+                     sx_CreateExec() : sx_AppendBlank() : sx_PutString("CODE", "R1234") : sx_PutDouble("COBRE", 1.5) : sx_PutDouble("PESO", 2)
+                     sx_Commit() : sx_Close()
+                     Dialogs.Answer(Sub(f)
+                                        Dim p = DirectCast(f, PCFPRO_ActualizaPesos)
+                                        p.btnLoad.PerformClick() : p.btnActualiza.PerformClick()
+                                        found = Trim(p.Grid1.GetData(1, 2))
+                                        p.Dispose()
+                                    End Sub)
+                     l.xiActualizaPesos.PerformClick()
+                 End Sub)
+        Assert.Equal(Code, found)
+        Assert.Equal(1.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_WEIGHT")))
+        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_WEIGHT2")))
+    End Sub
+
+    ' "Capacidades": two coil sizes with their capacities and minimum units, "Salva", Yes: the capacities are kept in
+    ' PCFCAP and the product's minimum stock becomes their sum (2 x 500 + 1 x 1000).
+    <Fact>
+    Public Sub Capacities_saved_set_the_minimum_stock()
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiCapacidades", Sub(f)
+                                                 Dim c = DirectCast(f, PCFPRO_Capacidades)
+                                                 c.sCap1.Text = "500" : c.sMin1.Text = "2" : c.sCap2.Text = "1000" : c.sMin2.Text = "1"
+                                                 Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                                 c.btnSave.PerformClick()
+                                             End Sub)
+                 End Sub)
+        Assert.Equal(500.0, Val(Field(Lasernet1.fPCFCAP, "PCFCAP1", Code, "C_CAP1")))
+        Assert.Equal(2000.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_STK_MIN")))
+    End Sub
+
+    ' "Stocks Fábrica" (PCFPRO_Leon): the generic references are built into PCFTAB ("X") from the products on first
+    ' use; choosing the generic lists its products with a supplier reference, choosing one shows it.
+    <Fact>
+    Public Sub Factory_stocks_screen_lists_generic_products()
+        Dim gens = "", name = ""
+        Products(Sub(l)
+                     AddProduct(l)
+                     XUSE(Lasernet1.fPCFPRO, "RW") : sx_GoTop() : sx_PutString("P_REF_GEN", "GEN1") : sx_PutString("P_REF", "R1234") : sx_Commit() : sx_Close()
+                     Dialogs.Answer(Sub(f)
+                                        Dim x = DirectCast(f, PCFPRO_Leon)
+                                        gens = String.Join(",", x.sGen.Items.Cast(Of Object)().Select(Function(i) Trim(i.ToString())))
+                                        x.sGen.SelectedIndex = 0 : Invoke(x.sGen, "OnSelectionChangeCommitted", EventArgs.Empty)
+                                        x.cbProd.SelectedIndex = 0 : Invoke(x.cbProd, "OnSelectionChangeCommitted", EventArgs.Empty)
+                                        name = x.sProdName.Text
+                                        x.btnGetData.PerformClick() : x.btnReturn.PerformClick()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Stocks Fábrica")
+                 End Sub)
+        Assert.Equal("GEN1", gens)
+        Assert.Equal("Parafuso", name)
+        Assert.Equal("GEN1", Trim(Field(Lasernet1.fPCFTAB, "PCFTAB1", "X", "T_CODE")))
+    End Sub
+
+    Private Shared Sub Invoke(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    ' Drags row r of an UltraGrid onto a control: the grid's row becomes active, then the target gets DragOver and DragDrop.
+    Private Shared Sub Drop(g As Infragistics.Win.UltraWinGrid.UltraGrid, r As Integer, target As Control)
+        g.ActiveRow = g.Rows(r)
+        Dim e As New DragEventArgs(New DataObject(), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        Invoke(target, "OnDragOver", e) : Invoke(target, "OnDragDrop", e)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
