@@ -304,6 +304,60 @@ Public Class ReportsTests
         Assert.Equal({Today.Year - 2 & "=0", Today.Year - 1 & "=0", Today.Year & "=100,1"}, pts)
     End Sub
 
+    ' Imprime -> Revisão de Faturação -> PCFMAP_156 (this month, price P4, layout `mapa`) -> Extrai -> Excel, saved where
+    ' the file dialog is told (and the new file's creation confirmed); returns the saved sheet's cells, a row a line.
+    Private Function Review(mapa As Integer) As String()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim xls = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "Revisao.xls")
+        Jobs.Answer(Of PCFMAP_156_RevisãoFaturação)(Sub(f)
+                                                        f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1)
+                                                        f.sTipoMapa.CheckedIndex = mapa
+                                                        Jobs.Click(f.btnExtract)
+                                                        Dialogs.Answer(Sub(d)
+                                                                           Dialogs.Find(Of ComboBox)(d, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = xls
+                                                                           Dialogs.Find(Of Button)(d, Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                                                       End Sub)
+                                                        Dialogs.Press("OK")
+                                                        ' the saved book is then opened with the desktop's program for .xls, which this machine lacks
+                                                        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Jobs.Click(f.btnExport))
+                                                        f.Close()
+                                                    End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, "miPrtRevisaoFaturacao")
+        Assert.True(File.Exists(xls), String.Join(vbLf, Dialogs.Seen))
+        Dim rows As New List(Of String)
+        Using fs = File.OpenRead(xls)
+            Dim sh = NPOI.SS.UserModel.WorkbookFactory.Create(fs).GetSheetAt(0)
+            For r = 0 To sh.LastRowNum
+                rows.Add(If(sh.GetRow(r) Is Nothing, "", String.Join(";", sh.GetRow(r).Cells.Select(Function(c) Trim(c.ToString())))))
+            Next
+        End Using
+        Return rows.ToArray()
+    End Function
+
+    ' The Spain layout: a row a closed invoice line (product, supplier ref, client, quantity, net), then the group's
+    ' subtotal of the invoiced column.
+    <Fact>
+    Public Sub Invoicing_review_to_Excel_Spain()
+        Dim rows = Review(1)
+        Assert.Contains(";Preço NRP;Min Grande Dist;NRP versus GD;", rows(0))
+        Assert.StartsWith("D;01001;DESCRICAO;REF1;;F;C001;CLIENTE UM;0,00;00000001;", rows(1))
+        Assert.Contains(";2,00;0,04;100,00;", rows(1))
+        Assert.StartsWith("D;02001;DESCRICAO;REF2;;F;C002;CLIENTE DOIS;0,00;00000003;", rows(2))
+        Assert.Contains(";5,00;0,03;50,00;", rows(2))
+        Assert.Contains("Sub Total Grupo D;SUM(U2:U3)", rows(3))
+    End Sub
+
+    ' The Portugal layout: the same lines weighed against the average cost (PMC) instead of the distributors' minimum.
+    <Fact>
+    Public Sub Invoicing_review_to_Excel_Portugal()
+        Dim rows = Review(0)
+        Assert.Contains(";Preço NRP;PMC;NRP versus PMC;", rows(0))
+        Assert.StartsWith("D;01001;DESCRICAO;REF1;;F;C001;CLIENTE UM;0,00;00000001;", rows(1))
+        Assert.StartsWith("D;02001;DESCRICAO;REF2;;F;C002;CLIENTE DOIS;0,00;00000003;", rows(2))
+        Assert.Contains(";5,00;0,03;50,00;", rows(2))
+        Assert.Contains("Sub Total Grupo D;SUM(U2:U3)", rows(3))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
