@@ -34,7 +34,7 @@ Public Class ReportsTests
     End Sub
 
     ' This month's sales: clients C001/C002, seller V1, families 01/02 (a product code's first two characters), products
-    ' 01001/02001 (group D01.05, supplier refs REF1/REF2); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
+    ' 01001/02001 (group D01.05, supplier refs REF1/REF2, prices 60/12, 10 in stock (warehouse A), minimum 20); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
     ' the annulled invoice 4 (documents in PCFFCT, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
     Private Sub Sales()
         Dim d = Format(Today, "yyyy/MM/dd")
@@ -43,8 +43,9 @@ Public Class ReportsTests
         Jobs.AddRecord(Lasernet1.fPCFVEN, "A_CODE", "V1", "A_NAME", "VENDEDOR UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "01", "F_NAME", "FAMILIA UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "02", "F_NAME", "FAMILIA DOIS")
-        For Each p In {({"01001", "REF1", 2.0}), ({"02001", "REF2", 0.5})}
-            Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", p(0), "P_NAME", "PRODUTO " & CStr(p(0)), "P_REF", p(1), "P_GRUPO", "D01.05", "P_WEIGHT", p(2), "P_CABO", "S")
+        For Each p In {({"01001", "REF1", 2.0, 60.0}), ({"02001", "REF2", 0.5, 12.0})}
+            Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", p(0), "P_NAME", "PRODUTO " & CStr(p(0)), "P_REF", p(1), "P_GRUPO", "D01.05", "P_WEIGHT", p(2), "P_CABO", "S",
+                           "P_VEN1E", p(3), "P_EPMC", 5.0, "P_STK_INI", 10.0, "P_INIT_A", 10.0, "P_STK_MIN", 20.0, "P_ECOVALOR", 0.1)
         Next
         For Each r In {({"F", "00000001", "C", "C001", 100.0, 23.0}), ({"C", "00000002", "C", "C001", 20.0, 4.6}), ({"F", "00000003", "C", "C002", 50.0, 11.5}), ({"F", "00000004", "D", "C002", 999.0, 0.0})}
             Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", r(0), "F_NUMBER", r(1), "F_STATUS", r(2), "F_CLIENT", r(3), "F_NAME", "CLIENTE " & CStr(r(3)),
@@ -356,6 +357,90 @@ Public Class ReportsTests
         Assert.StartsWith("D;02001;DESCRICAO;REF2;;F;C002;CLIENTE DOIS;0,00;00000003;", rows(2))
         Assert.Contains(";5,00;0,03;50,00;", rows(2))
         Assert.Contains("Sub Total Grupo D;SUM(U2:U3)", rows(3))
+    End Sub
+
+    ' Toolbar Prod opens PCFPRO_Lista; `open` there opens report screen T, `press` sets its choices and presses Imprime;
+    ' the notices are answered in order and the report CRPrint opens is exported; returns the export's text.
+    Private Function ProPrint(Of T As Form)(open As Action(Of PCFPRO_Lista), press As Action(Of T), ParamArray notices() As String) As String
+        Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "R" & GetType(T).Name & ".txt")
+        Jobs.Answer(Of PCFPRO_Lista)(Sub(l)
+                                         Jobs.Answer(Of T)(Sub(f)
+                                                               press(f)
+                                                               If f.Visible Then Dialogs.Seen.Add("no report") : f.Close()
+                                                           End Sub)
+                                         For Each n In notices
+                                             Dialogs.Press(n)
+                                         Next
+                                         Jobs.Answer(Of CRPrint)(Sub(f)
+                                                                     Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                                     rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                                                     rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                                                     rpt.Export()
+                                                                     f.Close()
+                                                                 End Sub)
+                                         open(l)
+                                         If Not l.IsDisposed Then l.DialogResult = DialogResult.Cancel
+                                     End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Return File.ReadAllText(export)
+    End Function
+
+    ' Prod -> Lista de Preços -> PCFMAP_PRO_Imprime_Preços (products in stock): each product's prices under its family.
+    <Fact>
+    Public Sub Price_list()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Preços)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Preços"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"01001", "01 - FAMILIA UM", "60", "02001", "02 - FAMILIA DOIS", "12"}, Temp("T0000PR1", "PRODUTO", "FAM", "#PRC1"))
+        Assert.Contains("[T0000PR1] 2 linhas", text)
+    End Sub
+
+    ' Prod -> Lista de Stocks -> PCFMAP_PRO_Imprime_Stocks: each product's stock with its price and average cost.
+    <Fact>
+    Public Sub Stock_list()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Stocks)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"01001", "10", "60", "5", "02001", "10", "12", "5"}, Temp("T0000PR2", "PRODUTO", "#STOCK", "#PVP", "#PMC"))
+        Assert.Contains("[T0000PR2] 2 linhas", text)
+    End Sub
+
+    ' Prod -> Lista de Stocks Mínimos -> PCFMAP_PRO_Minimos: the products whose stock is under their minimum.
+    <Fact>
+    Public Sub Minimum_stocks()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ProPrint(Of PCFMAP_PRO_Minimos)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks Minímos"), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01001", "10", "20", "02001", "10", "20"}, Temp("T0000PR3", "PRODUTO", "#STOCK", "#MINIMO"))
+        Assert.Contains("[T0000PR3] 2 linhas", text)
+    End Sub
+
+    ' Prod -> Lista de Stocks por Armazém -> PCFMAP_PRO_Stocks_Armazem (warehouses A to E): each product's total and
+    ' per-warehouse stock.
+    <Fact>
+    Public Sub Stocks_by_warehouse()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ProPrint(Of PCFMAP_PRO_Stocks_Armazem)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"01001", "10", "A", "10", "B", "0", "02001", "10", "A", "10", "B", "0"}, Temp("T0000PR7", "PRODUTO", "#STOCK_TOT", "ARM1", "#STOCK1", "ARM2", "#STOCK2"))
+        Assert.Contains("[T0000PR7] 2 linhas", text)
+    End Sub
+
+    ' Prod -> Lista de Ecovalores -> PCFMAP_PRO_Ecovalores: the products with their eco-value and prices.
+    <Fact>
+    Public Sub Product_eco_values()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ProPrint(Of PCFMAP_PRO_Ecovalores)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Ecovalores"), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"01001", "0,1", "60", "02001", "0,1", "12"}, Temp("T0000PR5", "PRODUTO", "#ECOVALOR", "#VENDA1"))
+        Assert.Contains("[T0000PR5] 2 linhas", text)
+    End Sub
+
+    ' Prod -> Imprimir -> Rotação de Stocks -> PCFMAP_PRO_Rotacao (1 Jan to today): the products in stock that had no
+    ' stock-moving sale in the period (01001 had one), valued at their average cost.
+    <Fact>
+    Public Sub Stock_rotation()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "01001", "A_QUANT", 1.0, "A_STOCK_TP", "S", "A_DATE", Format(Today, "yyyy/MM/dd"))
+        Dim text = ProPrint(Of PCFMAP_PRO_Rotacao)(Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"02001", "10", "50"}, Temp("T0000ROT", "PRODUTO", "#STOCKINI", "#VALOR"))
+        Assert.Contains("[T0000ROT] 1 linhas", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
