@@ -251,6 +251,19 @@ Public Class ReportsTests
         Assert.Equal({"C002=270", "C001=80"}, pts.Take(2).ToArray())
     End Sub
 
+    ' Imprime -> Controlo de Cortes -> PCFMAP_193 (from 1 Jan, lines without a cut number): the cable lines of delivery
+    ' notes with no cut number and no cut; the correction offered after the report is declined.
+    <Fact>
+    Public Sub Cuts_control()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "G", "A_NUMBER", "00000006", "A_LINHA", "001", "A_STATUS", "B", "A_CLIENT", "C001", "A_PRODUCT", "01001",
+                       "A_QUANT", 30.0, "A_CABO", "S", "A_STOCK_TP", "S", "A_DESC_2", "BOB 000123", "A_DATE", Format(Today, "yyyy/MM/dd"))
+        Dim text = Print(Of PCFMAP_193_Controlo_de_Cortes)("miPrtCortes", Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"00000006", "01001", "30", "Sem Numero", "Nao Existe"}, Temp("T0000193", "NUMERO", "PRODUTO", "#QUANT", "PCFMOV", "PCFCOR"))
+        Assert.Contains("[T0000193] 1 linhas", text)
+        Assert.Contains("L2000 | Quer corrigir as situações listadas?", Dialogs.Seen)
+    End Sub
+
     ' Opens a chart from PCF180_Lista (`open`), presses its Calcula (`calc`) and returns the points of series `series`
     ' of its Chart1 as "label=value".
     Private Function Points(Of T As Form)(open As Action(Of PCF180_Lista), calc As Action(Of T), chart As Func(Of T, Dundas.Charting.WinControl.Chart), series As String) As String()
