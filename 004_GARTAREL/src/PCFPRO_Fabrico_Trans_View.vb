@@ -268,7 +268,7 @@ Public Class PCFPRO_Fabrico_Trans_View
                     sx_Go(mMovRec)
                     sx_GetString("A_NUMBER")
                     mNumber = sx_GetString("A_NUMBER")
-                    mType = sx_GetString("A_DOC_TP")
+                    mType = sx_GetString("A_TYPE") ' the stock movement type ("0" in, "3" out) that the transformation wrote
 
                     Dim mProduct = Trim(sx_GetString("A_PRODUCT"))
                     Dim mLocation = sx_GetString("A_LOC")
@@ -289,6 +289,7 @@ Public Class PCFPRO_Fabrico_Trans_View
                     ' Stock is adjusted with the product, type, quantity, location and date read
                     ' before sx_Delete, so those reads must stay ahead of the delete.
                     xUpdatePro("Del", mProduct, mType, mQuant, mLocation, mDate, 0, "")
+                    sx_Select(mMov) ' xUpdatePro closes the product table it opened
                     sx_Close()
 
                     ' Reloading drops the deleted line and refreshes the record numbers in the

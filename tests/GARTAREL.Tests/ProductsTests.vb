@@ -248,32 +248,7 @@ Public Class ProductsTests
     ' the kit onto the output; then "Aplica Transformação" on it for 2 kits: the screws go out of stock, the kits come in.
     <Fact>
     Public Sub Structure_created_and_applied_moves_stock()
-        Products(Sub(l)
-                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
-                     Dialogs.Answer(Sub(f)
-                                        Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
-                                        Dialogs.Answer(Sub(n)
-                                                           Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
-                                                           nw.sNomeEstrutura.Text = "Kit de parafusos"
-                                                           nw.sProduct.Text = "ABC"
-                                                           Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-                                                           Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
-                                                           Dialogs.Press("OK")
-                                                           nw.btnApply.PerformClick()
-                                                       End Sub)
-                                        fl.btnAdd.PerformClick()
-                                        Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
-                                        Dialogs.Answer(Sub(a)
-                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
-                                                           Dialogs.Press("OK")
-                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
-                                                       End Sub)
-                                        fl.btnCria.PerformClick() : fl.Grid1.Row = 1
-                                        Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
-                                        f.Dispose()
-                                    End Sub)
-                     Tool(l.Toolbar1, "Compostos")
-                 End Sub)
+        Products(Sub(l) Kits(l))
         Assert.Equal("Kit de parafusos", Trim(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_DESCR")))
         Assert.Equal(-2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
         Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
@@ -282,6 +257,57 @@ Public Class ProductsTests
         sx_GoTop()
         Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
         sx_Close()
+    End Sub
+
+    ' The transformation viewed ("Visualiza" on it), its first line (the kits made) deleted (Elimina uma Linha, Yes):
+    ' the kits leave the stock again.
+    <Fact>
+    Public Sub Transformation_line_deleted_returns_the_stock()
+        Dim lines = 0
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim v = DirectCast(f, PCFPRO_Fabrico_Trans_View)
+                                                       v.miDelete.PerformClick() : v.Grid1.Row = 1
+                                                       Dialogs.Press("Yes")
+                                                       Invoke(v.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                                       lines = v.Grid1.Rows.Count - 1
+                                                       v.btnReturn.PerformClick()
+                                                   End Sub)
+                                    fl.btnView.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(1, lines)
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+    End Sub
+
+    ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
+    Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
+        AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
+        Dialogs.Answer(Sub(f)
+                           Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
+                           Dialogs.Answer(Sub(n)
+                                              Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
+                                              nw.sNomeEstrutura.Text = "Kit de parafusos"
+                                              nw.sProduct.Text = "ABC"
+                                              Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                              Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
+                                              Dialogs.Press("OK")
+                                              nw.btnApply.PerformClick()
+                                          End Sub)
+                           fl.btnAdd.PerformClick()
+                           Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
+                           Dialogs.Answer(Sub(a)
+                                              DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
+                                              Dialogs.Press("OK")
+                                              DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
+                                          End Sub)
+                           fl.btnCria.PerformClick() : fl.Grid1.Row = 1
+                           Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                           Assert.True(SalesStart.Until(Function() fl.Enabled))
+                           more?.Invoke(fl)
+                           f.Dispose()
+                       End Sub)
+        Tool(l.Toolbar1, "Compostos")
     End Sub
 
     ' A kit made of two screws (the test's own record of PCFEDI): "Explosão" on the kit lists the screws and the kit's
