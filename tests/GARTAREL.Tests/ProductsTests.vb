@@ -280,6 +280,25 @@ Public Class ProductsTests
         Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
     End Sub
 
+    ' The structure modified ("Modifica" on it): the screw's quantity edited to 3 in the lines, "Salva": the structure's
+    ' lines are rewritten with it.
+    <Fact>
+    Public Sub Structure_modified_keeps_the_new_quantity()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim m = DirectCast(f, PCFPRO_Fabrico_Modify)
+                                                       m.Grid1.SetData(1, 3, "3")
+                                                       m.Grid1.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m.Grid1, {New DataGridViewCellEventArgs(3, 0)})
+                                                       Dialogs.Press("OK")
+                                                       m.btnApply.PerformClick()
+                                                   End Sub)
+                                    fl.ModificaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(3.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001I", "I_QUANT")))
+        Assert.Equal(1.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001O", "I_QUANT")))
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
