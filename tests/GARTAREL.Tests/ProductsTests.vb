@@ -299,6 +299,27 @@ Public Class ProductsTests
         Assert.Equal(1.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001O", "I_QUANT")))
     End Sub
 
+    ' The structures' list printed ("Imprime" in the structures' menu, Imprime): the report's rows are the kit's lines.
+    <Fact>
+    Public Sub Structures_list_printed()
+        Dim export = Lasernet1.mTempFolder & "TRS.txt", text = ""
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f) DirectCast(f, PCFPRO_Fabrico_Print).btnPrint.PerformClick())
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                       rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                                       rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                                       rpt.Export()
+                                                       text = File.ReadAllText(export)
+                                                       f.Close()
+                                                   End Sub)
+                                    fl.ImprimeToolStripMenuItem.PerformClick()
+                                End Sub))
+        Assert.Contains("Consumo", text)
+        Assert.Contains(Code, text)
+        Assert.Contains("Produz", text)
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
