@@ -565,11 +565,11 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
         ' Grava todos os items
         '***************************************
         For i = 1 To Grid1.Rows.Count - 1
-            mType = Grid1.GetData(i, 1)
-            w_product = Grid1.GetData(i, 2)
-            w_pname = Grid1.GetData(i, 3)
-            w_quant = CDbl(Grid1.GetData(i, 4))
-            w_unit = CDbl(Grid1.GetData(i, 5))
+            mType = Grid1.GetData(i, 0) ' Show_Data leaves column 0 blank: every line is consumed ("3")
+            w_product = Grid1.GetData(i, 1)
+            w_pname = Grid1.GetData(i, 2)
+            w_quant = CDbl(Grid1.GetData(i, 3))
+            w_unit = CDbl(Grid1.GetData(i, 4))
             sx_AppendBlank()
             sx_Rlock(sx_RecNo())
             ' Rows whose first cell trims to "Produz" get A_TYPE "0", and all other rows get "3".
@@ -605,7 +605,8 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
             sx_PutString("A_UTIME", Now.ToShortTimeString)
             sx_PutString("A_UPROG", "W/TRF")
 
-            xUpdatePro("Add", w_product, "2", w_quant, w_lote, w_docdate, 0, "")
+            xUpdatePro("Add", w_product, "3", w_quant, w_lote, w_docdate, 0, "")
+            sx_Select(mMov) ' xUpdatePro closes the product table it opened
             sx_Commit()
         Next i
         sx_Commit()

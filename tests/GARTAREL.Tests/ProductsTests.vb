@@ -320,6 +320,32 @@ Public Class ProductsTests
         Assert.Contains("Produz", text)
     End Sub
 
+    ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
+    ' transformation is kept and the screw goes out of stock.
+    <Fact>
+    Public Sub Transformation_by_hand_consumes_the_lines()
+        Products(Sub(l)
+                     AddProduct(l)
+                     Dialogs.Answer(Sub(f)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim t = DirectCast(n, PCFPRO_Fabrico_Trans_New)
+                                                           t.sNomeTransf.Text = "Acerto" : t.sProduct.Text = "ABC"
+                                                           Invoke(t.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(t.Grid2, 0, t.Grid1)
+                                                           Dialogs.Press("OK")
+                                                           t.btnApply.PerformClick()
+                                                       End Sub)
+                                        DirectCast(f, PCFPRO_Fabrico_Lista).AdicionaToolStripMenuItem1.PerformClick()
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Dim num = Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER")
+        Assert.Equal("Acerto", Trim(Field(Lasernet1.fPCFTRA, "PCFTRA1", num, "T_DESCR")))
+        Assert.Equal("3", Field(Lasernet1.fPCFMOV, "PCFMOVD", num, "A_TYPE"))
+        Assert.Equal(-1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
