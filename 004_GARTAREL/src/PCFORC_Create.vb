@@ -174,7 +174,7 @@ Public Class PCFORC_Create
         Dim n
 
 
-        Apollo.ApolloAPI.sx_Go(n)
+        sx_SetOrder(sx_TagArea("PCFORC1")) : sx_Seek(mOrcam) ' the quote chosen in PCF132
 
         pCliCode = sx_GetString("K_CLIENT")   ' Client Code
         pCliName = sx_GetString("K_NAME")     ' Client Name

@@ -346,6 +346,39 @@ Public Class ProductsTests
         Assert.Equal(-1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
     End Sub
 
+    ' A client order from a quote (Encomendas Cli, "Adiciona a partir de Orçamento", the quote, Salva): PCFORC_Create
+    ' reserves the next order number and shows the quote; Desiste gives the number back.
+    <Fact>
+    Public Sub Order_from_quote_reserves_and_gives_back_its_number()
+        Dim shown = "", reserved = ""
+        Dim encNum = Function() As String
+                         XUSE(Lasernet1.fPCFCNF, "SHARE") : sx_GoTop()
+                         Dim v = Trim(sx_GetString("R_ENCNUM"))
+                         sx_Close()
+                         Return v
+                     End Function
+        XUSE(Lasernet1.fPCFORC, "RW") : sx_AppendBlank() : sx_PutString("K_ORCAM", "ORC00007") : sx_PutString("K_CLIENT", "C0000001")
+        sx_PutString("K_NAME", "Cliente Um") : sx_PutString("K_STATUS", "A") : sx_Commit() : sx_Close()
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
+        Assert.True(SalesStart.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible))
+        Dialogs.Answer(Sub(f)
+                           Dim c = DirectCast(f, PCF132_Copia_Orçamento)
+                           Dialogs.Answer(Sub(o)
+                                              Dim oc = DirectCast(o, PCFORC_Create)
+                                              shown = oc.sEncNum.Text & " " & Trim(oc.sOrcam.Text) & " " & oc.sCliNm.Text
+                                              reserved = encNum()
+                                              oc.btnCancel.PerformClick()
+                                          End Sub)
+                           c.Grid2.ActiveRow = c.Grid2.Rows(0)
+                           c.btnSave.PerformClick()
+                           f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        CType(Lasernet1.FL80, PCFL80_Lista).miAdddeOrc.PerformClick()
+        Assert.Equal("ENC00001 ORC00007 Cliente Um (C0000001)", shown)
+        Assert.Equal("ENC00001", reserved)
+        Assert.Equal("ENC00000", encNum())
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
