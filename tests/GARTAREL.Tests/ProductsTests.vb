@@ -379,6 +379,28 @@ Public Class ProductsTests
         Assert.Equal("ENC00000", encNum())
     End Sub
 
+    ' PCFACT_New (a new CRM activity; no screen of the program opens it, so the test does): client chosen and Enter,
+    ' type and technician, "Salva": the activity is written under the next activity number.
+    <Fact>
+    Public Sub New_activity_is_saved_under_the_next_number()
+        XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+        XUSE(Lasernet1.fPCFTAB, "RW") : sx_AppendBlank() : sx_PutString("T_TABELA", "K") : sx_PutString("T_CODE", "VIS") : sx_Commit() : sx_Close()
+        Dim num = ""
+        Using a As New PCFACT_New
+            Dialogs.Answer(Sub(f)
+                               a.sCliCode.SelectedIndex = 0
+                               Invoke(a.sCliCode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                               a.sTypeAct.SelectedIndex = 0 : a.sVend.Text = "V1" : a.sDescr.Text = "Visita"
+                               num = a.lNumber.Text
+                               a.btnSave.PerformClick() : a.btnCancel.PerformClick()
+                           End Sub)
+            a.ShowDialog()
+        End Using
+        Assert.Equal("ACT00001", num)
+        Assert.Equal("Cliente Um", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_NAME")))
+        Assert.Equal("VIS", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_TYPE_ACT")))
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
