@@ -401,6 +401,30 @@ Public Class ProductsTests
         Assert.Equal("VIS", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_TYPE_ACT")))
     End Sub
 
+    ' "Bobines" on the product: its coil (500 in, 120 cut for a client; the test's own records of PCFBOB/PCFCOR) is listed
+    ' with what is left; choosing it lists its cuts with the client's name.
+    <Fact>
+    Public Sub Coils_of_the_product_and_their_cuts()
+        Dim coil = "", cuts = ""
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFBOB, "RW") : sx_AppendBlank() : sx_PutString("B_PRODUCT", Code) : sx_PutString("B_BOBINE", "BOB001")
+                     sx_PutDouble("B_QTY_INI", 500) : sx_PutDouble("B_CORTES", 120) : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFCOR, "RW") : sx_AppendBlank() : sx_PutString("C_PRODUCT", Code) : sx_PutString("C_BOBINE", "BOB001")
+                     sx_PutString("C_TYPE", "-") : sx_PutString("C_CLIENT", "C0000001") : sx_PutDouble("C_QUANT", 120) : sx_Commit() : sx_Close()
+                     Run(l, "Bobines", Sub(f)
+                                           Dim b = DirectCast(f, PCFPRO_Bobines), r = CType(b.UltraGrid1.DataSource, DataTable).Rows(0)
+                                           coil = Trim(r("Matricula")) & " " & r("Actual")
+                                           b.UltraGrid1.ActiveRow = b.UltraGrid1.Rows(0)
+                                           Dim c = CType(b.UltraGrid2.DataSource, DataTable).Rows(0)
+                                           cuts = Trim(c("Nome")) & " " & c("Cortes") & " " & c("Actual")
+                                       End Sub)
+                 End Sub)
+        Assert.Equal("BOB001 380", coil)
+        Assert.Equal("Cliente Um 120 380", cuts)
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
