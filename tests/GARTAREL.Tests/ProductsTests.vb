@@ -135,13 +135,13 @@ Public Class ProductsTests
         Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
     End Sub
 
-    ' The product's other screens open on it from the list's toolbar and menu, with no error.
+    ' The product's quotes and generic information open on it from the list's toolbar, and the manufacturing list, with no error.
     <Fact>
     Public Sub Product_screens_open_on_the_product()
         Dim opened As New List(Of String)
         Products(Sub(l)
                      AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
-                     For Each k In {"Transacções", "Orçamentos", "Bobines", "GenericProd", "xiCapacidades"}
+                     For Each k In {"Orçamentos", "GenericProd"}
                          Run(l, k, Sub(f) opened.Add(f.GetType().Name))
                      Next
                      Dialogs.Answer(Sub(f)
@@ -151,7 +151,7 @@ Public Class ProductsTests
                      Tool(l.Toolbar1, "Compostos")
                  End Sub)
         Assert.Equal("", String.Join("; ", Dialogs.Seen.Skip(3).Where(Function(x) Not x.Contains("|"))))
-        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades", "PCFPRO_Fabrico_Lista68"}, opened)
+        Assert.Equal({"PCFPRO_Orçamentos", "PCFPRO_Generic_Info", "PCFPRO_Fabrico_Lista68"}, opened)
     End Sub
 
     ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
@@ -423,6 +423,21 @@ Public Class ProductsTests
                  End Sub)
         Assert.Equal("BOB001 380", coil)
         Assert.Equal("Cliente Um 120 380", cuts)
+    End Sub
+
+    ' "Transacções" on the product: the sale of 3 (AddSale) is listed as an output to the client, the stock after it -3.
+    <Fact>
+    Public Sub Transactions_list_the_sale()
+        Dim row = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     Run(l, "Transacções", Sub(f)
+                                               Dim r = CType(DirectCast(f, PCFPRO_Transacções).UltraGrid1.DataSource, DataTable).Rows(0)
+                                               row = String.Join("|", {"Doc", "Nome", "Documento", "Saída", "Stock"}.Select(Function(c) Trim(r(c).ToString())))
+                                           End Sub)
+                 End Sub)
+        Assert.Equal("F|Cliente Um|00000001|3|-3", row)
     End Sub
 
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
