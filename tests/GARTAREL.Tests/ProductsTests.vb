@@ -216,9 +216,8 @@ Public Class ProductsTests
     End Sub
 
     ' A client (the test's own record of NORVALIA) asks a quick quotation (toolbar "Orç Rápido", modeless): client code
-    ' and Enter, family and Enter, double click on the product, quantity, "Guardar Item", "Salva", Yes, confirm.
-    <Fact>
-    Public Sub Quick_quotation_writes_the_quote()
+    ' and Enter, family and Enter, double click on the product, quantity 4, "Guardar Item".
+    Private Function QuoteItem() As PCFPRO_SpeedQuote
         Products(AddressOf AddProduct)
         XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
         Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Orç Rápido")
@@ -226,12 +225,19 @@ Public Class ProductsTests
         Dim enter = New KeyPressEventArgs(ChrW(13))
         q.sCusto.Text = "0" : q.sPrazoEnt.Text = "0" ' a numeric PowerEdit reads 0 when blank; the edit stand-in starts it empty
         q.sOrcCliCode.Value = "C0000001"
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sOrcCliCode, {enter})
+        Invoke(q.sOrcCliCode, "OnKeyPress", enter)
         q.sGen.Text = "ABC"
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sGen, {enter})
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.GridProds, {EventArgs.Empty})
+        Invoke(q.sGen, "OnKeyPress", enter)
+        Invoke(q.GridProds, "OnDoubleClick", EventArgs.Empty)
         q.sQuant.Text = "4"
         q.btnSaveItem.PerformClick()
+        Return q
+    End Function
+
+    ' The quick quotation saved ("Salva", Yes, confirm) writes the client's quote and its line.
+    <Fact>
+    Public Sub Quick_quotation_writes_the_quote()
+        Dim q = QuoteItem()
         Dialogs.Press("Yes")
         q.btnSave.PerformClick()
         q.btnConfirm.PerformClick()
@@ -242,6 +248,36 @@ Public Class ProductsTests
         Assert.Equal(4.0, sx_GetDouble("I_QUANT"))
         Assert.Equal(2.5, sx_GetDouble("I_UNIT"))
         sx_Close()
+    End Sub
+
+    ' The quick quotation kept as a temporary quote ("Guarda Orçamento Temporário", Yes, the name OT_OBRA1): its file is
+    ' written in the temp folder and offered by "Carrega".
+    <Fact>
+    Public Sub Quick_quotation_kept_as_temporary_quote()
+        Dim q = QuoteItem()
+        Dialogs.Press("Yes") : Dialogs.Press("OK", "ot_obra1")
+        q.miSaveTemp.PerformClick()
+        Assert.True(File.Exists(Lasernet1.mTempFolder & "OT_OBRA1.DBF"), String.Join("; ", Dialogs.Seen))
+        sx_Use(Lasernet1.mTempFolder & "OT_OBRA1", "OTX", OPEN_READONLY, SDEFOX)
+        Assert.Equal(Code, sx_GetString("PRODUTO"))
+        sx_Close()
+    End Sub
+
+    ' The quick quotation printed ("Imprime"): the report's rows are the quote's lines.
+    <Fact>
+    Public Sub Quick_quotation_printed()
+        Dim q = QuoteItem(), export = Lasernet1.mTempFolder & "RAP.txt", text = ""
+        Dialogs.Answer(Sub(f)
+                           Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                           rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                           rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           rpt.Export()
+                           text = File.ReadAllText(export)
+                           f.Close()
+                       End Sub)
+        q.btnPrint.PerformClick()
+        Assert.Contains(Code, text)
+        Assert.Contains("Parafuso", text)
     End Sub
 
     ' A structure (toolbar "Compostos", "Adiciona"): products of family ABC listed, the screw dragged into the components,
