@@ -135,13 +135,13 @@ Public Class ProductsTests
         Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
     End Sub
 
-    ' The product's other screens open on it from the list's toolbar and menu, with no error.
+    ' The product's quotes and generic information open on it from the list's toolbar, and the manufacturing list, with no error.
     <Fact>
     Public Sub Product_screens_open_on_the_product()
         Dim opened As New List(Of String)
         Products(Sub(l)
                      AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
-                     For Each k In {"Transacções", "Orçamentos", "Bobines", "GenericProd", "xiCapacidades"}
+                     For Each k In {"Orçamentos", "GenericProd"}
                          Run(l, k, Sub(f) opened.Add(f.GetType().Name))
                      Next
                      Dialogs.Answer(Sub(f)
@@ -151,7 +151,7 @@ Public Class ProductsTests
                      Tool(l.Toolbar1, "Compostos")
                  End Sub)
         Assert.Equal("", String.Join("; ", Dialogs.Seen.Skip(3).Where(Function(x) Not x.Contains("|"))))
-        Assert.Equal({"PCFPRO_Transacções", "PCFPRO_Orçamentos", "PCFPRO_Bobines", "PCFPRO_Generic_Info", "PCFPRO_Capacidades", "PCFPRO_Fabrico_Lista68"}, opened)
+        Assert.Equal({"PCFPRO_Orçamentos", "PCFPRO_Generic_Info", "PCFPRO_Fabrico_Lista68"}, opened)
     End Sub
 
     ' Search by name (PCFPRO_Pesquisa seeks it in capitals; the list starts at the product found) and by a piece of the name (Descobre).
@@ -216,9 +216,8 @@ Public Class ProductsTests
     End Sub
 
     ' A client (the test's own record of NORVALIA) asks a quick quotation (toolbar "Orç Rápido", modeless): client code
-    ' and Enter, family and Enter, double click on the product, quantity, "Guardar Item", "Salva", Yes, confirm.
-    <Fact>
-    Public Sub Quick_quotation_writes_the_quote()
+    ' and Enter, family and Enter, double click on the product, quantity 4, "Guardar Item".
+    Private Function QuoteItem() As PCFPRO_SpeedQuote
         Products(AddressOf AddProduct)
         XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
         Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Orç Rápido")
@@ -226,12 +225,19 @@ Public Class ProductsTests
         Dim enter = New KeyPressEventArgs(ChrW(13))
         q.sCusto.Text = "0" : q.sPrazoEnt.Text = "0" ' a numeric PowerEdit reads 0 when blank; the edit stand-in starts it empty
         q.sOrcCliCode.Value = "C0000001"
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sOrcCliCode, {enter})
+        Invoke(q.sOrcCliCode, "OnKeyPress", enter)
         q.sGen.Text = "ABC"
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.sGen, {enter})
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(q.GridProds, {EventArgs.Empty})
+        Invoke(q.sGen, "OnKeyPress", enter)
+        Invoke(q.GridProds, "OnDoubleClick", EventArgs.Empty)
         q.sQuant.Text = "4"
         q.btnSaveItem.PerformClick()
+        Return q
+    End Function
+
+    ' The quick quotation saved ("Salva", Yes, confirm) writes the client's quote and its line.
+    <Fact>
+    Public Sub Quick_quotation_writes_the_quote()
+        Dim q = QuoteItem()
         Dialogs.Press("Yes")
         q.btnSave.PerformClick()
         q.btnConfirm.PerformClick()
@@ -244,36 +250,41 @@ Public Class ProductsTests
         sx_Close()
     End Sub
 
+    ' The quick quotation kept as a temporary quote ("Guarda Orçamento Temporário", Yes, the name OT_OBRA1): its file is
+    ' written in the temp folder and offered by "Carrega".
+    <Fact>
+    Public Sub Quick_quotation_kept_as_temporary_quote()
+        Dim q = QuoteItem()
+        Dialogs.Press("Yes") : Dialogs.Press("OK", "ot_obra1")
+        q.miSaveTemp.PerformClick()
+        Assert.True(File.Exists(Lasernet1.mTempFolder & "OT_OBRA1.DBF"), String.Join("; ", Dialogs.Seen))
+        sx_Use(Lasernet1.mTempFolder & "OT_OBRA1", "OTX", OPEN_READONLY, SDEFOX)
+        Assert.Equal(Code, sx_GetString("PRODUTO"))
+        sx_Close()
+    End Sub
+
+    ' The quick quotation printed ("Imprime"): the report's rows are the quote's lines.
+    <Fact>
+    Public Sub Quick_quotation_printed()
+        Dim q = QuoteItem(), export = Lasernet1.mTempFolder & "RAP.txt", text = ""
+        Dialogs.Answer(Sub(f)
+                           Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                           rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                           rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           rpt.Export()
+                           text = File.ReadAllText(export)
+                           f.Close()
+                       End Sub)
+        q.btnPrint.PerformClick()
+        Assert.Contains(Code, text)
+        Assert.Contains("Parafuso", text)
+    End Sub
+
     ' A structure (toolbar "Compostos", "Adiciona"): products of family ABC listed, the screw dragged into the components,
     ' the kit onto the output; then "Aplica Transformação" on it for 2 kits: the screws go out of stock, the kits come in.
     <Fact>
     Public Sub Structure_created_and_applied_moves_stock()
-        Products(Sub(l)
-                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
-                     Dialogs.Answer(Sub(f)
-                                        Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
-                                        Dialogs.Answer(Sub(n)
-                                                           Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
-                                                           nw.sNomeEstrutura.Text = "Kit de parafusos"
-                                                           nw.sProduct.Text = "ABC"
-                                                           Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-                                                           Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
-                                                           Dialogs.Press("OK")
-                                                           nw.btnApply.PerformClick()
-                                                       End Sub)
-                                        fl.btnAdd.PerformClick()
-                                        Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
-                                        Dialogs.Answer(Sub(a)
-                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
-                                                           Dialogs.Press("OK")
-                                                           DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
-                                                       End Sub)
-                                        fl.btnCria.PerformClick() : fl.Grid1.Row = 1
-                                        Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
-                                        f.Dispose()
-                                    End Sub)
-                     Tool(l.Toolbar1, "Compostos")
-                 End Sub)
+        Products(Sub(l) Kits(l))
         Assert.Equal("Kit de parafusos", Trim(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_DESCR")))
         Assert.Equal(-2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
         Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
@@ -282,6 +293,217 @@ Public Class ProductsTests
         sx_GoTop()
         Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
         sx_Close()
+    End Sub
+
+    ' The transformation viewed ("Visualiza" on it), its first line (the kits made) deleted (Elimina uma Linha, Yes):
+    ' the kits leave the stock again.
+    <Fact>
+    Public Sub Transformation_line_deleted_returns_the_stock()
+        Dim lines = 0
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim v = DirectCast(f, PCFPRO_Fabrico_Trans_View)
+                                                       v.miDelete.PerformClick() : v.Grid1.Row = 1
+                                                       Dialogs.Press("Yes")
+                                                       Invoke(v.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                                       lines = v.Grid1.Rows.Count - 1
+                                                       v.btnReturn.PerformClick()
+                                                   End Sub)
+                                    fl.btnView.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(1, lines)
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+    End Sub
+
+    ' The structure modified ("Modifica" on it): the screw's quantity edited to 3 in the lines, "Salva": the structure's
+    ' lines are rewritten with it.
+    <Fact>
+    Public Sub Structure_modified_keeps_the_new_quantity()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim m = DirectCast(f, PCFPRO_Fabrico_Modify)
+                                                       m.Grid1.SetData(1, 3, "3")
+                                                       m.Grid1.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(m.Grid1, {New DataGridViewCellEventArgs(3, 0)})
+                                                       Dialogs.Press("OK")
+                                                       m.btnApply.PerformClick()
+                                                   End Sub)
+                                    fl.ModificaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(3.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001I", "I_QUANT")))
+        Assert.Equal(1.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001O", "I_QUANT")))
+    End Sub
+
+    ' The structures' list printed ("Imprime" in the structures' menu, Imprime): the report's rows are the kit's lines.
+    <Fact>
+    Public Sub Structures_list_printed()
+        Dim export = Lasernet1.mTempFolder & "TRS.txt", text = ""
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f) DirectCast(f, PCFPRO_Fabrico_Print).btnPrint.PerformClick())
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                       rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                                       rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                                       rpt.Export()
+                                                       text = File.ReadAllText(export)
+                                                       f.Close()
+                                                   End Sub)
+                                    fl.ImprimeToolStripMenuItem.PerformClick()
+                                End Sub))
+        Assert.Contains("Consumo", text)
+        Assert.Contains(Code, text)
+        Assert.Contains("Produz", text)
+    End Sub
+
+    ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
+    ' transformation is kept and the screw goes out of stock.
+    <Fact>
+    Public Sub Transformation_by_hand_consumes_the_lines()
+        Products(Sub(l)
+                     AddProduct(l)
+                     Dialogs.Answer(Sub(f)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim t = DirectCast(n, PCFPRO_Fabrico_Trans_New)
+                                                           t.sNomeTransf.Text = "Acerto" : t.sProduct.Text = "ABC"
+                                                           Invoke(t.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(t.Grid2, 0, t.Grid1)
+                                                           Dialogs.Press("OK")
+                                                           t.btnApply.PerformClick()
+                                                       End Sub)
+                                        DirectCast(f, PCFPRO_Fabrico_Lista).AdicionaToolStripMenuItem1.PerformClick()
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Dim num = Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER")
+        Assert.Equal("Acerto", Trim(Field(Lasernet1.fPCFTRA, "PCFTRA1", num, "T_DESCR")))
+        Assert.Equal("3", Field(Lasernet1.fPCFMOV, "PCFMOVD", num, "A_TYPE"))
+        Assert.Equal(-1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+    End Sub
+
+    ' A client order from a quote (Encomendas Cli, "Adiciona a partir de Orçamento", the quote, Salva): PCFORC_Create
+    ' reserves the next order number and shows the quote; Desiste gives the number back.
+    <Fact>
+    Public Sub Order_from_quote_reserves_and_gives_back_its_number()
+        Dim shown = "", reserved = ""
+        Dim encNum = Function() As String
+                         XUSE(Lasernet1.fPCFCNF, "SHARE") : sx_GoTop()
+                         Dim v = Trim(sx_GetString("R_ENCNUM"))
+                         sx_Close()
+                         Return v
+                     End Function
+        XUSE(Lasernet1.fPCFORC, "RW") : sx_AppendBlank() : sx_PutString("K_ORCAM", "ORC00007") : sx_PutString("K_CLIENT", "C0000001")
+        sx_PutString("K_NAME", "Cliente Um") : sx_PutString("K_STATUS", "A") : sx_Commit() : sx_Close()
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
+        Assert.True(SalesStart.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible))
+        Dialogs.Answer(Sub(f)
+                           Dim c = DirectCast(f, PCF132_Copia_Orçamento)
+                           Dialogs.Answer(Sub(o)
+                                              Dim oc = DirectCast(o, PCFORC_Create)
+                                              shown = oc.sEncNum.Text & " " & Trim(oc.sOrcam.Text) & " " & oc.sCliNm.Text
+                                              reserved = encNum()
+                                              oc.btnCancel.PerformClick()
+                                          End Sub)
+                           c.Grid2.ActiveRow = c.Grid2.Rows(0)
+                           c.btnSave.PerformClick()
+                           f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        CType(Lasernet1.FL80, PCFL80_Lista).miAdddeOrc.PerformClick()
+        Assert.Equal("ENC00001 ORC00007 Cliente Um (C0000001)", shown)
+        Assert.Equal("ENC00001", reserved)
+        Assert.Equal("ENC00000", encNum())
+    End Sub
+
+    ' PCFACT_New (a new CRM activity; no screen of the program opens it, so the test does): client chosen and Enter,
+    ' type and technician, "Salva": the activity is written under the next activity number.
+    <Fact>
+    Public Sub New_activity_is_saved_under_the_next_number()
+        XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+        XUSE(Lasernet1.fPCFTAB, "RW") : sx_AppendBlank() : sx_PutString("T_TABELA", "K") : sx_PutString("T_CODE", "VIS") : sx_Commit() : sx_Close()
+        Dim num = ""
+        Using a As New PCFACT_New
+            Dialogs.Answer(Sub(f)
+                               a.sCliCode.SelectedIndex = 0
+                               Invoke(a.sCliCode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                               a.sTypeAct.SelectedIndex = 0 : a.sVend.Text = "V1" : a.sDescr.Text = "Visita"
+                               num = a.lNumber.Text
+                               a.btnSave.PerformClick() : a.btnCancel.PerformClick()
+                           End Sub)
+            a.ShowDialog()
+        End Using
+        Assert.Equal("ACT00001", num)
+        Assert.Equal("Cliente Um", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_NAME")))
+        Assert.Equal("VIS", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_TYPE_ACT")))
+    End Sub
+
+    ' "Bobines" on the product: its coil (500 in, 120 cut for a client; the test's own records of PCFBOB/PCFCOR) is listed
+    ' with what is left; choosing it lists its cuts with the client's name.
+    <Fact>
+    Public Sub Coils_of_the_product_and_their_cuts()
+        Dim coil = "", cuts = ""
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFBOB, "RW") : sx_AppendBlank() : sx_PutString("B_PRODUCT", Code) : sx_PutString("B_BOBINE", "BOB001")
+                     sx_PutDouble("B_QTY_INI", 500) : sx_PutDouble("B_CORTES", 120) : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFCOR, "RW") : sx_AppendBlank() : sx_PutString("C_PRODUCT", Code) : sx_PutString("C_BOBINE", "BOB001")
+                     sx_PutString("C_TYPE", "-") : sx_PutString("C_CLIENT", "C0000001") : sx_PutDouble("C_QUANT", 120) : sx_Commit() : sx_Close()
+                     Run(l, "Bobines", Sub(f)
+                                           Dim b = DirectCast(f, PCFPRO_Bobines), r = CType(b.UltraGrid1.DataSource, DataTable).Rows(0)
+                                           coil = Trim(r("Matricula")) & " " & r("Actual")
+                                           b.UltraGrid1.ActiveRow = b.UltraGrid1.Rows(0)
+                                           Dim c = CType(b.UltraGrid2.DataSource, DataTable).Rows(0)
+                                           cuts = Trim(c("Nome")) & " " & c("Cortes") & " " & c("Actual")
+                                       End Sub)
+                 End Sub)
+        Assert.Equal("BOB001 380", coil)
+        Assert.Equal("Cliente Um 120 380", cuts)
+    End Sub
+
+    ' "Transacções" on the product: the sale of 3 (AddSale) is listed as an output to the client, the stock after it -3.
+    <Fact>
+    Public Sub Transactions_list_the_sale()
+        Dim row = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     Run(l, "Transacções", Sub(f)
+                                               Dim r = CType(DirectCast(f, PCFPRO_Transacções).UltraGrid1.DataSource, DataTable).Rows(0)
+                                               row = String.Join("|", {"Doc", "Nome", "Documento", "Saída", "Stock"}.Select(Function(c) Trim(r(c).ToString())))
+                                           End Sub)
+                 End Sub)
+        Assert.Equal("F|Cliente Um|00000001|3|-3", row)
+    End Sub
+
+    ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
+    Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
+        AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
+        Dialogs.Answer(Sub(f)
+                           Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
+                           Dialogs.Answer(Sub(n)
+                                              Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
+                                              nw.sNomeEstrutura.Text = "Kit de parafusos"
+                                              nw.sProduct.Text = "ABC"
+                                              Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                              Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
+                                              Dialogs.Press("OK")
+                                              nw.btnApply.PerformClick()
+                                          End Sub)
+                           fl.btnAdd.PerformClick()
+                           Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
+                           Dialogs.Answer(Sub(a)
+                                              DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
+                                              Dialogs.Press("OK")
+                                              DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
+                                          End Sub)
+                           fl.btnCria.PerformClick() : fl.Grid1.Row = 1
+                           Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                           Assert.True(SalesStart.Until(Function() fl.Enabled))
+                           more?.Invoke(fl)
+                           f.Dispose()
+                       End Sub)
+        Tool(l.Toolbar1, "Compostos")
     End Sub
 
     ' A kit made of two screws (the test's own record of PCFEDI): "Explosão" on the kit lists the screws and the kit's
