@@ -288,6 +288,42 @@ Public Class CustomersTests
         Assert.Contains(Jobs.Records(Lasernet1.fPCFPRO, "P_PRODUCT", "#P_VEN1E", "#P_VEN2E"), Function(r) r.Values.SequenceEqual({act, "20", "12"}))
     End Sub
 
+    ' Actividades -> PCFR90 -> Adiciona (PCFR92): a product dragged into the components, code and name -> Guardar;
+    ' the list shows it; Modifica and a double click open it in PCFR93, where a new quantity and Guardar save the
+    ' line and recalculate the activity's price.
+    <Fact>
+    Public Sub Activity_added_and_modified()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
+        Dim act = "ACT0000000000002", listed = 0
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+            Answer(Of PCFR92_Actividade_New)(Sub(n)
+                n.sProduct.Text = "P0"
+                n.btnFam.PerformClick()
+                Jobs.Raise(n.Grid5, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Jobs.Raise(n.Grid5, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                n.sProd.Text = act : n.sName.Text = "Montagem"
+                Dialogs.Press("OK") : Dialogs.Press("OK")
+                n.btnSaveStru.PerformClick()
+                n.btnReturn.PerformClick()
+            End Sub)
+            l.miAdd.PerformClick()
+            Enabled(l)
+            listed = l.Grid4.Rows.Count - 1
+            Answer(Of PCFR93_Actividade_Mod)(Sub(m)
+                m.Grid5.SetData(1, 3, "3")
+                Jobs.Raise(m.Grid5, "OnCellEndEdit", New DataGridViewCellEventArgs(3, 0))
+                Dialogs.Press("OK")
+                m.btnSaveStru.PerformClick()
+                m.btnReturn.PerformClick()
+            End Sub)
+            l.miModify.PerformClick()
+            DoubleClick(l.Grid4, 1)
+        End Sub)
+        Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({act, "P001", "3", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
+        Assert.Equal({act, "30"}, Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT", "#E_TABELA").Single().Values.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
