@@ -81,6 +81,8 @@ Partial Public Class NORVALIA
         End While
         sx_Close()
         Me.WindowState = FormWindowState.Maximized
+        ' The first page (Mono maximizes only where a window manager does it, so no resize may follow)
+        Show_Data()
 
     End Sub
     Private Sub Grid2_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid2.SizeChanged

@@ -54,9 +54,22 @@ Public Class CustomersTests
 
     ' The customer and its local 00, as "Novo Cliente" writes them.
     Private Shared Sub Customer()
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana", "C_VEND", "01")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana", "C_VEND", "01", "C_ADDR_1", "Rua da Praia 5")
         Jobs.AddRecord(Lasernet1.fPCFALT, "A_CLIENT", Code, "A_LOCAL", "00", "A_NAME", "Cliente de Teste", "A_LOC_NM", "LOCAL 00")
     End Sub
+
+    ' Queues the answer to the report preview (CRPrint): its rows are exported to a text file, whose path is returned.
+    Private Shared Function ReportExport() As String
+        Dim file = Lasernet1.mTempFolder & "R" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".txt"
+        Answer(Of CRPrint)(Sub(f)
+                               Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                               rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                               rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
+                               rpt.Export()
+                               f.Close()
+                           End Sub)
+        Return file
+    End Function
 
     ' Mono leaves a form disabled under a dialog that disposed itself; the start's dispatch timer enables it again.
     Private Shared Sub Enabled(f As Form)
@@ -91,6 +104,11 @@ Public Class CustomersTests
 
     ' Arms the grid with a toolbar key and double-clicks the first row: the screen opened gets the answer.
     Private Shared Sub Run(l As NORVALIA, key As String, answer As Action(Of Form))
+        Run(l, Sub() Tool(l.Toolbar1, key), answer)
+    End Sub
+
+    ' Arms the grid (a tool or a context menu item) and double-clicks the first row.
+    Private Shared Sub Run(l As NORVALIA, arm As Action, answer As Action(Of Form))
         Dim err As Exception = Nothing
         Dialogs.Answer(Sub(f)
                            Try
@@ -100,10 +118,10 @@ Public Class CustomersTests
                            End Try
                            If Not f.IsDisposed Then f.Dispose()
                        End Sub)
-        Tool(l.Toolbar1, key)
+        arm()
         l.Grid2.Row = 1
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l.Grid2, {EventArgs.Empty})
-        If err IsNot Nothing Then Throw New Exception("in " & key, err)
+        If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 
     Private Shared Function Field(tag As String, key As String, fld As String) As String
@@ -209,7 +227,7 @@ Public Class CustomersTests
     <Fact>
     Public Sub Campaign_generated_viewed_and_listed()
         Customer()
-        Dim items = 0, export = Lasernet1.mTempFolder & "RCAM.txt"
+        Dim items = 0, export = ""
         Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
             Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
                 Answer(Of NORVALIA_CRM_Add_Campanha)(Sub(a)
@@ -230,13 +248,7 @@ Public Class CustomersTests
                 DoubleClick(c.Grid1, 1)
                 Enabled(c)
                 Answer(Of NORVALIA_CRM_Imprime_Campanhas)(Sub(p) p.btnPrint.PerformClick())
-                Answer(Of CRPrint)(Sub(f)
-                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                    rpt.Export()
-                    f.Close()
-                End Sub)
+                export = ReportExport()
                 c.btnPrintLista.PerformClick()
                 Enabled(c)
                 c.btnReturn.PerformClick()
@@ -322,6 +334,66 @@ Public Class CustomersTests
         Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
         Assert.Equal({act, "P001", "3", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
         Assert.Equal({act, "30"}, Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT", "#E_TABELA").Single().Values.ToArray())
+    End Sub
+
+    ' Key "Conta Corrente" and a double click open the customer's account: each entry gets its running balance
+    ' (C_BALANCE); Imprime prints the entries (T0000CCF, CR_PCFCCC).
+    <Fact>
+    Public Sub Account_balances_and_print()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "F", "C_DOCUM", "FT1", "C_ENTRY_DT", "2026/01/10", "C_MODO", "EUR", "C_VALUE", 100.0)
+        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "R", "C_DOCUM", "RC1", "C_ENTRY_DT", "2026/01/20", "C_MODO", "EUR", "C_VALUE", 40.0)
+        Dim export = ""
+        Customers(Sub(l) Run(l, "Conta Corrente", Sub(f)
+                                                      export = ReportExport()
+                                                      DirectCast(f, NORVALIA_Conta_Corrente).btnPrint.PerformClick()
+                                                  End Sub))
+        Assert.Equal({"FT1", "100", "RC1", "60"}, Jobs.Records(Lasernet1.fPCFCUR, "C_DOCUM", "#C_BALANCE").SelectMany(Function(r) r.Values).ToArray())
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("RC1", File.ReadAllText(export))
+    End Sub
+
+    ' Context menu "Notas" and a double click open the customer's notes; Guardar keeps them in C_WARN.
+    <Fact>
+    Public Sub Notes_saved()
+        Customer()
+        Customers(Sub(l) Run(l, Sub() l.mxNotes.PerformClick(), Sub(f)
+                                                                     Dim n = DirectCast(f, NORVALIA_Notas)
+                                                                     n.sObs.Text = "Pagamento a 30 dias"
+                                                                     n.btnSave.PerformClick()
+                                                                 End Sub))
+        Assert.Equal("Pagamento a 30 dias", Field("NORVALIA1", Code, "C_WARN"))
+    End Sub
+
+    ' Key "Locais": Adiciona, the local's code, name and address, Guardar: a second local of the customer.
+    <Fact>
+    Public Sub Delivery_local_added()
+        Customer()
+        Customers(Sub(l) Run(l, "Locais", Sub(f)
+                                             Dim c = DirectCast(f, NORVALIA_Locais)
+                                             c.btnAdd.PerformClick()
+                                             c.sLocCode.Text = "01" : c.sLocNm.Text = "Armazém Norte" : c.sAddr1.Text = "Rua do Porto 1"
+                                             c.btnSave.PerformClick()
+                                         End Sub))
+        Assert.Equal({"00", "01|Armazém Norte|Rua do Porto 1"}, Jobs.Records(Lasernet1.fPCFALT, "A_CLIENT", "A_LOCAL", "A_LOC_NM", "A_ADDR_1").
+                     Where(Function(r) r("A_CLIENT") = Code).Select(Function(r) If(r("A_LOCAL") = "00", "00", String.Join("|", r("A_LOCAL"), r("A_LOC_NM"), r("A_ADDR_1")))).ToArray())
+    End Sub
+
+    ' Main menu "Etiquetas para Mailings" -> NORVALIA_Labels -> Imprime: one label per customer (T0000LBL) printed.
+    <Fact>
+    Public Sub Mailing_labels_printed()
+        Customer()
+        Dim export = ""
+        Customers(Sub(l)
+                      Answer(Of NORVALIA_Labels)(Sub(f)
+                                                     Dialogs.Press("OK")
+                                                     export = ReportExport()
+                                                     f.btnPrint.PerformClick()
+                                                 End Sub)
+                      Tool(l.MainMenu01, "Etiquetas para Mailings")
+                  End Sub)
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
