@@ -396,6 +396,43 @@ Public Class CustomersTests
         Assert.Contains("Cliente de Teste", File.ReadAllText(export))
     End Sub
 
+    ' Key "Encomendas": the customer's open order lines (status A); Imprime prints those with a quantity still to deliver
+    ' (T0000L33, CR_PCFL33); a line delivered in full is left out of the print.
+    <Fact>
+    Public Sub Orders_listed_and_pending_printed()
+        Customer()
+        For Each r In {({"P001", 5.0, 2.0}), ({"P002", 3.0, 3.0})}
+            Jobs.AddRecord(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", Code, "I_NUMBER", "00000001", "I_PRODUCT", r(0), "I_QUANT", r(1), "I_ENTREGUE", r(2),
+                           "I_DATE", "2026/01/10", "I_PREVISTA", "2026/01/20")
+        Next
+        Dim rows = 0, export = ""
+        Customers(Sub(l) Run(l, "Encomendas", Sub(f)
+                                                 Dim o = DirectCast(f, NORVALIA_Encomendas)
+                                                 rows = o.UltraGrid1.Rows.Count
+                                                 export = ReportExport()
+                                                 o.btnPrint.PerformClick()
+                                             End Sub))
+        Assert.True(rows = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"P001", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "PRODUTO", "#FALTA").Single().Values.ToArray())
+        Assert.Contains("P001", File.ReadAllText(export))
+    End Sub
+
+    ' Key "Informação Genérica": the customer's figures and its CRM activities (grid laid out by the form's column info).
+    <Fact>
+    Public Sub Generic_info_shows_the_activities()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", "ACT00001", "K_TYPE_ACT", "VIS", "K_ASSUNTO", "Visita anual", "K_VEND", "01",
+                       "K_DATE", "2026/02/01", "K_STATUS", "A", "K_STAT_DT", "2026/02/01", "K_ENTRY_DT", "2026/02/01")
+        Dim act = "", name = ""
+        Customers(Sub(l) Run(l, "Informação Genérica", Sub(f)
+                                                           Dim g = DirectCast(f, NORVALIA_Generic_Info)
+                                                           name = Trim(g.sCliName.Text)
+                                                           If g.Grid1.Rows.Count = 2 Then act = Trim(g.Grid1.GetData(1, "Act")) & "|" & Trim(g.Grid1.GetData(1, 2))
+                                                       End Sub))
+        Assert.Equal("Cliente de Teste", name)
+        Assert.Equal("VIS|Visita anual", act)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
