@@ -433,6 +433,28 @@ Public Class CustomersTests
         Assert.Equal("VIS|Visita anual", act)
     End Sub
 
+    ' CRM -> Imprime (NORVALIA_CRM_Imprime_Actividades): with "Completo" unticked only the open activity of this month is
+    ' printed (T0000ACT, CR_PCFACT).
+    <Fact>
+    Public Sub CRM_activities_printed_by_state()
+        Customer()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        For Each r In {({"ACT00001", "A", "Ligar"}), ({"ACT00002", "C", "Visitar"})}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_ASSUNTO", r(2), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d, "K_STAT_DT", d)
+        Next
+        Dim export = ""
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Imprime_Actividades)(Sub(p)
+                                                                                                         p.sC.Checked = False
+                                                                                                         export = ReportExport()
+                                                                                                         p.btnPrint.PerformClick()
+                                                                                                     End Sub)
+                                                          Tool(l.Toolbar1, "Imprime")
+                                                      End Sub)
+        Assert.Equal({"ACT00001", "Ligar"}, Jobs.Records(Lasernet1.mTempFolder & "T0000ACT", "NUMERO", "ASSUNTO").Single().Values.ToArray())
+        Assert.Contains("Ligar", File.ReadAllText(export))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
