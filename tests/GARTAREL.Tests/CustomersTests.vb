@@ -455,6 +455,25 @@ Public Class CustomersTests
         Assert.Contains("Ligar", File.ReadAllText(export))
     End Sub
 
+    ' Actividades -> PCFR90 -> Elimina, a double click and Yes: the activity and its lines are gone, another stays.
+    <Fact>
+    Public Sub Activity_deleted_with_its_lines()
+        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+            Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
+            Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 1.0)
+        Next
+        Dim listed = 0
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             listed = l.Grid4.Rows.Count - 1
+                                                             Dialogs.Press("Yes")
+                                                             l.miDelete.PerformClick()
+                                                             DoubleClick(l.Grid4, 1)
+                                                         End Sub)
+        Assert.True(listed = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT").Single()("E_ESTRUCT"))
+        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT").Single()("I_ESTRUCT"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
