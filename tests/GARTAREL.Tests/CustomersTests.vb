@@ -474,6 +474,23 @@ Public Class CustomersTests
         Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT").Single()("I_ESTRUCT"))
     End Sub
 
+    ' Key "Transacções": the customer's sales lines (A_TYPE 2, net of discount); a purchase line is not among them.
+    <Fact>
+    Public Sub Transactions_listed()
+        Customer()
+        For Each r In {({"2", "F", "P001", 2.0}), ({"2", "C", "P002", 1.0}), ({"1", "F", "P003", 9.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", r(0), "A_DOC_TP", r(1), "A_CLIENT", Code, "A_PRODUCT", r(2), "A_NUMBER", "00000001", "A_STATUS", "C",
+                           "A_DATE", "2026/01/10", "A_QUANT", r(3), "A_UNIT", 10.0, "A_DESCT", 10.0)
+        Next
+        Dim seen As New List(Of String)
+        Customers(Sub(l) Run(l, "Transacções", Sub(f)
+                                                  For Each row In DirectCast(f, NORVALIA_Transacções).UltraGrid1.Rows
+                                                      seen.Add(row.Cells("Tipo").Text & " " & Trim(row.Cells("Product").Text) & " " & row.Cells("Valor").Text)
+                                                  Next
+                                              End Sub))
+        Assert.Equal({"FCT P001 18,00", "CRE P002 9,00"}, seen.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
