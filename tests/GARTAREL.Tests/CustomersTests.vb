@@ -491,6 +491,27 @@ Public Class CustomersTests
         Assert.Equal({"FCT P001 18,00", "CRE P002 9,00"}, seen.ToArray())
     End Sub
 
+    ' Key "Orçamentos": the customer's quoted items counted by state (open, sent, accepted) with the accepted share
+    ' charted; "Aceites" lists only the accepted one.
+    <Fact>
+    Public Sub Quoted_items_counted_and_filtered()
+        Customer()
+        For Each r In {({"P001", "A"}), ({"P002", "B"}), ({"P003", "C"})}
+            Jobs.AddRecord(Lasernet1.fPCFITE, "I_CLIENT", Code, "I_PRODUCT", r(0), "I_STATUS", r(1), "I_ORCAM", "ORC1", "I_DATE", "2026/01/10", "I_QUANT", 1.0)
+        Next
+        Dim counts = "", accepted As New List(Of String)
+        Customers(Sub(l) Run(l, "Orçamentos", Sub(f)
+                                                 Dim o = DirectCast(f, NORVALIA_Orçamentos)
+                                                 counts = String.Join(" ", o.sAbertos.Text, o.sEnviados.Text, o.sAceites.Text, o.Chart1.Visible)
+                                                 o.rbAceites.Checked = True
+                                                 For Each row In o.GridEncCli.Rows
+                                                     accepted.Add(Trim(row.Cells("Produto").Text))
+                                                 Next
+                                             End Sub))
+        Assert.Equal("1 2 1 True", counts)
+        Assert.Equal({"P003"}, accepted.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
