@@ -512,6 +512,32 @@ Public Class CustomersTests
         Assert.Equal({"P003"}, accepted.ToArray())
     End Sub
 
+    ' Orçamentos list (PCFK80) -> Analisa Preços (NORVALIA_Análise_de_Preços): the customer, Calcula -> the prices it was
+    ' given on delivery notes since the date (F0000ANP); Excel writes them to Análise_de_Preços.xls in My Documents.
+    <Fact>
+    Public Sub Price_analysis_calculated_and_sent_to_Excel()
+        Dim k80 = Jobs.OpenList(Of PCFK80_Lista)("Orçamentos")
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "G", "A_STATUS", "C", "A_CLIENT", Code, "A_PRODUCT", "P001", "A_NUMBER", "00000001",
+                       "A_DATE", Format(Today, "yyyy/MM/dd"), "A_QUANT", 1.0, "A_UNIT", 9.0)
+        Dim xls = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Análise_de_Preços.xls")
+        If File.Exists(xls) Then File.Delete(xls)
+        Dim rows = 0
+        Answer(Of NORVALIA_Análise_de_Preços)(Sub(a)
+                                                  a.sCli2.Text = Code.PadRight(8) & "Cliente de Teste" : a.sNumero.Text = "3"
+                                                  a.btnCalc.PerformClick()
+                                                  rows = a.Grid2.Rows.Count
+                                                  Dialogs.Press("No")
+                                                  a.btnExcel.PerformClick()
+                                                  a.btnReturn.PerformClick()
+                                              End Sub)
+        k80.mxAnalisaPrecos.PerformClick()
+        Assert.True(rows = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"P001", "9"}, Jobs.Records(Lasernet1.mTempFolder & "F0000ANP", "CODIGO", "#ULTIMO").Single().Values.ToArray())
+        Assert.True(File.Exists(xls), String.Join("; ", Dialogs.Seen))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
