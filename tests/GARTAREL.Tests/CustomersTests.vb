@@ -538,6 +538,27 @@ Public Class CustomersTests
         Assert.True(File.Exists(xls), String.Join("; ", Dialogs.Seen))
     End Sub
 
+    ' CRM -> Estatisticas (NORVALIA_CRM_Stats) -> Calcula: the activities counted by state and charted.
+    <Fact>
+    Public Sub CRM_statistics_by_state()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        For Each r In {({"ACT00001", "A"}), ({"ACT00002", "A"}), ({"ACT00003", "C"})}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d)
+        Next
+        Dim pts As New List(Of String)
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Stats)(Sub(st)
+                                                                                            st.btnCalc.PerformClick()
+                                                                                            For Each p In st.Chart1.Series("Stats").Points
+                                                                                                pts.Add(p.AxisLabel & "=" & p.YValues(0))
+                                                                                            Next
+                                                                                            st.btnRetorna.PerformClick()
+                                                                                        End Sub)
+                                                          Tool(l.Toolbar1, "Estatisticas")
+                                                      End Sub)
+        Assert.Equal({"Aber=2", "Pend=0", "Fech=1", "Adia=0", "Canc=0", "Outr=0"}, pts.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
