@@ -54,9 +54,22 @@ Public Class CustomersTests
 
     ' The customer and its local 00, as "Novo Cliente" writes them.
     Private Shared Sub Customer()
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana", "C_VEND", "01")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", Code, "C_NAME", "Cliente de Teste", "C_STATUS", "A", "C_CONTACT", "Ana", "C_VEND", "01", "C_ADDR_1", "Rua da Praia 5")
         Jobs.AddRecord(Lasernet1.fPCFALT, "A_CLIENT", Code, "A_LOCAL", "00", "A_NAME", "Cliente de Teste", "A_LOC_NM", "LOCAL 00")
     End Sub
+
+    ' Queues the answer to the report preview (CRPrint): its rows are exported to a text file, whose path is returned.
+    Private Shared Function ReportExport() As String
+        Dim file = Lasernet1.mTempFolder & "R" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".txt"
+        Answer(Of CRPrint)(Sub(f)
+                               Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                               rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                               rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
+                               rpt.Export()
+                               f.Close()
+                           End Sub)
+        Return file
+    End Function
 
     ' Mono leaves a form disabled under a dialog that disposed itself; the start's dispatch timer enables it again.
     Private Shared Sub Enabled(f As Form)
@@ -91,6 +104,11 @@ Public Class CustomersTests
 
     ' Arms the grid with a toolbar key and double-clicks the first row: the screen opened gets the answer.
     Private Shared Sub Run(l As NORVALIA, key As String, answer As Action(Of Form))
+        Run(l, Sub() Tool(l.Toolbar1, key), answer)
+    End Sub
+
+    ' Arms the grid (a tool or a context menu item) and double-clicks the first row.
+    Private Shared Sub Run(l As NORVALIA, arm As Action, answer As Action(Of Form))
         Dim err As Exception = Nothing
         Dialogs.Answer(Sub(f)
                            Try
@@ -100,10 +118,10 @@ Public Class CustomersTests
                            End Try
                            If Not f.IsDisposed Then f.Dispose()
                        End Sub)
-        Tool(l.Toolbar1, key)
+        arm()
         l.Grid2.Row = 1
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l.Grid2, {EventArgs.Empty})
-        If err IsNot Nothing Then Throw New Exception("in " & key, err)
+        If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 
     Private Shared Function Field(tag As String, key As String, fld As String) As String
@@ -209,7 +227,7 @@ Public Class CustomersTests
     <Fact>
     Public Sub Campaign_generated_viewed_and_listed()
         Customer()
-        Dim items = 0, export = Lasernet1.mTempFolder & "RCAM.txt"
+        Dim items = 0, export = ""
         Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
             Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
                 Answer(Of NORVALIA_CRM_Add_Campanha)(Sub(a)
@@ -230,13 +248,7 @@ Public Class CustomersTests
                 DoubleClick(c.Grid1, 1)
                 Enabled(c)
                 Answer(Of NORVALIA_CRM_Imprime_Campanhas)(Sub(p) p.btnPrint.PerformClick())
-                Answer(Of CRPrint)(Sub(f)
-                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                    rpt.Export()
-                    f.Close()
-                End Sub)
+                export = ReportExport()
                 c.btnPrintLista.PerformClick()
                 Enabled(c)
                 c.btnReturn.PerformClick()
@@ -286,6 +298,265 @@ Public Class CustomersTests
         Assert.Equal({"X", act, "Montagem", "20"}, edp(0).Values.ToArray())
         Assert.Equal({act, "P001", "2", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
         Assert.Contains(Jobs.Records(Lasernet1.fPCFPRO, "P_PRODUCT", "#P_VEN1E", "#P_VEN2E"), Function(r) r.Values.SequenceEqual({act, "20", "12"}))
+    End Sub
+
+    ' Actividades -> PCFR90 -> Adiciona (PCFR92): a product dragged into the components, code and name -> Guardar;
+    ' the list shows it; Modifica and a double click open it in PCFR93, where a new quantity and Guardar save the
+    ' line and recalculate the activity's price.
+    <Fact>
+    Public Sub Activity_added_and_modified()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
+        Dim act = "ACT0000000000002", listed = 0
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+            Answer(Of PCFR92_Actividade_New)(Sub(n)
+                n.sProduct.Text = "P0"
+                n.btnFam.PerformClick()
+                Jobs.Raise(n.Grid5, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Jobs.Raise(n.Grid5, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                n.sProd.Text = act : n.sName.Text = "Montagem"
+                Dialogs.Press("OK") : Dialogs.Press("OK")
+                n.btnSaveStru.PerformClick()
+                n.btnReturn.PerformClick()
+            End Sub)
+            l.miAdd.PerformClick()
+            Enabled(l)
+            listed = l.Grid4.Rows.Count - 1
+            Answer(Of PCFR93_Actividade_Mod)(Sub(m)
+                m.Grid5.SetData(1, 3, "3")
+                Jobs.Raise(m.Grid5, "OnCellEndEdit", New DataGridViewCellEventArgs(3, 0))
+                Dialogs.Press("OK")
+                m.btnSaveStru.PerformClick()
+                m.btnReturn.PerformClick()
+            End Sub)
+            l.miModify.PerformClick()
+            DoubleClick(l.Grid4, 1)
+        End Sub)
+        Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({act, "P001", "3", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
+        Assert.Equal({act, "30"}, Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT", "#E_TABELA").Single().Values.ToArray())
+    End Sub
+
+    ' Key "Conta Corrente" and a double click open the customer's account: each entry gets its running balance
+    ' (C_BALANCE); Imprime prints the entries (T0000CCF, CR_PCFCCC).
+    <Fact>
+    Public Sub Account_balances_and_print()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "F", "C_DOCUM", "FT1", "C_ENTRY_DT", "2026/01/10", "C_MODO", "EUR", "C_VALUE", 100.0)
+        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "R", "C_DOCUM", "RC1", "C_ENTRY_DT", "2026/01/20", "C_MODO", "EUR", "C_VALUE", 40.0)
+        Dim export = ""
+        Customers(Sub(l) Run(l, "Conta Corrente", Sub(f)
+                                                      export = ReportExport()
+                                                      DirectCast(f, NORVALIA_Conta_Corrente).btnPrint.PerformClick()
+                                                  End Sub))
+        Assert.Equal({"FT1", "100", "RC1", "60"}, Jobs.Records(Lasernet1.fPCFCUR, "C_DOCUM", "#C_BALANCE").SelectMany(Function(r) r.Values).ToArray())
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("RC1", File.ReadAllText(export))
+    End Sub
+
+    ' Context menu "Notas" and a double click open the customer's notes; Guardar keeps them in C_WARN.
+    <Fact>
+    Public Sub Notes_saved()
+        Customer()
+        Customers(Sub(l) Run(l, Sub() l.mxNotes.PerformClick(), Sub(f)
+                                                                     Dim n = DirectCast(f, NORVALIA_Notas)
+                                                                     n.sObs.Text = "Pagamento a 30 dias"
+                                                                     n.btnSave.PerformClick()
+                                                                 End Sub))
+        Assert.Equal("Pagamento a 30 dias", Field("NORVALIA1", Code, "C_WARN"))
+    End Sub
+
+    ' Key "Locais": Adiciona, the local's code, name and address, Guardar: a second local of the customer.
+    <Fact>
+    Public Sub Delivery_local_added()
+        Customer()
+        Customers(Sub(l) Run(l, "Locais", Sub(f)
+                                             Dim c = DirectCast(f, NORVALIA_Locais)
+                                             c.btnAdd.PerformClick()
+                                             c.sLocCode.Text = "01" : c.sLocNm.Text = "Armazém Norte" : c.sAddr1.Text = "Rua do Porto 1"
+                                             c.btnSave.PerformClick()
+                                         End Sub))
+        Assert.Equal({"00", "01|Armazém Norte|Rua do Porto 1"}, Jobs.Records(Lasernet1.fPCFALT, "A_CLIENT", "A_LOCAL", "A_LOC_NM", "A_ADDR_1").
+                     Where(Function(r) r("A_CLIENT") = Code).Select(Function(r) If(r("A_LOCAL") = "00", "00", String.Join("|", r("A_LOCAL"), r("A_LOC_NM"), r("A_ADDR_1")))).ToArray())
+    End Sub
+
+    ' Main menu "Etiquetas para Mailings" -> NORVALIA_Labels -> Imprime: one label per customer (T0000LBL) printed.
+    <Fact>
+    Public Sub Mailing_labels_printed()
+        Customer()
+        Dim export = ""
+        Customers(Sub(l)
+                      Answer(Of NORVALIA_Labels)(Sub(f)
+                                                     Dialogs.Press("OK")
+                                                     export = ReportExport()
+                                                     f.btnPrint.PerformClick()
+                                                 End Sub)
+                      Tool(l.MainMenu01, "Etiquetas para Mailings")
+                  End Sub)
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
+    End Sub
+
+    ' Key "Encomendas": the customer's open order lines (status A); Imprime prints those with a quantity still to deliver
+    ' (T0000L33, CR_PCFL33); a line delivered in full is left out of the print.
+    <Fact>
+    Public Sub Orders_listed_and_pending_printed()
+        Customer()
+        For Each r In {({"P001", 5.0, 2.0}), ({"P002", 3.0, 3.0})}
+            Jobs.AddRecord(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", Code, "I_NUMBER", "00000001", "I_PRODUCT", r(0), "I_QUANT", r(1), "I_ENTREGUE", r(2),
+                           "I_DATE", "2026/01/10", "I_PREVISTA", "2026/01/20")
+        Next
+        Dim rows = 0, export = ""
+        Customers(Sub(l) Run(l, "Encomendas", Sub(f)
+                                                 Dim o = DirectCast(f, NORVALIA_Encomendas)
+                                                 rows = o.UltraGrid1.Rows.Count
+                                                 export = ReportExport()
+                                                 o.btnPrint.PerformClick()
+                                             End Sub))
+        Assert.True(rows = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"P001", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "PRODUTO", "#FALTA").Single().Values.ToArray())
+        Assert.Contains("P001", File.ReadAllText(export))
+    End Sub
+
+    ' Key "Informação Genérica": the customer's figures and its CRM activities (grid laid out by the form's column info).
+    <Fact>
+    Public Sub Generic_info_shows_the_activities()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", "ACT00001", "K_TYPE_ACT", "VIS", "K_ASSUNTO", "Visita anual", "K_VEND", "01",
+                       "K_DATE", "2026/02/01", "K_STATUS", "A", "K_STAT_DT", "2026/02/01", "K_ENTRY_DT", "2026/02/01")
+        Dim act = "", name = ""
+        Customers(Sub(l) Run(l, "Informação Genérica", Sub(f)
+                                                           Dim g = DirectCast(f, NORVALIA_Generic_Info)
+                                                           name = Trim(g.sCliName.Text)
+                                                           If g.Grid1.Rows.Count = 2 Then act = Trim(g.Grid1.GetData(1, "Act")) & "|" & Trim(g.Grid1.GetData(1, 2))
+                                                       End Sub))
+        Assert.Equal("Cliente de Teste", name)
+        Assert.Equal("VIS|Visita anual", act)
+    End Sub
+
+    ' CRM -> Imprime (NORVALIA_CRM_Imprime_Actividades): with "Completo" unticked only the open activity of this month is
+    ' printed (T0000ACT, CR_PCFACT).
+    <Fact>
+    Public Sub CRM_activities_printed_by_state()
+        Customer()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        For Each r In {({"ACT00001", "A", "Ligar"}), ({"ACT00002", "C", "Visitar"})}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_ASSUNTO", r(2), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d, "K_STAT_DT", d)
+        Next
+        Dim export = ""
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Imprime_Actividades)(Sub(p)
+                                                                                                         p.sC.Checked = False
+                                                                                                         export = ReportExport()
+                                                                                                         p.btnPrint.PerformClick()
+                                                                                                     End Sub)
+                                                          Tool(l.Toolbar1, "Imprime")
+                                                      End Sub)
+        Assert.Equal({"ACT00001", "Ligar"}, Jobs.Records(Lasernet1.mTempFolder & "T0000ACT", "NUMERO", "ASSUNTO").Single().Values.ToArray())
+        Assert.Contains("Ligar", File.ReadAllText(export))
+    End Sub
+
+    ' Actividades -> PCFR90 -> Elimina, a double click and Yes: the activity and its lines are gone, another stays.
+    <Fact>
+    Public Sub Activity_deleted_with_its_lines()
+        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+            Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
+            Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 1.0)
+        Next
+        Dim listed = 0
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             listed = l.Grid4.Rows.Count - 1
+                                                             Dialogs.Press("Yes")
+                                                             l.miDelete.PerformClick()
+                                                             DoubleClick(l.Grid4, 1)
+                                                         End Sub)
+        Assert.True(listed = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT").Single()("E_ESTRUCT"))
+        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT").Single()("I_ESTRUCT"))
+    End Sub
+
+    ' Key "Transacções": the customer's sales lines (A_TYPE 2, net of discount); a purchase line is not among them.
+    <Fact>
+    Public Sub Transactions_listed()
+        Customer()
+        For Each r In {({"2", "F", "P001", 2.0}), ({"2", "C", "P002", 1.0}), ({"1", "F", "P003", 9.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", r(0), "A_DOC_TP", r(1), "A_CLIENT", Code, "A_PRODUCT", r(2), "A_NUMBER", "00000001", "A_STATUS", "C",
+                           "A_DATE", "2026/01/10", "A_QUANT", r(3), "A_UNIT", 10.0, "A_DESCT", 10.0)
+        Next
+        Dim seen As New List(Of String)
+        Customers(Sub(l) Run(l, "Transacções", Sub(f)
+                                                  For Each row In DirectCast(f, NORVALIA_Transacções).UltraGrid1.Rows
+                                                      seen.Add(row.Cells("Tipo").Text & " " & Trim(row.Cells("Product").Text) & " " & row.Cells("Valor").Text)
+                                                  Next
+                                              End Sub))
+        Assert.Equal({"FCT P001 18,00", "CRE P002 9,00"}, seen.ToArray())
+    End Sub
+
+    ' Key "Orçamentos": the customer's quoted items counted by state (open, sent, accepted) with the accepted share
+    ' charted; "Aceites" lists only the accepted one.
+    <Fact>
+    Public Sub Quoted_items_counted_and_filtered()
+        Customer()
+        For Each r In {({"P001", "A"}), ({"P002", "B"}), ({"P003", "C"})}
+            Jobs.AddRecord(Lasernet1.fPCFITE, "I_CLIENT", Code, "I_PRODUCT", r(0), "I_STATUS", r(1), "I_ORCAM", "ORC1", "I_DATE", "2026/01/10", "I_QUANT", 1.0)
+        Next
+        Dim counts = "", accepted As New List(Of String)
+        Customers(Sub(l) Run(l, "Orçamentos", Sub(f)
+                                                 Dim o = DirectCast(f, NORVALIA_Orçamentos)
+                                                 counts = String.Join(" ", o.sAbertos.Text, o.sEnviados.Text, o.sAceites.Text, o.Chart1.Visible)
+                                                 o.rbAceites.Checked = True
+                                                 For Each row In o.GridEncCli.Rows
+                                                     accepted.Add(Trim(row.Cells("Produto").Text))
+                                                 Next
+                                             End Sub))
+        Assert.Equal("1 2 1 True", counts)
+        Assert.Equal({"P003"}, accepted.ToArray())
+    End Sub
+
+    ' Orçamentos list (PCFK80) -> Analisa Preços (NORVALIA_Análise_de_Preços): the customer, Calcula -> the prices it was
+    ' given on delivery notes since the date (F0000ANP); Excel writes them to Análise_de_Preços.xls in My Documents.
+    <Fact>
+    Public Sub Price_analysis_calculated_and_sent_to_Excel()
+        Dim k80 = Jobs.OpenList(Of PCFK80_Lista)("Orçamentos")
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "G", "A_STATUS", "C", "A_CLIENT", Code, "A_PRODUCT", "P001", "A_NUMBER", "00000001",
+                       "A_DATE", Format(Today, "yyyy/MM/dd"), "A_QUANT", 1.0, "A_UNIT", 9.0)
+        Dim xls = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Análise_de_Preços.xls")
+        If File.Exists(xls) Then File.Delete(xls)
+        Dim rows = 0
+        Answer(Of NORVALIA_Análise_de_Preços)(Sub(a)
+                                                  a.sCli2.Text = Code.PadRight(8) & "Cliente de Teste" : a.sNumero.Text = "3"
+                                                  a.btnCalc.PerformClick()
+                                                  rows = a.Grid2.Rows.Count
+                                                  Dialogs.Press("No")
+                                                  a.btnExcel.PerformClick()
+                                                  a.btnReturn.PerformClick()
+                                              End Sub)
+        k80.mxAnalisaPrecos.PerformClick()
+        Assert.True(rows = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"P001", "9"}, Jobs.Records(Lasernet1.mTempFolder & "F0000ANP", "CODIGO", "#ULTIMO").Single().Values.ToArray())
+        Assert.True(File.Exists(xls), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' CRM -> Estatisticas (NORVALIA_CRM_Stats) -> Calcula: the activities counted by state and charted.
+    <Fact>
+    Public Sub CRM_statistics_by_state()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        For Each r In {({"ACT00001", "A"}), ({"ACT00002", "A"}), ({"ACT00003", "C"})}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d)
+        Next
+        Dim pts As New List(Of String)
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Stats)(Sub(st)
+                                                                                            st.btnCalc.PerformClick()
+                                                                                            For Each p In st.Chart1.Series("Stats").Points
+                                                                                                pts.Add(p.AxisLabel & "=" & p.YValues(0))
+                                                                                            Next
+                                                                                            st.btnRetorna.PerformClick()
+                                                                                        End Sub)
+                                                          Tool(l.Toolbar1, "Estatisticas")
+                                                      End Sub)
+        Assert.Equal({"Aber=2", "Pend=0", "Fech=1", "Adia=0", "Canc=0", "Outr=0"}, pts.ToArray())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
