@@ -98,10 +98,13 @@ Public Class PCFEML
         tProg = "OUTLOOK.exe"
         lProg = False
         objWMi = "winmgmts://."
-        For Each objItem In GetObject(objWMi).InstancesOf("win32_process")
-            If UCase(objItem.name) = UCase(tProg) Then
-            End If
-        Next
+        Try ' WMI (winmgmts) is there on Windows only; the loop just looks
+            For Each objItem In GetObject(objWMi).InstancesOf("win32_process")
+                If UCase(objItem.name) = UCase(tProg) Then
+                End If
+            Next
+        Catch ex As Exception
+        End Try
         ' xOpenOutlook makes its own check of the install path before creating the message.
         xOpenOutlook()
     End Sub
@@ -378,6 +381,7 @@ Public Class PCFEML
     Private Sub btnTextos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextos.Click
         Dim frmWRD As New PCFWRD()
         frmWRD.ShowDialog()
+        frmWRD.Dispose()
     End Sub
     Public Function EmailAddressCheck(ByVal emailAddress As String, ByVal Ind As String) As Boolean
         Dim pattern As String = "^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"

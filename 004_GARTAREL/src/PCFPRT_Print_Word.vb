@@ -573,5 +573,6 @@ Exit_Sub:
         ' Modal, so the dialog waits until the texts window closes.
         Dim mTabControl1 As New PCFWRD()
         mTabControl1.ShowDialog()
+        mTabControl1.Dispose()
     End Sub
 End Class

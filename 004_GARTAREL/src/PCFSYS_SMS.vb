@@ -20,6 +20,7 @@ Public Class PCFSYS_SMS
         ' Checking rbCli runs rbcLI_CheckedChanged, which fills the contact list with clients
         ' before the form is shown.
         rbCli.Checked = True
+        If IO.File.Exists(mPath1 & "PCFSMS.DBF") = False Then xCreatePCFSMS()
         xGetSMS()
     End Sub
 
@@ -429,7 +430,7 @@ Public Class PCFSYS_SMS
                 sx_Close()
                 ' Only records with an id from a successful send can have their charge looked up
                 ' again.
-                If Len(Trim(mID)) > 0 And Mid(mID, 1, 3) <> "ERR" Then
+                If Len(Trim(mID)) > 0 And Strings.Mid(mID, 1, 3) <> "ERR" Then
                     Dim msmApi As SMS
                     Dim result As Object
                     Dim mPos1 As Object
@@ -442,7 +443,7 @@ Public Class PCFSYS_SMS
                     mPos2 = InStr(result, " status: ", CompareMethod.Binary)
                     ' The parsing and the 0.044 factor are the same as in btnSend_Click, so a
                     ' change to one must be made in both.
-                    mVal = Mid(result, mPos1, mPos2 - mPos1) * 0.044
+                    mVal = Strings.Mid(result, mPos1, mPos2 - mPos1) * 0.044
                     MsgBox("Custo:" & mVal, MsgBoxStyle.Information)
                 Else
                     MsgBox("Custo desconhecido", MsgBoxStyle.Critical, mSystemName)

@@ -55,13 +55,13 @@ Public Class PCFWRD
         If (Editor.Modified) Then
             If (MsgBox("O ficheiro corrente foi modificado e não foi salvo. Pretende sair sem salvar o ficheiro? (S/N)?", _
                        MsgBoxStyle.YesNo) = MsgBoxResult.Yes) Then
-                Dispose()
+                Hide() ' the caller disposes it once ShowDialog returns (Mono)
             Else
                 ' Cancelling keeps the form and its unsaved text open.
                 e.Cancel = True
             End If
         Else
-            Dispose()
+            Hide() ' the caller disposes it once ShowDialog returns (Mono)
         End If
 
     End Sub
@@ -182,10 +182,10 @@ Public Class PCFWRD
         If (Editor.Modified) Then
             If (MsgBox("O ficheiro corrente foi modificado e não foi salvo. Pretende sair sem salvar o ficheiro? (S/N)?", _
                        MsgBoxStyle.YesNo) = MsgBoxResult.Yes) Then
-                Dispose()
+                Editor.Modified = False : Close() ' Close, and the caller disposes it (Mono)
             End If
         Else
-            Dispose()
+            Close() ' Close, and the caller disposes it (Mono)
         End If
 
     End Sub

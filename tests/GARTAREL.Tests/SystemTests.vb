@@ -53,7 +53,11 @@ Public Class SystemTests
 
     ' Raises a control's own event (OnClick, OnKeyDown ...) as Windows Forms does.
     Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
-        c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Try
+            c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
     End Sub
 
     ' Families: add, modify, delete from the context menu and the grid, then the print preview and its PDF.
@@ -271,6 +275,148 @@ Public Class SystemTests
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabMet")
         Assert.Equal({"NUM"}, Rows(Lasernet1.fPCFMET, "C_CODE"))
+    End Sub
+
+    ' SMS: the first use creates PCFSMS; a company with no gateway account may not send; the list shows the operator's
+    ' own messages, the gateway's balance gives the range of messages, a message with no gateway id has no known cost
+    ' and one is deleted.
+    <Fact>
+    Public Sub SMS_list_balance_cost_and_delete()
+        Dim sms = Sub(job As Action(Of PCFSYS_SMS))
+                      Dialogs.Answer(Sub(d) job(DirectCast(d, PCFSYS_SMS)))
+                      Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miSMS")
+                  End Sub
+        sms(Sub(f)
+                f.btnAdd.PerformClick()
+                f.btnReturn.PerformClick()
+            End Sub)
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("necessário criar uma conta Clickatel"))
+        sx_Use(Lasernet1.fPCFSMS, "S", OPEN_READWRITE, SDEFOX)
+        For Each o In {"ADM", "OP2", "ADM"}
+            sx_AppendBlank() : sx_PutString("S_OPER", o) : sx_PutString("S_NAME", "Para " & o & sx_RecNo()) : sx_Commit()
+        Next
+        sx_Close()
+        Dim names As New List(Of String)
+        sms(Sub(f)
+                For r = 1 To f.Grid1.Rows.Count - 1 : names.Add(Trim(CStr(f.Grid1.GetData(r, 6)))) : Next
+                f.VerificaSaldoToolStripMenuItem.PerformClick()
+                f.miCustoSMS.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                Dialogs.Press("Yes")
+                f.EliminaSMSToolStripMenuItem.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                f.btnReturn.PerformClick()
+            End Sub)
+        Assert.Equal({"Para ADM1", "Para ADM3"}, names)
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("permite enviar entre 0 e 0 mensagens"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Custo desconhecido"))
+        Assert.Equal({"Para OP22", "Para ADM3"}, Rows(Lasernet1.fPCFSMS, "S_NAME"))
+    End Sub
+
+    ' Internet speed: with no connection to the outside the test stops at the probe and says so.
+    <Fact>
+    Public Sub Internet_speed_needs_a_connection()
+        Dialogs.Answer(Sub(d)
+                           DirectCast(d, PCFSYS_InternetSpeed).btnTest.PerformClick()
+                           DirectCast(d, PCFSYS_InternetSpeed).btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miInternetSpeed")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Ligação à Internet não parece estar disponível"))
+    End Sub
+
+    ' E-mail (toolbar key "Email"): the standard text PP1 edited and saved in the text editor (PCFWRD), chosen in the
+    ' texts list, and the message handed to Outlook (shown, never sent) with that body; the address book holds the
+    ' customers' addresses.
+    <Fact>
+    Public Sub Email_with_a_standard_text_from_the_editor()
+        IO.File.WriteAllText(Lasernet1.mPath9 & "\PP1.TXT", "Texto antigo")
+        Dim k = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Outlook.Application\CurVer") : k.SetValue("", "Outlook.Application.16") : k.Close()
+        k = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\microsoft\windows\currentversion\app paths\OUTLOOK.EXE") : k.SetValue("Path", "C:\Office\") : k.Close()
+        sx_Use(Lasernet1.fNORVALIA, "N", OPEN_READWRITE, SDEFOX) : sx_AppendBlank()
+        sx_PutString("C_CLIENT", "00000001") : sx_PutString("C_NAME", "ALFA") : sx_PutString("C_PHONE3", "Alfa@Example.com") : sx_Commit() : sx_Close()
+        Dim book As New List(Of String), body As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFEML)
+                           For Each i In f.txtTo.Items : book.Add(i.ToString()) : Next
+                           Dialogs.Answer(Sub(w)
+                                              Dim e = DirectCast(w, PCFWRD)
+                                              e.PedidoDePagementoTipo1ToolStripMenuItem.PerformClick()
+                                              e.Editor.Text = "Pedimos o pagamento."
+                                              e.SalvaToolStripMenuItem.PerformClick()
+                                              e.SairToolStripMenuItem.PerformClick()
+                                          End Sub)
+                           f.btnTextos.PerformClick()
+                           f.UltraComboEditor1.Value = "PP1"
+                           body = f.txtBody.Text
+                           f.txtTo.Text = "alfa@example.com"
+                           f.btnOutlook.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).Toolbar1, "Email")
+        Assert.Equal({"alfa@example.com"}, book)
+        Assert.Equal("Pedimos o pagamento.", IO.File.ReadAllText(Lasernet1.mPath9 & "\PP1.TXT"))
+        Assert.Equal("Pedimos o pagamento.", body.Trim())
+        Dim mail = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Text.StartsWith("Mensagem (não enviada): Pedido de Pagamento"))
+        Assert.Contains("Para: alfa@example.com", mail.Controls(0).Text)
+        Assert.Contains("Pedimos o pagamento.", mail.Controls(0).Text)
+        Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Outlook.Application", False)
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("Software\microsoft\windows\currentversion\app paths\OUTLOOK.EXE", False)
+    End Sub
+
+    ' Bonus: the supplier's purchase invoices of the chosen family within the dates get the bonus; other families,
+    ' other suppliers and documents out of the dates keep theirs.
+    <Fact>
+    Public Sub Bonus_applied_to_a_suppliers_purchases()
+        sx_Use(Lasernet1.fPCFFOR, "F", OPEN_READWRITE, SDEFOX) : sx_AppendBlank() : sx_PutString("F_SUPPLIER", "F0000001") : sx_PutString("F_NAME", "Fornecedor") : sx_Commit() : sx_Close()
+        sx_Use(Lasernet1.fPCFFAM, "A", OPEN_READWRITE, SDEFOX) : sx_AppendBlank() : sx_PutString("F_CODE", "CAB") : sx_Commit() : sx_Close()
+        sx_Use(Lasernet1.fPCFMOV, "M", OPEN_READWRITE, SDEFOX)
+        For Each m In {"F0000001 CAB001 F " & Today.ToString("dd/MM/yyyy"), "F0000001 FIO001 F " & Today.ToString("dd/MM/yyyy"),
+                       "F0000002 CAB001 F " & Today.ToString("dd/MM/yyyy"), "F0000001 CAB002 F 31/12/" & (Today.Year - 1)}
+            Dim v = m.Split(" "c)
+            sx_AppendBlank() : sx_PutString("A_TYPE", "1") : sx_PutString("A_CLIENT", v(0)) : sx_PutString("A_PRODUCT", v(1))
+            sx_PutString("A_DOC_TP", v(2)) : sx_PutDateString("A_DATE", v(3)) : sx_Commit()
+        Next
+        sx_Close()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFUTL_Bonus)
+                           f.sSupplier.EditText = "F0000001"
+                           f.sFam1.Text = "CAB" : f.sBon1.Value = 2.5
+                           f.sDateTo.Value = Today
+                           f.btnRun.PerformClick()
+                           f.btnCancel.PerformClick()
+                       End Sub)
+        sx_Use(Lasernet1.fPCFBAN, "B", OPEN_READWRITE, SDEFOX) : sx_AppendBlank() : sx_PutString("B_CODE", "B1") : sx_PutString("B_NAME", "BANCO") : sx_Commit() : sx_Close()
+        Lasernet1.m_next_prg = "PCFS80" ' the navigator group "Bancos" (see BankTests): the list that has it in its menu
+        Assert.True(Until(Function() Lasernet1.FS80 IsNot Nothing AndAlso Lasernet1.FS80.Visible), String.Join("; ", Dialogs.Seen))
+        Tool(DirectCast(Lasernet1.FS80, PCFS80_Lista_Transacções).MainMenu0S, "miUtilBonus")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Registos alterados: 1"))
+        Assert.Equal({"2,5", "0", "0", "0"}, Rows(Lasernet1.fPCFMOV, "A_BONUS1").Select(Function(x) CDbl(Val(x)).ToString()))
+    End Sub
+
+    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid and
+    ' its Excel file in My Documents.
+    <Fact>
+    Public Sub Report_generator_extracts_and_exports()
+        sx_Use(Lasernet1.fPCFFAM, "A", OPEN_READWRITE, SDEFOX)
+        For Each c In {"F01", "F02", "G01"}
+            sx_AppendBlank() : sx_PutString("F_CODE", c) : sx_PutString("F_NAME", "Familia " & c) : sx_Commit()
+        Next
+        sx_Close()
+        Dim rows As New List(Of String)
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFUTL_Report_Gen1)
+                           f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PCFFAM"))
+                           For r = 1 To f.Grid1.Rows.Count - 1 : f.Grid1.SetData(r, 1, True) : Next
+                           f.sFiltro.Text = "F_CODE < 'G'" : f.sMapName.Text = "Familias"
+                           f.btnCriaFich.PerformClick()
+                           For r = 1 To f.Grid2.Rows.Count - 1 : rows.Add(Trim(CStr(f.Grid2.GetData(r, 1))) & "|" & Trim(CStr(f.Grid2.GetData(r, 2)))) : Next
+                           Dialogs.Press("No")
+                           f.miExcel.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miReportGen1")
+        Assert.Equal({"F01|Familia F01", "F02|Familia F02"}, rows)
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Extraiu 2 registos"))
+        Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Familias.xls")
+        Assert.True(IO.File.Exists(xls), String.Join("; ", Dialogs.Seen))
+        IO.File.Delete(xls)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
