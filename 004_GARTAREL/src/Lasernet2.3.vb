@@ -198,7 +198,7 @@ NextRecord:
         ' The old index file is removed so no stale tags survive the rebuild. File.Delete does not
         ' fail when the file is absent.
         File.Delete(w_fileCDX)
-        Dim w_fields As Integer = 11
+        Dim w_fields As Integer = 14
         ' The field count passed here must match the number of sx_CreateField calls that follow.
         sx_CreateNew(w_file, "PCFDOC", SDEFOX, w_fields)
         sx_CreateField("TYPE", "C", 1, 0)      '   1. Document Type
@@ -212,6 +212,9 @@ NextRecord:
         sx_CreateField("OPER2", "C", 4, 0)
         sx_CreateField("DATE2", "D", 8, 0)
         sx_CreateField("TIME2", "C", 8, 0)
+        sx_CreateField("GRUPO", "C", 50, 0)   ' the scan and view screens write these three
+        sx_CreateField("ASSUNTO", "C", 50, 0)
+        sx_CreateField("PAGES", "N", 4, 0)
         sx_CreateExec()
         sx_Close()
 

@@ -31,6 +31,13 @@ Public Class SystemTests
         Return cond()
     End Function
 
+    ' The form activated and its pending events run, as when the user comes back to it (its Activated handler reloads).
+    Private Shared Sub Settle(f As Form)
+        f.Activate()
+        Dim t = Stopwatch.StartNew()
+        Until(Function() t.ElapsedMilliseconds > 500)
+    End Sub
+
     ' Field values of a table's live records matching a condition (all when Nothing).
     Private Shared Function Rows(table As String, field As String, Optional cond As String = Nothing) As List(Of String)
         Dim r As New List(Of String)
@@ -417,6 +424,54 @@ Public Class SystemTests
         Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Familias.xls")
         Assert.True(IO.File.Exists(xls), String.Join("; ", Dialogs.Seen))
         IO.File.Delete(xls)
+    End Sub
+
+    ' Documents archive (toolbar key "Scanner"): the scanner is asked for and none answers; a PDF taken from a file is
+    ' archived under the next document number (the file in the documents folder, a PCFDOC record), viewed (its pages
+    ' counted) and deleted with its file.
+    <Fact>
+    Public Sub Document_archived_from_a_pdf_viewed_and_deleted()
+        Dim pdf = IO.Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "Temp", "fatura.pdf")
+        IO.File.WriteAllText(pdf, "%PDF-1.4" & vbLf & "1 0 obj << /Type /Catalog /Pages 2 0 R >> endobj" & vbLf & "2 0 obj << /Type /Pages /Kids [3 0 R 4 0 R] /Count 2 >> endobj" & vbLf &
+                             "3 0 obj << /Type /Page /Parent 2 0 R >> endobj" & vbLf & "4 0 obj << /Type /Page /Parent 2 0 R >> endobj" & vbLf & "%%EOF")
+        IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "e", "Documentos_Legais")) ' the development machine's archive (mEnvironment "Desenvolvimento")
+        Dim listed As New List(Of String), pages As New List(Of String), archived As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim l = DirectCast(d, PCFSYS_List_Documents)
+                           Dialogs.Answer(Sub(x)
+                                              Dim f = DirectCast(x, PCFSYS_Scan)
+                                              Dialogs.Press("Yes")
+                                              f.btxFromScanner.PerformClick()
+                                              Dialogs.Answer(Sub(o)
+                                                                 Dialogs.Find(Of ComboBox)(o, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pdf
+                                                                 Dialogs.Find(Of Button)(o, Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                             End Sub)
+                                              f.btxFromDocument.PerformClick()
+                                              f.sDescr.Text = "Fatura do fornecedor"
+                                              f.btnSave.PerformClick()
+                                              x.Close()
+                                          End Sub)
+                           l.btnAdd.PerformClick()
+                           Raise(l, "OnActivated", EventArgs.Empty)
+                           For r = 1 To l.Grid3.Rows.Count - 1 : listed.Add(Trim(CStr(l.Grid3.GetData(r, 1))) & "|" & Trim(CStr(l.Grid3.GetData(r, 4)))) : Next
+                           archived = Rows(Lasernet1.fPCFDOC, "FILE").Single()
+                           Dialogs.Answer(Sub(v) DirectCast(v, PCFSYS_View_Document).btnReturn.PerformClick())
+                           Settle(l) ' as the user's click would
+                           l.btnView.PerformClick() : l.Grid3.Row = 1 : Raise(l.Grid3, "OnClick", EventArgs.Empty)
+                           pages.AddRange(Rows(Lasernet1.fPCFDOC, "PAGES"))
+                           Until(Function() l.Enabled) : Settle(l)
+                           Dialogs.Press("Yes")
+                           l.btnDelete.PerformClick() : l.Grid3.Row = 1 : Raise(l.Grid3, "OnClick", EventArgs.Empty)
+                           l.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).Toolbar1, "Scanner")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Não consegue abrir o scanner"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("A entrada foi registada  com o número DOC00001"))
+        Assert.Equal({"DOC00001|Fatura do fornecedor"}, listed)
+        Assert.Equal("E:\Documentos_Legais\DOC00001.pdf", archived)
+        Assert.Equal({"2"}, pages.Select(Function(x) CStr(Val(x))))
+        Assert.Empty(Rows(Lasernet1.fPCFDOC, "DOCNUM"))
+        Assert.False(IO.File.Exists(archived))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
