@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Teste_01_Gera_Codigo
     Inherits System.Windows.Forms.Form
 

@@ -474,6 +474,29 @@ Public Class SystemTests
         Assert.False(IO.File.Exists(archived))
     End Sub
 
+    ' The developer test nodes of the customer orders' navigator (PCFL80, shown where C:\OPENTEST.TXT exists) each open
+    ' their screen.
+    <Fact>
+    Public Sub Test_nodes_open_their_screens()
+        IO.File.WriteAllText(IO.Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "OPENTEST.TXT"), "")
+        Lasernet1.m_next_prg = "PCFL80"
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Dim nav = DirectCast(Lasernet1.FL80, PCFL80_Lista).eBar
+        Dim click = DirectCast(GetType(PureComponents.Navigator.Navigator).GetField("NodeMouseClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(nav), [Delegate])
+        Dim opened As New List(Of String)
+        For Each g As PureComponents.Navigator.Group In nav.Groups
+            For Each n As PureComponents.Navigator.Node In g.Nodes
+                If Not n.Text.StartsWith("Teste") OrElse n.Text.Contains("MDB") OrElse n.Text.Contains("Tabela") Then Continue For ' X, Y: Jet files
+                Dialogs.Answer(Sub(d)
+                                   opened.Add(d.GetType().Name) : d.Close()
+                               End Sub)
+                click.DynamicInvoke(EventArgs.Empty, n)
+            Next
+        Next
+        Assert.Equal({"Teste_01_Gera_Codigo", "Teste_02_Send_SMS", "Teste3", "Teste4", "Teste_05_Word", "Teste_06_Velocidade", "Teste_07_Open_SSL",
+                      "Teste_08_AS400", "Teste_09_xHarbour", "PCFSYS_Registo", "PCFPRO_Leon", "Teste_11_POS", "Teste_10_Memos"}, opened)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
