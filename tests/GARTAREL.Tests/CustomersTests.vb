@@ -559,6 +559,39 @@ Public Class CustomersTests
         Assert.Equal({"Aber=2", "Pend=0", "Fech=1", "Adia=0", "Canc=0", "Outr=0"}, pts.ToArray())
     End Sub
 
+    ' Main menu "Lista de Clientes" (NORVALIA_Imprime) with a vendor -> Imprime: only that vendor's customers are
+    ' printed (T0000CLI, CR_NORVALIA1).
+    <Fact>
+    Public Sub Customer_list_printed_for_a_vendor()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C09002", "C_NAME", "Outro Cliente", "C_STATUS", "A", "C_VEND", "02")
+        Dim export = ""
+        Customers(Sub(l)
+                      Answer(Of NORVALIA_Imprime)(Sub(f)
+                                                      f.sVend.EditText = "01  " ' the code as the vendor list holds it (4 wide)
+                                                      export = ReportExport()
+                                                      f.btnPrint.PerformClick()
+                                                  End Sub)
+                      Tool(l.MainMenu01, "Lista de Clientes")
+                  End Sub)
+        Assert.Equal({Code}, Jobs.Records(Lasernet1.mTempFolder & "T0000CLI", "CODIGO").Select(Function(r) r("CODIGO")).ToArray())
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
+    End Sub
+
+    ' Context menu "Etiqueta de Endereço / Registo" and a double click (NORVALIA_Address) -> CTT: the registration form
+    ' with the customer's name and address is printed (T0000LB2, CR_Registo_CTT).
+    <Fact>
+    Public Sub Address_registration_printed()
+        Customer()
+        Dim export = ""
+        Customers(Sub(l) Run(l, Sub() l.mxPrintAddress.PerformClick(), Sub(f)
+                                                                            export = ReportExport()
+                                                                            DirectCast(f, NORVALIA_Address).btnCTT.PerformClick()
+                                                                        End Sub))
+        Assert.Equal({"Cliente de Teste", "Rua da Praia 5"}, Jobs.Records(Lasernet1.mTempFolder & "T0000LB2", "TO_NOME", "TO_MORADA").Single().Values.ToArray())
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
