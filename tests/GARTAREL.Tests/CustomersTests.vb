@@ -592,6 +592,27 @@ Public Class CustomersTests
         Assert.Contains("Cliente de Teste", File.ReadAllText(export))
     End Sub
 
+    ' Actividades -> PCFR90 -> Ficha, a double click: the chosen activity's card with its lines (T0000ACT) is printed
+    ' (CR_PCFACT1, selected on its code).
+    <Fact>
+    Public Sub Activity_card_printed()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
+        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+            Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
+            Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 2.0)
+        Next
+        Dim export = ""
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             export = ReportExport()
+                                                             l.miPrintFicha.PerformClick()
+                                                             DoubleClick(l.Grid4, 1)
+                                                         End Sub)
+        Assert.Equal({"P001", "2"}, Jobs.Records(Lasernet1.mTempFolder & "T0000ACT", "PRODUTO", "#QUANT").Single().Values.ToArray())
+        Dim text = File.ReadAllText(export)
+        Assert.Contains("Montagem 1", text)
+        Assert.DoesNotContain("Montagem 2", text)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
