@@ -613,6 +613,26 @@ Public Class CustomersTests
         Assert.DoesNotContain("Montagem 2", text)
     End Sub
 
+    ' CRM -> Campanhas -> Elimina, a double click and Yes: the campaign and its items are deleted, another stays.
+    <Fact>
+    Public Sub Campaign_deleted_with_its_items()
+        For Each c In {"CA-00001", "CA-00002"}
+            Jobs.AddRecord(Lasernet1.fPCFCAM, "C_CAMPANHA", c, "C_CAMP_NM", "Campanha " & c, "C_DATE", "2026/01/0" & c.Last(), "C_STATUS", "A")
+            Jobs.AddRecord(Lasernet1.fPCFCAI, "C_CAMPANHA", c, "C_CLIENT", Code)
+        Next
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
+                                                                                                      Dialogs.Press("Yes")
+                                                                                                      c.btnDelete.PerformClick()
+                                                                                                      DoubleClick(c.Grid1, 1)
+                                                                                                      c.btnReturn.PerformClick()
+                                                                                                  End Sub)
+                                                          Tool(l.Toolbar1, "Campanhas")
+                                                      End Sub)
+        Assert.Equal("CA-00002", Jobs.Records(Lasernet1.fPCFCAM, "C_CAMPANHA").Single()("C_CAMPANHA"))
+        Assert.Equal("CA-00002", Jobs.Records(Lasernet1.fPCFCAI, "C_CAMPANHA").Single()("C_CAMPANHA"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
