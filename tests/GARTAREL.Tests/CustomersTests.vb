@@ -633,6 +633,27 @@ Public Class CustomersTests
         Assert.Equal("CA-00002", Jobs.Records(Lasernet1.fPCFCAI, "C_CAMPANHA").Single()("C_CAMPANHA"))
     End Sub
 
+    ' Key "CRM" and a double click (the customer's activities) -> Elimina on the chosen row and Yes: that activity
+    ' alone is deleted and the list shows the other.
+    <Fact>
+    Public Sub Customer_activity_deleted()
+        Customer()
+        For Each n In {"ACT00001", "ACT00002"}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", n, "K_ASSUNTO", "Assunto " & n, "K_ENTRY_DT", "2026/01/10")
+        Next
+        Dim chosen = "", left = 0
+        Customers(Sub(l) Run(l, "CRM", Sub(f)
+                                          Dim a = DirectCast(f, NORVALIA_Activities_List)
+                                          a.Grid1.ActiveRow = a.Grid1.Rows(1)
+                                          chosen = a.Grid1.Rows(1).Cells("Ident").Text
+                                          Dialogs.Press("Yes")
+                                          a.EliminaToolStripMenuItem.PerformClick()
+                                          left = a.Grid1.Rows.Count
+                                      End Sub))
+        Assert.Equal(1, left)
+        Assert.Equal(If(chosen = "ACT00001", "ACT00002", "ACT00001"), Jobs.Records(Lasernet1.fPCFMKT, "K_NUMBER").Single()("K_NUMBER"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
