@@ -1,5 +1,7 @@
-' Customers (NORVALIA and its screens), reached as the user does: login, the first list, toolbar "Clientes";
-' the main menu adds a customer, a context menu item searches, a toolbar key arms the grid and a double click opens the card.
+' Customers (NORVALIA and its screens), the CRM and the activities (PCFR90/92/93/55), reached as the user does: login,
+' the first list, a toolbar key ("Clientes", "CRM", "Agenda"; "Actividades" has no tool on any list, so its dispatcher
+' key is called); in the customers list the main menu, a context menu item or a tool arms the grid and a double click
+' opens the screen. Reports are checked through the rows the Crystal stand-in exports.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -659,6 +661,7 @@ Public Class CustomersTests
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        Lasernet1.mFilter = "" ' a screen's filter (PCFR55 leaves "Fam") is not the next test's
         sx_CloseAll()
     End Sub
 End Class
