@@ -1,5 +1,7 @@
-' Customers (NORVALIA and its screens), reached as the user does: login, the first list, toolbar "Clientes";
-' the main menu adds a customer, a context menu item searches, a toolbar key arms the grid and a double click opens the card.
+' Customers (NORVALIA and its screens), the CRM and the activities (PCFR90/92/93/55), reached as the user does: login,
+' the first list, a toolbar key ("Clientes", "CRM", "Agenda"; "Actividades" has no tool on any list, so its dispatcher
+' key is called); in the customers list the main menu, a context menu item or a tool arms the grid and a double click
+' opens the screen. Reports are checked through the rows the Crystal stand-in exports.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -14,6 +16,7 @@ Public Class CustomersTests
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
         TestEnv.NewWinRoot()
+        sx_SetSoftSeek(0) ' as a fresh start has it (a screen of an earlier test may have left it on)
         Assert.True(GARTAREL_Start.xInicializa())
         Login.Show()
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
@@ -559,11 +562,107 @@ Public Class CustomersTests
         Assert.Equal({"Aber=2", "Pend=0", "Fech=1", "Adia=0", "Canc=0", "Outr=0"}, pts.ToArray())
     End Sub
 
+    ' Main menu "Lista de Clientes" (NORVALIA_Imprime) with a vendor -> Imprime: only that vendor's customers are
+    ' printed (T0000CLI, CR_NORVALIA1).
+    <Fact>
+    Public Sub Customer_list_printed_for_a_vendor()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C09002", "C_NAME", "Outro Cliente", "C_STATUS", "A", "C_VEND", "02")
+        Dim export = ""
+        Customers(Sub(l)
+                      Answer(Of NORVALIA_Imprime)(Sub(f)
+                                                      f.sVend.EditText = "01  " ' the code as the vendor list holds it (4 wide)
+                                                      export = ReportExport()
+                                                      f.btnPrint.PerformClick()
+                                                  End Sub)
+                      Tool(l.MainMenu01, "Lista de Clientes")
+                  End Sub)
+        Assert.Equal({Code}, Jobs.Records(Lasernet1.mTempFolder & "T0000CLI", "CODIGO").Select(Function(r) r("CODIGO")).ToArray())
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
+    End Sub
+
+    ' Context menu "Etiqueta de Endereço / Registo" and a double click (NORVALIA_Address) -> CTT: the registration form
+    ' with the customer's name and address is printed (T0000LB2, CR_Registo_CTT).
+    <Fact>
+    Public Sub Address_registration_printed()
+        Customer()
+        Dim export = ""
+        Customers(Sub(l) Run(l, Sub() l.mxPrintAddress.PerformClick(), Sub(f)
+                                                                            export = ReportExport()
+                                                                            DirectCast(f, NORVALIA_Address).btnCTT.PerformClick()
+                                                                        End Sub))
+        Assert.Equal({"Cliente de Teste", "Rua da Praia 5"}, Jobs.Records(Lasernet1.mTempFolder & "T0000LB2", "TO_NOME", "TO_MORADA").Single().Values.ToArray())
+        Assert.Contains("Cliente de Teste", File.ReadAllText(export))
+    End Sub
+
+    ' Actividades -> PCFR90 -> Ficha, a double click: the chosen activity's card with its lines (T0000ACT) is printed
+    ' (CR_PCFACT1, selected on its code).
+    <Fact>
+    Public Sub Activity_card_printed()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
+        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+            Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
+            Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 2.0)
+        Next
+        Dim export = ""
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             export = ReportExport()
+                                                             l.miPrintFicha.PerformClick()
+                                                             DoubleClick(l.Grid4, 1)
+                                                         End Sub)
+        Assert.Equal({"P001", "2"}, Jobs.Records(Lasernet1.mTempFolder & "T0000ACT", "PRODUTO", "#QUANT").Single().Values.ToArray())
+        Dim text = File.ReadAllText(export)
+        Assert.Contains("Montagem 1", text)
+        Assert.DoesNotContain("Montagem 2", text)
+    End Sub
+
+    ' CRM -> Campanhas -> Elimina, a double click and Yes: the campaign and its items are deleted, another stays.
+    <Fact>
+    Public Sub Campaign_deleted_with_its_items()
+        For Each c In {"CA-00001", "CA-00002"}
+            Jobs.AddRecord(Lasernet1.fPCFCAM, "C_CAMPANHA", c, "C_CAMP_NM", "Campanha " & c, "C_DATE", "2026/01/0" & c.Last(), "C_STATUS", "A")
+            Jobs.AddRecord(Lasernet1.fPCFCAI, "C_CAMPANHA", c, "C_CLIENT", Code)
+        Next
+        Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
+                                                          Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
+                                                                                                      Dialogs.Press("Yes")
+                                                                                                      c.btnDelete.PerformClick()
+                                                                                                      DoubleClick(c.Grid1, 1)
+                                                                                                      c.btnReturn.PerformClick()
+                                                                                                  End Sub)
+                                                          Tool(l.Toolbar1, "Campanhas")
+                                                      End Sub)
+        Assert.Equal("CA-00002", Jobs.Records(Lasernet1.fPCFCAM, "C_CAMPANHA").Single()("C_CAMPANHA"))
+        Assert.Equal("CA-00002", Jobs.Records(Lasernet1.fPCFCAI, "C_CAMPANHA").Single()("C_CAMPANHA"))
+    End Sub
+
+    ' Key "CRM" and a double click (the customer's activities) -> Elimina on the chosen row and Yes: that activity
+    ' alone is deleted and the list shows the other.
+    <Fact>
+    Public Sub Customer_activity_deleted()
+        Customer()
+        For Each n In {"ACT00001", "ACT00002"}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", n, "K_ASSUNTO", "Assunto " & n, "K_ENTRY_DT", "2026/01/10")
+        Next
+        Dim chosen = "", left = 0
+        Customers(Sub(l) Run(l, "CRM", Sub(f)
+                                          Dim a = DirectCast(f, NORVALIA_Activities_List)
+                                          a.Grid1.ActiveRow = a.Grid1.Rows(1)
+                                          chosen = a.Grid1.Rows(1).Cells("Ident").Text
+                                          Dialogs.Press("Yes")
+                                          a.EliminaToolStripMenuItem.PerformClick()
+                                          left = a.Grid1.Rows.Count
+                                      End Sub))
+        Assert.Equal(1, left)
+        Assert.Equal(If(chosen = "ACT00001", "ACT00002", "ACT00001"), Jobs.Records(Lasernet1.fPCFMKT, "K_NUMBER").Single()("K_NUMBER"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        Lasernet1.mFilter = "" ' a screen's filter (PCFR55 leaves "Fam") is not the next test's
         sx_CloseAll()
     End Sub
 End Class
