@@ -35,11 +35,11 @@ Public Class ReportsTests
 
     ' This month's sales: clients C001/C002, seller V1, families 01/02 (a product code's first two characters), products
     ' 01001/02001 (group D01.05, supplier refs REF1/REF2, prices 60/12, 10 in stock (warehouse A), minimum 20); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
-    ' the annulled invoice 4 (documents in PCFFCT, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
+    ' the annulled invoice 4 (documents in PCFFCT, the closed ones paid today, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
     Private Sub Sales()
         Dim d = Format(Today, "yyyy/MM/dd")
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_TYPE", "A")
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C002", "C_NAME", "CLIENTE DOIS", "C_TYPE", "B")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_TYPE", "A", "C_STATUS", "A", "C_PHONE1", "211111111", "C_CODE1", "1")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C002", "C_NAME", "CLIENTE DOIS", "C_TYPE", "B", "C_STATUS", "A", "C_PHONE1", "222222222")
         Jobs.AddRecord(Lasernet1.fPCFVEN, "A_CODE", "V1", "A_NAME", "VENDEDOR UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "01", "F_NAME", "FAMILIA UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "02", "F_NAME", "FAMILIA DOIS")
@@ -49,7 +49,7 @@ Public Class ReportsTests
         Next
         For Each r In {({"F", "00000001", "C", "C001", 100.0, 23.0}), ({"C", "00000002", "C", "C001", 20.0, 4.6}), ({"F", "00000003", "C", "C002", 50.0, 11.5}), ({"F", "00000004", "D", "C002", 999.0, 0.0})}
             Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", r(0), "F_NUMBER", r(1), "F_STATUS", r(2), "F_CLIENT", r(3), "F_NAME", "CLIENTE " & CStr(r(3)),
-                           "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_VEND", "V1")
+                           "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_VEND", "V1", "F_RECVD_DT", If(CStr(r(2)) = "C", d, ""))
         Next
         For Each r In {({"2", "F", "00000001", "C", "C001", "01001", 2.0, 50.0}), ({"2", "C", "00000002", "C", "C001", "01001", 1.0, 20.0}), ({"2", "F", "00000003", "C", "C002", "02001", 5.0, 10.0}),
                        ({"2", "F", "00000004", "D", "C002", "02001", 9.0, 111.0}), ({"1", "F", "00000009", "C", "C001", "01001", 7.0, 77.0})}
@@ -372,31 +372,35 @@ Public Class ReportsTests
         Assert.Contains("Sub Total Grupo D;SUM(U2:U3)", rows(3))
     End Sub
 
-    ' Toolbar Prod opens PCFPRO_Lista; `open` there opens report screen T, `press` sets its choices and presses Imprime;
-    ' the notices are answered in order and the report CRPrint opens is exported; returns the export's text.
-    Private Function ProPrint(Of T As Form)(open As Action(Of PCFPRO_Lista), press As Action(Of T), ParamArray notices() As String) As String
+    ' PCF180_Lista's toolbar tool `listTool` opens list L; `open` there opens report screen T, `press` sets its choices
+    ' and presses Imprime; the notices are answered in order and the report CRPrint opens is exported; returns its text.
+    Private Function ListPrint(Of L As Form, T As Form)(listTool As String, open As Action(Of L), press As Action(Of T), ParamArray notices() As String) As String
         Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "R" & GetType(T).Name & ".txt")
-        Jobs.Answer(Of PCFPRO_Lista)(Sub(l)
-                                         Jobs.Answer(Of T)(Sub(f)
-                                                               press(f)
-                                                               If f.Visible Then Dialogs.Seen.Add("no report") : f.Close()
-                                                           End Sub)
-                                         For Each n In notices
-                                             Dialogs.Press(n)
-                                         Next
-                                         Jobs.Answer(Of CRPrint)(Sub(f)
-                                                                     Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                                                     rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                                                     rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                                                     rpt.Export()
-                                                                     f.Close()
-                                                                 End Sub)
-                                         open(l)
-                                         If Not l.IsDisposed Then l.DialogResult = DialogResult.Cancel
-                                     End Sub)
-        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        Jobs.Answer(Of L)(Sub(lst)
+                              Jobs.Answer(Of T)(Sub(f)
+                                                    press(f)
+                                                    If f.Visible Then Dialogs.Seen.Add("no report") : f.Close()
+                                                End Sub)
+                              For Each n In notices
+                                  Dialogs.Press(n)
+                              Next
+                              Jobs.Answer(Of CRPrint)(Sub(f)
+                                                          Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                          rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                                          rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                                          rpt.Export()
+                                                          f.Close()
+                                                      End Sub)
+                              open(lst)
+                              If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
+                          End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, listTool)
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Return File.ReadAllText(export)
+    End Function
+
+    Private Function ProPrint(Of T As Form)(open As Action(Of PCFPRO_Lista), press As Action(Of T), ParamArray notices() As String) As String
+        Return ListPrint(Of PCFPRO_Lista, T)("Prod", open, press, notices)
     End Function
 
     ' Prod -> Lista de Preços -> PCFMAP_PRO_Imprime_Preços (products in stock): each product's prices under its family.
@@ -454,6 +458,39 @@ Public Class ReportsTests
         Dim text = ProPrint(Of PCFMAP_PRO_Rotacao)(Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"02001", "10", "50"}, Temp("T0000ROT", "PRODUTO", "#STOCKINI", "#VALOR"))
         Assert.Contains("[T0000ROT] 1 linhas", text)
+    End Sub
+
+    ' Clientes -> Lista de Contactos -> PCFMAP_CLI_Imprime_Contactos (active clients): each client's contact data.
+    <Fact>
+    Public Sub Client_contacts()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Imprime_Contactos)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Lista de Contactos"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"C001", "CLIENTE UM", "211111111", "C002", "CLIENTE DOIS", "222222222"}, Temp("T0000CNT", "COD", "NOME", "TEL"))
+        Assert.Contains("[T0000CNT] 2 linhas", text)
+    End Sub
+
+    ' Clientes -> Controlo Financeiro -> PCFMAP_CLI_Print_Financeiro (1 Jan to today): each client's paid invoices
+    ' (number and value) and sales.
+    <Fact>
+    Public Sub Client_financial_control()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Print_Financeiro)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Controlo Financeiro"), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"C001", "1", "100", "100", "C002", "1", "50", "50"}, Temp("T0000CLI", "CODIGO", "#JA_LIQ_N", "#JA_LIQ_V", "#VENDAS"))
+        Assert.Contains("[T0000CLI] 2 linhas", text)
+    End Sub
+
+    ' Clientes -> Seguradora -> PCFMAP_CLI_Seguradora (this month, clients with a risk group): the documents of C001
+    ' (risk group 1), a credit note negative.
+    <Fact>
+    Public Sub Client_insurer()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Seguradora)("Clientes", Sub(l) l.mxSeguradora.PerformClick(),
+                                                                        Sub(f)
+                                                                            f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1) : f.sDateTo.Value = Today
+                                                                            Jobs.Click(f.btnPrint)
+                                                                        End Sub)
+        Assert.Equal({"00000001", "1", "100", "00000002", "1", "-20"}, Temp("T0000SEG", "NUMERO", "RISCO", "#VALOR"))
+        Assert.Contains("[T0000SEG] 2 linhas", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
