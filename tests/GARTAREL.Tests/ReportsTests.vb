@@ -375,6 +375,11 @@ Public Class ReportsTests
     ' PCF180_Lista's toolbar tool `listTool` opens list L; `open` there opens report screen T, `press` sets its choices
     ' and presses Imprime; the notices are answered in order and the report CRPrint opens is exported; returns its text.
     Private Function ListPrint(Of L As Form, T As Form)(listTool As String, open As Action(Of L), press As Action(Of T), ParamArray notices() As String) As String
+        Return ListPrint(Of L, T)(Sub(m) Jobs.Tool(m.Toolbar1, listTool), open, press, notices)
+    End Function
+
+    ' The same, with the list opened by `openList` from PCF180_Lista.
+    Private Function ListPrint(Of L As Form, T As Form)(openList As Action(Of PCF180_Lista), open As Action(Of L), press As Action(Of T), ParamArray notices() As String) As String
         Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "R" & GetType(T).Name & ".txt")
         Jobs.Answer(Of L)(Sub(lst)
                               Jobs.Answer(Of T)(Sub(f)
@@ -394,7 +399,7 @@ Public Class ReportsTests
                               open(lst)
                               If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
                           End Sub)
-        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, listTool)
+        openList(CType(Lasernet1.F180, PCF180_Lista))
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Return File.ReadAllText(export)
     End Function
@@ -491,6 +496,18 @@ Public Class ReportsTests
                                                                         End Sub)
         Assert.Equal({"00000001", "1", "100", "00000002", "1", "-20"}, Temp("T0000SEG", "NUMERO", "RISCO", "#VALOR"))
         Assert.Contains("[T0000SEG] 2 linhas", text)
+    End Sub
+
+    ' Descontos a Clientes (main menu) -> PCFTAB_Descontos -> Imprime -> PCFMAP_DES_Descontos (clients): the clients'
+    ' discounts with client and family names (a supplier's discount left out).
+    <Fact>
+    Public Sub Discount_table()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFDES, "D_TYPE", "C", "D_CLIENT", "C001", "D_DESCT_CD", "01", "D_DESCT", 10.0, "D_INICIO", "2026/01/01", "D_FIM", "2026/12/31")
+        Jobs.AddRecord(Lasernet1.fPCFDES, "D_TYPE", "F", "D_CLIENT", "F001", "D_DESCT_CD", "02", "D_DESCT", 5.0, "D_INICIO", "2026/01/01", "D_FIM", "2026/12/31")
+        Dim text = ListPrint(Of PCFTAB_Descontos, PCFMAP_DES_Descontos)(Sub(m) Jobs.Tool(m.MainMenu01, "miBaseDesctCli"), Sub(l) Jobs.Click(l.btnPrint), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"C001", "CLIENTE UM", "FAMILIA UM", "10"}, Temp("T0000DES", "CLIENTE", "NOME", "FAM", "#DESCT1"))
+        Assert.Contains("[T0000DES] 1 linhas", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
