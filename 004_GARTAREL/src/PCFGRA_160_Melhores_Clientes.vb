@@ -588,7 +588,7 @@ Public Class PCFGRA_160_Melhores_Clientes
                     If InStr(Sd_Out, mDocTp) <= 0 Then
                         m_OK = False
                     Else
-                        If InStr(mAStatus, mStatus) < 0 Then
+                        If InStr(mAStatus, mStatus) <= 0 Then
                             m_OK = False
                         Else
                             If sFam.Text <> "" Then

@@ -279,6 +279,29 @@ Public Class ReportsTests
         Return pts.ToArray()
     End Function
 
+    ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula -> Imprime: CR_PCFBSTV lists the ten best clients by
+    ' sales (net of credit notes, the annulled invoice left out) with their rank.
+    <Fact>
+    Public Sub Best_clients_report()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "BST.txt")
+        Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
+                                                         Jobs.Click(f.btnCalcula)
+                                                         Jobs.Answer(Of CRPrint)(Sub(c)
+                                                                                     Dim rpt = CType(c.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                                                                     rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                                                                                     rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                                                                                     rpt.Export()
+                                                                                     c.Close()
+                                                                                 End Sub)
+                                                         Jobs.Click(f.btnPrint)
+                                                     End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, "miGraMelhores")
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"C001", "80", "1", "C002", "50", "2"}, Temp("T0000BST", "CLIENTE", "#VALOR", "#SEQ1"))
+        Assert.Contains("[T0000BST] 2 linhas", File.ReadAllText(export))
+    End Sub
+
     ' Gráficos -> Vendas por Família -> PCFGRA_161, families of 2 characters -> Calcula (1 Jan to today): each family's
     ' sales and its share, best first (the annulled invoice left out).
     <Fact>
