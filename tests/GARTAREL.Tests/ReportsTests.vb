@@ -1,5 +1,6 @@
-' Sales reports of GARTAREL run from its start: login, PCF180_Lista's main menu, the report screen, Imprime; the test
-' checks the temp table the screen built and the rows the report (Crystal stand-in) exports from it.
+' Reports and charts of GARTAREL run from its start: login, PCF180_Lista's main menu (or a list it opens: products,
+' customers, discounts), the report screen, Imprime; a test checks the temp table the screen built and the rows the
+' report (Crystal stand-in) exports from it, the series a chart draws, or the cells of the Excel file written.
 Imports GARTAREL
 
 Public Class ReportsTests
@@ -17,13 +18,7 @@ Public Class ReportsTests
         Next
         Dim export = Lasernet1.mTempFolder & "R154.txt"
         Jobs.Answer(Of PCFMAP_154_Vendas_por_Cliente)(Sub(f) Jobs.Click(f.btnPrint))
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
+        Jobs.Answer(ExportTo(export))
         Jobs.Tool(l.MainMenu01, "miPrtVendasCli")
         Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000154", "CLIENTE", "#VALOR", "#IVA")
         Assert.True(rows.Count = 2, String.Join(vbLf, Dialogs.Seen))
@@ -66,16 +61,21 @@ Public Class ReportsTests
         For Each n In notices
             Dialogs.Press(n)
         Next
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
+        Jobs.Answer(ExportTo(export))
         Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, key)
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Return File.ReadAllText(export)
+    End Function
+
+    ' The answer to CRPrint: its report exported (as text) to `file`, then closed.
+    Private Shared Function ExportTo(file As String) As Action(Of CRPrint)
+        Return Sub(f)
+                   Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                   rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                   rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
+                   rpt.Export()
+                   f.Close()
+               End Sub
     End Function
 
     ' The values of these fields in the temp table's records, one after another.
@@ -287,13 +287,7 @@ Public Class ReportsTests
         Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "BST.txt")
         Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
                                                          Jobs.Click(f.btnCalcula)
-                                                         Jobs.Answer(Of CRPrint)(Sub(c)
-                                                                                     Dim rpt = CType(c.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                                                                     rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                                                                     rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                                                                     rpt.Export()
-                                                                                     c.Close()
-                                                                                 End Sub)
+                                                         Jobs.Answer(ExportTo(export))
                                                          Jobs.Click(f.btnPrint)
                                                      End Sub)
         Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, "miGraMelhores")
@@ -412,13 +406,7 @@ Public Class ReportsTests
                               For Each n In notices
                                   Dialogs.Press(n)
                               Next
-                              Jobs.Answer(Of CRPrint)(Sub(f)
-                                                          Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                                          rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                                          rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                                          rpt.Export()
-                                                          f.Close()
-                                                      End Sub)
+                              Jobs.Answer(ExportTo(export))
                               open(lst)
                               If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
                           End Sub)
@@ -427,15 +415,11 @@ Public Class ReportsTests
         Return File.ReadAllText(export)
     End Function
 
-    Private Function ProPrint(Of T As Form)(open As Action(Of PCFPRO_Lista), press As Action(Of T), ParamArray notices() As String) As String
-        Return ListPrint(Of PCFPRO_Lista, T)("Prod", open, press, notices)
-    End Function
-
     ' Prod -> Lista de Preços -> PCFMAP_PRO_Imprime_Preços (products in stock): each product's prices under its family.
     <Fact>
     Public Sub Price_list()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Preços)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Preços"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Preços)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Preços"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "01 - FAMILIA UM", "60", "02001", "02 - FAMILIA DOIS", "12"}, Temp("T0000PR1", "PRODUTO", "FAM", "#PRC1"))
         Assert.Contains("[T0000PR1] 2 linhas", text)
     End Sub
@@ -444,7 +428,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Stock_list()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Stocks)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Stocks)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "60", "5", "02001", "10", "12", "5"}, Temp("T0000PR2", "PRODUTO", "#STOCK", "#PVP", "#PMC"))
         Assert.Contains("[T0000PR2] 2 linhas", text)
     End Sub
@@ -453,7 +437,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Minimum_stocks()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Minimos)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks Minímos"), Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Minimos)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks Minímos"), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01001", "10", "20", "02001", "10", "20"}, Temp("T0000PR3", "PRODUTO", "#STOCK", "#MINIMO"))
         Assert.Contains("[T0000PR3] 2 linhas", text)
     End Sub
@@ -463,7 +447,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Stocks_by_warehouse()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Stocks_Armazem)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Stocks_Armazem)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "A", "10", "B", "0", "02001", "10", "A", "10", "B", "0"}, Temp("T0000PR7", "PRODUTO", "#STOCK_TOT", "ARM1", "#STOCK1", "ARM2", "#STOCK2"))
         Assert.Contains("[T0000PR7] 2 linhas", text)
     End Sub
@@ -472,7 +456,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Product_eco_values()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Ecovalores)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Ecovalores"), Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Ecovalores)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Ecovalores"), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01001", "0,1", "60", "02001", "0,1", "12"}, Temp("T0000PR5", "PRODUTO", "#ECOVALOR", "#VENDA1"))
         Assert.Contains("[T0000PR5] 2 linhas", text)
     End Sub
@@ -483,7 +467,7 @@ Public Class ReportsTests
     Public Sub Stock_rotation()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "01001", "A_QUANT", 1.0, "A_STOCK_TP", "S", "A_DATE", Format(Today, "yyyy/MM/dd"))
-        Dim text = ProPrint(Of PCFMAP_PRO_Rotacao)(Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Rotacao)("Prod", Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"02001", "10", "50"}, Temp("T0000ROT", "PRODUTO", "#STOCKINI", "#VALOR"))
         Assert.Contains("[T0000ROT] 1 linhas", text)
     End Sub
