@@ -1,5 +1,6 @@
-' Sales reports of GARTAREL run from its start: login, PCF180_Lista's main menu, the report screen, Imprime; the test
-' checks the temp table the screen built and the rows the report (Crystal stand-in) exports from it.
+' Reports and charts of GARTAREL run from its start: login, PCF180_Lista's main menu (or a list it opens: products,
+' customers, discounts), the report screen, Imprime; a test checks the temp table the screen built and the rows the
+' report (Crystal stand-in) exports from it, the series a chart draws, or the cells of the Excel file written.
 Imports GARTAREL
 
 Public Class ReportsTests
@@ -17,13 +18,7 @@ Public Class ReportsTests
         Next
         Dim export = Lasernet1.mTempFolder & "R154.txt"
         Jobs.Answer(Of PCFMAP_154_Vendas_por_Cliente)(Sub(f) Jobs.Click(f.btnPrint))
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
+        Jobs.Answer(ExportTo(export))
         Jobs.Tool(l.MainMenu01, "miPrtVendasCli")
         Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000154", "CLIENTE", "#VALOR", "#IVA")
         Assert.True(rows.Count = 2, String.Join(vbLf, Dialogs.Seen))
@@ -35,11 +30,11 @@ Public Class ReportsTests
 
     ' This month's sales: clients C001/C002, seller V1, families 01/02 (a product code's first two characters), products
     ' 01001/02001 (group D01.05, supplier refs REF1/REF2, prices 60/12, 10 in stock (warehouse A), minimum 20); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
-    ' the annulled invoice 4 (documents in PCFFCT, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
+    ' the annulled invoice 4 (documents in PCFFCT, the closed ones paid today, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
     Private Sub Sales()
         Dim d = Format(Today, "yyyy/MM/dd")
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_TYPE", "A")
-        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C002", "C_NAME", "CLIENTE DOIS", "C_TYPE", "B")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_TYPE", "A", "C_STATUS", "A", "C_PHONE1", "211111111", "C_CODE1", "1")
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C002", "C_NAME", "CLIENTE DOIS", "C_TYPE", "B", "C_STATUS", "A", "C_PHONE1", "222222222")
         Jobs.AddRecord(Lasernet1.fPCFVEN, "A_CODE", "V1", "A_NAME", "VENDEDOR UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "01", "F_NAME", "FAMILIA UM")
         Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "02", "F_NAME", "FAMILIA DOIS")
@@ -49,7 +44,7 @@ Public Class ReportsTests
         Next
         For Each r In {({"F", "00000001", "C", "C001", 100.0, 23.0}), ({"C", "00000002", "C", "C001", 20.0, 4.6}), ({"F", "00000003", "C", "C002", 50.0, 11.5}), ({"F", "00000004", "D", "C002", 999.0, 0.0})}
             Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", r(0), "F_NUMBER", r(1), "F_STATUS", r(2), "F_CLIENT", r(3), "F_NAME", "CLIENTE " & CStr(r(3)),
-                           "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_VEND", "V1")
+                           "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_VEND", "V1", "F_RECVD_DT", If(CStr(r(2)) = "C", d, ""))
         Next
         For Each r In {({"2", "F", "00000001", "C", "C001", "01001", 2.0, 50.0}), ({"2", "C", "00000002", "C", "C001", "01001", 1.0, 20.0}), ({"2", "F", "00000003", "C", "C002", "02001", 5.0, 10.0}),
                        ({"2", "F", "00000004", "D", "C002", "02001", 9.0, 111.0}), ({"1", "F", "00000009", "C", "C001", "01001", 7.0, 77.0})}
@@ -66,16 +61,21 @@ Public Class ReportsTests
         For Each n In notices
             Dialogs.Press(n)
         Next
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
+        Jobs.Answer(ExportTo(export))
         Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, key)
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Return File.ReadAllText(export)
+    End Function
+
+    ' The answer to CRPrint: its report exported (as text) to `file`, then closed.
+    Private Shared Function ExportTo(file As String) As Action(Of CRPrint)
+        Return Sub(f)
+                   Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                   rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                   rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
+                   rpt.Export()
+                   f.Close()
+               End Sub
     End Function
 
     ' The values of these fields in the temp table's records, one after another.
@@ -279,6 +279,23 @@ Public Class ReportsTests
         Return pts.ToArray()
     End Function
 
+    ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula -> Imprime: CR_PCFBSTV lists the ten best clients by
+    ' sales (net of credit notes, the annulled invoice left out) with their rank.
+    <Fact>
+    Public Sub Best_clients_report()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "BST.txt")
+        Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
+                                                         Jobs.Click(f.btnCalcula)
+                                                         Jobs.Answer(ExportTo(export))
+                                                         Jobs.Click(f.btnPrint)
+                                                     End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).MainMenu01, "miGraMelhores")
+        Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"C001", "80", "1", "C002", "50", "2"}, Temp("T0000BST", "CLIENTE", "#VALOR", "#SEQ1"))
+        Assert.Contains("[T0000BST] 2 linhas", File.ReadAllText(export))
+    End Sub
+
     ' Gráficos -> Vendas por Família -> PCFGRA_161, families of 2 characters -> Calcula (1 Jan to today): each family's
     ' sales and its share, best first (the annulled invoice left out).
     <Fact>
@@ -372,29 +389,28 @@ Public Class ReportsTests
         Assert.Contains("Sub Total Grupo D;SUM(U2:U3)", rows(3))
     End Sub
 
-    ' Toolbar Prod opens PCFPRO_Lista; `open` there opens report screen T, `press` sets its choices and presses Imprime;
-    ' the notices are answered in order and the report CRPrint opens is exported; returns the export's text.
-    Private Function ProPrint(Of T As Form)(open As Action(Of PCFPRO_Lista), press As Action(Of T), ParamArray notices() As String) As String
+    ' PCF180_Lista's toolbar tool `listTool` opens list L; `open` there opens report screen T, `press` sets its choices
+    ' and presses Imprime; the notices are answered in order and the report CRPrint opens is exported; returns its text.
+    Private Function ListPrint(Of L As Form, T As Form)(listTool As String, open As Action(Of L), press As Action(Of T), ParamArray notices() As String) As String
+        Return ListPrint(Of L, T)(Sub(m) Jobs.Tool(m.Toolbar1, listTool), open, press, notices)
+    End Function
+
+    ' The same, with the list opened by `openList` from PCF180_Lista.
+    Private Function ListPrint(Of L As Form, T As Form)(openList As Action(Of PCF180_Lista), open As Action(Of L), press As Action(Of T), ParamArray notices() As String) As String
         Dim export = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "R" & GetType(T).Name & ".txt")
-        Jobs.Answer(Of PCFPRO_Lista)(Sub(l)
-                                         Jobs.Answer(Of T)(Sub(f)
-                                                               press(f)
-                                                               If f.Visible Then Dialogs.Seen.Add("no report") : f.Close()
-                                                           End Sub)
-                                         For Each n In notices
-                                             Dialogs.Press(n)
-                                         Next
-                                         Jobs.Answer(Of CRPrint)(Sub(f)
-                                                                     Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                                                     rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                                                     rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                                                     rpt.Export()
-                                                                     f.Close()
-                                                                 End Sub)
-                                         open(l)
-                                         If Not l.IsDisposed Then l.DialogResult = DialogResult.Cancel
-                                     End Sub)
-        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        Jobs.Answer(Of L)(Sub(lst)
+                              Jobs.Answer(Of T)(Sub(f)
+                                                    press(f)
+                                                    If f.Visible Then Dialogs.Seen.Add("no report") : f.Close()
+                                                End Sub)
+                              For Each n In notices
+                                  Dialogs.Press(n)
+                              Next
+                              Jobs.Answer(ExportTo(export))
+                              open(lst)
+                              If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
+                          End Sub)
+        openList(CType(Lasernet1.F180, PCF180_Lista))
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Return File.ReadAllText(export)
     End Function
@@ -403,7 +419,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Price_list()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Preços)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Preços"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Preços)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Preços"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "01 - FAMILIA UM", "60", "02001", "02 - FAMILIA DOIS", "12"}, Temp("T0000PR1", "PRODUTO", "FAM", "#PRC1"))
         Assert.Contains("[T0000PR1] 2 linhas", text)
     End Sub
@@ -412,7 +428,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Stock_list()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Imprime_Stocks)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Stocks)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "60", "5", "02001", "10", "12", "5"}, Temp("T0000PR2", "PRODUTO", "#STOCK", "#PVP", "#PMC"))
         Assert.Contains("[T0000PR2] 2 linhas", text)
     End Sub
@@ -421,7 +437,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Minimum_stocks()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Minimos)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks Minímos"), Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Minimos)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks Minímos"), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01001", "10", "20", "02001", "10", "20"}, Temp("T0000PR3", "PRODUTO", "#STOCK", "#MINIMO"))
         Assert.Contains("[T0000PR3] 2 linhas", text)
     End Sub
@@ -431,7 +447,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Stocks_by_warehouse()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Stocks_Armazem)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Stocks_Armazem)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "A", "10", "B", "0", "02001", "10", "A", "10", "B", "0"}, Temp("T0000PR7", "PRODUTO", "#STOCK_TOT", "ARM1", "#STOCK1", "ARM2", "#STOCK2"))
         Assert.Contains("[T0000PR7] 2 linhas", text)
     End Sub
@@ -440,7 +456,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub Product_eco_values()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = ProPrint(Of PCFMAP_PRO_Ecovalores)(Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Ecovalores"), Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Ecovalores)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Ecovalores"), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01001", "0,1", "60", "02001", "0,1", "12"}, Temp("T0000PR5", "PRODUTO", "#ECOVALOR", "#VENDA1"))
         Assert.Contains("[T0000PR5] 2 linhas", text)
     End Sub
@@ -451,9 +467,54 @@ Public Class ReportsTests
     Public Sub Stock_rotation()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "01001", "A_QUANT", 1.0, "A_STOCK_TP", "S", "A_DATE", Format(Today, "yyyy/MM/dd"))
-        Dim text = ProPrint(Of PCFMAP_PRO_Rotacao)(Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Rotacao)("Prod", Sub(l) l.xPrintRotação.PerformClick(), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"02001", "10", "50"}, Temp("T0000ROT", "PRODUTO", "#STOCKINI", "#VALOR"))
         Assert.Contains("[T0000ROT] 1 linhas", text)
+    End Sub
+
+    ' Clientes -> Lista de Contactos -> PCFMAP_CLI_Imprime_Contactos (active clients): each client's contact data.
+    <Fact>
+    Public Sub Client_contacts()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Imprime_Contactos)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Lista de Contactos"), Sub(f) Jobs.Click(f.btnPrint), "OK")
+        Assert.Equal({"C001", "CLIENTE UM", "211111111", "C002", "CLIENTE DOIS", "222222222"}, Temp("T0000CNT", "COD", "NOME", "TEL"))
+        Assert.Contains("[T0000CNT] 2 linhas", text)
+    End Sub
+
+    ' Clientes -> Controlo Financeiro -> PCFMAP_CLI_Print_Financeiro (1 Jan to today): each client's paid invoices
+    ' (number and value) and sales.
+    <Fact>
+    Public Sub Client_financial_control()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Print_Financeiro)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Controlo Financeiro"), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"C001", "1", "100", "100", "C002", "1", "50", "50"}, Temp("T0000CLI", "CODIGO", "#JA_LIQ_N", "#JA_LIQ_V", "#VENDAS"))
+        Assert.Contains("[T0000CLI] 2 linhas", text)
+    End Sub
+
+    ' Clientes -> Seguradora -> PCFMAP_CLI_Seguradora (this month, clients with a risk group): the documents of C001
+    ' (risk group 1), a credit note negative.
+    <Fact>
+    Public Sub Client_insurer()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Seguradora)("Clientes", Sub(l) l.mxSeguradora.PerformClick(),
+                                                                        Sub(f)
+                                                                            f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1) : f.sDateTo.Value = Today
+                                                                            Jobs.Click(f.btnPrint)
+                                                                        End Sub)
+        Assert.Equal({"00000001", "1", "100", "00000002", "1", "-20"}, Temp("T0000SEG", "NUMERO", "RISCO", "#VALOR"))
+        Assert.Contains("[T0000SEG] 2 linhas", text)
+    End Sub
+
+    ' Descontos a Clientes (main menu) -> PCFTAB_Descontos -> Imprime -> PCFMAP_DES_Descontos (clients): the clients'
+    ' discounts with client and family names (a supplier's discount left out).
+    <Fact>
+    Public Sub Discount_table()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFDES, "D_TYPE", "C", "D_CLIENT", "C001", "D_DESCT_CD", "01", "D_DESCT", 10.0, "D_INICIO", "2026/01/01", "D_FIM", "2026/12/31")
+        Jobs.AddRecord(Lasernet1.fPCFDES, "D_TYPE", "F", "D_CLIENT", "F001", "D_DESCT_CD", "02", "D_DESCT", 5.0, "D_INICIO", "2026/01/01", "D_FIM", "2026/12/31")
+        Dim text = ListPrint(Of PCFTAB_Descontos, PCFMAP_DES_Descontos)(Sub(m) Jobs.Tool(m.MainMenu01, "miBaseDesctCli"), Sub(l) Jobs.Click(l.btnPrint), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"C001", "CLIENTE UM", "FAMILIA UM", "10"}, Temp("T0000DES", "CLIENTE", "NOME", "FAM", "#DESCT1"))
+        Assert.Contains("[T0000DES] 1 linhas", text)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
