@@ -476,6 +476,32 @@ Public Class ProductsTests
         Assert.Equal("F|Cliente Um|00000001|3|-3", row)
     End Sub
 
+    ' The transformation deleted (transformations' menu "Elimina", Yes): its header and movements go, the stock is as before.
+    <Fact>
+    Public Sub Transformation_deleted_reverses_its_stock()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes")
+                                    fl.ToolStripMenuItem1.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER"))
+        Assert.Null(Field(Lasernet1.fPCFMOV, "PCFMOVD", "", "A_NUMBER"))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+    End Sub
+
+    ' The structure deleted (structures' menu "Elimina", Yes, OK): its header and lines go.
+    <Fact>
+    Public Sub Structure_deleted_with_its_lines()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                    fl.EliminaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_IDENT"))
+        Assert.Null(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001", "I_IDENT"))
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
