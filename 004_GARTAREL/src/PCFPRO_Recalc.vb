@@ -70,6 +70,7 @@ Public Class PCFPRO_Recalc
         ' falls on it. The scan then runs to the end of the file, with no end date.
         sx_SetSoftSeek(True)
         sx_Seek(mSeek)
+        sx_SetSoftSeek(False) ' as the other soft seeks do: the statistics seeks below and later screens seek exactly
 
         Dim DocOKKey As Object, LastDocOKKey As Object, NewDate As Object
         Dim mProcessados As Double = 0

@@ -52,8 +52,11 @@ Public Class ProductsTests
     ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
     Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form), Optional row As Integer = 1)
         Dialogs.Answer(Sub(f)
-                           answer(f)
-                           If Not f.IsDisposed Then f.Dispose()
+                           Try
+                               answer(f)
+                           Finally
+                               If Not f.IsDisposed Then f.Dispose()
+                           End Try
                        End Sub)
         If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
         Grid(l).Row = row
