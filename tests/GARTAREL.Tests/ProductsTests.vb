@@ -371,6 +371,22 @@ Public Class ProductsTests
         Return text
     End Function
 
+    ' The structure viewed ("Visualiza" on it): its component and the product it makes.
+    <Fact>
+    Public Sub Structure_viewed()
+        Dim shown = ""
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim v = DirectCast(f, PCFPRO_Fabrico_View)
+                                                       shown = Trim(v.Grid1.GetData(1, 1)) & " " & Trim(v.sProd.Text) & " " & Trim(v.sNomeEstrutura.Text)
+                                                       v.btnReturn.PerformClick()
+                                                   End Sub)
+                                    fl.VisualizaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(Code & " ABC0000000000002 Kit de parafusos", shown)
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
