@@ -387,6 +387,152 @@ Public Class ProductsTests
         Assert.Equal(Code & " ABC0000000000002 Kit de parafusos", shown)
     End Sub
 
+    ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
+    ' transformation is kept and the screw goes out of stock.
+    <Fact>
+    Public Sub Transformation_by_hand_consumes_the_lines()
+        Products(Sub(l)
+                     AddProduct(l)
+                     Dialogs.Answer(Sub(f)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim t = DirectCast(n, PCFPRO_Fabrico_Trans_New)
+                                                           t.sNomeTransf.Text = "Acerto" : t.sProduct.Text = "ABC"
+                                                           Invoke(t.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(t.Grid2, 0, t.Grid1)
+                                                           Dialogs.Press("OK")
+                                                           t.btnApply.PerformClick()
+                                                       End Sub)
+                                        DirectCast(f, PCFPRO_Fabrico_Lista).AdicionaToolStripMenuItem1.PerformClick()
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Dim num = Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER")
+        Assert.Equal("Acerto", Trim(Field(Lasernet1.fPCFTRA, "PCFTRA1", num, "T_DESCR")))
+        Assert.Equal("3", Field(Lasernet1.fPCFMOV, "PCFMOVD", num, "A_TYPE"))
+        Assert.Equal(-1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+    End Sub
+
+    ' A client order from a quote (Encomendas Cli, "Adiciona a partir de Orçamento", the quote, Salva): PCFORC_Create
+    ' reserves the next order number and shows the quote; Desiste gives the number back.
+    <Fact>
+    Public Sub Order_from_quote_reserves_and_gives_back_its_number()
+        Dim shown = "", reserved = ""
+        Dim encNum = Function() As String
+                         XUSE(Lasernet1.fPCFCNF, "SHARE") : sx_GoTop()
+                         Dim v = Trim(sx_GetString("R_ENCNUM"))
+                         sx_Close()
+                         Return v
+                     End Function
+        XUSE(Lasernet1.fPCFORC, "RW") : sx_AppendBlank() : sx_PutString("K_ORCAM", "ORC00007") : sx_PutString("K_CLIENT", "C0000001")
+        sx_PutString("K_NAME", "Cliente Um") : sx_PutString("K_STATUS", "A") : sx_Commit() : sx_Close()
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
+        Assert.True(SalesStart.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible))
+        Dialogs.Answer(Sub(f)
+                           Dim c = DirectCast(f, PCF132_Copia_Orçamento)
+                           Dialogs.Answer(Sub(o)
+                                              Dim oc = DirectCast(o, PCFORC_Create)
+                                              shown = oc.sEncNum.Text & " " & Trim(oc.sOrcam.Text) & " " & oc.sCliNm.Text
+                                              reserved = encNum()
+                                              oc.btnCancel.PerformClick()
+                                          End Sub)
+                           c.Grid2.ActiveRow = c.Grid2.Rows(0)
+                           c.btnSave.PerformClick()
+                           f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        CType(Lasernet1.FL80, PCFL80_Lista).miAdddeOrc.PerformClick()
+        Assert.Equal("ENC00001 ORC00007 Cliente Um (C0000001)", shown)
+        Assert.Equal("ENC00001", reserved)
+        Assert.Equal("ENC00000", encNum())
+    End Sub
+
+    ' PCFACT_New (a new CRM activity; no screen of the program opens it, so the test does): client chosen and Enter,
+    ' type and technician, "Salva": the activity is written under the next activity number.
+    <Fact>
+    Public Sub New_activity_is_saved_under_the_next_number()
+        XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+        XUSE(Lasernet1.fPCFTAB, "RW") : sx_AppendBlank() : sx_PutString("T_TABELA", "K") : sx_PutString("T_CODE", "VIS") : sx_Commit() : sx_Close()
+        Dim num = ""
+        Using a As New PCFACT_New
+            Dialogs.Answer(Sub(f)
+                               a.sCliCode.SelectedIndex = 0
+                               Invoke(a.sCliCode, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                               a.sTypeAct.SelectedIndex = 0 : a.sVend.Text = "V1" : a.sDescr.Text = "Visita"
+                               num = a.lNumber.Text
+                               a.btnSave.PerformClick() : a.btnCancel.PerformClick()
+                           End Sub)
+            a.ShowDialog()
+        End Using
+        Assert.Equal("ACT00001", num)
+        Assert.Equal("Cliente Um", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_NAME")))
+        Assert.Equal("VIS", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_TYPE_ACT")))
+    End Sub
+
+    ' "Bobines" on the product: its coil (500 in, 120 cut for a client; the test's own records of PCFBOB/PCFCOR) is listed
+    ' with what is left; choosing it lists its cuts with the client's name.
+    <Fact>
+    Public Sub Coils_of_the_product_and_their_cuts()
+        Dim coil = "", cuts = ""
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFBOB, "RW") : sx_AppendBlank() : sx_PutString("B_PRODUCT", Code) : sx_PutString("B_BOBINE", "BOB001")
+                     sx_PutDouble("B_QTY_INI", 500) : sx_PutDouble("B_CORTES", 120) : sx_Commit() : sx_Close()
+                     XUSE(Lasernet1.fPCFCOR, "RW") : sx_AppendBlank() : sx_PutString("C_PRODUCT", Code) : sx_PutString("C_BOBINE", "BOB001")
+                     sx_PutString("C_TYPE", "-") : sx_PutString("C_CLIENT", "C0000001") : sx_PutDouble("C_QUANT", 120) : sx_Commit() : sx_Close()
+                     Run(l, "Bobines", Sub(f)
+                                           Dim b = DirectCast(f, PCFPRO_Bobines), r = CType(b.UltraGrid1.DataSource, DataTable).Rows(0)
+                                           coil = Trim(r("Matricula")) & " " & r("Actual")
+                                           b.UltraGrid1.ActiveRow = b.UltraGrid1.Rows(0)
+                                           Dim c = CType(b.UltraGrid2.DataSource, DataTable).Rows(0)
+                                           cuts = Trim(c("Nome")) & " " & c("Cortes") & " " & c("Actual")
+                                       End Sub)
+                 End Sub)
+        Assert.Equal("BOB001 380", coil)
+        Assert.Equal("Cliente Um 120 380", cuts)
+    End Sub
+
+    ' "Transacções" on the product: the sale of 3 (AddSale) is listed as an output to the client, the stock after it -3.
+    <Fact>
+    Public Sub Transactions_list_the_sale()
+        Dim row = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddSale() : Tool(l.Toolbar1, "Limpa")
+                     XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_NAME", "Cliente Um") : sx_Commit() : sx_Close()
+                     Run(l, "Transacções", Sub(f)
+                                               Dim r = CType(DirectCast(f, PCFPRO_Transacções).UltraGrid1.DataSource, DataTable).Rows(0)
+                                               row = String.Join("|", {"Doc", "Nome", "Documento", "Saída", "Stock"}.Select(Function(c) Trim(r(c).ToString())))
+                                           End Sub)
+                 End Sub)
+        Assert.Equal("F|Cliente Um|00000001|3|-3", row)
+    End Sub
+
+    ' The transformation deleted (transformations' menu "Elimina", Yes): its header and movements go, the stock is as before.
+    <Fact>
+    Public Sub Transformation_deleted_reverses_its_stock()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes")
+                                    fl.ToolStripMenuItem1.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER"))
+        Assert.Null(Field(Lasernet1.fPCFMOV, "PCFMOVD", "", "A_NUMBER"))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+    End Sub
+
+    ' The structure deleted (structures' menu "Elimina", Yes, OK): its header and lines go.
+    <Fact>
+    Public Sub Structure_deleted_with_its_lines()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                    fl.EliminaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_IDENT"))
+        Assert.Null(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001", "I_IDENT"))
+    End Sub
+
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
         AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
