@@ -52,8 +52,11 @@ Public Class ProductsTests
     ' Arms the grid with a context menu item (xi...) or a toolbar key and double-clicks the first product: the dialog opened gets the answer.
     Private Shared Sub Run(l As PCFPRO_Lista, item As String, answer As Action(Of Form), Optional row As Integer = 1)
         Dialogs.Answer(Sub(f)
-                           answer(f)
-                           If Not f.IsDisposed Then f.Dispose()
+                           Try
+                               answer(f)
+                           Finally
+                               If Not f.IsDisposed Then f.Dispose()
+                           End Try
                        End Sub)
         If item.StartsWith("xi") Then DirectCast(Grid(l).ContextMenuStrip.Items.Find(item, True)(0), ToolStripMenuItem).PerformClick() Else Tool(l.Toolbar1, item)
         Grid(l).Row = row
@@ -266,16 +269,8 @@ Public Class ProductsTests
     ' The quick quotation printed ("Imprime"): the report's rows are the quote's lines.
     <Fact>
     Public Sub Quick_quotation_printed()
-        Dim q = QuoteItem(), export = Lasernet1.mTempFolder & "RAP.txt", text = ""
-        Dialogs.Answer(Sub(f)
-                           Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                           rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                           rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                           rpt.Export()
-                           text = File.ReadAllText(export)
-                           f.Close()
-                       End Sub)
-        q.btnPrint.PerformClick()
+        Dim q = QuoteItem()
+        Dim text = Exported(Sub() q.btnPrint.PerformClick())
         Assert.Contains(Code, text)
         Assert.Contains("Parafuso", text)
     End Sub
@@ -338,22 +333,58 @@ Public Class ProductsTests
     ' The structures' list printed ("Imprime" in the structures' menu, Imprime): the report's rows are the kit's lines.
     <Fact>
     Public Sub Structures_list_printed()
-        Dim export = Lasernet1.mTempFolder & "TRS.txt", text = ""
+        Dim text = ""
         Products(Sub(l) Kits(l, Sub(fl)
                                     Dialogs.Answer(Sub(f) DirectCast(f, PCFPRO_Fabrico_Print).btnPrint.PerformClick())
-                                    Dialogs.Answer(Sub(f)
-                                                       Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                                       rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                                       rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                                       rpt.Export()
-                                                       text = File.ReadAllText(export)
-                                                       f.Close()
-                                                   End Sub)
-                                    fl.ImprimeToolStripMenuItem.PerformClick()
+                                    text = Exported(Sub() fl.ImprimeToolStripMenuItem.PerformClick())
                                 End Sub))
         Assert.Contains("Consumo", text)
         Assert.Contains(Code, text)
         Assert.Contains("Produz", text)
+    End Sub
+
+    ' The transformations' list printed ("Imprime" in the transformations' menu, Imprime): the report's rows are the
+    ' transformation's movements.
+    <Fact>
+    Public Sub Transformations_list_printed()
+        Dim text = ""
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f) DirectCast(f, PCFPRO_Fabrico_Trans_Print).btnPrint.PerformClick())
+                                    text = Exported(Sub() fl.ImprimeToolStripMenuItem1.PerformClick())
+                                End Sub))
+        Assert.Contains(Code, text)
+        Assert.Contains("ABC0000000000002", text)
+    End Sub
+
+    ' Runs a job that ends in the report preview (CRPrint) and gives back what the report exports.
+    Private Shared Function Exported(job As Action) As String
+        Dim export = Lasernet1.mTempFolder & "R.txt", text = ""
+        Dialogs.Answer(Sub(f)
+                           Dim rpt = CType(DirectCast(f, CRPrint).CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                           rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                           rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
+                           rpt.Export()
+                           text = File.ReadAllText(export)
+                           f.Close()
+                       End Sub)
+        job()
+        Return text
+    End Function
+
+    ' The structure viewed ("Visualiza" on it): its component and the product it makes.
+    <Fact>
+    Public Sub Structure_viewed()
+        Dim shown = ""
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim v = DirectCast(f, PCFPRO_Fabrico_View)
+                                                       shown = Trim(v.Grid1.GetData(1, 1)) & " " & Trim(v.sProd.Text) & " " & Trim(v.sNomeEstrutura.Text)
+                                                       v.btnReturn.PerformClick()
+                                                   End Sub)
+                                    fl.VisualizaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Equal(Code & " ABC0000000000002 Kit de parafusos", shown)
     End Sub
 
     ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
@@ -474,6 +505,32 @@ Public Class ProductsTests
                                            End Sub)
                  End Sub)
         Assert.Equal("F|Cliente Um|00000001|3|-3", row)
+    End Sub
+
+    ' The transformation deleted (transformations' menu "Elimina", Yes): its header and movements go, the stock is as before.
+    <Fact>
+    Public Sub Transformation_deleted_reverses_its_stock()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes")
+                                    fl.ToolStripMenuItem1.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER"))
+        Assert.Null(Field(Lasernet1.fPCFMOV, "PCFMOVD", "", "A_NUMBER"))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+    End Sub
+
+    ' The structure deleted (structures' menu "Elimina", Yes, OK): its header and lines go.
+    <Fact>
+    Public Sub Structure_deleted_with_its_lines()
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Press("Yes") : Dialogs.Press("OK")
+                                    fl.EliminaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        Assert.Null(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_IDENT"))
+        Assert.Null(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001", "I_IDENT"))
     End Sub
 
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
