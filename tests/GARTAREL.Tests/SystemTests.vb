@@ -497,6 +497,46 @@ Public Class SystemTests
                       "Teste_08_AS400", "Teste_09_xHarbour", "PCFSYS_Registo", "PCFPRO_Leon", "Teste_11_POS", "Teste_10_Memos"}, opened)
     End Sub
 
+    ' Regions, customer types, departments, banks, currencies (main menu) and capacities (orders list's menu): an entry
+    ' added to each through its screen's Adiciona and the Enter on the last field.
+    <Fact>
+    Public Sub Base_tables_take_new_entries()
+        Dim add = Sub(key As String, fill As Action(Of Form))
+                      Dialogs.Answer(fill)
+                      Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, key)
+                  End Sub
+        Dim enter = Sub(c As AxPOWEREDITLib.AxPowerEdit) Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Return))
+        add("miBaseTabReg", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Regions) : f.miAdd.PerformClick() : f.sCode.Text = "N" : f.sName.Text = "Norte" : enter(f.sName) : f.btnReturn.PerformClick()
+                            End Sub)
+        add("miBaseTabTipos", Sub(d)
+                                  Dim f = DirectCast(d, PCFTAB_Tipos_Cli) : f.miAdd.PerformClick() : f.sCode.Text = "R" : f.sName.Text = "Revenda" : enter(f.sName) : f.btnReturn.PerformClick()
+                              End Sub)
+        add("miBaseTabDept", Sub(d)
+                                 Dim f = DirectCast(d, PCFTAB_Departamentos) : f.miAdd.PerformClick() : f.sCode.Text = "VEN" : f.sName.Text = "Vendas" : enter(f.sName) : f.btnReturn.PerformClick()
+                             End Sub)
+        add("miBaseTabBan", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Bancos) : f.miAdd.PerformClick() : f.sCode.Text = "B1" : f.sName.Text = "Banco Um" : f.sAcctTp.Checked = True : enter(f.sFax) : f.btnReturn.PerformClick()
+                            End Sub)
+        add("miBaseTabMoe", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Moedas) : f.miAdd.PerformClick() : f.sMoeda.Text = "USD" : f.sPais.Text = "EUA" : f.sCambio.Text = "1,1" : enter(f.sData) : f.btnReturn.PerformClick()
+                            End Sub)
+        Assert.Equal({"Norte"}, Rows(Lasernet1.fPCFREG, "R_NAME"))
+        Assert.Equal({"Revenda"}, Rows(Lasernet1.fPCFTIP, "T_NAME"))
+        Assert.Equal({"Vendas"}, Rows(Lasernet1.fPCFDPT, "A_NAME"))
+        Assert.Equal({"1"}, Rows(Lasernet1.fPCFBAN, "B_ACCT_TP"))
+        Assert.Equal({"1,1"}, Rows(Lasernet1.fPCFCMB, "C_CAMBIO").Select(Function(x) CDbl(Val(x)).ToString()))
+        Lasernet1.m_next_prg = "PCFL80"
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Capacidades)
+                           f.miAdd.PerformClick() : f.sDescr.Text = "Caixa 12" : f.sEmbala.Text = "CX" : enter(f.sEmbala)
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.FL80, PCFL80_Lista).MainMenu0L, "miCapacidades")
+        Assert.Equal({"Caixa 12"}, Rows(Lasernet1.fPCFTCA, "T_DESCR"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
