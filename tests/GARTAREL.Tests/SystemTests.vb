@@ -537,6 +537,31 @@ Public Class SystemTests
         Assert.Equal({"Caixa 12"}, Rows(Lasernet1.fPCFTCA, "T_DESCR"))
     End Sub
 
+    ' Generic references rebuilt from the products' P_REF_GEN (one entry per reference) and a reason for returns added
+    ' to its own table of PCFTAB.
+    <Fact>
+    Public Sub Generic_references_reloaded_and_a_reason_added()
+        sx_Use(Lasernet1.fPCFPRO, "P", OPEN_READWRITE, SDEFOX)
+        For Each r In {"CABO1:GEN-A", "CABO2:GEN-A", "FIO1:GEN-B"}
+            sx_AppendBlank() : sx_PutString("P_PRODUCT", r.Split(":"c)(0)) : sx_PutString("P_REF_GEN", r.Split(":"c)(1)) : sx_Commit()
+        Next
+        sx_Close()
+        Dialogs.Answer(Sub(d)
+                           DirectCast(d, PCFTAB_Tabelas).btnLoadRefGen.PerformClick()
+                           DirectCast(d, PCFTAB_Tabelas).btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabGenericos")
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Tabelas)
+                           f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "AVA" : f.sName.Text = "Avariado"
+                           Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabMotivos")
+        Assert.Equal({"GEN-A", "GEN-B"}, Rows(Lasernet1.fPCFTAB, "T_CODE", "T_TABELA='X'"))
+        Assert.Equal({"Avariado"}, Rows(Lasernet1.fPCFTAB, "T_DESCR", "T_TABELA='M'"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
