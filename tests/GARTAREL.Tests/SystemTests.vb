@@ -562,6 +562,22 @@ Public Class SystemTests
         Assert.Equal({"Avariado"}, Rows(Lasernet1.fPCFTAB, "T_DESCR", "T_TABELA='M'"))
     End Sub
 
+    ' Customers' discounts (main menu): a family's discount for a customer, from today for a year, saved in PCFDES.
+    <Fact>
+    Public Sub Customer_discount_added()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Descontos)
+                           f.miAdd.PerformClick()
+                           f.sClient.Text = "C0001" : f.sDesctCd.Text = "F01" : f.sDesct1.Text = "12,5"
+                           f.btnSave.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseDesctCli")
+        Assert.Equal({"C0001"}, Rows(Lasernet1.fPCFDES, "D_CLIENT", "D_TYPE='C' .AND. D_DESCT_CD='F01' .AND. D_NIVEL='A'"))
+        Assert.Equal({"12,5"}, Rows(Lasernet1.fPCFDES, "D_DESCT").Select(Function(x) CDbl(Val(x)).ToString()))
+        Assert.Equal({DateAdd(DateInterval.Year, 1, Today).ToString("yyyyMMdd")}, Rows(Lasernet1.fPCFDES, "D_FIM"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
