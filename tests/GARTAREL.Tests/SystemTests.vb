@@ -497,7 +497,7 @@ Public Class SystemTests
                       "Teste_08_AS400", "Teste_09_xHarbour", "PCFSYS_Registo", "PCFPRO_Leon", "Teste_11_POS", "Teste_10_Memos"}, opened)
     End Sub
 
-    ' Regions, customer types, departments, banks, currencies (main menu) and capacities (orders list's menu): an entry
+    ' Regions, customer types, departments, banks, currencies, salespeople (main menu) and capacities (orders list's menu): an entry
     ' added to each through its screen's Adiciona and the Enter on the last field.
     <Fact>
     Public Sub Base_tables_take_new_entries()
@@ -521,7 +521,11 @@ Public Class SystemTests
         add("miBaseTabMoe", Sub(d)
                                 Dim f = DirectCast(d, PCFTAB_Moedas) : f.miAdd.PerformClick() : f.sMoeda.Text = "USD" : f.sPais.Text = "EUA" : f.sCambio.Text = "1,1" : enter(f.sData) : f.btnReturn.PerformClick()
                             End Sub)
+        add("miBaseTabVend", Sub(d)
+                                 Dim f = DirectCast(d, PCFTAB_Vendedores) : f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "V001" : f.sName.Text = "Vendedor Um" : f.sDept.Text = "VEN" : f.btnSave.PerformClick() : f.btnReturn.PerformClick()
+                             End Sub)
         Assert.Equal({"Norte"}, Rows(Lasernet1.fPCFREG, "R_NAME"))
+        Assert.Equal({"Vendedor Um"}, Rows(Lasernet1.fPCFVEN, "A_NAME", "A_DEPT='VEN'"))
         Assert.Equal({"Revenda"}, Rows(Lasernet1.fPCFTIP, "T_NAME"))
         Assert.Equal({"Vendas"}, Rows(Lasernet1.fPCFDPT, "A_NAME"))
         Assert.Equal({"1"}, Rows(Lasernet1.fPCFBAN, "B_ACCT_TP"))
