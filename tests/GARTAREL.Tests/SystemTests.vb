@@ -582,6 +582,35 @@ Public Class SystemTests
         Assert.Equal({DateAdd(DateInterval.Year, 1, Today).ToString("yyyyMMdd")}, Rows(Lasernet1.fPCFDES, "D_FIM"))
     End Sub
 
+    ' Word print of a customer order (orders list, key W then Enter on the order): the operator's header, footer and
+    ' template remembered in PCFOPE and the order's lines laid out in T0000WRD for Word.
+    <Fact>
+    Public Sub Order_prepared_for_Word()
+        sx_Use(Lasernet1.fPCFECL, "E", OPEN_READWRITE, SDEFOX) : sx_AppendBlank()
+        sx_PutString("E_NUMBER", "E0000001") : sx_PutString("E_CLIENT", "C0001") : sx_PutString("E_NAME", "Cliente") : sx_PutString("E_STATUS", "A") : sx_Commit() : sx_Close()
+        sx_Use(Lasernet1.fPCFICL, "I", OPEN_READWRITE, SDEFOX)
+        For Each p In {"CABO1", "FIO1"}
+            sx_AppendBlank() : sx_PutString("I_NUMBER", "E0000001") : sx_PutString("I_PRODUCT", p) : sx_PutString("I_DESC_1", "Artigo " & p)
+            sx_PutDouble("I_QUANT", 2) : sx_PutDouble("I_UNIT", 5) : sx_Commit()
+        Next
+        sx_Close()
+        Dim texts = {"C:\L2000Temp\Cabec.txt", "C:\L2000Temp\Rodape.txt", "C:\L2000Temp\Modelo.dot"}
+        For Each t In texts : IO.File.WriteAllText(t, "Texto") : Next
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Dim l = DirectCast(Lasernet1.FL80, PCFL80_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFPRT_Print_Word)
+                           f.sHeader.Text = texts(0) : f.sBottom.Text = texts(1) : f.sTemplate.Text = texts(2) : f.sMemoriza.Checked = True
+                           f.btnWord.PerformClick()
+                       End Sub)
+        SalesStart.Key(l.Grid1, Keys.W, "W"c)
+        l.Grid1.Row = 1
+        SalesStart.Key(l.Grid1, Keys.Enter, ChrW(13))
+        Assert.Equal({texts(0)}, Rows(Lasernet1.fPCFOPE, "O_ECL_TX1", "O_OPER='ADM'"))
+        Assert.Equal({"CABO1", "FIO1"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "PRODUTO"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
