@@ -17,7 +17,7 @@ Public Class BAR_Modify
     End Sub
 
     Private Sub btnDesiste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesiste.Click
-        Me.Dispose()
+        Me.Close() ' Close, and the caller disposes it: a modal form that disposes itself waits, under Mono, for a quit message that may not come
     End Sub
 
     Private Sub btnConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirma.Click
@@ -77,7 +77,7 @@ Public Class BAR_Modify
 
         ' Only a completed save sets mResult to 1; Desiste leaves it as it was.
         mResult = "1"
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

@@ -14,7 +14,7 @@ Public Class BAR_Nova
     End Sub
 
     Private Sub btnDesiste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesiste.Click
-        Me.Dispose()
+        Me.Close() ' Close, and the caller disposes it: a modal form that disposes itself waits, under Mono, for a quit message that may not come
     End Sub
 
     Private Sub btnConfirma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfirma.Click
@@ -78,7 +78,7 @@ Public Class BAR_Nova
         ' Set only here, after the commit; Desiste or any failed check leaves it unchanged.
         Dranovik1.mResult = "1"
 
-        Dispose()
+        Close()
     End Sub
 
 End Class

@@ -111,6 +111,7 @@ Public Class PCFTAB_Bobines
 
                 Dim BAR_Modify As New BAR_Modify
                 BAR_Modify.ShowDialog()
+                BAR_Modify.Dispose()
                 If mResult = "1" Then
                     xLoadGrid5()
                 End If

@@ -45,6 +45,7 @@ Public Class PCFTAB_Codigos_de_Barra
         mResult = "0"
         Dim x = New BAR_Nova
         x.ShowDialog()
+        x.Dispose()
         If mResult = "1" Then
             Call xLoadGrid5()
             Grid5.Refresh()
@@ -96,6 +97,7 @@ Public Class PCFTAB_Codigos_de_Barra
             If mFunction = "MOD" Then
                 Dim x = New BAR_Modify
                 x.ShowDialog()
+                x.Dispose()
                 If mResult = "1" Then
                     Call xLoadGrid5()
                 End If

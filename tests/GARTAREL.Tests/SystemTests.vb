@@ -173,19 +173,19 @@ Public Class SystemTests
                                           n.btnConfirma.PerformClick()
                                       End Sub)
                    End Sub
-        ' shown modeless here (the main menu shows it modal): Mono's outer modal loop never ends once a dialog
-        ' opened inside it has closed itself with Dispose
-        Dim f As New PCFTAB_Codigos_de_Barra
-        f.Show()
-        nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
-        nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
-        Dialogs.Answer(Sub(m)
-                           DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
-                           DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
+                           nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
+                           nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
+                           Dialogs.Answer(Sub(m)
+                                              DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
+                                              DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+                                          End Sub)
+                           f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+                           f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+                           f.btnReturn.PerformClick()
                        End Sub)
-        f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
-        f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
-        f.btnReturn.PerformClick()
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
         Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
         Assert.Equal({"Mudado"}, Rows(Lasernet1.fPSIBAR, "B_NOME"))
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
