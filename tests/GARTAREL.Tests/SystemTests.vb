@@ -173,19 +173,19 @@ Public Class SystemTests
                                           n.btnConfirma.PerformClick()
                                       End Sub)
                    End Sub
-        ' shown modeless here (the main menu shows it modal): Mono's outer modal loop never ends once a dialog
-        ' opened inside it has closed itself with Dispose
-        Dim f As New PCFTAB_Codigos_de_Barra
-        f.Show()
-        nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
-        nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
-        Dialogs.Answer(Sub(m)
-                           DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
-                           DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
+                           nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
+                           nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
+                           Dialogs.Answer(Sub(m)
+                                              DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
+                                              DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+                                          End Sub)
+                           f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+                           f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
+                           f.btnReturn.PerformClick()
                        End Sub)
-        f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
-        f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
-        f.btnReturn.PerformClick()
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
         Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
         Assert.Equal({"Mudado"}, Rows(Lasernet1.fPSIBAR, "B_NOME"))
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
@@ -495,6 +495,120 @@ Public Class SystemTests
         Next
         Assert.Equal({"Teste_01_Gera_Codigo", "Teste_02_Send_SMS", "Teste3", "Teste4", "Teste_05_Word", "Teste_06_Velocidade", "Teste_07_Open_SSL",
                       "Teste_08_AS400", "Teste_09_xHarbour", "PCFSYS_Registo", "PCFPRO_Leon", "Teste_11_POS", "Teste_10_Memos"}, opened)
+    End Sub
+
+    ' Regions, customer types, departments, banks, currencies, salespeople (main menu) and capacities (orders list's menu): an entry
+    ' added to each through its screen's Adiciona and the Enter on the last field.
+    <Fact>
+    Public Sub Base_tables_take_new_entries()
+        Dim add = Sub(key As String, fill As Action(Of Form))
+                      Dialogs.Answer(fill)
+                      Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, key)
+                  End Sub
+        Dim enter = Sub(c As AxPOWEREDITLib.AxPowerEdit) Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Return))
+        add("miBaseTabReg", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Regions) : f.miAdd.PerformClick() : f.sCode.Text = "N" : f.sName.Text = "Norte" : enter(f.sName) : f.btnReturn.PerformClick()
+                            End Sub)
+        add("miBaseTabTipos", Sub(d)
+                                  Dim f = DirectCast(d, PCFTAB_Tipos_Cli) : f.miAdd.PerformClick() : f.sCode.Text = "R" : f.sName.Text = "Revenda" : enter(f.sName) : f.btnReturn.PerformClick()
+                              End Sub)
+        add("miBaseTabDept", Sub(d)
+                                 Dim f = DirectCast(d, PCFTAB_Departamentos) : f.miAdd.PerformClick() : f.sCode.Text = "VEN" : f.sName.Text = "Vendas" : enter(f.sName) : f.btnReturn.PerformClick()
+                             End Sub)
+        add("miBaseTabBan", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Bancos) : f.miAdd.PerformClick() : f.sCode.Text = "B1" : f.sName.Text = "Banco Um" : f.sAcctTp.Checked = True : enter(f.sFax) : f.btnReturn.PerformClick()
+                            End Sub)
+        add("miBaseTabMoe", Sub(d)
+                                Dim f = DirectCast(d, PCFTAB_Moedas) : f.miAdd.PerformClick() : f.sMoeda.Text = "USD" : f.sPais.Text = "EUA" : f.sCambio.Text = "1,1" : enter(f.sData) : f.btnReturn.PerformClick()
+                            End Sub)
+        add("miBaseTabVend", Sub(d)
+                                 Dim f = DirectCast(d, PCFTAB_Vendedores) : f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "V001" : f.sName.Text = "Vendedor Um" : f.sDept.Text = "VEN" : f.btnSave.PerformClick() : f.btnReturn.PerformClick()
+                             End Sub)
+        Assert.Equal({"Norte"}, Rows(Lasernet1.fPCFREG, "R_NAME"))
+        Assert.Equal({"Vendedor Um"}, Rows(Lasernet1.fPCFVEN, "A_NAME", "A_DEPT='VEN'"))
+        Assert.Equal({"Revenda"}, Rows(Lasernet1.fPCFTIP, "T_NAME"))
+        Assert.Equal({"Vendas"}, Rows(Lasernet1.fPCFDPT, "A_NAME"))
+        Assert.Equal({"1"}, Rows(Lasernet1.fPCFBAN, "B_ACCT_TP"))
+        Assert.Equal({"1,1"}, Rows(Lasernet1.fPCFCMB, "C_CAMBIO").Select(Function(x) CDbl(Val(x)).ToString()))
+        Lasernet1.m_next_prg = "PCFL80"
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Capacidades)
+                           f.miAdd.PerformClick() : f.sDescr.Text = "Caixa 12" : f.sEmbala.Text = "CX" : enter(f.sEmbala)
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.FL80, PCFL80_Lista).MainMenu0L, "miCapacidades")
+        Assert.Equal({"Caixa 12"}, Rows(Lasernet1.fPCFTCA, "T_DESCR"))
+    End Sub
+
+    ' Generic references rebuilt from the products' P_REF_GEN (one entry per reference) and a reason for returns added
+    ' to its own table of PCFTAB.
+    <Fact>
+    Public Sub Generic_references_reloaded_and_a_reason_added()
+        sx_Use(Lasernet1.fPCFPRO, "P", OPEN_READWRITE, SDEFOX)
+        For Each r In {"CABO1:GEN-A", "CABO2:GEN-A", "FIO1:GEN-B"}
+            sx_AppendBlank() : sx_PutString("P_PRODUCT", r.Split(":"c)(0)) : sx_PutString("P_REF_GEN", r.Split(":"c)(1)) : sx_Commit()
+        Next
+        sx_Close()
+        Dialogs.Answer(Sub(d)
+                           DirectCast(d, PCFTAB_Tabelas).btnLoadRefGen.PerformClick()
+                           DirectCast(d, PCFTAB_Tabelas).btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabGenericos")
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Tabelas)
+                           f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "AVA" : f.sName.Text = "Avariado"
+                           Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabMotivos")
+        Assert.Equal({"GEN-A", "GEN-B"}, Rows(Lasernet1.fPCFTAB, "T_CODE", "T_TABELA='X'"))
+        Assert.Equal({"Avariado"}, Rows(Lasernet1.fPCFTAB, "T_DESCR", "T_TABELA='M'"))
+    End Sub
+
+    ' Customers' discounts (main menu): a family's discount for a customer, from today for a year, saved in PCFDES.
+    <Fact>
+    Public Sub Customer_discount_added()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Descontos)
+                           f.miAdd.PerformClick()
+                           f.sClient.Text = "C0001" : f.sDesctCd.Text = "F01" : f.sDesct1.Text = "12,5"
+                           f.btnSave.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseDesctCli")
+        Assert.Equal({"C0001"}, Rows(Lasernet1.fPCFDES, "D_CLIENT", "D_TYPE='C' .AND. D_DESCT_CD='F01' .AND. D_NIVEL='A'"))
+        Assert.Equal({"12,5"}, Rows(Lasernet1.fPCFDES, "D_DESCT").Select(Function(x) CDbl(Val(x)).ToString()))
+        Assert.Equal({DateAdd(DateInterval.Year, 1, Today).ToString("yyyyMMdd")}, Rows(Lasernet1.fPCFDES, "D_FIM"))
+    End Sub
+
+    ' Word print of a customer order (orders list, key W then Enter on the order): the operator's header, footer and
+    ' template remembered in PCFOPE and the order's lines laid out in T0000WRD for Word.
+    <Fact>
+    Public Sub Order_prepared_for_Word()
+        sx_Use(Lasernet1.fPCFECL, "E", OPEN_READWRITE, SDEFOX) : sx_AppendBlank()
+        sx_PutString("E_NUMBER", "E0000001") : sx_PutString("E_CLIENT", "C0001") : sx_PutString("E_NAME", "Cliente") : sx_PutString("E_STATUS", "A") : sx_Commit() : sx_Close()
+        sx_Use(Lasernet1.fPCFICL, "I", OPEN_READWRITE, SDEFOX)
+        For Each p In {"CABO1", "FIO1"}
+            sx_AppendBlank() : sx_PutString("I_NUMBER", "E0000001") : sx_PutString("I_PRODUCT", p) : sx_PutString("I_DESC_1", "Artigo " & p)
+            sx_PutDouble("I_QUANT", 2) : sx_PutDouble("I_UNIT", 5) : sx_Commit()
+        Next
+        sx_Close()
+        Dim texts = {"C:\L2000Temp\Cabec.txt", "C:\L2000Temp\Rodape.txt", "C:\L2000Temp\Modelo.dot"}
+        For Each t In texts : IO.File.WriteAllText(t, "Texto") : Next
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Dim l = DirectCast(Lasernet1.FL80, PCFL80_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFPRT_Print_Word)
+                           f.sHeader.Text = texts(0) : f.sBottom.Text = texts(1) : f.sTemplate.Text = texts(2) : f.sMemoriza.Checked = True
+                           f.btnWord.PerformClick()
+                       End Sub)
+        SalesStart.Key(l.Grid1, Keys.W, "W"c)
+        l.Grid1.Row = 1
+        SalesStart.Key(l.Grid1, Keys.Enter, ChrW(13))
+        Assert.Equal({texts(0)}, Rows(Lasernet1.fPCFOPE, "O_ECL_TX1", "O_OPER='ADM'"))
+        Assert.Equal({"CABO1", "FIO1"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "PRODUTO"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
