@@ -48,7 +48,7 @@ Public Class Dialogs
     ' "caption | text" of every modal dialog seen, in order.
     Public Shared ReadOnly Seen As New List(Of String)
     Private Shared ReadOnly Answers As New Queue(Of Action(Of Form))
-    Private Shared ReadOnly Ticks As New Dictionary(Of Form, Integer)
+    Private Shared ReadOnly Ticks As New Dictionary(Of Form, Integer), Answered As New Dictionary(Of Form, Integer)
     Private Shared Tick As Timer, TickThread As Threading.Thread
 
     ' Queues the answer to the next modal dialog: type input into its first text box (InputBox) if given,
@@ -69,7 +69,7 @@ Public Class Dialogs
     End Sub
 
     Public Shared Sub Reset()
-        Seen.Clear() : Answers.Clear() : Ticks.Clear()
+        Seen.Clear() : Answers.Clear() : Ticks.Clear() : Answered.Clear()
     End Sub
 
     ' The first control of type T under c (depth first) that matches.
@@ -93,7 +93,7 @@ Public Class Dialogs
     End Sub
 
     Private Shared Sub Hidden(sender As Object, e As EventArgs)
-        If Not DirectCast(sender, Form).Visible Then Ticks.Remove(DirectCast(sender, Form))
+        If Not DirectCast(sender, Form).Visible Then Ticks.Remove(DirectCast(sender, Form)) : Answered.Remove(DirectCast(sender, Form))
     End Sub
 
     Private Shared Sub OnTick(sender As Object, e As EventArgs)
@@ -102,7 +102,10 @@ Public Class Dialogs
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim n As Integer
             Ticks.TryGetValue(f, n) : Ticks(f) = n + 1
-            If n = 0 Then RemoveHandler f.VisibleChanged, AddressOf Hidden : AddHandler f.VisibleChanged, AddressOf Hidden
+            If n = 0 Then RemoveHandler f.VisibleChanged, AddressOf Hidden : AddHandler f.VisibleChanged, AddressOf Hidden : Answered.Remove(f)
+            ' a form still up 5 s after its answer ended (Mono loses a dialog's close now and then, under load) is closed again
+            If Answered.ContainsKey(f) Then Answered(f) += 1
+            If Answered.ContainsKey(f) AndAlso Answered(f) Mod 50 = 0 Then Seen.Add("closed again: " & f.Text) : f.BeginInvoke(CType(Sub() f.Close(), MethodInvoker))
             If n <> 1 Then Continue For
             Dim msg = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Seen.Add(f.Text & " | " & If(msg IsNot Nothing, CStr(msg.GetValue(f)), Find(Of Label)(f, Function(l) l.Text <> "")?.Text))
@@ -113,6 +116,7 @@ Public Class Dialogs
                                     Catch ex As Exception
                                         Seen.Add("answer failed: " & ex.Message) : f.Close()
                                     End Try
+                                    If f.Visible Then Answered(f) = 0
                                 End Sub, MethodInvoker))
         Next
     End Sub
