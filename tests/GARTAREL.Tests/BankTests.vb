@@ -50,30 +50,6 @@ Public Class BankTests
         Return l
     End Function
 
-    ' Answers the report preview (CRPrint) by exporting the report's rows to a text file; returns that file's name.
-    Private Shared Function ExportReport() As String
-        Dim export = Lasernet1.mTempFolder & "RS5x.txt"
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
-        Return export
-    End Function
-
-    ' Runs the action once the condition holds (checked by a timer in the message loop that is running).
-    Private Shared Sub Later(ready As Func(Of Boolean), act As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               If Not ready() Then Return
-                               t.Dispose()
-                               act()
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared Function Rows(table As String, ParamArray fields() As String) As String()
         Return Jobs.Records(table, fields).Select(Function(r) String.Join("/", r.Values)).ToArray()
     End Function
@@ -160,7 +136,7 @@ Public Class BankTests
                                                         Jobs.Click(f.btnPrint)
                                                     End Sub)
         Dialogs.Press("OK")
-        Dim export = ExportReport()
+        Dim export = ReportExport()
         l.miPrintTrans.PerformClick()
         Assert.Equal({"CH001/C/100/0", "CH002/D/0/250"}, Rows(Lasernet1.mTempFolder & "T0000S50", "CHEQUE", "TIPO", "#DEBITO", "#CREDITO"))
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
@@ -177,7 +153,7 @@ Public Class BankTests
                                                     Jobs.Click(f.btnPrint)
                                                 End Sub)
         Dialogs.Press("OK")
-        Dim export = ExportReport()
+        Dim export = ReportExport()
         l.miPrintExtrato.PerformClick()
         Assert.Equal({"B/1000", "C/900", "D/1150"}, Rows(Lasernet1.mTempFolder & "T0000S51", "TIPO", "#SALDO"))
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
@@ -193,7 +169,7 @@ Public Class BankTests
                                                           Jobs.Click(f.btnPrint)
                                                       End Sub)
         Dialogs.Press("OK")
-        Dim export = ExportReport()
+        Dim export = ReportExport()
         l.miPrintRecon.PerformClick()
         Assert.Equal({"CH001/R001/100/0", "CH002/R001/0/250"}, Rows(Lasernet1.mTempFolder & "T0000S52", "CHEQUE", "EXTRATO", "#DEBITO", "#CREDITO").OrderBy(Function(x) x).ToArray())
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))

@@ -61,19 +61,6 @@ Public Class CustomersTests
         Jobs.AddRecord(Lasernet1.fPCFALT, "A_CLIENT", Code, "A_LOCAL", "00", "A_NAME", "Cliente de Teste", "A_LOC_NM", "LOCAL 00")
     End Sub
 
-    ' Queues the answer to the report preview (CRPrint): its rows are exported to a text file, whose path is returned.
-    Private Shared Function ReportExport() As String
-        Dim file = Lasernet1.mTempFolder & "R" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".txt"
-        Answer(Of CRPrint)(Sub(f)
-                               Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                               rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                               rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
-                               rpt.Export()
-                               f.Close()
-                           End Sub)
-        Return file
-    End Function
-
     ' Mono leaves a form disabled under a dialog that disposed itself; the start's dispatch timer enables it again.
     Private Shared Sub Enabled(f As Form)
         Assert.True(Jobs.Until(Function() f.Enabled))

@@ -12,7 +12,7 @@ Public Class OrdersTests
     Private ReadOnly FL80 As PCFL80_Lista
 
     Public Sub New()
-        Assert.True(SalesStart.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Assert.True(Jobs.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
         FL80 = Lasernet1.FL80
     End Sub
 
@@ -42,7 +42,7 @@ Public Class OrdersTests
                                               l24.btnSave.PerformClick()
                                           End Sub)
                            SalesStart.Key(l23.Grid1, Keys.A, "A"c)
-                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           Assert.True(Jobs.Until(Function() l23.Enabled))
                            l23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
@@ -116,7 +116,7 @@ Public Class OrdersTests
                            Dim l81 = DirectCast(f, PCFL81_Podem_Ser_Entregues)
                            Dialogs.Answer(Sub(g) DirectCast(g, PCFL34_Aguarda_Processa).btnOK.PerformClick())
                            l81.miLoad.PerformClick()
-                           Assert.True(SalesStart.Until(Function() l81.Enabled))
+                           Assert.True(Jobs.Until(Function() l81.Enabled))
                            listed = l81.Grid2.Rows.Count - 1
                            ' the line chosen (Seleciona → Produto, double click), Transfere → PCFL82, OK without printing
                            l81.Grid2.Row = 1
@@ -133,7 +133,7 @@ Public Class OrdersTests
                                           End Sub)
                            Dialogs.Press("OK") : Dialogs.Press("OK")
                            l81.miGera.PerformClick()
-                           Assert.True(SalesStart.Until(Function() l81.Enabled))
+                           Assert.True(Jobs.Until(Function() l81.Enabled))
                            l81.btnReturn.PerformClick()
                        End Sub)
         Jobs.Tool(FL80.MainMenu0L, "miPedOther")
@@ -197,7 +197,7 @@ Public Class OrdersTests
                                           End Sub)
                            SalesStart.Key(l23.Grid1, Keys.M, "M"c)
                            SalesStart.Key(l23.Grid1, Keys.Enter, ChrW(13))
-                           Assert.True(SalesStart.Until(Function() l23.Enabled))
+                           Assert.True(Jobs.Until(Function() l23.Enabled))
                            l23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
@@ -229,16 +229,6 @@ Public Class OrdersTests
         Assert.Equal({"ENC00001", SalesStart.Cli, "50", "30"}, rows.Single().Values.ToArray())
         Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
         Assert.Contains("[T0000L32] 1 linhas", IO.File.ReadAllText(export))
-    End Sub
-
-    ' Runs the action on the UI thread once the condition holds (a dialog whose Load shows a message first).
-    Private Shared Sub Later(cond As Func(Of Boolean), a As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               If Not cond() Then Return
-                               t.Dispose() : a()
-                           End Sub
-        t.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -427,7 +427,7 @@ Public Class ProductsTests
         XUSE(Lasernet1.fPCFORC, "RW") : sx_AppendBlank() : sx_PutString("K_ORCAM", "ORC00007") : sx_PutString("K_CLIENT", "C0000001")
         sx_PutString("K_NAME", "Cliente Um") : sx_PutString("K_STATUS", "A") : sx_Commit() : sx_Close()
         Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
-        Assert.True(SalesStart.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible))
+        Assert.True(Jobs.Until(Function() Lasernet1.FL80 IsNot Nothing AndAlso Lasernet1.FL80.Visible))
         Dialogs.Answer(Sub(f)
                            Dim c = DirectCast(f, PCF132_Copia_Orçamento)
                            Dialogs.Answer(Sub(o)
@@ -548,7 +548,7 @@ Public Class ProductsTests
                                               nw.btnApply.PerformClick()
                                           End Sub)
                            fl.btnAdd.PerformClick()
-                           Assert.True(SalesStart.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
+                           Assert.True(Jobs.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
                            Dialogs.Answer(Sub(a)
                                               DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
                                               Dialogs.Press("OK")
@@ -556,7 +556,7 @@ Public Class ProductsTests
                                           End Sub)
                            fl.btnCria.PerformClick() : fl.Grid1.Row = 1
                            Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
-                           Assert.True(SalesStart.Until(Function() fl.Enabled))
+                           Assert.True(Jobs.Until(Function() fl.Enabled))
                            more?.Invoke(fl)
                            f.Dispose()
                        End Sub)

@@ -14,6 +14,17 @@ Friend Module Jobs
         Return cond()
     End Function
 
+    ' Runs the action once the condition holds (checked by a timer in the message loop that is running).
+    Public Sub Later(ready As Func(Of Boolean), act As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               If Not ready() Then Return
+                               t.Dispose()
+                               act()
+                           End Sub
+        t.Start()
+    End Sub
+
     ' A fresh WINROOT, the operator's login and the navigator group that opens list T.
     Public Function OpenList(Of T As Form)(group As String) As T
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
@@ -100,6 +111,19 @@ Friend Module Jobs
         Loop
         sx_Close()
         Return r
+    End Function
+
+    ' Queues the answer to the report preview (CRPrint): its rows are exported to a new text file, whose path is returned.
+    Public Function ReportExport() As String
+        Dim file = Lasernet1.mTempFolder & "R" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".txt"
+        Answer(Of CRPrint)(Sub(f)
+                               Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                               rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
+                               rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = file}
+                               rpt.Export()
+                               f.Close()
+                           End Sub)
+        Return file
     End Function
 
     Public Sub CloseAll()

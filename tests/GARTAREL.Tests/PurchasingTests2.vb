@@ -6,18 +6,6 @@ Imports GARTAREL
 Public Class PurchasingTests2
     Implements IDisposable
 
-    ' Answers the report preview (CRPrint) by exporting its rows to a text file; gives the file's path.
-    Private Shared Function Export(name As String) As String
-        Dim target = Lasernet1.mTempFolder & name & ".txt"
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = target}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
-        Return target
-    End Function
-
     Private Shared Function Text(file As String) As String
         Assert.True(IO.File.Exists(file), String.Join(vbLf, Dialogs.Seen))
         Return IO.File.ReadAllText(file)
@@ -37,7 +25,7 @@ Public Class PurchasingTests2
         Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9, "P_DATE", d, "P_VENC_DT", d)
         Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 2", "P_TOTAL", 50.0, "P_PAID", 50.0, "P_DATE", d, "P_VENC_DT", d, "P_DATE_PAY", d)
         Jobs.Answer(Of PCF700_Lista_CP)(Sub(f) Jobs.Click(f.btnPrint))
-        Dim export = PurchasingTests2.Export("R700")
+        Dim export = ReportExport()
         Jobs.Tool(l.MainMenu07, "miPrtPagar")
         Assert.Equal({"F001", "FORNECEDOR UM", "FT 1", "36,9", "N/Pago", "40"}, Jobs.Records(Lasernet1.mTempFolder & "T0000700", "CONTA", "NOME", "DOCUM", "#VALOR", "SIT", "#ATRAZO").Single().Values.ToArray())
         Assert.Contains("FT 1", Text(export))
@@ -50,7 +38,7 @@ Public Class PurchasingTests2
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
         Jobs.Click(l.NúmeroToolStripMenuItem1)
-        Dim export = PurchasingTests2.Export("R272")
+        Dim export = ReportExport()
         Jobs.Key(l.Grid1, "I"c)
         l.Grid1.Row = 1
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
@@ -68,7 +56,7 @@ Public Class PurchasingTests2
         Order()
         Jobs.Click(l.miSeqNum)
         Dialogs.Press("OK")
-        Dim export = PurchasingTests2.Export("RF70")
+        Dim export = ReportExport()
         Jobs.Click(l.miPrintPor)
         l.Grid1.Row = 1
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
@@ -88,7 +76,7 @@ Public Class PurchasingTests2
         Jobs.AddRecord(Lasernet1.fPCFPAG, "R_TYPE", "F", "R_ACCOUNT", "F001", "R_NAME", "FORNECEDOR UM", "R_DOCUM", "PG 1", "R_BANK", "B1",
                        "R_METHOD", "P", "R_VALUE", 20.0, "R_ENTRY_DT", Format(Today, "yyyy/MM/dd"))
         Jobs.Click(l.miSeqDoc)
-        Dim export = PurchasingTests2.Export("R771")
+        Dim export = ReportExport()
         Jobs.Click(l.MenuItem2)
         l.Grid1.Row = 1
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
@@ -110,7 +98,7 @@ Public Class PurchasingTests2
                        "I_QUANT", 4.0, "I_ENTREGUE", 4.0, "I_CLIENT", "STOCK", "I_DATE", d, "I_STATUS", "C")
         Jobs.Answer(Of PCFF79_Controlo_de_Encomendas)(Sub(f) Jobs.Click(f.btnPrint))
         Dialogs.Press("OK")
-        Dim export = PurchasingTests2.Export("RF79")
+        Dim export = ReportExport()
         Jobs.Tool(l.MainMenu0F, "miControlo")
         Assert.Equal({"C001", "P001", "E1"}, Jobs.Records(Lasernet1.mTempFolder & "T0000F79", "CLIENT", "PRODUCT", "NUMBER").Single().Values.ToArray())
         Assert.Contains("PRODUTO UM", Text(export))
@@ -149,7 +137,7 @@ Public Class PurchasingTests2
                                                   f.Close()
                                               End Sub)
         Dialogs.Press("OK") : Dialogs.Press("Yes")
-        Dim export = PurchasingTests2.Export("RF14")
+        Dim export = ReportExport()
         Dialogs.Press("Yes") : Dialogs.Press("OK")
         g.ShowDialog()
         Assert.True(IO.File.Exists(xls), String.Join(vbLf, Dialogs.Seen))
@@ -449,7 +437,7 @@ Public Class PurchasingTests2
                                               Jobs.Click(f.btnReturn)
                                           End Sub)
         Dialogs.Press("OK")
-        Dim export = PurchasingTests2.Export("RF22")
+        Dim export = ReportExport()
         Jobs.Click(l.miHeader)
         l.Grid1.Row = 1
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
@@ -465,7 +453,7 @@ Public Class PurchasingTests2
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
         Jobs.Answer(Of PCFMAP_250_Documentos_Fornecedor)(Sub(f) Jobs.Click(f.btnPrint))
-        Dim export = PurchasingTests2.Export("R250")
+        Dim export = ReportExport()
         Jobs.Tool(l.MainMenu02, "miPrtDocs")
         Assert.Equal({"F001", "FT 1", "F"}, Jobs.Records(Lasernet1.mTempFolder & "T0000250", "FORN", "NUMERO", "TIPO").Single().Values.ToArray())
         Assert.Contains("FT 1", Text(export))
@@ -478,7 +466,7 @@ Public Class PurchasingTests2
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
         Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f) Jobs.Click(f.btnPrint))
-        Dim export = PurchasingTests2.Export("R290")
+        Dim export = ReportExport()
         Jobs.Tool(l.MainMenu02, "miPrtCompras1")
         Assert.Equal({"P001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
         Assert.Contains("PRODUTO UM", Text(export))

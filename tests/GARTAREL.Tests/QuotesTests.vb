@@ -36,14 +36,6 @@ Public Class SalesStart
         Dialogs.Seen.Add("exception: " & e.Exception.ToString())
     End Sub
 
-    Public Shared Function Until(cond As Func(Of Boolean)) As Boolean
-        Dim t = Stopwatch.StartNew()
-        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
-            Application.DoEvents() : Threading.Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
-
     ' Appends one record (field, value, field, value ...).
     Public Shared Sub Put(table As Object, ParamArray fv() As Object)
         DranovikX.XUSE(table, "RW")
@@ -96,7 +88,7 @@ Public Class QuotesTests
     Private ReadOnly FK80 As PCFK80_Lista
 
     Public Sub New()
-        Assert.True(SalesStart.Until(Function() Lasernet1.FK80 IsNot Nothing AndAlso Lasernet1.FK80.Visible), String.Join("; ", Dialogs.Seen))
+        Assert.True(Jobs.Until(Function() Lasernet1.FK80 IsNot Nothing AndAlso Lasernet1.FK80.Visible), String.Join("; ", Dialogs.Seen))
         FK80 = Lasernet1.FK80
     End Sub
 
@@ -160,7 +152,7 @@ Public Class QuotesTests
                            SalesStart.Key(k23.Grid1, Keys.M, "M"c)
                            SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
                            ' Mono leaves the lines disabled under the disposed PCFK25; the start re-enables them
-                           Assert.True(SalesStart.Until(Function() k23.Enabled))
+                           Assert.True(Jobs.Until(Function() k23.Enabled))
                            k23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
@@ -260,7 +252,7 @@ Public Class QuotesTests
                                           End Sub)
                            Dialogs.Press("OK")
                            k40.btnAdd.PerformClick()
-                           Assert.True(SalesStart.Until(Function() k40.Enabled))
+                           Assert.True(Jobs.Until(Function() k40.Enabled))
                            rows = k40.Grid1.Rows.Count - 1
                            k40.btnReturn.PerformClick()
                        End Sub)
@@ -317,7 +309,7 @@ Public Class QuotesTests
                                               g.Close()
                                           End Sub)
                            k40.btnPrint.PerformClick()
-                           Assert.True(SalesStart.Until(Function() k40.Enabled))
+                           Assert.True(Jobs.Until(Function() k40.Enabled))
                            k40.btnReturn.PerformClick()
                        End Sub)
         FK80.mxSeqNum.PerformClick()
@@ -338,7 +330,7 @@ Public Class QuotesTests
         Dialogs.Answer(Sub(f)
                            Dim k23 = DirectCast(f, PCFK23_ListItems)
                            a(k23)
-                           Assert.True(SalesStart.Until(Function() k23.Enabled))
+                           Assert.True(Jobs.Until(Function() k23.Enabled))
                            k23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))

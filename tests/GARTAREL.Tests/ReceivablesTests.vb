@@ -55,14 +55,6 @@ Public Class ReceivablesTests
         Return r
     End Function
 
-    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
-        Dim t = Stopwatch.StartNew()
-        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
-            Application.DoEvents() : Threading.Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
-
     ' Opens a list from the navigator's group header, as the user does.
     Private Function Open(group As String) As Form
         Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = group).PerformClick()

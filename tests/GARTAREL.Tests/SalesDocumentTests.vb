@@ -28,14 +28,6 @@ Public Class SalesDocumentTests
         Return String.Join("; ", Dialogs.Seen)
     End Function
 
-    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
-        Dim t = Stopwatch.StartNew()
-        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
-            Application.DoEvents() : Threading.Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
-
     ' Appends one record: field/value pairs, a "#" before a name writes a number, "=" a date.
     Private Shared Sub Put(table As String, ParamArray fv() As String)
         Dim a = sx_Use(table, "T" & Environment.TickCount, OPEN_READWRITE, SDEFOX)
@@ -92,7 +84,7 @@ Public Class SalesDocumentTests
     ' Mono leaves a dialog's owner disabled when the dialog disposes itself (the program's way to end its dialogs);
     ' the start's dispatch timer enables it again.
     Private Shared Sub Reenable(f As Form)
-        Assert.True(SalesStart.Until(Function() f.Enabled))
+        Assert.True(Jobs.Until(Function() f.Enabled))
     End Sub
 
     ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header (pcf110, OK) > lines (PCF120, key A)

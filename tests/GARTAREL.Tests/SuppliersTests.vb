@@ -43,19 +43,6 @@ Public Class SuppliersTests
         Jobs.Raise(f.Grid2, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
-    ' Answers the report preview by exporting its rows; returns the export's file name.
-    Private Shared Function ExportReport() As String
-        Dim export = Lasernet1.mTempFolder & "RFOR.txt"
-        Jobs.Answer(Of CRPrint)(Sub(f)
-                                    Dim rpt = CType(f.CRView1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                                    rpt.ExportOptions.ExportDestinationType = CrystalDecisions.Shared.ExportDestinationType.DiskFile
-                                    rpt.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                    rpt.Export()
-                                    f.Close()
-                                End Sub)
-        Return export
-    End Function
-
     Private Shared Function Cells(rows As IEnumerable(Of Object), ParamArray cols() As String) As String()
         Return rows.Select(Function(r) String.Join("/", cols.Select(Function(c) Trim(CStr(r.Cells(c).Value))))).ToArray()
     End Function
@@ -114,7 +101,7 @@ Public Class SuppliersTests
         Suppliers(l, Sub(f) OnSupplier(Of PCFFOR_Encomendas)(f, Sub() Jobs.Click(f.EncomendasToolStripMenuItem),
                                                                Sub(s)
                                                                    shown = Cells(s.UltraGrid1.Rows.Cast(Of Object), "EncNum", "Product", "QuantEnc")
-                                                                   export = ExportReport()
+                                                                   export = ReportExport()
                                                                    Jobs.Click(s.btnPrint)
                                                                End Sub))
         Assert.Equal({"E1/P001/4"}, shown)
@@ -145,7 +132,7 @@ Public Class SuppliersTests
         Suppliers(l, Sub(f)
                          Jobs.Answer(Of PCFFOR_Labels)(Sub(s) Jobs.Click(s.btnPrint))
                          Dialogs.Press("OK")
-                         export = ExportReport()
+                         export = ReportExport()
                          Jobs.Tool(f.MainMenu01, "Etiquetas para mailings")
                      End Sub)
         Assert.Equal({"F001/FORNECEDOR UM/LISBOA"}, Jobs.Records(Lasernet1.mTempFolder & "T0000LBL", "CODE", "NOME", "CITY").Select(Function(r) String.Join("/", r.Values)).ToArray())
