@@ -83,14 +83,8 @@ Public Class OrdersTests
             SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A",
                            "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", l(0), "I_ENTREGUE", l(1), "I_UNIT", 10, "I_IVA", 23)
         Next
-        Dim export = Lasernet1.mTempFolder & "L33.txt"
         Dialogs.Answer(Sub(f) DirectCast(f, PCFMAP_L33_Itens_Encomendas_Sel).btnPrint.PerformClick())
-        Dialogs.Answer(Sub(f)
-                           Dim r = DirectCast(f, CRPrint).oRpt
-                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                           r.Export()
-                           f.Close()
-                       End Sub)
+        Dim export = ReportExport()
         Jobs.Tool(FL80.MainMenu0L, "miitemsPend")
         Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L33", "MAP_TYPE", "CLIENTE", "NOME", "PRODUTO", "#FALTA", "#TOT")
         Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
@@ -155,14 +149,8 @@ Public Class OrdersTests
             SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", n, "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A")
             SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", n, "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23)
         Next
-        Dim export = Lasernet1.mTempFolder & "L70.txt"
         Dialogs.Press("OK")
-        Dialogs.Answer(Sub(f)
-                           Dim r = DirectCast(f, CRPrint).oRpt
-                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                           r.Export()
-                           f.Close()
-                       End Sub)
+        Dim export = ReportExport()
         FL80.mxSeqNum.PerformClick()
         FL80.Grid1.Row = 1
         SalesStart.Key(FL80.Grid1, Keys.I, "I"c)
@@ -215,14 +203,8 @@ Public Class OrdersTests
             SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", o(0), "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", o(1), "E_DATE", Format(Today, "yyyyMMdd"))
             SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", o(0), "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", o(1), "I_QUANT", 5, "I_ENTREGUE", o(2), "I_UNIT", 10)
         Next
-        Dim export = Lasernet1.mTempFolder & "L32.txt"
         Dialogs.Answer(Sub(f) DirectCast(f, PCFL32S).btnPrint.PerformClick())
-        Dialogs.Answer(Sub(f)
-                           Dim r = DirectCast(f, CRPrint).oRpt
-                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                           r.Export()
-                           f.Close()
-                       End Sub)
+        Dim export = ReportExport()
         Jobs.Tool(FL80.MainMenu0L, "miEncPend")
         Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000L32", "NUMERO", "CLIENTE", "#VALOR", "#ACTUAL")
         Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))

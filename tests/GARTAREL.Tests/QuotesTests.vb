@@ -212,14 +212,8 @@ Public Class QuotesTests
     Public Sub Print_the_chosen_quote()
         SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "A")
         SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 4, "I_UNIT", 10, "I_IVA", 23)
-        Dim export = Lasernet1.mTempFolder & "K70.txt"
         Dialogs.Press("OK")
-        Dialogs.Answer(Sub(f)
-                           Dim r = DirectCast(f, CRPrint).oRpt
-                           r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                           r.Export()
-                           f.Close()
-                       End Sub)
+        Dim export = ReportExport()
         FK80.mxSeqNum.PerformClick()
         FK80.Grid1.Row = 1
         SalesStart.Key(FK80.Grid1, Keys.I, "I"c)
@@ -297,17 +291,12 @@ Public Class QuotesTests
         For Each d In {Today, Today.AddDays(-70)}
             SalesStart.Put(Lasernet1.fPCFFLU, "F_ORCAM", "ORC00007", "F_CLIENT", SalesStart.Cli, "F_DATE", Format(d, "yyyyMMdd"), "F_OPER", "ADM", "F_RESULT", "VAI ENCOMENDAR")
         Next
-        Dim export = Lasernet1.mTempFolder & "K42.txt"
+        Dim export = ""
         Dialogs.Answer(Sub(f)
                            Dim k40 = DirectCast(f, PCFK40_Lista_FollowUps)
                            Dialogs.Answer(Sub(g) DirectCast(g, PCFK42_Print_FollowUps).btnPrint.PerformClick())
                            Dialogs.Press("OK")
-                           Dialogs.Answer(Sub(g)
-                                              Dim r = DirectCast(g, CRPrint).oRpt
-                                              r.ExportOptions.DestinationOptions = New CrystalDecisions.Shared.DiskFileDestinationOptions With {.DiskFileName = export}
-                                              r.Export()
-                                              g.Close()
-                                          End Sub)
+                           export = ReportExport()
                            k40.btnPrint.PerformClick()
                            Assert.True(Jobs.Until(Function() k40.Enabled))
                            k40.btnReturn.PerformClick()
