@@ -232,6 +232,7 @@ Partial Public Class PCF180_Lista
         Dim ButtonTool14 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Orç Rápido")
         Dim ButtonTool15 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Bobines")
         Dim ButtonTool16 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("CRM")
+        Dim ButtonTool16_1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Actividades")
         Dim ButtonTool17_1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Assinatura")
         Dim ButtonTool18 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Saída")
         Dim ButtonTool19 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Ajuda")
@@ -261,6 +262,7 @@ Partial Public Class PCF180_Lista
         Dim ButtonTool31_1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Orç Rápido")
         Dim Appearance14 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim ButtonTool32_1 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("CRM")
+        Dim ButtonTool32_2 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Actividades")
         Dim Appearance15 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
         Dim ButtonTool33 As Infragistics.Win.UltraWinToolbars.ButtonTool = New Infragistics.Win.UltraWinToolbars.ButtonTool("Totais")
         Dim Appearance16 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance()
@@ -312,6 +314,7 @@ Partial Public Class PCF180_Lista
         Me.Group7 = New PureComponents.Navigator.Group()
         Me.Group8 = New PureComponents.Navigator.Group()
         Me.Group9 = New PureComponents.Navigator.Group()
+        Me.Group10 = New PureComponents.Navigator.Group()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me._PCFL80_Toolbars_Dock_Area_Top = New Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea()
         Me.MainMenu01 = New Infragistics.Win.UltraWinToolbars.UltraToolbarsManager(Me.components)
@@ -405,7 +408,7 @@ Partial Public Class PCF180_Lista
         'eBar
         '
         Me.eBar.Dock = System.Windows.Forms.DockStyle.Left
-        Me.eBar.Groups.AddRange(New PureComponents.Navigator.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4, Me.Group5, Me.Group6, Me.Group7, Me.Group8, Me.Group9})
+        Me.eBar.Groups.AddRange(New PureComponents.Navigator.Group() {Me.Group1, Me.Group2, Me.Group3, Me.Group4, Me.Group5, Me.Group6, Me.Group7, Me.Group8, Me.Group9, Me.Group10})
         Me.eBar.Location = New System.Drawing.Point(0, 0)
         Me.eBar.Name = "eBar"
         Me.eBar.Size = New System.Drawing.Size(188, 608)
@@ -575,6 +578,11 @@ Partial Public Class PCF180_Lista
         '
         Me.Group9.Navigator = Me.eBar
         Me.Group9.Text = "A Pagar"
+        '
+        'Group10
+        '
+        Me.Group10.Navigator = Me.eBar
+        Me.Group10.Text = "Bancos"
         '
         'ToolTip1
         '
@@ -884,7 +892,7 @@ Partial Public Class PCF180_Lista
         Me.Toolbar1.Style = CType(2, Infragistics.Win.UltraWinToolbars.ToolbarStyle)
         UltraToolbar1_1.DockedColumn = 0
         UltraToolbar1_1.DockedRow = 0
-        UltraToolbar1_1.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool13_1, ButtonTool2_2, ButtonTool3_3, ButtonTool4_2, ButtonTool5_2, ButtonTool6_1, ButtonTool7_1, ButtonTool8_1, ButtonTool9_1, ButtonTool10_2, ButtonTool11_1, ButtonTool00_2, ButtonTool12_1, ButtonTool13_2, ButtonTool14, ButtonTool15, ButtonTool16, ButtonTool17_1, ButtonTool18})
+        UltraToolbar1_1.NonInheritedTools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool13_1, ButtonTool2_2, ButtonTool3_3, ButtonTool4_2, ButtonTool5_2, ButtonTool6_1, ButtonTool7_1, ButtonTool8_1, ButtonTool9_1, ButtonTool10_2, ButtonTool11_1, ButtonTool00_2, ButtonTool12_1, ButtonTool13_2, ButtonTool14, ButtonTool15, ButtonTool16, ButtonTool16_1, ButtonTool17_1, ButtonTool18})
         UltraToolbar1_1.Settings.BorderStyleDocked = CType(6, Infragistics.Win.UIElementBorderStyle)
         UltraToolbar1_1.Settings.CaptionPlacement = CType(4, Infragistics.Win.TextPlacement)
         UltraToolbar1_1.Text = "Toolbar1"
@@ -951,6 +959,7 @@ Partial Public Class PCF180_Lista
         ButtonTool32_1.SharedPropsInternal.AppearancesLarge.Appearance = Appearance15
         ButtonTool32_1.SharedPropsInternal.Caption = "CRM"
         ButtonTool32_1.SharedPropsInternal.ToolTipText = "Gestão de Actividades de Clientes"
+        ButtonTool32_2.SharedPropsInternal.Caption = "Actividades"
         Appearance16.Image = CType(resources.GetObject("Appearance17.Image"), Object)
         ButtonTool33.SharedPropsInternal.AppearancesLarge.Appearance = Appearance16
         ButtonTool33.SharedPropsInternal.Caption = "Totais"
@@ -974,7 +983,7 @@ Partial Public Class PCF180_Lista
         Appearance21.Image = CType(resources.GetObject("Appearance22.Image"), Object)
         ButtonTool38_1.SharedPropsInternal.AppearancesLarge.Appearance = Appearance21
         ButtonTool38_1.SharedPropsInternal.Caption = "Assinatura"
-        Me.Toolbar1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool19, ButtonTool20_1, ButtonTool21_1, ButtonTool22_2, ButtonTool23_1, ButtonTool24_1, ButtonTool25_1, ButtonTool26_1, ButtonTool27_1, ButtonTool28_2, ButtonTool29_1, ButtonTool30_1, ButtonTool31_1, ButtonTool32_1, ButtonTool33, ButtonTool34, ButtonTool35_1, ButtonTool36_1, ButtonTool37_1, ButtonTool38_1})
+        Me.Toolbar1.Tools.AddRange(New Infragistics.Win.UltraWinToolbars.ToolBase() {ButtonTool19, ButtonTool20_1, ButtonTool21_1, ButtonTool22_2, ButtonTool23_1, ButtonTool24_1, ButtonTool25_1, ButtonTool26_1, ButtonTool27_1, ButtonTool28_2, ButtonTool29_1, ButtonTool30_1, ButtonTool31_1, ButtonTool32_1, ButtonTool32_2, ButtonTool33, ButtonTool34, ButtonTool35_1, ButtonTool36_1, ButtonTool37_1, ButtonTool38_1})
         Me.Toolbar1.UseLargeImagesOnToolbar = True
         '
         '_Panel1_Toolbars_Dock_Area_Right

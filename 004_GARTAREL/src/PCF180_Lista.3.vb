@@ -44,13 +44,16 @@ Partial Public Class PCF180_Lista
             eBar.Groups.Remove(Group8)
             eBar.Groups.Remove(Group9)
         End If
+        If mTab10 = "AD" Then eBar.Groups.Remove(Group10)
         ' mPointer 0 means no saved position, so Show_Data starts from the end or the start of the
         ' current order; mSeq 1 is date order, 2 is number order and 3 is client order.
         mPointer = 0
         mSeq = 1
         mInvFiltro = "All"
         Me.MaximizeBox = True
-        StatusBar1.BringToFront()
+        ' Sent to the back, the status bar is docked first and so below the sizer, not over the
+        ' navigator's last group.
+        StatusBar1.SendToBack()
         Me.Refresh()
 
         '-------- PERMITE/INSIBE IMPRESSÃO DE DOCUMENTOS -------

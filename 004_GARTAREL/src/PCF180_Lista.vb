@@ -36,6 +36,7 @@ Partial Public Class PCF180_Lista
     Friend WithEvents Group6 As PureComponents.Navigator.Group
     Friend WithEvents Group9 As PureComponents.Navigator.Group
     Friend WithEvents Group8 As PureComponents.Navigator.Group
+    Friend WithEvents Group10 As PureComponents.Navigator.Group
     ''' <summary>
     ''' SubMenu3 and Context180X are ContextMenuStrip menus and take only ToolStrip items. Their
     ''' items cannot be moved into the older ContextMenu menus, and the reverse also fails.

@@ -1486,8 +1486,8 @@ Partial Public Class PCFS80_Lista_Transacções
         Me.Panel2.BackColor = System.Drawing.Color.White
         Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel2.Controls.Add(Me.PictureBox1)
-        Me.Panel2.Controls.Add(Me.NicePanel2)
-        Me.Panel2.Controls.Add(Me.NicePanel1)
+        Me.C1Sizer1.Controls.Add(Me.NicePanel2)
+        Me.C1Sizer1.Controls.Add(Me.NicePanel1)
         Me.Panel2.Controls.Add(Me.BkBal20)
         Me.Panel2.Controls.Add(Me.BkNm20)
         Me.Panel2.Controls.Add(Me.BkBal19)
