@@ -9,15 +9,9 @@ Public Class BankTests
     ' transfer's pair T on B1 and Z on B2.
     <Fact>
     Public Sub Bank_movement_and_transfer()
-        Jobs.OpenList(Of PCF180_Lista)("")
-        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
-        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B2", "B_NAME", "BANCO DOIS", "B_ACCT_TP", "1")
-        ' what the navigator group "Bancos" does (PCF180_Lista.8.vb; no list's designer has that group yet)
-        Lasernet1.m_next_prg = "PCFS80"
-        Assert.True(Jobs.Until(Function() TypeOf Lasernet1.FS80 Is PCFS80_Lista_Transacções AndAlso Lasernet1.FS80.Visible), String.Join("; ", Dialogs.Seen))
-        Dim l = DirectCast(Lasernet1.FS80, PCFS80_Lista_Transacções)
-        Jobs.Click(Dialogs.Find(Of Control)(l, Function(c) c.Name.StartsWith("BkNm") AndAlso c.Text.Contains("BANCO UM")))
+        Dim l = OpenBank()
         l.miAdd.PerformClick()
+        Assert.True(l.NicePanel1.Visible)
         l.sPayee.Text = "F001" : l.sCheque1.Text = "CH001" : l.sDescr.Text = "PAGAMENTO" : l.sValor.Text = "100"
         Dialogs.Press("OK")
         Jobs.Click(l.btnSave)
@@ -33,7 +27,8 @@ Public Class BankTests
     End Sub
 
     ' Bancos with banks B1 and B2 and these movements of B1 (cheque, type, amount, days before today, reconciliation
-    ' number or ""), then a click on B1's name on the start panel: its movements grid (temp T0000BAN).
+    ' number or ""), the navigator's group Bancos on the first list, then a click on B1's name on the start panel: its
+    ' movements grid (temp T0000BAN).
     Private Shared Function OpenBank(ParamArray movs()() As Object) As PCFS80_Lista_Transacções
         Jobs.OpenList(Of PCF180_Lista)("")
         Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
@@ -43,7 +38,7 @@ Public Class BankTests
             Jobs.AddRecord(Lasernet1.fPCFCBA, "C_BANK", "B1", "C_CHEQUE", m(0), "C_TYPE", m(1), "C_AMOUNT", CDbl(m(2)), "C_ENTRY_DT", d, "C_PAY_DT", d,
                            "C_STATUS", If(CStr(m(4)) = "", "0", "1"), "C_EXTRATO", m(4), "C_EXTR_DT", Format(Today, "yyyy/MM/dd"))
         Next
-        Lasernet1.m_next_prg = "PCFS80"
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Bancos").PerformClick()
         Assert.True(Jobs.Until(Function() TypeOf Lasernet1.FS80 Is PCFS80_Lista_Transacções AndAlso Lasernet1.FS80.Visible), String.Join("; ", Dialogs.Seen))
         Dim l = DirectCast(Lasernet1.FS80, PCFS80_Lista_Transacções)
         Jobs.Click(Dialogs.Find(Of Control)(l, Function(c) c.Name.StartsWith("BkNm") AndAlso c.Text.Contains("BANCO UM")))
@@ -76,10 +71,22 @@ Public Class BankTests
         l.miModify.PerformClick()
         l.Grid1.Row = 2
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(l.NicePanel1.Visible)
         Assert.Equal("CH001", Trim(l.sCheque1.Text))
         l.sValor.Text = "150" : l.sDescr.Text = "CORRIGIDO"
         Jobs.Click(l.btnSave)
         Assert.Equal({"CH001/C/CORRIGIDO/150"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_TYPE", "C_DESCR", "#C_AMOUNT"))
+    End Sub
+
+    ' Pesquisa > Cheque, a number in the search panel, Pesquisa: the movements grid starts at that cheque.
+    <Fact>
+    Public Sub Bank_movement_found()
+        Dim l = OpenBank({"CH001", "C", 100, 2, ""}, {"CH002", "D", 250, 1, ""}, {"CH003", "C", 70, 0, ""})
+        l.miFindCheque.PerformClick()
+        Assert.True(l.NicePanel2.Visible)
+        l.sChequeFind.Text = "CH002"
+        Jobs.Click(l.btnSearch2)
+        Assert.Equal("CH002", Trim(l.Grid1.GetData(1, 5)))
     End Sub
 
     ' Reconciliação > Executa Reconciliação -> PCFS40: the unreconciled movements; the first ticked, a number, Salva:

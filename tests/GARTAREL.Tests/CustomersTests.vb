@@ -1,7 +1,7 @@
 ' Customers (NORVALIA and its screens), the CRM and the activities (PCFR90/92/93/55), reached as the user does: login,
-' the first list, a toolbar key ("Clientes", "CRM", "Agenda"; "Actividades" has no tool on any list, so its dispatcher
-' key is called); in the customers list the main menu, a context menu item or a tool arms the grid and a double click
-' opens the screen. Reports are checked through the rows the Crystal stand-in exports.
+' the first list, a toolbar key ("Clientes", "CRM", "Agenda", "Actividades"); in the customers list the main menu, a
+' context menu item or a tool arms the grid and a double click opens the screen. Reports are checked through the rows
+' the Crystal stand-in exports.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -42,7 +42,7 @@ Public Class CustomersTests
                            End Try
                            If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
                        End Sub)
-        If key = "Actividades" Then Lasernet1.xToolBar1Click(Nothing, key, Nothing, Nothing) Else Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, key)
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, key)
         If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 

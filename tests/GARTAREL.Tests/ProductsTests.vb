@@ -563,16 +563,28 @@ Public Class ProductsTests
         Tool(l.Toolbar1, "Compostos")
     End Sub
 
-    ' A kit made of two screws (the test's own record of PCFEDI): "Explosão" on the kit lists the screws and the kit's
-    ' value, "Implosão" on the screw lists the kit.
+    ' A kit made of two screws (Actividades -> PCFR90 -> Actividade Rápida: the screw dragged in, quantity 2, the kit's
+    ' code and name, Guardar): "Explosão" on the kit lists the screws and the kit's value, "Implosão" on the screw lists
+    ' the kit.
     <Fact>
     Public Sub Explode_and_implode_a_structure()
         Dim comps = "", used = ""
+        Products(Sub(l) AddProduct(l))
+        Dialogs.Answer(Sub(f)
+                           Jobs.Answer(Of PCFR55_Actividade_Rapida)(Sub(q)
+                                                                        q.sProduct.Text = "ABC" : q.btnFam.PerformClick()
+                                                                        Jobs.Raise(q.NicePanel2, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                                                                        q.sQ1.Text = "2" : q.sProd.Text = "ABC0000000000000" : q.sName.Text = "Kit"
+                                                                        Dialogs.Press("OK") : Dialogs.Press("OK")
+                                                                        q.btnSaveActivity.PerformClick()
+                                                                        q.btnCancelModPrc.PerformClick()
+                                                                    End Sub)
+                           DirectCast(f, PCFR90_Lista_Actividades).miActRapida.PerformClick()
+                           If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
+                       End Sub)
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Actividades")
         Products(Sub(l)
-                     AddProduct(l) : AddProduct(l, "ABC0000000000000", "Kit") : Tool(l.Toolbar1, "Limpa")
-                     XUSE(Lasernet1.fPCFEDI, "RW") : sx_AppendBlank()
-                     sx_PutString("I_ESTRUCT", "ABC0000000000000") : sx_PutString("I_PROD1", Code) : sx_PutDouble("I_QUANT", 2) : sx_PutDouble("I_UNIT", 2.5)
-                     sx_Commit() : sx_Close()
+                     Tool(l.Toolbar1, "Limpa")
                      Run(l, "xiExplode", Sub(f)
                                              Dim x = DirectCast(f, PCFPRO_Explode_Implode), r = CType(x.UltraGrid1.DataSource, DataTable).Rows(0)
                                              comps = Trim(r("Produto")) & " " & Trim(r("Nome")) & " " & r("Quant") & " " & x.sTotal.Text
