@@ -603,6 +603,22 @@ Public Class CustomersTests
         Assert.DoesNotContain("Montagem 2", text)
     End Sub
 
+    ' Actividades -> PCFR90 -> Imprime > Lista de Actividades (PCFMAP_Lista_de_Estruturas) -> Imprime: each activity with
+    ' its product's name and price (F0000EDP) is printed (CR_PCFN90).
+    <Fact>
+    Public Sub Activity_list_printed()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "ACT0000000000001", "P_NAME", "Montagem")
+        Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", "ACT0000000000001", "E_NAME", "Montagem", "E_TABELA", 20.0, "E_DATE", "2026/01/10")
+        Dim export = ""
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             Answer(Of PCFMAP_Lista_de_Estruturas)(Sub(m) Jobs.Click(m.btnPrint))
+                                                             export = ReportExport()
+                                                             l.miPrintList.PerformClick()
+                                                         End Sub)
+        Assert.Equal({"Montagem", "20"}, Jobs.Records(Lasernet1.mTempFolder & "F0000EDP", "NOME", "#TABELA").Single().Values.ToArray())
+        Assert.Contains("Montagem", File.ReadAllText(export))
+    End Sub
+
     ' CRM -> Campanhas -> Elimina, a double click and Yes: the campaign and its items are deleted, another stays.
     <Fact>
     Public Sub Campaign_deleted_with_its_items()
