@@ -1,7 +1,7 @@
 ' Customers (NORVALIA and its screens), the CRM and the activities (PCFR90/92/93/55), reached as the user does: login,
-' the first list, a toolbar key ("Clientes", "CRM", "Agenda"; "Actividades" has no tool on any list, so its dispatcher
-' key is called); in the customers list the main menu, a context menu item or a tool arms the grid and a double click
-' opens the screen. Reports are checked through the rows the Crystal stand-in exports.
+' the first list, a toolbar key ("Clientes", "CRM", "Agenda", "Actividades"); in the customers list the main menu, a
+' context menu item or a tool arms the grid and a double click opens the screen. Reports are checked through the rows
+' the Crystal stand-in exports.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -42,7 +42,7 @@ Public Class CustomersTests
                            End Try
                            If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
                        End Sub)
-        If key = "Actividades" Then Lasernet1.xToolBar1Click(Nothing, key, Nothing, Nothing) Else Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, key)
+        Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, key)
         If err IsNot Nothing Then Throw New Exception(String.Join("; ", Dialogs.Seen), err)
     End Sub
 
@@ -601,6 +601,22 @@ Public Class CustomersTests
         Dim text = File.ReadAllText(export)
         Assert.Contains("Montagem 1", text)
         Assert.DoesNotContain("Montagem 2", text)
+    End Sub
+
+    ' Actividades -> PCFR90 -> Imprime > Lista de Actividades (PCFMAP_Lista_de_Estruturas) -> Imprime: each activity with
+    ' its product's name and price (F0000EDP) is printed (CR_PCFN90).
+    <Fact>
+    Public Sub Activity_list_printed()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "ACT0000000000001", "P_NAME", "Montagem")
+        Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", "ACT0000000000001", "E_NAME", "Montagem", "E_TABELA", 20.0, "E_DATE", "2026/01/10")
+        Dim export = ""
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+                                                             Answer(Of PCFMAP_Lista_de_Estruturas)(Sub(m) Jobs.Click(m.btnPrint))
+                                                             export = ReportExport()
+                                                             l.miPrintList.PerformClick()
+                                                         End Sub)
+        Assert.Equal({"Montagem", "20"}, Jobs.Records(Lasernet1.mTempFolder & "F0000EDP", "NOME", "#TABELA").Single().Values.ToArray())
+        Assert.Contains("Montagem", File.ReadAllText(export))
     End Sub
 
     ' CRM -> Campanhas -> Elimina, a double click and Yes: the campaign and its items are deleted, another stays.
