@@ -135,7 +135,7 @@ Namespace Apollo
             ElseIf a.Length > b.Length Then
                 a = a.Substring(0, b.Length)
             Else
-                a = a.PadRight(b.Length)
+                b = b.Substring(0, a.Length)
             End If
             Return Math.Sign(String.CompareOrdinal(a, b))
         End Function

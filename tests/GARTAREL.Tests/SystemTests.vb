@@ -191,6 +191,27 @@ Public Class SystemTests
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
     End Sub
 
+    ' A barcode already in the table (PSIBAR1 holds its first 12 digits) is refused by BAR_Nova with its message.
+    <Fact>
+    Public Sub Duplicate_barcode_refused()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
+                           For Each refe In {"REF00001", "REF00002"}
+                               Dialogs.Answer(Sub(n)
+                                                  Dim b = DirectCast(n, BAR_Nova)
+                                                  b.sProd.Text = refe : b.sBarras.Text = "5601234500011" : b.sNome.Text = "Produto" : b.sEmbala.Text = "UN"
+                                                  b.btnConfirma.PerformClick()
+                                                  If Not b.IsDisposed Then b.btnDesiste.PerformClick()
+                                              End Sub)
+                               f.AdicionaToolStripMenuItem.PerformClick()
+                           Next
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Esse Cod de Barras já existe"))
+        Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
+    End Sub
+
     ' The operator's own profile: new name, e-mail and password saved in PCFOPE (the password through xPass).
     <Fact>
     Public Sub Operator_profile_saved()
