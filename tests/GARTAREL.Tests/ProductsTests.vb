@@ -227,8 +227,8 @@ Public Class ProductsTests
         Dim q = Application.OpenForms.OfType(Of PCFPRO_SpeedQuote)().Single()
         Dim enter = New KeyPressEventArgs(ChrW(13))
         q.sCusto.Text = "0" : q.sPrazoEnt.Text = "0" ' a numeric PowerEdit reads 0 when blank; the edit stand-in starts it empty
-        q.sOrcCliCode.Value = "C0000001"
-        Invoke(q.sOrcCliCode, "OnKeyPress", enter)
+        q.sOrcCliCode.SelectedIndex = q.sOrcCliCode.FindString("C0000001") ' the customer picked in the open list, which closes
+        Invoke(q.sOrcCliCode, "OnDropDownClosed", EventArgs.Empty)
         q.sGen.Text = "ABC"
         Invoke(q.sGen, "OnKeyPress", enter)
         Invoke(q.GridProds, "OnDoubleClick", EventArgs.Empty)
