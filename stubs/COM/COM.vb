@@ -14,7 +14,7 @@ Namespace Scripting
             Get
                 Dim root = Environment.GetEnvironmentVariable("WINROOT")
                 If String.IsNullOrEmpty(root) OrElse Not Directory.Exists(root) Then Return New List(Of Drive)
-                Return Directory.GetDirectories(root).Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.Length = 1 AndAlso Char.IsLetter(n(0))).Select(Function(n) New Drive With {.DriveLetter = n.ToUpperInvariant()}).ToList()
+                Return Directory.GetDirectories(root).Select(Function(d) Path.GetFileName(d)).Where(Function(n) n.Length = 1 AndAlso Char.IsLetter(n(0))).Select(Function(n) New Drive With {.DriveLetter = n.ToUpperInvariant(), .Folder = Path.Combine(root, n)}).ToList()
             End Get
         End Property
 
@@ -26,12 +26,25 @@ Namespace Scripting
 
     Public Class Drive
         Public Property DriveLetter As String
-        ' A volume serial number is a Windows notion that this machine has none of: it reads as 0.
+        Friend Folder As String
+        ' The volume's serial number: the id of the file system that holds the drive's folder (statvfs), folded to
+        ' 32 bits as a Windows serial is.
         Public ReadOnly Property SerialNumber As Integer
             Get
-                Return 0
+                Dim buf = Marshal.AllocHGlobal(512)
+                Try
+                    If statvfs(Folder, buf) <> 0 Then Throw New IOException("Drive " & DriveLetter & ": não disponível")
+                    Dim id = Marshal.ReadIntPtr(buf, 8 * IntPtr.Size).ToInt64() ' f_fsid, after two longs and six block/file counts
+                    Dim v = (id Xor (id >> 32)) And &HFFFFFFFFL
+                    Return CInt(If(v > Integer.MaxValue, v - &H100000000L, v))
+                Finally
+                    Marshal.FreeHGlobal(buf)
+                End Try
             End Get
         End Property
+        <DllImport("libc", SetLastError:=True)>
+        Private Shared Function statvfs(path As String, buf As IntPtr) As Integer
+        End Function
     End Class
 
 End Namespace

@@ -145,19 +145,22 @@ Public Class SystemTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' Registration: with no database yet, "Cria BD" refuses a wrong activation code and creates nothing.
+    ' Registration: with no database yet, the machine's key (from its C: volume) is shown, and "Cria BD" refuses a code
+    ' that is not the machine's (0, the code of a key 0) and creates nothing.
     <Fact>
     Public Sub Registration_refuses_a_wrong_activation_code()
         IO.File.Move(Lasernet1.mPath1 & "PCFCNF.DBF", Lasernet1.mPath1 & "PCFCNF.OLD")
-        Dim cria As Boolean
+        Dim cria As Boolean, chave = ""
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFSYS_Registo)
-                           f.sActiv.Text = "12345"
+                           chave = f.sChave.Text
+                           f.sActiv.Text = "0"
                            f.btnCriaFich.PerformClick()
                            cria = f.btnCriaFich.Enabled
                            d.Close()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miRegisto")
+        Assert.NotEqual("0", chave)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Código de Activação Inválido."))
         Assert.False(cria)
         Assert.False(IO.File.Exists(Lasernet1.mPath1 & "PCFCNF.DBF"))
