@@ -132,6 +132,15 @@ Friend Module Jobs
         Next
         sx_CloseAll()
     End Sub
+
+    ' The dark pixels that a control draws in an area of itself (what the user sees of its text there).
+    Public Function Ink(c As Control, area As Drawing.Rectangle) As Integer
+        Using b As New Drawing.Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(b, New Drawing.Rectangle(0, 0, c.Width, c.Height))
+            Return (From x In Enumerable.Range(area.X, area.Width), y In Enumerable.Range(area.Y, area.Height)
+                    Let p = b.GetPixel(x, y) Where CInt(p.R) + p.G + p.B < 250).Count()
+        End Using
+    End Function
 End Module
 
 Public Class PurchasingTests

@@ -421,8 +421,8 @@ Public Class SystemTests
         Assert.Equal({"2,5", "0", "0", "0"}, Rows(Lasernet1.fPCFMOV, "A_BONUS1").Select(Function(x) CDbl(Val(x)).ToString()))
     End Sub
 
-    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid and
-    ' its Excel file in My Documents.
+    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid (its
+    ' rows drawn) and its Excel file in My Documents.
     <Fact>
     Public Sub Report_generator_extracts_and_exports()
         sx_Use(Lasernet1.fPCFFAM, "A", OPEN_READWRITE, SDEFOX)
@@ -430,7 +430,7 @@ Public Class SystemTests
             sx_AppendBlank() : sx_PutString("F_CODE", c) : sx_PutString("F_NAME", "Familia " & c) : sx_Commit()
         Next
         sx_Close()
-        Dim rows As New List(Of String)
+        Dim rows As New List(Of String), ink = 0
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFUTL_Report_Gen1)
                            f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PCFFAM"))
@@ -438,12 +438,14 @@ Public Class SystemTests
                            f.sFiltro.Text = "F_CODE < 'G'" : f.sMapName.Text = "Familias"
                            f.btnCriaFich.PerformClick()
                            For r = 1 To f.Grid2.Rows.Count - 1 : rows.Add(Trim(CStr(f.Grid2.GetData(r, 1))) & "|" & Trim(CStr(f.Grid2.GetData(r, 2)))) : Next
+                           ink = Jobs.Ink(f.Grid2, New Drawing.Rectangle(30, 19, 300, 32)) ' the two rows under the header
                            Dialogs.Press("No")
                            f.miExcel.PerformClick()
                            f.btnReturn.PerformClick()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miReportGen1")
         Assert.Equal({"F01|Familia F01", "F02|Familia F02"}, rows)
+        Assert.True(ink > 100, "ink " & ink)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Extraiu 2 registos"))
         Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Familias.xls")
         Assert.True(IO.File.Exists(xls), String.Join("; ", Dialogs.Seen))
