@@ -181,7 +181,9 @@ End Namespace
 Namespace C1.Win.C1Schedule
     Public Enum ScheduleViewEnum : DayView : WorkWeekView : WeekView : MonthView : TimeLineView : End Enum
 
-    ' The agenda: a list of the appointments of the days in view (day, work week, week or month).
+    ' The agenda: the days in view (day, work week, week or month), each day's time slots in the day and work-week
+    ' views, with their appointments under them. A double click on a day or a slot opens the appointment editor for a
+    ' new appointment there (subject, place, start and end); Guardar adds it to the DataStorage.
     Public Class C1Schedule
         Inherits UserControl
         Implements ISupportInitialize
@@ -189,14 +191,20 @@ Namespace C1.Win.C1Schedule
         Private ReadOnly _title As New Label With {.Dock = DockStyle.Top, .Height = 22, .TextAlign = ContentAlignment.MiddleCenter}
         Private _view As ScheduleViewEnum = ScheduleViewEnum.MonthView
         Private _date As Date = Date.Today
+        Friend Info As New C1.C1Schedule.CalendarInfo With {.StartDayTime = TimeSpan.FromHours(8), .EndDayTime = TimeSpan.FromHours(18), .TimeScale = TimeSpan.FromMinutes(30)}
         Public ReadOnly Property DataStorage As New C1.C1Schedule.DataStorage
         Public ReadOnly Property PrintInfo As New C1.C1Schedule.Printing.PrintInfo
         Public Property ShowWorkTimeOnly As Boolean
-        Public ReadOnly Property CalendarInfo As New C1.C1Schedule.CalendarInfo
+        Public ReadOnly Property CalendarInfo As C1.C1Schedule.CalendarInfo
+            Get
+                Return Info
+            End Get
+        End Property
         Public Sub New()
             _list.Columns.Add("Data", 140) : _list.Columns.Add("Assunto", 300) : _list.Columns.Add("Local", 200)
             Controls.Add(_list) : Controls.Add(_title)
             DataStorage.Changed = AddressOf Fill
+            AddHandler _list.DoubleClick, AddressOf SlotDoubleClick
             Fill()
         End Sub
         Public Property ViewType As ScheduleViewEnum
@@ -223,10 +231,32 @@ Namespace C1.Win.C1Schedule
                     a = _date.AddDays(-((CInt(_date.DayOfWeek) + 6) Mod 7)) : b = a.AddDays(If(_view = ScheduleViewEnum.WeekView, 7, 5))
             End Select
             _title.Text = a.ToString("d") & " - " & b.AddDays(-1).ToString("d")
-            _list.Items.Clear()
-            For Each ap In DataStorage.Appointments.Where(Function(x) x.Start < b AndAlso x.End >= a).OrderBy(Function(x) x.Start)
-                _list.Items.Add(New ListViewItem(New String() {ap.Start.ToString("g"), ap.Subject, ap.Location}))
-            Next
+            Dim slots = _view = ScheduleViewEnum.DayView OrElse _view = ScheduleViewEnum.WorkWeekView
+            Dim sc = If(Info.TimeScale > TimeSpan.Zero, Info.TimeScale, TimeSpan.FromMinutes(30))
+            _list.BeginUpdate() : _list.Items.Clear()
+            Dim d = a
+            Do While d < b
+                Dim t = d.Add(Info.StartDayTime), dayEnd = If(slots, d.Add(Info.EndDayTime), t.Add(sc))
+                Do While t < dayEnd
+                    Dim s = If(slots, t, d), e = If(slots, t.Add(sc), d.AddDays(1))
+                    _list.Items.Add(New ListViewItem(If(slots, t.ToString("g"), d.ToString("ddd d MMM"))) With {.Tag = t, .BackColor = SystemColors.Control})
+                    For Each ap In DataStorage.Appointments.Where(Function(x) x.Start >= s AndAlso x.Start < e).OrderBy(Function(x) x.Start)
+                        _list.Items.Add(New ListViewItem(New String() {ap.Start.ToString("g") & " - " & ap.End.ToString("t"), ap.Subject, ap.Location}))
+                    Next
+                    t = t.Add(sc)
+                Loop
+                d = d.AddDays(1)
+            Loop
+            _list.EndUpdate()
+        End Sub
+        Private Sub SlotDoubleClick(sender As Object, e As EventArgs)
+            If _list.SelectedItems.Count = 0 OrElse Not TypeOf _list.SelectedItems(0).Tag Is Date Then Return
+            Dim st = CDate(_list.SelectedItems(0).Tag)
+            Dim ap As New C1.C1Schedule.Appointment With {.Start = st, .End = st.Add(If(Info.TimeScale > TimeSpan.Zero, Info.TimeScale, TimeSpan.FromMinutes(30)))}
+            Using f As New AppointmentForm(ap)
+                If f.ShowDialog(FindForm()) <> DialogResult.OK Then Return
+            End Using
+            DataStorage.Appointments.Add(ap) : Fill()
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -234,25 +264,102 @@ Namespace C1.Win.C1Schedule
         End Sub
     End Class
 
-    ' The month calendar beside the agenda: picking a day moves the agenda to it.
+    ' The appointment editor: subject, place, start and end.
+    Public Class AppointmentForm
+        Inherits Form
+        Public ReadOnly SubjectBox As New TextBox With {.Left = 80, .Top = 12, .Width = 300}
+        Public ReadOnly PlaceBox As New TextBox With {.Left = 80, .Top = 40, .Width = 300}
+        Public ReadOnly StartBox As New DateTimePicker With {.Left = 80, .Top = 68, .Width = 160, .Format = DateTimePickerFormat.Custom, .CustomFormat = "dd-MM-yyyy HH:mm"}
+        Public ReadOnly EndBox As New DateTimePicker With {.Left = 80, .Top = 96, .Width = 160, .Format = DateTimePickerFormat.Custom, .CustomFormat = "dd-MM-yyyy HH:mm"}
+        Public ReadOnly SaveButton As New Button With {.Text = "Guardar", .Left = 200, .Top = 132, .Width = 85, .DialogResult = DialogResult.OK}
+        Private ReadOnly _ap As C1.C1Schedule.Appointment
+        Public Sub New(ap As C1.C1Schedule.Appointment)
+            _ap = ap
+            Text = "Compromisso" : ClientSize = New Size(395, 170) : FormBorderStyle = FormBorderStyle.FixedDialog : StartPosition = FormStartPosition.CenterParent
+            Dim cancel As New Button With {.Text = "Cancelar", .Left = 295, .Top = 132, .Width = 85, .DialogResult = DialogResult.Cancel}
+            For Each l In {New Label With {.Text = "Assunto", .Left = 10, .Top = 15, .Width = 68}, New Label With {.Text = "Local", .Left = 10, .Top = 43, .Width = 68},
+                           New Label With {.Text = "Início", .Left = 10, .Top = 71, .Width = 68}, New Label With {.Text = "Fim", .Left = 10, .Top = 99, .Width = 68}}
+                Controls.Add(l)
+            Next
+            Controls.AddRange({SubjectBox, PlaceBox, StartBox, EndBox, SaveButton, cancel})
+            StartBox.Value = ap.Start : EndBox.Value = ap.End
+            AcceptButton = SaveButton : CancelButton = cancel
+        End Sub
+        Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
+            MyBase.OnFormClosing(e)
+            If DialogResult <> DialogResult.OK Then Return
+            _ap.Subject = SubjectBox.Text : _ap.Location = PlaceBox.Text : _ap.Start = StartBox.Value : _ap.End = If(EndBox.Value < StartBox.Value, StartBox.Value, EndBox.Value)
+        End Sub
+    End Class
+
+    ' The month calendar beside the agenda: CalendarDimensions months one under another, each with its title, the day
+    ' names and the day numbers (today framed, the chosen day filled); a click on a day moves the agenda to it, a click
+    ' on the first title's arrows shows the months before or after.
     Public Class C1Calendar
-        Inherits MonthCalendar
+        Inherits Control
         Implements ISupportInitialize
         Private _schedule As C1Schedule
+        Private _month As New Date(Date.Today.Year, Date.Today.Month, 1), _chosen As Date = Date.Today
         Public ReadOnly Property CalendarInfo As New C1.C1Schedule.CalendarInfo
         Public Property BorderStyle As BorderStyle
-        Public Property CalendarDimensions As Integer
+        Public Property BoldedDates As Date()
+        Public Property ShowWeekNumbers As Boolean
+        Public Property CalendarDimensions As Integer = 1
         Public Property Schedule As C1Schedule
             Get
                 Return _schedule
             End Get
             Set(value As C1Schedule)
                 _schedule = value
+                If value IsNot Nothing Then value.Info = CalendarInfo
             End Set
         End Property
-        Protected Overrides Sub OnDateSelected(e As DateRangeEventArgs)
-            MyBase.OnDateSelected(e)
-            If _schedule IsNot Nothing Then _schedule.GoToDate(e.Start)
+        Public Sub New()
+            DoubleBuffered = True : BackColor = SystemColors.Window
+        End Sub
+        Private ReadOnly Property RowH As Integer
+            Get
+                Return Math.Max(Height \ Math.Max(CalendarDimensions, 1) \ 8, 1)
+            End Get
+        End Property
+        ' The cell of a day in the m-th month shown.
+        Private Function DayCell(m As Integer, d As Date) As Rectangle
+            Dim first = _month.AddMonths(m), i = (CInt(first.DayOfWeek) - CInt(CalendarInfo.WeekStart) + 7) Mod 7 + d.Day - 1
+            Return New Rectangle(i Mod 7 * (Width \ 7), (m * 8 + 2 + i \ 7) * RowH, Width \ 7, RowH)
+        End Function
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim g = e.Graphics, h = RowH, w = Width \ 7
+            Dim c = If(CalendarInfo.CultureInfo, Globalization.CultureInfo.CurrentCulture)
+            Using f As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+                For m = 0 To CalendarDimensions - 1
+                    Dim first = _month.AddMonths(m)
+                    g.FillRectangle(SystemBrushes.ActiveCaption, 0, m * 8 * h, Width, h)
+                    g.DrawString(If(m = 0, "◄   ", "") & first.ToString("MMMM yyyy", c) & If(m = 0, "   ►", ""), Font, SystemBrushes.ActiveCaptionText, New RectangleF(0, m * 8 * h, Width, h), f)
+                    For i = 0 To 6
+                        g.DrawString(c.DateTimeFormat.AbbreviatedDayNames((CInt(CalendarInfo.WeekStart) + i) Mod 7), Font, SystemBrushes.GrayText, New RectangleF(i * w, (m * 8 + 1) * h, w, h), f)
+                    Next
+                    For d = 1 To Date.DaysInMonth(first.Year, first.Month)
+                        Dim day = first.AddDays(d - 1), r = DayCell(m, day)
+                        If day = _chosen Then g.FillRectangle(SystemBrushes.Highlight, r)
+                        If day = Date.Today Then g.DrawRectangle(Pens.Red, r.X, r.Y, r.Width - 1, r.Height - 1)
+                        g.DrawString(d.ToString(), Font, If(day = _chosen, SystemBrushes.HighlightText, SystemBrushes.WindowText), r, f)
+                    Next
+                Next
+            End Using
+        End Sub
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            If e.Y < RowH Then _month = _month.AddMonths(If(e.X < Width \ 2, -1, 1)) : Invalidate() : Return
+            For m = 0 To CalendarDimensions - 1
+                Dim first = _month.AddMonths(m)
+                For d = 0 To Date.DaysInMonth(first.Year, first.Month) - 1
+                    If Not DayCell(m, first.AddDays(d)).Contains(e.Location) Then Continue For
+                    _chosen = first.AddDays(d) : Invalidate()
+                    If _schedule IsNot Nothing Then _schedule.GoToDate(_chosen)
+                    Return
+                Next
+            Next
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

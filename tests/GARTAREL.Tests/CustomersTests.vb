@@ -252,16 +252,34 @@ Public Class CustomersTests
         Assert.Contains("Primavera", File.ReadAllText(export))
     End Sub
 
-    ' Agenda (toolbar): an appointment entered is kept in the operator's file by Guardar and shown on the next opening.
+    ' Agenda (toolbar): an appointment made on a day of the schedule (a double click opens its editor) is kept in the
+    ' operator's file by Guardar and shown on the next opening.
     <Fact>
     Public Sub Agenda_appointment_saved_and_shown_again()
         Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a)
-                                                   a.C1Schedule1.DataStorage.Appointments.Add(New C1.C1Schedule.Appointment With {.Subject = "Visita", .Start = Today.AddHours(9), .End = Today.AddHours(10)})
+                                                   Dim days = a.C1Schedule1.Controls.OfType(Of ListView)().Single()
+                                                   Answer(Of C1.Win.C1Schedule.AppointmentForm)(Sub(f)
+                                                                                                    f.SubjectBox.Text = "Visita"
+                                                                                                    f.SaveButton.PerformClick()
+                                                                                                End Sub)
+                                                   days.Items(0).Selected = True
+                                                   Jobs.Raise(days, "OnDoubleClick", EventArgs.Empty)
                                                    a.btnSave.PerformClick()
                                                End Sub)
-        Dim seen = ""
-        Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a) seen = a.C1Schedule1.DataStorage.Appointments.Single().Subject)
-        Assert.Equal("Visita", seen)
+        Dim seen As New List(Of String)
+        Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a) seen = a.C1Schedule1.Controls.OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems.Count > 1).Select(Function(i) i.SubItems(1).Text).ToList())
+        Assert.Contains("Visita", seen)
+    End Sub
+
+    ' Agenda (toolbar): its calendar draws the days of its first month.
+    <Fact>
+    Public Sub Agenda_calendar_shows_the_days()
+        Dim ink = 0
+        Open(Of NORVALIA_CRM_Agenda)("Agenda", Sub(a)
+                                                   Dim c = a.C1Calendar1
+                                                   ink = Jobs.Ink(c, New Drawing.Rectangle(0, c.Height \ 16, c.Width, c.Height \ 4 - c.Height \ 16))
+                                               End Sub)
+        Assert.True(ink > 300, "ink " & ink)
     End Sub
 
     ' Actividades -> PCFR90 -> Actividade Rápida (PCFR55): a product dragged in as component, the new code and name
