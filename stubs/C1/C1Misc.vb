@@ -325,7 +325,7 @@ Namespace C1.Win.C1Schedule
         ' The cell of a day in the m-th month shown.
         Private Function DayCell(m As Integer, d As Date) As Rectangle
             Dim first = _month.AddMonths(m), i = (CInt(first.DayOfWeek) - CInt(CalendarInfo.WeekStart) + 7) Mod 7 + d.Day - 1
-            Return New Rectangle(i Mod 7 * (Width \ 7), (m * 8 + 2 + i \ 7) * RowH, Width \ 7, RowH)
+            Return New Rectangle((i Mod 7) * (Width \ 7), (m * 8 + 2 + i \ 7) * RowH, Width \ 7, RowH)
         End Function
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
@@ -337,7 +337,7 @@ Namespace C1.Win.C1Schedule
                     g.FillRectangle(SystemBrushes.ActiveCaption, 0, m * 8 * h, Width, h)
                     g.DrawString(If(m = 0, "◄   ", "") & first.ToString("MMMM yyyy", c) & If(m = 0, "   ►", ""), Font, SystemBrushes.ActiveCaptionText, New RectangleF(0, m * 8 * h, Width, h), f)
                     For i = 0 To 6
-                        g.DrawString(c.DateTimeFormat.AbbreviatedDayNames((CInt(CalendarInfo.WeekStart) + i) Mod 7), Font, SystemBrushes.GrayText, New RectangleF(i * w, (m * 8 + 1) * h, w, h), f)
+                        g.DrawString(Strings.Left(c.DateTimeFormat.AbbreviatedDayNames((CInt(CalendarInfo.WeekStart) + i) Mod 7), 3), Font, SystemBrushes.GrayText, New RectangleF(i * w, (m * 8 + 1) * h, w, h), f)
                     Next
                     For d = 1 To Date.DaysInMonth(first.Year, first.Month)
                         Dim day = first.AddDays(d - 1), r = DayCell(m, day)
