@@ -170,8 +170,14 @@ Namespace Infragistics.Win.UltraWinTabControl
                 Dim want = Tabs.Where(Function(t) t.Visible AndAlso t.TabPage IsNot Nothing).Select(Function(t) DirectCast(t.TabPage, TabPage)).ToList()
                 Dim have = TabPages.Cast(Of TabPage)().ToList()
                 If Not want.SequenceEqual(have) Then
-                    TabPages.Clear()
-                    TabPages.AddRange(want.ToArray())
+                    ' Pages taken out and put in one by one: clearing them all while a control on a page has the focus
+                    ' makes the tab control look for a page that is gone.
+                    For Each p In have.Except(want) : TabPages.Remove(p) : Next
+                    For i = 0 To want.Count - 1
+                        If i < TabPages.Count AndAlso TabPages(i) Is want(i) Then Continue For
+                        If TabPages.Contains(want(i)) Then TabPages.Remove(want(i))
+                        TabPages.Insert(i, want(i))
+                    Next
                     If sel IsNot Nothing AndAlso sel.Visible AndAlso sel.TabPage IsNot Nothing Then MyBase.SelectedTab = sel.TabPage
                 End If
             Finally
