@@ -145,19 +145,22 @@ Public Class SystemTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ' Registration: with no database yet, "Cria BD" refuses a wrong activation code and creates nothing.
+    ' Registration: with no database yet, the machine's key (from its C: volume) is shown, and "Cria BD" refuses a code
+    ' that is not the machine's (0, the code of a key 0) and creates nothing.
     <Fact>
     Public Sub Registration_refuses_a_wrong_activation_code()
         IO.File.Move(Lasernet1.mPath1 & "PCFCNF.DBF", Lasernet1.mPath1 & "PCFCNF.OLD")
-        Dim cria As Boolean
+        Dim cria As Boolean, chave = ""
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFSYS_Registo)
-                           f.sActiv.Text = "12345"
+                           chave = f.sChave.Text
+                           f.sActiv.Text = "0"
                            f.btnCriaFich.PerformClick()
                            cria = f.btnCriaFich.Enabled
                            d.Close()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miRegisto")
+        Assert.NotEqual("0", chave)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Código de Activação Inválido."))
         Assert.False(cria)
         Assert.False(IO.File.Exists(Lasernet1.mPath1 & "PCFCNF.DBF"))
@@ -189,6 +192,27 @@ Public Class SystemTests
         Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
         Assert.Equal({"Mudado"}, Rows(Lasernet1.fPSIBAR, "B_NOME"))
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
+    End Sub
+
+    ' A barcode already in the table (PSIBAR1 holds its first 12 digits) is refused by BAR_Nova with its message.
+    <Fact>
+    Public Sub Duplicate_barcode_refused()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
+                           For Each refe In {"REF00001", "REF00002"}
+                               Dialogs.Answer(Sub(n)
+                                                  Dim b = DirectCast(n, BAR_Nova)
+                                                  b.sProd.Text = refe : b.sBarras.Text = "5601234500011" : b.sNome.Text = "Produto" : b.sEmbala.Text = "UN"
+                                                  b.btnConfirma.PerformClick()
+                                                  If Not b.IsDisposed Then b.btnDesiste.PerformClick()
+                                              End Sub)
+                               f.AdicionaToolStripMenuItem.PerformClick()
+                           Next
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Esse Cod de Barras já existe"))
+        Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
     End Sub
 
     ' The operator's own profile: new name, e-mail and password saved in PCFOPE (the password through xPass).
@@ -397,8 +421,8 @@ Public Class SystemTests
         Assert.Equal({"2,5", "0", "0", "0"}, Rows(Lasernet1.fPCFMOV, "A_BONUS1").Select(Function(x) CDbl(Val(x)).ToString()))
     End Sub
 
-    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid and
-    ' its Excel file in My Documents.
+    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid (its
+    ' rows drawn) and its Excel file in My Documents.
     <Fact>
     Public Sub Report_generator_extracts_and_exports()
         sx_Use(Lasernet1.fPCFFAM, "A", OPEN_READWRITE, SDEFOX)
@@ -406,7 +430,7 @@ Public Class SystemTests
             sx_AppendBlank() : sx_PutString("F_CODE", c) : sx_PutString("F_NAME", "Familia " & c) : sx_Commit()
         Next
         sx_Close()
-        Dim rows As New List(Of String)
+        Dim rows As New List(Of String), ink = 0
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFUTL_Report_Gen1)
                            f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PCFFAM"))
@@ -414,12 +438,14 @@ Public Class SystemTests
                            f.sFiltro.Text = "F_CODE < 'G'" : f.sMapName.Text = "Familias"
                            f.btnCriaFich.PerformClick()
                            For r = 1 To f.Grid2.Rows.Count - 1 : rows.Add(Trim(CStr(f.Grid2.GetData(r, 1))) & "|" & Trim(CStr(f.Grid2.GetData(r, 2)))) : Next
+                           ink = Jobs.Ink(f.Grid2, New Drawing.Rectangle(30, 19, 300, 32)) ' the two rows under the header
                            Dialogs.Press("No")
                            f.miExcel.PerformClick()
                            f.btnReturn.PerformClick()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miReportGen1")
         Assert.Equal({"F01|Familia F01", "F02|Familia F02"}, rows)
+        Assert.True(ink > 100, "ink " & ink)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Extraiu 2 registos"))
         Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Familias.xls")
         Assert.True(IO.File.Exists(xls), String.Join("; ", Dialogs.Seen))
