@@ -95,6 +95,8 @@ Namespace AxPOWEREDITLib
                 e.KeyChar = ChrW(a.keyAscii)
             End If
             If e.KeyChar = ChrW(13) Then e.Handled = True
+            ' A text of blanks (a field laid out as its padding) is typed over from its start.
+            If Not e.Handled AndAlso Not Char.IsControl(e.KeyChar) AndAlso Text <> "" AndAlso Text.Trim() = "" Then SelectAll()
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
