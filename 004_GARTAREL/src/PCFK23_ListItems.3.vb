@@ -80,7 +80,8 @@ Partial Public Class PCFK23_ListItems
             ' The appended record is locked before any field is written and unlocked only after
             ' the commit.
             sx_Rlock(sx_RecNo)
-            sx_PutString("I_TYPE", mType)
+            ' A dragged product is a plain line: type "N", as PCFK24_AddItem writes a line that is no Produto Alternativo.
+            sx_PutString("I_TYPE", "N")
             sx_PutString("I_ORCAM", mNumber)
             sx_PutString("I_CLIENT", mCliCode)
             sx_PutString("I_PRODUCT", mRef)

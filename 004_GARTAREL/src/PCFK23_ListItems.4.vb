@@ -53,6 +53,17 @@ Partial Public Class PCFK23_ListItems
                 sx_Close()
                 System.Windows.Forms.Clipboard.SetDataObject(cMyValue)
             End If
+            ' Marca Aceite/Não Aceite: the line turns accepted (C), an accepted one not accepted (X), dated as PCFK29 does.
+            If mFunction = "Situação" Then
+                XUSE(fPCFITE, "RW")
+                sx_Go(mIteRec)
+                sx_Rlock(mIteRec)
+                sx_PutString("I_STATUS", If(sx_GetString("I_STATUS") = "C", "X", "C"))
+                sx_PutDateString("I_STAT_DT", Today)
+                sx_Commit()
+                sx_Close()
+                Get_PcfIte_Items()
+            End If
         End If
     End Function
 
