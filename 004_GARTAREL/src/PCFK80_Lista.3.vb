@@ -1,5 +1,7 @@
 Partial Public Class PCFK80_Lista
 	Inherits System.Windows.Forms.Form
+	' The list's own reference filter (Filtra Referência): the shared Dranovik1.mFilter is the lines' product search (Fam/Nom/Gen).
+	Dim mFilter As String
 
 	Private Sub PCFK80_Lista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Dranovik1.mModulo = "PCFK80"
@@ -53,7 +55,7 @@ Partial Public Class PCFK80_Lista
 		Dranovik1.mPointer = 0
 		Dranovik1.mSeq = 1
 		Dranovik1.mOrcFiltro = "All"
-		Dranovik1.mFilter = ""
+		mFilter = ""
 		MaximizeBox = True
 		WindowState = FormWindowState.Maximized
 		StatusBar1.BringToFront()
@@ -128,11 +130,11 @@ Partial Public Class PCFK80_Lista
 			filtro = "K_STATUS = 'X'"
 			mTp = "X"
 		ElseIf Dranovik1.mOrcFiltro = "All" Then
-			If Trim(Dranovik1.mFilter) = "" Then
+			If Trim(mFilter) = "" Then
 				filtro = ""
 				mTp = ""
 			Else
-				filtro = Dranovik1.mFilter
+				filtro = mFilter
 			End If
 		End If
 		mQry = Apollo.ApolloAPI.sx_Query(CStr(filtro))
