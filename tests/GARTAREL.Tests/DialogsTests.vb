@@ -188,7 +188,7 @@ Public Class DialogsTests
                                      DirectCast(f, PCFK26_Inputbox).btnOK.PerformClick()
                                  End Sub)
                   Raise(w.Grid1, "OnDragDrop", d)
-                  w.Enabled = True
+                  Assert.True(Jobs.Until(Function() w.Enabled))
                   w.btnReturn.PerformClick()
               End Sub)
         Assert.Equal({"7,5"}, Col(Lasernet1.fPCFMOV, "#A_UNIT"))

@@ -2,7 +2,9 @@
 ' whose OK writes the header and opens the lines PCFK23), the chosen quote's lines (V → Itens, Enter → PCFK23,
 ' M and Enter on a line → PCFK25), status B on the chosen quote (Muda Situação, Enter → PCFK29), the search submenu
 ' (key P), copying another quote's lines (PCFK28), totals (T → PCFK70; the lines' T → PCFK27), printing (I → CR_PCFK70)
-' and follow-ups (F → PCFK40: add through PCFK41, print through PCFK42).
+' and follow-ups (F → PCFK40: add through PCFK41, print through PCFK42). On the lines: Adiciona and A (PCFK24),
+' F5/F6/F7, a product dragged from the catalogue, a closed quote's refusal, Marca Aceite/Não Aceite, and the list
+' after a product search.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -69,6 +71,17 @@ Public Class SalesStart
         End Try
     End Sub
 
+    ' A click at the right end of a text box, then text typed there: the mouse's and the keyboard's window messages
+    ' (WM_LBUTTONDOWN/UP, WM_CHAR) given to the box as Mono gives them (no window is active for SendKeys under Xvfb).
+    Public Shared Sub ClickAndType(c As Control, text As String)
+        Dim xy = New IntPtr((c.Height \ 2) << 16 Or (c.Width - 3))
+        Dim msgs = {Message.Create(c.Handle, &H201, New IntPtr(1), xy), Message.Create(c.Handle, &H202, IntPtr.Zero, xy)}.
+            Concat(text.Select(Function(ch) Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)))
+        For Each m In msgs
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {m})
+        Next
+    End Sub
+
     Public Shared Function Num(s As String) As Double
         Return Val(s.Replace(",", "."))
     End Function
@@ -98,10 +111,14 @@ Public Class QuotesTests
                            DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
                            DirectCast(f, PCFL11).btnOK.PerformClick()
                        End Sub)
-        Dialogs.Answer(Sub(f) DirectCast(f, PCFK21_OrcHdr_Add).btnSave.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           ' the Referência, laid out as blanks, clicked and typed into
+                           SalesStart.ClickAndType(DirectCast(f, PCFK21_OrcHdr_Add).sRef, "OBRA 12")
+                           DirectCast(f, PCFK21_OrcHdr_Add).btnSave.PerformClick()
+                       End Sub)
         SalesStart.Key(FK80.Grid1, Keys.A, "A"c)
-        Dim hdr = SalesStart.Rows(Lasernet1.fPCFORC, "K_ORCAM", "K_CLIENT", "K_NAME", "K_STATUS").Single()
-        Assert.Equal({"ORC00001", SalesStart.Cli, "Cliente de Teste", "A"}, hdr.Values.ToArray())
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFORC, "K_ORCAM", "K_CLIENT", "K_NAME", "K_STATUS", "K_REF").Single()
+        Assert.Equal({"ORC00001", SalesStart.Cli, "Cliente de Teste", "A", "OBRA 12"}, hdr.Values.ToArray())
     End Sub
 
     <Fact>
@@ -311,6 +328,127 @@ Public Class QuotesTests
         Assert.Contains("[T0000K42C] 1 linhas", IO.File.ReadAllText(export))
     End Sub
 
+    ' Adiciona (btnAdd) and then the key A on the lines of an open quote → PCFK24: the product's code and Enter fill
+    ' the line, OK writes it; two lines of type N, numbered 002 and 004.
+    <Fact>
+    Public Sub Lines_added_with_Adiciona_and_the_key_A()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        OnLines(1, Sub(k23)
+                       For Each add As Action In {Sub() k23.btnAdd.PerformClick(), Sub() SalesStart.Key(k23.Grid1, Keys.A, "A"c)}
+                           Jobs.Answer(Of PCFK24_AddItem)(Sub(k24)
+                                                              k24.sProduct.Text = SalesStart.Prod
+                                                              SalesStart.Key(k24.sProduct, Keys.Enter, ChrW(13))
+                                                              k24.btnSave.PerformClick()
+                                                          End Sub)
+                           add()
+                           Assert.True(Jobs.Until(Function() k23.Enabled))
+                       Next
+                   End Sub)
+        Dim lines = SalesStart.Rows(Lasernet1.fPCFITE, "I_ORCAM", "I_PRODUCT", "I_LINHA", "I_TYPE")
+        Assert.True(lines.Count = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"002", "004"}, lines.Select(Function(r) r("I_LINHA")).ToArray())
+        Assert.All(lines, Sub(r) Assert.Equal({"ORC00007", SalesStart.Prod, "N"}, {r("I_ORCAM"), r("I_PRODUCT"), r("I_TYPE")}))
+    End Sub
+
+    ' On the lines, F5, F6 and F7 open the customers, the suppliers and the products.
+    <Fact>
+    Public Sub F5_F6_F7_on_the_lines_open_customers_suppliers_products()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        Dim shown As New List(Of String)
+        OnLines(1, Sub(k23)
+                       For Each k In {Keys.F5, Keys.F6, Keys.F7}
+                           Dialogs.Answer(Sub(f)
+                                              shown.Add(f.GetType().Name)
+                                              f.Close()
+                                          End Sub)
+                           SalesStart.Key(k23.Grid1, k)
+                       Next
+                   End Sub)
+        Assert.Equal({"NORVALIA", "PCFFOR", "PCFPRO_Lista"}, shown.ToArray())
+    End Sub
+
+    ' A product found by its family (Fam) and dragged from the catalogue onto the lines, confirmed: a line of type N
+    ' (what Totais de Orçamentos counts) at its list price.
+    <Fact>
+    Public Sub Product_dragged_from_the_catalogue_onto_the_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        OnLines(1, Sub(k23)
+                       k23.sProduct.Text = "CABO"
+                       k23.btnFam.PerformClick()
+                       Dim r = k23.Grid2.GetRowDisplayRectangle(0, False)
+                       Dialogs.Press("Yes")
+                       ' while the drag runs: over the lines, dropped there and the button released
+                       Jobs.Later(Function() True, Sub()
+                                                       Dim d = New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                                                       Jobs.Raise(k23.Grid1, "OnDragOver", d)
+                                                       Jobs.Raise(k23.Grid1, "OnDragDrop", d)
+                                                       ButtonReleased(k23.Grid2)
+                                                   End Sub)
+                       ' the button pressed on the product's row and the mouse moved: SelectionDrag
+                       Jobs.Raise(k23.Grid2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 60, r.Y + 5, 0))
+                       Jobs.Raise(k23.Grid2, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, r.X + 90, r.Y + 25, 0))
+                   End Sub)
+        Dim line = SalesStart.Rows(Lasernet1.fPCFITE, "I_ORCAM", "I_PRODUCT", "I_TYPE", "I_STATUS", "I_UNIT").Single()
+        Assert.Equal({"ORC00007", SalesStart.Prod, "N", "A"}, line.Values.Take(4).ToArray())
+        Assert.Equal(10, SalesStart.Num(line("I_UNIT")))
+    End Sub
+
+    ' The left button released, as the X server tells Mono: the message ends Mono's drag loop (DoDragDrop), which
+    ' reads the mouse and keyboard messages only.
+    Private Shared Sub ButtonReleased(c As Control)
+        Dim swf = GetType(Control).Assembly
+        Dim msg = [Enum].ToObject(swf.GetType("System.Windows.Forms.Msg"), &H202)
+        swf.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing,
+            {GetType(IntPtr), msg.GetType(), GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {c.Handle, msg, IntPtr.Zero, IntPtr.Zero})
+    End Sub
+
+    ' Adiciona on the lines of a closed quote (status C) is refused and PCFK24 does not open.
+    <Fact>
+    Public Sub Closed_quote_refuses_new_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "C")
+        OnLines(1, Sub(k23)
+                       Dialogs.Press("OK")
+                       k23.btnAdd.PerformClick()
+                   End Sub)
+        Assert.Contains(Dialogs.Seen, Function(m) m.Contains("Orçamento encontra-se Fechado. Não pode adicionar itens"))
+        Assert.Empty(SalesStart.Rows(Lasernet1.fPCFITE, "I_ORCAM"))
+    End Sub
+
+    ' Marca Aceite/Não Aceite and Enter on a line: it is accepted (C); the same again: not accepted (X).
+    <Fact>
+    Public Sub Line_marked_accepted_and_not_accepted()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 2, "I_UNIT", 10)
+        Dim marks As New List(Of String)
+        OnLines(1, Sub(k23)
+                       For i = 1 To 2
+                           k23.m1Stat.PerformClick()
+                           k23.Grid1.Row = 1
+                           SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
+                           marks.Add(SalesStart.Rows(Lasernet1.fPCFITE, "I_STATUS").Single()("I_STATUS"))
+                       Next
+                       SalesStart.Key(k23.Grid1, Keys.Escape, ChrW(27))
+                   End Sub)
+        Assert.Equal({"C", "X"}, marks.ToArray())
+    End Sub
+
+    ' A product search (Fam) on a quote's lines, then back in the list the navigator's "Todos": it shows the quote.
+    <Fact>
+    Public Sub Quotes_listed_after_a_product_search_on_the_lines()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        Dim found = 0
+        OnLines(1, Sub(k23)
+                       k23.sProduct.Text = "CABO"
+                       k23.btnFam.PerformClick()
+                       found = k23.Grid2.Rows.Count
+                   End Sub)
+        Dim click = DirectCast(GetType(PureComponents.Navigator.Navigator).GetField("NodeMouseClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(FK80.eBar), [Delegate])
+        click.DynamicInvoke(EventArgs.Empty, FK80.eBar.Groups.SelectMany(Function(g) g.Nodes).First(Function(n) n.Text = "Todos"))
+        Assert.Equal(1, found)
+        Assert.Equal(2, FK80.Grid1.Rows.Count)
+        Assert.Equal("ORC00007", Trim(CStr(FK80.Grid1(1, 3))))
+    End Sub
+
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
     Private Sub OnLines(row As Integer, a As Action(Of PCFK23_ListItems))
         FK80.mxSeqNum.PerformClick()
@@ -327,5 +465,6 @@ Public Class QuotesTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         S.Dispose()
+        Lasernet1.mFilter = "" ' the lines' product search (Fam) is not the next test's
     End Sub
 End Class
