@@ -275,7 +275,7 @@ Partial Public Class PCF220_ListItens
                     mEncLin = sx_GetString("A_ENCLIN")
                     sx_Delete()
                     sx_Close()
-                    xUpdatePro("Del", oProd, mType, mQuant, oLoc, oDate, 0, "")
+                    xUpdatePro("Del", oProd, IIf(mType = "C", "3", "0"), mQuant, oLoc, oDate, 0, "") ' as the line's purchase moved it
                     If sCabo = "S" Then MsgBox("Actualiza Stocks no PCFBOB e no PCFCOR ainda não está implementado")
                     '+ Update the delivered quantity on the POR, despite status
                     XUSE(fPCFEIT, "RW")

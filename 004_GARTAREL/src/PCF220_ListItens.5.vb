@@ -231,9 +231,10 @@ Partial Public Class PCF220_ListItens
             xLoc = Dranovik1.mArmazemDefeito
             Dranovik1.mQuant = 1.0
 
-            ' Stock moves only on "S" documents and only for lines that have a product code.
+            ' Stock moves only on "S" documents and only for lines that have a product code: the
+            ' line's quantity comes in ("0"), or goes out on a supplier's credit note ("3").
             If Dranovik1.mStockTp = "S" And Trim(xNome) <> "" Then
-                Call Dranovik1.xUpdatePro("Add", xNome, Dranovik1.mDocTp, Dranovik1.mQuant, xLoc, xInvDt, 0, "")
+                Call Dranovik1.xUpdatePro("Add", xNome, IIf(Dranovik1.mType = "C", "3", "0"), xQuant, xLoc, xInvDt, 0, "")
             End If
 
             ' Only order lines have a delivered quantity to raise.

@@ -193,6 +193,7 @@ Partial Public Class PCF220_ListItens
         ' closed.
         mMov = DranovikX.XUSE(Dranovik1.fPCFMOV, "RW")
         ApolloAPI.sx_Go(mMovRec)
+        Dim oQuant As Double = ApolloAPI.sx_GetDouble("A_QUANT")
         ' The record is locked before any field is written, and it stays locked until the commit
         ' and close below.
         ApolloAPI.sx_Rlock(ApolloAPI.sx_RecNo)
@@ -221,6 +222,8 @@ Partial Public Class PCF220_ListItens
         ApolloAPI.sx_PutString("A_LINHA", sLinha.Text)
         ApolloAPI.sx_Commit()
         ApolloAPI.sx_Close()
+        ' Stock moves by the change of quantity, as the line's purchase moved it (see PCF222_AddItem).
+        If mStockTp = "S" And Trim(sProd.Text) <> "" Then xUpdatePro("Mod", Trim(sProd.Text), IIf(mType = "C", "3", "0"), CDbl(sQuant.Text), sArm.EditText, mInvDt, oQuant, "")
         ' The item list is reloaded after the commit so it shows the saved values.
         Get_PcfMov_Items()
         MsgBox("Item actualizado", MsgBoxStyle.Information)

@@ -546,9 +546,10 @@ Public Class PCF222_AddItem
         mArm = sArm.EditText
         Dranovik1.mQuant = CType(sQuant.Text, Double)
         ' Stock moves only for documents with stock type "S" and only for lines with a product
-        ' code. This runs after the line is committed.
+        ' code. This runs after the line is committed. A purchase brings the goods in (xUpdatePro's
+        ' incoming type "0"); a supplier's credit note takes them out ("3").
         If Dranovik1.mStockTp = "S" And Trim(sProduct.Text) <> "" Then
-            Dranovik1.xUpdatePro("Add", mProd, Dranovik1.mType, Dranovik1.mQuant, mArm, mInvDt, 0, "")
+            Dranovik1.xUpdatePro("Add", mProd, IIf(Dranovik1.mType = "C", "3", "0"), Dranovik1.mQuant, mArm, mInvDt, 0, "")
         End If
 
         ' Runs after the line is written so the new line is included in the document totals and

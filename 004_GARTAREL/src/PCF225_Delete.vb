@@ -71,7 +71,7 @@ Public Class PCF225_Delete
             sx_Delete()
             sx_Commit()
             sx_Close()
-            xUpdatePro("Del", oProd, mDocTp, oQuant, oLoc, oDate, 0, "")
+            xUpdatePro("Del", oProd, IIf(mDocTp = "C", "3", "0"), oQuant, oLoc, oDate, 0, "") ' as the line's purchase moved it
             If Trim(oEncNum) <> "" Then
                 XUSE(fPCFEIT, "RW")
                 sx_SetOrder(sx_TagArea("PCFEIT5"))

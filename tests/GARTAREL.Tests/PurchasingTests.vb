@@ -138,7 +138,8 @@ Public Class PurchasingTests
     Implements IDisposable
 
     ' Compras -> Adiciona novo Documento > Fatura -> PCF211 (supplier) -> PCF210 (header) -> PCF220 (lines) ->
-    ' Adiciona -> PCF222 (product, quantity) -> Salva -> Retorna: PCFENT with the totals of its PCFMOV line, posted in PCFPAY.
+    ' Adiciona -> PCF222 (product, quantity) -> Salva -> Retorna: PCFENT with the totals of its PCFMOV line, posted in PCFPAY;
+    ' the product's stock up by the quantity bought.
     <Fact>
     Public Sub Purchase_invoice_with_a_line()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
@@ -173,6 +174,7 @@ Public Class PurchasingTests
         Assert.Equal({"F001", "FT 1", "P001", "3"}, mov.Single().Values.ToArray())
         ' Retorna posts the invoice in accounts payable (after the question, answered Yes)
         Assert.Equal({"F", "F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.fPCFPAY, "P_TYPE", "P_ACCOUNT", "P_DOCUM", "#P_TOTAL").Single().Values.ToArray())
+        Assert.Equal("3", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
     ' Encomendas Forn -> Adiciona Encomenda -> PCFF11 (supplier) -> PCFF21 (header) -> PCFF23 (lines) -> Adiciona ->
@@ -209,11 +211,13 @@ Public Class PurchasingTests
     End Sub
 
     ' Reception of a supplier order: in a new purchase invoice's lines (PCF220) the order's pending line (Grid3) is
-    ' dragged to the document's lines: a PCFMOV line, the order line delivered (I_ENTREGUE, I_STATUS "C").
+    ' dragged to the document's lines: a PCFMOV line, the order line delivered (I_ENTREGUE, I_STATUS "C"), the quantity
+    ' received in stock.
     <Fact>
     Public Sub Reception_of_a_supplier_order()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM")
         Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "E1", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR")
         Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", "001", "I_SUPPLIER", "F001", "I_PRODUCT", "P001", "I_DESC_1", "PRODUTO UM",
                        "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
@@ -239,6 +243,7 @@ Public Class PurchasingTests
         Assert.True(mov.Count = 1, String.Join(vbLf, Dialogs.Seen))
         Assert.Equal({"FT 2", "P001", "4"}, mov(0).Values.ToArray())
         Assert.Equal({"4", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "#I_ENTREGUE", "I_STATUS").Single().Values.ToArray())
+        Assert.Equal("4", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
     ' A Pagar -> key R -> PCF710 (supplier, amount, bank) -> Salva: PCFPAG payment, paid on the open PCFPAY

@@ -172,11 +172,12 @@ Public Class PurchasingTests2
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
-    ' Compras -> Detalhes -> the line chosen -> its quantity 5 -> Salva: the PCFMOV line holds 5.
+    ' Compras -> Detalhes -> the line chosen -> its quantity 5 -> Salva: the PCFMOV line holds 5, the product's stock 5.
     <Fact>
     Public Sub Purchase_line_modified()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         InvoiceLines(l, Sub(f)
                             f.Grid1.Row = 1
                             f.sQuant.Text = "5"
@@ -184,13 +185,16 @@ Public Class PurchasingTests2
                         End Sub, Sub() Dialogs.Press("OK"))
         Assert.True(Dialogs.Seen.Any(Function(x) x.Contains("Item actualizado")), String.Join(vbLf, Dialogs.Seen))
         Assert.Equal({"P001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+        Assert.Equal("5", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
-    ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone and the document's total is 0.
+    ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone, the document's total and the product's
+    ' stock are 0.
     <Fact>
     Public Sub Purchase_line_deleted()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         InvoiceLines(l, Sub(f)
                             Jobs.Click(f.m1Del)
                             f.Grid1.Row = 1
@@ -198,13 +202,16 @@ Public Class PurchasingTests2
                         End Sub, Sub() Dialogs.Press("Yes"))
         Assert.True(Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT").Count = 0, String.Join(vbLf, Dialogs.Seen))
         Assert.Equal("0", Jobs.Records(Lasernet1.fPCFENT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
-    ' Compras -> Elimina, the document -> PCF225 -> OK -> Yes: the document, its line and its payables item are gone.
+    ' Compras -> Elimina, the document -> PCF225 -> OK -> Yes: the document, its line and its payables item are gone, its
+    ' stock taken out again.
     <Fact>
     Public Sub Purchase_document_deleted()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9)
         Jobs.Click(l.NúmeroToolStripMenuItem1)
         Jobs.Answer(Of PCF225_Delete)(Sub(f) Jobs.Click(f.btnOK))
@@ -215,6 +222,7 @@ Public Class PurchasingTests2
         Assert.True(Jobs.Records(Lasernet1.fPCFENT, "F_NUMBER").Count = 0, String.Join(vbLf, Dialogs.Seen))
         Assert.Empty(Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER"))
         Assert.Empty(Jobs.Records(Lasernet1.fPCFPAY, "P_DOCUM"))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
     ' Compras -> a new invoice of F001 -> its lines (PCF220) -> Grid3's Transfere todos -> Yes to each: both pending
