@@ -114,10 +114,11 @@ Partial Public Class PCFS80_Lista_Transacções
                         Dim mCheck = LasernetX.XUSE(Lasernet1.fPCFCBA, "RW")
                         sx_SetOrder(sx_TagArea("PCFCBA6")) ' C_EXTRATO
                         sx_Seek(rExtrato)
-                        ' This loop tests only end of file, so it stops only when the repeated
-                        ' seek leaves PCFCBA at end of file. Each pass clears C_EXTRATO, which
-                        ' drops the record out of the PCFCBA6 seek.
-                        Do While sx_Eof() = 0 ' Actualiza
+                        ' Each pass clears C_EXTRATO, which drops the record out of the PCFCBA6
+                        ' seek; the loop ends at the extract's last movement (a soft seek left on
+                        ' by another screen lands on the next extract). C_EXTRATO is wider than
+                        ' the list's EXTRATO, so both are trimmed.
+                        Do While Trim(sx_GetString("C_EXTRATO")) = Trim(rExtrato) And sx_Eof() = 0 ' Actualiza
                             ' PCFCBA is opened "RW" rather than exclusive, so each record is
                             ' locked before it is written. The temp file is opened exclusive and
                             ' takes no locks.

@@ -101,15 +101,20 @@ Public Class BankTests
     End Sub
 
     ' Reconciliação > Anula Reconciliação, a double click on a movement of reconciliation R001, Yes: every movement of R001
-    ' open again in PCFCBA (another reconciliation kept).
+    ' open again in PCFCBA, the next reconciliation R002 kept, with soft seek left on as many screens leave it.
     <Fact>
     Public Sub Bank_reconciliation_undone()
         Dim l = OpenBank({"CH001", "C", 100, 2, "R001"}, {"CH002", "D", 250, 1, "R001"}, {"CH003", "C", 70, 0, "R002"})
-        Dialogs.Press("OK")
-        l.miDeleteRecon.PerformClick()
-        Dialogs.Press("Yes")
-        l.Grid1.Row = 2
-        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Apollo.ApolloAPI.sx_SetSoftSeek(True)
+        Try
+            Dialogs.Press("OK")
+            l.miDeleteRecon.PerformClick()
+            Dialogs.Press("Yes")
+            l.Grid1.Row = 2
+            Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Finally
+            Apollo.ApolloAPI.sx_SetSoftSeek(False)
+        End Try
         Assert.Equal({"CH001/0/", "CH002/0/", "CH003/1/R002"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_STATUS", "C_EXTRATO"))
     End Sub
 
