@@ -112,7 +112,6 @@ Partial Public Class PCF580_Lista
             mFormat = "2"
             xPrintRec(mNumber, mFormat, 1, "Rec")
         End If
-        xPrintRec(mNumber, mFormat, 1, "Rec")
         NicePanel1.Visible = False
 
     End Sub

@@ -454,7 +454,8 @@ Public Class ReceivablesTests
         Assert.Contains("100", text)
     End Sub
 
-    ' Recibo (PCF580 toolbar), double-click on the receipt, Imprime on the print panel: the receipt (its cheque) in F0000REC.
+    ' Recibo (PCF580 toolbar), double-click on the receipt, Imprime on the print panel: the receipt (its cheque) in F0000REC,
+    ' printed once.
     <Fact>
     Public Sub Receipt_printed_from_the_receipts_list()
         Paid()
@@ -467,6 +468,7 @@ Public Class ReceivablesTests
         f580.btnPrint.PerformClick()
         Assert.Equal({"REC00001|123456"}, Rows(Lasernet1.mTempFolder & "F0000REC", "R_RECNUM").Zip(Rows(Lasernet1.mTempFolder & "F0000REC", "R_DOCUM"), Function(a, b) a & "|" & b))
         Assert.Contains("REC00001", IO.File.ReadAllText(Lasernet1.mTempFolder & "report.txt"))
+        Assert.Single(Dialogs.Seen.Where(Function(x) x.StartsWith("Lasernet 2000 - Visualização de Mapa")))
         Assert.False(f580.NicePanel1.Visible)
     End Sub
 
