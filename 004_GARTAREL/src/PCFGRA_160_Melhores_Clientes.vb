@@ -225,10 +225,12 @@ Public Class PCFGRA_160_Melhores_Clientes
             Call sx_SetOrder(sx_TagArea("TmpCdx3"))
         End If
         ' The tags on VALOR and LUCRO are ascending. Starting at the bottom and stepping back
-        ' gives the ten highest rows, so index 0 holds the best client.
+        ' gives the ten highest rows, so index 0 holds the best client; with fewer than ten
+        ' clients the slots past the top stay empty.
         Call sx_GoBottom()
 
         For w_ind = 0 To 9
+            If sx_Bof() Then xCliente(w_ind) = "" : tCliente(w_ind) = "" : xValor(w_ind) = 0 : xLucro(w_ind) = 0 : Continue For
             xCliente(w_ind) = sx_GetString("CLIENTE")
             tCliente(w_ind) = sx_GetString("NOME")
             xValor(w_ind) = sx_GetDouble("VALOR")

@@ -229,7 +229,8 @@ Public Class ReportsTests
     End Sub
 
     ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula: the sales lines of this year (A_TYPE "2", credit notes
-    ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first.
+    ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first,
+    ' the other eight slots empty.
     <Fact>
     Public Sub Best_clients_chart()
         Dim l = Jobs.OpenList(Of PCF180_Lista)("")
@@ -248,7 +249,7 @@ Public Class ReportsTests
                                                      End Sub)
         Jobs.Tool(l.MainMenu01, "miGraMelhores")
         Assert.True(pts.Count = 10, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"C002=270", "C001=80"}, pts.Take(2).ToArray())
+        Assert.Equal({"C002=270", "C001=80"}.Concat(Enumerable.Repeat("=0", 8)).ToArray(), pts.ToArray())
     End Sub
 
     ' Imprime -> Controlo de Cortes -> PCFMAP_193 (from 1 Jan, lines without a cut number): the cable lines of delivery
