@@ -299,9 +299,9 @@ Partial Public Class PCFPRO_Ficha_Produto
         sWeight2.Text = sx_GetDouble("P_WEIGHT2")
         sIVA.Text = sx_GetDouble("P_IVA")
         If sx_GetString("P_IVA_TP") = "-" Then
-            sIvaTp.Checked = False
-        Else
             sIvaTp.Checked = True
+        Else
+            sIvaTp.Checked = False
         End If
         sUltCompraDt.Text = xx_GetDateString("P_LAST_BUY")
         sUltCompraPrc.Text = sx_GetDouble("P_LAST_PRC")

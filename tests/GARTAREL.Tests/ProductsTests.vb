@@ -96,6 +96,7 @@ Public Class ProductsTests
                      Run(l, "xiView", Sub(f)
                                           Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
                                           Assert.Equal("Parafuso", Trim(c.sName.Text))
+                                          Assert.False(c.sIvaTp.Checked) ' "IVA incluído": the new product's price is without VAT ("+")
                                           c.sName.Text = "Parafuso M8"
                                           Dialogs.Press("Yes") : Dialogs.Press("OK")
                                           c.btnSave.PerformClick()
@@ -104,6 +105,7 @@ Public Class ProductsTests
                  End Sub)
         Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
         Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
+        Assert.Equal("+", Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_IVA_TP"))
     End Sub
 
     ' The card's picture: "Escolher" takes a jpg through the file dialog, "Guardar" copies it to PIMAGES\PRO_<code>.jpg
