@@ -32,6 +32,7 @@ Partial Public Class NORVALIA
                 mFilter = ""
             Else
                 ApolloAPI.sx_Close()
+                mPointerP1 = 0 ' the list starts at the first customer found, not at the page shown before
                 Show_Data()
             End If
         End If

@@ -644,6 +644,26 @@ Public Class CustomersTests
         Assert.Equal(If(chosen = "ACT00001", "ACT00002", "ACT00001"), Jobs.Records(Lasernet1.fPCFMKT, "K_NUMBER").Single()("K_NUMBER"))
     End Sub
 
+    ' Pesquisa > Parte do Nome, "Gama" and then "Alfa": each time the list starts at the customer found.
+    <Fact>
+    Public Sub Part_of_the_name_search_shows_the_customer_found()
+        For Each c In {({"C001", "Alfa Lda"}), ({"C002", "Beta Lda"}), ({"C003", "Gama Lda"})}
+            Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", c(0), "C_NAME", c(1), "C_STATUS", "A")
+        Next
+        Dim shown As New List(Of String)
+        Customers(Sub(l)
+                      For Each part In {"Gama", "Alfa"}
+                          Answer(Of NORVALIA_Descobre)(Sub(d)
+                                                           d.sScan.Text = part
+                                                           d.btnOK.PerformClick()
+                                                       End Sub)
+                          l.mxDescobre.PerformClick()
+                          shown.Add(Trim(CStr(l.Grid2.GetData(1, 2))))
+                      Next
+                  End Sub)
+        Assert.Equal({"Gama Lda", "Alfa Lda"}, shown.ToArray())
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
