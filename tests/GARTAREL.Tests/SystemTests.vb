@@ -191,6 +191,33 @@ Public Class SystemTests
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
     End Sub
 
+    ' Barcodes > Adiciona (BAR_Nova) with a 7-character code and no barcode: both warnings; then the barcode typed and
+    ' Confirma: the code's warning again, the entry saved and the dialog closed by its own Confirma.
+    <Fact>
+    Public Sub Barcode_added_after_its_warnings()
+        Dim open = True
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
+                           Dialogs.Answer(Sub(b)
+                                              Dim n = DirectCast(b, BAR_Nova)
+                                              n.sProd.Text = "REF0001" : n.sNome.Text = "Produto REF0001"
+                                              Dialogs.Press("OK") : Dialogs.Press("OK")
+                                              n.btnConfirma.PerformClick()
+                                              n.sBarras.Text = "5601234500011"
+                                              Dialogs.Press("OK")
+                                              n.btnConfirma.PerformClick()
+                                          End Sub)
+                           f.AdicionaToolStripMenuItem.PerformClick()
+                           open = Application.OpenForms.OfType(Of BAR_Nova)().Any(Function(x) x.Visible)
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
+        Assert.False(open)
+        Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Cod de Prod tem de ter 8 caracteres"))
+        Assert.DoesNotContain(Dialogs.Seen, Function(x) x.StartsWith("closed again"))
+    End Sub
+
     ' The operator's own profile: new name, e-mail and password saved in PCFOPE (the password through xPass).
     <Fact>
     Public Sub Operator_profile_saved()
