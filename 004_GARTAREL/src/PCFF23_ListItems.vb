@@ -718,11 +718,11 @@ Public Class PCFF23_ListItems
             Dim mLinha, mPrazoEnt
             mLinha = Space(3)
             XUSE(fPCFEIT, "SHARE")                         'fPCFEIT
-            sx_SetOrder(sx_TagArea("PCFEIT1"))             'fPCFEIT
+            sx_SetOrder(sx_TagArea("PCFEIT5"))             'fPCFEIT
             sx_Seek(mNumber)
             Do While sx_GetString("I_NUMBER") = mNumber And Not sx_Eof()
                 ' Blank lines and the line "999" are skipped, so the line number kept is the last
-                ' other one in PCFEIT1 order for this order.
+                ' other one in PCFEIT5 (number + line) order for this order, its highest.
                 If Trim(sx_GetString("I_LINHA")) <> "" And sx_GetString("I_LINHA") <> "999" Then
                     mLinha = sx_GetString("I_LINHA")
                 End If

@@ -313,6 +313,31 @@ Public Class PurchasingTests2
         Assert.Equal("20", Jobs.Records(Lasernet1.fPCFENC, "#E_TOTAL").Single()("#E_TOTAL"))
     End Sub
 
+    ' Encomendas Forn -> Detalhes -> the products of family P (Fam) -> P001 and then P002 dragged to the order's lines, Yes
+    ' to each: two new lines numbered on from the order's last one, 004 and 006.
+    <Fact>
+    Public Sub Products_dragged_to_a_supplier_order()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        For Each p In {"P001", "P002"}
+            Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", p, "P_NAME", "PRODUTO " & p, "P_VEN1E", 10.0, "P_IVA", 23.0)
+        Next
+        OrderLines(l, Sub(f)
+                          f.sProduct.Text = "P"
+                          Jobs.Click(f.btnFam)
+                          For Each r In {0, 1}
+                              f.Grid2.ActiveRow = f.Grid2.Rows(r)
+                              Jobs.Raise(f.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                              Jobs.Raise(f.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                          Next
+                      End Sub, Sub()
+                                   Dialogs.Press("Yes") : Dialogs.Press("Yes")
+                               End Sub)
+        Dim lines = Jobs.Records(Lasernet1.fPCFEIT, "I_LINHA", "I_PRODUCT").Skip(2).Select(Function(x) x("I_LINHA") & "/" & x("I_PRODUCT")).ToArray()
+        Assert.True(lines.Length = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"004/P001", "006/P002"}, lines)
+    End Sub
+
     ' Encomendas Forn -> Detalhes of a new order 00000002 -> Copia > Encomenda -> PCFF28 (00000001) -> Yes: the two
     ' lines of 00000001 copied to 00000002, open, numbered 001-002.
     <Fact>
