@@ -389,6 +389,18 @@ Public Class PurchasingTests2
         Jobs.AddRecord(Lasernet1.fPCFCBA, "C_BANK", "B1", "C_TYPE", "C", "C_CHEQUE", "PG 1", "C_PAYEE", "F001", "C_AMOUNT", 20.0, "C_ENTRY_DT", d)
     End Sub
 
+    ' Pagamentos: the payment's row shows each field under its own header (the supplier's code under Fornecedor, the
+    ' name under Nome).
+    <Fact>
+    Public Sub Payments_list_shows_each_field_under_its_header()
+        Dim l = Jobs.OpenList(Of PCF780_Lista)("Pagamentos")
+        Payment()
+        Jobs.Click(l.miSeqDoc)
+        Dim g = l.Grid1
+        Dim cells = Enumerable.Range(1, g.Cols.Count - 1).Where(Function(c) g.Cols(c).Visible).Select(Function(c) g.Cols(c).Caption & "=" & Trim(CStr(g.GetData(1, c)))).ToArray()
+        Assert.Equal({"Conta=F", "Método=P", "Fornecedor=F001", "Data=" & Today.ToShortDateString(), "Documento=PG 1", "Nome=FORNECEDOR UM", "Valor=20", "Referência="}, cells)
+    End Sub
+
     ' Pagamentos -> key M, the payment -> PCF782 -> value 30 -> Salva: the payment is 30, the invoice paid 30, the bank
     ' movement 30.
     <Fact>
