@@ -172,11 +172,12 @@ Public Class PurchasingTests2
         Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
     End Sub
 
-    ' Compras -> Detalhes -> the line chosen -> its quantity 5 -> Salva: the PCFMOV line holds 5.
+    ' Compras -> Detalhes -> the line chosen -> its quantity 5 -> Salva: the PCFMOV line holds 5, the product's stock 5.
     <Fact>
     Public Sub Purchase_line_modified()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         InvoiceLines(l, Sub(f)
                             f.Grid1.Row = 1
                             f.sQuant.Text = "5"
@@ -184,13 +185,16 @@ Public Class PurchasingTests2
                         End Sub, Sub() Dialogs.Press("OK"))
         Assert.True(Dialogs.Seen.Any(Function(x) x.Contains("Item actualizado")), String.Join(vbLf, Dialogs.Seen))
         Assert.Equal({"P001", "5"}, Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT", "#A_QUANT").Single().Values.ToArray())
+        Assert.Equal("5", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
-    ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone and the document's total is 0.
+    ' Compras -> Detalhes -> Elimina, the line -> Yes: the PCFMOV line is gone, the document's total and the product's
+    ' stock are 0.
     <Fact>
     Public Sub Purchase_line_deleted()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         InvoiceLines(l, Sub(f)
                             Jobs.Click(f.m1Del)
                             f.Grid1.Row = 1
@@ -198,13 +202,16 @@ Public Class PurchasingTests2
                         End Sub, Sub() Dialogs.Press("Yes"))
         Assert.True(Jobs.Records(Lasernet1.fPCFMOV, "A_PRODUCT").Count = 0, String.Join(vbLf, Dialogs.Seen))
         Assert.Equal("0", Jobs.Records(Lasernet1.fPCFENT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
-    ' Compras -> Elimina, the document -> PCF225 -> OK -> Yes: the document, its line and its payables item are gone.
+    ' Compras -> Elimina, the document -> PCF225 -> OK -> Yes: the document, its line and its payables item are gone, its
+    ' stock taken out again.
     <Fact>
     Public Sub Purchase_document_deleted()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
         Invoice()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_STK_QUA", 3.0) ' what the invoice's purchase brought in
         Jobs.AddRecord(Lasernet1.fPCFPAY, "P_TYPE", "F", "P_METHOD", "C", "P_ACCOUNT", "F001", "P_DOCUM", "FT 1", "P_TOTAL", 36.9)
         Jobs.Click(l.NúmeroToolStripMenuItem1)
         Jobs.Answer(Of PCF225_Delete)(Sub(f) Jobs.Click(f.btnOK))
@@ -215,6 +222,7 @@ Public Class PurchasingTests2
         Assert.True(Jobs.Records(Lasernet1.fPCFENT, "F_NUMBER").Count = 0, String.Join(vbLf, Dialogs.Seen))
         Assert.Empty(Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER"))
         Assert.Empty(Jobs.Records(Lasernet1.fPCFPAY, "P_DOCUM"))
+        Assert.Equal("0", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
     End Sub
 
     ' Compras -> a new invoice of F001 -> its lines (PCF220) -> Grid3's Transfere todos -> Yes to each: both pending
@@ -305,6 +313,31 @@ Public Class PurchasingTests2
         Assert.Equal("20", Jobs.Records(Lasernet1.fPCFENC, "#E_TOTAL").Single()("#E_TOTAL"))
     End Sub
 
+    ' Encomendas Forn -> Detalhes -> the products of family P (Fam) -> P001 and then P002 dragged to the order's lines, Yes
+    ' to each: two new lines numbered on from the order's last one, 004 and 006.
+    <Fact>
+    Public Sub Products_dragged_to_a_supplier_order()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        For Each p In {"P001", "P002"}
+            Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", p, "P_NAME", "PRODUTO " & p, "P_VEN1E", 10.0, "P_IVA", 23.0)
+        Next
+        OrderLines(l, Sub(f)
+                          f.sProduct.Text = "P"
+                          Jobs.Click(f.btnFam)
+                          For Each r In {0, 1}
+                              f.Grid2.ActiveRow = f.Grid2.Rows(r)
+                              Jobs.Raise(f.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                              Jobs.Raise(f.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                          Next
+                      End Sub, Sub()
+                                   Dialogs.Press("Yes") : Dialogs.Press("Yes")
+                               End Sub)
+        Dim lines = Jobs.Records(Lasernet1.fPCFEIT, "I_LINHA", "I_PRODUCT").Skip(2).Select(Function(x) x("I_LINHA") & "/" & x("I_PRODUCT")).ToArray()
+        Assert.True(lines.Length = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"004/P001", "006/P002"}, lines)
+    End Sub
+
     ' Encomendas Forn -> Detalhes of a new order 00000002 -> Copia > Encomenda -> PCFF28 (00000001) -> Yes: the two
     ' lines of 00000001 copied to 00000002, open, numbered 001-002.
     <Fact>
@@ -354,6 +387,18 @@ Public Class PurchasingTests2
         Jobs.AddRecord(Lasernet1.fPCFPAG, "R_TYPE", "F", "R_ACCOUNT", "F001", "R_NAME", "FORNECEDOR UM", "R_DOCUM", "PG 1", "R_BANK", "B1",
                        "R_METHOD", "P", "R_VALUE", 20.0, "R_ENTRY_DT", d)
         Jobs.AddRecord(Lasernet1.fPCFCBA, "C_BANK", "B1", "C_TYPE", "C", "C_CHEQUE", "PG 1", "C_PAYEE", "F001", "C_AMOUNT", 20.0, "C_ENTRY_DT", d)
+    End Sub
+
+    ' Pagamentos: the payment's row shows each field under its own header (the supplier's code under Fornecedor, the
+    ' name under Nome).
+    <Fact>
+    Public Sub Payments_list_shows_each_field_under_its_header()
+        Dim l = Jobs.OpenList(Of PCF780_Lista)("Pagamentos")
+        Payment()
+        Jobs.Click(l.miSeqDoc)
+        Dim g = l.Grid1
+        Dim cells = Enumerable.Range(1, g.Cols.Count - 1).Where(Function(c) g.Cols(c).Visible).Select(Function(c) g.Cols(c).Caption & "=" & Trim(CStr(g.GetData(1, c)))).ToArray()
+        Assert.Equal({"Conta=F", "Método=P", "Fornecedor=F001", "Data=" & Today.ToShortDateString(), "Documento=PG 1", "Nome=FORNECEDOR UM", "Valor=20", "Referência="}, cells)
     End Sub
 
     ' Pagamentos -> key M, the payment -> PCF782 -> value 30 -> Salva: the payment is 30, the invoice paid 30, the bank
