@@ -196,8 +196,9 @@ Partial Public Class PCF122
                 sDesct4.Text = mDesct4
                 sCusto.Text = mPmc
                 sTaxaIva.EditText = mTaxaIva
-                ' sQuant must already hold a number, or CDbl throws. mLiq uses mUnit, without the
-                ' eco-fee.
+                ' A product entered by its code starts at a quantity of 1, as one chosen from the list.
+                ' mLiq uses mUnit, without the eco-fee.
+                sQuant.Text = 1
                 mLiq = CDbl(sQuant.Text) * mUnit
 
                 ' Only cable products show the reel choice and the km option. These controls are

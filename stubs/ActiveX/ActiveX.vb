@@ -1,7 +1,8 @@
 ' Stand-in for the ActiveX controls the forms host (PowerEdit, PowerCombo, PowerList, GdPicture Pro 4 imaging and
 ' viewer, SregoCETPx handheld link). There is no COM here: each is a plain Windows Forms control with the members
-' the project calls. OcxState (the designer's saved ActiveX state) is only stored. GdPicture's TWAIN scanner and
-' the SregoCETPx handheld are devices that are not present: opening them fails and a scan acquires no image.
+' the project calls. OcxState (the designer's saved ActiveX state) is only stored, but for a numeric PowerEdit's
+' decimals. GdPicture's TWAIN scanner and the SregoCETPx handheld are devices that are not present: opening them
+' fails and a scan acquires no image.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -25,11 +26,44 @@ Namespace AxPOWEREDITLib
     Public Delegate Sub _DPowerEditEvents_KeyDownEventHandler(sender As Object, e As _DPowerEditEvents_KeyDownEvent)
     Public Delegate Sub _DPowerEditEvents_KeyPressEventHandler(sender As Object, e As _DPowerEditEvents_KeyPressEvent)
 
+    ' A numeric box's OcxState in its form's .resx, written as its number of decimals ("2"); the rest of the real
+    ' control's saved state is not kept.
+    <TypeConverter(GetType(PowerEditState.FromText))>
+    Public Class PowerEditState
+        Inherits AxHost.State
+        Public ReadOnly Decimals As Integer
+        Public Sub New(decimals As Integer)
+            MyBase.New(Nothing, 1, False, Nothing)
+            Me.Decimals = decimals
+        End Sub
+        Public Class FromText
+            Inherits TypeConverter
+            Public Overrides Function CanConvertFrom(context As ITypeDescriptorContext, sourceType As Type) As Boolean
+                Return sourceType Is GetType(String)
+            End Function
+            Public Overrides Function ConvertFrom(context As ITypeDescriptorContext, culture As Globalization.CultureInfo, value As Object) As Object
+                Return New PowerEditState(CInt(value))
+            End Function
+        End Class
+    End Class
+
     ' The PowerEdit text box: a TextBox whose Change, KeyDownEvent and KeyPressEvent carry the ActiveX event shapes.
     Public Class AxPowerEdit
         Inherits TextBox
         Implements ISupportInitialize
+        ' A box whose OcxState is numeric shows its zero from the start, with no Change event while the form is built.
+        Private mState As Object, mLoading As Boolean
         Public Property OcxState As Object
+            Get
+                Return mState
+            End Get
+            Set(value As Object)
+                mState = value
+                mLoading = True
+                If TypeOf value Is PowerEditState Then NumberOfDecimalDigits = DirectCast(value, PowerEditState).Decimals
+                mLoading = False
+            End Set
+        End Property
         Public Property NumberDigitGroupingSymbol As String
         ' A box given a number of decimals is a numeric box: it shows zero until a value is typed or set.
         Private mDecimals As Integer
@@ -69,21 +103,20 @@ Namespace AxPOWEREDITLib
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
-            RaiseEvent Change(Me, EventArgs.Empty)
+            If Not mLoading Then RaiseEvent Change(Me, EventArgs.Empty)
         End Sub
-        ' With handlers attached, Tab and Enter reach them; Tab then moves on unless the handler moved the focus.
+        ' With handlers attached, Enter reaches them; Tab is a focus key that only moves on.
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
             Dim k = keyData And Keys.KeyCode
-            If k = Keys.Tab AndAlso KeyDownEventEvent IsNot Nothing Then Return True
             If k = Keys.Return AndAlso (KeyDownEventEvent IsNot Nothing OrElse KeyPressEventEvent IsNot Nothing) Then Return True
             Return MyBase.IsInputKey(keyData)
         End Function
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Tab Then Return
             Dim a As New _DPowerEditEvents_KeyDownEvent(CShort(e.KeyCode))
             RaiseEvent KeyDownEvent(Me, a)
-            If a.keyCode = 0 OrElse e.KeyCode = Keys.Tab OrElse e.KeyCode = Keys.Return Then e.Handled = True : e.SuppressKeyPress = (e.KeyCode = Keys.Tab OrElse a.keyCode = 0)
-            If e.KeyCode = Keys.Tab AndAlso a.keyCode <> 0 AndAlso Focused Then FindForm()?.SelectNextControl(Me, Not e.Shift, True, True, True)
+            If a.keyCode = 0 OrElse e.KeyCode = Keys.Return Then e.Handled = True : e.SuppressKeyPress = (a.keyCode = 0)
         End Sub
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)

@@ -9,6 +9,7 @@ Public Class SalesDocumentTests
     Implements IDisposable
 
     Private ReadOnly Login As PCFSYS_Login
+    Private Const Prod As String = "PROD000000000001" ' R_PRODLEN characters, as a code typed in a line must be
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
@@ -21,7 +22,7 @@ Public Class SalesDocumentTests
         Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), Seen())
         AddHandler Application.ThreadException, Sub(o, ev) Dialogs.Seen.Add("EXC " & ev.Exception.ToString())
         Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "CLIENTE TESTE", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A")
-        Put(Lasernet1.fPCFPRO, "P_PRODUCT", "PROD1", "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10")
+        Put(Lasernet1.fPCFPRO, "P_PRODUCT", Prod, "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10")
     End Sub
 
     Private Shared Function Seen() As String
@@ -87,22 +88,22 @@ Public Class SalesDocumentTests
         Assert.True(Jobs.Until(Function() f.Enabled))
     End Sub
 
-    ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header (pcf110, OK) > lines (PCF120, key A)
-    ' > line (PCF122, Salva) > Retorna: the header and its line are in the tables, the totals by xCalcDocCli.
+    ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header as it opens (pcf110, OK) > lines
+    ' (PCF120, key A) > line (PCF122: the product's code and Enter fill it at quantity 1, changed to 2; Salva) > Retorna:
+    ' the header and its line are in the tables, the totals by xCalcDocCli.
     <Theory>
     <InlineData("Fatura", "F")>
     <InlineData("Guia de Remessa", "G")>
     <InlineData("Nota de Crédito", "C")>
     Public Sub New_document_with_a_line(item As String, type As String)
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim quant = ""
         Route(GetType(PCF111), CType(Sub(f)
                                          DirectCast(f, PCF111).sCliCode.Text = "00000001"
                                          DirectCast(f, PCF111).btnOK.PerformClick()
                                      End Sub, Action(Of Form)),
               GetType(pcf110), CType(Sub(f)
-                                         Dim d = DirectCast(f, pcf110)
-                                         If d.sProforma.Text = "" Then d.sProforma.Text = "0" ' the numeric edit box's stand-in starts empty
-                                         d.btnSave.PerformClick()
+                                         DirectCast(f, pcf110).btnSave.PerformClick()
                                      End Sub, Action(Of Form)),
               GetType(PCF120), CType(Sub(f)
                                          Key(DirectCast(f, PCF120).Grid1, "A"c)
@@ -111,9 +112,10 @@ Public Class SalesDocumentTests
                                      End Sub, Action(Of Form)),
               GetType(PCF122), CType(Sub(f)
                                          Dim a = DirectCast(f, PCF122)
-                                         a.sProduct.Text = "PROD1" : a.sDesc1.Text = "PRODUTO UM" : a.sQuant.Text = "2" : a.sUnit.Text = "10"
-                                         a.sDesct1.Text = "0" : a.sDesct2.Text = "0" : a.sDesct3.Text = "0" : a.sDesct4.Text = "0" : a.sCusto.Text = "4"
-                                         a.sTaxaIva.EditText = "23"
+                                         a.sProduct.Text = Prod
+                                         Jobs.Raise(a.sProduct, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                                         quant = a.sQuant.Text
+                                         a.sQuant.Text = "2"
                                          a.btnSave.PerformClick()
                                      End Sub, Action(Of Form)))
         Key(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), "A"c)
@@ -121,15 +123,16 @@ Public Class SalesDocumentTests
         Dim h = Rows(Lasernet1.fPCFFCT, "F_TYPE", "F_CLIENT", "F_NUMBER", "F_STATUS", "#F_TOTLIQ", "#F_IVA")
         Dim l = Rows(Lasernet1.fPCFMOV, "A_TYPE", "A_NUMBER", "A_PRODUCT", "#A_QUANT", "#A_UNIT")
         Assert.True(h.Count = 1 AndAlso l.Count = 1, Seen())
+        Assert.Equal("1", quant)
         Assert.Equal({type, "00000001", "A", "24,6", "4,6"}, {h(0)("F_TYPE"), h(0)("F_CLIENT"), h(0)("F_STATUS"), h(0)("#F_TOTLIQ"), h(0)("#F_IVA")})
-        Assert.Equal({"2", h(0)("F_NUMBER"), "PROD1", "2", "10"}, l(0).Values.ToArray())
+        Assert.Equal({"2", h(0)("F_NUMBER"), Prod, "2", "10"}, l(0).Values.ToArray())
     End Sub
 
     ' List > Detalhes on an open invoice > Enter > lines (PCF120): its Grid3 shows the client's open order line;
     ' Transfere Todos makes it a line of the invoice and counts it delivered on the order.
     <Fact>
     Public Sub Open_order_lines_transferred_to_the_invoice()
-        Put(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", "00000001", "I_NUMBER", "ENC00001", "I_LINHA", "001", "I_PRODUCT", "PROD1",
+        Put(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", "00000001", "I_NUMBER", "ENC00001", "I_LINHA", "001", "I_PRODUCT", Prod,
             "I_DESC_1", "PRODUTO UM", "#I_QUANT", "5", "#I_UNIT", "10", "#I_IVA", "23", "I_MOEDA", "EUR", "#I_CAMBIO", "1")
         Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
             "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
@@ -148,7 +151,7 @@ Public Class SalesDocumentTests
         Key(g, ChrW(13))
         Assert.True(shown = 1, Seen())
         Dim l = Rows(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT", "#A_UNIT", "A_ENCNUM", "A_ENCLIN")
-        Assert.Equal({"ZZ000001", "PROD1", "5", "10", "ENC00001", "001"}, l.Single().Values.ToArray())
+        Assert.Equal({"ZZ000001", Prod, "5", "10", "ENC00001", "001"}, l.Single().Values.ToArray())
         Dim o = Rows(Lasernet1.fPCFICL, "#I_ENTREGUE", "I_STATUS", "I_DOC").Single()
         Assert.Equal({"5", "C", "ZZ000001"}, o.Values.ToArray())
         Assert.Equal("61,5", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
@@ -166,7 +169,7 @@ Public Class SalesDocumentTests
         Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
             "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
         For Each n In {"002", "003"}
-            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", n, "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DOC_TP", "F",
+            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", n, "A_CLIENT", "00000001", "A_PRODUCT", Prod, "A_DOC_TP", "F",
                 "A_STOCK_TP", "N", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
         Next
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
@@ -198,7 +201,7 @@ Public Class SalesDocumentTests
         For Each n In {"FAT00001", "FAT00002"}
             Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", n, "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
                 "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "12,3")
-            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", n, "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23")
+            Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", n, "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", Prod, "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23")
         Next
         Dim report = ""
         Route(GetType(PCF129_Imprime_Serie_Faturas), CType(Sub(f)
