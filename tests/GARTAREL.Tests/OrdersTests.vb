@@ -24,10 +24,11 @@ Public Class OrdersTests
         Assert.Equal(2, CInt(Lasernet1.mSeq))
     End Sub
 
-    ' A, the customer, OK on the header, then A on the lines: the product's code and Enter fill the line, 3 units
-    ' saved; the order's E_TOTAL is the line's 30 plus 23% VAT.
+    ' A, the customer, OK on the header, then A on the lines: the line opens with its product field free, the product's
+    ' code and Enter fill the line, 3 units saved; the order's E_TOTAL is the line's 30 plus 23% VAT.
     <Fact>
     Public Sub New_order_with_a_line()
+        Dim free = False
         Dialogs.Answer(Sub(f)
                            DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
                            DirectCast(f, PCFL11).btnOK.PerformClick()
@@ -37,8 +38,10 @@ Public Class OrdersTests
                            Dim l23 = DirectCast(f, PCFL23)
                            Dialogs.Answer(Sub(g)
                                               Dim l24 = DirectCast(g, PCFL24)
-                                              l24.sQuant.Text = "3" : l24.sProduct.Text = SalesStart.Prod
+                                              free = l24.sProduct.Enabled AndAlso Not l24.sProduct.Locked
+                                              l24.sProduct.Text = SalesStart.Prod
                                               SalesStart.Key(l24.sProduct, Keys.Return)
+                                              l24.sQuant.Text = "3"
                                               l24.btnSave.PerformClick()
                                           End Sub)
                            SalesStart.Key(l23.Grid1, Keys.A, "A"c)
@@ -49,6 +52,7 @@ Public Class OrdersTests
         Dim hdr = SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER", "E_CLIENT", "E_TOTAL").Single()
         Dim line = SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER", "I_PRODUCT", "I_QUANT", "I_UNIT").Single()
         Assert.True(hdr("E_CLIENT") = SalesStart.Cli, String.Join("; ", Dialogs.Seen))
+        Assert.True(free, String.Join("; ", Dialogs.Seen))
         Assert.Equal({hdr("E_NUMBER"), SalesStart.Prod}, {line("I_NUMBER"), line("I_PRODUCT")})
         Assert.Equal({3.0, 10.0}, {SalesStart.Num(line("I_QUANT")), SalesStart.Num(line("I_UNIT"))})
         Assert.Equal(36.9, SalesStart.Num(hdr("E_TOTAL")))

@@ -149,7 +149,7 @@ Public Class PurchasingTests
                                                   Jobs.Click(f.btnOK)
                                               End Sub)
         Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
-                                              f.sNumber.Text = "FT 1" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              f.sNumber.Text = "FT 1" : f.sPrazo.Text = "30"
                                               Jobs.Click(f.btnOK)
                                           End Sub)
         Dialogs.Press("Yes")
@@ -195,9 +195,10 @@ Public Class PurchasingTests
                                              Jobs.Click(f.btnReturn)
                                          End Sub)
         Jobs.Answer(Of PCFF24_AddItem)(Sub(f)
-                                           f.sProduct.Text = "P001" : f.sQuant.Text = "4"
+                                           f.sProduct.Text = "P001"
                                            Jobs.Click(f.btnFam)
                                            Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                           f.sQuant.Text = "4"
                                            Jobs.Click(f.btnSave)
                                        End Sub)
         l.miAdd.PerformClick()
@@ -222,7 +223,7 @@ Public Class PurchasingTests
                                                   Jobs.Click(f.btnOK)
                                               End Sub)
         Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
-                                              f.sNumber.Text = "FT 2" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              f.sNumber.Text = "FT 2" : f.sPrazo.Text = "30"
                                               Jobs.Click(f.btnOK)
                                           End Sub)
         Dialogs.Press("Yes")

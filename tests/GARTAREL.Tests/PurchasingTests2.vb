@@ -233,7 +233,7 @@ Public Class PurchasingTests2
                                                   Jobs.Click(f.btnOK)
                                               End Sub)
         Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
-                                              f.sNumber.Text = "FT 3" : f.sPrazo.Text = "30" : f.sTransp.Text = "0"
+                                              f.sNumber.Text = "FT 3" : f.sPrazo.Text = "30"
                                               Jobs.Click(f.btnOK)
                                           End Sub)
         Dialogs.Press("Yes")

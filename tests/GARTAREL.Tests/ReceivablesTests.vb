@@ -83,10 +83,6 @@ Public Class ReceivablesTests
         Assert.Equal({"Cliente Um"}, Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
         Dialogs.Answer(Sub(d)
                            Dim p = DirectCast(d, PCF510_Cobrança)
-                           Try
-                               p.sDesct.Text = "0" ' the discount box is empty here, a numeric box shows 0 (its Change reads both boxes)
-                           Catch ex As InvalidCastException
-                           End Try
                            p.sValor.Text = "100" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
                            Dim g1 = p.Grid1, g2 = p.Grid2
                            g2.ActiveRow = g2.Rows(0)
