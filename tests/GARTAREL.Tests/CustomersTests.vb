@@ -221,7 +221,7 @@ Public Class CustomersTests
         Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
             Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
                 Answer(Of NORVALIA_CRM_Add_Campanha)(Sub(a)
-                    a.sCampName.Text = "Primavera" : a.sVend.EditText = "01" : a.sCompras.Text = "0"
+                    a.sCampName.Text = "Primavera" : a.sVend.EditText = "01"
                     Dialogs.Press("OK")
                     a.btnExtract.PerformClick()
                     Dialogs.Press("Yes") : Dialogs.Press("OK")

@@ -319,6 +319,29 @@ Public Class ReportsTests
         Assert.Equal(100.1, pts.Sum(Function(x) CDbl(x.Split("="c)(1))), 5)
     End Sub
 
+    ' Gráficos -> Totais de Vendas -> PCFGRA_162 -> Calcula -> Com Projecção -> PCFUTL_Project as it opens, 50 for
+    ' January -> Retorna: the first quarter's forecast shows 50 and the chart adds it to this year's January.
+    <Fact>
+    Public Sub Sales_totals_chart_with_a_forecast()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Dim quarter = "", title = ""
+        Dim pts = Points(Of PCFGRA_162_Totais_de_Vendas)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraVendas"),
+                                                         Sub(f)
+                                                             Jobs.Click(f.btnCalc)
+                                                             Jobs.Answer(Of PCFUTL_Project)(Sub(p)
+                                                                                                p.P1.Text = "50"
+                                                                                                quarter = p.T1.Text
+                                                                                                Jobs.Click(p.btnReturn)
+                                                                                            End Sub)
+                                                             Jobs.Click(f.sProject)
+                                                             title = f.Chart1.Titles(2).Text
+                                                         End Sub, Function(f) f.Chart1, "Vendas")
+        Array.Clear(Lasernet2.MMM3, 0, 12) ' the forecast stays in the module for the next opening
+        Assert.True(quarter.StartsWith("50,00"), String.Join(vbLf, Dialogs.Seen))
+        Assert.EndsWith("(com Previsão de Vendas)", title)
+        Assert.EndsWith(Today.Year & "=" & If(Today.Month = 1, "150,1", "50"), pts(24))
+    End Sub
+
     ' Toolbar Vendas -> PCFGRA_181 -> Calcula: the net sales (without VAT) of the same period in each of the last three years.
     <Fact>
     Public Sub Total_sales_chart()

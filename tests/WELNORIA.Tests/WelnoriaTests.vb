@@ -257,10 +257,7 @@ Public Class WelnoriaTests
     Public Sub Inventory_print_writes_the_report_table()
         Dim inv = Inventory()
         Add(fPCFINV, "I_PRODUCT", "P1", "I_NAME", "Parafuso", "I_QUANT", 4.0, "I_UNIT", 2.0)
-        Answer(Of PCFUTL_Inventario)(Sub(f)
-                                       f.sClassLen.Text = "2"
-                                       f.btnPrint.PerformClick()
-                                   End Sub)
+        Answer(Of PCFUTL_Inventario)(Sub(f) f.btnPrint.PerformClick())
         inv.ImprimeToolStripMenuItem.PerformClick()
         Assert.Equal(1, Count(mTempFolder & "T0000IV1"))
     End Sub
