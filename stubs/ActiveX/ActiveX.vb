@@ -65,14 +65,14 @@ Namespace AxPOWEREDITLib
             End Set
         End Property
         Public Property NumberDigitGroupingSymbol As String
-        ' A box given a number of decimals is a numeric box: it shows zero until a value is typed or set.
-        Private mDecimals As Integer
+        ' A box given a number of decimals is a numeric box: it holds zero while nothing else is typed or set.
+        Private mDecimals As Integer, mNumeric As Boolean
         Public Property NumberOfDecimalDigits As Integer
             Get
                 Return mDecimals
             End Get
             Set(value As Integer)
-                mDecimals = value
+                mDecimals = value : mNumeric = True
                 If Text = "" Then Text = Format(0, If(value > 0, "0." & New String("0"c, value), "0"))
             End Set
         End Property
@@ -102,6 +102,7 @@ Namespace AxPOWEREDITLib
             Focus()
         End Sub
         Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If mNumeric AndAlso Text = "" Then NumberOfDecimalDigits = mDecimals : SelectAll() : Return
             MyBase.OnTextChanged(e)
             If Not mLoading Then RaiseEvent Change(Me, EventArgs.Empty)
         End Sub
