@@ -106,7 +106,7 @@ Public Class DialogsTests
                       End Sub,
                       Sub(f)
                           Dim a = DirectCast(f, PCF122)
-                          a.sQuant.Text = "1" : a.sProduct.Text = Code ' the numeric edit box's stand-in starts empty
+                          a.sProduct.Text = Code
                           Raise(a.sProduct, "OnKeyDown", New KeyEventArgs(Keys.Return))
                           a.sQuant.Text = "1" : a.sUnit.Text = "10"
                           a.sDesct1.Text = "0" : a.sDesct2.Text = "0" : a.sDesct3.Text = "0" : a.sDesct4.Text = "0"
