@@ -100,20 +100,27 @@ static const char *fix(const char *p, char *out) {
 }
 
 /* Mono strips the drive letter off a program's path before it starts it ("C:\\X\\Y.exe" -> "/X/Y.exe"): such a
-   path, missing here, is taken on drive C: (access, stat, open and execve: what Mono looks for and starts the program with) */
+   path, missing here, is taken on drive C:, else on the first other drive of WINROOT that holds it (access, stat, open
+   and execve: what Mono looks for, reads to tell a managed program, and starts the program with) */
 static const char *cdrive(const char *p, char *out) {
     char c[PATH_MAX];
-    const char *q;
-    if (!p || *p != '/' || exists(p) || strlen(p) + 3 > PATH_MAX) return p;
-    snprintf(c, sizeof c, "C:%s", p);
-    q = fix(c, out);
-    return q != c && exists(q) ? q : p;
+    const char *q, *root = getenv("WINROOT");
+    int i;
+    if (!p || !root || *p != '/' || exists(p) || strlen(p) + strlen(root) + 3 > PATH_MAX) return p;
+    for (i = 0; i < 26; i++) {
+        snprintf(c, sizeof c, "%s/%c", root, 'a' + (i + 2) % 26);
+        if (!exists(c)) continue;
+        snprintf(c, sizeof c, "%c:%s", 'a' + (i + 2) % 26, p);
+        q = fix(c, out);
+        if (q != c && exists(q)) return q;
+    }
+    return p;
 }
 #define W1(ret, name, P, A) ret name P { char b[PATH_MAX]; REAL(name); p = fix(p, b); return real_##name A; }
 #define WC(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = cdrive(fix(p, b), c); return real_##name A; }
 #define W2(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = fix(p, b); p2 = fix(p2, c); return real_##name A; }
-#define WOPEN(name) int name(const char *p, int f, ...) { char b[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
-    va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(fix(p, b), f, m); }
+#define WOPEN(name) int name(const char *p, int f, ...) { char b[PATH_MAX], c[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
+    va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(cdrive(fix(p, b), c), f, m); }
 #define WOPENAT(name) int name(int d, const char *p, int f, ...) { char b[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
     va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(d, fix(p, b), f, m); }
 
@@ -148,7 +155,22 @@ W1(int, __fxstatat64, (int v, int d, const char *p, struct stat64 *s, int f), (v
 W1(int, statx, (int d, const char *p, int f, unsigned m, struct statx *s), (d, p, f, m, s))
 W1(int, statfs, (const char *p, struct statfs *s), (p, s))
 W1(int, statvfs, (const char *p, struct statvfs *s), (p, s))
-WC(int, access, (const char *p, int m), (p, m))
+/* Process.Start of a document ("C:\\X\\Y.xlsx"): Windows opens it with its program. Mono (6.8) means to hand it to the
+   desktop's opener but gives up first on a file that may not be executed: to Mono such a file may be, and execve hands
+   it to the opener */
+static int document(const char *p) {
+    struct stat s;
+    REAL(stat);
+    REAL(faccessat);
+    return !strncmp(program_invocation_short_name, "mono", 4) && !real_stat(p, &s) && S_ISREG(s.st_mode)
+        && real_faccessat(AT_FDCWD, p, X_OK, AT_EACCESS);
+}
+int access(const char *p, int m) {
+    char b[PATH_MAX], c[PATH_MAX];
+    REAL(access);
+    p = cdrive(fix(p, b), c);
+    return real_access(p, (m & X_OK) && document(p) ? m & ~X_OK : m);
+}
 W1(int, euidaccess, (const char *p, int m), (p, m))
 W1(int, faccessat, (int d, const char *p, int m, int f), (d, p, m, f))
 /* Windows' CreateDirectory callers saw the parents of "C:\\A\\B" as one name: make the missing parents too */
@@ -193,9 +215,10 @@ int renameat2(int d, const char *p, int d2, const char *p2, unsigned f) {
     char b[PATH_MAX], c[PATH_MAX]; REAL(renameat2); return real_renameat2(d, fix(p, b), d2, fix(p2, c), f);
 }
 /* Shell("E:\...\X.exe args"): Mono runs a managed .exe as "mono X.exe"; give it the real path so that the
-   program finds its folder (its libraries and its .config) */
+   program finds its folder (its libraries and its .config). A document that Mono starts (see access) is handed to the
+   desktop's opener, xdg-open */
 int execve(const char *p, char *const argv[], char *const envp[]) {
-    char b[PATH_MAX], c[PATH_MAX], *v[256];
+    char b[PATH_MAX], c[PATH_MAX], *v[256], *o[] = {"xdg-open", NULL, NULL};
     int i;
     REAL(execve);
     for (i = 0; argv[i] && i < 255; i++) {
@@ -204,5 +227,7 @@ int execve(const char *p, char *const argv[], char *const envp[]) {
         v[i] = (char *)(i == 1 && l > 7 && a[1] == ':' && !strcasecmp(a + l - 4, ".exe") ? fix(a, c) : a);
     }
     v[i] = NULL;
-    return real_execve(cdrive(fix(p, b), c), v, envp);
+    p = cdrive(fix(p, b), c);
+    if (document(p)) { o[1] = (char *)p; return execvpe(o[0], o, envp); }
+    return real_execve(p, v, envp);
 }
