@@ -404,14 +404,15 @@ Partial Public Class PCFMNU_Menu_de_Utilitarios
             Dim pInfoPrints As New ProcessStartInfo
 
             ' Same launch rules as the recalculation tool: a fixed development path, otherwise
-            ' under mPrgFolder, and mPath1 as the argument.
+            ' under mPrgFolder, and mPath1 as the argument: in quotes, as a production data folder lies
+            ' under Program Files, with its closing backslashes doubled so that the quote stays a quote.
             If mEnvironment = "Desenvolvimento" Then
                 pInfoPrints.FileName = "e:\xpcf\pcfcdx.exe"
             Else
                 pInfoPrints.FileName = mPrgFolder & "\Beldavel\LaserWin\pcfcdx.exe"
             End If
 
-            pInfoPrints.Arguments = mPath1
+            pInfoPrints.Arguments = """" & System.Text.RegularExpressions.Regex.Replace(mPath1, "\\+$", "$0$0") & """"
             pInfoPrints.WindowStyle = ProcessWindowStyle.Normal
             ' Process.Start does not wait for the reindex to finish, and its exit code is not read
             ' here.

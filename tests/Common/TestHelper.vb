@@ -17,8 +17,9 @@ Public Module TestEnv
         Return d
     End Function
 
-    ' Makes a new WINROOT beside the one the environment gives, lays the data into it, points winpath.so at it
-    ' (winpath reads WINROOT on every call) and starts answering dialogs afresh on this thread. Returns the new root.
+    ' Makes a new WINROOT beside the one the environment gives, lays the data and the host programs' stand-ins into it
+    ' (as the start does), points winpath.so at it (winpath reads WINROOT on every call) and starts answering dialogs
+    ' afresh on this thread. Returns the new root.
     Public Function NewWinRoot(Optional withData As Boolean = True) As String
         If BaseRoot Is Nothing Then BaseRoot = Environment.GetEnvironmentVariable("WINROOT")
         If String.IsNullOrEmpty(BaseRoot) OrElse Not ("" & Environment.GetEnvironmentVariable("LD_PRELOAD")).Contains("winpath") Then
@@ -35,6 +36,8 @@ Public Module TestEnv
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New Exception("DataSetup failed: " & err)
         End If
+        ' the stand-ins of the Windows programs that the parts start, laid as the start lays them
+        Process.Start("sh", """" & Path.Combine(RepoRoot(), "stubs", "winpath", "hosts.sh") & """ """ & root & """").WaitForExit()
         ' Mono tells once, by a probe in TMPDIR (under the first WINROOT, where winpath matches any case), whether
         ' file patterns match case: settle it before WINROOT moves
         Directory.GetFiles(Path.GetTempPath(), "-")

@@ -306,11 +306,14 @@ Public Class WelnoriaTests
     End Sub
 
     <Fact>
-    Public Sub Hub_reindex_asks_then_starts_the_indexing_program()
-        ' pcfcdx.exe is a Windows program that this machine lacks: the start of it is tried and fails
+    Public Sub Hub_reindex_asks_then_rebuilds_the_indexes()
+        ' the products' index file is lost; the indexer that the hub starts (the start's e:\xpcf\pcfcdx.exe) makes it anew
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_BARRAS", "5601234567890")
+        File.Delete(fPCFPRO & ".CDX")
         Dialogs.Press("Yes")
-        Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Hub().btnIndex.PerformClick())
+        Hub().btnIndex.PerformClick()
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Reindexa a Base de Dados?"))
+        Assert.True(Until(Function() Field(fPCFPRO, "P_NAME", "PCFPRO5", "5601234567890") = "Parafuso"))
     End Sub
 
     <Fact>
@@ -332,11 +335,8 @@ Public Class WelnoriaTests
         pdf.Append("trailer<</Size 6/Root 1 0 R>>" & vbLf & "startxref" & vbLf & xref & vbLf & "%%EOF")
         File.WriteAllText(mTempFolder & "Pcf258.pdf", pdf.ToString())
         Dialogs.Press("Yes")
-        Try
-            Hub().btnPdfToExcel.PerformClick()
-        Catch ex As ComponentModel.Win32Exception
-            ' the spreadsheet is handed to the desktop to open: this machine may have no program for it
-        End Try
+        ' the spreadsheet is then opened with its program: handed to the desktop's opener (xdg-open)
+        Hub().btnPdfToExcel.PerformClick()
         Assert.True(File.Exists(mTempFolder & "Pcf258.xlsx"))
     End Sub
 
