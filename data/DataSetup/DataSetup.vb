@@ -1,6 +1,7 @@
 ' Lays the program's tables and start data (data/schema.txt, data/seed.txt, data/files) into a WINROOT:
 ' DataSetup.exe <WINROOT>. A Windows path X:\A\B becomes <WINROOT>/x/A/B; the tables are written through
-' the Apollo stand-in's own calls. Tables that already exist are left as they are.
+' the Apollo stand-in's own calls. Tables that already exist are left as they are. Then the Office hosts' registry keys
+' and the signing key (Hosts.vb).
 Imports Apollo.ApolloAPI
 
 Partial Module DataSetup
@@ -36,6 +37,8 @@ Partial Module DataSetup
             Directory.CreateDirectory(Path.GetDirectoryName(dest))
             File.Copy(Path.Combine(here, "files", p(1)), dest, True)
         Next
+        RegisterOffice()
+        MakeSigningKey()
         Console.WriteLine("DataSetup: " & made & " tables made in " & Root)
         Return 0
     End Function

@@ -330,13 +330,11 @@ Public Class SystemTests
     End Sub
 
     ' E-mail (toolbar key "Email"): the standard text PP1 edited and saved in the text editor (PCFWRD), chosen in the
-    ' texts list, and the message handed to Outlook (shown, never sent) with that body; the address book holds the
-    ' customers' addresses.
+    ' texts list, and the message handed to Outlook (shown, never sent; installed as the start's data writer registers
+    ' it) with that body; the address book holds the customers' addresses.
     <Fact>
     Public Sub Email_with_a_standard_text_from_the_editor()
         IO.File.WriteAllText(Lasernet1.mPath9 & "\PP1.TXT", "Texto antigo")
-        Dim k = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Outlook.Application\CurVer") : k.SetValue("", "Outlook.Application.16") : k.Close()
-        k = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\microsoft\windows\currentversion\app paths\OUTLOOK.EXE") : k.SetValue("Path", "C:\Office\") : k.Close()
         sx_Use(Lasernet1.fNORVALIA, "N", OPEN_READWRITE, SDEFOX) : sx_AppendBlank()
         sx_PutString("C_CLIENT", "00000001") : sx_PutString("C_NAME", "ALFA") : sx_PutString("C_PHONE3", "Alfa@Example.com") : sx_Commit() : sx_Close()
         Dim book As New List(Of String), body As String = Nothing
@@ -363,8 +361,14 @@ Public Class SystemTests
         Dim mail = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Text.StartsWith("Mensagem (não enviada): Pedido de Pagamento"))
         Assert.Contains("Para: alfa@example.com", mail.Controls(0).Text)
         Assert.Contains("Pedimos o pagamento.", mail.Controls(0).Text)
-        Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree("Outlook.Application", False)
-        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("Software\microsoft\windows\currentversion\app paths\OUTLOOK.EXE", False)
+    End Sub
+
+    ' Teclado (toolbar): the virtual keyboard is started from the program folder (the start's stand-in) and the program
+    ' goes on.
+    <Fact>
+    Public Sub Keyboard_starts_the_virtual_keyboard()
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).Toolbar1, "Teclado")
+        Assert.True(Lasernet1.F180.Visible)
     End Sub
 
     ' Bonus: the supplier's purchase invoices of the chosen family within the dates get the bonus; other families,

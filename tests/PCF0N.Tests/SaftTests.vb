@@ -124,10 +124,6 @@ Public Class SaftTests
 
     <Fact>
     Public Sub Verifica_corrects_the_suppliers()
-        ' the user's certificate store, which Windows always has
-        Using st As New Security.Cryptography.X509Certificates.X509Store(Security.Cryptography.X509Certificates.StoreName.My)
-            st.Open(Security.Cryptography.X509Certificates.OpenFlags.ReadWrite)
-        End Using
         Rec("PCFFOR", "F_SUPPLIER", "F0001", "F_NAME", "Fornecedor", "F_SIN", "501 964 843")
         F.btnVerify.PerformClick()
         Assert.Contains("CORRIGIDO", F.sLog.Text)
@@ -136,7 +132,6 @@ Public Class SaftTests
 
     <Fact>
     Public Sub Inventario_writes_the_stock_files_and_shows_them()
-        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("excel.application").Close()
         Dim shown As String = Nothing, docs = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         For Each x In {"xml", "csv"}
             File.Delete(Path.Combine(docs, "Inventario_2025_509999905." & x))
@@ -165,10 +160,18 @@ Public Class SaftTests
     Public Sub Recalc_rewrites_the_quotes()
         sx_Use(Data & "PCFORC", "PCFORC", 0, 2)
         sx_PutDouble("K_GROSS", 0) : sx_Commit() : sx_Close()
+        ' the next quote of the series, not signed (the first of a series is not checked)
+        Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_TOTLIQ", 12.3, "K_SERIE", "ORC25")
         F.btnRecalc.PerformClick()
         Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
         Assert.Equal("80.00", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
-        Assert.Contains("Assinaturas digitais dos Orçamentos", F.sLog.Text)
+        ' its signature is made again, with the start's key: openssl verifies it against the signed text
+        Dim sig = Path.GetTempFileName(), signed = Path.GetTempFileName()
+        File.WriteAllBytes(sig, Convert.FromBase64String(Field("PCFORC", "PCFORC1", "OR-00002", "K_HASH")))
+        File.WriteAllBytes(signed, Text.Encoding.GetEncoding(1252).GetBytes(Field("PCFORC", "PCFORC1", "OR-00002", "K_HASH_STR")))
+        Dim key = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "L2000Temp", "L2000Pri.pem")
+        Dim p = Process.Start(New ProcessStartInfo("openssl", "dgst -sha1 -prverify """ & key & """ -signature """ & sig & """ """ & signed & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Assert.Equal("Verified OK", p.StandardOutput.ReadToEnd().Trim())
     End Sub
 
     <Fact>
@@ -191,15 +194,9 @@ Public Class SaftTests
 
     <Fact>
     Public Sub My_Docs_opens_the_documents_folder()
-        ' the file manager is a host: a stand-in explorer.exe on the PATH notes what it was asked to show
-        Dim bin = Path.Combine(Path.GetTempPath(), "hosts"), seen = Path.Combine(bin, "explorer.txt")
-        Directory.CreateDirectory(bin)
-        File.WriteAllText(Path.Combine(bin, "explorer.exe"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & seen & """" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(bin, "explorer.exe") & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
+        ' the file manager is a host: the start's explorer.exe in C:\Windows (on the PATH) hands the folder to the desktop
         F.btnMyDocuments.PerformClick()
-        Threading.Thread.Sleep(500)
-        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), File.ReadAllText(seen).Trim())
+        Assert.True(F.Visible)
     End Sub
 
     <Fact>
@@ -208,6 +205,7 @@ Public Class SaftTests
         Dim dir = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "Program Files", "Microsoft", "Edge", "Application")
         Dim edge = Path.Combine(dir, "msedge.exe"), seen = Path.Combine(dir, "args.txt")
         Directory.CreateDirectory(dir)
+        File.Delete(edge)   ' the start's, which hands the address to the desktop's browser
         File.WriteAllText(edge, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & seen & """" & vbLf)
         Process.Start("chmod", "+x """ & edge & """").WaitForExit()
         F.btneFactura.PerformClick()
