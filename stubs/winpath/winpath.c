@@ -120,7 +120,8 @@ static const char *cdrive(const char *p, char *out) {
 #define WC(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = cdrive(fix(p, b), c); return real_##name A; }
 #define W2(ret, name, P, A) ret name P { char b[PATH_MAX], c[PATH_MAX]; REAL(name); p = fix(p, b); p2 = fix(p2, c); return real_##name A; }
 #define WOPEN(name) int name(const char *p, int f, ...) { char b[PATH_MAX], c[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
-    va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(cdrive(fix(p, b), c), f, m); }
+    va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); \
+    return real_##name(f & O_CREAT ? fix(p, b) : cdrive(fix(p, b), c), f, m); }
 #define WOPENAT(name) int name(int d, const char *p, int f, ...) { char b[PATH_MAX]; mode_t m = 0; va_list a; REAL(name); \
     va_start(a, f); if (f & (O_CREAT | O_TMPFILE)) m = va_arg(a, mode_t); va_end(a); return real_##name(d, fix(p, b), f, m); }
 
