@@ -160,11 +160,11 @@ Public Class PCFF24_AddItem
         mLinha = Space(3)
 
         xUse(fPCFEIT, "SHARE")
-        sx_SetOrder(sx_TagArea("PCFEITA"))
+        sx_SetOrder(sx_TagArea("PCFEIT5"))
         sx_Seek(mNumber)
         While sx_GetString("I_NUMBER") = mNumber And Not sx_Eof()
             ' Blank lines and line "999" are not counted. mLinha keeps the last qualifying value
-            ' met in PCFEITA order, which is not necessarily the highest.
+            ' met in PCFEIT5 order (number + line), the highest.
             If Trim(sx_GetString("I_LINHA")) <> "" And sx_GetString("I_LINHA") <> "999" Then
                 mLinha = sx_GetString("I_LINHA")
             End If

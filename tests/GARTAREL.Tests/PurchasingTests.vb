@@ -202,22 +202,25 @@ Public Class PurchasingTests
                                               Jobs.Click(f.btnSave)
                                           End Sub)
         Jobs.Answer(Of PCFF23_ListItems)(Sub(f)
-                                             Jobs.Click(f.btnAdd)
+                                             For Each q In {"4", "1"}
+                                                 Jobs.Answer(Of PCFF24_AddItem)(Sub(a)
+                                                                                    a.sProduct.Text = "P001"
+                                                                                    Jobs.Click(a.btnFam)
+                                                                                    Jobs.Raise(a.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                                                                    a.sQuant.Text = q
+                                                                                    Jobs.Click(a.btnSave)
+                                                                                End Sub)
+                                                 Jobs.Click(f.btnAdd)
+                                             Next
                                              Jobs.Click(f.btnReturn)
                                          End Sub)
-        Jobs.Answer(Of PCFF24_AddItem)(Sub(f)
-                                           f.sProduct.Text = "P001"
-                                           Jobs.Click(f.btnFam)
-                                           Jobs.Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
-                                           f.sQuant.Text = "4"
-                                           Jobs.Click(f.btnSave)
-                                       End Sub)
         l.miAdd.PerformClick()
         Dim enc = Jobs.Records(Lasernet1.fPCFENC, "E_SUPPLIER", "E_STATUS", "#E_TOTAL")
-        Dim eit = Jobs.Records(Lasernet1.fPCFEIT, "I_SUPPLIER", "I_PRODUCT", "#I_QUANT")
-        Assert.True(enc.Count = 1 And eit.Count = 1, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"F001", "A", "49,2"}, enc(0).Values.ToArray())
-        Assert.Equal({"F001", "P001", "4"}, eit(0).Values.ToArray())
+        Dim eit = Jobs.Records(Lasernet1.fPCFEIT, "I_SUPPLIER", "I_PRODUCT", "#I_QUANT", "I_LINHA")
+        Assert.True(enc.Count = 1 And eit.Count = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"F001", "A", "61,5"}, enc(0).Values.ToArray())
+        Assert.Equal({"F001", "P001", "4", "002"}, eit(0).Values.ToArray())
+        Assert.Equal({"F001", "P001", "1", "004"}, eit(1).Values.ToArray()) ' each line its own number
     End Sub
 
     ' Reception of a supplier order: in a new purchase invoice's lines (PCF220) the order's pending line (Grid3) is
