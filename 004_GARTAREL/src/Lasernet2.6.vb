@@ -191,7 +191,7 @@ Partial Module Lasernet2
         xCriaInvHeader(w_file1)
         ' One header row is written per copy, and the copy number i1 is passed along. An mCopias
         ' of 0 leaves the header file empty.
-        For i1 = 1 To mCopias
+        For i1 = 1 To CInt(mCopias)
             If mFormato = "9" Then
                 xExtraiInvHeader2(w_file1, mNumber, mNumber, "Single", i1, mPrintGr, mSemValores)
             Else

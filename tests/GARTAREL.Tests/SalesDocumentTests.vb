@@ -194,7 +194,6 @@ Public Class SalesDocumentTests
     ' report's tables (F0000FCT/F0000MOV), the report opens, and each document counts one more print.
     <Fact>
     Public Sub Series_of_invoices_printed()
-        File.WriteAllText(Lasernet1.mPath8 & "CR_PCF170.rpt", "Table=F0000FCT" & vbLf & "Subreport=SubReport1|F0000MOV" & vbLf)
         For Each n In {"FAT00001", "FAT00002"}
             Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", n, "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
                 "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "12,3")
@@ -218,6 +217,38 @@ Public Class SalesDocumentTests
         Assert.Equal({"FAT00001", "FAT00002"}, Rows(Lasernet1.mTempFolder & "F0000FCT", "F_NUMBER").Select(Function(r) r("F_NUMBER")).ToArray())
         Assert.Equal(2, Rows(Lasernet1.mTempFolder & "F0000MOV", "A_NUMBER").Count)
         Assert.Equal({"1", "1"}, Rows(Lasernet1.fPCFFCT, "#F_PRINT").Select(Function(r) r("#F_PRINT")).ToArray())
+    End Sub
+
+    ' A temporary invoice closed from the list (F, Enter: posted to receivables, Yes; its number, OK) and printed
+    ' (I, Enter, the print panel as it opens, Imprime; its messages, OK): the report (CR_PCF170) has the invoice's
+    ' header with its totals, once per copy, and its line.
+    <Fact>
+    Public Sub Invoice_closed_and_printed()
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
+            "F_STOCK_TP", "N", "F_MOEDA", "EUR", "#F_CAMBIO", "1", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "24,6", "#F_IVA", "4,6")
+        Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DESC_1", "PRODUTO UM",
+            "A_DOC_TP", "F", "A_STOCK_TP", "N", "#A_QUANT", "2", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        f180.mxSeqNum.PerformClick()
+        g.Row = 1
+        Dialogs.Press("Yes") : Dialogs.Press("OK")
+        Key(g, "F"c) : Key(g, ChrW(13))
+        Dim number = Rows(Lasernet1.fPCFFCT, "F_NUMBER").Single()("F_NUMBER")
+        Assert.False(number.StartsWith("ZZ"), Seen())
+        g.Row = 1
+        Key(g, "I"c) : Key(g, ChrW(13))
+        For n = 1 To 8 ' the QR code's and the signature check's messages, then the ATCUD's two for each of the 3 copies
+            Dialogs.Press("OK")
+        Next
+        Dim export = Jobs.ReportExport()
+        f180.btnPrint.PerformClick()
+        Assert.True(File.Exists(export), Seen())
+        Dim text = File.ReadAllLines(export).ToList(), items = text.FindIndex(Function(l) l.StartsWith("[F0000MOV]"))
+        Assert.Equal("CR_PCF170.rpt", text(0))
+        Assert.Equal({"[F0000FCT] 3 linhas", "[F0000MOV] 1 linhas"}, text.Where(Function(l) l.StartsWith("[")).ToArray())
+        Assert.Equal(3, text.Take(items).Count(Function(l) l.Contains("| " & number & " |") AndAlso l.Contains("| 24,6 | 4,6 |")))
+        Assert.Contains(text.Skip(items), Function(l) l.Contains("| " & number & " |") AndAlso l.Contains("| PROD1 |") AndAlso l.Contains("| PRODUTO UM |"))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
