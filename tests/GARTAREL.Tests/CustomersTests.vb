@@ -343,6 +343,25 @@ Public Class CustomersTests
         Assert.Contains("RC1", File.ReadAllText(export))
     End Sub
 
+    ' "Ficha" and a double click open the card; Imprime prints it (CR_PCFGEN): the customer (T0000GEN), its open invoice
+    ' (T0000FCT) and its sales by month (T0000VEN).
+    <Fact>
+    Public Sub Card_printed()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFFCT, "F_CLIENT", Code, "F_TYPE", "F", "F_NUMBER", "FAT00001", "F_STATUS", "B", "F_INV_DT", "2026/01/10", "F_PREV_DT", "2026/02/10", "F_TOTLIQ", 123.0)
+        Dim export = ""
+        Customers(Sub(l) Run(l, "Ficha", Sub(f)
+                                             export = ReportExport()
+                                             DirectCast(f, NORVALIA_Ficha).btnPrint.PerformClick()
+                                         End Sub))
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = File.ReadAllText(export)
+        Assert.Contains("[T0000GEN] 1 linhas", text)
+        Assert.Contains(Code & " | Cliente de Teste", text)
+        Assert.Contains(Code & " | FAT00001 | F | 10/01/2026 | 10/02/2026 | 123", text)
+        Assert.Contains("[T0000VEN] 3 linhas", text)
+    End Sub
+
     ' Context menu "Notas" and a double click open the customer's notes; Guardar keeps them in C_WARN.
     <Fact>
     Public Sub Notes_saved()

@@ -275,6 +275,24 @@ Public Class ProductsTests
         Assert.Contains("Parafuso", text)
     End Sub
 
+    ' Imprime › Etiquetas de Códigos de Barra (context menu) and a double click on the first product: its label is
+    ' printed (CR_PCFLBL, selected on its code), the other product's is not.
+    <Fact>
+    Public Sub Product_label_printed()
+        Dim export = ""
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Porca") : Tool(l.Toolbar1, "Limpa")
+                     export = Jobs.ReportExport()
+                     l.xiPrintLabel.PerformClick()
+                     Grid(l).Row = 1
+                     Jobs.Raise(Grid(l), "OnDoubleClick", EventArgs.Empty)
+                 End Sub)
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = File.ReadAllLines(export)
+        Assert.Contains("[pcfpro] 1 linhas", text)
+        Assert.Contains(text, Function(r) r.Contains("| " & Code & " |") AndAlso r.Contains("| Parafuso |"))
+    End Sub
+
     ' A structure (toolbar "Compostos", "Adiciona"): products of family ABC listed, the screw dragged into the components,
     ' the kit onto the output; then "Aplica Transformação" on it for 2 kits: the screws go out of stock, the kits come in.
     <Fact>

@@ -541,6 +541,25 @@ Public Class SystemTests
         Assert.Equal({"Caixa 12"}, Rows(Lasernet1.fPCFTCA, "T_DESCR"))
     End Sub
 
+    ' Regions (main menu) › Imprime: the table of regions printed (CR_PCFREG), in the order of their codes.
+    <Fact>
+    Public Sub Regions_printed()
+        Jobs.AddRecord(Lasernet1.fPCFREG, "R_CODE", "S", "R_NAME", "Sul")
+        Jobs.AddRecord(Lasernet1.fPCFREG, "R_CODE", "N", "R_NAME", "Norte")
+        Dim export = ""
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Regions)
+                           export = Jobs.ReportExport()
+                           f.miPrint.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabReg")
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Dim text = File.ReadAllLines(export)
+        Assert.Contains("RepName: Tabela de Regiões", text)
+        Assert.Equal({"R_CODE | R_NAME", "N | Norte", "S | Sul"}, text.SkipWhile(Function(l) l <> "[PCFREG] 2 linhas").Skip(1).ToArray())
+    End Sub
+
     ' Generic references rebuilt from the products' P_REF_GEN (one entry per reference) and a reason for returns added
     ' to its own table of PCFTAB.
     <Fact>
