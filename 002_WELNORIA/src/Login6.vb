@@ -151,10 +151,10 @@ Partial Public Class Login6
             opControloEncomendas = sx_GetString("O_AUTH_ENC")
             opOperLim = sx_GetString("O_OPER_LIM")
             opRecalc = sx_GetString("O_PCF0O4")
-            opParame = sx_GetString("O_WELNORIA1")
-            opUtil = sx_GetString("O_WELNORIA2")
-            opOpers = sx_GetString("O_WELNORIA4")
-            opBloqMes = sx_GetString("O_WELNORIA7")
+            opParame = sx_GetString("WELNORIA1")
+            opUtil = sx_GetString("WELNORIA2")
+            opOpers = sx_GetString("WELNORIA4")
+            opBloqMes = sx_GetString("WELNORIA7")
             opManutPrc = sx_GetString("O_PCF0M1")
             opInvent = sx_GetString("O_PCF0M2")
             opTransfCont = sx_GetString("O_PCF0M4")
@@ -387,6 +387,11 @@ Partial Public Class Login6
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Dim last, start
+        ' Mono: um diálogo que se fecha com Dispose deixa desactivados os forms por baixo
+        Dim l = Application.OpenForms.Cast(Of Form)().ToList()
+        For i = 0 To l.Count - 1
+            If Not l(i).Enabled AndAlso Not l.Skip(i + 1).Any(Function(m) m.Modal AndAlso m.Visible) Then l(i).Enabled = True
+        Next
 
         If m_next_prg = "PCFOPE" Then
             last = mLast

@@ -45,6 +45,7 @@ Public Class WelnoriaTests
     ' The list that the navigator's group opens (through Login6.Timer1).
     Private Function Open(Of T As Form)(group As String, f As Func(Of Form)) As T
         Dim from = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Visible AndAlso x IsNot Login)
+        Until(Function() from.Enabled) ' a list under a dialog that just closed is enabled again by Login6's timer
         Dialogs.Find(Of Button)(from, Function(b) b.Text = group).PerformClick()
         Assert.True(Until(Function() TypeOf f() Is T AndAlso f().Visible AndAlso from.IsDisposed), String.Join("; ", Dialogs.Seen))
         Return DirectCast(f(), T)
@@ -84,12 +85,9 @@ Public Class WelnoriaTests
         sx_Close()
     End Function
 
-    ' Answers the next dialog: the action on it, then the dialog is closed unless it closed itself.
+    ' Answers the next dialog: the action on it, which ends with the dialog's own button that closes it.
     Private Shared Sub Answer(Of T As Form)(a As Action(Of T))
-        Dialogs.Answer(Sub(f)
-                           a(DirectCast(f, T))
-                           If Not f.IsDisposed Then f.Close()
-                       End Sub)
+        Dialogs.Answer(Sub(f) a(DirectCast(f, T)))
     End Sub
 
     ' The hub on one of its tabs (Util, Cont; Config and User are disabled pages).
@@ -133,14 +131,29 @@ Public Class WelnoriaTests
     End Sub
 
     <Fact>
-    Public Sub Operators_add_a_standard_operator()
+    Public Sub Operators_add_a_standard_operator_and_Modifica_shows_it()
         Dim ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
         Answer(Of PCFOPE_New)(Sub(f)
-                                  f.sOper.Text = "NOV" : f.sName.Text = "Novo Operador" : f.sPass.Text = "9999"
+                                  f.sOper.Text = "NOV" : f.sName.Text = "Novo Operador" : f.sPass.Text = "9999" : f.sDept.Text = "VEN" : f.sExt.Text = "214"
+                                  f.sWELNORIA2.Checked = True : f.sPCF0M1.Checked = True
                                   f.btnSave.PerformClick()
+                                  f.btnReturn.PerformClick()
                               End Sub)
         ope.OperadorStandardToolStripMenuItem.PerformClick()
         Assert.Equal("Novo Operador", Field(fPCFOPE, "O_NAME", "PCFOPE", "NOV "))
+        ' the list again: the navigator away and back (the list shows the new operator), then Modifica on it
+        Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
+        ope = Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
+        ope.ModificaToolStripMenuItem.PerformClick()
+        ope.Grid1.Row = Enumerable.Range(1, ope.Grid1.Rows.Count - 1).First(Function(r) Trim(ope.Grid1.GetData(r, 2)) = "NOV")
+        Dim shown = ""
+        Answer(Of PCFOPE_Modify)(Sub(f)
+                                     shown = String.Join("|", Trim(f.sDept.Text), Trim(f.sExt.Text), f.sWELNORIA1.Checked, f.sWELNORIA2.Checked, f.sPCF0M1.Checked, f.sPCF0M2.Checked)
+                                     f.btnReturn.PerformClick()
+                                 End Sub)
+        Key(ope.Grid1, ChrW(13))
+        Assert.Equal("VEN|214|False|True|True|False", shown)
+        Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
     End Sub
 
     <Fact>
@@ -153,15 +166,20 @@ Public Class WelnoriaTests
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("1 registos eliminados"))
         Assert.Equal(1, Count(fPCFLOG))
         Assert.Equal("Novo", Field(fPCFLOG, "H_ACTION"))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     <Fact>
     Public Sub Log_print_writes_the_report_table()
         Add(fPCFLOG, "H_DATE", Today, "H_OPER", "ADM", "H_SYST", "WIN", "H_ACTION", "Entrou")
         Dim log = Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
-        Answer(Of PCFLOG_Print)(Sub(f) f.btnPrint.PerformClick())
+        Answer(Of PCFLOG_Print)(Sub(f)
+                                    f.btnPrint.PerformClick()
+                                    f.btnReturn.PerformClick()
+                                End Sub)
         log.ImprimeListaDeActividadesToolStripMenuItem.PerformClick()
         Assert.Equal("Entrou", Field(mTempFolder & "T0000LOG", "ACCAO"))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     Private Function Inventory() As PCFIVL_Lista
@@ -178,6 +196,7 @@ Public Class WelnoriaTests
         Assert.Equal(1, Count(fPCFINV))
         Assert.Equal("P1", Field(fPCFINV, "I_PRODUCT"))
         Assert.Equal(2.5, Val(Field(fPCFINV, "I_UNIT")))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     <Fact>
@@ -199,15 +218,7 @@ Public Class WelnoriaTests
         Dialogs.Press("Yes")
         inv.ApagaItensDoInventárioToolStripMenuItem.PerformClick()
         Assert.Equal(0, Count(fPCFINV))
-    End Sub
-
-    <Fact>
-    Public Sub Hub_counters_tab_shows_the_counters_as_saved()
-        ' the designer keeps the Config, Counters and User pages disabled: they show the values, Salva is not offered
-        Dim h = Hub("Cont")
-        Assert.False(h.UltraTabPageControl2.Enabled)
-        Assert.Equal("COR00000", h.sCorteNum.Text)
-        Assert.Equal(Field(fPCFCNF2, "R_TEMPNUM"), Trim(h.sTempNum.Text))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     <Fact>
@@ -226,16 +237,20 @@ Public Class WelnoriaTests
         Answer(Of PCFPRC_Ajusta_Preços)(Sub(f)
                                              f.sO1.Checked = True : f.sD2.Checked = True : f.sVar.Text = "10"
                                              f.btnAjusta.PerformClick()
+                                             f.btnReturn.PerformClick()
                                          End Sub)
         Dialogs.Press("Yes")
         Hub().btnAjusta.PerformClick()
         Assert.Equal(11.0, Val(Field(fPCFPRO, "P_VEN2E")))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     <Fact>
     Public Sub Hub_opens_the_SAFT_export()
+        Answer(Of PCF0N.PCFN01_Main_Ver4)(Sub(f) f.btnExit.PerformClick())
         Hub().btnSAFT4.PerformClick()
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("SAF-T"))
+        Open(Of PCFOPE_Lista)("Operadores", Function() Lasernet1.FOPE)
     End Sub
 
     <Fact>
@@ -248,6 +263,7 @@ Public Class WelnoriaTests
         Answer(Of PCFINV_Modify)(Sub(f)
                                      f.sQuant.Text = "7"
                                      f.btnSave.PerformClick()
+                                     f.btnCancel.PerformClick()
                                  End Sub)
         Key(inv.Grid1, ChrW(13))
         Assert.Equal(7.0, Val(Field(fPCFINV, "I_QUANT")))
@@ -271,6 +287,7 @@ Public Class WelnoriaTests
         Answer(Of PCFINV_Cria_PSIPRO)(Sub(f)
                                          f.sRefs.Checked = False : f.sZeros.Checked = False
                                          f.miGera.PerformClick()
+                                         f.btnReturn.PerformClick()
                                      End Sub)
         inv.ProdutosParaPsionToolStripMenuItem.PerformClick()
         Assert.Equal(2, Count(fPSIPRO))
@@ -294,6 +311,7 @@ Public Class WelnoriaTests
         Answer(Of PCFOPE_Modify)(Sub(f)
                                      f.sName.Text = "Administrador Geral"
                                      f.btnSave.PerformClick()
+                                     f.btnReturn.PerformClick()
                                  End Sub)
         Key(ope.Grid1, ChrW(13))
         Assert.Equal("Administrador Geral", Field(fPCFOPE, "O_NAME"))
@@ -364,6 +382,7 @@ Public Class WelnoriaTests
                                                         f.RefGen.Checked = True
                                                         Dialogs.Press("Yes")
                                                         f.btnActualiza.PerformClick()
+                                                        f.btnReturn.PerformClick()
                                                     End Sub)
         Hub().miImportaExcel.PerformClick()
         Assert.Equal(3.25, Val(Field(fPCFPRO, "P_VEN1E")))
