@@ -415,6 +415,7 @@ Partial Public Class PCFN01_Main_Ver4
             NicePanel3.Visible = False
             Dim op As New PCFN20_Show_DBF
             op.ShowDialog()
+            op.Dispose()
         Else
             btnGeraInv.Enabled = True
             btnCancelInv.Enabled = False

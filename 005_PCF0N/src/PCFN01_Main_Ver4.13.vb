@@ -129,11 +129,10 @@ Partial Public Class PCFN01_Main_Ver4
             mProdName = Trim(sx_GetString("DESCR"))
             mEan = Trim(sx_GetString("EAN"))
             mUnit = Trim(sx_GetString("UNIT"))
-            mQt = Trim(sx_GetString("QUANT"))
-            mPVP = Trim(sx_GetString("PMC"))
+            mQt = sx_GetDouble("QUANT")
+            mPVP = sx_GetDouble("PMC")
 
-            ' Stock value is quantity times PMC, e.g. 12 × 2.50000 = 30. CDbl throws if either
-            ' field text is not a number.
+            ' Stock value is quantity times PMC, e.g. 12 × 2.5 = 30.
             mTotal = CDbl(mQt) * CDbl(mPVP)
 
             writer.WriteStartElement("ns:Stock")

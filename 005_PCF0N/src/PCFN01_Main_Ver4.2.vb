@@ -474,8 +474,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         'WorkingDocuments
         If mStop = False Then
-            ' WorkingDocuments and Payments are written only when the year text is exactly "2025".
-            If sAno.Text = "2025" Then
+            If sAno.Text >= "2025" Then
                 p.WriteStartElement("WorkingDocuments")
                 xCreateWorkingDocuments(p)
                 p.WriteEndElement()
@@ -484,7 +483,7 @@ Partial Public Class PCFN01_Main_Ver4
         End If
         'Payments
         If mStop = False Then
-            If sAno.Text = "2025" Then
+            If sAno.Text >= "2025" Then
                 p.WriteStartElement("Payments")
                 xCreatePaymentSection(p)
                 p.WriteEndElement()

@@ -493,6 +493,7 @@ Partial Class PCFN01_Main_Ver4
         Me.btnCancelInv.Name = "btnCancelInv"
         Me.btnCancelInv.Size = New System.Drawing.Size(48, 45)
         Me.btnCancelInv.TabIndex = 48
+        Me.btnCancelInv.Text = "Cancela"
         Me.ToolTip1.SetToolTip(Me.btnCancelInv, "Interrompe a extracção do Inventário")
         Me.btnCancelInv.UseVisualStyleBackColor = True
         '
@@ -527,6 +528,7 @@ Partial Class PCFN01_Main_Ver4
         Me.btnGeraInv.Name = "btnGeraInv"
         Me.btnGeraInv.Size = New System.Drawing.Size(48, 45)
         Me.btnGeraInv.TabIndex = 26
+        Me.btnGeraInv.Text = "Gera"
         Me.ToolTip1.SetToolTip(Me.btnGeraInv, "Começa a Extração do Inventário")
         Me.btnGeraInv.UseVisualStyleBackColor = True
         '
@@ -563,6 +565,7 @@ Partial Class PCFN01_Main_Ver4
         Me.btnFechar.Name = "btnFechar"
         Me.btnFechar.Size = New System.Drawing.Size(48, 45)
         Me.btnFechar.TabIndex = 54
+        Me.btnFechar.Text = "Fecha"
         Me.ToolTip1.SetToolTip(Me.btnFechar, "Fecha esta janela")
         Me.btnFechar.UseVisualStyleBackColor = True
         '

@@ -95,7 +95,7 @@ Public Class PCFN20_Show_DBF
 
     Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
         'quit
-        Me.Dispose()
+        Me.Close() ' Close, and the caller disposes it: a modal form that disposes itself leaves, under Mono, its owner disabled
     End Sub
 
     Function xCreateExcel()

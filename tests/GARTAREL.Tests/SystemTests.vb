@@ -519,7 +519,7 @@ Public Class SystemTests
                                 Dim f = DirectCast(d, PCFTAB_Bancos) : f.miAdd.PerformClick() : f.sCode.Text = "B1" : f.sName.Text = "Banco Um" : f.sAcctTp.Checked = True : enter(f.sFax) : f.btnReturn.PerformClick()
                             End Sub)
         add("miBaseTabMoe", Sub(d)
-                                Dim f = DirectCast(d, PCFTAB_Moedas) : f.miAdd.PerformClick() : f.sMoeda.Text = "USD" : f.sPais.Text = "EUA" : f.sCambio.Text = "1,1" : enter(f.sData) : f.btnReturn.PerformClick()
+                                Dim f = DirectCast(d, PCFTAB_Moedas) : f.miAdd.PerformClick() : f.sMoeda.Text = "GBP" : f.sPais.Text = "Reino Unido" : f.sCambio.Text = "1,1" : enter(f.sData) : f.btnReturn.PerformClick()
                             End Sub)
         add("miBaseTabVend", Sub(d)
                                  Dim f = DirectCast(d, PCFTAB_Vendedores) : f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "V001" : f.sName.Text = "Vendedor Um" : f.sDept.Text = "VEN" : f.btnSave.PerformClick() : f.btnReturn.PerformClick()
@@ -530,6 +530,7 @@ Public Class SystemTests
         Assert.Equal({"Vendas"}, Rows(Lasernet1.fPCFDPT, "A_NAME"))
         Assert.Equal({"1"}, Rows(Lasernet1.fPCFBAN, "B_ACCT_TP"))
         Assert.Equal({"1,1"}, Rows(Lasernet1.fPCFCMB, "C_CAMBIO").Select(Function(x) CDbl(Val(x)).ToString()))
+        Assert.Equal({"Reino Unido"}, Rows(Lasernet1.fPCFCMB, "C_PAIS"))
         Lasernet1.m_next_prg = "PCFL80"
         Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
         Dialogs.Answer(Sub(d)

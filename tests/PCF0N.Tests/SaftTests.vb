@@ -153,12 +153,50 @@ Public Class SaftTests
                            t.ToolStripButton1.PerformClick()
                            t.ToolStripButton2.PerformClick()
                        End Sub)
-        F.btnGeraInv.PerformClick()
+        Dialogs.Find(Of Button)(F.NicePanel3, Function(b) b.Text = "Gera").PerformClick()
         Dim csv = File.ReadAllLines(Path.Combine(docs, "Inventario_2025_509999905.csv"))
         Assert.Equal({"M;P1;Produto Um;P1;9;UN", "M;P2;Produto Dois;P2;2;UN"}, csv.Skip(1).ToArray())
         Assert.Contains("<ns:ClosingStockQuantity>9</ns:ClosingStockQuantity>", File.ReadAllText(Path.Combine(docs, "Inventario_2025_509999905.xml")))
         Assert.True("11|2|3" = shown, String.Join("; ", Dialogs.Seen))
         Assert.True(File.Exists(Path.Combine(docs, "Inventario.xls")), String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    <Fact>
+    Public Sub Inventario_valorizado_writes_the_stock_values()
+        Dim xml = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Inventario_2025_509999905.xml")
+        File.Delete(xml)
+        F.btnInventory.PerformClick()
+        F.rbPCFPRO.Checked = True : F.rbValorizado.Checked = True
+        Dialogs.Press("OK") : Dialogs.Press("OK")
+        Dialogs.Answer(Sub(d) DirectCast(d, PCFN20_Show_DBF).ToolStripButton2.PerformClick())
+        Dialogs.Find(Of Button)(F.NicePanel3, Function(b) b.Text = "Gera").PerformClick()
+        Assert.Contains("<ns:ClosingStockValue>36</ns:ClosingStockValue>", File.ReadAllText(xml))
+        ' the main window takes clicks again: the panel reopens and its Fecha closes it
+        F.btnInventory.PerformClick()
+        Assert.True(F.NicePanel3.Visible)
+        Dialogs.Find(Of Button)(F.NicePanel3, Function(b) b.Text = "Fecha").PerformClick()
+        Assert.False(F.NicePanel3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Extrai_of_the_default_period_holds_its_quotes_and_receipts()
+        ' a quote and a receipt by transfer in the month the form opens on (the one before this)
+        Dim d = New Date(Today.Year, Today.Month, 10).AddMonths(-1)
+        Rec("PCFREC", "R_TYPE", "R", "R_RECNUM", "26000001", "R_CLIENT", "00000001", "R_ENTRY_DT", d, "R_DATE", d, "R_TRANSF", "T", "R_VALUE", 24.6, "R_STATUS", "B", "R_STAT_DT", d, "R_SERIE", "REC26")
+        Rec("PCFRPG", "R_TYPE", "R", "R_RECNUM", "26000001", "R_CLIENT", "00000001", "R_DATE", d, "R_DOC_TP", "F", "R_DOCUM", "FT-00001", "R_AMOUNT", 24.6, "R_TOTLIQ", 24.6, "R_INCID23", 20.0, "R_DOC_DT", Nov10)
+        Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_NAME", "Cliente Um", "K_ORC_DT", d, "K_DATE", d, "K_TIME", "10:00:00", "K_STATUS", "B", "K_STAT_DT", d, "K_STAT_HR", "10:00:00", "K_OPER", "ADM", "K_GROSS", 40.0, "K_TOTLIQ", 49.2, "K_IVA", 9.2, "K_MOEDA", "EUR", "K_CAMBIO", 1.0, "K_SERIE", "ORC26")
+        Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_DESC_1", "Produto Um", "I_QUANT", 2.0, "I_UNIT", 20.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_DATE", d, "I_CLIENT", "00000001")
+        Using g As New PCFN01_Main_Ver4
+            g.Show()
+            If File.Exists(g.sFich.Text) Then File.Delete(g.sFich.Text)
+            g.btnExtract.PerformClick()
+            Dim x As New XmlDocument
+            x.Load(g.sFich.Text)
+            Assert.Equal("1", Val(x, "WorkingDocuments", "NumberOfEntries"))
+            Assert.Equal("40", Val(x, "WorkingDocuments", "TotalCredit"))
+            Assert.Equal("1", Val(x, "Payments", "NumberOfEntries"))
+            Assert.Equal("TB", Val(x, "PaymentMethod", "PaymentMechanism"))
+        End Using
     End Sub
 
     <Fact>
