@@ -81,10 +81,6 @@ Partial Public Class NORVALIA
         End While
         sx_Close()
         Me.WindowState = FormWindowState.Maximized
-        ' The first page (Mono maximizes only where a window manager does it, so no resize may follow);
-        ' the list stays at its start (mPointerP1 0) as before, so a filter chosen next starts at its top
-        Show_Data()
-        Dranovik1.mPointerP1 = 0
 
     End Sub
     Private Sub Grid2_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid2.SizeChanged
