@@ -76,6 +76,9 @@ Partial Public Class PCF780_Lista
         StatusBar1.BringToFront()
 
         Me.Refresh()
+        ' The first load waits for the fourth resize, the maximize after this set-up; Mono's scaling and layout
+        ' resize the grid another number of times than three before it, so the count stands at three here
+        mXX = 3
         ' Set last so that resizes during setup, such as maximizing, do not compute NumRows.
         mLoaded = True
 
