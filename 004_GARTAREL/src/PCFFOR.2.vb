@@ -390,6 +390,8 @@ Partial Public Class PCFFOR
                 mFilter = ""
             Else
                 sx_Close()
+                ' the filtered list starts at its top, not at the first record of the page shown before
+                mPointerP1 = 0
                 Show_Data()
             End If
 
