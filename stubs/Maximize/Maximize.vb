@@ -1,8 +1,9 @@
 ' Stands in for the Windows desktop maximizing a window, for an X display with no window manager (the start's Xvfb).
 ' Mono's Windows Forms asks the window manager to maximize a form (a _NET_WM_STATE message to the root window, EWMH);
 ' with none there the form keeps its designed size and never gets the resize Windows gives it. This program does that
-' one job: it sizes a window asked to be maximized to the screen and marks it maximized in _NET_WM_STATE (which Mono
-' reads back as the form's WindowState), and gives it back its size when the mark is taken off. Started by ./start
+' one job: it sizes a window asked to be maximized to the screen, whatever its border (as Windows does; a window manager
+' keeps the fixed size Mono gives a form with a fixed border), marks it maximized in _NET_WM_STATE (which Mono reads
+' back as the form's WindowState), and gives it back its size when the mark is taken off. Started by ./start
 ' on the display the part runs on; it leaves at once where a window manager runs, and ends with the X server.
 Module Maximize
     Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
