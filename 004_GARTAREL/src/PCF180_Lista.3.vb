@@ -162,12 +162,11 @@ Partial Public Class PCF180_Lista
         Dim iRow As Integer
         Dim mLista As String
 
-        ' Resizing Grid1 here would raise SizeChanged and call Show_Data again; clearing the flag
-        ' stops that re-entry.
+        ' Grid1 fills the form (Dock Fill), so its height is not set to the rows here: the layout gave it back at
+        ' once, and under Mono each height set came back later as a resize of its own, reloading the page without end.
         mFormLoaded = False
         ' A visible horizontal scroll bar takes up one row's space.
         If Grid1.ScrollBarsVisible = ScrollBars.Horizontal Then NumRows = NumRows - 1
-        Grid1.Height = NumRows * mGridFactor
         mFormLoaded = True
 
         ' The table is opened on every refresh and closed at the end, so the position carries over
