@@ -75,10 +75,6 @@ Partial Public Class PCFFOR
         sx_Close()
 
         Me.WindowState = FormWindowState.Maximized
-        ' The first page (Mono maximizes only where a window manager does it, so no resize may follow);
-        ' the list stays at its start (mPointerP1 0) as before, so a filter chosen next starts at its top
-        Show_Data()
-        mPointerP1 = 0
 
 
     End Sub
@@ -394,6 +390,8 @@ Partial Public Class PCFFOR
                 mFilter = ""
             Else
                 sx_Close()
+                ' the filtered list starts at its top, not at the first record of the page shown before
+                mPointerP1 = 0
                 Show_Data()
             End If
 
