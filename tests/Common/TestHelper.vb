@@ -42,6 +42,8 @@ Public Module TestEnv
         ' file patterns match case: settle it before WINROOT moves
         Directory.GetFiles(Path.GetTempPath(), "-")
         Environment.SetEnvironmentVariable("WINROOT", root)
+        ' the data engine's settings as a fresh start has them (a screen of an earlier test may have left soft seek on)
+        Apollo.ApolloAPI.sx_SetSoftSeek(False) : Apollo.ApolloAPI.sx_SetExact(False) : Apollo.ApolloAPI.sx_SetDeleted(False)
         Dialogs.Reset() : Dialogs.Watch()
         Return root
     End Function

@@ -16,7 +16,6 @@ Public Class CustomersTests
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
         TestEnv.NewWinRoot()
-        sx_SetSoftSeek(0) ' as a fresh start has it (a screen of an earlier test may have left it on)
         Assert.True(GARTAREL_Start.xInicializa())
         Login.Show()
         Login.sOper.Text = "ADM" : Login.sPass.Text = "1234"
