@@ -220,14 +220,6 @@ Namespace Infragistics.Win.UltraWinEditors
             MyBase.OnDropDownClosed(e)
             RaiseEvent AfterCloseUp(Me, EventArgs.Empty)
         End Sub
-        ' The form's font scaling moves the editor but leaves its width as designed: the code tells its narrow (codes)
-        ' and wide (names) lists apart by the designed widths, and this machine's default font measures wider than the
-        ' one the forms were laid out with.
-        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
-            Dim w = Width
-            MyBase.ScaleControl(factor, specified)
-            Width = w
-        End Sub
     End Class
 
     Public Class UltraCheckEditor
