@@ -89,7 +89,9 @@ Partial Public Class PCF580_Lista
 
         Me.MaximizeBox = True
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        StatusBar1.BringToFront()
+        ' Sent to the back, the status bar is docked first and so below the sizer, not over the
+        ' navigator's last group (as in PCF180_Lista).
+        StatusBar1.SendToBack()
 
         Me.Refresh()
 

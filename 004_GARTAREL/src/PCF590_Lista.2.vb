@@ -50,7 +50,9 @@ Partial Public Class PCF590_Lista
         mCRFiltro = "All" 'Limpa o filtro da impressão para nada
         Me.MaximizeBox = True
         Me.WindowState = FormWindowState.Maximized
-        StatusBar1.BringToFront()
+        ' Sent to the back, the status bar is docked first and so below the sizer, not over the
+        ' navigator's last group (as in PCF180_Lista).
+        StatusBar1.SendToBack()
         Me.Refresh()
         mLoaded = True
         ' The temporary file must exist before the first display reads it.

@@ -58,7 +58,9 @@ Partial Public Class PCFK80_Lista
 		mFilter = ""
 		MaximizeBox = True
 		WindowState = FormWindowState.Maximized
-		StatusBar1.BringToFront()
+		' Sent to the back, the status bar is docked first and so below the sizer, not over the
+		' navigator's last group (as in PCF180_Lista).
+		StatusBar1.SendToBack()
 		Refresh()
 		' The menu items are addressed by index, so reordering the toolbar or context menu changes
 		' which items this locks.

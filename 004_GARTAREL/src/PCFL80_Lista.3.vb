@@ -69,11 +69,15 @@ Partial Public Class PCFL80_Lista
         '------------------------------------------------------------------
         Me.MaximizeBox = True
         Me.WindowState = FormWindowState.Maximized
-        ' Bringing the status bar to the front keeps it above the maximized grid area.
-        StatusBar1.BringToFront()
+        ' Sent to the back, the status bar is docked first and so below the sizer, not over the
+        ' navigator's last group (as in PCF180_Lista).
+        StatusBar1.SendToBack()
         Me.Refresh()
 
         mLoaded = False
+        ' The first load waits for the fourth resize, the maximize after this set-up (as in PCF780_Lista); Mono's
+        ' layout resizes the grid another number of times before it, so the count stands at three here
+        mXX = 3
 
         ' The Group99 panel stays only on machines where this file exists.
         If Not File.Exists("C:\OPENTEST.TXT") Then

@@ -82,7 +82,9 @@ Partial Public Class PCFS80_Lista_Transacções
         ' mPointer = 0 makes the first Show_Data start from the newest records.
         mPointer = 0 : MaximizeBox = True : Grid1.ExtendLastCol = True
         WindowState = FormWindowState.Maximized
-        StatusBar1.BringToFront()
+        ' Sent to the back, the status bar is docked first and so below the sizer, not over the
+        ' navigator's last group (as in PCF180_Lista).
+        StatusBar1.SendToBack()
 
         Dim wobj As Object = 0
         Dim objTmp As Object

@@ -674,7 +674,7 @@ Public Class SystemTests
         Dim texts = {"C:\L2000Temp\Cabec.txt", "C:\L2000Temp\Rodape.txt", "C:\L2000Temp\Modelo.dot"}
         For Each t In texts : IO.File.WriteAllText(t, "Texto") : Next
         Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Encomendas Cli").PerformClick()
-        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso Lasernet1.FL80.Visible), String.Join("; ", Dialogs.Seen))
+        Assert.True(Until(Function() TypeOf Lasernet1.FL80 Is PCFL80_Lista AndAlso DirectCast(Lasernet1.FL80, PCFL80_Lista).Grid1.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
         Dim l = DirectCast(Lasernet1.FL80, PCFL80_Lista)
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFPRT_Print_Word)
