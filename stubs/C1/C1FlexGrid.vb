@@ -1039,29 +1039,16 @@ Namespace C1.Win.C1FlexGrid
 
         Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
             MyBase.OnCellPainting(e)
-            If e.Handled OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Dim text = TryCast(e.FormattedValue, String)
-            If DrawMode = DrawModeEnum.OwnerDraw Then
-                Dim a As New OwnerDrawCellEventArgs(e.RowIndex + Hdr, e.ColumnIndex, CStr(e.FormattedValue), e.Graphics, e.CellBounds)
-                RaiseEvent OwnerDrawCell(Me, a)
-                If a.Handled Then e.Handled = True : Return
-                If a.Text <> CStr(e.FormattedValue) Then text = a.Text
+            If DrawMode <> DrawModeEnum.OwnerDraw OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim a As New OwnerDrawCellEventArgs(e.RowIndex + Hdr, e.ColumnIndex, CStr(e.FormattedValue), e.Graphics, e.CellBounds)
+            RaiseEvent OwnerDrawCell(Me, a)
+            If a.Handled Then
+                e.Handled = True
+            ElseIf a.Text <> CStr(e.FormattedValue) Then
+                e.PaintBackground(e.CellBounds, True)
+                TextRenderer.DrawText(e.Graphics, a.Text, e.CellStyle.Font, e.CellBounds, e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                e.Handled = True
             End If
-            If text IsNot Nothing Then PaintText(e, text)
-        End Sub
-
-        ' The cell's text drawn on its one line whatever the row's height: the DataGridView underneath leaves a text out
-        ' when the font's line is taller than the cell (rows of 17 pixels in this machine's default font).
-        Private Shared Sub PaintText(e As DataGridViewCellPaintingEventArgs, text As String)
-            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
-            Dim al = e.CellStyle.Alignment.ToString()
-            Using f As New StringFormat(If(e.CellStyle.WrapMode = DataGridViewTriState.True, 0, StringFormatFlags.NoWrap)),
-                  b As New SolidBrush(If((e.State And DataGridViewElementStates.Selected) <> 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor))
-                f.Alignment = If(al.EndsWith("Right"), StringAlignment.Far, If(al.EndsWith("Center"), StringAlignment.Center, StringAlignment.Near))
-                f.LineAlignment = StringAlignment.Center : f.Trimming = StringTrimming.EllipsisCharacter
-                e.Graphics.DrawString(text, e.CellStyle.Font, b, New RectangleF(e.CellBounds.X + 2, e.CellBounds.Y, e.CellBounds.Width - 5, e.CellBounds.Height - 1), f)
-            End Using
-            e.Handled = True
         End Sub
 
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)

@@ -294,17 +294,14 @@ Namespace C1.Win.C1Schedule
 
     ' The month calendar beside the agenda: CalendarDimensions months one under another, each with its title, the day
     ' names and the day numbers (today framed, the chosen day filled); a click on a day moves the agenda to it, a click
-    ' on the first title's arrows shows the months before or after.
+    ' The month calendar beside the agenda: picking a day moves the agenda to it.
     Public Class C1Calendar
-        Inherits Control
+        Inherits MonthCalendar
         Implements ISupportInitialize
         Private _schedule As C1Schedule
-        Private _month As New Date(Date.Today.Year, Date.Today.Month, 1), _chosen As Date = Date.Today
         Public ReadOnly Property CalendarInfo As New C1.C1Schedule.CalendarInfo
         Public Property BorderStyle As BorderStyle
-        Public Property BoldedDates As Date()
-        Public Property ShowWeekNumbers As Boolean
-        Public Property CalendarDimensions As Integer = 1
+        Public Property CalendarDimensions As Integer
         Public Property Schedule As C1Schedule
             Get
                 Return _schedule
@@ -314,52 +311,9 @@ Namespace C1.Win.C1Schedule
                 If value IsNot Nothing Then value.Info = CalendarInfo
             End Set
         End Property
-        Public Sub New()
-            DoubleBuffered = True : BackColor = SystemColors.Window
-        End Sub
-        Private ReadOnly Property RowH As Integer
-            Get
-                Return Math.Max(Height \ Math.Max(CalendarDimensions, 1) \ 8, 1)
-            End Get
-        End Property
-        ' The cell of a day in the m-th month shown.
-        Private Function DayCell(m As Integer, d As Date) As Rectangle
-            Dim first = _month.AddMonths(m), i = (CInt(first.DayOfWeek) - CInt(CalendarInfo.WeekStart) + 7) Mod 7 + d.Day - 1
-            Return New Rectangle((i Mod 7) * (Width \ 7), (m * 8 + 2 + i \ 7) * RowH, Width \ 7, RowH)
-        End Function
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            Dim g = e.Graphics, h = RowH, w = Width \ 7
-            Dim c = If(CalendarInfo.CultureInfo, Globalization.CultureInfo.CurrentCulture)
-            Using f As New StringFormat(StringFormatFlags.NoWrap) With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-                For m = 0 To CalendarDimensions - 1
-                    Dim first = _month.AddMonths(m)
-                    g.FillRectangle(SystemBrushes.ActiveCaption, 0, m * 8 * h, Width, h)
-                    g.DrawString(If(m = 0, "◄   ", "") & first.ToString("MMMM yyyy", c) & If(m = 0, "   ►", ""), Font, SystemBrushes.ActiveCaptionText, New RectangleF(0, m * 8 * h, Width, h), f)
-                    For i = 0 To 6
-                        g.DrawString(Strings.Left(c.DateTimeFormat.AbbreviatedDayNames((CInt(CalendarInfo.WeekStart) + i) Mod 7), 3), Font, SystemBrushes.GrayText, New RectangleF(i * w, (m * 8 + 1) * h, w, h), f)
-                    Next
-                    For d = 1 To Date.DaysInMonth(first.Year, first.Month)
-                        Dim day = first.AddDays(d - 1), r = DayCell(m, day)
-                        If day = _chosen Then g.FillRectangle(SystemBrushes.Highlight, r)
-                        If day = Date.Today Then g.DrawRectangle(Pens.Red, r.X, r.Y, r.Width - 1, r.Height - 1)
-                        g.DrawString(d.ToString(), Font, If(day = _chosen, SystemBrushes.HighlightText, SystemBrushes.WindowText), r, f)
-                    Next
-                Next
-            End Using
-        End Sub
-        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-            MyBase.OnMouseClick(e)
-            If e.Y < RowH Then _month = _month.AddMonths(If(e.X < Width \ 2, -1, 1)) : Invalidate() : Return
-            For m = 0 To CalendarDimensions - 1
-                Dim first = _month.AddMonths(m)
-                For d = 0 To Date.DaysInMonth(first.Year, first.Month) - 1
-                    If Not DayCell(m, first.AddDays(d)).Contains(e.Location) Then Continue For
-                    _chosen = first.AddDays(d) : Invalidate()
-                    If _schedule IsNot Nothing Then _schedule.GoToDate(_chosen)
-                    Return
-                Next
-            Next
+        Protected Overrides Sub OnDateSelected(e As DateRangeEventArgs)
+            MyBase.OnDateSelected(e)
+            If _schedule IsNot Nothing Then _schedule.GoToDate(e.Start)
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
