@@ -247,7 +247,6 @@ Partial Public Class PCFS80_Lista_Transacções
         ' The extraction date is always today, independent of the entry date.
         sx_PutDateString("EXTR_DT", Today.ToShortDateString)
         sx_Commit()
-        Call sx_Close()
 
         'Save Payments
         Call DranovikX.XUSE(Dranovik1.fPCFCBA, "RW")
@@ -269,6 +268,11 @@ Partial Public Class PCFS80_Lista_Transacções
         sx_PutString("C_MODO", "EUR")
         sx_PutDateString("C_EXTR_DT", Today.ToShortDateString)
         sx_PutString("C_OPER", Dranovik1.mOper)
+        sx_Commit()
+        mCBAPointer = sx_RecNo()
+        Call sx_Close()
+        sx_Select(w)
+        sx_PutDouble("RECNO", mCBAPointer)
         sx_Commit()
         Call sx_Close()
 

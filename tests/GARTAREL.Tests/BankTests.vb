@@ -78,6 +78,25 @@ Public Class BankTests
         Assert.Equal({"CH001/C/CORRIGIDO/150"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_TYPE", "C_DESCR", "#C_AMOUNT"))
     End Sub
 
+    ' Adiciona uma Nova Entrada (panel, Salva, Retorna), then Modifica on that new movement, a new amount, Salva: the
+    ' movement added is the PCFCBA record changed.
+    <Fact>
+    Public Sub Bank_movement_added_then_modified()
+        Dim l = OpenBank()
+        l.miAdd.PerformClick()
+        l.sCheque1.Text = "CH001" : l.sDescr.Text = "PAGAMENTO" : l.sValor.Text = "100"
+        Dialogs.Press("OK")
+        Jobs.Click(l.btnSave)
+        Jobs.Click(l.btnReturn)
+        l.miModify.PerformClick()
+        l.Grid1.Row = 2
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("CH001", Trim(l.sCheque1.Text))
+        l.sValor.Text = "150"
+        Jobs.Click(l.btnSave)
+        Assert.Equal({"CH001/150"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "#C_AMOUNT"))
+    End Sub
+
     ' Pesquisa > Cheque, a number in the search panel, Pesquisa: the movements grid starts at that cheque.
     <Fact>
     Public Sub Bank_movement_found()
