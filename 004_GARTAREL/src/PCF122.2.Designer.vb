@@ -6,6 +6,7 @@ Partial Class PCF122
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PCF122))
         Me.components = New System.ComponentModel.Container()
         Me.Grid1 = New Infragistics.Win.UltraWinGrid.UltraGrid()
         Me.Grid2 = New Infragistics.Win.UltraWinGrid.UltraGrid()
@@ -445,6 +446,7 @@ Partial Class PCF122
         Me.sCusto.Size = New System.Drawing.Size(80, 22)
         Me.sCusto.TabIndex = 19
         Me.sCusto.Name = "sCusto"
+        Me.sCusto.OcxState = CType(resources.GetObject("sCusto.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sDateDev
         '
@@ -495,6 +497,7 @@ Partial Class PCF122
         Me.sDesct1.Size = New System.Drawing.Size(40, 22)
         Me.sDesct1.TabIndex = 11
         Me.sDesct1.Name = "sDesct1"
+        Me.sDesct1.OcxState = CType(resources.GetObject("sDesct1.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sDesct2
         '
@@ -502,6 +505,7 @@ Partial Class PCF122
         Me.sDesct2.Size = New System.Drawing.Size(40, 22)
         Me.sDesct2.TabIndex = 12
         Me.sDesct2.Name = "sDesct2"
+        Me.sDesct2.OcxState = CType(resources.GetObject("sDesct2.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sDesct3
         '
@@ -509,6 +513,7 @@ Partial Class PCF122
         Me.sDesct3.Size = New System.Drawing.Size(40, 22)
         Me.sDesct3.TabIndex = 13
         Me.sDesct3.Name = "sDesct3"
+        Me.sDesct3.OcxState = CType(resources.GetObject("sDesct3.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sDesct4
         '
@@ -516,6 +521,7 @@ Partial Class PCF122
         Me.sDesct4.Size = New System.Drawing.Size(40, 22)
         Me.sDesct4.TabIndex = 14
         Me.sDesct4.Name = "sDesct4"
+        Me.sDesct4.OcxState = CType(resources.GetObject("sDesct4.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sEmbala
         '
@@ -582,6 +588,7 @@ Partial Class PCF122
         Me.sQuant.Size = New System.Drawing.Size(82, 22)
         Me.sQuant.TabIndex = 6
         Me.sQuant.Name = "sQuant"
+        Me.sQuant.OcxState = CType(resources.GetObject("sQuant.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sSemDesc
         '
@@ -611,6 +618,7 @@ Partial Class PCF122
         Me.sUnit.Size = New System.Drawing.Size(80, 22)
         Me.sUnit.TabIndex = 9
         Me.sUnit.Name = "sUnit"
+        Me.sUnit.OcxState = CType(resources.GetObject("sUnit.OcxState"), System.Windows.Forms.AxHost.State)
         '
         'sUnitCom
         '

@@ -28,6 +28,7 @@ Partial Class PCFF22_EncHdr_Mod
     ' the lines grid, totals, buttons and print-format panel those of PCFK22_OrcHdr_Mod (the quote header).
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PCFF22_EncHdr_Mod))
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.NicePanel1 = New PureComponents.NicePanel.NicePanel() : Me.NicePanel2 = New PureComponents.NicePanel.NicePanel()
@@ -105,9 +106,11 @@ Partial Class PCFF22_EncHdr_Mod
         Me.sClass.SetBounds(173, 142, 64, 21)
         Me.lblPaymt.SetBounds(39, 163, 128, 24) : Me.lblPaymt.Text = "Prazo de Pagº"
         Me.sPrazoPag.SetBounds(173, 165, 48, 22)
+        Me.sPrazoPag.OcxState = CType(resources.GetObject("sPrazoPag.OcxState"), System.Windows.Forms.AxHost.State)
         Me.Label15.SetBounds(232, 165, 32, 22) : Me.Label15.Text = "dias"
         Me.Label21.SetBounds(39, 188, 128, 24) : Me.Label21.Text = "Prazo de Entrega"
         Me.sPrazoEnt.SetBounds(173, 188, 48, 24)
+        Me.sPrazoEnt.OcxState = CType(resources.GetObject("sPrazoEnt.OcxState"), System.Windows.Forms.AxHost.State)
         Me.Label20.SetBounds(232, 188, 32, 24) : Me.Label20.Text = "dias"
         Me.lblPrevDt.SetBounds(39, 213, 128, 24) : Me.lblPrevDt.Text = "Previsão de Entrega"
         Me.sPrevista.SetBounds(173, 213, 88, 24)
@@ -116,8 +119,10 @@ Partial Class PCFF22_EncHdr_Mod
         Me.sMoeda.SetBounds(173, 261, 41, 22)
         Me.lblCambio.SetBounds(39, 284, 128, 22) : Me.lblCambio.Text = "Cambio"
         Me.sCambio.SetBounds(173, 284, 80, 22)
+        Me.sCambio.OcxState = CType(resources.GetObject("sCambio.OcxState"), System.Windows.Forms.AxHost.State)
         Me.Label35.SetBounds(39, 307, 128, 24) : Me.Label35.Text = "Arredondamento"
         Me.sRound.SetBounds(173, 307, 39, 24)
+        Me.sRound.OcxState = CType(resources.GetObject("sRound.OcxState"), System.Windows.Forms.AxHost.State)
         Me.Label3.SetBounds(40, 333, 128, 24) : Me.Label3.Text = "Observações"
         Me.sObs1.SetBounds(173, 334, 298, 22)
         Me.sObs2.SetBounds(173, 360, 298, 22)

@@ -26,6 +26,20 @@ Public Class BankTests
         Assert.Contains("Entrada adicionada ao ficheiro", String.Join("; ", Dialogs.Seen))
     End Sub
 
+    ' Adiciona uma Nova Entrada, a cheque number, Salva with Valor as the panel opens: refused with the form's own
+    ' message, nothing written, the list still up.
+    <Fact>
+    Public Sub Bank_movement_without_value_refused()
+        Dim l = OpenBank()
+        l.miAdd.PerformClick()
+        l.sCheque1.Text = "CH001"
+        Dialogs.Press("OK")
+        Jobs.Click(l.btnSave)
+        Assert.Contains("Valor não pode ser igual a zero", String.Join("; ", Dialogs.Seen))
+        Assert.Empty(Rows(Lasernet1.fPCFCBA, "C_CHEQUE"))
+        Assert.True(l.Visible AndAlso l.NicePanel1.Visible)
+    End Sub
+
     ' Bancos with banks B1 and B2 and these movements of B1 (cheque, type, amount, days before today, reconciliation
     ' number or ""), the navigator's group Bancos on the first list, then a click on B1's name on the start panel: its
     ' movements grid (temp T0000BAN).

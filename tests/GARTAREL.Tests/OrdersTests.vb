@@ -29,26 +29,13 @@ Public Class OrdersTests
     <Fact>
     Public Sub New_order_with_a_line()
         Dim free = False
-        Dialogs.Answer(Sub(f)
-                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
-                           DirectCast(f, PCFL11).btnOK.PerformClick()
-                       End Sub)
-        Dialogs.Answer(Sub(f) DirectCast(f, pcfL21).btnSave.PerformClick())
-        Dialogs.Answer(Sub(f)
-                           Dim l23 = DirectCast(f, PCFL23)
-                           Dialogs.Answer(Sub(g)
-                                              Dim l24 = DirectCast(g, PCFL24)
-                                              free = l24.sProduct.Enabled AndAlso Not l24.sProduct.Locked
-                                              l24.sProduct.Text = SalesStart.Prod
-                                              SalesStart.Key(l24.sProduct, Keys.Return)
-                                              l24.sQuant.Text = "3"
-                                              l24.btnSave.PerformClick()
-                                          End Sub)
-                           SalesStart.Key(l23.Grid1, Keys.A, "A"c)
-                           Assert.True(Jobs.Until(Function() l23.Enabled))
-                           l23.btnReturn.PerformClick()
-                       End Sub)
-        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
+        NewOrderLine(Sub(l24)
+                         free = l24.sProduct.Enabled AndAlso Not l24.sProduct.Locked
+                         l24.sProduct.Text = SalesStart.Prod
+                         SalesStart.Key(l24.sProduct, Keys.Return)
+                         l24.sQuant.Text = "3"
+                         l24.btnSave.PerformClick()
+                     End Sub)
         Dim hdr = SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER", "E_CLIENT", "E_TOTAL").Single()
         Dim line = SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER", "I_PRODUCT", "I_QUANT", "I_UNIT").Single()
         Assert.True(hdr("E_CLIENT") = SalesStart.Cli, String.Join("; ", Dialogs.Seen))
@@ -56,6 +43,40 @@ Public Class OrdersTests
         Assert.Equal({hdr("E_NUMBER"), SalesStart.Prod}, {line("I_NUMBER"), line("I_PRODUCT")})
         Assert.Equal({3.0, 10.0}, {SalesStart.Num(line("I_QUANT")), SalesStart.Num(line("I_UNIT"))})
         Assert.Equal(36.9, SalesStart.Num(hdr("E_TOTAL")))
+    End Sub
+
+    ' A new order's line (as above), Salva as it opens: the form's own question about a line with no product and no
+    ' price, No, and the line stays open; Cancela, and no line was written.
+    <Fact>
+    Public Sub Empty_order_line_saved_asks_first()
+        Dim open = False
+        NewOrderLine(Sub(l24)
+                         Dialogs.Press("No")
+                         l24.btnSave.PerformClick()
+                         open = l24.Visible
+                         l24.btnCancel.PerformClick()
+                     End Sub)
+        Assert.Contains("Sem código de produto e preço zero?", String.Join("; ", Dialogs.Seen))
+        Assert.True(open, String.Join("; ", Dialogs.Seen))
+        Assert.Empty(SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER"))
+    End Sub
+
+    ' A on the list, the customer, OK on the header (PCFL11, pcfL21), A on its lines (PCFL23): what line does on the
+    ' line form (PCFL24) as it opens, then Retorna on the lines.
+    Private Sub NewOrderLine(line As Action(Of PCFL24))
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f) DirectCast(f, pcfL21).btnSave.PerformClick())
+        Dialogs.Answer(Sub(f)
+                           Dim l23 = DirectCast(f, PCFL23)
+                           Dialogs.Answer(Sub(g) line(DirectCast(g, PCFL24)))
+                           SalesStart.Key(l23.Grid1, Keys.A, "A"c)
+                           Assert.True(Jobs.Until(Function() l23.Enabled))
+                           l23.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
     End Sub
 
     ' T → PCFL86: order lines of this year (to today) and of last year summed quantity × price per year, and the
