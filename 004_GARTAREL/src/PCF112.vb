@@ -83,10 +83,21 @@ Partial Public Class PCF112
     Friend WithEvents sTotSem As AxPOWEREDITLib.AxPowerEdit
 
     ''' <summary>
-    ''' At class level, Dim declares a Private field. Each of these three starts as Nothing until
-    ''' code assigns it, so any use that comes before that assignment has to allow for Nothing.
+    ''' At class level, Dim declares a Private field. The table is built once per form instance; the two
+    ''' strings start as Nothing until code assigns them.
     ''' </summary>
-    Dim xTable2 As DataTable
+    Dim xTable2 As DataTable = New DataTable("Items")
     Dim mStocksOriginal As String
     Dim mStk As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 End Class

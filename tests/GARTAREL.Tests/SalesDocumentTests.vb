@@ -193,6 +193,25 @@ Public Class SalesDocumentTests
         Assert.Equal("36,9", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
     End Sub
 
+    ' List > Visualiza > Cabeçalho on a closed invoice > Enter: the header view (PCF112) opens on that invoice; Retorna.
+    <Fact>
+    Public Sub Header_viewed()
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "FAT00001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
+            "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        f180.mxSeqNum.PerformClick()
+        g.Row = 1
+        Dim header = ""
+        Route(GetType(PCF112), CType(Sub(f)
+                                         header = DirectCast(f, PCF112).NicePanel2.HeaderText
+                                         DirectCast(f, PCF112).btnReturn.PerformClick()
+                                     End Sub, Action(Of Form)))
+        f180.mxHeader.PerformClick()
+        Key(g, ChrW(13))
+        Assert.True(header.Contains("00000001-CLIENTE TESTE (FAT00001)"), header & ": " & Seen())
+    End Sub
+
     ' Série de Documentos (PCF129): From/To, format 1, Imprime: the series' headers and lines go to the
     ' report's tables (F0000FCT/F0000MOV), the report opens, and each document counts one more print.
     <Fact>
