@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PCFMAP_K33_Itens_Orçamentos
     Inherits System.Windows.Forms.Form
 

@@ -328,6 +328,22 @@ Public Class QuotesTests
         Assert.Contains("[T0000K42C] 1 linhas", IO.File.ReadAllText(export))
     End Sub
 
+    ' Imprime > Itens de Orçamentos (PCFMAP_K33, as it opens: this year, every status), Imprime: T0000K33 holds the
+    ' quote's line and CR_PCFK33 shows it.
+    <Fact>
+    Public Sub Lines_of_quotes_printed()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_TYPE", "N", "I_STATUS", "A",
+                       "I_DATE", Format(Today, "yyyyMMdd"), "I_QUANT", 4, "I_UNIT", 10)
+        Jobs.Answer(Of PCFMAP_K33_Itens_Orçamentos)(Sub(f) Jobs.Click(f.btnPrint))
+        Dim export = ReportExport()
+        Jobs.Tool(FK80.MainMenu0K, "miPrtItemsOrc")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000K33", "NUMERO", "PRODUTO", "#QUANT")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ORC00007", SalesStart.Prod, "4"}, rows.Single().Values.ToArray())
+        Assert.Contains("[T0000K33] 1 linhas", IO.File.ReadAllText(export))
+    End Sub
+
     ' Adiciona (btnAdd) and then the key A on the lines of an open quote → PCFK24: the product's code and Enter fill
     ' the line, OK writes it; two lines of type N, numbered 002 and 004.
     <Fact>
