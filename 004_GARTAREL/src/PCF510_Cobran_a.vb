@@ -807,6 +807,9 @@ Public Class PCF510_Cobrança
         sx_PutDateString("R_UDATE", Now.ToShortDateString)
         sx_PutString("R_UTIME", Now.ToShortTimeString)
         sx_PutString("R_UPROG", "W/510")
+        sx_PutDateString("R_STAT_DT", Today)
+        sx_PutString("R_STAT_HR", Format(Now, "HH:mm:ss"))
+        sx_PutString("R_STAT_OP", mOper)
         ' The record number is kept so the REF pass below can return to this receipt after other
         ' files have been opened and closed.
         mRecRec = sx_RecNo()
@@ -980,6 +983,11 @@ Public Class PCF510_Cobrança
 
                 Dim mFact As Object = sx_GetString("F_NUMBER")
                 Dim mValor As Object = sx_GetDouble("F_SUS")
+                ' The settled document's type, date, total and tax bases go with the record (the SAF-T
+                ' export builds the receipt's lines from them).
+                Dim mDocTp As Object = sx_GetString("F_TYPE"), mDocDt As Object = xx_GetDateString("F_INV_DT"), mDocLiq As Double = sx_GetDouble("F_TOTLIQ")
+                Dim mTaxas() As String = {"00", "06", "13", "20", "21", "23"}, mIncid(5) As Double
+                For i As Integer = 0 To 5 : mIncid(i) = sx_GetDouble("F_INCID" & mTaxas(i)) : Next
 
                 'Create Historic record
                 sx_Select(mTempRec1)
@@ -991,6 +999,10 @@ Public Class PCF510_Cobrança
                 sx_PutString("R_RECNUM", mRecibo)
                 sx_PutDateString("R_DATE", sDate.Text)
                 sx_PutDouble("R_AMOUNT", mValor)
+                sx_PutString("R_DOC_TP", mDocTp)
+                sx_PutDateString("R_DOC_DT", mDocDt)
+                sx_PutDouble("R_TOTLIQ", mDocLiq)
+                For i As Integer = 0 To 5 : sx_PutDouble("R_INCID" & mTaxas(i), mIncid(i)) : Next
                 sx_Commit()
 
                 'Clear MODIFY field
