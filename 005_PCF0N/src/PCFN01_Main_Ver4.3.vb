@@ -637,14 +637,15 @@ Partial Public Class PCFN01_Main_Ver4
                         xml1.WriteEndElement() ' TaxPercentage
                         Dim VatTaxTotal13 As Double = 0.13
                         Dim mRunningTaxPercent = mRpgAmount / mRpgTotLiq
+                        ' The row's amount counts once in the gross, on the first of its rates.
                         If (mTextDOP_TP2 = "C") Then
 
-                            mRunningVatCre = mRunningVatCre - mRpgAmount
+                            If Not (mR_INCID23_2 > 0) Then mRunningVatCre = mRunningVatCre - mRpgAmount
                             mtotVatCre = (mR_INCID13_2 * VatTaxTotal13) * mRunningTaxPercent
 
                             mTotIva = mTotIva - mtotVatCre
                         Else
-                            mRunningVatCre = mRunningVatCre + mRpgAmount
+                            If Not (mR_INCID23_2 > 0) Then mRunningVatCre = mRunningVatCre + mRpgAmount
                             mtotVatCre = (mR_INCID13_2 * VatTaxTotal13) * mRunningTaxPercent
                             mTotIva = mTotIva + mtotVatCre
                         End If
@@ -705,12 +706,12 @@ Partial Public Class PCFN01_Main_Ver4
                         Dim mRunningTaxPercent = mRpgAmount / mRpgTotLiq
                         If (mTextDOP_TP2 = "C") Then
 
-                            mRunningVatCre = mRunningVatCre - mRpgAmount
+                            If Not (mR_INCID23_2 > 0 Or mR_INCID13_2 > 0) Then mRunningVatCre = mRunningVatCre - mRpgAmount
                             mtotVatCre = (mR_INCID06_2 * VatTaxTotal06) * mRunningTaxPercent
 
                             mTotIva = mTotIva - mtotVatCre
                         Else
-                            mRunningVatCre = mRunningVatCre + mRpgAmount
+                            If Not (mR_INCID23_2 > 0 Or mR_INCID13_2 > 0) Then mRunningVatCre = mRunningVatCre + mRpgAmount
                             mtotVatCre = (mR_INCID06_2 * VatTaxTotal06) * mRunningTaxPercent
                             mTotIva = mTotIva + mtotVatCre
                         End If
