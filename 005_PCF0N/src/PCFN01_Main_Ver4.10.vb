@@ -127,6 +127,7 @@ Partial Public Class PCFN01_Main_Ver4
         xLabel("Clientes")
         Label22.Text = "Verifica Clientes"
         Label22.Refresh()
+        MaxErr = 0
         ' Opened read-write because blank countries and spaced tax numbers are corrected in place.
         xSAFT_USE(fNORVALIA, "RW")
         ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("NORVALIA1"))

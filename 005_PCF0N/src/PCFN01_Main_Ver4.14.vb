@@ -395,10 +395,9 @@ nextOrcamento:
             sx_Select(mArea)
             ' Repositions on this quotation so the totals below are written to its own header.
             sx_Go(mRecno)
-            ' "ZZ" quotations get no header update, no log line and no share of the grand total.
-            ' Status "A" quotations are not excluded here, so their headers are written with zero
-            ' totals.
-            If Mid(mNumber, 1, 2) <> "ZZ" Then
+            ' "ZZ" and status "A" quotations, whose items were skipped above, get no header update,
+            ' no log line and no share of the grand total.
+            If Mid(mNumber, 1, 2) <> "ZZ" And mStatus <> "A" Then
                 mValComIvaTotal = xSAFT_Round(mValComIvaTotal, 2)
 
                 ' Tax is computed per rate bucket in two groups, each rounded to 5 decimals, then
