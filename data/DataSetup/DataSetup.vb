@@ -33,7 +33,7 @@ Partial Module DataSetup
         Next
         For Each b In seed.Where(Function(x) x(0).StartsWith("FILE "))
             Dim p = b(0).Split(" "c)
-            Dim dest = If(p(2).StartsWith("@MYDOCUMENTS\"), Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), p(2).Substring(13)), Linux(p(2)))
+            Dim dest = Linux(p(2))
             Directory.CreateDirectory(Path.GetDirectoryName(dest))
             File.Copy(Path.Combine(here, "files", p(1)), dest, True)
         Next
