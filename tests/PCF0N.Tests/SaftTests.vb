@@ -87,6 +87,60 @@ Public Class SaftTests
         Assert.Contains("validado com SUCESSO", F.sLog.Text)
     End Sub
 
+    <Fact>
+    Public Sub A_receipt_made_in_GARTAREL_is_exported_with_its_lines_and_totals()
+        ' the invoice's tax bases as GARTAREL's invoicing writes them: 100 at 23%, 6 at 6%
+        sx_Use(Data & "PCFFCT", "PCFFCT", 0, 2)
+        sx_PutDouble("F_INCID23", 100) : sx_PutDouble("F_INCID06", 6) : sx_Commit() : sx_Close()
+        ' GARTAREL: A Receber, Cobrança of the client's row; the invoice dropped on the receipt of 10/11/2025, closed
+        Assert.True(GARTAREL.GARTAREL_Start.xInicializa())
+        Dim login As New GARTAREL.PCFSYS_Login
+        login.Show()
+        login.sOper.Text = "ADM" : login.sPass.Text = "1234"
+        login.btnEntrar.PerformClick()
+        Assert.True(Until(Function() GARTAREL.Lasernet1.F180 IsNot Nothing AndAlso GARTAREL.Lasernet1.F180.Visible), String.Join("; ", Dialogs.Seen))
+        Dialogs.Find(Of Button)(GARTAREL.Lasernet1.F180, Function(b) b.Text = "A Receber").PerformClick()
+        Dim list = Function() TryCast(GARTAREL.Lasernet1.F590, GARTAREL.PCF590_Lista)
+        Assert.True(Until(Function() list() IsNot Nothing AndAlso list().Grid1.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, GARTAREL.PCF510_Cobrança)
+                           p.sDate.Text = "10/11/2025" : p.sValor.Text = "129,36" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
+                           p.Grid2.ActiveRow = p.Grid2.Rows(0)
+                           Raise(p.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                           Raise(p.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Dim bar = list().Toolbar1
+        bar.GetType().GetMethod("ClickTool", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bar, {bar.Tools("Cobrança")})
+        list().Grid1.Row = 1
+        Raise(list().Grid1, "OnDoubleClick", EventArgs.Empty)
+        ' PCF0N: Extrai of 2025
+        F.btnExtract.PerformClick()
+        Dim x As New XmlDocument, ns As New XmlNamespaceManager(x.NameTable)
+        x.Load(F.sFich.Text)
+        ns.AddNamespace("s", "urn:OECD:StandardAuditFile-Tax:PT_1.04_01")
+        Dim pay = x.SelectSingleNode("//s:Payment[s:PaymentRefNo='R REC/00001']", ns)
+        Assert.True(pay IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"FT-00001", "FT-00001"}, pay.SelectNodes("s:Line/s:SourceDocumentID/s:OriginatingON", ns).Cast(Of XmlNode).Select(Function(n) n.InnerText).ToArray())
+        Assert.Equal("106.00|129.36", pay.SelectSingleNode("s:DocumentTotals/s:NetTotal", ns).InnerText & "|" & pay.SelectSingleNode("s:DocumentTotals/s:GrossTotal", ns).InnerText)
+        Assert.StartsWith(Today.ToString("yyyy-MM-dd") & "T", pay.SelectSingleNode("s:DocumentStatus/s:PaymentStatusDate", ns).InnerText)
+    End Sub
+
+    ' Pumps the message loop until the condition holds (20 s at most).
+    Private Shared Function Until(cond As Func(Of Boolean)) As Boolean
+        Dim t = Stopwatch.StartNew()
+        Do Until cond() OrElse t.Elapsed.TotalSeconds > 20
+            Application.DoEvents() : Threading.Thread.Sleep(20)
+        Loop
+        Return cond()
+    End Function
+
+    ' Raises a control's own event (OnDoubleClick, OnDragDrop ...) as Windows Forms does.
+    Private Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
     ' A table's field of the record whose tag key is seeked (the first record when key is Nothing).
     Private Shared Function Field(table As String, tag As String, key As String, fld As String) As String
         sx_Use(If(table.Contains(":"), table, Data & table), "T", 1, 2)
@@ -98,7 +152,7 @@ Public Class SaftTests
 
     ' A click on a control that shows no button (a label, a panel, a button hidden until a job runs).
     Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
     <Fact>
@@ -126,6 +180,8 @@ Public Class SaftTests
     Public Sub Verifica_corrects_the_suppliers()
         Rec("PCFFOR", "F_SUPPLIER", "F0001", "F_NAME", "Fornecedor", "F_SIN", "501 964 843")
         F.btnVerify.PerformClick()
+        ' the company's missing fax and registry are its own errors, not the clients'
+        Assert.Contains("Ficheiro de Clientes OK", F.sLog.Text)
         Assert.Contains("CORRIGIDO", F.sLog.Text)
         Assert.Equal("501964843", Field("PCFFOR", "PCFFOR1", Nothing, "F_SIN"))
     End Sub
@@ -200,9 +256,13 @@ Public Class SaftTests
         sx_PutDouble("K_GROSS", 0) : sx_Commit() : sx_Close()
         ' the next quote of the series, not signed (the first of a series is not checked)
         Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_TOTLIQ", 12.3, "K_SERIE", "ORC25")
+        ' an open quote keeps its totals
+        Rec("PCFORC", "K_ORCAM", "OR-00003", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_STATUS", "A", "K_GROSS", 50.0, "K_TOTDES", 5.0, "K_TOTLIQ", 55.35, "K_SERIE", "ORC25")
+        Rec("PCFITE", "I_ORCAM", "OR-00003", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 5.0, "I_UNIT", 10.0, "I_DESCT", 10.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
         F.btnRecalc.PerformClick()
         Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
         Assert.Equal("80.00", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
+        Assert.Equal("50.00|5.00", Field("PCFORC", "PCFORC1", "OR-00003", "K_GROSS") & "|" & Field("PCFORC", "PCFORC1", "OR-00003", "K_TOTDES"))
         ' its signature is made again, with the start's key: openssl verifies it against the signed text
         Dim sig = Path.GetTempFileName(), signed = Path.GetTempFileName()
         File.WriteAllBytes(sig, Convert.FromBase64String(Field("PCFORC", "PCFORC1", "OR-00002", "K_HASH")))
@@ -253,7 +313,9 @@ Public Class SaftTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        F.Dispose()
+        For Each w In Application.OpenForms.Cast(Of Form)().ToList()
+            w.Dispose()
+        Next
         sx_CloseAll()
     End Sub
 End Class
