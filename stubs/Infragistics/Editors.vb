@@ -309,21 +309,32 @@ Namespace Infragistics.Win.UltraWinEditors
             mBuilding = True
             SuspendLayout()
             Controls.Clear()
-            Dim x = ItemOrigin.X, y = ItemOrigin.Y, colW = 0
             For i = 0 To mItems.Count - 1
                 Dim rb As New RadioButton With {.Text = mItems(i).ToString(), .AutoSize = True, .Tag = i, .Checked = (i = mChecked)}
+                AddHandler rb.CheckedChanged, AddressOf RadioChanged
+                Controls.Add(rb)
+            Next
+            LayItems()
+            ResumeLayout()
+            mBuilding = False
+        End Sub
+        ' The items go down from ItemOrigin and on in the next column where the control's height ends; laid again when the
+        ' control is sized (the designer sizes it after adding its items).
+        Private Sub LayItems()
+            Dim x = ItemOrigin.X, y = ItemOrigin.Y, colW = 0
+            For Each rb As RadioButton In Controls
                 Dim h = rb.PreferredSize.Height
                 If y > ItemOrigin.Y AndAlso y + h > Height Then
                     x += colW + ItemSpacingHorizontal : y = ItemOrigin.Y : colW = 0
                 End If
-                rb.Location = New Point(x, y)
+                rb.Bounds = New Rectangle(x, y, rb.PreferredSize.Width, h)
                 y += h + ItemSpacingVertical
                 colW = Math.Max(colW, rb.PreferredSize.Width)
-                AddHandler rb.CheckedChanged, AddressOf RadioChanged
-                Controls.Add(rb)
             Next
-            ResumeLayout()
-            mBuilding = False
+        End Sub
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            LayItems()
         End Sub
         Private Sub RadioChanged(sender As Object, e As EventArgs)
             Dim rb = DirectCast(sender, RadioButton)

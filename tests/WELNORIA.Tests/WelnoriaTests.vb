@@ -117,6 +117,13 @@ Public Class WelnoriaTests
         found.PerformClick()
     End Sub
 
+    ' The choice with this caption of an option set, as the user sees it: inside the set's area.
+    Private Shared Function Choice(o As Control, caption As String) As RadioButton
+        Dim rb = o.Controls.OfType(Of RadioButton)().First(Function(x) x.Text = caption)
+        Assert.True(o.ClientRectangle.Contains(rb.Bounds), caption & " is outside " & o.Name)
+        Return rb
+    End Function
+
     <Fact>
     Public Sub Navigator_opens_the_operators_and_a_delete_removes_one()
         XUSE(fPCFOPE, "SHARE") : sx_AppendBlank() : sx_PutString("O_OPER", "ZZZ") : sx_PutString("O_NAME", "Apagar") : sx_Commit() : sx_Close()
@@ -136,6 +143,7 @@ Public Class WelnoriaTests
         Answer(Of PCFOPE_New)(Sub(f)
                                   f.sOper.Text = "NOV" : f.sName.Text = "Novo Operador" : f.sPass.Text = "9999" : f.sDept.Text = "VEN" : f.sExt.Text = "214"
                                   f.sWELNORIA2.Checked = True : f.sPCF0M1.Checked = True
+                                  Choice(f.sAuth1, "Só leitura").PerformClick()
                                   f.btnSave.PerformClick()
                                   f.btnReturn.PerformClick()
                               End Sub)
@@ -148,11 +156,12 @@ Public Class WelnoriaTests
         ope.Grid1.Row = Enumerable.Range(1, ope.Grid1.Rows.Count - 1).First(Function(r) Trim(ope.Grid1.GetData(r, 2)) = "NOV")
         Dim shown = ""
         Answer(Of PCFOPE_Modify)(Sub(f)
-                                     shown = String.Join("|", Trim(f.sDept.Text), Trim(f.sExt.Text), f.sWELNORIA1.Checked, f.sWELNORIA2.Checked, f.sPCF0M1.Checked, f.sPCF0M2.Checked)
+                                     shown = String.Join("|", Trim(f.sDept.Text), Trim(f.sExt.Text), f.sWELNORIA1.Checked, f.sWELNORIA2.Checked, f.sPCF0M1.Checked, f.sPCF0M2.Checked,
+                                                         Choice(f.sAuth1, "Só leitura").Checked)
                                      f.btnReturn.PerformClick()
                                  End Sub)
         Key(ope.Grid1, ChrW(13))
-        Assert.Equal("VEN|214|False|True|True|False", shown)
+        Assert.Equal("VEN|214|False|True|True|False|True", shown)
         Open(Of PCFLOG_Lista)("Actividades", Function() Lasernet1.FLOG)
     End Sub
 
