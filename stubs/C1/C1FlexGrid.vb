@@ -682,13 +682,19 @@ Namespace C1.Win.C1FlexGrid
         Public Sub AddItem(item As String, index As Integer)
             Dim r = _rows.NewRow(index)
             Dim parts = If(item, "").Split(ControlChars.Tab)
-            For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = parts(c) : Next
+            For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = ToColType(parts(c), If(c < _cols.Count, _cols(c).DataType, Nothing)) : Next
             If index >= _rows.Count Then
                 _rows.L.Add(r) : SyncRows(False)
             Else
                 _rows.L.Insert(index, r) : _rows.Renumber() : SyncRows(True)
             End If
         End Sub
+        ' A text laid in a typed column takes the column's type (an empty text in a tick column is no tick).
+        Private Shared Function ToColType(s As String, t As Type) As Object
+            If t Is GetType(Boolean) Then Return s <> "" AndAlso CBool(s)
+            If t Is Nothing OrElse t Is GetType(String) Then Return s
+            Return If(s = "", Nothing, Convert.ChangeType(s, t))
+        End Function
         Public Sub RemoveItem()
             If _rows.Count > _rows.Fixed Then _rows.Remove(_rows.Count - 1)
         End Sub

@@ -452,22 +452,25 @@ Public Class SystemTests
         Assert.Equal({"2,5", "0", "0", "0"}, Rows(Lasernet1.fPCFMOV, "A_BONUS1").Select(Function(x) CDbl(Val(x)).ToString()))
     End Sub
 
-    ' Mini report generator: the families table chosen, two fields ticked, a filter, the extraction into the grid (its
-    ' rows drawn) and its Excel file in My Documents.
+    ' Mini report generator: the bar codes table chosen, two of its five fields ticked (a click on each tick), a filter,
+    ' the extraction into the grid (those two columns, its rows drawn) and its Excel file in My Documents.
     <Fact>
     Public Sub Report_generator_extracts_and_exports()
-        sx_Use(Lasernet1.fPCFFAM, "A", OPEN_READWRITE, SDEFOX)
-        For Each c In {"F01", "F02", "G01"}
-            sx_AppendBlank() : sx_PutString("F_CODE", c) : sx_PutString("F_NAME", "Familia " & c) : sx_Commit()
+        sx_Use(Lasernet1.fPSIBAR, "A", OPEN_READWRITE, SDEFOX)
+        For Each c In {"1000000000001", "1000000000002", "2000000000001"}
+            sx_AppendBlank() : sx_PutString("B_BARRAS", c) : sx_PutString("B_NOME", "Produto " & c) : sx_PutString("B_COR", "AZUL") : sx_Commit()
         Next
         sx_Close()
         Dim rows As New List(Of String), ink = 0
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFUTL_Report_Gen1)
-                           f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PCFFAM"))
-                           For r = 1 To f.Grid1.Rows.Count - 1 : f.Grid1.SetData(r, 1, True) : Next
-                           f.sFiltro.Text = "F_CODE < 'G'" : f.sMapName.Text = "Familias"
+                           f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PSIBAR"))
+                           For r = 1 To f.Grid1.Rows.Count - 1
+                               If {"B_BARRAS", "B_NOME"}.Contains(Trim(f.Grid1.GetData(r, 2))) Then Jobs.Raise(f.Grid1, "OnCellContentClick", New DataGridViewCellEventArgs(1, r - 1))
+                           Next
+                           f.sFiltro.Text = "B_BARRAS < '2'" : f.sMapName.Text = "Barras"
                            f.btnCriaFich.PerformClick()
+                           rows.Add(f.Grid2.Cols(1).Caption.Trim() & "|" & f.Grid2.Cols(2).Caption.Trim() & "|" & (f.Grid2.Cols.Count - 1))
                            For r = 1 To f.Grid2.Rows.Count - 1 : rows.Add(Trim(CStr(f.Grid2.GetData(r, 1))) & "|" & Trim(CStr(f.Grid2.GetData(r, 2)))) : Next
                            ink = Jobs.Ink(f.Grid2, New Drawing.Rectangle(30, 19, 300, 32)) ' the two rows under the header
                            Dialogs.Press("No")
@@ -475,10 +478,10 @@ Public Class SystemTests
                            f.btnReturn.PerformClick()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miReportGen1")
-        Assert.Equal({"F01|Familia F01", "F02|Familia F02"}, rows)
+        Assert.Equal({"B_BARRAS|B_NOME|2", "1000000000001|Produto 1000000000001", "1000000000002|Produto 1000000000002"}, rows)
         Assert.True(ink > 100, "ink " & ink)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Extraiu 2 registos"))
-        Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Familias.xls")
+        Dim xls = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Barras.xls")
         Assert.True(IO.File.Exists(xls), String.Join("; ", Dialogs.Seen))
         IO.File.Delete(xls)
     End Sub
