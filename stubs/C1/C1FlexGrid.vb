@@ -106,7 +106,16 @@ Namespace C1.Win.C1FlexGrid
                 If Grid IsNot Nothing Then Grid.Invalidate()
             End Set
         End Property
-        Public Property AllowEditing As Boolean = True
+        Private _allowEditing As Boolean = True
+        Public Property AllowEditing As Boolean
+            Get
+                Return _allowEditing
+            End Get
+            Set(value As Boolean)
+                _allowEditing = value
+                If Grid IsNot Nothing Then Grid.SyncCols()
+            End Set
+        End Property
         Public ReadOnly Property Index As Integer
             Get
                 Return _index
@@ -970,7 +979,8 @@ Namespace C1.Win.C1FlexGrid
             If e.KeyCode = Keys.Space AndAlso Not e.Handled AndAlso CurrentCell IsNot Nothing Then Toggle(CurrentCell.RowIndex, CurrentCell.ColumnIndex) : e.Handled = True
         End Sub
 
-        ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
+        ' A column with an Editor control edits through it: the control is laid on the grid over the cell and its text goes
+        ' back on leave, with the events that end an edit.
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
             Dim ed = If(e.ColumnIndex < _cols.Count, _cols(e.ColumnIndex).Editor, Nothing)
@@ -978,8 +988,8 @@ Namespace C1.Win.C1FlexGrid
             e.Cancel = True
             Dim r = e.RowIndex + Hdr, c = e.ColumnIndex
             Dim b = GetCellDisplayRectangle(c, e.RowIndex, False)
-            Dim p = If(ed.Parent Is Nothing, b.Location, ed.Parent.PointToClient(PointToScreen(b.Location)))
-            ed.Bounds = New Rectangle(p, New Size(Math.Max(b.Width, ed.Width), ed.Height))
+            ed.Parent = Me
+            ed.Bounds = New Rectangle(b.Location, New Size(Math.Max(b.Width, ed.Width), ed.Height))
             ed.Text = GetDataDisplay(r, c)
             ed.Visible = True : ed.BringToFront() : ed.Focus()
             Dim done As EventHandler = Nothing
@@ -988,6 +998,7 @@ Namespace C1.Win.C1FlexGrid
                        ed.Visible = False
                        SetData(r, c, ed.Text)
                        RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+                       RaiseEvent LeaveEdit(Me, New RowColEventArgs(r, c))
                    End Sub
             AddHandler ed.Leave, done
         End Sub

@@ -78,6 +78,20 @@ Public Class BankTests
         Assert.Equal({"CH001/C/CORRIGIDO/150"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_TYPE", "C_DESCR", "#C_AMOUNT"))
     End Sub
 
+    ' A movement's date changed in the grid as the user does it: a click on its Data cell and a key there bring up the
+    ' grid's calendar on the cell, the day typed into it (Right to its day, 20), a click on the next cell: PCFCBA has it.
+    <Fact>
+    Public Sub Bank_movement_date_edited_in_the_grid()
+        Dim l = OpenBank({"CH001", "C", 100, (Today - #1/15/2024#).Days, ""})
+        Dim cell = l.Grid1.GetCellDisplayRectangle(2, 1, False), y = cell.Y + cell.Height \ 2
+        SalesStart.ClickAndType(l.Grid1, "2", New Drawing.Point(cell.X + 10, y))
+        Assert.True(l.sCalendar.Visible)
+        SalesStart.Key(l.sCalendar, Keys.Right) : SalesStart.Key(l.sCalendar, Keys.D2, "2"c) : SalesStart.Key(l.sCalendar, Keys.D0, "0"c)
+        SalesStart.ClickAndType(l.Grid1, "", New Drawing.Point(cell.Right + 10, y))
+        Assert.False(l.sCalendar.Visible)
+        Assert.Equal({"20240120"}, Rows(Lasernet1.fPCFCBA, "C_ENTRY_DT"))
+    End Sub
+
     ' Pesquisa > Cheque, a number in the search panel, Pesquisa: the movements grid starts at that cheque.
     <Fact>
     Public Sub Bank_movement_found()

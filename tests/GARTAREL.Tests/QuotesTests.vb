@@ -71,10 +71,12 @@ Public Class SalesStart
         End Try
     End Sub
 
-    ' A click at the right end of a text box, then text typed there: the mouse's and the keyboard's window messages
-    ' (WM_LBUTTONDOWN/UP, WM_CHAR) given to the box as Mono gives them (no window is active for SendKeys under Xvfb).
-    Public Shared Sub ClickAndType(c As Control, text As String)
-        Dim xy = New IntPtr((c.Height \ 2) << 16 Or (c.Width - 3))
+    ' A click at the right end of a text box (or at a point of the control), then text typed there: the mouse's and the
+    ' keyboard's window messages (WM_LBUTTONDOWN/UP, WM_CHAR) given to the box as Mono gives them (no window is active
+    ' for SendKeys under Xvfb).
+    Public Shared Sub ClickAndType(c As Control, text As String, Optional at As Drawing.Point = Nothing)
+        If at.IsEmpty Then at = New Drawing.Point(c.Width - 3, c.Height \ 2)
+        Dim xy = New IntPtr(at.Y << 16 Or at.X)
         Dim msgs = {Message.Create(c.Handle, &H201, New IntPtr(1), xy), Message.Create(c.Handle, &H202, IntPtr.Zero, xy)}.
             Concat(text.Select(Function(ch) Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)))
         For Each m In msgs
