@@ -106,7 +106,16 @@ Namespace C1.Win.C1FlexGrid
                 If Grid IsNot Nothing Then Grid.Invalidate()
             End Set
         End Property
-        Public Property AllowEditing As Boolean = True
+        Private _allowEditing As Boolean = True
+        Public Property AllowEditing As Boolean
+            Get
+                Return _allowEditing
+            End Get
+            Set(value As Boolean)
+                _allowEditing = value
+                If Grid IsNot Nothing Then Grid.SyncCols()
+            End Set
+        End Property
         Public ReadOnly Property Index As Integer
             Get
                 Return _index
@@ -682,13 +691,19 @@ Namespace C1.Win.C1FlexGrid
         Public Sub AddItem(item As String, index As Integer)
             Dim r = _rows.NewRow(index)
             Dim parts = If(item, "").Split(ControlChars.Tab)
-            For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = parts(c) : Next
+            For c = 0 To Math.Min(parts.Length, Math.Max(_cols.Count, 1)) - 1 : r(c) = ToColType(parts(c), If(c < _cols.Count, _cols(c).DataType, Nothing)) : Next
             If index >= _rows.Count Then
                 _rows.L.Add(r) : SyncRows(False)
             Else
                 _rows.L.Insert(index, r) : _rows.Renumber() : SyncRows(True)
             End If
         End Sub
+        ' A text laid in a typed column takes the column's type (an empty text in a tick column is no tick).
+        Private Shared Function ToColType(s As String, t As Type) As Object
+            If t Is GetType(Boolean) Then Return s <> "" AndAlso CBool(s)
+            If t Is Nothing OrElse t Is GetType(String) Then Return s
+            Return If(s = "", Nothing, Convert.ChangeType(s, t))
+        End Function
         Public Sub RemoveItem()
             If _rows.Count > _rows.Fixed Then _rows.Remove(_rows.Count - 1)
         End Sub
@@ -964,7 +979,8 @@ Namespace C1.Win.C1FlexGrid
             If e.KeyCode = Keys.Space AndAlso Not e.Handled AndAlso CurrentCell IsNot Nothing Then Toggle(CurrentCell.RowIndex, CurrentCell.ColumnIndex) : e.Handled = True
         End Sub
 
-        ' A column with an Editor control edits through it: the control is laid over the cell and its text goes back on leave.
+        ' A column with an Editor control edits through it: the control is laid on the grid over the cell and its text goes
+        ' back on leave, with the events that end an edit.
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
             Dim ed = If(e.ColumnIndex < _cols.Count, _cols(e.ColumnIndex).Editor, Nothing)
@@ -972,8 +988,8 @@ Namespace C1.Win.C1FlexGrid
             e.Cancel = True
             Dim r = e.RowIndex + Hdr, c = e.ColumnIndex
             Dim b = GetCellDisplayRectangle(c, e.RowIndex, False)
-            Dim p = If(ed.Parent Is Nothing, b.Location, ed.Parent.PointToClient(PointToScreen(b.Location)))
-            ed.Bounds = New Rectangle(p, New Size(Math.Max(b.Width, ed.Width), ed.Height))
+            ed.Parent = Me
+            ed.Bounds = New Rectangle(b.Location, New Size(Math.Max(b.Width, ed.Width), ed.Height))
             ed.Text = GetDataDisplay(r, c)
             ed.Visible = True : ed.BringToFront() : ed.Focus()
             Dim done As EventHandler = Nothing
@@ -982,6 +998,7 @@ Namespace C1.Win.C1FlexGrid
                        ed.Visible = False
                        SetData(r, c, ed.Text)
                        RaiseEvent AfterEdit(Me, New RowColEventArgs(r, c))
+                       RaiseEvent LeaveEdit(Me, New RowColEventArgs(r, c))
                    End Sub
             AddHandler ed.Leave, done
         End Sub
