@@ -118,7 +118,7 @@ Public Class PCFL34_Aguarda_Processa
         sx_CreateField("CLISTAT", "C", 1, 0)
         sx_CreateField("NUMERO", "C", 8, 0)
         sx_CreateField("LINHA", "C", 3, 0)
-        sx_CreateField("PRODUTO", "C", 16, 0)   ' the product code is 16 wide (PCFICL, PCFPRO)
+        sx_CreateField("PRODUTO", "C", 12, 0)
         sx_CreateField("DESC", "C", 40, 0)
         sx_CreateField("DESC2", "C", 40, 0)
         sx_CreateField("DESC3", "C", 40, 0)

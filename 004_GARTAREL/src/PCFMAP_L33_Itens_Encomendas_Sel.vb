@@ -210,7 +210,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
         sx_CreateField("CLIENTE", "C", 8, 0)
         sx_CreateField("NOME", "C", 40, 0)
         sx_CreateField("NUMERO", "C", 8, 0)
-        sx_CreateField("PRODUTO", "C", 16, 0)   ' the product code is 16 wide (PCFICL, PCFPRO)
+        sx_CreateField("PRODUTO", "C", 12, 0)
         sx_CreateField("DESC", "C", 40, 0)
         sx_CreateField("EMBALA", "C", 3, 0)
         sx_CreateField("KM", "C", 1, 0)

@@ -24,7 +24,7 @@ Public Class PCFPRO_Fabrico_Modify
     Private Sub PCFPRO_Fabrico_Modify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MyCol As DataColumn
         NicePanel2.HeaderText = "Estrutura de Produto Composto"
-        MyCol = New DataColumn("Produto", GetType(String)) : MyCol.MaxLength = mProdlen : DT1.Columns.Add(MyCol)
+        MyCol = New DataColumn("Produto", GetType(String)) : MyCol.MaxLength = 12 : DT1.Columns.Add(MyCol)
         MyCol = New DataColumn("Nome", GetType(String)) : MyCol.MaxLength = 35 : DT1.Columns.Add(MyCol)
         MyCol = New DataColumn("Stock", GetType(Double)) : DT1.Columns.Add(MyCol)
         MyCol = New DataColumn("Preço1", GetType(Double)) : DT1.Columns.Add(MyCol)
@@ -155,7 +155,7 @@ Public Class PCFPRO_Fabrico_Modify
         System.IO.File.Delete(w_file + ".DBF") : System.IO.File.Delete(w_file + ".CDX")
         mTmp = sx_CreateNew(w_file + ".DBF", "Tmp", SDEFOX, 4)
 
-        sx_CreateField("I_PRODUCT", "C", mProdlen, 0)
+        sx_CreateField("I_PRODUCT", "C", 12, 0)
         sx_CreateField("I_NAME", "C", 35, 0)
         sx_CreateField("I_QUANT", "N", 12, 3)
         sx_CreateField("I_UNIT", "N", 12, 5)

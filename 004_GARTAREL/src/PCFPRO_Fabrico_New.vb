@@ -28,7 +28,7 @@ Public Class PCFPRO_Fabrico_New
 
         ' Primeiro Grid
         Acolumn = New DataColumn("Produto", GetType(System.String))
-        Acolumn.MaxLength = mProdlen
+        Acolumn.MaxLength = 12
         DT1.Columns.Add(Acolumn)
         Acolumn = New DataColumn("Nome", GetType(System.String))
         Acolumn.MaxLength = 35
@@ -186,7 +186,7 @@ Public Class PCFPRO_Fabrico_New
 
         Dim w_len1 As Integer = 8
         w_ok = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, w_len1)
-        Call sx_CreateField("I_PRODUCT", "C", mProdlen, 0)        'Cod.Produto
+        Call sx_CreateField("I_PRODUCT", "C", 12, 0)        'Cod.Produto
         Call sx_CreateField("I_NAME", "C", 35, 0)        'Descricao
         ' Quantity keeps 3 decimals and unit cost keeps 5. Grid edits are rounded to these when
         ' written back.

@@ -56,7 +56,7 @@ Public Class PCFPRO_Fabrico_Print
         i = sx_CreateField("OPER", "C", 4, 0)
         i = sx_CreateField("DATA", "D", 8, 0)
         i = sx_CreateField("TIPO", "C", 8, 0)
-        i = sx_CreateField("PROD", "C", mProdlen, 0)
+        i = sx_CreateField("PROD", "C", 12, 0)
         i = sx_CreateField("PROD_NM", "C", 35, 0)
         i = sx_CreateField("QUANT", "N", 10, 2)
         i = sx_CreateField("UNIT", "N", 12, mDec)

@@ -34,7 +34,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
         '---------------------------------------------------------------------
         ColTemp = New DataColumn("Produto", GetType(String))
         ' The length 12 matches the I_PRODUCT width in the temp file.
-        ColTemp.MaxLength = mProdlen      'VALOR MAXIMO A DEFINIR EM RELAÇÃO A BASE DE DADOS
+        ColTemp.MaxLength = 12      'VALOR MAXIMO A DEFINIR EM RELAÇÃO A BASE DE DADOS
         DT1.Columns.Add(ColTemp)
 
         ColTemp = New DataColumn("Nome", GetType(String))
@@ -206,7 +206,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
         RC = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, wFields)
 
         ' The widths 12 and 35 match the MaxLength of the Produto and Nome columns in DT1.
-        sx_CreateField("I_PRODUCT", "C", mProdlen, 0)
+        sx_CreateField("I_PRODUCT", "C", 12, 0)
         sx_CreateField("I_NAME", "C", 35, 0)
         sx_CreateField("I_QUANT", "N", 12, 3)
         sx_CreateField("I_UNIT", "N", 12, 5)

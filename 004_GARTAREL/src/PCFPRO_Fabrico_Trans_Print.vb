@@ -75,7 +75,7 @@ Public Class PCFPRO_Fabrico_Trans_Print
         sx_CreateField("OPER", "C", 4, 0)
         sx_CreateField("DATA", "D", 8, 0)
         sx_CreateField("TIPO", "C", 12, 0)
-        sx_CreateField("PROD", "C", mProdlen, 0)
+        sx_CreateField("PROD", "C", 12, 0)
         sx_CreateField("PROD_NM", "C", 35, 0)
         sx_CreateField("QUANT", "N", 10, 2)
         sx_CreateField("UNIT", "N", 12, mDec)

@@ -83,7 +83,7 @@ Partial Class PCFPRO_SpeedQuote
         sx_CreateField("ORC_HR", "C", 5, 0)
         sx_CreateField("CLIENTE", "C", 8, 0)
         sx_CreateField("CLI_NM", "C", 40, 0)
-        sx_CreateField("PRODUTO", "C", 16, 0)
+        sx_CreateField("PRODUTO", "C", 12, 0)
         sx_CreateField("DESC1", "C", 40, 0)
         sx_CreateField("QUANT", "N", 12, 3)
         sx_CreateField("UNIT", "N", 12, 5)

@@ -286,7 +286,7 @@ Public Class CustomersTests
     <Fact>
     Public Sub Quick_activity_saved_with_its_product()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
-        Dim act = "ACT0000000000001"
+        Dim act = "ACT000000001"
         Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
             Answer(Of PCFR55_Actividade_Rapida)(Sub(q)
                 q.sProduct.Text = "P0"
@@ -313,7 +313,7 @@ Public Class CustomersTests
     <Fact>
     Public Sub Activity_added_and_modified()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
-        Dim act = "ACT0000000000002", listed = 0
+        Dim act = "ACT000000002", listed = 0
         Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
             Answer(Of PCFR92_Actividade_New)(Sub(n)
                 n.sProduct.Text = "P0"
@@ -484,7 +484,7 @@ Public Class CustomersTests
     ' Actividades -> PCFR90 -> Elimina, a double click and Yes: the activity and its lines are gone, another stays.
     <Fact>
     Public Sub Activity_deleted_with_its_lines()
-        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+        For Each a In {"ACT000000001", "ACT000000002"}
             Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
             Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 1.0)
         Next
@@ -496,8 +496,8 @@ Public Class CustomersTests
                                                              DoubleClick(l.Grid4, 1)
                                                          End Sub)
         Assert.True(listed = 2, String.Join("; ", Dialogs.Seen))
-        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT").Single()("E_ESTRUCT"))
-        Assert.Equal("ACT0000000000002", Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT").Single()("I_ESTRUCT"))
+        Assert.Equal("ACT000000002", Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT").Single()("E_ESTRUCT"))
+        Assert.Equal("ACT000000002", Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT").Single()("I_ESTRUCT"))
     End Sub
 
     ' Key "Transacções": the customer's sales lines (A_TYPE 2, net of discount); a purchase line is not among them.
@@ -623,7 +623,7 @@ Public Class CustomersTests
     <Fact>
     Public Sub Activity_card_printed()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
-        For Each a In {"ACT0000000000001", "ACT0000000000002"}
+        For Each a In {"ACT000000001", "ACT000000002"}
             Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", a, "E_NAME", "Montagem " & a.Last(), "E_DATE", "2026/01/10")
             Jobs.AddRecord(Lasernet1.fPCFEDI, "I_ESTRUCT", a, "I_NIVEL", "1", "I_PROD1", "P001", "I_QUANT", 2.0)
         Next
@@ -643,8 +643,8 @@ Public Class CustomersTests
     ' its product's name and price (F0000EDP) is printed (CR_PCFN90).
     <Fact>
     Public Sub Activity_list_printed()
-        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "ACT0000000000001", "P_NAME", "Montagem")
-        Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", "ACT0000000000001", "E_NAME", "Montagem", "E_TABELA", 20.0, "E_DATE", "2026/01/10")
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "ACT000000001", "P_NAME", "Montagem")
+        Jobs.AddRecord(Lasernet1.fPCFEDP, "E_ESTRUCT", "ACT000000001", "E_NAME", "Montagem", "E_TABELA", 20.0, "E_DATE", "2026/01/10")
         Dim export = ""
         Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
                                                              Answer(Of PCFMAP_Lista_de_Estruturas)(Sub(m) Jobs.Click(m.btnPrint))

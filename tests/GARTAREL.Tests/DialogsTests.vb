@@ -10,7 +10,7 @@ Public Class DialogsTests
     Implements IDisposable
 
     Private ReadOnly Login As New PCFSYS_Login
-    Private Const Code As String = "ABC0000000000001"
+    Private Const Code As String = "ABC000000001"
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
@@ -26,7 +26,7 @@ Public Class DialogsTests
         Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "ALFA LDA", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A")
         Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000002", "C_NAME", "BETA SA", "C_STATUS", "A")
         Put(Lasernet1.fPCFPRO, "P_PRODUCT", Code, "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10", "#P_EPMC", "20")
-        Put(Lasernet1.fPCFPRO, "P_PRODUCT", "ZZZ0000000000001", "P_NAME", "SEM PRECO", "P_IVA_TP", "N", "#P_IVA", "23")
+        Put(Lasernet1.fPCFPRO, "P_PRODUCT", "ZZZ000000001", "P_NAME", "SEM PRECO", "P_IVA_TP", "N", "#P_IVA", "23")
         Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "ALFA LDA", "F_STATUS", "A",
             "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
     End Sub

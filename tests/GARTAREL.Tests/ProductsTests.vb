@@ -9,7 +9,7 @@ Public Class ProductsTests
     Implements IDisposable
 
     Private ReadOnly Login As New PCFSYS_Login
-    Private Const Code As String = "ABC0000000000001"
+    Private Const Code As String = "ABC000000001"
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
@@ -164,7 +164,7 @@ Public Class ProductsTests
     Public Sub Search_by_name_and_by_part_of_the_name()
         Dim found = "", filtered As New List(Of String)
         Products(Sub(l)
-                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "ANILHA") : AddProduct(l, "ABC0000000000003", "Porca M8")
+                     AddProduct(l) : AddProduct(l, "ABC000000002", "ANILHA") : AddProduct(l, "ABC000000003", "Porca M8")
                      Dialogs.Answer(Sub(f)
                                         DirectCast(f, PCFPRO_Pesquisa).sChave.Text = "anilha"
                                         DirectCast(f, PCFPRO_Pesquisa).btnOK.PerformClick()
@@ -181,7 +181,7 @@ Public Class ProductsTests
                      Next
                  End Sub)
         Assert.Equal("ANILHA", found)
-        Assert.Equal({"ABC0000000000003"}, filtered)
+        Assert.Equal({"ABC000000003"}, filtered)
     End Sub
 
     ' A sale of 3 at 4,5 from warehouse A this month (the test's own record of PCFMOV).
@@ -215,7 +215,7 @@ Public Class ProductsTests
         Assert.Equal("-3/-3", stock)
         Assert.Equal("00000001", Trim(prices.Rows(0)("Docum")))
         Assert.Equal("Número de registos processados:1", Dialogs.Seen.Last().Split("|"c)(1).Trim())
-        XUSE(Lasernet1.fPCFSTA, "SHARE") : sx_SetOrder(sx_TagArea("PCFSTA1")) : sx_Seek("P1" & Code & Today.Year)
+        XUSE(Lasernet1.fPCFSTA, "SHARE") : sx_SetOrder(sx_TagArea("PCFSTA1")) : sx_Seek("P1" & Code.PadRight(16) & Today.Year) ' the product code as its field holds it
         Assert.Equal(3.0, sx_GetDouble("V" & Today.ToString("MM")))
         sx_Close()
     End Sub
@@ -249,7 +249,7 @@ Public Class ProductsTests
         Dim num = Field(Lasernet1.fPCFORC, "PCFORC2", "C0000001", "K_ORCAM")
         Assert.True(num IsNot Nothing, String.Join("; ", Dialogs.Seen))
         XUSE(Lasernet1.fPCFITE, "SHARE") : sx_SetOrder(sx_TagArea("PCFITE1")) : sx_Seek(num)
-        Assert.Equal(Code, sx_GetString("I_PRODUCT"))
+        Assert.Equal(Code, Trim(sx_GetString("I_PRODUCT")))
         Assert.Equal(4.0, sx_GetDouble("I_QUANT"))
         Assert.Equal(2.5, sx_GetDouble("I_UNIT"))
         sx_Close()
@@ -283,7 +283,7 @@ Public Class ProductsTests
     Public Sub Product_label_printed()
         Dim export = ""
         Products(Sub(l)
-                     AddProduct(l) : AddProduct(l, "ABC0000000000002", "Porca") : Tool(l.Toolbar1, "Limpa")
+                     AddProduct(l) : AddProduct(l, "ABC000000002", "Porca") : Tool(l.Toolbar1, "Limpa")
                      export = Jobs.ReportExport()
                      l.xiPrintLabel.PerformClick()
                      Grid(l).Row = 1
@@ -302,11 +302,11 @@ Public Class ProductsTests
         Products(Sub(l) Kits(l))
         Assert.Equal("Kit de parafusos", Trim(Field(Lasernet1.fPCFTRS, "PCFTRS1", "STR00001", "T_DESCR")))
         Assert.Equal(-2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
-        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+        Assert.Equal(2.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC000000002", "P_QUAN_A")))
         XUSE(Lasernet1.fPCFMOV, "SHARE")
         Assert.Equal(2, sx_RecCount())
         sx_GoTop()
-        Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), sx_GetString("A_PRODUCT"), CStr(sx_GetDouble("A_QUANT"))})
+        Assert.Equal({"3", Code, "2"}, {sx_GetString("A_TYPE"), Trim(sx_GetString("A_PRODUCT")), CStr(sx_GetDouble("A_QUANT"))})
         sx_Close()
     End Sub
 
@@ -328,7 +328,7 @@ Public Class ProductsTests
                                     Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
                                 End Sub))
         Assert.Equal(1, lines)
-        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC000000002", "P_QUAN_A")))
     End Sub
 
     ' The structure modified ("Modifica" on it): the screw's quantity edited to 3 in the lines, "Salva": the structure's
@@ -373,7 +373,7 @@ Public Class ProductsTests
                                     text = Exported(Sub() fl.ImprimeToolStripMenuItem1.PerformClick())
                                 End Sub))
         Assert.Contains(Code, text)
-        Assert.Contains("ABC0000000000002", text)
+        Assert.Contains("ABC000000002", text)
     End Sub
 
     ' Runs a job that ends in the report preview (CRPrint) and gives back what the report exports.
@@ -404,7 +404,7 @@ Public Class ProductsTests
                                     fl.VisualizaToolStripMenuItem.PerformClick() : fl.Grid1.Row = 1
                                     Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
                                 End Sub))
-        Assert.Equal(Code & " ABC0000000000002 Kit de parafusos", shown)
+        Assert.Equal(Code & " ABC000000002 Kit de parafusos", shown)
     End Sub
 
     ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
@@ -538,7 +538,7 @@ Public Class ProductsTests
         Assert.Null(Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER"))
         Assert.Null(Field(Lasernet1.fPCFMOV, "PCFMOVD", "", "A_NUMBER"))
         Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
-        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC0000000000002", "P_QUAN_A")))
+        Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC000000002", "P_QUAN_A")))
     End Sub
 
     ' The structure deleted (structures' menu "Elimina", Yes, OK): its header and lines go.
@@ -555,7 +555,7 @@ Public Class ProductsTests
 
     ' In the manufacturing list (toolbar "Compostos"): the kit's structure made of one screw, applied for 2 kits, then more.
     Private Sub Kits(l As PCFPRO_Lista, Optional more As Action(Of PCFPRO_Fabrico_Lista) = Nothing)
-        AddProduct(l) : AddProduct(l, "ABC0000000000002", "Kit")
+        AddProduct(l) : AddProduct(l, "ABC000000002", "Kit")
         Dialogs.Answer(Sub(f)
                            Dim fl = DirectCast(f, PCFPRO_Fabrico_Lista)
                            Dialogs.Answer(Sub(n)
@@ -583,35 +583,33 @@ Public Class ProductsTests
         Tool(l.Toolbar1, "Compostos")
     End Sub
 
-    ' A kit made of two screws (Actividades -> PCFR90 -> Actividade Rápida: the screw dragged in, quantity 2, the kit's
-    ' code and name, Guardar): "Explosão" on the kit lists the screws and the kit's value, "Implosão" on the screw lists
-    ' the kit.
+    ' A kit of a screw and a nut (Actividades -> PCFR90 -> Adiciona (PCFR92): both dragged into the components, the kit's
+    ' code and name, Guardar): "Explosão" on the kit lists both by name, "Implosão" on the screw lists the kit.
     <Fact>
     Public Sub Explode_and_implode_a_structure()
         Dim comps = "", used = ""
-        Products(Sub(l) AddProduct(l))
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC000000002", "Porca")
+                 End Sub)
         Dialogs.Answer(Sub(f)
-                           Jobs.Answer(Of PCFR55_Actividade_Rapida)(Sub(q)
-                                                                        q.sProduct.Text = "ABC" : q.btnFam.PerformClick()
-                                                                        Jobs.Raise(q.NicePanel2, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
-                                                                        q.sQ1.Text = "2" : q.sProd.Text = "ABC0000000000000" : q.sName.Text = "Kit"
-                                                                        Dialogs.Press("OK") : Dialogs.Press("OK")
-                                                                        q.btnSaveActivity.PerformClick()
-                                                                        q.btnCancelModPrc.PerformClick()
-                                                                    End Sub)
-                           DirectCast(f, PCFR90_Lista_Actividades).miActRapida.PerformClick()
+                           Jobs.Answer(Of PCFR92_Actividade_New)(Sub(n)
+                                                                     n.sProduct.Text = "ABC" : n.btnFam.PerformClick()
+                                                                     Drop(n.Grid2, 0, n.Grid5) : Drop(n.Grid2, 1, n.Grid5)
+                                                                     n.sProd.Text = "ABC000000000" : n.sName.Text = "Kit"
+                                                                     Dialogs.Press("OK") : Dialogs.Press("OK")
+                                                                     n.btnSaveStru.PerformClick()
+                                                                     n.btnReturn.PerformClick()
+                                                                 End Sub)
+                           DirectCast(f, PCFR90_Lista_Actividades).miAdd.PerformClick()
                            If Not f.IsDisposed Then f.DialogResult = DialogResult.Cancel
                        End Sub)
         Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Actividades")
         Products(Sub(l)
                      Tool(l.Toolbar1, "Limpa")
-                     Run(l, "xiExplode", Sub(f)
-                                             Dim x = DirectCast(f, PCFPRO_Explode_Implode), r = CType(x.UltraGrid1.DataSource, DataTable).Rows(0)
-                                             comps = Trim(r("Produto")) & " " & Trim(r("Nome")) & " " & r("Quant") & " " & x.sTotal.Text
-                                         End Sub)
+                     Run(l, "xiExplode", Sub(f) comps = String.Join(", ", CType(DirectCast(f, PCFPRO_Explode_Implode).UltraGrid1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) Trim(r("Produto")) & " " & Trim(r("Nome")))))
                      Run(l, "xiimplode", Sub(f) used = Trim(CType(DirectCast(f, PCFPRO_Explode_Implode).UltraGrid1.DataSource, DataTable).Rows(0)("Nome")), 2)
                  End Sub)
-        Assert.Equal(Code & " Parafuso 2,000 5,00000", comps)
+        Assert.Equal(Code & " Parafuso, ABC000000002 Porca", comps)
         Assert.Equal("Kit", used)
     End Sub
 

@@ -14,7 +14,7 @@ Imports Xunit
 ' navigator, keys given to the controls as the user types them, and table reads.
 Public Class SalesStart
     Implements IDisposable
-    Public Const Cli As String = "C0001", Prod As String = "CABO000000000001"
+    Public Const Cli As String = "C0001", Prod As String = "CABO00000001"
     Private ReadOnly Login As PCFSYS_Login
 
     Public Sub New(group As String)

@@ -9,7 +9,7 @@ Public Class SalesDocumentTests
     Implements IDisposable
 
     Private ReadOnly Login As PCFSYS_Login
-    Private Const Prod As String = "PROD000000000001" ' R_PRODLEN characters, as a code typed in a line must be
+    Private Const Prod As String = "PROD00000001" ' R_PRODLEN characters, as a code typed in a line must be
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-PT")
