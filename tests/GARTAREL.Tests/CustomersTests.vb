@@ -459,19 +459,19 @@ Public Class CustomersTests
         Assert.Equal("VIS|Visita anual", act)
     End Sub
 
-    ' CRM -> Imprime (NORVALIA_CRM_Imprime_Actividades): with "Completo" unticked only the open activity of this month is
-    ' printed (T0000ACT, CR_PCFACT).
+    ' CRM -> Imprime (NORVALIA_CRM_Imprime_Actividades): with "Completo" unticked and técnico V01 only his open activity of
+    ' this month is printed (T0000ACT, CR_PCFACT).
     <Fact>
     Public Sub CRM_activities_printed_by_state()
         Customer()
         Dim d = Format(Today, "yyyy/MM/dd")
-        For Each r In {({"ACT00001", "A", "Ligar"}), ({"ACT00002", "C", "Visitar"})}
-            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_ASSUNTO", r(2), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d, "K_STAT_DT", d)
+        For Each r In {({"ACT00001", "A", "Ligar", "V01"}), ({"ACT00002", "C", "Visitar", "V01"}), ({"ACT00003", "A", "Enviar", "V02"})}
+            Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", r(0), "K_STATUS", r(1), "K_ASSUNTO", r(2), "K_VEND", r(3), "K_TYPE_ACT", "TEL", "K_DATE", d, "K_ENTRY_DT", d, "K_STAT_DT", d)
         Next
         Dim export = ""
         Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
                                                           Answer(Of NORVALIA_CRM_Imprime_Actividades)(Sub(p)
-                                                                                                         p.sC.Checked = False
+                                                                                                         p.sC.Checked = False : p.sVend.EditText = "V01"
                                                                                                          export = ReportExport()
                                                                                                          p.btnPrint.PerformClick()
                                                                                                      End Sub)

@@ -106,6 +106,7 @@ Public Class ProductsTests
         Assert.Equal("Parafuso M8", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_NAME")))
         Assert.Equal(2.5, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_VEN1E")))
         Assert.Equal("+", Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_IVA_TP"))
+        Assert.Equal("P", Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_MATSER")) ' the kind the new product got (Material)
     End Sub
 
     ' The card's picture: "Escolher" takes a jpg through the file dialog, "Guardar" copies it to PIMAGES\PRO_<code>.jpg

@@ -148,7 +148,7 @@ Public Class PurchasingTests
 
     ' Compras -> Adiciona novo Documento > Fatura -> PCF211 (supplier) -> PCF210 (header) -> PCF220 (lines) ->
     ' Adiciona -> PCF222 (product, quantity) -> Salva -> Retorna: PCFENT with the totals of its PCFMOV line, posted in PCFPAY;
-    ' the product's stock up by the quantity bought.
+    ' the product's stock up by the quantity bought, in the default warehouse too.
     <Fact>
     Public Sub Purchase_invoice_with_a_line()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
@@ -183,7 +183,7 @@ Public Class PurchasingTests
         Assert.Equal({"F001", "FT 1", "P001", "3"}, mov.Single().Values.ToArray())
         ' Retorna posts the invoice in accounts payable (after the question, answered Yes)
         Assert.Equal({"F", "F001", "FT 1", "36,9"}, Jobs.Records(Lasernet1.fPCFPAY, "P_TYPE", "P_ACCOUNT", "P_DOCUM", "#P_TOTAL").Single().Values.ToArray())
-        Assert.Equal("3", Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA").Single()("#P_STK_QUA"))
+        Assert.Equal({"3", "3"}, Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA", "#P_QUAN_A").Single().Values.ToArray())
     End Sub
 
     ' Encomendas Forn -> Adiciona Encomenda -> PCFF11 (supplier) -> PCFF21 (header) -> PCFF23 (lines) -> Adiciona ->

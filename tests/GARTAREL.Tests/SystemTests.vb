@@ -306,7 +306,8 @@ Public Class SystemTests
         Assert.Equal({"DOCE"}, docs)
     End Sub
 
-    ' Warehouses (codes A to J only) and payment methods: an entry added and modified, and one refused or deleted.
+    ' Warehouses (codes A to J only; the start's A listed first) and payment methods: an entry added and modified, and one
+    ' refused or deleted.
     <Fact>
     Public Sub Warehouses_and_payment_methods()
         Dim save = Sub(c As AxPOWEREDITLib.AxPowerEdit, n As AxPOWEREDITLib.AxPowerEdit, code As String, name As String)
@@ -315,13 +316,13 @@ Public Class SystemTests
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFTAB_Armazens)
                            f.mxAdd.PerformClick() : save(f.sCode, f.sName, "K", "Fora")
-                           f.mxAdd.PerformClick() : save(f.sCode, f.sName, "A", "Central")
-                           f.mxMod.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
-                           save(f.sCode, f.sName, "A", "Central Norte")
+                           f.mxAdd.PerformClick() : save(f.sCode, f.sName, "B", "Central")
+                           f.mxMod.PerformClick() : f.Grid1.Row = 2 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           save(f.sCode, f.sName, "B", "Central Norte")
                            f.btnReturn.PerformClick()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabWareh")
-        Assert.Equal({"Central Norte"}, Rows(Lasernet1.fPCFARM, "A_NAME"))
+        Assert.Equal({"ARMAZEM PRINCIPAL", "Central Norte"}, Rows(Lasernet1.fPCFARM, "A_NAME"))
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Código de Armazém tem de ser A a J"))
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFTAB_Metodos_Pag)
