@@ -318,11 +318,12 @@ Namespace Infragistics.Win.UltraWinEditors
             ResumeLayout()
             mBuilding = False
         End Sub
-        ' The items go down from ItemOrigin and on in the next column where the control's height ends; laid again when the
-        ' control is sized (the designer sizes it after adding its items).
+        ' The items, a line of their text high, go down from ItemOrigin and on in the next column where the control's height
+        ' ends; laid again when the control is sized (the designer sizes it after adding its items).
         Private Sub LayItems()
             Dim x = ItemOrigin.X, y = ItemOrigin.Y, colW = 0
             For Each rb As RadioButton In Controls
+                rb.MaximumSize = New Size(0, rb.Font.Height)
                 Dim h = rb.PreferredSize.Height
                 If y > ItemOrigin.Y AndAlso y + h > Height Then
                     x += colW + ItemSpacingHorizontal : y = ItemOrigin.Y : colW = 0
