@@ -56,7 +56,7 @@ Public Class NORVALIA_CRM_View_Campanha
         Me.sDescr.Text = sx_GetString("C_DESCR")
         Me.sCompras.Text = sx_GetDouble("C_COMPRAS")
         Me.sAfter.Text = xx_GetDateString("C_AFTER")
-        Me.sFamilias.Text = xx_GetDateString("C_FAMILIAS")
+        Me.sFamilias.Text = sx_GetString("C_FAMILIAS")
         sx_Close()
     End Function
 

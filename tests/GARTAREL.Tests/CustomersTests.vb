@@ -211,16 +211,19 @@ Public Class CustomersTests
         Assert.Equal({Code, "TEL", "Ligar", "C"}, Jobs.Records(Lasernet1.fPCFMKT, "K_CLIENT", "K_TYPE_ACT", "K_ASSUNTO", "K_STATUS").Single().Values.ToArray())
     End Sub
 
-    ' CRM -> Campanhas -> Adiciona: Extrai picks the customers, Gera writes the campaign, its items and one activity
-    ' per customer; Visualiza and a double click show the campaign with its items; Lista prints the campaigns.
+    ' CRM -> Campanhas -> Adiciona: Extrai picks the customers who bought products of the families typed, Gera writes
+    ' the campaign, its items and one activity per customer; Visualiza and a double click show the campaign with its
+    ' families and items; Lista prints the campaigns.
     <Fact>
     Public Sub Campaign_generated_viewed_and_listed()
         Customer()
-        Dim items = 0, export = ""
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C09002", "C_NAME", "Outro Cliente", "C_STATUS", "A", "C_VEND", "01")
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_CLIENT", Code, "A_PRODUCT", "AB0000000001", "A_NUMBER", "00000001")
+        Dim items = 0, export = "", families = ""
         Open(Of NORVALIA_CRM_Lista_Actividades)("CRM", Sub(l)
             Answer(Of NORVALIA_CRM_Lista_Campanhas)(Sub(c)
                 Answer(Of NORVALIA_CRM_Add_Campanha)(Sub(a)
-                    a.sCampName.Text = "Primavera" : a.sVend.EditText = "01"
+                    a.sCampName.Text = "Primavera" : a.sVend.EditText = "01" : a.sFamilias.Text = "AB"
                     Dialogs.Press("OK")
                     a.btnExtract.PerformClick()
                     Dialogs.Press("Yes") : Dialogs.Press("OK")
@@ -230,7 +233,7 @@ Public Class CustomersTests
                 c.btnAdd.PerformClick()
                 Enabled(c)
                 Answer(Of NORVALIA_CRM_View_Campanha)(Sub(v)
-                    items = v.Grid1.Rows.Count - 1
+                    items = v.Grid1.Rows.Count - 1 : families = Trim(v.sFamilias.Text)
                     v.btnReturn.PerformClick()
                 End Sub)
                 c.btnView.PerformClick()
@@ -245,6 +248,7 @@ Public Class CustomersTests
             Tool(l.Toolbar1, "Campanhas")
         End Sub)
         Assert.True(items = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal("AB", families)
         Assert.Equal({"CA-00001", "Primavera", "1"}, Jobs.Records(Lasernet1.fPCFCAM, "C_CAMPANHA", "C_CAMP_NM", "#C_ITEMS").Single().Values.ToArray())
         Assert.Equal({"CA-00001", Code, "Ana"}, Jobs.Records(Lasernet1.fPCFCAI, "C_CAMPANHA", "C_CLIENT", "C_CONTACT").Single().Values.ToArray())
         Assert.Equal({Code, "CA-00001", "ACT00001", "B"}, Jobs.Records(Lasernet1.fPCFMKT, "K_CLIENT", "K_CAMPANHA", "K_NUMBER", "K_STATUS").Single().Values.ToArray())
