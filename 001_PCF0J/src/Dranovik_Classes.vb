@@ -122,7 +122,7 @@ Module SAFT1
 
 XSAFT_USE_ERRO:
         MsgBox("Erro de base de dados. Por favor avise a Beldavel", MsgBoxStyle.Critical)
-        Resume Next
+        Exit Function
     End Function
 
     Public Function xSAFT_Round(Valor As Double, DecimalPlaces As Integer) As Double
