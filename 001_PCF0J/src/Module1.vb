@@ -24,9 +24,9 @@ Module Module1
         mSOAPREQUEST = ""
         '
         mSOAPREQUEST = mSOAPREQUEST & "<?xml version='1.0' encoding='UTF-8'  standalone='no'?>" & vbCrLf
-        mSOAPREQUEST = mSOAPREQUEST & "<SOAP-ENV:Envelope xmlns:SOAP-ENV='http://schemas.xmlsoap.org/soap/envelope\'>" & vbCrLf
+        mSOAPREQUEST = mSOAPREQUEST & "<SOAP-ENV:Envelope xmlns:SOAP-ENV='http://schemas.xmlsoap.org/soap/envelope/'>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<SOAP-ENV:Header>" & vbCrLf
-        mSOAPREQUEST = mSOAPREQUEST & "<wss:Security xmlns:wss=\'http://schemas.xmlsoap.org/ws/2002/12/secext\'>" & vbCrLf
+        mSOAPREQUEST = mSOAPREQUEST & "<wss:Security xmlns:wss='http://schemas.xmlsoap.org/ws/2002/12/secext'>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<wss:UsernameToken>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<wss:Username>" + mUtilizadorNome + "</wss:Username>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<wss:Password>" + mPassEncriptada + "</wss:Password>" & vbCrLf
@@ -36,7 +36,7 @@ Module Module1
         mSOAPREQUEST = mSOAPREQUEST & "</wss:Security>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "</SOAP-ENV:Header>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<SOAP-ENV:Body>" & vbCrLf
-        mSOAPREQUEST = mSOAPREQUEST & "<ns2:RegisterInvoiceElem xmlns:ns2=\'http://servicos.portaldasfinancas.gov.pt/faturas\'>" & vbCrLf
+        mSOAPREQUEST = mSOAPREQUEST & "<ns2:RegisterInvoiceElem xmlns:ns2='http://servicos.portaldasfinancas.gov.pt/faturas'>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<TaxRegistrationNumber>123456789</TaxRegistrationNumber>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<ns2:InvoiceNo>00502/13F</ns2:InvoiceNo>" & vbCrLf
         mSOAPREQUEST = mSOAPREQUEST & "<ns2:InvoiceDate>2013-03-27</ns2:InvoiceDate>" & vbCrLf
