@@ -111,7 +111,7 @@ Partial Public Class Login6
             mOperSMTPPort = 25
             mOperSMTPTimeOut = 5
 
-            mOperOK = "s"
+            mOperOK = "n"
             Exit Sub
 
         End If
