@@ -16,6 +16,11 @@ Public Class PCF282_Print_Ficha_Tecnica
     ''' Print both move to it.
     ''' </summary>
     Private mClientRec As Double = 0
+    ''' <summary>
+    ''' Record number of the sheet in PCFMKT, set by the screen that opens this one. Load and Save
+    ''' both move to it.
+    ''' </summary>
+    Public mActualRec As Integer
 
     Private Sub PCF282_Print_Ficha_Tecnica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -44,8 +49,6 @@ Public Class PCF282_Print_Ficha_Tecnica
         sVend.MaxDropDownItems = mTotItems + 1
 
         xUse(fPCFMKT, "SHARE")
-
-        Dim mActualRec As Integer
 
         sx_Go(mActualRec)
 
@@ -160,6 +163,7 @@ Public Class PCF282_Print_Ficha_Tecnica
 
 
         f.ShowDialog()
+        f.Dispose()
 
         ' The form closes once the report dialog returns.
         Me.Dispose()
@@ -473,8 +477,6 @@ Public Class PCF282_Print_Ficha_Tecnica
         sx_Close()
 
         Ret = xUse(fPCFMKT, "RW")
-
-        Dim mActualRec As Integer
 
         sx_Go(mActualRec)
 
