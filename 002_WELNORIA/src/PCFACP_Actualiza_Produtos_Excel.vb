@@ -103,6 +103,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
         If oFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             fileName = oFileDialog.FileName
+            btnActualiza.Enabled = False
 
             '' Splits directory and file name
             Dim lFileInfo As New System.IO.FileInfo(fileName)
@@ -139,9 +140,9 @@ Public Class PCFACP_Actualiza_Produtos_Excel
             myRange = FpSpread1.ActiveSheet.Models.Data
             nCols = myRange.NonEmptyColumnCount()
 
-            ' A sheet with fewer than two non-empty columns is rejected before the update button
+            ' A sheet with fewer than three non-empty columns is rejected before the update button
             ' is enabled by this load.
-            If nCols < 2 Then
+            If nCols < 3 Then
                 MsgBox("Esta folha de Cálculo contém menos de 3 Colunas - não pode ser usada.", MsgBoxStyle.Critical)
                 Exit Sub
             Else
@@ -198,7 +199,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                 FpSpread1.ActiveSheet.Columns(3).Label = "Nome"
 
                 ' Headings are set only for the columns that exist, since nCols can be as low as
-                ' 2.
+                ' 3.
                 If nCols > 4 Then
                     FpSpread1.ActiveSheet.Columns(4).Width = 50
                     FpSpread1.ActiveSheet.Columns(4).Label = "U/Emb"
@@ -297,6 +298,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
             xCriaTempFile(w_file)
             Dim fProdutos
 
+            Try
             ' Products are opened read-write even in test mode, and only the writes below are
             ' skipped.
             fProdutos = DranovikX.XUSE(fPCFPRO, "RW")
@@ -383,9 +385,9 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                 If Trim(mContrib) = "510297145" Then
 
                     w_product = FpSpread1.ActiveSheet.GetText(i, 1)
-                    ' In this branch column 2 is read again without the parse check, replacing the
+                    ' In this branch column 2 is read again only when it parsed, replacing the
                     ' value set above.
-                    w_auxprice1 = FpSpread1.ActiveSheet.GetValue(i, 2)
+                    If w_priceVal <> 0 Then w_auxprice1 = FpSpread1.ActiveSheet.GetValue(i, 2)
                     w_auxeco = 0
                     w_class = 0
 
@@ -395,9 +397,9 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                     w_auxeco = FpSpread1.ActiveSheet.GetValue(i, 2)
                     w_Name = FpSpread1.ActiveSheet.GetText(i, 3)
 
-                    ' Pack size is read only when the sheet has more than 5 columns. Otherwise it
+                    ' Pack size is read only when the sheet has more than 4 columns. Otherwise it
                     ' is 1, so no division takes place.
-                    If nCols > 5 Then
+                    If nCols > 4 Then
                         w_pack = FpSpread1.ActiveSheet.GetValue(i, 4)
                     Else
                         w_pack = 1
@@ -411,7 +413,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
 
                     ' With 7 or fewer columns w_units is not reset. It keeps the previous row's
                     ' value, or Nothing on the first row, and that value is still written to
-                    ' P_UNIT and UNITS.
+                    ' UNITS, and to P_UNIT for added products.
                     If nCols > 6 Then
                         w_units = FpSpread1.ActiveSheet.GetValue(i, 6)
                     Else
@@ -438,13 +440,13 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                     If nCols > 10 Then
                         w_Name_eng = FpSpread1.ActiveSheet.GetValue(i, 10)
                     Else
-                        w_Name_eng = 0
+                        w_Name_eng = ""
                     End If
 
                     If nCols > 11 Then
                         w_Desct_Cd = FpSpread1.ActiveSheet.GetValue(i, 11)
                     Else
-                        w_Desct_Cd = 0
+                        w_Desct_Cd = ""
                     End If
 
                     If nCols > 12 Then
@@ -591,6 +593,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                             w_price1 = Apollo.ApolloAPI.sx_GetDouble("P_VEN1E")
                             w_price2 = Apollo.ApolloAPI.sx_GetDouble("P_VEN2E")
                             w_price11 = Apollo.ApolloAPI.sx_GetDouble("P_VEN3E")
+                            w_auxprice11 = w_price11
                             Apollo.ApolloAPI.sx_GetString("P_BARRAS")
                             w_weight = Apollo.ApolloAPI.sx_GetDouble("P_WEIGHT")
                             w_EcoValor = Apollo.ApolloAPI.sx_GetDouble("P_ECOVALOR")
@@ -644,8 +647,10 @@ Public Class PCFACP_Actualiza_Produtos_Excel
 
                                     ' Unlike the fields above, P_UNIT is written even when the
                                     ' cell is blank, so a blank units column clears the stored
-                                    ' unit.
-                                    Apollo.ApolloAPI.sx_PutString("P_UNIT", w_units)
+                                    ' unit. A sheet without a units column leaves it untouched.
+                                    If nCols > 6 Then
+                                        Apollo.ApolloAPI.sx_PutString("P_UNIT", w_units)
+                                    End If
 
                                     ' Weight is only filled in when the product has none and the
                                     ' sheet gives a non-zero value. An existing weight is never
@@ -730,6 +735,7 @@ Public Class PCFACP_Actualiza_Produtos_Excel
                     Else 'o Produto ou não existe ou o preço é inválido - neste caso cria novo produto
 
                         w_notfound = w_notfound + 1
+                        w_auxprice11 = 0
 
                         If sTeste.Checked = False Then
 
@@ -853,20 +859,21 @@ Public Class PCFACP_Actualiza_Produtos_Excel
 
             Next
 
+            Finally
             ' Every work area opened above, including the temp table, is closed before the print
             ' prompt appears.
             Apollo.ApolloAPI.sx_CloseAll()
+            End Try
 
-            ' When nothing was counted, lblDescription keeps its earlier text, and the print panel
+            ' When nothing was counted, lblDescription shows the zero counts, and the print panel
             ' below is still shown.
             If w_actu = 0 And w_add = 0 Then
 
                 MsgBox("Zero entradas alteradas e/ou adicionadas. Não fez nada!", MsgBoxStyle.Information)
 
-            Else
-                Dranovik1.mMsg = w_actu & " registos do Ficheiro de Produtos foram actualizados. " & w_add & " registos adicionados. Imprime mapa?"
-                lblDescription.Text = Dranovik1.mMsg
             End If
+            Dranovik1.mMsg = w_actu & " registos do Ficheiro de Produtos foram actualizados. " & w_add & " registos adicionados. Imprime mapa?"
+            lblDescription.Text = Dranovik1.mMsg
 
             mMapName.Text = "Importação de Tabela de Preços"
 
