@@ -240,14 +240,15 @@ Public Class PCFACP_Actualiza_Talberel_Excel
 
         ' Rows 0 to 6 are never read. The upper bound comes from the non-empty row count taken at
         ' load time.
+        Try
         For i = 7 To nRows - 1     '14/10/2010
             w_prod = Trim(FpSpread1.ActiveSheet.GetValue(i, 0))                 '28/11/2007
             ' Only references whose trimmed text is exactly 5 characters are processed. Any other
             ' row is skipped silently and never reaches the temp table, not even as "NAO EXISTE".
             If Len(Trim(Mid(w_prod & Space(30), 1, 30))) = 5 Then
                 w_desc = FpSpread1.ActiveSheet.GetValue(i, 1)         '11/01/2011
-                w_cabo = (FpSpread1.ActiveSheet.GetValue(i, 2)).ToString   '11/01/2011
-                w_seccao = (FpSpread1.ActiveSheet.GetValue(i, 3)).ToString  '26/07/2011
+                w_cabo = Convert.ToString(FpSpread1.ActiveSheet.GetValue(i, 2))   '11/01/2011
+                w_seccao = Convert.ToString(FpSpread1.ActiveSheet.GetValue(i, 3))  '26/07/2011
                 w_desc = w_desc & " " & w_cabo & " " & w_seccao
 
                 Double.TryParse(FpSpread1.ActiveSheet.GetValue(i, 5), w_preExcel)    '08/02/2011
@@ -381,8 +382,10 @@ Public Class PCFACP_Actualiza_Talberel_Excel
 
         Next
 
+        Finally
         ' Closes both PCFPRO and the temp table before the print panel opens.
         sx_CloseAll()
+        End Try
 
         ' Zero means no sheet reference matched any product. The print panel still opens.
         If w_cnt_Parcial = 0 Then
