@@ -137,6 +137,8 @@ Public Class PCFACP_Actualiza_Tallator_Excel
             FpSpread1.ActiveSheet.Columns(11).CellType = cellType1
             FpSpread1.ActiveSheet.Columns(12).CellType = cellType1
 
+            btnActualiza.Enabled = False
+
             With CType(FpSpread1.ActiveSheet.Models.Data, Object)
                 'Se folha existir, mas for vazia é necessário fazer A1="",
 
@@ -157,10 +159,10 @@ Public Class PCFACP_Actualiza_Tallator_Excel
             End With 'FpSpread1.ActiveSheet.Data
 
 
-            ' The grid is cut to the non-empty extent. nRows and nCols stay set for the update
-            ' that follows.
+            ' The grid is cut to the non-empty extent, keeping at least the 13 columns used below.
+            ' nRows and nCols stay set for the update that follows.
             FpSpread1.ActiveSheet.RowCount = nRows
-            FpSpread1.ActiveSheet.ColumnCount = nCols
+            FpSpread1.ActiveSheet.ColumnCount = Math.Max(nCols, 13)
 
             FpSpread1.ActiveSheet.Columns(0).Width = 100
             FpSpread1.ActiveSheet.Columns(0).Label = "Código"
