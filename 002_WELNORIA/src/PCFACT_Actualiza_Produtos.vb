@@ -142,6 +142,7 @@ L0:
         Label3.Text = "Transferindo os dados ..."
         Label3.Refresh()
 
+        mTransfer = 0
         mTransfer = myFtp.GetFile(w_zipped, mPath1 & w_zipped)
 
         If mTransfer < 20 Then
@@ -199,9 +200,11 @@ errroFTP:
                 Resume Next
             ElseIf InStr(w_err, "Timeout exceeded".ToUpper) Then
                 mRetry = MsgBox("Excedeu o timeout definido no programa - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Disconnect()
                 If mRetry = MsgBoxResult.Yes Then Resume L0
             ElseIf InStr(w_err, "Uma tentativa de ligação falhou".ToUpper) Then
                 mRetry = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Disconnect()
                 If mRetry = MsgBoxResult.Yes Then Resume L0
             Else
                 MsgBox(w_err)
@@ -404,7 +407,7 @@ errroFTP:
                 mCod = "s"
             End If
 
-            If Len(Trim(pTab)) > 0 Then
+            If mPos = 0 And Len(Trim(pTab)) > 0 Then
                 mCod = "s"
             End If
 
@@ -602,6 +605,9 @@ L0:
 
         If mTransfer < 20 Then
 
+            myFtp.Disconnect()
+            Me.View1.Visible = False
+
             mRetry = MsgBox("Descarrega ficheiro de teste falhou.", MsgBoxStyle.YesNo)
             fReto = "PCFPRX.dbf"
 
@@ -644,11 +650,13 @@ errroFTP:
                 Resume Next
             ElseIf InStr(w_err, "Timeout exceeded".ToUpper) Then
                 mRetry = MsgBox("Ligação lenta - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Disconnect()
                 If mRetry = MsgBoxResult.Yes Then Resume L0
                 fReto = "PCFPRX.dbf"
                 Exit Function
             ElseIf InStr(w_err, "Uma tentativa de ligação falhou".ToUpper) Then
                 mRetry = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Disconnect()
                 If mRetry = MsgBoxResult.Yes Then Resume L0
                 fReto = "PCFPRX.dbf"
                 Return True
