@@ -84,6 +84,7 @@ LOGIN:
         lRes = myFtp.GetFile(getFileName, putFileLaz)
         If lRes < 20 Then
             MsgBox("Descarrega ficheiro de teste falhou.")
+            myFtp.Disconnect()
             Return Nothing
         End If
         myFtp.Disconnect()
@@ -123,6 +124,7 @@ FTPError:
             End If
             If InStr(mMsg, "Timeout exceeded".ToUpper) Then
                 Dim xResp = MsgBox("Ligação lenta - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
@@ -131,12 +133,14 @@ FTPError:
             End If
             If InStr(mMsg, "Uma tentativa de ligação falhou".ToUpper) Then
                 Dim xResp = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
                     Exit Function
                 End If
             End If
+            myFtp.Dispose()
             MsgBox(mMsg)
             Exit Function
         Else
@@ -179,7 +183,7 @@ FTPError:
     End Function
 
     Public Function xLoadGrid2()
-        Grid2.Rows.Count = 0
+        Grid2.Rows.Count = 1
         Dim nFiles As Integer = 0
         Dim item As String
         Dim zip As C1ZipFile = New C1ZipFile()
@@ -207,7 +211,7 @@ FTPError:
         Dim TDrive As String = Trim(sDrives.Text)
         If Directory.Exists(TDrive) Then
             Me.Cursor = Cursors.WaitCursor
-            File.Copy(mFrom, TDrive & "BK_" & Trim(mContrib) & ".zip", True)
+            File.Copy(mFrom, Path.Combine(TDrive, "BK_" & Trim(mContrib) & ".zip"), True)
             Me.Cursor = Cursors.Default
         Else
             MsgBox("Directório " & TDrive & "  não existe", MsgBoxStyle.Critical)
@@ -235,6 +239,10 @@ FTPError:
         End While
         If nTemResposta > 1 Then
             MsgBox("Seleccione apenas um ficheiro", MsgBoxStyle.Exclamation)
+            Return False
+        End If
+        If nTemResposta = 0 Then
+            MsgBox("Seleccione um ficheiro", MsgBoxStyle.Exclamation)
             Return False
         End If
 
@@ -268,18 +276,21 @@ LOGIN:
             Return Nothing
         End If
         myFtp.Disconnect()
-        Exit Function
+        Return True
 
 FTPError:
         If Err.Number = 0 Then
         ElseIf Err.Number = 5 Then ' Invalid procedure call or argument
             Dim mMsg = Err.Description.ToUpper
             If InStr(mMsg, "no such file or directory".ToUpper) Then
-                Resume Next
+                MsgBox("Ficheiro de Backup não existe no servidor", MsgBoxStyle.Critical)
+                myFtp.Dispose()
+                Return False
             End If
             If InStr(mMsg, "No such file".ToUpper) Then
                 MsgBox("Ficheiro ainda não foi criado pelo Query Server", MsgBoxStyle.Critical)
-                Resume Next
+                myFtp.Dispose()
+                Return False
             End If
             If InStr(mMsg, "Nenhuma ligação pôde ser feita".ToUpper) Then
                 MsgBox("Servidor de Backups não responde", MsgBoxStyle.Critical)
@@ -295,6 +306,7 @@ FTPError:
             End If
             If InStr(mMsg, "Timeout exceeded".ToUpper) Then
                 Dim xResp = MsgBox("Ligação lenta - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
@@ -303,12 +315,14 @@ FTPError:
             End If
             If InStr(mMsg, "Uma tentativa de ligação falhou".ToUpper) Then
                 Dim xResp = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
                     Exit Function
                 End If
             End If
+            myFtp.Dispose()
             MsgBox(mMsg)
             Exit Function
         Else
@@ -332,7 +346,8 @@ FTPError:
         End If
 
         Me.Cursor = Cursors.WaitCursor
-        Dim mTempFile As String = mTempFolder & "BK_" & Trim(mContrib) & ".zip"
+        mFileId = "BK_" & Trim(mContrib) & ".zip"
+        Dim mTempFile As String = "C:\L2000Temp\" & mFileId
         File.Copy(lFileFrom, mTempFile, True)
         Me.Cursor = Cursors.Default
         Call xLoadGrid2()
@@ -430,7 +445,7 @@ LOGIN:
         myFtp.TransferType = FtpTransferType.Binary
         myFtp.ChangeDirectory("Backups")
         Grid1.Visible = True
-        Grid1.Rows.Count = 0
+        Grid1.Rows.Count = 1
         Grid2.Enabled = False
 
 
@@ -453,7 +468,7 @@ LOGIN:
         Grid1.Focus()
         Grid1.Enabled = True
         myFtp.Disconnect()
-        If Grid1.Rows.Count < 1 Then
+        If Grid1.Rows.Count - 1 < 1 Then
             MsgBox("Não foram encontrados backups para esta empresa", MsgBoxStyle.Critical)
         End If
         Exit Sub
@@ -484,6 +499,7 @@ FTPError:
             End If
             If InStr(mMsg, "Timeout exceeded".ToUpper) Then
                 Dim xResp = MsgBox("Ligação lenta - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
@@ -492,12 +508,14 @@ FTPError:
             End If
             If InStr(mMsg, "Uma tentativa de ligação falhou".ToUpper) Then
                 Dim xResp = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
+                myFtp.Dispose()
                 If xResp = MsgBoxResult.Yes Then
                     Resume LOGIN
                 Else
                     Exit Sub
                 End If
             End If
+            myFtp.Dispose()
             MsgBox(mMsg)
             Exit Sub
         Else
@@ -513,8 +531,11 @@ FTPError:
             Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
-        Call xGetBackupFromFTP()
+        Dim lOk = xGetBackupFromFTP()
         Me.Cursor = Cursors.Default
+        If lOk Is Nothing OrElse Not CBool(lOk) Then
+            Exit Sub
+        End If
         xLoadGrid2()
         MsgBox("Download do ficheiro OK", MsgBoxStyle.Information, mSystemName)
 

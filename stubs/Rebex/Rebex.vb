@@ -91,6 +91,10 @@ Namespace Rebex.Net
         Public Sub Disconnect()
             If client IsNot Nothing AndAlso client.IsConnected Then client.Disconnect()
         End Sub
+
+        Public Sub Dispose()
+            Disconnect()
+        End Sub
     End Class
 
 End Namespace
