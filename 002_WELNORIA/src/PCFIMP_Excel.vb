@@ -7,6 +7,9 @@ Public Class PCFIMP_Excel
 
     Private Sub PCFIMP_Excel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' The grid starts without its default blank rows, so Create before any sheet is loaded
+        ' finds it empty.
+        C1FlexGrid1.Rows.Count = C1FlexGrid1.Rows.Fixed
 
 
     End Sub
@@ -44,9 +47,9 @@ Public Class PCFIMP_Excel
 
         lqtd = C1FlexGrid1.Rows.Count
 
-        ' Only a row count of exactly 50 is treated as an empty sheet; every other count goes on
-        ' to build the table.
-        If lqtd = 50 Then
+        ' A grid with no rows beyond the two skipped leading rows is treated as an empty sheet;
+        ' any other count goes on to build the table.
+        If lqtd <= 2 Then
             MsgBox("Folha de Excel vazia")
             Exit Sub
         End If
