@@ -83,6 +83,7 @@ Public Class PCFINV_Add_Item
             sx_PutString("I_OPER", mOperID)
 
             sx_Close()
+            mCanSave = False
 
             ' The count date is kept and restored after the fields are cleared, so the next line
             ' reuses it.
@@ -181,8 +182,8 @@ Public Class PCFINV_Add_Item
         Dim mRecno As String
 
         mActiveRow = Grid1.ActiveRow.Index
-        sProd.Text = Grid1.Rows(mActiveRow).Cells("Produto").Text   '0 primeira Coluna
         mRecno = Grid1.Rows(mActiveRow).Cells("Recno").Text
+        sProd.Text = Grid1.Rows(mActiveRow).Cells("Produto").Text   '0 primeira Coluna
 
         Dim Name As Object
 
