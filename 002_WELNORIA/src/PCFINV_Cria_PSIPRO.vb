@@ -210,6 +210,8 @@ nextrec:
             End Select
 
             MsgBox("Resultado da Ligação: " & oConnectDesc & " não pode transferir o ficheiro", MsgBoxStyle.Critical)
+            SregoCETPx1.TerminateConnection()
+            Exit Function
 
         End If
 
