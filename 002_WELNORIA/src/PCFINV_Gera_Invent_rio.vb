@@ -146,7 +146,7 @@ abaixo:
                     Apollo.ApolloAPI.sx_PutString("I_LOC", xLoc)
                     Apollo.ApolloAPI.sx_PutDouble("I_DESCT", 0)
                     Apollo.ApolloAPI.sx_PutDateString("I_DATE", Today)
-                    Apollo.ApolloAPI.sx_PutString("I_TIME", Today.TimeOfDay.ToString)
+                    Apollo.ApolloAPI.sx_PutString("I_TIME", Now.ToString("HH:mm:ss"))
                     Apollo.ApolloAPI.sx_PutString("I_OPER", Dranovik1.mOperID)
                     ' Reselects the product area so the following Skip advances products, not
                     ' inventory records.
@@ -168,6 +168,11 @@ abaixo:
             Apollo.ApolloAPI.sx_CloseAll()
 
         Else
+            If Not IsDate(sDate.Text) Then
+                MsgBox("Data inválida", MsgBoxStyle.Exclamation)
+                Dranovik1.mResult = "0"
+                Exit Sub
+            End If
             a_Id = DranovikX.XUSE(Dranovik1.fPCFPRO, "SHARE")
             Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFPRO1"))
 
@@ -361,7 +366,7 @@ abaixo2:
                         ' Rebuilt records carry the chosen date, while fast-path records carry
                         ' today.
                         Apollo.ApolloAPI.sx_PutDateString("I_DATE", sDate.Text)
-                        Apollo.ApolloAPI.sx_PutString("I_TIME", Today.TimeOfDay.ToString)
+                        Apollo.ApolloAPI.sx_PutString("I_TIME", Now.ToString("HH:mm:ss"))
                         Apollo.ApolloAPI.sx_PutString("I_OPER", Dranovik1.mOperID)
                     End If
                 End If
