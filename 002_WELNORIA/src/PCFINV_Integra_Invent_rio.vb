@@ -29,7 +29,7 @@ Public Class PCFINV_Integra_Inventário
         ' Keeps only the header row before the rows are reloaded.
         Grid1.Rows.Count = 1
 
-        XUSE(fPSIINV, "SHARE")
+        XUSE(mSelectedFile, "SHARE")
 
         sx_SetOrder(sx_TagArea("PSIINV1"))
         Dim Linha As String
@@ -66,6 +66,7 @@ Public Class PCFINV_Integra_Inventário
             mSelectedFile = ofile.FileName
             Dim FileInfo As New System.IO.FileInfo(mSelectedFile)
             Dim DataPath = FileInfo.DirectoryName & "\"
+            mSelectedFile = DataPath & System.IO.Path.GetFileNameWithoutExtension(mSelectedFile)
 
             xShowPsiInv()
         End If
@@ -77,7 +78,7 @@ Public Class PCFINV_Integra_Inventário
         Dim mCount As Integer
         Dim mRecNo
 
-        mWork = XUSE(fPSIINV, "SHARE")
+        mWork = XUSE(mSelectedFile, "SHARE")
 
         mRecNo = sx_RecCount()
         sx_Close()
@@ -91,7 +92,7 @@ Public Class PCFINV_Integra_Inventário
         mAnswer = MsgBox("Vai adicionar as entradas no ecrã ao Inventário corrente - tem a certeza?", vbYesNo)
 
         If mAnswer = vbYes Then
-            mWork = XUSE(fPSIINV, "SHARE")
+            mWork = XUSE(mSelectedFile, "SHARE")
             sx_SetOrder(sx_TagArea("PSIINV1"))
 
             Dim mRec = sx_RecCount()
@@ -163,6 +164,7 @@ Public Class PCFINV_Integra_Inventário
         ' The grid is reloaded afterwards even if the transfer failed, so it shows whatever local
         ' file is there.
         xCopiaFicheiroDoPsion("\Program Files\L2000\Inventario\PSIINV.DBF", fPSIINV & ".DBF")
+        mSelectedFile = fPSIINV
 
         xShowPsiInv()
 
@@ -173,7 +175,7 @@ Public Class PCFINV_Integra_Inventário
         Dim mAnswer = MsgBox("Limpa o ficheiro - tem a certeza?", vbYesNo)
         If mAnswer = vbYes Then
             ' Zap removes every record, so the file is opened exclusively rather than shared.
-            mWork = XUSE(fPSIINV, "EXCLUSIVE")
+            mWork = XUSE(mSelectedFile, "EXCLUSIVE")
             sx_Zap()
 
             sx_Close()
