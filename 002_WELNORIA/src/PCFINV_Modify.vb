@@ -22,18 +22,23 @@ Public Class PCFINV_Modify
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        ' CDbl throws on empty or non-numeric text, which aborts the save.
+        Dim vStock As Double = CDbl(sStock.Text)
+        Dim vQuant As Double = CDbl(sQuant.Text)
+        Dim vUnit As Double = CDbl(sUnit.Text)
+        Dim vDesct As Double = CDbl(sDesct.Text)
+
         ' Opens read-write and locks the current record before writing.
         XUSE(fPCFINV, "RW")
         sx_Go(mPointer1)
         sx_Rlock(sx_RecNo())
 
-        ' CDbl throws on empty or non-numeric text, which aborts the save.
-        sx_PutDouble("I_STOCK", CDbl(sStock.Text))
-        sx_PutDouble("I_QUANT", CDbl(sQuant.Text))
-        sx_PutDouble("I_UNIT", CDbl(sUnit.Text))
+        sx_PutDouble("I_STOCK", vStock)
+        sx_PutDouble("I_QUANT", vQuant)
+        sx_PutDouble("I_UNIT", vUnit)
         ' Currency is always written as "EUR", whatever was stored before.
         sx_PutString("I_MOEDA", "EUR")
-        sx_PutDouble("I_DESCT", CDbl(sDesct.Text))
+        sx_PutDouble("I_DESCT", vDesct)
         sx_PutDateString("I_DATE", sDate.Text)
         sx_PutString("I_TIME", Now.ToString("HH:mm:ss"))
         sx_PutString("I_COMMENTS", sObs.Text)
