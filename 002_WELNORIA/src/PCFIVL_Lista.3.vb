@@ -368,7 +368,11 @@ Partial Public Class PCFIVL_Lista
 
         ' Moves a full page forward from the current page start. If that runs past the end, the
         ' pointer stays put and only the message is shown.
-        sx_Go(Dranovik1.mPointer)
+        If Dranovik1.mPointer = 0 Then
+            sx_GoTop()
+        Else
+            sx_Go(Dranovik1.mPointer)
+        End If
 
         For i = 1 To Dranovik1.NumRows
             sx_Skip(1)
@@ -408,7 +412,11 @@ Partial Public Class PCFIVL_Lista
                 sx_SetOrder(sx_TagArea("PCFINV4"))
         End Select
 
-        sx_Go(Dranovik1.mPointer)
+        If Dranovik1.mPointer = 0 Then
+            sx_GoTop()
+        Else
+            sx_Go(Dranovik1.mPointer)
+        End If
 
         For i = 1 To Dranovik1.NumRows
             sx_Skip(-1)
@@ -472,13 +480,13 @@ Partial Public Class PCFIVL_Lista
 
         Select Case Dranovik1.mSeq
             Case 1
-                tToolTip = sx_GetString("I_PRODUCT") & vbCrLf & sx_GetString("A_DESC_1")
+                tToolTip = sx_GetString("I_PRODUCT") & vbCrLf & sx_GetString("I_NAME")
             Case 2
-                tToolTip = sx_GetString("I_LOCAL")
+                tToolTip = sx_GetString("I_LOC")
             Case 3
                 tToolTip = sx_GetString("I_NAME")
             Case 4
-                tToolTip = sx_GetString("I_BOBINE")
+                tToolTip = sx_GetString("I_MATRIC")
         End Select
 
         Me.ToolTip1.SetToolTip(VScroll1, tToolTip)
@@ -500,6 +508,7 @@ Partial Public Class PCFIVL_Lista
                 ' happens only through PageUp and PageDown.
                 If Grid1.Row = Grid1.TopRow Then
                     Grid1.Row = Grid1.BottomRow
+                    e.Handled = True
                 End If
             Else
                 If e.KeyCode = Keys.Down Then

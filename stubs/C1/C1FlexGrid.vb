@@ -1154,6 +1154,8 @@ Namespace C1.Win.C1FlexGrid
         End Function
 
         Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            ' A key that a KeyDown handler marked handled does not move the cursor (Mono's grid moves it all the same)
+            If e.Handled Then Return True
             If e.KeyCode = Keys.Enter AndAlso KeyActionEnter = KeyActionEnum.None Then Return False
             Return MyBase.ProcessDataGridViewKey(e)
         End Function
