@@ -257,6 +257,7 @@ Partial Public Class PCFIVL_Lista
                 Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
                 Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
                 Grid1.ShowCursor = False
+                mGridActive = False
                 Dim Show_flag As Object = False
 
                 If mFunction = "View" Then
