@@ -53,9 +53,9 @@ Partial Public Class PCFIVL_Lista
         mNm07 = sx_GetString("R_INV07_NM")
         mNm08 = sx_GetString("R_INV08_NM")
         mNm09 = sx_GetString("R_INV09_NM")
-        Dim mNm10 = sx_GetString("R_INV10_NM")
-        Dim mNm11 = sx_GetString("R_INV11_NM")
-        Dim mNm12 = sx_GetString("R_INV12_NM")
+        mNm10 = sx_GetString("R_INV10_NM")
+        mNm11 = sx_GetString("R_INV11_NM")
+        mNm12 = sx_GetString("R_INV12_NM")
 
         sx_Close()
 

@@ -6,9 +6,6 @@ Partial Public Class PCFIVL_Lista
     '=================================================================================================
     Private Sub eBar_NodeMouseClick(ByVal e As System.EventArgs, ByVal oNode As PureComponents.Navigator.Node) Handles eBar.NodeMouseClick
         Dim fCDX As Object
-        Dim mNm09 As Object = Nothing
-        Dim mNm10 As Object = Nothing
-        Dim mNm11 As Object = Nothing
         ' The node index is zero-based, so the first node gives "1". Any value outside "1" to "12"
         ' falls back to the first file.
         mInvFiltro = CStr(oNode.Index + 1)
@@ -55,22 +52,22 @@ Partial Public Class PCFIVL_Lista
                 fCDX = mPath1 & "PCFINVH.CDX"
 
             Case "9"
-                Text = "Inventário Nº 9: " & mNm06
+                Text = "Inventário Nº 9: " & mNm09
                 fPCFINV = mPath1 & "PCFINVI"
                 fCDX = mPath1 & "PCFINVI.CDX"
 
             Case "10"
-                Text = "Inventário Nº 10: " & mNm09
+                Text = "Inventário Nº 10: " & mNm10
                 fPCFINV = mPath1 & "PCFINVJ"
                 fCDX = mPath1 & "PCFINVJ.CDX"
 
             Case "11"
-                Text = "Inventário Nº 11: " & mNm10
+                Text = "Inventário Nº 11: " & mNm11
                 fPCFINV = mPath1 & "PCFINVK"
                 fCDX = mPath1 & "PCFINVK.CDX"
 
             Case "12"
-                Text = "Inventário Nº 12: " & mNm11
+                Text = "Inventário Nº 12: " & mNm12
                 fPCFINV = mPath1 & "PCFINVL"
                 fCDX = mPath1 & "PCFINVL.CDX"
 

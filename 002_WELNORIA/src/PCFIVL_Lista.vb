@@ -12,10 +12,10 @@ Partial Public Class PCFIVL_Lista
 
 #Region " Código gerado pelo Windows Form Designer "
     ''' <summary>
-    ''' One As String clause types all nine names. Each one starts as Nothing, not as an empty
+    ''' One As String clause types all twelve names. Each one starts as Nothing, not as an empty
     ''' string, until it is assigned.
     ''' </summary>
-    Private mNm01, mNm02, mNm03, mNm04, mNm05, mNm06, mNm07, mNm08, mNm09 As String
+    Private mNm01, mNm02, mNm03, mNm04, mNm05, mNm06, mNm07, mNm08, mNm09, mNm10, mNm11, mNm12 As String
 
     ''' <summary>
     ''' Friend lets any code in the same assembly reach these controls. WithEvents lets methods
