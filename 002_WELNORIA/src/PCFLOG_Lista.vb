@@ -48,6 +48,7 @@ Public Class PCFLOG_Lista
         Me.WindowState = FormWindowState.Maximized
         ' The first page is read before the form is first shown.
         Show_Data()
+        mLoaded = True
 
     End Sub
 
