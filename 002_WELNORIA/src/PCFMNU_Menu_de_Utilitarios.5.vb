@@ -113,7 +113,7 @@ Partial Public Class PCFMNU_Menu_de_Utilitarios
         End If
 
         If mGood = "N" Then
-            MsgBox("Prefixo da Guia não pode ser igual a outro")
+            MsgBox("Prefixos dos números de documento não podem ser iguais")
             Exit Function
         End If
 
@@ -135,6 +135,11 @@ Partial Public Class PCFMNU_Menu_de_Utilitarios
 
         If Not IsNumeric(Mid(Trim(sNDNum.Text), 4, 5)) Then
             mGood = "N"
+        End If
+
+        If mGood = "N" Then
+            MsgBox("Número de Nota de Débito tem de ser no formato aaxnnnnn")
+            Exit Function
         End If
 
         If Not IsNumeric(Mid(Trim(sGRNum.Text), 4, 5)) Then
@@ -324,7 +329,6 @@ Partial Public Class PCFMNU_Menu_de_Utilitarios
                     sx_PutString("T_OPER", Space(4))
                     sx_PutString("T_LOGOND", mblank)
                     sx_PutString("T_LOGONT", Space(8))
-                    Exit While
 
                 End If
                 sx_Skip(1)
