@@ -10,6 +10,11 @@ Partial Public Class PCFN01_Main_Ver4
 
 #Region "Detailer"
 
+    ' True when the stored country is part of the name or holds it.
+    Private Function xCountryIn(ByVal mCountry As String, ByVal mName As String) As Boolean
+        Return InStr(mName, mCountry) > 0 Or InStr(mCountry, mName) > 0
+    End Function
+
     Public Function GravaAddressDetails(ByVal xml1 As XmlTextWriter, ByVal mAddr As String, ByVal mCity As String, ByVal mPostal As String, ByVal mCountry As String)
         ' Each address element is always written, even when its value is empty. Blank or
         ' whitespace-only input becomes "Desconhecido". Other values are trimmed and cut to 60, 50
@@ -45,29 +50,30 @@ Partial Public Class PCFN01_Main_Ver4
 
         xml1.WriteStartElement("Country")
         If Len(Trim(mCountry)) > 0 Then
-            ' InStr looks for mCountry inside the literal, not the reverse, so any part of the
-            ' name matches. For example "PORT" gives PT. The value is not trimmed here, and the
-            ' first matching branch wins.
-            If InStr("PORTUGAL", mCountry) > 0 Then
+            ' The stored value, trimmed and upper-cased, matches a name when it is part of it (a
+            ' field cut to 3 or 8 characters, e.g. "ESP" or "UNITED K") or holds it (e.g.
+            ' "GERMANY"), and the first matching branch wins.
+            mCountry = UCase(Trim(mCountry))
+            If xCountryIn(mCountry, "PORTUGAL") Then
                 xml1.WriteString("PT")
-            ElseIf InStr("ESPANHA", mCountry) > 0 Or InStr("ESPANÃ", mCountry) > 0 Then
+            ElseIf xCountryIn(mCountry, "ESPANHA") Or xCountryIn(mCountry, "ESPANÃ") Then
                 xml1.WriteString("ES")
-            ElseIf InStr("FRANÇA", mCountry) > 0 Or InStr("FRANCE", mCountry) > 0 Then
+            ElseIf xCountryIn(mCountry, "FRANÇA") Or xCountryIn(mCountry, "FRANCE") Then
                 xml1.WriteString("FR")
-            ElseIf InStr("UK", mCountry) > 0 Or InStr("U.K.", mCountry) Or InStr("UNITED KINGDOM", mCountry) > 0 Or InStr("REINO UNIDO", mCountry) Then
+            ElseIf xCountryIn(mCountry, "UK") Or xCountryIn(mCountry, "U.K.") Or xCountryIn(mCountry, "UNITED KINGDOM") Or xCountryIn(mCountry, "REINO UNIDO") Then
                 xml1.WriteString("GB")
-            ElseIf InStr("USA", mCountry) > 0 Or InStr("U.S.A.", mCountry) > 0 Or InStr("ESTADOS UNIDOS", mCountry) Or InStr("UNITED STATES", mCountry) Then
+            ElseIf xCountryIn(mCountry, "USA") Or xCountryIn(mCountry, "U.S.A.") Or xCountryIn(mCountry, "ESTADOS UNIDOS") Or xCountryIn(mCountry, "UNITED STATES") Then
                 xml1.WriteString("US")
-            ElseIf InStr("ANGOLA", mCountry) > 0 Then
-                xml1.WriteString("AG")
-            ElseIf InStr("MOÇAMBIQUE", mCountry) > 0 Or InStr("MOCAMBIQUE", mCountry) > 0 Then
-                xml1.WriteString("MO")
-            ElseIf InStr("ITALIA", mCountry) > 0 Or InStr("ITALY", mCountry) > 0 Then
+            ElseIf xCountryIn(mCountry, "ANGOLA") Then
+                xml1.WriteString("AO")
+            ElseIf xCountryIn(mCountry, "MOÇAMBIQUE") Or xCountryIn(mCountry, "MOCAMBIQUE") Then
+                xml1.WriteString("MZ")
+            ElseIf xCountryIn(mCountry, "ITALIA") Or xCountryIn(mCountry, "ITALY") Then
                 xml1.WriteString("IT")
-            ElseIf InStr("SUECIA", mCountry) > 0 Or InStr("SUÉCIA", mCountry) > 0 Or InStr("SWEDEN", mCountry) > 0 Then
-                xml1.WriteString("SD")
-            ElseIf InStr("GERMAN", mCountry) > 0 Or InStr("ALEMANHA", mCountry) > 0 Then
-                xml1.WriteString("GR")
+            ElseIf xCountryIn(mCountry, "SUECIA") Or xCountryIn(mCountry, "SUÉCIA") Or xCountryIn(mCountry, "SWEDEN") Then
+                xml1.WriteString("SE")
+            ElseIf xCountryIn(mCountry, "GERMAN") Or xCountryIn(mCountry, "ALEMANHA") Then
+                xml1.WriteString("DE")
             Else
                 xml1.WriteString("PT")
             End If
