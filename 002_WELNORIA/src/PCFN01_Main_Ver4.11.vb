@@ -223,7 +223,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         xWriterBox("-")
         xWriterBox("RobotNet - SAFT-PT versão 1.04_01 (Validação de dados)")
-        xWriterBox("Verificação em: " + System.DateTime.Today.ToLongDateString() + " " + System.DateTime.Today.ToShortTimeString())
+        xWriterBox("Verificação em: " + System.DateTime.Today.ToLongDateString() + " " + System.DateTime.Now.ToShortTimeString())
         xWriterBox("-")
 
         ' Company errors are added to this counter, which is not reset until the supplier section.
@@ -649,6 +649,8 @@ Partial Public Class PCFN01_Main_Ver4
             mDocTp = sx_GetString("F_TYPE")
             mStatus = sx_GetString("F_STATUS")
             W_STOCK_MV = sx_GetString("F_STOCK_TP")
+            mNumber = sx_GetString("F_NUMBER")
+            W_CLIENT = sx_GetString("F_CLIENT")
 
             ' InStr positions are combined with And as numbers. Any nonzero position counts as
             ' found, and a zero anywhere makes the whole test false.
@@ -786,6 +788,8 @@ Partial Public Class PCFN01_Main_Ver4
             W_LINHA = 0
 
             Do While sx_GetString("A_TYPE") = "2" And sx_GetString("A_NUMBER") = mNumber And sx_Eof() = 0
+                W_PRODUCT = sx_GetString("A_PRODUCT")
+                W_NUMLINHA = sx_GetString("A_LINHA")
 
                 ' Only lines with positive quantity and unit price count as valued. With none, the
                 ' document is reported after the loop.
@@ -833,9 +837,9 @@ Partial Public Class PCFN01_Main_Ver4
                     ' The year is compared as text. From "2023" on, M08 is not in the accepted
                     ' exemption list.
                     If sAno.Text >= "2023" Then
-                        W_TABELA_ISENCAO = "M01_M02_M04_M05_M06_M07_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M2_M43_M99"
+                        W_TABELA_ISENCAO = "M01_M02_M04_M05_M06_M07_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M42_M43_M99"
                     Else
-                        W_TABELA_ISENCAO = "M01_M02_M04_M05_M06_M07_M08_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M2_M43_M99"
+                        W_TABELA_ISENCAO = "M01_M02_M04_M05_M06_M07_M08_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M42_M43_M99"
                     End If
                     ' The code is checked with InStr, so it only has to appear somewhere inside
                     ' the list string.
@@ -907,6 +911,8 @@ Partial Public Class PCFN01_Main_Ver4
 
         ' Checks numbering for types "$", "F", "C" and "D" in that order. No goes from 1 to 4, and
         ' the Select below sets the next type.
+        ' The error count covers all document types, so the summary after the loop counts them all.
+        wErros = 0
         No = 1
         W_TYPE_2 = "$"
         Do Until No >= 5
@@ -921,10 +927,6 @@ Partial Public Class PCFN01_Main_Ver4
             W_LIVRE = Mid$(sx_GetString("F_NUMBER"), 1, 3)
 
             i = 0
-            ' The error count is reset for each document type. The summary after the loop
-            ' therefore counts only the last type, "D". Earlier types appear only as individual
-            ' messages.
-            wErros = 0
 
             W_TYPE = sx_GetString("F_TYPE")
 
@@ -1084,6 +1086,11 @@ Partial Public Class PCFN01_Main_Ver4
 
                 ' Any VAT rate outside this list is reported.
                 If mTaxaIva <> 23 And
+                mTaxaIva <> 22 And
+                mTaxaIva <> 18 And
+                mTaxaIva <> 16 And
+                mTaxaIva <> 9 And
+                mTaxaIva <> 4 And
                 mTaxaIva <> 21 And
                  mTaxaIva <> 20 And
                 mTaxaIva <> 13 And
