@@ -333,7 +333,7 @@ Partial Public Class PCFN01_Main_Ver4
     Private Sub sPath_MouseLeave(sender As Object, e As EventArgs) Handles sPath.MouseLeave
         If Trim(mPath1) <> Trim(sPath.Text) Then
             mPath1 = sPath.Text
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then
                 mPath1 += "\"
             End If
             fPCFDIR = mTempFolder & "\PCFDIR"
@@ -356,15 +356,6 @@ Partial Public Class PCFN01_Main_Ver4
 
         sFld = GetFolderPath(Environment.SpecialFolder.MyDocuments)
 
-
-        If cbMensal.Checked = True Then
-            mAnoMes = sDt1.Value.Year.ToString & Mid((sDt1.Value.Month + 100).ToString, 2, 2)
-
-            mSAFTFile = sFld & "\SAF_" & Trim(sR_CONTRIB) & "_" & mAnoMes & ".xml"
-        Else
-            mSAFTFile = sFld & "\SAF_" & Trim(sR_CONTRIB) & "_" & DTOS(sDt1.Text) & "_" & DTOS(sDt2.Text) & ".xml"
-        End If
-        sFich.Text = mSAFTFile
         Dim lastDay As Int32
 
         ' sDt2 is set to sDt1 plus the month's day count minus one. A start on the 1st therefore
@@ -376,6 +367,15 @@ Partial Public Class PCFN01_Main_Ver4
         sDt2.Value = CType(DateAdd(DateInterval.Day, lastDay, sDt1.Value).ToString, Date)
 
         sDt2.Refresh()
+
+        If cbMensal.Checked = True Then
+            mAnoMes = sDt1.Value.Year.ToString & Mid((sDt1.Value.Month + 100).ToString, 2, 2)
+
+            mSAFTFile = sFld & "\SAF_" & Trim(sR_CONTRIB) & "_" & mAnoMes & ".xml"
+        Else
+            mSAFTFile = sFld & "\SAF_" & Trim(sR_CONTRIB) & "_" & DTOS(sDt1.Text) & "_" & DTOS(sDt2.Text) & ".xml"
+        End If
+        sFich.Text = mSAFTFile
 
     End Sub
 
