@@ -117,6 +117,7 @@ Partial Public Class PCFN01_Main_Ver4
         If RBInventario.Checked = True Then
 
             _finv = SAFT1.xSAFT_USE(fPCFINV, "EXCLUSIVE")  'Inventário
+            Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFINV1"))
 
             _fpcfpro = SAFT1.xSAFT_USE(fPCFPRO, "SHARE")
             ' PCFPRO1 is the order the seek on the product code relies on later.
@@ -264,7 +265,7 @@ Partial Public Class PCFN01_Main_Ver4
                         Apollo.ApolloAPI.sx_Select(_fpcfmov)
                         Apollo.ApolloAPI.sx_Seek(_productCode)
 
-                        While Apollo.ApolloAPI.sx_GetString("A_PRODUCT") = _productCode And Apollo.ApolloAPI.sx_Eof = 0
+                        While Trim(Apollo.ApolloAPI.sx_GetString("A_PRODUCT")) = _productCode And Apollo.ApolloAPI.sx_Eof = 0
 
                             ' Only stock-affecting movements (A_STOCK_TP "S") count. They must be
                             ' dated after mInicioStocks and on or before 31 December of the chosen
@@ -410,6 +411,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         ' Create XML User Customers
         Dim _writer As New System.Xml.XmlTextWriter(_xMLFile, System.Text.Encoding.UTF8)
+        Try
         _writer.Formatting = System.Xml.Formatting.Indented
         _writer.Indentation = 4
         ' True writes standalone="yes" in the XML declaration.
@@ -443,9 +445,8 @@ Partial Public Class PCFN01_Main_Ver4
         _writer.WriteValue("1_02")
         _writer.WriteEndElement()
 
-        Dim mNIFCompany As Object
         _writer.WriteStartElement("ns:TaxRegistrationNumber")
-        _writer.WriteValue(mNIFCompany)
+        _writer.WriteValue(Trim(sContrib.Text))
         _writer.WriteEndElement()
 
         _writer.WriteStartElement("ns:FiscalYear")
@@ -554,7 +555,9 @@ Partial Public Class PCFN01_Main_Ver4
         ' End Ficheiro
         _writer.WriteEndDocument()
         _writer.Flush()
+        Finally
         _writer.Close()
+        End Try
 
         If _auxdoc = True Then
             MsgBox("Extracção interrompida pelo Operador", MsgBoxStyle.Information, _title)
