@@ -6,11 +6,13 @@ Imports System.Text
 Imports Apollo.ApolloAPI
 Imports C1.Win.C1FlexGrid
 Imports System.Diagnostics
+Imports System.Globalization
 
 Partial Public Class PCFN01_Main_Ver4
     Inherits System.Windows.Forms.Form
 
     Private mValidXml As Boolean
+    Private mInvCancel As Boolean
 
     '####### Gerar ficheiro de Inventário de acordo com o Art 72 (Portaria 379-2012)########################
     Public Function xLoadInvXMLVal()
@@ -55,6 +57,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         'Escrever o ficheiro XML
         Dim writer As New XmlTextWriter(xFile, Encoding.UTF8)
+        Try
         With writer
             .Formatting = Formatting.Indented
             .Indentation = 4
@@ -106,9 +109,11 @@ Partial Public Class PCFN01_Main_Ver4
             .WriteEndElement()
 
             mInvfileExists = False
+            mInvCancel = False
 
             ' The table is opened exclusively so no other session can change rows while they are
             ' being written.
+            xInvFile = mTempFolder + "F" + "0000" + "IVX"
             rsStocks = sx_Use(xInvFile, "Temp", OPEN_EXCLUSIVE, SDEFOX)
             sx_GoTop()
 
@@ -120,6 +125,7 @@ Partial Public Class PCFN01_Main_Ver4
                 mY += 1
                 ' The loop stops when this flag becomes True. It is set to False before the loop,
                 ' so only an outside handler can end the export early.
+                If mInvCancel = True Then mInvfileExists = True
                 If mInvfileExists = True Then
                     sx_CloseAll()
                     mTempFile = "***** Interrompido pelo Operador"
@@ -137,9 +143,9 @@ Partial Public Class PCFN01_Main_Ver4
                 mQuant = Trim(sx_GetString("QUANT"))
                 mStockQuant = Trim(sx_GetString("PMC"))
                 ' Closing value is quantity times the PMC field, e.g. QUANT 12 and PMC 2.50000
-                ' give 30. CDbl throws on an empty or non-numeric string, which aborts the export
+                ' give 30. The parse throws on an empty or non-numeric string, which aborts the export
                 ' partway.
-                mClosingStockValue = CDbl(mQuant) * CDbl(mStockQuant)
+                mClosingStockValue = Double.Parse(mQuant, CultureInfo.InvariantCulture) * Double.Parse(mStockQuant, CultureInfo.InvariantCulture)
 
                 .WriteStartElement("ns:Stock")
                 .WriteStartElement("ns:ProductCategory")
@@ -178,7 +184,7 @@ Partial Public Class PCFN01_Main_Ver4
                 .WriteEndElement()
 
                 .WriteStartElement("ns:ClosingStockValue")
-                .WriteString(Trim(mClosingStockValue))
+                .WriteString(Trim(Convert.ToString(mClosingStockValue, CultureInfo.InvariantCulture)))
                 .WriteEndElement()
 
                 ' This closes ns:Stock. Every WriteStartElement in the row needs its matching end,
@@ -200,6 +206,12 @@ Partial Public Class PCFN01_Main_Ver4
             .Flush()
             .Close()
         End With
+        Catch ex As Exception
+            sx_CloseAll()
+            Throw
+        Finally
+            writer.Close()
+        End Try
 
         If mInvfileExists = True Then
             MsgBox("Extracção interrompida pelo Operador", MsgBoxStyle.Information)
@@ -238,6 +250,7 @@ Partial Public Class PCFN01_Main_Ver4
 
     Private Sub btnCancelInv_Click(sender As System.Object, e As System.EventArgs) Handles btnCancelInv.Click
         Dim mInvOk = True
+        mInvCancel = True
         btnGeraInv.Enabled = True
     End Sub
 
@@ -379,9 +392,12 @@ Partial Public Class PCFN01_Main_Ver4
         Dim MyValidator As XmlValidatingReader
 
         Dim mResp
+        Try
         MyReader = New XmlTextReader(mInputFile)
 
         MyValidator = New XmlValidatingReader(MyReader)
+        MyValidator.ValidationType = ValidationType.Schema
+        MyValidator.Schemas.Add(Nothing, mSchemaFile)
 
         ' Set the validation event handler.
         AddHandler MyValidator.ValidationEventHandler, AddressOf ValidationCallBack
@@ -399,6 +415,12 @@ Partial Public Class PCFN01_Main_Ver4
         End While
 
         MyValidator.Close()
+        Catch ex As Exception
+            xWriterBox(ex.Message)
+            mResp = False
+        Finally
+            If MyReader IsNot Nothing Then MyReader.Close()
+        End Try
         If mValidXml = False Then mResp = False
         Return mResp
 
