@@ -149,7 +149,7 @@ Partial Public Class PCFN01_Main_Ver4
         Call sx_SetSoftSeek(False)
         ' A soft seek lands on the first quote dated on or after mDt1. If that quote is already
         ' past mDt2, GoBottom then Skip(1) moves to EOF, so the loop below runs zero times. The
-        ' loop itself stops only at EOF.
+        ' loop itself stops at EOF or at the first quote dated after mDt2.
         If sx_GetString("K_ORC_DT") > mDt2 Then
             Call sx_GoBottom()
             Call sx_Skip(1)
@@ -164,21 +164,21 @@ Partial Public Class PCFN01_Main_Ver4
         Dim mCount = 0
         Dim mSpace8
 
-        Dim mRg = 0
-        Dim mRg1 = 0
-        Dim mRg2_6 = 0
-        Dim mRg7 = 0
-        Dim mRg8 = 0
-        Dim mRg9 = 0
-        Dim mRg10 = 0
-        Dim mRg11 = 0
-        Dim mRg12 = 0
-        Dim mRg13 = 0
-        Dim mRg14 = 0
-        Dim mRg15 = 0
-        Dim mRg16 = 0
-        Dim mRgSub = 0
-        Dim mRgIsent = 0
+        Dim mRg As Double = 0
+        Dim mRg1 As Double = 0
+        Dim mRg2_6 As Double = 0
+        Dim mRg7 As Double = 0
+        Dim mRg8 As Double = 0
+        Dim mRg9 As Double = 0
+        Dim mRg10 As Double = 0
+        Dim mRg11 As Double = 0
+        Dim mRg12 As Double = 0
+        Dim mRg13 As Double = 0
+        Dim mRg14 As Double = 0
+        Dim mRg15 As Double = 0
+        Dim mRg16 As Double = 0
+        Dim mRgSub As Double = 0
+        Dim mRgIsent As Double = 0
         Dim mValGross As Double = 0
         Dim mValTotDisct As Double = 0
         Dim mValNet As Double = 0
@@ -199,12 +199,13 @@ Partial Public Class PCFN01_Main_Ver4
         Dim mDtInv = ""
         Dim mDtPrice = ""
         Dim mObra = ""
-        Dim mValIva = 0
+        Dim mValIva As Double = 0
         Dim mValEco
         Dim mNumLine = ""
         Dim mIvaTP = ""
         Dim mUnitPrice = ""
-        While Not (sx_Eof())
+        Try
+        While Not (sx_Eof()) AndAlso sx_GetString("K_ORC_DT") <= mDt2
             mNumber = sx_GetString("K_ORCAM")
             mClient = sx_GetString("K_CLIENT")
             mVend = sx_GetString("K_VEND")
@@ -283,6 +284,7 @@ Partial Public Class PCFN01_Main_Ver4
 
 
                     Call sx_PutString("I_VEND", mVend)
+                    mObra = sx_GetString("I_OBRA")
                     Call sx_PutString("I_OBRA", mObra)
                     Call sx_PutString("I_TAXA", mTaxaK)
                     Call sx_PutString("I_CAMBIO", mCambioK)
@@ -392,14 +394,14 @@ Partial Public Class PCFN01_Main_Ver4
                 mValTotDisct_final = mValTotDisct.ToString("###,##0.00")
                 mValNet_final = mValNet.ToString("###,###,##0.00")
                 mGross_l = Len(LTrim(mValGross_final))
-                ' Each value is left-padded to 10 characters to line up the log columns. Space
-                ' with a negative count raises an error, so a formatted value longer than 10
-                ' characters, e.g. 1,000,000.00 (12), would throw here.
-                mValGross_final = Space(10 - mGross_l) & mValGross_final
+                ' Each value is left-padded to 10 characters to line up the log columns. A
+                ' formatted value longer than 10 characters, e.g. 1,000,000.00 (12), is left
+                ' unpadded.
+                mValGross_final = Space(Math.Max(0, 10 - CInt(mGross_l))) & mValGross_final
                 mValTotDisct_l = Len(LTrim(mValTotDisct_final))
-                mValTotDisct_final = Space(10 - mValTotDisct_l) & mValTotDisct_final
+                mValTotDisct_final = Space(Math.Max(0, 10 - CInt(mValTotDisct_l))) & mValTotDisct_final
                 mValNet_l = Len(LTrim(mValNet_final))
-                mValNet_final = Space(10 - mValNet_l) & mValNet_final
+                mValNet_final = Space(Math.Max(0, 10 - CInt(mValNet_l))) & mValNet_final
 
                 xWriterBox(mNumber & " Gross: " & mValGross_final & "    " &
                            "Disct: " & mValTotDisct_final & "    " &
@@ -411,7 +413,9 @@ Partial Public Class PCFN01_Main_Ver4
             Call sx_Select(mHandleK)
             Call sx_Skip(1)
         End While
-        Call sx_CloseAll()
+        Finally
+            Call sx_CloseAll()
+        End Try
         mTotGross_final = mTotGross.ToString("###,###,##0.00")
         mTotDisct_final = mTotDisct.ToString("###,##0.00")
         mTotNet_final = mTotNet.ToString("###,###,##0.00")
