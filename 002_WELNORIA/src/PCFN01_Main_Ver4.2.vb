@@ -43,10 +43,10 @@ Partial Public Class PCFN01_Main_Ver4
             ' record alone.
             sx_GoTop()                                                              'vai para o primeiro registo
             mPath1 = Trim(sx_GetString("D_PATH1"))
-            ' D_PATH1 must not be blank, because Substring on an empty string throws here. A
+            ' A blank D_PATH1 is left empty. A
             ' trailing backslash is added only when missing, so "C:\CLI" and "C:\CLI\" both become
             ' "C:\CLI\".
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\" '* CX pasta dos clientes
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\" '* CX pasta dos clientes
             ' The backslash is appended whether or not D_PATH9 already ends with one.
             mPath9 = Trim(sx_GetString("D_PATH9")) & "\"                            '* C9 directorio LASERWIN
             ' This closes every open table, not only PCFDIR, so it runs after both paths have been
@@ -67,7 +67,7 @@ Partial Public Class PCFN01_Main_Ver4
             rc = sx_Use(fPCFDIR, "PCFDIR", OPEN_READONLY, SDEFOX)                   '* abre o ficheiro
             sx_GoTop()                                                              'vai para o primeiro registo
             mPath1 = Trim(sx_GetString("D_PATH1"))
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\" '* CX pasta dos clientes
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\" '* CX pasta dos clientes
             ' As in production, the table is closed once D_PATH1 has been read, before any
             ' command-line override.
             sx_CloseAll()                                                           '* fecha o ficheiro
