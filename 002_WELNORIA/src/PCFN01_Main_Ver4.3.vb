@@ -123,6 +123,7 @@ Partial Public Class PCFN01_Main_Ver4
                 For Each n As XmlNode In node.ChildNodes
                     GetXMLData2(n, level + 1)
                 Next
+                Return
             End If
         End If
         fg.Rows.Add()
@@ -224,11 +225,10 @@ Partial Public Class PCFN01_Main_Ver4
             End If
         Else
             ' Uses the chosen year with today's month and then steps back one month. In January
-            ' the period jumps to December of the year before today, not of the chosen year, and
-            ' sAno is rewritten to match.
+            ' the period becomes December of the chosen year, and sAno keeps that year.
             mFirstDayOfCurrentMonth = New Date(sAno.Text, DateTime.Today.Month, 1)
             If mFirstDayOfCurrentMonth.Month = 1 Then
-                Dim mA2 = DateTime.Today.Year - 1
+                Dim mA2 = CInt(sAno.Text)
                 sDt1.Value = "01/12/" + mA2.ToString
                 sDt2.Value = "31/12/" + mA2.ToString
                 sAno.Text = mA2.ToString
@@ -364,17 +364,16 @@ Partial Public Class PCFN01_Main_Ver4
             xCreateMovementOfGoods(mFile)
             mFile.WriteEndElement()
         End If
-        ' WorkingDocuments and Payments are written only when the year text is exactly "2025". For
-        ' any other year the file goes straight from MovementOfGoods to closing SourceDocuments.
+        ' WorkingDocuments and Payments are written after MovementOfGoods from 2025 on.
         ' Flush pushes each finished section out to disk.
-        If mDebug = False AndAlso sAno.Text = "2025" Then
+        If mDebug = False AndAlso sAno.Text >= "2025" Then
             mFile.WriteStartElement("WorkingDocuments")
             xCreateWorkingDocuments(mFile)
             mFile.WriteEndElement()
             mFile.Flush()
         End If
 
-        If mDebug = False AndAlso sAno.Text = "2025" Then
+        If mDebug = False AndAlso sAno.Text >= "2025" Then
             mFile.WriteStartElement("Payments")
             xCreatePaymentSection(mFile)
             mFile.WriteEndElement()
