@@ -8,8 +8,8 @@ Partial Public Class PCFN01_Main_Ver4
 
     ''' <summary>
     ''' Builds the payments section in three passes over date ranges. The first pass walks PCFRPG by
-    ''' R_DATE and only fills the on-screen summary and the header totals. The second pass counts
-    ''' PCFREC receipts by R_ENTRY_DT. The third pass writes one Payment per receipt and joins in
+    ''' R_DATE and only fills the on-screen summary. The second pass counts PCFREC receipts by
+    ''' R_ENTRY_DT and sums the header totals from their PCFRPG lines. The third pass writes one Payment per receipt and joins in
     ''' its PCFRPG lines. Stopping part-way leaves whatever was already written to xml1.
     ''' </summary>
     Public Function xCreatePaymentSection(ByVal xml1 As System.Xml.XmlTextWriter)
@@ -189,14 +189,13 @@ Partial Public Class PCFN01_Main_Ver4
         mStr17 = Space(15 - mLen17) + mStr17
         xWriterBox("")
         xWriterBox("TOTAIS PCFRPG S/IVA" + Space(6) + mStr16 + "      " + mStr17)
-        ' These first-pass totals become TotalDebit and TotalCredit. Later additions to mTotTaxCC
-        ' and mTotIvaCC in the write loop do not change the header, which is written from these
-        ' copies.
+        ' TotalDebit and TotalCredit are summed in the count pass below. Later additions to mTotTaxCC
+        ' and mTotIvaCC in the write loop do not change the header.
         mTotTaxCC = Math.Round(mTotTaxCC, 2)
         mTotIvaCC = Math.Round(mTotIvaCC, 2)
         mNumberOfEntriesPCFREC = 0
-        mTotDebitPCFREC = mTotTaxCC
-        mTotCreditPCFREC = mTotIvaCC
+        mTotDebitPCFREC = 0
+        mTotCreditPCFREC = 0
         xWriterBox("")
         xWriterBox("FICHEIRO DE RECIBOS PCFREC")
         xWriterBox("==========================")
@@ -206,6 +205,10 @@ Partial Public Class PCFN01_Main_Ver4
         ' PCFREC is opened read-write because the write loop may store default times back into it.
         mPCFRECsx_Nelist = xSAFT_USE(fPCFREC, "RW")
         sx_SetOrder(sx_TagArea("PCFREC5"))
+
+        xSt = xSAFT_USE(fPCFRPG, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFRPG1"))
+        sx_Select(mPCFRECsx_Nelist)
 
         ' Deleted PCFREC records are skipped by the seek and skip calls from here on.
         sx_SetDeleted(-1)
@@ -225,6 +228,25 @@ Partial Public Class PCFN01_Main_Ver4
             mTransf = sx_GetString("R_TRANSF")
             If Lasernet1.mType = "R" Or Lasernet1.mType = "P" Then
                 mNumberOfEntriesPCFREC = mNumberOfEntriesPCFREC + 1
+                mDoCount2 = sx_GetString("R_RECNUM")
+                sx_Select(xSt)
+                sx_Seek(mDoCount2)
+                Do While sx_GetString("R_RECNUM") = mDoCount2 And sx_Eof() = 0
+                    If sx_GetString("R_STATUS") <> "D" Then
+                        mRateIva = sx_GetDouble("R_AMOUNT") / sx_GetDouble("R_TOTLIQ")
+                        For Each mIncidField As String In New String() {"R_INCID23", "R_INCID13", "R_INCID06", "R_INCID00"}
+                            If sx_GetDouble(mIncidField) > 0 Then
+                                If sx_GetString("R_DOC_TP") = "C" Then
+                                    mTotCreditPCFREC = mTotCreditPCFREC + Math.Round(sx_GetDouble(mIncidField) * mRateIva, 2)
+                                Else
+                                    mTotDebitPCFREC = mTotDebitPCFREC + Math.Round(sx_GetDouble(mIncidField) * mRateIva, 2)
+                                End If
+                            End If
+                        Next
+                    End If
+                    sx_Skip(1)
+                Loop
+                sx_Select(mPCFRECsx_Nelist)
             End If
             sx_Skip(1)
             If sx_Eof() = 0 Then
@@ -235,6 +257,8 @@ Partial Public Class PCFN01_Main_Ver4
             End If
         Loop
         sx_CloseAll()
+        mTotDebitPCFREC = Math.Round(mTotDebitPCFREC, 2)
+        mTotCreditPCFREC = Math.Round(mTotCreditPCFREC, 2)
 
         ' The writer is forward-only, so NumberOfEntries and the totals must be written before any
         ' Payment. That is why the count comes from a separate pass rather than from the write
@@ -598,16 +622,14 @@ Partial Public Class PCFN01_Main_Ver4
                         xml1.WriteEndElement()
 
                         ' The line tax is incidence × rate × paid ratio. For example, 100.00 ×
-                        ' 0.23 × 0.5 = 11.50. Credit notes subtract from both the base and the
-                        ' tax.
+                        ' 0.23 × 0.5 = 11.50. Credit notes subtract from the tax here and from
+                        ' the base once per row below.
                         Dim mIvaPer As Double = 23 / 100
                         Dim mRateIvaP = mAmount / mTotliq
                         If mDocType = "C" Then
-                            mBaseReceb = mBaseReceb - mAmount
                             mIvaLin = ((mIncid23 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva - mIvaLin
                         Else
-                            mBaseReceb = mBaseReceb + mAmount
                             mIvaLin = ((mIncid23 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva + mIvaLin
                         End If
@@ -677,11 +699,9 @@ Partial Public Class PCFN01_Main_Ver4
                         Dim mIvaPer As Double = 13 / 100
                         Dim mRateIvaP = mAmount / mTotliq
                         If mDocType = "C" Then
-                            mBaseReceb = mBaseReceb - mAmount
                             mIvaLin = ((mIncid13 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva - mIvaLin
                         Else
-                            mBaseReceb = mBaseReceb + mAmount
                             mIvaLin = ((mIncid13 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva + mIvaLin
                         End If
@@ -748,11 +768,9 @@ Partial Public Class PCFN01_Main_Ver4
                         Dim mIvaPer As Double = 6 / 100
                         Dim mRateIvaP = mAmount / mTotliq
                         If mDocType = "C" Then
-                            mBaseReceb = mBaseReceb - mAmount
                             mIvaLin = ((mIncid06 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva - mIvaLin
                         Else
-                            mBaseReceb = mBaseReceb + mAmount
                             mIvaLin = ((mIncid06 * mIvaPer) * mRateIvaP)
                             mTotIva = mTotIva + mIvaLin
                         End If
@@ -762,7 +780,7 @@ Partial Public Class PCFN01_Main_Ver4
 
                     End If
                     ' The 0% bucket is written as exempt with a fixed reason and code. It adds
-                    ' nothing to mBaseReceb or mTotIva.
+                    ' nothing to mTotIva.
                     If mIncid00 > 0 Then
                         mPagam = mPagam + (mAmount * mRateIva)
                         mInd3 = mInd3 + 1
@@ -834,6 +852,13 @@ Partial Public Class PCFN01_Main_Ver4
 
                         xml1.WriteEndElement()
 
+                    End If
+                    If mIncid23 > 0 Or mIncid13 > 0 Or mIncid06 > 0 Or mIncid00 > 0 Then
+                        If mDocType = "C" Then
+                            mBaseReceb = mBaseReceb - mAmount
+                        Else
+                            mBaseReceb = mBaseReceb + mAmount
+                        End If
                     End If
                     mStr16 = mReceb.ToString("###,###,##0.00")
                     mStr17 = mCurr.ToString("###,###,##0.00")
@@ -922,7 +947,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         sx_CloseAll()
 
-        ' The closing screen totals repeat the header values taken from the first pass.
+        ' The closing screen totals repeat the header values taken from the count pass.
         mStr16 = mTotDebitPCFREC.ToString("###,###,##0.00")
         mStr17 = mTotCreditPCFREC.ToString("###,###,##0.00")
         mLen16 = Len(LTrim(mStr16))
