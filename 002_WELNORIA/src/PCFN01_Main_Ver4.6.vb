@@ -100,7 +100,7 @@ Partial Public Class PCFN01_Main_Ver4
             ' City is used only when the portal name is blank, and "Desconhecido" only when both
             ' are blank, so City is never written empty.
             If Trim(xCity) = "" And Trim(xPortalNM) <> "" Then
-                xCity = sx_GetString("F_PTL_NM")
+                xCity = Trim(xPortalNM)
             ElseIf Trim(xCity) <> "" And Trim(xPortalNM) = "" Then
                 xCity = xCity
             ElseIf Trim(xCity) <> "" And Trim(xPortalNM) <> "" Then
