@@ -77,7 +77,7 @@ Partial Public Class PCFN01_Main_Ver4
             ' A blank F_TYPE also passes this test, because InStr returns 1 when the searched-for
             ' string is empty.
             If InStr("FCD$X", mDocTp) > 0 Then
-                If sx_GetString("F_STATUS") = "A" Or Mid(sx_GetString("F_NUMBER"), 1, 2) = "ZZ" Then
+                If InStr("BCDX", sx_GetString("F_STATUS")) = 0 Or Mid(sx_GetString("F_NUMBER"), 1, 2) = "ZZ" Then
                 Else
 
                     mNumberOfEntriesPCFFCT = mNumberOfEntriesPCFFCT + 1
@@ -176,6 +176,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(-1)
         sx_Seek(xdataI)
         sx_SetSoftSeek(0)
+        If sx_GetString("F_INV_DT") > xdataF Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
 
         mTotGross = 0
         mTotDesct1 = 0
@@ -222,10 +226,9 @@ Partial Public Class PCFN01_Main_Ver4
             Dim xMorada As Object
             Dim xFromStreet, xFromCity, xFromPtlNm As Object
 
-            ' The record pass filters differently from the count pass: status must be B, C, D or
-            ' X, and numbers starting with "ZZ" are not excluded. NumberOfEntries and the number
-            ' of Invoice elements can therefore differ.
-            If InStr("FCD$X", mDocTp) > 0 And (InStr("BCDX", xStatus) > 0) Then
+            ' The record pass filters like the count pass: status must be B, C, D or X, and
+            ' numbers starting with "ZZ" are excluded.
+            If InStr("FCD$X", mDocTp) > 0 And (InStr("BCDX", xStatus) > 0) And Mid(sx_GetString("F_NUMBER"), 1, 2) <> "ZZ" Then
 
                 mF1 = True
                 ' F maps to FT, C and X to NC, D to ND, and $ to FR.
@@ -342,6 +345,7 @@ Partial Public Class PCFN01_Main_Ver4
                         xDC3 = Replace(xDC3, ".", ":")
                     End If
                 Else
+                    xDC1 = ""
                     xDC3 = ""
                 End If
 
@@ -684,7 +688,7 @@ Partial Public Class PCFN01_Main_Ver4
                         mRound = sx_GetInteger("A_ROUND")
 
                         mMoeda = sx_GetString("A_MOEDA")
-                        X4C = sx_GetDouble("A_CAMBIO")
+                        Dim xLnCambio As Double = sx_GetDouble("A_CAMBIO")
 
                         Dim C17 As Object = sx_GetDouble("A_ECOVALOR")
                         Dim C19 As Object = Trim(sx_GetString("A_UN"))
@@ -713,7 +717,7 @@ Partial Public Class PCFN01_Main_Ver4
                             Dim mDesctGlobal1 As Object = 0
                             mIvaAmt = 0
                             ' mIvaAmt is zeroed before this call and read right after it.
-                            Call SAFT1.xSAFT_CalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, mIv, mTaxaIva, mMoeda, X4C, sRound.Text)
+                            Call SAFT1.xSAFT_CalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, mIv, mTaxaIva, mMoeda, xLnCambio, sRound.Text)
 
                             mIVAamtINV = mIvaAmt
                             mDescontoGlobal = SAFT1.xSAFT_Round(mDescontoGlobal + mDesctGlobal1, 2)
@@ -768,10 +772,14 @@ Partial Public Class PCFN01_Main_Ver4
                             xml1.WriteEndElement()
 
                             ' The per-unit global discount is the unit price after line discounts
-                            ' times F_DOWN percent, rounded to 2 places. It is applied whatever
-                            ' F_DOWN_TP holds, and it replaces the document-level value set
+                            ' times F_DOWN percent, rounded to 2 places. It is applied only when
+                            ' F_DOWN_TP is "2", and it replaces the document-level value set
                             ' earlier. For 10.00 and 5 it gives 0.50, so UnitPrice is 9.50000.
-                            mDesctGlobal = Math.Round(mUnitAfterDiscount * (mDown / 100), 2)
+                            If mDownTp = "2" Then
+                                mDesctGlobal = Math.Round(mUnitAfterDiscount * (mDown / 100), 2)
+                            Else
+                                mDesctGlobal = 0
+                            End If
                             Dim C16P As Double = mUnitAfterDiscount - mDesctGlobal
 
                             xml1.WriteStartElement("UnitPrice")
@@ -1009,8 +1017,7 @@ Partial Public Class PCFN01_Main_Ver4
                 xml1.WriteEndElement()
 
 
-                ' X4C here holds the A_CAMBIO of the last line read, if any line was read, and
-                ' F_CAMBIO otherwise. CurrencyAmount is gross divided by that rate, rounded to 5
+                ' X4C here holds F_CAMBIO. CurrencyAmount is gross divided by that rate, rounded to 5
                 ' places: 123 / 0.85 gives 144.70588. A zero rate divides a Double by zero, which
                 ' gives Infinity rather than an error.
                 If X4 <> "EUR" Then
