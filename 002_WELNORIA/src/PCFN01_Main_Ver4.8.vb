@@ -211,6 +211,13 @@ Partial Public Class PCFN01_Main_Ver4
         Apollo.ApolloAPI.sx_Seek(xFileDtFrom)
         Apollo.ApolloAPI.sx_SetSoftSeek(0)
 
+        If Apollo.ApolloAPI.sx_Eof() = 0 Then
+            If Apollo.ApolloAPI.sx_GetString("F_INV_DT") > xFileDtTo Then
+                Apollo.ApolloAPI.sx_GoBottom()
+                Apollo.ApolloAPI.sx_Skip(1)
+            End If
+        End If
+
         y = 0
         Do While Apollo.ApolloAPI.sx_Eof() = 0
 
@@ -229,6 +236,7 @@ Partial Public Class PCFN01_Main_Ver4
             xWrite = ""
 
             mTotDocItem = 0
+            mDocTp = ""
 
             Dranovik1.mDocTp = Apollo.ApolloAPI.sx_GetString("F_TYPE")
             mStatus = Apollo.ApolloAPI.sx_GetString("F_STATUS")
@@ -640,6 +648,7 @@ Partial Public Class PCFN01_Main_Ver4
                             'Desconto global
                             Dranovik1.mDesctGlobal = Dranovik1.mUnitAfterDiscount * Dranovik1.mDown / 100
                             Dim mDesctArtUnit As Double = Dranovik1.mUnitAfterDiscount - Dranovik1.mDesctGlobal
+                            Dranovik1.mTotDesct2 = Dranovik1.mTotDesct2 + Dranovik1.mDesctGlobal
 
                             '<UnitPrice>
                             xml1.WriteStartElement("UnitPrice")
@@ -817,9 +826,6 @@ Partial Public Class PCFN01_Main_Ver4
 
             End If
 
-            ' Runs for every invoice record in range, exported or not, adding to the running total
-            ' held in Dranovik1.
-            Dranovik1.mTotDesct2 = Dranovik1.mTotDesct2 + Dranovik1.mDesctGlobal
             ' The line loops leave the movement table selected, so the invoice area must be
             ' reselected before skipping.
             Apollo.ApolloAPI.sx_Select(xFine)
