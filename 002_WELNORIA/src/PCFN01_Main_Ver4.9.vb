@@ -711,7 +711,7 @@ Invoice_Next_Line_PCFORC:
                     xml1.WriteEndElement()
 
                     xml1.WriteStartElement("ExchangeRate ")
-                    xml1.WriteString(dCambio)
+                    xml1.WriteString(dCambio.ToString.Replace(",", "."))
                     xml1.WriteEndElement()
 
                     xml1.WriteEndElement()
