@@ -18,7 +18,6 @@ Partial Public Class PCFN01_Main_Ver4
         Dim wOK
         Dim mcount
         Dim mname
-        Dim mStop
         Dim mClientCode, mCustomerID, mCompanyName, mContact
         Dim mBillingAddress, mPostalCode
         Dim mPhone1, mPhone2, mEMail
@@ -325,7 +324,7 @@ Partial Public Class PCFN01_Main_Ver4
                     ' This counts distinct customers added to the temp table, not invoices.
                     mNumberOfEntriesPCFFCT += 1
                 Else
-                    mCliVendas = sx_GetString("C_VENDAS")
+                    mCliVendas = Trim(sx_GetString("C_VENDAS"))
                     ' For a repeat customer the invoice number is appended to the list, so "123"
                     ' becomes "123,456".
                     sx_PutString("C_VENDAS", mCliVendas + "," + mNumber)
@@ -377,7 +376,7 @@ Partial Public Class PCFN01_Main_Ver4
 
             mClientCode = sx_GetString("C_CODE")
             mCompanyName = sx_GetString("C_NAME")
-            mPhone1 = sx_GetString("C_PHONE1")
+            mPhone1 = ""
 
             mBillingAddress = Trim(sx_GetString("C_ADDR"))
             mLocality = sx_GetString("C_CITY")
