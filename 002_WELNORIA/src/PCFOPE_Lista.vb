@@ -52,6 +52,7 @@ Public Class PCFOPE_Lista
         ' Repaints the maximized form before the first table read.
         Refresh()
         Show_Data()
+        mLoaded = True
 
     End Sub
 
@@ -81,7 +82,6 @@ Public Class PCFOPE_Lista
     ''' closes it again on every call.
     ''' </summary>
     Private Sub Show_Data()
-        Dim mInvFiltro As Object
         XUSE(fPCFOPE, "SHARE")
         sx_SetOrder(sx_TagArea("PCFOPE")) 'Define a Ordem de Leitura
 
@@ -147,18 +147,17 @@ Public Class PCFOPE_Lista
     ''' unchanged and an end-of-file message is shown.
     ''' </summary>
     Private Sub Page_Down()
-        Dim mInvFiltro As Object
-        Dim mQuery As Object
+        Dim mQuery As Object = ""
         Me.Cursor = Cursors.WaitCursor
         XUSE(fPCFOPE, "SHARE")
         sx_SetOrder(sx_TagArea("PCFOPE"))
         Select Case mInvFiltro
             Case "All"
                 mQuery = ""
-            Case "A"
+            Case "Adm"
                 mQuery = "O_MASTER = 'XX'"
-            Case "S"
-                mQuery = "O_GRUPO # 'XX'"
+            Case "Std"
+                mQuery = "O_MASTER # 'XX'"
         End Select
 
         sx_Query(mQuery)
@@ -186,8 +185,7 @@ Public Class PCFOPE_Lista
     ''' first record. If the page already starts there, it only shows the beginning-of-file message.
     ''' </summary>
     Private Sub Page_Up()
-        Dim mInvFiltro As Object
-        Dim mQuery As Object
+        Dim mQuery As Object = ""
         Dim i As Object
         Me.Cursor = Cursors.WaitCursor
         XUSE(fPCFOPE, "SHARE")
@@ -195,10 +193,10 @@ Public Class PCFOPE_Lista
         Select Case mInvFiltro
             Case "All"
                 mQuery = ""
-            Case "A"
+            Case "Adm"
                 mQuery = "O_MASTER = 'XX'"
-            Case "S"
-                mQuery = "O_GRUPO # 'XX'"
+            Case "Std"
+                mQuery = "O_MASTER # 'XX'"
         End Select
 
         sx_Query(mQuery)
@@ -469,6 +467,7 @@ Public Class PCFOPE_Lista
             mOperType = "S"
             Dim nextForm = New PCFOPE_New
             nextForm.ShowDialog()
+            Show_Data()
         ElseIf CStr(e.KeyChar) = "M" Or CStr(e.KeyChar) = "m" Then
             ' The green focus style shows that a row pick is now expected.
             Grid1.HighLight = HighLightEnum.Always
@@ -653,6 +652,7 @@ Public Class PCFOPE_Lista
         mOperType = "M"
         Dim nextForm = New PCFOPE_New
         nextForm.ShowDialog()
+        Show_Data()
     End Sub
 
     Private Sub OperadorStandardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -660,5 +660,6 @@ Public Class PCFOPE_Lista
         mOperType = "S"
         Dim nextForm = New PCFOPE_New
         nextForm.ShowDialog()
+        Show_Data()
     End Sub
 End Class
