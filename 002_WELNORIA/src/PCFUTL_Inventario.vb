@@ -152,7 +152,9 @@ Public Class PCFUTL_Inventario
         ' The table is recreated on every print, so rows never carry over between runs.
         Call xCriaTempFile(w_file)
 
-        Call xExtraiDados()
+        If Not xExtraiDados() Then
+            Exit Sub
+        End If
 
         Dranovik1.mRepName = Trim(Me.sTitulo.Text)
 
@@ -251,7 +253,7 @@ Public Class PCFUTL_Inventario
                 MsgBox("Comprimento máximo da Família é 5", MsgBoxStyle.Exclamation)
                 ' Leaves before any table is opened, so no rows are appended.
                 Dranovik1.mResult = "0"
-                Exit Function
+                Return False
             End If
         End If
 
@@ -453,6 +455,8 @@ Public Class PCFUTL_Inventario
             sx_Pack()
             sx_Close()
         End If
+
+        Return True
 
     End Function
 
