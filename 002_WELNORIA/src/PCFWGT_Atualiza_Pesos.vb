@@ -70,7 +70,7 @@ Public Class PCFWGT_Atualiza_Pesos
             sx_SetOrder(sx_TagArea("PCFPRO3"))
 
 
-            For i = 3 To Grid1.Rows.Count - 1
+            For i = 2 To Grid1.Rows.Count - 1
                 AA_CODE = Mid(Grid1.Item(i, 1), 1, 7)
                 ' Codes shorter than 7 characters after trimming are skipped and counted in
                 ' neither total.
