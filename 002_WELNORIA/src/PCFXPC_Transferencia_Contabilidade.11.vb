@@ -59,6 +59,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             If Me.lCancel = True Then
                 ' Closes both the source and the temporary area before returning.
                 sx_CloseAll()
+                Me.Grid2.Redraw = True
+                Me.UltraProgressBar1.Visible = False
+                Me.lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", 48)
                 Exit Function
             End If
@@ -162,6 +165,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             ' CANCELAR TRANSFERENCIA
             If Me.lCancel = True Then
                 sx_CloseAll()
+                Me.Grid2.Redraw = True
+                Me.UltraProgressBar1.Visible = False
+                Me.lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", 48)
                 Exit Function
             End If
