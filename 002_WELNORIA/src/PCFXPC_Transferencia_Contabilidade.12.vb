@@ -31,13 +31,14 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
         sSeek = Format(sDateFrom.Value, "yyyyMMdd")
         xRecCount = sx_RecCount()
         ' Soft seek stops on the first key at or after the start date. Eof here means nothing is
-        ' dated on or after it.
+        ' dated on or after it; a first key past the end date means nothing is in the range.
         sx_SetSoftSeek(True)
         sx_Seek(sSeek)
-        If sx_Eof() = True Then
+        If sx_Eof() = True OrElse xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(False)
             MsgBox("Não existem Vendas para essa data")
             sx_Close()
+            Grid2.Redraw = True
             Return False
         End If
         sx_SetSoftSeek(False)
@@ -62,6 +63,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             Application.DoEvents()
             If lCancel Then
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
