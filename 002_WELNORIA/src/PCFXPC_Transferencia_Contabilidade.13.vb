@@ -77,6 +77,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             sx_SetSoftSeek(False)
             MsgBox("Não existem Compras para essa data")
             sx_CloseAll()
+            Grid2.Redraw = True
             Return False
         End If
 
@@ -108,6 +109,18 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
         'Quanto é o 100%
         sx_Select(Ent)
+        If sx_Eof() = 0 Then
+            If Mid(sx_GetString("F_INV_DT"), 1, 1) = Space(1) Then
+                mInv_d = xNodate
+            Else
+                x = xx_GetDateString("F_INV_DT")
+                mInv_d = x
+            End If
+            If mInv_d > CDate(sDateTo.Value) Then
+                sx_GoBottom()
+                sx_Skip(1)
+            End If
+        End If
         Contador = 0
         Linhas = 1000000000
         UltraProgressBar1.Visible = True
@@ -124,6 +137,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             ' Rows already committed to the temporary table stay there after a cancel.
             If lCancel Then
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
