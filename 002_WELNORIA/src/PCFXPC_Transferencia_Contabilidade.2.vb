@@ -48,7 +48,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
         Dim month As Object = IIf(Today.Month - 1 = 0, 12, Today.Month - 1)
         ' Month is 12 only when today is in January, so the year steps back one as well.
         Dim year As Object = IIf(month = 12, Today.Year - 1, Today.Year)
-        Dim date1 As Object = CDate("01/" & month & "/" & year)
+        Dim date1 As Object = DateSerial(CInt(year), CInt(month), 1)
         Dim last As Object = DateTime.DaysInMonth(date1.year, date1.month)
         ' Adding days-in-month minus one to the first day gives the last day, e.g. 1 March plus 30
         ' is 31 March.
