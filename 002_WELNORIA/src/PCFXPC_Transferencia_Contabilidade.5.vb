@@ -118,6 +118,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
             MsgBox("Não existem transacções para essa data")
             sx_Close()
+            Grid2.Redraw = True
             Return False
         End If
 
@@ -146,6 +147,17 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
         sx_Select(PCFInv)
 
+        If Mid(sx_GetString("F_INV_DT"), 1, 1) = Space(1) Then
+            mDtVenda = xNodate
+        Else
+            mDtVenda = xx_GetDateString("F_INV_DT")
+        End If
+
+        If mDtVenda > CDate(sDateTo.Value) Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
+
         Dim mLinhaDocumento
         Dim mLinhaLong As Integer
 
@@ -169,6 +181,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 ' Closing everything releases the exclusive tables. Journal lines already
                 ' committed remain in the output table.
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
 
                 Exit Function
@@ -364,6 +379,10 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 ' document whose client is missing from the customer file therefore stops the
                 ' whole run here, and lines already committed stay in the output table.
                 If IsNumeric(mClientStr) = False Then
+                    sx_CloseAll()
+                    Grid2.Redraw = True
+                    UltraProgressBar1.Visible = False
+                    lExtract.Visible = False
                     MsgBox("Código de Cliente da Contabilidade não Numérico " & mClientStr & Chr(13) & Chr(10) & "Processamento interrompido", MsgBoxStyle.Critical)
                     Exit Function
                 End If
