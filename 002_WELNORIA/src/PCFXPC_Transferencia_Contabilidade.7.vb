@@ -65,8 +65,8 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
         Dim mVLRBRUTO As Double = 0
 
-        ' The grid is reset and frozen while the export runs. Redraw is turned back on only at the
-        ' normal end.
+        ' The grid is reset and frozen while the export runs. Redraw is turned back on at the
+        ' normal end and on cancel.
         With Grid2
             ' Leaves only the header row, so nothing from a previous run stays on screen.
             .Rows.Count = 1
@@ -117,6 +117,10 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             ' Soft seek is turned off again. The later lookups of journal, client and bank then
             ' land on end of file when the key is missing, and the found checks rely on that.
             Apollo.ApolloAPI.sx_SetSoftSeek(0)
+            If xx_GetDateString("R_ENTRY_DT") > CDate(sDateTo.Value) Then
+                Apollo.ApolloAPI.sx_GoBottom()
+                Apollo.ApolloAPI.sx_Skip(1)
+            End If
 
         End If
 
@@ -169,6 +173,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             ' stay in the output file.
             If lCancel Then
                 Apollo.ApolloAPI.sx_CloseAll()
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
+                Grid2.Redraw = True
                 MsgBox("Operação interrompida pelo Operador", vbExclamation)
                 Exit Function
             End If
@@ -189,7 +196,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
             ' PARA IR BUSCAR AS CONTAS DE ACORDO COM O DOCUMENTO
 
-            Apollo.ApolloAPI.sx_Seek("R" & mDocType)
+            Apollo.ApolloAPI.sx_Seek("R" & mDocTp)
             ' If the journal entry is not found, the account, band and append variables keep the
             ' values from the previous receipt.
             If Apollo.ApolloAPI.sx_Eof() = False Then
@@ -243,11 +250,11 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 mDESTotal = Apollo.ApolloAPI.sx_GetDouble("R_DESC")
                 mCambio = Apollo.ApolloAPI.sx_GetDouble("R_CAMBIO")
 
-                ' Only the gross amount is divided by the rate. The discount is used as read.
+                ' The gross amount and the discount are both divided by the rate.
                 ' Example: 123.45 at rate 1.10 gives 112.23.
                 If mMoed <> "EUR" Then
                     mVLRBRUTO = Round(mVLRBRUTO / mCambio, 2)
-                    mmVLRBRUTO = Round(mmVLRBRUTO / mCambio, 2)
+                    mDESTotal = Round(mDESTotal / mCambio, 2)
                 End If
 
                 ' Encontrar o ANALITICO
