@@ -196,6 +196,18 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
         sx_SetSoftSeek(-1)
         sx_Seek(sFromDate)
 
+        If sx_Eof() = 0 Then
+            dFac = sx_GetString("F_INV_DT")
+            If Mid(dFac, 1, 1) = Space(1) Then
+                dInvDt = xNodate
+            Else
+                dInvDt = xx_GetDateString("F_INV_DT")
+            End If
+            If dInvDt > CDate(sDateTo.Value) Then
+                sx_GoBottom() : sx_Skip(1)
+            End If
+        End If
+
         Dim dSIN As String
         Dim dDoc As String
 
@@ -225,8 +237,8 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 sx_AppendBlank()
                 xPreencheSeparadores()
                 sx_PutString("I_NREG", "I")
-                ' For these buyers the entity code is fixed and the tax number is the link code.
-                sx_PutString("I_CODI", "2111")
+                ' For these buyers the tax number is both the entity code and the link code.
+                sx_PutString("I_CODI", Mid(dSIN, 1, 9))
                 sx_PutString("I_CONT", Mid(dSIN, 1, 16))
                 sx_PutString("I_NOME", Mid(mCliName, 1, 30))
                 sx_PutString("I_NOM1", Mid(mCliName, 31, 30))
