@@ -330,8 +330,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             mFilter = ""
             mSubRep = ""
             mChangeSeq = True
-            Dim f As New CRPrint
-            f.ShowDialog()
+            Using f As New CRPrint
+                f.ShowDialog()
+            End Using
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
         End If
