@@ -2,6 +2,8 @@ Imports Apollo.ApolloAPI
 
 Public Class PCFXPP_Item
 
+    Private mRowsLoaded As Boolean = False
+
     Private Sub PCFXPP_Item_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If mFunction = "Modify" Then
             Me.Text = "Modifica Iten de Lançamento"
@@ -139,6 +141,7 @@ Public Class PCFXPP_Item
         ' and class.
         If cMessage = "" Then
             Dim mExist As Object = False
+            Dim nFoundRec As Object = 0
             Dim cSubChave As String
             ' The key is the group's first letter plus the trimmed class. For example, CLIENTES
             ' with class "01" gives "C01". The three group names start with C, F and R, so the
@@ -150,12 +153,16 @@ Public Class PCFXPP_Item
             ' The found check compares against -1 for true, not against True.
             If sx_Found() = -1 Then
                 mExist = True
+                nFoundRec = sx_RecNo()
             End If
             sx_Close()
-            ' In Modify mode the key must already exist. In Add mode it must not exist.
+            ' In Modify mode the key must already exist on the record being edited. In Add mode it
+            ' must not exist.
             If mFunction = "Modify" Then
                 If mExist = False Then
                     cMessage = cMessage & "Chave " & cSubChave & " não existe"
+                ElseIf nFoundRec <> mPointer1 Then
+                    cMessage = cMessage & "Chave " & cSubChave & " já existe"
                 End If
             Else
                 If mExist = True Then
@@ -255,10 +262,12 @@ Public Class PCFXPP_Item
         cGroups(1) = "FORNECEDORES"
         cGroups(2) = "RECEBIMENTOS"
         Dim i As Integer
-        For i = 0 To 2
-            sGrupo.AddRow()
-            sGrupo.ItemText(i, 0) = cGroups(i)
-        Next
+        If Not mRowsLoaded Then
+            For i = 0 To 2
+                sGrupo.AddRow()
+                sGrupo.ItemText(i, 0) = cGroups(i)
+            Next
+        End If
         ' The group defaults to CLIENTES.
         sGrupo.EditText = cGroups(0)
 
@@ -286,26 +295,28 @@ Public Class PCFXPP_Item
         cDbCr(0) = " "
         cDbCr(1) = "DÉBITO"
         cDbCr(2) = "CRÉDITO"
-        For i = 0 To 2
-            sDbCr1.AddRow()
-            sDbCr1.ItemText(i, 0) = cDbCr(i)
-            sDbCr2.AddRow()
-            sDbCr2.ItemText(i, 0) = cDbCr(i)
-            sDbCr3.AddRow()
-            sDbCr3.ItemText(i, 0) = cDbCr(i)
-            sDbCr4.AddRow()
-            sDbCr4.ItemText(i, 0) = cDbCr(i)
-            sDbCr5.AddRow()
-            sDbCr5.ItemText(i, 0) = cDbCr(i)
-            sDbCr6.AddRow()
-            sDbCr6.ItemText(i, 0) = cDbCr(i)
-            sDbCr7.AddRow()
-            sDbCr7.ItemText(i, 0) = cDbCr(i)
-            sDbCr8.AddRow()
-            sDbCr8.ItemText(i, 0) = cDbCr(i)
-            sDbCr9.AddRow()
-            sDbCr9.ItemText(i, 0) = cDbCr(i)
-        Next
+        If Not mRowsLoaded Then
+            For i = 0 To 2
+                sDbCr1.AddRow()
+                sDbCr1.ItemText(i, 0) = cDbCr(i)
+                sDbCr2.AddRow()
+                sDbCr2.ItemText(i, 0) = cDbCr(i)
+                sDbCr3.AddRow()
+                sDbCr3.ItemText(i, 0) = cDbCr(i)
+                sDbCr4.AddRow()
+                sDbCr4.ItemText(i, 0) = cDbCr(i)
+                sDbCr5.AddRow()
+                sDbCr5.ItemText(i, 0) = cDbCr(i)
+                sDbCr6.AddRow()
+                sDbCr6.ItemText(i, 0) = cDbCr(i)
+                sDbCr7.AddRow()
+                sDbCr7.ItemText(i, 0) = cDbCr(i)
+                sDbCr8.AddRow()
+                sDbCr8.ItemText(i, 0) = cDbCr(i)
+                sDbCr9.AddRow()
+                sDbCr9.ItemText(i, 0) = cDbCr(i)
+            Next
+        End If
         sDbCr1.EditText = cDbCr(0)
         sDbCr2.EditText = cDbCr(0)
         sDbCr3.EditText = cDbCr(0)
@@ -355,26 +366,29 @@ Public Class PCFXPP_Item
         [cType](16) = "DESCT"
         [cType](17) = "RECBD"
         ' Only indices 0 to 17 are loaded into the combos.
-        For i = 0 To 17
-            sTipo1.AddRow()
-            sTipo1.ItemText(i, 0) = [cType](i)
-            sTipo2.AddRow()
-            sTipo2.ItemText(i, 0) = [cType](i)
-            sTipo3.AddRow()
-            sTipo3.ItemText(i, 0) = [cType](i)
-            sTipo4.AddRow()
-            sTipo4.ItemText(i, 0) = [cType](i)
-            sTipo5.AddRow()
-            sTipo5.ItemText(i, 0) = [cType](i)
-            sTipo6.AddRow()
-            sTipo6.ItemText(i, 0) = [cType](i)
-            sTipo7.AddRow()
-            sTipo7.ItemText(i, 0) = [cType](i)
-            sTipo8.AddRow()
-            sTipo8.ItemText(i, 0) = [cType](i)
-            sTipo9.AddRow()
-            sTipo9.ItemText(i, 0) = [cType](i)
-        Next
+        If Not mRowsLoaded Then
+            For i = 0 To 17
+                sTipo1.AddRow()
+                sTipo1.ItemText(i, 0) = [cType](i)
+                sTipo2.AddRow()
+                sTipo2.ItemText(i, 0) = [cType](i)
+                sTipo3.AddRow()
+                sTipo3.ItemText(i, 0) = [cType](i)
+                sTipo4.AddRow()
+                sTipo4.ItemText(i, 0) = [cType](i)
+                sTipo5.AddRow()
+                sTipo5.ItemText(i, 0) = [cType](i)
+                sTipo6.AddRow()
+                sTipo6.ItemText(i, 0) = [cType](i)
+                sTipo7.AddRow()
+                sTipo7.ItemText(i, 0) = [cType](i)
+                sTipo8.AddRow()
+                sTipo8.ItemText(i, 0) = [cType](i)
+                sTipo9.AddRow()
+                sTipo9.ItemText(i, 0) = [cType](i)
+            Next
+            mRowsLoaded = True
+        End If
         sTipo1.EditText = [cType](0)
         sTipo2.EditText = [cType](0)
         sTipo3.EditText = [cType](0)
@@ -395,6 +409,17 @@ Public Class PCFXPP_Item
         sConta8.Text = ""
         sConta9.Text = ""
         sClasse.Text = ""
+        sDescr.Text = ""
+        sDiario.Text = ""
+        CheckBox1.Checked = False
+        CheckBox2.Checked = False
+        CheckBox3.Checked = False
+        CheckBox4.Checked = False
+        CheckBox5.Checked = False
+        CheckBox6.Checked = False
+        CheckBox7.Checked = False
+        CheckBox8.Checked = False
+        CheckBox9.Checked = False
 
     End Function
 
