@@ -190,6 +190,7 @@ Public Class PCFXPP_Tabela_de_Contas
         Dranovik1.mFunction = "Add"
         Dim MYBOX As New PCFXPP_Item
         MYBOX.ShowDialog()
+        MYBOX.Dispose()
         ' Reloads even if the dialog was cancelled, so the grid always reflects the table.
         xLoadGrid3()
     End Sub
@@ -245,6 +246,7 @@ Public Class PCFXPP_Tabela_de_Contas
             If Dranovik1.mFunction = "Modify" Then
                 Dim MyBox As New PCFXPP_Item
                 MyBox.ShowDialog()
+                MyBox.Dispose()
                 xReload = True
             ElseIf Dranovik1.mFunction = "Delete" Then
                 If MsgBox("Tem a certeza?", MsgBoxStyle.YesNo, "L2000") = MsgBoxResult.Yes Then
@@ -264,6 +266,7 @@ Public Class PCFXPP_Tabela_de_Contas
                 MsgBox(Dranovik1.mFunction & xLang(" não definida", " not defined", "no esta definida", "???"))
             End If
             If xReload Then xLoadGrid3()
+            Dranovik1.mGridActive = False
         End If
     End Sub
 
