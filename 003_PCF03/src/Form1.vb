@@ -58,7 +58,7 @@ Public Class Form1
         Dim mOpenMode
         Dim mShareMode
 
-        fPCFDIR = mOpenMode = ApolloAPI.sx_Use(fPCFDIR, "PCFDIR", mShareMode, SDEFOX)
+        mOpenMode = ApolloAPI.sx_Use(fPCFDIR, "PCFDIR", mShareMode, SDEFOX)
 
         ApolloAPI.sx_GoTop()
 
@@ -165,7 +165,10 @@ Public Class Form1
         Dim formattingStyle = New FormattedTextAreaStyle(FontFamily.Helvetica, 8)
         page.Elements.Add(oSig)
 
-        Dim mCertificado As New ceTe.DynamicPDF.Certificate("C:\L2000Temp\selvenor.pfx", "CERTIFICATE_PASSWORD")
+        Dim mPfxFile As String = "C:\L2000Temp\selvenor.pfx"
+        If mUContrib = "500000019" Then mPfxFile = "C:\L2000Temp\assinante.pfx"
+        If mUContrib = "500000035" Then mPfxFile = "C:\L2000Temp\500000035.pfx"
+        Dim mCertificado As New ceTe.DynamicPDF.Certificate(mPfxFile, "CERTIFICATE_PASSWORD")
         ' With NoChangesAllowed, any later change to the saved file breaks the certification, so
         ' signing writes a separate copy.
         finalDocument.Certify("SigField", mCertificado, CertifyingPermission.NoChangesAllowed)
