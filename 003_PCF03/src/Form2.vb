@@ -22,11 +22,15 @@ Public Class Form2
         asSettings = cAppConfig.AppSettings
 
         'alterar configs
+        If asSettings.Settings.Item("TempFolder") Is Nothing Then asSettings.Settings.Add("TempFolder", "")
         asSettings.Settings.Item("TempFolder").Value = TextBox1.Text
-        ' Each key must already exist; Item returns Nothing for a missing key and setting Value
-        ' then throws.
+        ' Item returns Nothing for a missing key, so a missing key is added before its Value
+        ' is set.
+        If asSettings.Settings.Item("PfxFile") Is Nothing Then asSettings.Settings.Add("PfxFile", "")
         asSettings.Settings.Item("PfxFile").Value = TextBox2.Text
+        If asSettings.Settings.Item("UserID") Is Nothing Then asSettings.Settings.Add("UserID", "")
         asSettings.Settings.Item("UserID").Value = TextBox3.Text
+        If asSettings.Settings.Item("Pw") Is Nothing Then asSettings.Settings.Add("Pw", "")
         asSettings.Settings.Item("Pw").Value = TextBox4.Text
 
         ' Modified mode writes only changed entries; ForceSave makes the section be written
