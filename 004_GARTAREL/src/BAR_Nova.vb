@@ -25,6 +25,7 @@ Public Class BAR_Nova
         Else
             If Len(Trim(sProd.Text)) <> 8 Then
                 MsgBox("Cod de Prod tem de ter 8 caracteres")
+                Exit Sub
             End If
         End If
 
@@ -34,6 +35,7 @@ Public Class BAR_Nova
         Else
             If Len(Trim(sBarras.Text)) <> 13 Then
                 MsgBox("Cod de Barras tem de ter 13 caracteres")
+                Exit Sub
             End If
         End If
 

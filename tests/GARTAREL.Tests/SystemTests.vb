@@ -215,20 +215,24 @@ Public Class SystemTests
         Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
     End Sub
 
-    ' Barcodes > Adiciona (BAR_Nova) with a 7-character code and no barcode: both warnings; then the barcode typed and
-    ' Confirma: the code's warning again, the entry saved and the dialog closed by its own Confirma.
+    ' Barcodes > Adiciona (BAR_Nova) with a 7-character code: its warning and nothing saved; then the barcode typed and
+    ' Confirma: the code's warning again, nothing saved; then the code made 8 characters and Confirma: the entry saved
+    ' and the dialog closed by its own Confirma.
     <Fact>
     Public Sub Barcode_added_after_its_warnings()
-        Dim open = True
+        Dim open = True, saved = -1
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFTAB_Codigos_de_Barra)
                            Dialogs.Answer(Sub(b)
                                               Dim n = DirectCast(b, BAR_Nova)
                                               n.sProd.Text = "REF0001" : n.sNome.Text = "Produto REF0001"
-                                              Dialogs.Press("OK") : Dialogs.Press("OK")
+                                              Dialogs.Press("OK")
                                               n.btnConfirma.PerformClick()
                                               n.sBarras.Text = "5601234500011"
                                               Dialogs.Press("OK")
+                                              n.btnConfirma.PerformClick()
+                                              saved = Rows(Lasernet1.fPSIBAR, "B_BARRAS").Count
+                                              n.sProd.Text = "REF00001"
                                               n.btnConfirma.PerformClick()
                                           End Sub)
                            f.AdicionaToolStripMenuItem.PerformClick()
@@ -237,8 +241,9 @@ Public Class SystemTests
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
         Assert.False(open)
+        Assert.Equal(0, saved)
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
-        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Cod de Prod tem de ter 8 caracteres"))
+        Assert.Equal(2, Dialogs.Seen.Where(Function(x) x.Contains("Cod de Prod tem de ter 8 caracteres")).Count())
         Assert.DoesNotContain(Dialogs.Seen, Function(x) x.StartsWith("closed again"))
     End Sub
 
