@@ -125,8 +125,9 @@ Public Class PCF591_View_Item
         If Not sx_Eof() Then
             mPointerP2 = sx_RecNo
             Call sx_Close()
-            Dim w_CC As New NORVALIA_Conta_Corrente
-            w_CC.ShowDialog()
+            Using w_CC As New NORVALIA_Conta_Corrente
+                w_CC.ShowDialog()
+            End Using
         Else
             Call sx_Close()
             MsgBox("Erro: Não encontra Cliente " & mCliCode, MsgBoxStyle.Critical)
