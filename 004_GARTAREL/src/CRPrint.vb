@@ -123,6 +123,8 @@ Public Class CRPrint
             oRpt.Load(Lasernet1.mReport)
         Catch e As System.Exception
             MessageBox.Show("Load Report:" + e.ToString)
+            Me.Cursor = Cursors.Arrow
+            Exit Function
         End Try
         ' Every report loaded here must contain a text object named RepName, or this cast fails.
         CType(oRpt.ReportDefinition.ReportObjects("RepName"), TextObject).Text = Lasernet1.mRepName
@@ -130,6 +132,7 @@ Public Class CRPrint
         Dim nomeTab As String
         Dim i As Integer
         Dim FichSecurity, FichSeq
+        FichSeq = Lasernet1.mSelectedSort
 
         ' 99 means no table starting with T or F was found. In that case the index falls back to
         ' FichSecurity. Example: tables Produtos, CLIENTES gives 1, and a report with only
@@ -356,10 +359,12 @@ Public Class CRPrint
         If Lasernet1.mSubRep <> "" Then
             Dim subReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = New CrystalDecisions.CrystalReports.Engine.ReportDocument()
             OpenSubreport(Lasernet1.mSubRep)
+            subReport.Dispose()
         End If
         If Lasernet1.mSubRep2 <> "" Then
             Dim subReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = New CrystalDecisions.CrystalReports.Engine.ReportDocument()
             OpenSubreport(Lasernet1.mSubRep2)
+            subReport.Dispose()
         End If
 
         ' The source is bound only after all table locations, suppressions and text changes are
@@ -548,7 +553,8 @@ Public Class CRPrint
             End If
 
             Dim nome As String = oRpt.Database.Tables(mFichPrincipal).Name
-            Dim sequencia As CrystalDecisions.CrystalReports.Engine.SortField = oRpt.DataDefinition.SortFields(mFichPrincipal)
+            Dim sequencia As CrystalDecisions.CrystalReports.Engine.SortField = Nothing
+            If mFichPrincipal < oRpt.DataDefinition.SortFields.Count Then sequencia = oRpt.DataDefinition.SortFields(mFichPrincipal)
             Dim objField As CrystalDecisions.CrystalReports.Engine.FieldDefinition
             ' For this report, choosing DATA groups on the MES field, because DATA itself is not
             ' used as the group field.

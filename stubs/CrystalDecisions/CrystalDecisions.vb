@@ -89,6 +89,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Sub Refresh()
         End Sub
 
+        ' The report file is read whole at Load: nothing is held open to close or release.
+        Public Sub Close()
+        End Sub
+
+        Public Sub Dispose()
+        End Sub
+
         ' There is no printer on this machine: the job is reported and nothing is printed.
         Public Sub PrintToPrinter(nCopies As Integer, collated As Boolean, startPageN As Integer, endPageN As Integer)
             MessageBox.Show("Impressão não enviada: não há impressora neste computador (" & PrintOptions.PrinterName & ")." & vbCrLf &
