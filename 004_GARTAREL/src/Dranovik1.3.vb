@@ -167,7 +167,7 @@ Partial Module Lasernet1
       mNumber = sx_GetString("A_NUMBER")
       mDocTp = sx_GetString("A_DOC_TP")
       mType = sx_GetString("A_TYPE")
-      Dim mTypeden As Object
+      Dim mTypeden As Object = ""
       ' Only doc type A with type 0 or 3 gets a stock type here.
       If mDocTp = "A" And mType = "0" Then
         mTypeden = "0"
@@ -188,13 +188,15 @@ Partial Module Lasernet1
       ' removed it.
       Call sx_PutString("A_UOPER", mOper)
       Call sx_PutString("A_UTERM", mTermId)
-      Call sx_PutDateString("A_UDATE", Now.ToLongDateString)
+      Call sx_PutDateString("A_UDATE", Now.ToShortDateString)
       Call sx_PutString("A_UTIME", Now.ToLongTimeString)
       Call sx_PutString("A_UPROG", "W/TRF")
 
       sx_Delete()
 
-      Call xUpdatePro("Del", mProdden, mTypeden, mQuant, mLocden, mDocDtden, 0, "")
+      If Len(mTypeden) > 0 Then
+        Call xUpdatePro("Del", mProdden, mTypeden, mQuant, mLocden, mDocDtden, 0, "")
+      End If
 
       ' xUpdatePro opens and closes the product table, so the movement area is selected again and
       ' sought again for the next movement.
