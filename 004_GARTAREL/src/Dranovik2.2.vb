@@ -99,8 +99,12 @@ Partial Module Lasernet2
             sx_PutDateString("C_ENTRY_DT", mInvDt)
             If mUserCountry = "ANG" Then
                 sx_PutString("C_VALUE", Round(mValue + mProForma, mRound))
+            ElseIf (mUserCountry = "POR" Or mUserCountry = "SPA") And mInvDt >= DateValue("January 1, 2002") And
+                     Not (mUserCountry = "POR" And (mMoeda = "ESC" Or mMoeda = "EUR")) Then
+                ' The value was already divided by the rate above; only the pro forma amount is.
+                sx_PutString("C_VALUE", Round(mValue + (mProForma / mCambio), mRound))
             Else
-                ' Outside ANG both the value and the pro forma amount are divided by the rate.
+                ' Otherwise both the value and the pro forma amount are divided by the rate.
                 ' With mValue 200, mProForma 50 and mCambio 2, 125 is stored.
                 sx_PutString("C_VALUE", Round((mValue / mCambio) + (mProForma / mCambio), mRound))
             End If
