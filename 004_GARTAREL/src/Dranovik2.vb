@@ -144,16 +144,16 @@ Partial Module Lasernet2
             ' Prefix match: a stored product code of N characters matches any product whose first
             ' N characters equal it. Empty slots are skipped by the length test, and slots 1 to 4
             ' are tried in order, so the first match wins.
-            If Trim(ApolloAPI.sx_GetDouble("D_PROD1")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetDouble("D_PROD1")))) And Len(Trim(ApolloAPI.sx_GetDouble("D_PROD1"))) <> 0 Then
+            If Trim(ApolloAPI.sx_GetString("D_PROD1")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetString("D_PROD1")))) And Len(Trim(ApolloAPI.sx_GetString("D_PROD1"))) <> 0 Then
                 mUnit = ApolloAPI.sx_GetDouble("D_PRE1")
                 xProd = "S"
-            ElseIf Trim(ApolloAPI.sx_GetDouble("D_PROD2")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetDouble("D_PROD2")))) And Len(Trim(ApolloAPI.sx_GetDouble("D_PROD2"))) <> 0 Then
+            ElseIf Trim(ApolloAPI.sx_GetString("D_PROD2")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetString("D_PROD2")))) And Len(Trim(ApolloAPI.sx_GetString("D_PROD2"))) <> 0 Then
                 mUnit = ApolloAPI.sx_GetDouble("D_PRE2")
                 xProd = "S"
-            ElseIf Trim(ApolloAPI.sx_GetDouble("D_PROD3")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetDouble("D_PROD3")))) And Len(Trim(ApolloAPI.sx_GetDouble("D_PROD3"))) <> 0 Then
+            ElseIf Trim(ApolloAPI.sx_GetString("D_PROD3")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetString("D_PROD3")))) And Len(Trim(ApolloAPI.sx_GetString("D_PROD3"))) <> 0 Then
                 mUnit = ApolloAPI.sx_GetDouble("D_PRE3")
                 xProd = "S"
-            ElseIf Trim(ApolloAPI.sx_GetDouble("D_PROD4")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetDouble("D_PROD4")))) And Len(Trim(ApolloAPI.sx_GetDouble("D_PROD4"))) <> 0 Then
+            ElseIf Trim(ApolloAPI.sx_GetString("D_PROD4")) = Mid(mProduct, 1, Len(Trim(ApolloAPI.sx_GetString("D_PROD4")))) And Len(Trim(ApolloAPI.sx_GetString("D_PROD4"))) <> 0 Then
                 mUnit = ApolloAPI.sx_GetDouble("D_PRE4")
                 xProd = "S"
             End If
@@ -203,7 +203,7 @@ Partial Module Lasernet2
             ElseIf ApolloAPI.sx_GetString("D_NIVEL") = "F" Then
                 mUnit = mUnit6
             End If
-        ElseIf xProd = "Y" Then
+        ElseIf xProd = "S" Then
             mUnit = mUnit
             mDesct1 = 0
             mDesct2 = 0
@@ -245,6 +245,8 @@ Partial Module Lasernet2
             Dim ctl As New CRPrint()
             Dim printForm As New CRPrint
             printForm.ShowDialog()
+            printForm.Dispose()
+            ctl.Dispose()
         End If
     End Function
 #End Region
