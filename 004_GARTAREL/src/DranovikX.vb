@@ -16,10 +16,10 @@ Module DranovikX
             mTempFile = New System.IO.StreamReader(mFileName, True)
             Do
                 mHeader = mTempFile.ReadLine
-                mRecord = mRecord & mHeader & Chr(13) & Chr(10)
+                If mHeader IsNot Nothing Then mRecord = mRecord & mHeader & Chr(13) & Chr(10)
             Loop Until mHeader Is Nothing
             mTempFile.Close()
-        Catch excs As System.IO.FileLoadException
+        Catch excs As System.IO.IOException
             MsgBox("O ficheiro não pode ser lido " & excs.Message, 16)
         End Try
         xReadTextFile = mRecord
@@ -334,7 +334,7 @@ Module DranovikX
                     mExtenso = "UM MILHÃO"
                 Else
                     If Len(Trim(mExtenso)) <> 0 Then
-                        mExtenso = mExtenso & " E " & mExtMilhao & " MILHÕES"
+                        mExtenso = mExtenso & IIf(Len(Trim(mExtMilhao)) <> 0, " E " & mExtMilhao, "") & " MILHÕES"
                     Else
                         mExtenso = mExtMilhao & " MILHÕES"
                     End If
@@ -431,7 +431,7 @@ Module DranovikX
         mExtenso = Replace(mExtenso, "MILHÕES MIL", "MILHÕES E") 'corree pluralizaes
         mExtenso = Replace(mExtenso, "MILHÃO MIL", "MILHÃO E") 'corree pluralizaes
         mExtenso = Replace(mExtenso, "UM MIL ", "MIL ") 'corree pluralizaes
-        mExtenso = Replace(mExtenso, "UM MILHÕES ", "UM MILHÃO ") 'corree pluralizaes
+        If Left(mExtenso, 11) = "UM MILHÕES " Then mExtenso = "UM MILHÃO " & Mid(mExtenso, 12) 'corree pluralizaes
         mExtenso = Replace(mExtenso, "MILHÃO E", "MILHÃO ") 'corree pluralizaes
         mExtenso = Replace(mExtenso, "MILHÕES E", "MILHÕES ") 'corree pluralizaes
         mExtenso = Replace(mExtenso, "CENTO MIL", "CEM MIL") 'corree pluralizaes
