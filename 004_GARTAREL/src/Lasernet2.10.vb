@@ -35,10 +35,10 @@ Partial Module Lasernet2
         For n = 1 To Len(msg)
             c = Mid(msg, n, 1)
             Select Case c
-                Case vbCrLf
-                    c = "%0A"
-                Case vbLf
+                Case vbCr
                     c = "%0D"
+                Case vbLf
+                    c = "%0A"
                 Case " "
                     c = "%20"
                 Case "+"
@@ -144,15 +144,17 @@ Partial Module Lasernet2
             stream.Write(sBody)
             stream.Close()
 
-            Dim myWebResponse As System.Net.HttpWebResponse = req.GetResponse
-            Dim mReader As System.IO.StreamReader = New System.IO.StreamReader(myWebResponse.GetResponseStream)
+            Using myWebResponse As System.Net.HttpWebResponse = req.GetResponse
+                Using mReader As System.IO.StreamReader = New System.IO.StreamReader(myWebResponse.GetResponseStream)
 
-            Dim mReturn As String = mReader.ReadToEnd
-            If Left$(mReturn, 2) = "01" Then
-                mReader.Close()
-                myWebResponse.Close()
-                Exit For
-            End If
+                    Dim mReturn As String = mReader.ReadToEnd
+                    If Left$(mReturn, 2) = "01" Then
+                        mReader.Close()
+                        myWebResponse.Close()
+                        Exit For
+                    End If
+                End Using
+            End Using
         Next
     End Function
     ''' <summary>
