@@ -195,7 +195,7 @@ Partial Module Lasernet2
         Dim xMsg As String
 
         xMsg = ""
-        xL = Len(Trim(msg))
+        xL = Len(RTrim(msg))
         For xF = 1 To xL
             xC = Mid(msg, xF, 1)
             Select Case xC
@@ -267,6 +267,8 @@ Partial Module Lasernet2
             Dim x As New CRPrint
             Dim kk As New CRPrint
             kk.ShowDialog()
+            kk.Dispose()
+            x.Dispose()
         End If
 
     End Function
