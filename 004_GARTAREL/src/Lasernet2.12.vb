@@ -221,8 +221,8 @@ Partial Module Lasernet2
                 End If
 
                 If Len(Trim(mCliNom)) = 0 Then
-                    sx_Select(xt_PCFREC)
-                    sx_PutString("R_NAME", mCliNome)
+                    sx_Select(xt_PCFFCT)
+                    sx_PutString("F_NAME", mCliNome)
                     mCliNom = mCliNome
                     sx_Commit()
                 End If
