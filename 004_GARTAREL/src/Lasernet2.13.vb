@@ -187,7 +187,7 @@ Partial Module Lasernet2
          xOpenSSL()
          xuse(fPCFFCT, "RW")
          sx_Go(mPointer1)
-         sx_GetString("F_HASH")
+         mHashStr1 = sx_GetString("F_HASH")
          sx_Rlock(sx_RecNo())
          sx_PutString("F_TEMPNUM", mNumber)
          sx_PutString("F_HASH", mHashCode)
