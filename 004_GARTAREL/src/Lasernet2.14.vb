@@ -89,18 +89,17 @@ Partial Module Lasernet2
         mFinal = mFinal + "G:" + mPath1 + "*"
         mFinal = mFinal + "H:" + mATCUD + "*"
         mFinal = mFinal + "I1:" + xTotDesc + "*"
-        ' A zero tax base leaves out its fields. I8 is rounded to 2 decimals, while I4 and I6 are
-        ' written unrounded.
+        ' A zero tax base leaves out its fields. I4, I6 and I8 are rounded to 2 decimals.
         If m23 <> 0 Then
             mFinal = mFinal + "I2:" + LTrim(Str(m23)) + "*"
         End If
         If m13 <> 0 Then
             mFinal = mFinal + "I3:" + LTrim(Str(m13)) + "*"
-            mFinal = mFinal + "I4:" + LTrim(Str(m13 * 0.06)) + "*"
+            mFinal = mFinal + "I4:" + LTrim(Str(Round(m13 * 0.06, 2))) + "*"
         End If
         If m06 <> 0 Then
             mFinal = mFinal + "I5:" + LTrim(Str(m06)) + "*"
-            mFinal = mFinal + "I6:" + LTrim(Str(m06 * 0.13)) + "*"
+            mFinal = mFinal + "I6:" + LTrim(Str(Round(m06 * 0.13, 2))) + "*"
         End If
         If m00 <> 0 Then
             mFinal = mFinal + "I7:" + LTrim(Str(m00)) + "*"
@@ -148,6 +147,10 @@ Partial Module Lasernet2
         ' Each QR module is drawn 4 pixels wide.
         Dim qrCodeImage As Bitmap = qrCode.GetGraphic(4)
         qrCodeImage.Save(mBmpFile, Imaging.ImageFormat.Bmp)
+        qrCodeImage.Dispose()
+        qrCode.Dispose()
+        CType(qrCodeData, IDisposable).Dispose()
+        qrGenerator.Dispose()
     End Function
 
 End Module
