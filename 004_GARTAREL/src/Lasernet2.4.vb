@@ -122,6 +122,7 @@ Partial Module Lasernet2
             ' Type G in status A or B adds its full total, with no currency conversion and no
             ' received amount taken off.
             If sx_GetString("F_TYPE") = "G" And InStr("AB", sx_GetString("F_STATUS")) > 0 Then
+                mI = xx_GetDateString("F_INV_DT")
                 If Trim(mContrib) = "502884347" Then
                     If mI <= DateSerial(2012, 3, 31) Then
                         mEnc1 = mEnc1 + sx_GetDouble("F_TOTLIQ")
@@ -135,6 +136,11 @@ Partial Module Lasernet2
             sx_Skip(1)
         Loop
         sx_Close()
+
+        If Trim(mContrib) = "502884347" Then
+            mRev = mRev1 + mRev2
+            mEnc = mEnc1 + mEnc2
+        End If
 
         ' The split company's per-period totals are left in mBalance1 and mBalance2. Only mBalance
         ' is returned.
