@@ -82,7 +82,7 @@ Partial Module Lasernet2
             End If
 
             ' "K" marks per-thousand pricing, so price and unit are scaled to a thousand units.
-            ' Later writes divide only the cost back down.
+            ' Later writes divide the cost and the total with IVA back down.
             If mKm = "K" Then
                 mPrice = mPrice * 1000
                 mUnit = mUnit * 1000
@@ -94,6 +94,9 @@ Partial Module Lasernet2
             ' mOriginal adds IVA to mTotal before any division by 1000. A total of 100 with IVA 23
             ' gives 123.
             mOriginal = mTotal * ((100 + mIva) / 100)
+            If mKm = "K" Then
+                mOriginal = mOriginal / 1000
+            End If
 
             ' Every write goes to the current area. Switch to the temp table here and back to the
             ' source before skipping.
@@ -235,7 +238,7 @@ Partial Module Lasernet2
         Call sx_PutString("E_INCID05", mIncid05)
         Call sx_PutString("E_INCID06", mIncid06)
         Call sx_PutString("E_INCID12", mIncid12)
-        Call sx_PutString("E_INCID03", mIncid13)
+        Call sx_PutString("E_INCID13", mIncid13)
         Call sx_PutString("E_INCID16", mIncid16)
         Call sx_PutString("E_INCID19", mIncid19)
         Call sx_PutString("E_INCID20", mIncid20)
