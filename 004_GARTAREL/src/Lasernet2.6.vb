@@ -75,7 +75,7 @@ Partial Module Lasernet2
                 w_bob_env = Trim(Apollo.ApolloAPI.sx_GetString("A_BOB_ENV"))
                 Apollo.ApolloAPI.sx_Select(w_opcfpro)
                 ' If the product is missing, PROD_DOP gets "000000000". The other product fields
-                ' keep the values from the last matched line, or Nothing.
+                ' are left empty.
                 Apollo.ApolloAPI.sx_Seek(w_product)
                 If Apollo.ApolloAPI.sx_Found = -1 Then
                     w_p_name2 = Apollo.ApolloAPI.sx_GetString("P_NAME2")
@@ -88,6 +88,13 @@ Partial Module Lasernet2
                     w_p_year = Apollo.ApolloAPI.sx_GetString("P_DOP_YEAR")
                 Else
                     w_p_name2 = "000000000"
+                    w_p_name3 = ""
+                    w_p_name4 = ""
+                    w_p_name5 = ""
+                    w_p_spec = ""
+                    w_p_comp = ""
+                    w_p_addr = ""
+                    w_p_year = ""
                 End If
                 ' The product seek left that area selected, so the temp area must be selected
                 ' before appending.
@@ -240,9 +247,10 @@ Partial Module Lasernet2
             MsgBox("O mapa " + mReport + " não existe", MsgBoxStyle.Critical)
             Exit Function
         End If
-        Dim mCRPrint As New CRPrint
+        Dim mCRPrint As CRPrint
         mCRPrint = New CRPrint
         mCRPrint.ShowDialog()
+        mCRPrint.Dispose()
         ' Compared as text, so formats "1" to "4" are counted and supplier format "9" is not. The
         ' count rises by one per call, whatever the number of copies or the dialog outcome.
         If mFormato < "9" Then
