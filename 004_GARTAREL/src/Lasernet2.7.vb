@@ -146,8 +146,6 @@ Partial Module Lasernet2
 			' number "ABC12345" with series " S1 " gives "S1-12345".
 			mATCUD = Trim(sx_GetString("F_SERIE")) + "-" + Mid(mNumber, 4, 5)
 
-			MsgBox(mATCUD)
-
 			sx_Select(mAreaC)
 			sx_Seek(mMethod)
 			If sx_Eof() = 0 Then
@@ -362,7 +360,6 @@ Partial Module Lasernet2
 				sx_PutString("F_AT_CODE", mATCode)
 			End If
 
-			MsgBox("Test " & mATCUD)
 			sx_PutString("F_ATCUD", mATCUD)
 			' The appended row stays current in the temp area. The writes after the item loop
 			' therefore land on the same record.

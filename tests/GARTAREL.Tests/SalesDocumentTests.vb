@@ -260,7 +260,7 @@ Public Class SalesDocumentTests
         Assert.False(number.StartsWith("ZZ"), Seen())
         g.Row = 1
         Key(g, "I"c) : Key(g, ChrW(13))
-        For n = 1 To 8 ' the QR code's and the signature check's messages, then the ATCUD's two for each of the 3 copies
+        For n = 1 To 2 ' the QR code's and the signature check's messages
             Dialogs.Press("OK")
         Next
         Dim export = Jobs.ReportExport()
