@@ -84,7 +84,7 @@ Partial Module Lasernet2
         ' be padded the same way.
         sx_Seek(mTipoTransact & mFirst)
 
-        Do While sx_GetString("A_NUMBER") <= mLast And sx_Eof() = 0
+        Do While sx_GetString("A_TYPE") = mTipoTransact And sx_GetString("A_NUMBER") <= mLast And sx_Eof() = 0
 
             mType = sx_GetString("A_TYPE")
             mDocTp = sx_GetString("A_DOC_TP")
@@ -120,6 +120,7 @@ Partial Module Lasernet2
 
             ' Pending quantity is only summed for lines that have a product. It adds up open order
             ' lines with status A and then B for the same client and product.
+            mPend = 0
             If Len(Trim(mProduct)) > 0 Then
 
                 mPend = 0
