@@ -250,10 +250,11 @@ Partial Module Lasernet2
                     sORIGINAL = sx_GetDouble("F_TOTLIQ")
                     sRECVD = sx_GetDouble("F_RECVD")
 
-                    ' Credit notes are stored negative, but F_RECVD is not negated. For example, a
+                    ' Credit notes are stored negative, and F_RECVD is negated with them. For example, a
                     ' credit of 100 with nothing received gives ORIGINAL -100 and NOTPAID -100.
                     If zType = "C" Then
                         sORIGINAL = sORIGINAL * -1
+                        sRECVD = sRECVD * -1
                     End If
 
                     sNOTPAID = sORIGINAL - sRECVD
