@@ -19,7 +19,7 @@ Partial Public Class NORVALIA
         Dranovik1.mSeqP = 1
         Dranovik1.mFilter = ""
 
-        Dim xParent, xSon
+        Dim xParent = Me.Height, xSon = Me.Width
 
         Me.MinimumSize = New Size(xSon / 2, xParent / 2)
         Dranovik1.mPointerP1 = 0
