@@ -89,6 +89,7 @@ Partial Public Class NORVALIA
                 Dim YFrm As PCFGRA_162_Totais_de_Vendas = New PCFGRA_162_Totais_de_Vendas
                 ' ShowDialog blocks until the totals form closes.
                 YFrm.ShowDialog()
+                YFrm.Dispose()
 
             Case "CRM"
                 Grid2.HighLight = HighLightEnum.WithFocus
