@@ -155,6 +155,7 @@ Public Class NORVALIA_Activities_List
         sx_Close()
 
         Call xLoadClientDataToScreen(mPointerP2)
+        Call xShowActividades()
     End Sub
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
@@ -182,6 +183,7 @@ Public Class NORVALIA_Activities_List
         sx_Close()
 
         Call xLoadClientDataToScreen(mPointerP2)
+        Call xShowActividades()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -242,6 +244,7 @@ Public Class NORVALIA_Activities_List
         Dim I As Object
 
         ' Needs an active row. The grid allows only one selected row.
+        If Grid1.ActiveRow Is Nothing Then Exit Sub
         I = Grid1.ActiveRow.Index
         mActivRec = CDbl(Grid1.Rows(I).Cells("Recno").Text)
 
@@ -257,6 +260,7 @@ Public Class NORVALIA_Activities_List
 
         Dim I As Object
 
+        If Grid1.ActiveRow Is Nothing Then Exit Sub
         I = Grid1.ActiveRow.Index
         mActivRec = CDbl(Grid1.Rows(I).Cells("Recno").Text)
 
