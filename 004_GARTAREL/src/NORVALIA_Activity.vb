@@ -86,6 +86,7 @@ Public Class NORVALIA_Activity
 
                 XUSE(fPCFCNF, "RW")
                 sx_GoTop()
+                sx_Rlock(sx_RecNo())
                 activNumb = sx_GetString("R_ACTIVNUM")
 
                 ' Keeps the first three characters and adds one to the five digits after them. For
@@ -98,6 +99,7 @@ Public Class NORVALIA_Activity
                 ' The counter is written back before the number is checked for use, so a number
                 ' that turns out to be taken is never handed out again.
                 sx_PutString("R_ACTIVNUM", activNumb)
+                sx_Commit()
                 sx_Close()
 
                 XUSE(fPCFMKT, "SHARE")
@@ -349,7 +351,7 @@ Public Class NORVALIA_Activity
         sx_PutDateString("K_STAT_DT", Today.ToShortDateString)
 
 
-        sx_PutString("K_STATUS", "A")
+        sx_PutString("K_STATUS", Mid(sStatus.EditText, 1, 1))
 
         sx_PutString("K_OPER", sOrig.Text)
 
