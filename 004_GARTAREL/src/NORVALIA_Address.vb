@@ -257,6 +257,13 @@ Public Class NORVALIA_Address
             btnPrintLarge.Enabled = False
 
             crReportDocument.Load(Lasernet1.mReport)
+            mPrinterN = ""
+            For mX = 0 To PrinterSettings.InstalledPrinters.Count - 1 Step 1
+                If InStr(UCase(PrinterSettings.InstalledPrinters.Item(mX)), "PB50", CompareMethod.Text) > 0 Then
+                    mPrinterN = PrinterSettings.InstalledPrinters.Item(mX)
+                    Exit For
+                End If
+            Next
             crReportDocument.PrintOptions.PrinterName = mPrinterN
             mTabNr = MAX_LABEL_ROWS : mTabS = 0
             Dim xSection As CrystalDecisions.CrystalReports.Engine.Section
@@ -292,6 +299,9 @@ Public Class NORVALIA_Address
             MsgBox("Imprimiu " & Trim(sCopias.Text) & " etiquetas", MsgBoxStyle.Information)
         Catch exc As Exception
             MessageBox.Show(exc.ToString)
+        Finally
+            crReportDocument.Close()
+            crReportDocument.Dispose()
         End Try
         btnCancel.Enabled = True
         btnCopy.Enabled = True
@@ -325,6 +335,8 @@ Public Class NORVALIA_Address
         Dim f0 As New CRPrint
         Dim f1 As New CRPrint
         f1.ShowDialog()
+        f1.Dispose()
+        f0.Dispose()
         Me.Dispose()
     End Sub
 
