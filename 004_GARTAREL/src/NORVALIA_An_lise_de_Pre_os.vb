@@ -118,8 +118,8 @@ Public Class NORVALIA_Análise_de_Preços
         ' A missing client returns False, which is not greater than 0, so it also ends in the Else
         ' branch below.
         If xLoadPreçosCliente(mSale, mCost, mWithStock, False, Mid(sCli2.Text, 1, 8)) > 0 Then
-            ' Cleared only on success, so an empty result leaves the previous client's rows in the
-            ' grid.
+            ' Cleared here on success and in the Else branch otherwise, so no earlier client's rows
+            ' remain in the grid.
             DT4.Clear()
             mTmp = sx_Use(mTempFolder & "F0000ANP", "Temp", OPEN_EXCLUSIVE, SDEFOX)
             sx_GoTop()
@@ -166,6 +166,7 @@ Public Class NORVALIA_Análise_de_Preços
             Grid2.Focus()
 
         Else
+            DT4.Clear()
             MsgBox("Não existem entradas para este Cliente", MsgBoxStyle.Exclamation)
         End If
     End Function
@@ -262,10 +263,9 @@ Public Class NORVALIA_Análise_de_Preços
             '   Segue primeiro as Guias -----------------------------------------------------------------
 
             sx_Select(CType(mCALVALIXMov, Short))
-            ' This loop stops at the first record with A_STATUS "D" instead of skipping it, which
-            ' ends the scan for the whole client.
+            ' Records with A_STATUS "D" are skipped inside the loop rather than ending the scan.
             sx_Seek("2" + mSelectedClient)
-            While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mSelectedClient And sx_Eof() = 0 And sx_GetString("A_STATUS") <> "D"
+            While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mSelectedClient And sx_Eof() = 0
                 mCodigo = sx_GetString("A_PRODUCT")
 
                 Label1.Text = "Processa produto " & mCodigo
@@ -296,10 +296,10 @@ Public Class NORVALIA_Análise_de_Preços
 
                 ' Groups consecutive lines of one product, which relies on PCFMOV4 keeping them
                 ' adjacent.
-                While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mSelectedClient And sx_GetString("A_PRODUCT") = mCodigo And sx_Eof() = 0 And sx_GetString("A_STATUS") <> "D"
+                While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mSelectedClient And sx_GetString("A_PRODUCT") = mCodigo And sx_Eof() = 0
                     mData = xx_GetDateString("A_DATE")
                     ' DTOS gives yyyymmdd text, so the string comparison orders by date.
-                    If DTOS(mData) >= DTOS(sDate.Text) Then
+                    If DTOS(mData) >= DTOS(sDate.Text) And sx_GetString("A_STATUS") <> "D" Then
 
                         mNome = sx_GetString("A_DESC_1")
                         mDocum = sx_GetString("A_NUMBER")
