@@ -56,7 +56,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
                 sx_GoTop()
                 Dim S6 As Object = sx_GetString("R_ACTIVNUM")
                 ' Characters 4 to 8 must be digits, or CInt throws.
-                Dim S7 As Object = CInt(Mid(S6, 4, 5))
+                Dim S7 As Object
                 Dim S8 As Object
                 ' A blank prefix in the counter starts the sequence at "ACT00001".
                 If Mid(S6, 1, 3) = Space(3) Then
@@ -65,6 +65,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
                     ' Three-letter prefix plus a five-digit sequence; adding 100001 and dropping
                     ' the first digit keeps the leading zeros. Example: "ACT00041" gives 100001 +
                     ' 41 = 100042, so "ACT00042". At 99999 the result is "00000".
+                    S7 = CInt(Mid(S6, 4, 5))
                     S8 = Mid(S6, 1, 3) & Mid(100001 + S7, 2, 5)
                 End If
                 sx_PutString("R_ACTIVNUM", S8)
@@ -578,7 +579,17 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
             sx_Close()
         End If
 
+        Dim mKeepAssunto As Object = sAssunto.Text
+        Dim mKeepStart As Object = sStart.Text
+        Dim mKeepEnd As Object = sEnd.Text
+        Dim mKeepPlano As Boolean = sPlano.Checked
+
         xSetActivity()
+
+        sAssunto.Text = mKeepAssunto
+        sStart.Text = mKeepStart
+        sEnd.Text = mKeepEnd
+        sPlano.Checked = mKeepPlano
 
         sNotes.BringToFront()
 
