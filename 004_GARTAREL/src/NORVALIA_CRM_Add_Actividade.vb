@@ -1,6 +1,6 @@
 ''' <summary>
 ''' New-activity form. Opening it reserves the next activity number; Save appends one PCFMKT record;
-''' Cancel steps the stored counter back.
+''' Cancel steps the stored counter back while it still holds this form's number.
 ''' </summary>
 Public Class NORVALIA_CRM_Add_Actividade
 
@@ -162,6 +162,7 @@ Public Class NORVALIA_CRM_Add_Actividade
         sx_PutDateString("K_DT6", sDt6.Text)
         sx_PutString("K_TEXT6", sTx6.Text)
         sx_Close()
+        btnSave.Enabled = False
         MsgBox("Adicionou a Actividade nº " & sNumber.Text)
         ' Notes are saved after the record is closed, keyed by table K and the activity number.
         xSaveNotes("K", sNumber.Text, Trim(sNotes.Text))
@@ -173,9 +174,11 @@ Public Class NORVALIA_CRM_Add_Actividade
         Dim mX = sx_GetString("R_ACTIVNUM")
         Dim mY = CInt(Mid(mX, 4, 5))
         ' Steps the counter back by exactly one. For example, ACT00042 gives 100041, which becomes
-        ' ACT00041, whichever number this form reserved.
+        ' ACT00041, only while the counter still holds the number this form reserved.
         Dim mNumber = Mid(mX, 1, 3) & Mid(100000 + mY - 1, 2, 5)
-        sx_PutString("R_ACTIVNUM", mNumber)
+        If Trim(mX) = Trim(sNumber.Text) Then
+            sx_PutString("R_ACTIVNUM", mNumber)
+        End If
         sx_Close()
         Me.Dispose()
     End Sub
