@@ -300,6 +300,8 @@ Public Class NORVALIA_CRM_Add_Campanha
                 Sx_PutString("CAMPANHA", sNumber.Text)
                 Sx_PutString("CLIENTE", xClient)
                 Sx_PutString("NOME", xName)
+                Sx_PutString("TIPO", xType)
+                Sx_PutString("REGIAO", xRegion)
                 ' VEND receives the vendor chosen on screen, not the customer's C_VEND.
                 Sx_PutString("VEND", sVend.EditText)
                 Sx_PutString("CONTACT", xContact)
@@ -337,6 +339,7 @@ Public Class NORVALIA_CRM_Add_Campanha
         Dim i
         Dim nRec = Sx_RecCount()
         sTypeCli.MaxVisible = nRec
+        sTypeCli.Clear()
         Sx_GoTop()
         i = 0
         Do While Sx_Eof() = 0
@@ -355,6 +358,7 @@ Public Class NORVALIA_CRM_Add_Campanha
         Dim i
         Dim nRec = Sx_RecCount()
         sRegion.MaxVisible = nRec
+        sRegion.Clear()
         Sx_GoTop()
         i = 0
         Do While Sx_Eof() = 0
