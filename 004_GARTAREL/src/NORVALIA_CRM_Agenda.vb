@@ -31,6 +31,7 @@ Public Class NORVALIA_CRM_Agenda
   End Sub
 
   Private Sub btnReturn_Click(sender As System.Object, e As System.EventArgs) Handles btnReturn.Click
+    C1Schedule1.DataStorage.Export(fPCFAGE, C1.C1Schedule.FileFormatEnum.XML)
     Me.Dispose()
   End Sub
 
