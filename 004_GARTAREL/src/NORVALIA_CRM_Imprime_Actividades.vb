@@ -372,6 +372,9 @@ Public Class NORVALIA_CRM_Imprime_Actividades
             If w_K_DATE < sFrom.Text Or w_K_DATE > sTo.Text Then
                 w_REC_OK = False
             End If
+            If Mid(ApolloAPI.sx_GetString("K_FOLLOW"), 1, 1) <> Space(1) Then
+                If w_FOLLOW < sFromFollow.Text Or w_FOLLOW > sToFollow.Text Then w_REC_OK = False
+            End If
 
 
             If w_REC_OK = True Then
@@ -427,6 +430,8 @@ Public Class NORVALIA_CRM_Imprime_Actividades
                 ApolloAPI.sx_PutString("ASSUNTO", w_ASSUNTO)
                 ApolloAPI.sx_PutDateString("FOLLOW", w_FOLLOW)
                 ApolloAPI.sx_PutString("STATUS", mStatus)
+                ApolloAPI.sx_PutString("CAMPANHA", w_K_CAMPANHA)
+                ApolloAPI.sx_PutString("CAMP_NM", w_CAMP_NM)
                 ApolloAPI.sx_PutString("OPER", w_K_OPER)
 
             End If
