@@ -644,6 +644,8 @@ Public Class NORVALIA_CRM_Lista_Actividades
     ''' </summary>
     Private Sub sSelect_ValueChanged(sender As Object, e As EventArgs) Handles sSelect.ValueChanged
 
+        If Trim(sSelect.Text) = "" Then Exit Sub
+
         sSelect.Visible = False
         NicePanel1.Visible = False
 
