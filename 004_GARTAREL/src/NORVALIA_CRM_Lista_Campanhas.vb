@@ -100,7 +100,7 @@ Public Class NORVALIA_CRM_Lista_Campanhas
     ''' current row's record and then puts the grid back to its idle look.
     ''' </summary>
     Private Function xDecideWhatToDo()
-        If mGridActive Then
+        If mGridActive AndAlso Grid1.Row >= Grid1.Rows.Fixed Then
             mPointerP2 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
