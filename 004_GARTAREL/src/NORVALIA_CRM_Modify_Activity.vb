@@ -179,6 +179,8 @@ Public Class NORVALIA_CRM_Modify_Activity
         sx_PutDateString("K_ENTRY_DT", sDate.Text)
         sx_PutString("K_DESCR", sDescr.Text)
         sx_PutString("K_CONTACT", sContact.Text)
+        sx_PutString("K_PHONE", sPhone.Text)
+        sx_PutString("K_EMAIL", sEmail.Text)
         sx_PutString("K_STATUS", sStat.EditText)
         sx_PutDateString("K_STAT_DT", sDate.Text)
         sx_PutDateString("K_FOLLOW", sFollowUpDate.Text)
