@@ -458,15 +458,15 @@ Public Class NORVALIA_CRM_Stats
     Function xShowGraph()
         ' Show Graph
 
-        mMax = mMax * 1.1
+        Dim mAxis As Integer = mMax * 1.1
 
-        ' mMax is an Integer, so the 10% headroom is rounded. For example, a top count of 20 gives
+        ' mAxis is an Integer, so the 10% headroom is rounded. For example, a top count of 20 gives
         ' an axis of 22, and 45 gives 50. An all-zero result stays 0 and gets 100 here, so the
         ' axis still has a span.
-        If mMax = 0 Then mMax = 100
+        If mAxis = 0 Then mAxis = 100
 
         Me.Chart1.ChartAreas("Default").AxisY.Minimum = 0
-        Me.Chart1.ChartAreas("Default").AxisY.Maximum = mMax
+        Me.Chart1.ChartAreas("Default").AxisY.Maximum = mAxis
         Me.Chart1.ChartAreas("Default").AxisY.Enabled = Dundas.Charting.WinControl.AxisEnabled.False
 
         Me.Chart1.Series("Stats").Type = Dundas.Charting.WinControl.SeriesChartType.Column
