@@ -25,10 +25,10 @@ Public Class NORVALIA_CRM_Telefonema
             DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
             Apollo.ApolloAPI.sx_GoTop()
             mNum = Apollo.ApolloAPI.sx_GetString("R_ACTIVNUM")
-            mSeq = CInt(Mid(mNum, 4, 5))
             If Mid(mNum, 1, 3) = Space(3) Then
                 mActNum = "ACT00001"
             Else
+                mSeq = CInt(Mid(mNum, 4, 5))
                 ' Keeps the 3-character prefix and rebuilds the 5 digits. Example: "ACT00041"
                 ' gives mSeq 41, and 100001 + 41 = 100042, so Mid gives "00042" and the result is
                 ' "ACT00042". At 99999 the digits become "00000".
@@ -71,8 +71,8 @@ Public Class NORVALIA_CRM_Telefonema
         Dranovik1.mPointerP2 = 0
     End Sub
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
-        ' Only when nothing was saved, steps the stored counter back by one. Example: "ACT00042"
-        ' gives 100000 + 42 - 1 = 100041, so "ACT00041" is written.
+        ' Only when nothing was saved and the counter still holds this form's number, steps it back by
+        ' one. Example: "ACT00042" gives 100000 + 42 - 1 = 100041, so "ACT00041" is written.
         If not mSave Then
         MsgBox("RECUPERA NÚMERO SÓ SE FOR A ÚLTIMA")
         DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
@@ -80,7 +80,7 @@ Public Class NORVALIA_CRM_Telefonema
         Dim mNum = Apollo.ApolloAPI.sx_GetString("R_ACTIVNUM")
             Dim mSeq = CInt(Mid(mNum, 4, 5))
             Dim mActNum = Mid(mNum, 1, 3) & Mid(100000 + mSeq - 1, 2, 5)
-        Apollo.ApolloAPI.sx_PutString("R_ACTIVNUM", mActNum)
+        If Trim(mNum) = Trim(lNumber.Text) Then Apollo.ApolloAPI.sx_PutString("R_ACTIVNUM", mActNum)
         Apollo.ApolloAPI.sx_Close()
         End if
         Me.Dispose()
@@ -189,9 +189,10 @@ Public Class NORVALIA_CRM_Telefonema
     ''' back to code mode.
     ''' </summary>
     Private Sub sDate_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sDate.Enter
-        sCliCode.Value = Dranovik1.mCliCode
         If sCliCode.Width = mWid2 Then
             Call xPosCli()
+        Else
+            sCliCode.Value = Dranovik1.mCliCode
         End If
     End Sub
     Function xPosCli()
@@ -235,6 +236,7 @@ Public Class NORVALIA_CRM_Telefonema
             Dranovik1.mPointerP2 = Apollo.ApolloAPI.sx_RecNo
             sCliCode.Text = Apollo.ApolloAPI.sx_GetString("C_CLIENT")
             sCliNm.Text = Apollo.ApolloAPI.sx_GetString("C_NAME")
+            sPhones.Items.Clear()
             ' Only non-blank phone fields are listed.
             If Len(Trim(Apollo.ApolloAPI.sx_GetString("C_PHONE1"))) > 0 Then sPhones.Items.Add(Apollo.ApolloAPI.sx_GetString("C_PHONE1"))
             If Len(Trim(Apollo.ApolloAPI.sx_GetString("C_PHONE2"))) > 0 Then sPhones.Items.Add(Apollo.ApolloAPI.sx_GetString("C_PHONE2"))
