@@ -68,6 +68,7 @@ Public Class NORVALIA_Conta_Corrente
         If sx_Bof() Then
             sx_Close()
             MsgBox("Inicio do Ficheiro", MsgBoxStyle.Information)
+            btnPrev.Enabled = True
             Exit Sub
         Else
             ' mPointerP2 is moved to the new client, so later reads of NORVALIA use it.
@@ -103,6 +104,7 @@ Public Class NORVALIA_Conta_Corrente
         If sx_Eof() Then
             sx_Close()
             MsgBox("Fim do Ficheiro", MsgBoxStyle.Information)
+            btnNext.Enabled = True
             Exit Sub
         Else
             Dranovik1.mPointerP2 = sx_RecNo()
