@@ -80,7 +80,7 @@ Public Class NORVALIA_Encomendas
             sx_Seek(zCliCode)
         End If
 
-        Dim mTotPend = 0
+        Dim mTotPend As Double = 0
         ' The loop depends on the active index keeping one client's records together. It stops at
         ' the first record of another client or at end of file, so an empty result leaves the grid
         ' blank and the total at zero.
@@ -380,8 +380,8 @@ Public Class NORVALIA_Encomendas
             sDocDt.Text = xx_GetDateString("I_DOC_DT")
             sEncDt.Text = xx_GetDateString("I_DATE")
             sPrevDt.Text = xx_GetDateString("I_PREVISTA")
-            Dim mEntregue = Format(sx_GetDouble("I_ENTREGUE"), "###,###,##0")
-            sEntregue.Text = mEntregue
+            Dim mEntregue = sx_GetDouble("I_ENTREGUE")
+            sEntregue.Text = Format(mEntregue, "###,###,##0")
             Dim mFalta = mQuant - mEntregue
             sFalta.Text = Format(mFalta, "###,###,##0")
             sLiq.Text = Format(mLiq, "###,###,##0.00")
@@ -729,6 +729,7 @@ Public Class NORVALIA_Encomendas
             mCambio = sx_GetDouble("I_CAMBIO")
 
 
+            mIvaTp = sx_GetString("I_IVA_TP")
             Dim mPass = "n"
 
             If rb1.Checked = True Then
