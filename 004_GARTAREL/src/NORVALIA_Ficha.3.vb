@@ -42,10 +42,10 @@ Partial Public Class NORVALIA_Ficha
                 check = calc - (remainder * 11)   ' if 1 or 0 check digit should be zero, else it should be 11 minus check
                 If check = 0 Or check = 1 Then       ' if check is 0 or 1 then d9 must be 0
                     If Not d9 = 0 Then
-                        mMsg = mMsg & "Número de Contribuinte inválido" : sSin.Focus() : Exit Sub
+                        mMsg = mMsg & "Número de Contribuinte inválido" : MsgBox(mMsg) : sSin.Focus() : Exit Sub
                     End If
                 ElseIf Not d9 = (11 - check) Then
-                    mMsg = mMsg & "Número de Contribuinte inválido" : sSin.Focus() : Exit Sub
+                    mMsg = mMsg & "Número de Contribuinte inválido" : MsgBox(mMsg) : sSin.Focus() : Exit Sub
                 End If
             End If
         End If
@@ -125,6 +125,8 @@ Partial Public Class NORVALIA_Ficha
             xProtect()
             btnEdita.Visible = True
             btnSave.Visible = False
+        Else
+            MsgBox(mMsg)
         End If
     End Sub
 
