@@ -166,7 +166,9 @@ Partial Public Class NORVALIA_Generic_Info
             End If
             mData = mData & sx_GetString("K_STATUS") & vbTab
             ' Status dates in 2009 or earlier show as an empty cell.
-            If CDate(xx_GetDateString("K_STAT_DT")).Year > 2009 Then
+            If Trim(CStr(sx_GetString("K_STAT_DT"))) = "" Then
+                mData = mData & vbTab
+            ElseIf CDate(xx_GetDateString("K_STAT_DT")).Year > 2009 Then
                 mData = mData & xx_GetDateString("K_STAT_DT") & vbTab
             Else
                 mData = mData & vbTab
@@ -258,7 +260,7 @@ Partial Public Class NORVALIA_Generic_Info
         mPointerP2 = sx_RecNo()
         sx_Close()
 
-        Call xLoadClientData(mBuffer)
+        Call xLoadClientData(mPointerP2)
         Call xCalcLetras()
         Call xReceivables()
         Call xInvoiced()
@@ -297,7 +299,7 @@ Partial Public Class NORVALIA_Generic_Info
         mPointerP2 = sx_RecNo()
         sx_Close()
 
-        Call xLoadClientData(mBuffer)
+        Call xLoadClientData(mPointerP2)
         Call xCalcLetras()
         Call xReceivables()
         Call xInvoiced()
