@@ -198,7 +198,7 @@ Public Class NORVALIA_Imprime
         ApolloAPI.sx_CreateField("STATUS", "C", 1, 0)
         ApolloAPI.sx_CreateField("CLASSE", "C", 1, 0)
         ApolloAPI.sx_CreateField("NIVEL", "C", 1, 0)
-        ApolloAPI.sx_CreateField("REGIAO", "C", 1, 0)
+        ApolloAPI.sx_CreateField("REGIAO", "C", 4, 0)
         ApolloAPI.sx_CreateField("DIAS_PP", "N", 3, 0)
         ApolloAPI.sx_CreateField("DESCT_PP", "N", 5, 2)
         ' A width of 12 with no decimals holds the largest value the 9-digit credit-limit masks
