@@ -123,7 +123,6 @@ Public Class NORVALIA_Labels
             If sActive.Checked = True Then If sx_GetString("C_STATUS") <> "A" Then ok = False
 
             If ok = True Then
-                w += 1
                 zCliCode = sx_GetString("C_CLIENT")    'codigo
                 zCliName = sx_GetString("C_NAME")      'designação
                 Dim xAddr_1 = sx_GetString("C_ADDR_1")   'Direcção
@@ -132,9 +131,10 @@ Public Class NORVALIA_Labels
                 Dim xPostal = sx_GetString("C_POSTAL")    'Cod Postal
                 Dim xPtl_NM = sx_GetString("C_PTL_NM")    'descrição Cod Postal
                 Dim xCTY = sx_GetString("C_COUNTRY")    'País
-                ' Matches with a blank first address line are not written, but w has already
-                ' counted them, so the message can show more labels than rows written.
+                ' Matches with a blank first address line are neither written nor counted,
+                ' so the message shows the number of rows written.
                 If Len(Trim(xAddr_1)) > 0 Then
+                    w += 1
                     'GRAVA
                     sx_Select(t)
                     sx_AppendBlank()
@@ -195,9 +195,10 @@ Public Class NORVALIA_Labels
             Exit Sub
         End If
 
-        Dim Form2 As New CRPrint
+        Dim Form2 As CRPrint
         Form2 = New CRPrint
         Form2.ShowDialog()
+        Form2.Dispose()
         Me.Dispose()
 
     End Sub
