@@ -140,7 +140,7 @@ Public Class NORVALIA_Locais
             ' The seek key is client code followed by location code, so a code only has to be
             ' unique within one client.
             sx_Seek(zCliCode & sLocCode.Text)
-            If sx_Eof() = False Then
+            If sx_Eof() = False AndAlso Trim(sx_GetString("A_LOCAL")) = Trim(sLocCode.Text) Then
                 sx_Close()
                 MsgBox("Esse código de local já existe", MsgBoxStyle.Exclamation, mSystemName)
                 Exit Sub
@@ -153,7 +153,7 @@ Public Class NORVALIA_Locais
                 XUSE(fPCFALT, "SHARE")
                 sx_SetOrder(sx_TagArea("PCFALT1"))
                 sx_Seek(zCliCode & sLocCode.Text)
-                If sx_Eof() = False Then
+                If sx_Eof() = False AndAlso Trim(sx_GetString("A_LOCAL")) = Trim(sLocCode.Text) Then
                     sx_Close()
                     MsgBox("O código de local já existe", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Sub
