@@ -47,10 +47,11 @@ Public Class NORVALIA_Notas
     ''' <param name="e"></param>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-        ' Notes are written only when the trimmed editor text differs from the text loaded for
+        ' Notes are written only when the trimmed editor text differs from the text last loaded or saved for
         ' this customer, so unchanged notes cause no write.
         If mOrigNotes <> Trim(sNotes.Text) Then
             xSaveNotes("C", Lasernet2.zCliCode, Trim(sNotes.Text))
+            mOrigNotes = Trim(sNotes.Text)
         End If
 
         ' The warning is written on every save, changed or not, so the file is reopened read-write
