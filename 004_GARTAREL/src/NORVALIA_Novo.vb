@@ -18,6 +18,9 @@ Public Class NORVALIA_Novo
         Else
             sCliCode.Focus()
         End If
+        Static bRegioes As Boolean
+        If bRegioes Then Exit Sub
+        bRegioes = True
         XUSE(fPCFREG, "SHARE")
         Dim Ok
         ' Posiciona na tabela de regiões
@@ -60,6 +63,8 @@ Public Class NORVALIA_Novo
                 Else
                     MsgBox("Ultimo código de Cliente não é no formato Cnnnnn", MsgBoxStyle.Information)
                 End If
+            Else
+                sx_Close()
             End If
         End If
     End Sub
@@ -94,10 +99,13 @@ Public Class NORVALIA_Novo
                 MsgBox("Nº de Contribuinte não pode conter espaços", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
+            If Not (zContrib Like "#########") Then
+                MsgBox("Nº de Contribuinte só pode conter algarismos", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             Dim c1, c2, c3, c4, c5, c6, c7, c8, c9
             Dim zDigit, val8
-            ' Val makes any non-digit character count as 0, so only the length, space and checksum
-            ' tests stop it.
+            ' Each character is read with Val; non-digit characters are refused by the test above.
             c1 = Val(Mid(zContrib, 1, 1)) : c2 = Val(Mid(zContrib, 2, 1)) : c3 = Val(Mid(zContrib, 3, 1))
             c4 = Val(Mid(zContrib, 4, 1)) : c5 = Val(Mid(zContrib, 5, 1)) : c6 = Val(Mid(zContrib, 6, 1))
             c7 = Val(Mid(zContrib, 7, 1)) : c8 = Val(Mid(zContrib, 8, 1)) : c9 = Val(Mid(zContrib, 9, 1))
