@@ -225,7 +225,7 @@ Partial Public Class pcf110
             mBalance = xBalance(mCliCode)
             xEncOpen("no", mCliCode)
             xCalcDocCli(mNumber)
-            mBalTotal = Round(mBalance + mTotComIva + mTotComIva, 2)
+            mBalTotal = Round(mBalance + mTotComIva, 2)
             If Trim(mContrib) = "500000051" Then
                 If mPlafInt = 0 Then
                     Dim p1, p2 As Object
