@@ -78,6 +78,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Horizontal = 2
         Vertical = 3
         Both = 4
+        Automatic = 5
     End Enum
     Public Enum SelectType
         [Default] = 0
