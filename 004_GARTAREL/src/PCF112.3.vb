@@ -16,7 +16,7 @@ Partial Public Class PCF112
             ' The 9-character rule applies only when the country is PORTUGAL and a number was
             ' entered.
             If Trim(sCountry.Text) = "PORTUGAL" And Len(Trim(sSin.Text)) > 0 And Len(Trim(sSin.Text)) <> 9 Then mMsg = mMsg & "Nº de Contribuinte tem de ter 9 caracteres" & vbCrLf
-            If Len(Trim(sName.Text)) = 0 Then MsgBox("Introduza o nome do Cliente ou CONSUMIDOR FINAL", vbExclamation, mSystemName)
+            If Len(Trim(sName.Text)) = 0 Then mMsg = mMsg & "Introduza o nome do Cliente ou CONSUMIDOR FINAL" & vbCrLf
             ' EUR documents always carry an exchange rate of 1.
             If sMoeda.Text = "EUR" And sCambio.Text <> 1 Then sCambio.Text = 1
         End If
@@ -163,11 +163,14 @@ Partial Public Class PCF112
         sx_SetOrder(sx_TagArea("PCFMOV1"))
         ' The seek key is line type "2" + client code + document number + document type.
         sx_Seek("2" & mCliCode & mNumber & mType)
-        While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mCliCode And sx_GetString("A_NUMBER") = mDocNumber And sx_GetString("A_DOC_TP") = mType And Not sx_Eof()
+        While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = mCliCode And sx_GetString("A_NUMBER") = mNumber And sx_GetString("A_DOC_TP") = mType And Not sx_Eof()
             If Len(Trim(sx_GetString("A_PRODUCT"))) = 0 Then GoTo PULAR0
             If Len(Trim(mEcoProd)) <> 0 And Trim(sx_GetString("A_PRODUCT")) = Trim(mEcoProd) Then GoTo PULAR0
 
             mCount = mCount + 1
+            Dim vNew As Array = Array.CreateInstance(GetType(Object), mCount + 1)
+            If vProdS IsNot Nothing Then Array.Copy(vProdS, vNew, vProdS.Length)
+            vProdS = vNew
             vProdS(mCount) = sx_GetString("A_PRODUCT")
 
 PULAR0:
@@ -260,11 +263,11 @@ PULAR0:
 
     Private Function xOpenEdit()
         UltraTabControl1.Focus()
-        If UltraTabControl1.TabIndex = 0 Then
+        If UltraTabControl1.SelectedTab.Index = 0 Then
             sDate.Focus()
-        ElseIf UltraTabControl1.TabIndex = 1 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 1 Then
             sLocal.Focus()
-        ElseIf UltraTabControl1.TabIndex = 3 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 3 Then
             sObs1.Focus()
         End If
 
