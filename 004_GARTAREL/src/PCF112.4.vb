@@ -27,10 +27,9 @@ Partial Public Class PCF112
         sLocal.AllHeaderCaptions = "Cod;Local"
 
 
-        ' The table is opened exclusively before it is reindexed below.
-        XUSE(fPCFALT, "EXCLUSIVE")
+        ' The table is opened shared so other workstations can keep using it.
+        XUSE(fPCFALT, "SHARE")
         ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFALT1"))
-        ApolloAPI.sx_Reindex()
         ApolloAPI.sx_Seek(mCliCode)
         mCount = 0
         ' Relies on the PCFALT1 order keeping a customer's rows together after the seek. The loop
