@@ -331,11 +331,11 @@ Public Class PCF113_Anula_Documento
 
     Function xRecalcula()
         'Monta vector
-        Dim vDeleted
+        Dim vDeleted(0) As String
         Dim x As Integer = 0
         'Mudar ordem do MOV PARA RQ+ENC+TIPO+LINHA
         Dim xFMOV = DranovikX.XUSE(Dranovik1.fPCFMOV, "SHARE") : sx_SetOrder(sx_TagArea("PCFMOV1"))
-        Dim xCurEnc
+        Dim xCurEnc = Dranovik1.mNumber
         sx_Seek("2" & Dranovik1.mCliCode & Dranovik1.mNumber & Dranovik1.mType)
         While sx_GetString("A_TYPE") = "2" And sx_GetString("A_CLIENT") = Dranovik1.mCliCode And sx_GetString("A_NUMBER") = xCurEnc And sx_GetString("A_DOC_TP") = Dranovik1.mType And Not sx_Eof()
 
@@ -345,6 +345,7 @@ Public Class PCF113_Anula_Documento
                     'escusa de recalcular toda a fact com eco
                 Else
                     x += 1
+                    ReDim Preserve vDeleted(x)
                     vDeleted(x) = sx_GetString("A_PRODUCT")
                 End If
             End If
