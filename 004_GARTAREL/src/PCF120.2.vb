@@ -390,7 +390,7 @@ Partial Public Class PCF120
         XUSE(fPCFFCT, "SHARE")
         sx_Go(mPointer1)
         sx_Skip(-1)
-        If sx_Eof() <> 0 Then
+        If sx_Bof() <> 0 Then
             MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
