@@ -124,6 +124,7 @@ Partial Public Class PCF120
             ' The last grid column holds the movement record number. Every action below positions
             ' on it with sx_Go, so that column must stay last.
             mMovRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
+            mGridActive = False
 
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
