@@ -166,8 +166,8 @@ Partial Public Class PCF120
             sx_PutDouble("A_DESCT2", 0)
             sx_PutDouble("A_DESCT3", 0)
             sx_PutDouble("A_DESCT4", 0)
-            sx_PutDouble("A_IVA", Dranovik1.mTaxaIva)
             If Dranovik1.mTaxaIva = 21 And DateValue(mInvDt) >= Dranovik1.mIva7Changed Then Dranovik1.mTaxaIva = 23
+            sx_PutDouble("A_IVA", Dranovik1.mTaxaIva)
 
 
             sx_PutString("A_IVA_TP", mIva)
@@ -366,9 +366,10 @@ Partial Public Class PCF120
         sTotal.Text = Format(Dranovik1.mValComIva, "##,###,##0.00")
         sIVA.Text = Dranovik1.mTaxaIva
         sCusto.Text = Format(mCusto, "##,###,##0.00")
-        ' Profit is net value minus unit cost times quantity, both read back from the labels. For
+        ' Profit is net value minus unit cost times quantity, the cost read back from its label and
+        ' the quantity from the record. For
         ' example, net 100, cost 60 and quantity 1 give 40 and a margin of 40.0.
-        Dranovik2.mLucro = Dranovik1.mLiq - CDbl(Me.sCusto.Text) * CDbl(sQuant.Text)
+        Dranovik2.mLucro = Dranovik1.mLiq - CDbl(Me.sCusto.Text) * sx_GetDouble("A_QUANT")
         sLucro.Text = Format(Dranovik2.mLucro, "###,##0.00")
 
         ' A zero net value would divide by zero, so the margin is shown as a fixed text instead.
