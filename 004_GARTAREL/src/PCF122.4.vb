@@ -134,9 +134,9 @@ Partial Public Class PCF122
 
                 mProduct = sx_GetString("P_PRODUCT")
                 d = sx_GetString("P_NAME")
-                sx_GetString("P_NAME2")
-                sx_GetString("P_NAME3")
-                sx_GetString("P_NAME4")
+                g = sx_GetString("P_NAME2")
+                h = sx_GetString("P_NAME3")
+                i = sx_GetString("P_NAME4")
                 mPmc = sx_GetDouble("P_EPMC")
                 mTaxaIva = sx_GetDouble("P_IVA")
                 mUnit = sx_GetDouble("P_VEN1E")
@@ -256,13 +256,28 @@ Partial Public Class PCF122
         mCabo = sx_GetString("P_CABO")
         g = sx_GetString("P_WARN")
         mDesctCd = sx_GetString("P_DESCT_CD")
+        mEcovalorUnit = sx_GetDouble("P_ECOVALOR")
+        sx_Close()
+
+        XUSE(fPCFECO, "SHARE")
+
+        sx_SetOrder(sx_TagArea("PCFECO1"))
+        sx_Seek(Mid(mProduct, 1, 12))
+        Do While sx_GetString("E_PRODUCT") = Mid(mProduct, 1, 12) And DTOS(mInvDt) >= DTOS(xx_GetDateString("E_FROM")) And sx_Eof() = False
+            mEcovalorUnit = sx_GetDouble("E_ECOVALOR")
+            sx_Skip(1)
+        Loop
         sx_Close()
 
         xDescon("C", mCliCode, mProduct)
 
         sProduct.Text = mProduct
         sDesc1.Text = f
-        sUnit.Text = mUnit
+        If CDate(mInvDt) >= mEcoDt Then
+            sUnit.Text = mUnit + mEcovalorUnit
+        Else
+            sUnit.Text = mUnit
+        End If
         sDesct1.Text = mDesct1
         sDesct2.Text = mDesct2
         sDesct3.Text = mDesct3
