@@ -156,6 +156,7 @@ Partial Public Class PCF122
 
         Dim f As New PCFPRO_Novo
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 
