@@ -19,6 +19,7 @@ Public Class PCF124_Modify
     Dim xLinha As String
     Dim mIvaTp As String
     Dim mValorOriginal As Double = 0
+    Dim mPreOriginal As String = ""
 
     ''' <summary>
     ''' Loads the client, fills the combo lists, then loads the item. The order matters because the
@@ -246,6 +247,7 @@ Public Class PCF124_Modify
         sLinha.Text = sx_GetString("A_LINHA")
         xLinha = sx_GetString("A_LINHA")
         sUnit.Text = mUnit
+        mPreOriginal = sUnit.Text
 
 
         If sx_GetString("A_KM") = "K" Then
@@ -271,6 +273,7 @@ Public Class PCF124_Modify
         sDateDev.Text = xx_GetDateString("A_DEV_DT")
         mDocDt = xx_GetDateString("A_DATE")
         xLoc = sx_GetString("A_LOC")
+        sArm.EditText = xLoc
         ' The quantity and location as read from the record, kept so the stock update on save
         ' receives both the old and the new values.
         xQuant = sx_GetDouble("A_QUANT")
@@ -447,6 +450,7 @@ Public Class PCF124_Modify
 
         '******************************************************************************************************************
         If Trim(mContrib) = "502884347" Then
+            mPre = mPreOriginal
             If sUnit.Text <> mPre Then
                 If MsgBox("Preço de Venda foi alterado! Confirma novo Preço?", vbYesNo, mSystemName) = vbNo Then
                     btnSave.Enabled = True
@@ -497,6 +501,7 @@ Public Class PCF124_Modify
                             mAlreadyAsked = True
                         Else
                             ' Refusing the password leaves without writing the record.
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -516,6 +521,7 @@ Public Class PCF124_Modify
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -540,6 +546,7 @@ Public Class PCF124_Modify
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -555,6 +562,7 @@ Public Class PCF124_Modify
                         If mAutorizado = True Then
                             mAlreadyAsked = True
                         Else
+                            btnSave.Enabled = True
                             Exit Sub
                         End If
                     End If
@@ -566,6 +574,7 @@ Public Class PCF124_Modify
 
         XUSE(fPCFMOV, "RW")
         sx_Go(mMovRec)
+        mEncNumber = sx_GetString("A_ENCNUM")
 
         ' The record stays locked from here until the unlock after the commit.
         sx_Rlock(sx_RecNo())
@@ -745,7 +754,7 @@ Public Class PCF124_Modify
         '
         ' Checks
         sKm.Enabled = False
-        sTaxaIva.Enabled = True
+        sTaxaIva.Enabled = False
         sIvaTp.Enabled = False
         ' notes
         sObs.Enabled = False
@@ -811,12 +820,16 @@ Public Class PCF124_Modify
         sSemDesc.Text = Format(CDbl(sQuant.Text) * CDbl(sUnit.Text), "###,##0.00")
         sDesconto.Text = Format(CDbl(sSemDesc.Text) - CDbl(sComDesc.Text), "###,##0.00")
         sLucro.Text = Format(CDbl(sComDesc.Text) - (CDbl(sCusto.Text) * CDbl(sQuant.Text)), "###,##0.00")
-        If mDec = 2 Then
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00")
+        If CDbl(sQuant.Text) <> 0 Then
+            If mDec = 2 Then
+                sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00")
+            Else
+                'Le o valor liquido com desconto (mLiq) e retira a parcela da Qt e depois retira o desconto de Linha e Famílias
+                '(resulta o preço que o cliente vai pagar sem iva)
+                sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00000")
+            End If
         Else
-            'Le o valor liquido com desconto (mLiq) e retira a parcela da Qt e depois retira o desconto de Linha e Famílias
-            '(resulta o preço que o cliente vai pagar sem iva)
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00000")
+            sUnitCom.Text = "0.00"
         End If
         sIVAValue.Text = Format(mIvaAmt, "###,##0.00")
 
