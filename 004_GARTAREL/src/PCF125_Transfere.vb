@@ -197,9 +197,9 @@ Public Class PCF125_Transfere
             If Grid1.GetData(row, 1) = True Then
                 zStatus = Grid1.GetData(row, 6)
                 zStatus = Grid1.GetData(row, 7)
-                ' A ticked row is removed only when its outstanding quantity (column 6) is less
-                ' than the quantity to move (column 7).
-                If Grid1.GetData(row, 6) < Grid1.GetData(row, 7) Then
+                ' A ticked row is removed only when its quantity to move (column 7) reaches its
+                ' outstanding quantity (column 6).
+                If CDbl(Grid1.GetData(row, 7)) >= CDbl(Grid1.GetData(row, 6)) Then
                     Grid1.RemoveItem(row)
                 End If
             End If
@@ -213,9 +213,9 @@ Public Class PCF125_Transfere
         Dim zStatus
 
 
-        If Grid1.Rows.Count > 1 And zStatus = False Then
+        If Grid1.Rows.Count > 1 And zStatus = False And e.Col = 1 Then
             ' Ticking a row sets the quantity to move to the full outstanding amount, and
-            ' unticking sets it to 0. This runs after every edit, including edits to column 7.
+            ' unticking sets it to 0. This runs only after edits to the tick column.
             If Grid1.GetData(Grid1.Row, 1) = True Then
                 Dim T = Grid1.Row
                 Dim zMax = Grid1.GetData(T, 6)
