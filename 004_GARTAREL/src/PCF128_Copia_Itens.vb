@@ -29,7 +29,7 @@ Public Class PCF128_Copia_Itens
     End Sub
 
     ''' <summary>
-    ''' Validates in a fixed order: blank number, then self-copy (Fact only), then existence, then
+    ''' Validates in a fixed order: blank number, then self-copy (Fact and GR), then existence, then
     ''' unknown kind. Each failure shows a message and returns before anything is written.
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
@@ -61,6 +61,10 @@ Public Class PCF128_Copia_Itens
             End If
 
         ElseIf mFunction = "GR" Then
+            If sFromNum.Text = mNumber Then
+                MsgBox("Não pode copiar Documento para si mesmo", MsgBoxStyle.Exclamation)
+                Return
+            End If
             XUSE(fPCFFCT, "SHARE")
             sx_SetOrder(sx_TagArea("PCFFCT1"))
             sx_Seek(sFromNum.Text)
@@ -391,6 +395,12 @@ Public Class PCF128_Copia_Itens
         Dim mCliNivel, mCliType, mCliSin, mTaxa, mRegion, mDept As Object
         Dim xNumber, xLinha, xDesc1, xDesc2, xDesc3, xDesc4, xSerial, xCondit, xDate, xUN, xKm, xOriginal, xTpDesc, xDesct, xIva, xIvaTp, xRate, xLoc, xPrazo, xObsExt, xLTime, xObs, xPrevista, xRubric, xEmbala, xFLAG, xOrigin, xExport, xGrupoP, mPointer, mLine As Object
 
+        XUSE(fPCFFCT, "SHARE")
+        sx_Go(mPointer1)
+        mDept = sx_GetString("F_DEPT")
+        mRegion = sx_GetString("F_REGION")
+        sx_Close()
+
         XUSE(fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))
         sx_Seek(mCliCode)
@@ -577,6 +587,12 @@ Public Class PCF128_Copia_Itens
     Function xCopyOrc()
         Dim mCliNivel, mCliType, mCliSin, mTaxa, mRegion, mDept As Object
         Dim xNumber, xLinha, xDesc1, xDesc2, xDesc3, xDesc4, xSerial, xCondit, xDate, xUN, xKm, xOriginal, xTpDesc, xDesct, xIva, xIvaTp, xRate, xLoc, xPrazo, xObsExt, xLTime, xObs, xPrevista, xRubric, xEmbala, xFLAG, xOrigin, xExport, xGrupoP, mPointer, mLine As Object
+
+        XUSE(fPCFFCT, "SHARE")
+        sx_Go(mPointer1)
+        mDept = sx_GetString("F_DEPT")
+        mRegion = sx_GetString("F_REGION")
+        sx_Close()
 
         XUSE(fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))
