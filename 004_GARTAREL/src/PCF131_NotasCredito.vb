@@ -140,11 +140,13 @@ Public Class PCF131_NotasCredito
                         ' Str gives a leading space, so adding 1002 and taking three characters
                         ' from position 3 yields a zero-padded even number: "000" becomes " 1002",
                         ' then "002"; the next reel gives "004". Only three digits are kept.
-                        mLinha = Str(Val(mLinha) + 1002)
-                        mLinha = Mid(mLinha, 3, 3)
+                        If sx_GetString("SEL") = "1" Then
+                            mLinha = Str(Val(mLinha) + 1002)
+                            mLinha = Mid(mLinha, 3, 3)
 
-                        xAddItem()
-                        sx_Select(Dev)
+                            xAddItem()
+                            sx_Select(Dev)
+                        End If
                         sx_Skip(1)
                     Loop
                     Dim xClass
@@ -203,7 +205,10 @@ Public Class PCF131_NotasCredito
         sx_GoTop()
         Dim mTempNum As String = sx_GetString("R_TEMPNUM")
         sx_Rlock(sx_RecNo)
-        If Len(Trim(mTempNum)) = 0 Then sx_PutString("R_TEMPNUM", "ZZ000000")
+        If Len(Trim(mTempNum)) = 0 Then
+            mTempNum = "ZZ000000"
+            sx_PutString("R_TEMPNUM", mTempNum)
+        End If
         ' The sequence is the five characters after a three-character prefix. For "ZZ000041", the
         ' 41 becomes 100042, which is cut to "00042", giving "ZZ000042". 99999 rolls over to
         ' "00000".
@@ -214,8 +219,8 @@ Public Class PCF131_NotasCredito
         xNewNumber = mNewDoc
         '
         sx_Select(Cli)
-        ' If the client is not found, the name, sales rep and tax number keep values from the
-        ' previous client, and the address fields stay empty.
+        ' If the client is not found, the name, sales rep, tax number and address fields are left
+        ' empty.
         sx_Seek(mCliCode)
         Dim mAddr_1, mAddr_2, mCity, mPostal, mPtNM, mCountry
         If sx_Eof() = 0 Then
@@ -230,6 +235,10 @@ Public Class PCF131_NotasCredito
             mPostal = sx_GetString("C_POSTAL")
             mPtNM = sx_GetString("C_PTL_NM")
             mCountry = sx_GetString("C_COUNTRY")
+        Else
+            mCliName = ""
+            mVend = ""
+            mSin = ""
         End If
         '
         mDate = Today.ToShortDateString
@@ -704,7 +713,7 @@ Public Class PCF131_NotasCredito
         sx_CreateField("CLIENTE", "C", 8, 0)
         sx_CreateField("NOME", "C", 40, 0)
         sx_CreateField("MATRIC", "C", 20, 0)
-        sx_CreateField("Fatura", "C", 1, 0)
+        sx_CreateField("Fatura", "C", 8, 0)
         sx_CreateField("DATA", "D", 8, 0)
         sx_CreateField("TIPO", "C", 12, 0)
         sx_CreateField("NOTADEV", "C", 12, 0)
