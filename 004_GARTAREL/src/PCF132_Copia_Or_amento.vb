@@ -37,6 +37,7 @@ Public Class PCF132_Copia_Orçamento
         DranovikX.XUSE(Dranovik1.fPCFORC, "SHARE")
         ' The grid rows follow the order of the PCFORC4 tag.
         sx_SetOrder(sx_TagArea("PCFORC4"))
+        sx_GoTop()
 
         While Not sx_Eof()
 
