@@ -180,9 +180,9 @@ Partial Public Class PCF180_Lista
 		mPointer = CodeBase.d4recNo(CInt(db))
 		
 		If mInvFiltro = "VD" And mSeq = 3 Then
+			mDateChar = CodeBase.f4str(CodeBase.d4field(CInt(db), "F_CLIENT"))
 			mNomeChar = CodeBase.f4str(CodeBase.d4field(CInt(db), "F_NAME"))
 			ToolTip1.SetToolTip(VScroll1, mDateChar & vbCrLf & VB.Trim(mNomeChar))
-			mDateChar = "99999999"
 		Else
 			mDateAnt = ""
 			
