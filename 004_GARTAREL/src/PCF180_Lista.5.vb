@@ -98,8 +98,8 @@ Partial Public Class PCF180_Lista
         End If
 
         If e.Tool.Key = "miPrtVendasCli" Then
-            ' This reuses the same title as miPrtDocs, although a different report form opens.
-            mRepName = "Lista de Documentos"
+            ' This title names the report form that opens below.
+            mRepName = "Vendas por Cliente"
             Dim X As New PCFMAP_154_Vendas_por_Cliente
             X.ShowDialog()
             Exit Sub
