@@ -51,10 +51,12 @@ Partial Public Class PCF180_Lista
         ElseIf (e.KeyChar = "G" Or e.KeyChar = "g") And Lasernet1.mAutorizaRentabilidades = "S" Then
             Dim Frm As New PCFGRA_182_Total_Faturas
             Frm.ShowDialog()
+            Frm.Dispose()
             'Button .. or that (in some keyboards) generates a MENU escape scancode when (VB6) pressed T (???)
         ElseIf (e.KeyChar = "T" Or e.KeyChar = "t") And Lasernet1.mAutorizaRentabilidades = "S" Then
             Dim Frm As New PCFGRA_181_Total_Vendas
             Frm.ShowDialog()
+            Frm.Dispose()
         ElseIf (e.KeyChar = "P" Or e.KeyChar = "p") And Lasernet1.mAutorizaRentabilidades = "S" Then
             SubMenu2.Show(Me, New Point(550, 300))
         ElseIf (e.KeyChar = "S" Or e.KeyChar = "s") And Lasernet1.mAutorizaRentabilidades = "S" Then
@@ -92,9 +94,11 @@ Partial Public Class PCF180_Lista
         ElseIf e.Tool.Key = "Totais" Then
             Dim Frm As New PCFGRA_182_Total_Faturas
             Frm.ShowDialog()
+            Frm.Dispose()
         ElseIf e.Tool.Key = "Vendas" Then
             Dim Frm As New PCFGRA_181_Total_Vendas
             Frm.ShowDialog()
+            Frm.Dispose()
         Else
             ' Any other tool key goes to the shared toolbar handler, along with this form and its
             ' context menu.
