@@ -292,6 +292,7 @@ Public Class PCF183_Modify_NonEssential
             Else
                 xLog("ACTUALIZA", "DADOS SECUNDARIOS", mNumber, mCliCode, "", "", "OUTROS ")
             End If
+            mStatusOriginal = xStatus
 
 
         End If
