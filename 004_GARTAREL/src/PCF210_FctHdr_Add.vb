@@ -252,11 +252,11 @@ Partial Public Class PCF210_FctHdr_Add
             sx_PutString("F_NUMBER", sNumber.Text)
             sx_PutString("F_TYPE", mDocTp)
             sx_PutDateString("F_INV_DT", sDate.Text)
-            If mDocTp = "G" Then sx_PutDateString("F_GUIA", sNumber.Text)
+            If mDocTp = "G" Then sx_PutString("F_GUIA", sNumber.Text)
             ' A stock date is written only when the document updates stocks.
             If sStocks.CheckedIndex = 0 Then sx_PutDateString("F_STOCK_DT", sStockDt.Text)
             sx_PutString("F_STATUS", "C")
-            sx_PutString("F_VEND", mOper)
+            sx_PutString("F_VEND", sVend.EditText)
             sx_PutDateString("F_STAT_DT", Today.ToShortDateString)
             sx_PutString("F_NAME", mForName)
             ' The due date is the document date plus the payment days. For example, a document
