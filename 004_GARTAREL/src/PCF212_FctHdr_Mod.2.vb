@@ -29,7 +29,7 @@ Partial Public Class PCF212_FctHdr_Mod
         xMoeda(1) = "USD"
         xMoeda(2) = "LIB"
         xMoeda(3) = "KZ "
-        For i As Integer = 0 To 1
+        For i As Integer = 0 To 3
             sMoeda.AddRow()
             sMoeda.set_ItemText(i, 0, xMoeda(i))
         Next
