@@ -158,7 +158,7 @@ Partial Public Class PCF212_FctHdr_Mod
         If sMoeda.EditText <> "EUR" And sCambio.Text = 1 Then Dranovik1.mMsg = Dranovik1.mMsg & "Moeda não é EUR: entre o câmbio" & vbCrLf
         ' This is only a warning and the save continues. Only four 35-character pieces are stored,
         ' so text beyond 140 characters is not kept.
-        If Len(Trim(sObs1.Text)) > 120 Then MsgBox("Comprimento máximo das Observações que podem ser registadas é 140 caracteres. Tem " & Len(Trim(sObs1.Text)) & " caracteres", MsgBoxStyle.Information)
+        If Len(Trim(sObs1.Text)) > 140 Then MsgBox("Comprimento máximo das Observações que podem ser registadas é 140 caracteres. Tem " & Len(Trim(sObs1.Text)) & " caracteres", MsgBoxStyle.Information)
         If Trim(Dranovik1.mMsg) <> "" Then
             MsgBox(Dranovik1.mMsg, MsgBoxStyle.Critical)
             Exit Sub
@@ -175,7 +175,7 @@ Partial Public Class PCF212_FctHdr_Mod
                 sx_PutString("F_TYPE", Dranovik1.mDocTp)
                 Dranovik1.mInvDt = sDate.Text
                 sx_PutDateString("F_INV_DT", sDate.Text)
-                If Dranovik1.mDocTp = "G" Then sx_PutDateString("F_GUIA", sNumber.Text)
+                If Dranovik1.mDocTp = "G" Then sx_PutString("F_GUIA", sNumber.Text)
                 If sStocks.CheckedIndex = 0 Then sx_PutDateString("F_STOCK_DT", sStockDt.Text)
                 sx_PutString("F_STATUS", "C")
                 sx_PutDateString("F_STAT_DT", Today.ToShortDateString)
