@@ -215,7 +215,7 @@ Partial Public Class PCF220_ListItens
         End Select
         sx_Go(mPointer1)
         sx_Skip(-1)
-        If sx_Eof <> 0 Then
+        If sx_Bof <> 0 Then
             MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
