@@ -218,7 +218,7 @@ Partial Public Class PCF220_ListItens
             Call Apollo.ApolloAPI.sx_PutDouble("A_IVA", Dranovik1.mTaxaIva)
             Call Apollo.ApolloAPI.sx_PutString("A_IVA_TP", mIvaTp)
             Call Apollo.ApolloAPI.sx_PutString("A_GRP", Dranovik1.mGrupo)
-            Call Apollo.ApolloAPI.sx_PutString("A_CONTA", xSubCode)
+            Call Apollo.ApolloAPI.sx_PutString("A_CONTA", xSubCodeUn)
             Call Apollo.ApolloAPI.sx_PutString("A_PMC", xPmcUn)
             Call Apollo.ApolloAPI.sx_Commit()
             Call Apollo.ApolloAPI.sx_Unlock(Apollo.ApolloAPI.sx_RecNo)
