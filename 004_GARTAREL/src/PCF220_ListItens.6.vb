@@ -4,7 +4,7 @@ Partial Public Class PCF220_ListItens
     Inherits System.Windows.Forms.Form
 
     Function xGetItem(ByVal mCurrentRec As Object)
-        Dim mData, mLoc, mBonus, mIvaTp
+        Dim mData, mLoc, mBonus
         ' The table is opened in shared mode only for reading; xGetItem closes it before
         ' returning, and the save reopens it.
         Dim mMov As Object = DranovikX.XUSE(Dranovik1.fPCFMOV, "SHARE")
