@@ -7,7 +7,7 @@ Public Class PCF222_AddItem
     ''' DT1 is built once in Load and reused by every search. xShowProducts clears it before
     ''' refilling.
     ''' </summary>
-    Dim DT1 As New DataTable("Produtos") : Dim mInvDt, mForSin, mIvaTp As String
+    Dim DT1 As New DataTable("Produtos") : Dim mInvDt, mForSin, mIvaTp, mCabo As String
 
     ''' <summary>
     ''' Loads the document header and the supplier, fills the pick lists and proposes the next line
@@ -332,6 +332,7 @@ Public Class PCF222_AddItem
     End Function
 
     Private Sub btnCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalc.Click
+        If sIvaTp.Checked = True Then mIvaTp = "-" Else mIvaTp = "+"
         Dranovik1.xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text,
                             mIvaTp, sTaxaIva.EditText, Dranovik1.mMoeda, Dranovik1.mCambio)
         ' xCalcItem leaves its results in Dranovik1.mLiq and mUnitAfterDiscount.
@@ -357,7 +358,7 @@ Public Class PCF222_AddItem
         ' Repositions PCFPRO by the hidden Recno column of the chosen row.
         Apollo.ApolloAPI.sx_Go(mRecno)
         Dranovik1.mProduct = Apollo.ApolloAPI.sx_GetString("P_PRODUCT")
-        Dim mName, mUnit, mUnit2, mUnit3, mProm, mWarn, mCabo, mEmbala
+        Dim mName, mUnit, mUnit2, mUnit3, mProm, mWarn, mEmbala
         mName = Apollo.ApolloAPI.sx_GetString("P_NAME")
         mUnit = Apollo.ApolloAPI.sx_GetDouble("P_EPMC")
         Dranovik1.mTaxaIva = Apollo.ApolloAPI.sx_GetDouble("P_IVA")
@@ -448,6 +449,12 @@ Public Class PCF222_AddItem
         ' Disabled to stop a second click appending a duplicate line. Every early exit turns it
         ' back on.
         btnSave.Enabled = False
+        If Not IsNumeric(sQuant.Text) Or Not IsNumeric(sUnit.Text) Then
+            MsgBox("Quantidade e preço necessários", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Dranovik1.mSystemName)
+            btnSave.Enabled = True
+            Exit Sub
+        End If
+        If sIvaTp.Checked = True Then mIvaTp = "-" Else mIvaTp = "+"
         ' Recalculates before writing so the totals shown match the stored line.
         Dranovik1.xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text,
                            mIvaTp, sTaxaIva.EditText, Dranovik1.mMoeda, Dranovik1.mCambio)
@@ -526,7 +533,7 @@ Public Class PCF222_AddItem
         Apollo.ApolloAPI.sx_PutString("A_LOC", sArm.EditText)
         Apollo.ApolloAPI.sx_PutString("A_LINHA", sLinha.Text)
         Apollo.ApolloAPI.sx_PutString("A_STOCK_TP", Dranovik1.mStockTp)
-        Dim mRegion, mDept, mCabo
+        Dim mRegion, mDept
         Apollo.ApolloAPI.sx_PutString("A_REGION", mRegion)
         Apollo.ApolloAPI.sx_PutString("A_DEPT", mDept)
         Apollo.ApolloAPI.sx_PutString("A_CLASS", Dranovik1.mCliClass)
