@@ -160,6 +160,14 @@ Public Class PCF224_Modify
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim xQuantVal As Double = CDbl(sQuant.Text)
+        Dim xUnitVal As Double = CDbl(sUnitSemDesconto.Text)
+        Dim xDesct1Val As Double = CDbl(sDesct1.Text)
+        Dim xDesct2Val As Double = CDbl(sDesct2.Text)
+        Dim xDesct3Val As Double = CDbl(sDesct3.Text)
+        Dim xDesct4Val As Double = CDbl(sDesct4.Text)
+        Dim xBonusVal As Double = CDbl(sBonus.Text)
+        Dim xIvaVal As Double = CDbl(sTaxaIva.Text)
         mMov = xUse(fPCFMOV, "RW")
         ' Move to the line first so that the lock and all writes fall on that record. The table is
         ' closed after the commit.
@@ -169,15 +177,15 @@ Public Class PCF224_Modify
         sx_PutString("A_DESC_2", sDesc2.Text)
         sx_PutString("A_DESC_3", sDesc3.Text)
         sx_PutString("A_DESC_4", sDesc4.Text)
-        sx_PutDouble("A_QUANT", CDbl(sQuant.Text))
+        sx_PutDouble("A_QUANT", xQuantVal)
         sx_PutString("A_EMBALA", sEmbala.EditText)
-        sx_PutDouble("A_UNIT", CDbl(sUnitSemDesconto.Text))
-        sx_PutDouble("A_DESCT", CDbl(sDesct1.Text))
-        sx_PutDouble("A_DESCT2", CDbl(sDesct2.Text))
-        sx_PutDouble("A_DESCT3", CDbl(sDesct3.Text))
-        sx_PutDouble("A_DESCT4", CDbl(sDesct4.Text))
-        sx_PutDouble("A_BONUS", CDbl(sBonus.Text))
-        sx_PutDouble("A_IVA", CDbl(sTaxaIva.Text))
+        sx_PutDouble("A_UNIT", xUnitVal)
+        sx_PutDouble("A_DESCT", xDesct1Val)
+        sx_PutDouble("A_DESCT2", xDesct2Val)
+        sx_PutDouble("A_DESCT3", xDesct3Val)
+        sx_PutDouble("A_DESCT4", xDesct4Val)
+        sx_PutDouble("A_BONUS", xBonusVal)
+        sx_PutDouble("A_IVA", xIvaVal)
         ' A ticked "IVA incluído" box is stored as "-", otherwise "+". xGetItem reads the same
         ' codes back into the checkbox.
         If sIvaTp.Checked = True Then
@@ -186,8 +194,7 @@ Public Class PCF224_Modify
             sx_PutString("A_IVA_TP", "+")
         End If
         ' The VAT type is read back from the record so that the calculation below uses the saved
-        ' value. btnCalc reuses it, so Calcula applies the type from the last save in this window,
-        ' not the current checkbox.
+        ' value. btnCalc sets it from the current checkbox before calculating.
         mIvaTp = sx_GetString("A_IVA_TP")
         sx_PutString("A_LOC", sArm.EditText)
         sx_PutString("A_UN", sUn.EditText)
@@ -234,6 +241,7 @@ Public Class PCF224_Modify
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         ' Recomputes from the screen values without writing anything to the record.
+        If sIvaTp.Checked = True Then mIvaTp = "-" Else mIvaTp = "+"
         xCalcItem(CDbl(sQuant.Text), CDbl(sUnitSemDesconto.Text), CDbl(sDesct1.Text), CDbl(sDesct2.Text), CDbl(sDesct3.Text), CDbl(sDesct4.Text), mIvaTp, CDbl(sTaxaIva.EditText), mMoeda, mCambio)
 
         'Atualiza Screen
