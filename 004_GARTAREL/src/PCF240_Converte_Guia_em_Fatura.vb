@@ -189,6 +189,7 @@ Public Class PCF240_Converte_Guia_em_Fatura
 
     End Function
     Private Sub sPrazo_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sPrazo.Change
+        If Not IsNumeric(sPrazo.Text) Then Exit Sub
         Dim mDays = CInt(sPrazo.Text)
         ' The due date is the invoice date plus the days typed, so 30 days after the invoice date.
         Dim mDate = DateAdd(DateInterval.Day, mDays, CDate(sDateInv.Text))
