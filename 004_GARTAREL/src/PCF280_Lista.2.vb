@@ -436,6 +436,18 @@ Partial Public Class PCF280_Lista
                 iTag = sx_TagArea("PCFENT2")
                 sx_SetOrder((iTag))
         End Select
+        'filter
+        Dim iStr As String = ""
+        If mForFiltro = "Inv" Then
+            iStr = "F_TYPE $ 'F'"
+        ElseIf mForFiltro = "GR" Then
+            iStr = "F_TYPE $ 'G'"
+        ElseIf mForFiltro = "NC" Then
+            iStr = "F_TYPE $ 'C'"
+        ElseIf mForFiltro = "ND" Then
+            iStr = "F_TYPE $ 'D'"
+        End If
+        sx_Query(iStr)
         sx_GoTop()
         sx_Skip(iVal)
         mPointer = sx_RecNo()
