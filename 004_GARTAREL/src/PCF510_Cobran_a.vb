@@ -211,7 +211,7 @@ Public Class PCF510_Cobrança
             End If
 
         ElseIf sTipoCob.CheckedIndex = 4 Then
-            If Trim(sBank.EditText) = "" Then
+            If sBank.Enabled AndAlso Trim(sBank.EditText) = "" Then
                 mMsg = "Falta código de Banco" & vbCrLf
             End If
             If Trim(sCheque.Text) = "" Then
@@ -919,7 +919,7 @@ Public Class PCF510_Cobrança
                 ' Update Status
                 If sx_GetString("F_TYPE") = "C" Then
                     ' para Notas de Credito
-                    If Round(sx_GetDouble("F_RECVD"), mRound) <= Round(mTotLiq, mRound) Then
+                    If Round(sx_GetDouble("F_RECVD"), mRound) >= Round(mTotLiq, mRound) Then
                         sx_PutString("F_STATUS", "C")
                         sx_PutDateString("F_STAT_DT", Today.ToShortDateString)
                         'and All Items into "C" as well
