@@ -22,6 +22,7 @@ Public Class PCF511_Nova_Reconciliação
         '*        Inicializações fundamentais
         '********************************************
         Me.Text = "Lasernet 2000 - Código de Cliente"
+        Me.KeyPreview = True
 
         '********************************************
         '*        Ler ClienteS existentes
