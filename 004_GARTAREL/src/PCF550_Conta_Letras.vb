@@ -128,7 +128,7 @@ Public Class PCF550_Conta_Letras
                 ' 20048.20 ESC / 200.482 = 100.00. Every other mode is used as stored.
                 tv = Round(tv / 200.482, 2)
             ElseIf zModo = "PTS" Then
-                tv = Round(tv / 166.0, 2)
+                tv = Round(tv / 166.386, 2)
             End If
             Dim DV As Object
             Dim CV As Object
@@ -238,7 +238,7 @@ Public Class PCF550_Conta_Letras
         sDate.Text = "" 'des * 
         sDocum.Text = "" 'des * 
         sRef.Text = "" 'des * 
-        sModo.Text = "" 'des * 
+        sVenc.Text = "" 'des * 
         sClasse.Text = "" 'des 
         sObs.Text = ""
 
@@ -414,7 +414,7 @@ Public Class PCF550_Conta_Letras
                 If mModo = "ESC" Then
                     tDeb1 = tDeb1 / 200.482
                 ElseIf mModo = "PTS" Then
-                    tDeb1 = tDeb1 / 196.123
+                    tDeb1 = tDeb1 / 166.386
                 Else
                     tDeb1 = tDeb1 / mCambio
                 End If
@@ -487,7 +487,7 @@ Public Class PCF550_Conta_Letras
                     sx_PutDouble("BALANCO", (mBalance - tDeb1))
                     mBalance = mBalance - tDeb1
                 Case Else
-                    mDesc = "Desconhecido:" & zType
+                    mDesc = "Desconhecido:" & mType
             End Select
             sx_PutString("DESCR", mDesc)
             sx_PutString("DOCUM", docum)
