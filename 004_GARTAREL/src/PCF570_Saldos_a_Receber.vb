@@ -50,8 +50,7 @@ Public Class PCF570_Saldos_a_Receber
         sDias.Text = 90
         sFreeze.Checked = False
         sPrazo.CheckedIndex = 0
-        ' Slider and mDays start at the same 60 days; after this, mDays changes only in
-        ' TrackBar1_Scroll.
+        ' Slider and mDays start at the same 60 days; after this, mDays follows the slider.
         TrackBar1.Value = 60
         mDays = 60
         Dim mStr As Object = ""
@@ -88,7 +87,8 @@ Public Class PCF570_Saldos_a_Receber
         Dim mVend
         ' When no salesperson has that name the combo is cleared, which removes the salesperson
         ' filter.
-        If sx_Locate("A_NAME = '" & mArea & "'") Then
+        Dim mQ As String = If(InStr(mArea, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & mQ & mArea & mQ) Then
             mVend = sx_GetString("A_CODE")
         Else
             mVend = ""
@@ -720,6 +720,7 @@ Public Class PCF570_Saldos_a_Receber
         End If
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
+        Return True
     End Function
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Me.Cursor = Cursors.WaitCursor
@@ -746,7 +747,10 @@ Public Class PCF570_Saldos_a_Receber
         ' Fixed file name in the temp folder; every print run rebuilds it.
         w_file = mTempFolder & "T0000570"
         xCriaTempFile(w_file)
-        xExtraiDados()
+        If xExtraiDados() Is Nothing Then
+            If Not lCancel Then Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         ' Index 0, Listagem simples, uses CR_PCF570; any other index uses CR_PCF571.
         If sMapType.CheckedIndex = 0 Then
             mReport = mPath8 & "CR_PCF570.rpt"
@@ -822,7 +826,6 @@ Public Class PCF570_Saldos_a_Receber
                 ' listed.
                 Dim mDelay As Integer = DateDiff(DateInterval.Day, mVenc, Today)
                 If mDelay < 0 Then mDelay = 0
-                lReturn = True
                 If sSoAtrazadas.Checked = True And mDelay = 0 Then lReturn = False
                 If lReturn = True Then
                     mNumber = sx_GetString("L_NUMBER")
@@ -908,10 +911,8 @@ Public Class PCF570_Saldos_a_Receber
                 sx_PutString("NUMERO", mNumber)
                 sx_PutDateString("DATA", mVenc)
                 sx_PutDateString("DATA_PRV", mVenc)
-                ' MES comes from the culture's date text; with a day-first dd/MM/yyyy format
-                ' characters 4 and 5 are the month, so MES holds "MM" alone, not the "yyyy/MM" of
-                ' the other rows.
-                Dim mMes As String = Mid(mVenc, 4, 2)
+                ' MES is "yyyy/MM" with the month padded to two digits, as in the other rows.
+                Dim mMes As String = mVenc.Year & "/" & Format(mVenc.Month, "00")
                 sx_PutString("MES", mMes)
                 sx_PutString("MES_PRV", mMes)
                 sx_PutDouble("PRAZO", 0)
@@ -938,6 +939,7 @@ Public Class PCF570_Saldos_a_Receber
         ElseIf sPrazo.CheckedIndex = 1 Then
             TrackBar1.Visible = True
             TrackBar1.Value = 60
+            mDays = 60
         End If
         Label3.Refresh()
     End Sub
