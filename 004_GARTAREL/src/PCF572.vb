@@ -86,6 +86,7 @@ Public Class PCF572_Lista_de_Cobranças
         Dim pForm As New CRPrint
         pForm = New CRPrint
         pForm.ShowDialog()
+        pForm.Dispose()
         Me.Dispose()
     End Sub
 
@@ -203,6 +204,7 @@ Public Class PCF572_Lista_de_Cobranças
 
     Private Sub btnPrint_GotFocus(sender As Object, e As EventArgs) Handles btnPrint.GotFocus
         ' The vendor combo is resolved the same way before printing.
+        If sCliCode.Width = mWid2 Then Call xPosCli()
         If sVendCode.Width = mWid2 Then Call xPosVend()
     End Sub
 
@@ -378,6 +380,7 @@ Public Class PCF572_Lista_de_Cobranças
             Dim mValue As Double = sx_GetDouble("R_VALUE")
             Dim mDesc As Double = sx_GetDouble("R_DESC")
             Dim _passou As Boolean = True
+            If wEntry_dt > CDate(sDateTo.Value) Then _passou = False
 
             ' Only the first 8 characters are compared. This is the width of CLIENTE in the temp
             ' table.
