@@ -61,8 +61,8 @@ Public Class PCF573_Lista_de_Recibos
         End If
 
         frmPrint = New CRPrint
-        frmPrint = New CRPrint
         frmPrint.ShowDialog()
+        frmPrint.Dispose()
 
         Me.Dispose()
     End Sub
@@ -207,6 +207,10 @@ Public Class PCF573_Lista_de_Recibos
         ' XUSE and sx_Use changed the current area, so the receipts table is selected again before
         ' reading.
         sx_Select(f1)
+        If Mid(sx_GetString("R_DATE"), 1, 1) <> Space(1) AndAlso xx_GetDateString("R_DATE") > CDate(sDateTo.Value) Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
         m1 = 0
         UltraProgressBar1.Visible = True
         UltraProgressBar1.Maximum = 0
@@ -273,7 +277,6 @@ Public Class PCF573_Lista_de_Recibos
                 sx_PutString("MES", m2)
                 sx_PutString("RECNUM", mNumRecibo)
                 sx_PutDouble("VALOR", mValor)
-                sx_PutDouble("DESC", T2)
             End If
 
             sx_Select(f1)
