@@ -126,6 +126,8 @@ Public Class PCF574_Print_CC_Clientes
             mReport = mPath8 & "CR_PCFCCC.rpt"
         End If
 
+        If lCancel = True Then Exit Sub
+
         mSubRep = ""
         mPrtFilter = ""
         mChangeSeq = True
@@ -142,8 +144,9 @@ Public Class PCF574_Print_CC_Clientes
         ' CRPrint is created with no arguments. Everything it needs is set in the shared variables
         ' above before ShowDialog.
         Dim mFRM As New CRPrint
-        Dim fPrint As New CRPrint
+        Dim fPrint As CRPrint = mFRM
         fPrint.ShowDialog()
+        fPrint.Dispose()
         Dispose()
 
     End Sub
@@ -406,7 +409,7 @@ Public Class PCF574_Print_CC_Clientes
                         mBalDeb = mBalDeb + mTotLiq
                         mBalCre = mBalCre + mTmpTot
 
-                    Else
+                    ElseIf w_DateS <= CDate(sDate2.Value) Then
 
                         ' The "Saldo" row is written once per client, just before that client's
                         ' first listed document. It carries the balance built up from the earlier
@@ -614,7 +617,11 @@ Public Class PCF574_Print_CC_Clientes
         sx_SetOrder(sx_TagArea("PCFRPG4"))
 
         sx_Select(s_Cur)
-        sx_GoTop()
+        If Len(Trim(sCliCode.Text)) > 0 Then
+            sx_Seek(Trim(sCliCode.Text))
+        Else
+            sx_GoTop()
+        End If
 
         w_Count = 0
 
