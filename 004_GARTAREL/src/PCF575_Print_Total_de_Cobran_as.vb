@@ -287,6 +287,13 @@ Public Class PCF575_Print_Total_de_Cobranças
         mTotGaps = 0
         mNumFacts = 0
 
+        If Mid(Apollo.ApolloAPI.sx_GetString("F_RECVD_DT"), 1, 1) <> Space(1) Then
+            If CDate(xx_GetDateString("F_RECVD_DT")) > CDate(sDateTo.Value) Then
+                Apollo.ApolloAPI.sx_GoBottom()
+                Apollo.ApolloAPI.sx_Skip(1)
+            End If
+        End If
+
         While Apollo.ApolloAPI.sx_Eof = False
             xNR = xNR + 1
 
@@ -321,7 +328,7 @@ Public Class PCF575_Print_Total_de_Cobranças
 
                     xDataFac = Apollo.ApolloAPI.sx_GetString("F_RECVD_DT")
 
-                    If Mid(xDDE, 1, 1) = Space(1) Then
+                    If Mid(xDataFac, 1, 1) = Space(1) Then
                         mVlrRec = Dranovik1.mNodate
                     Else
                         mVlrRec = CDate(xx_GetDateString("F_RECVD_DT"))
@@ -490,6 +497,13 @@ Public Class PCF575_Print_Total_de_Cobranças
 
         xNR = 0
         mTotalFact = 0
+
+        If Mid(Apollo.ApolloAPI.sx_GetString("F_INV_DT"), 1, 1) <> Space(1) Then
+            If CDate(xx_GetDateString("F_INV_DT")) > CDate(sDateTo.Value) Then
+                Apollo.ApolloAPI.sx_GoBottom()
+                Apollo.ApolloAPI.sx_Skip(1)
+            End If
+        End If
 
         While Apollo.ApolloAPI.sx_Eof = False
             xNR = xNR + 1
