@@ -463,9 +463,9 @@ Public Class PCF576_Print_Previsão_de_Cobranças
 
                 End If
                 Dim w_ok As Boolean = True
-                ' The detail list drops anything within 6 cents of zero, so a 0.05 balance is left
-                ' out here.
-                If mResta > -0.06 And mResta < 0.06 Then w_ok = False
+                ' The detail list drops anything within 5 cents of zero, so a 0.05 balance is kept
+                ' here, as in Calc.
+                If mResta > -0.05 And mResta < 0.05 Then w_ok = False
                 If sVend.EditText <> "" Then
                     If mVend <> Mid(sVend.EditText, 1, 4) Then
                         w_ok = False
@@ -542,27 +542,35 @@ Public Class PCF576_Print_Previsão_de_Cobranças
                     If mDatavenc < mDFr1 Then
                         mSemana = "Ja vencido (em " & DateAdd(DateInterval.Day, -1, mDFr1) & ")"
                         mSem = "0"
+                        mAccum0 = mAccum0 + mResta
                     ElseIf mDatavenc >= mDFr1 And mDatavenc < mDFr2 Then
                         mSemana = "Semana 1 - " & mDFr1 & " a " & DateAdd(DateInterval.Day, -1, mDFr2)
                         mSem = "1"
+                        mAccum1 = mAccum1 + mResta
                     ElseIf mDatavenc >= mDFr2 And mDatavenc < mDFr3 Then
                         mSemana = "Semana 2 - " & mDFr2 & " a " & DateAdd(DateInterval.Day, -1, mDFr3)
                         mSem = "2"
+                        mAccum2 = mAccum2 + mResta
                     ElseIf mDatavenc >= mDFr3 And mDatavenc < mDFr4 Then
                         mSemana = "Semana 3 - " & mDFr3 & " a " & DateAdd(DateInterval.Day, -1, mDFr4)
                         mSem = "3"
+                        mAccum3 = mAccum3 + mResta
                     ElseIf mDatavenc >= mDFr4 And mDatavenc < mDFr5 Then
                         mSemana = "Semana 4 - " & mDFr4 & " a " & DateAdd(DateInterval.Day, -1, mDFr5)
                         mSem = "4"
+                        mAccum4 = mAccum4 + mResta
                     ElseIf mDatavenc >= mDFr5 And mDatavenc < mDFr6 Then
                         mSemana = "Semana 5 - " & mDFr5 & " a " & DateAdd(DateInterval.Day, -1, mDFr6)
                         mSem = "5"
+                        mAccum5 = mAccum5 + mResta
                     ElseIf mDatavenc >= mDFr6 And mDatavenc < mDFr99 Then
                         mSemana = "Semana 6 - " & mDFr6 & " a " & DateAdd(DateInterval.Day, -1, mDFr99)
                         mSem = "6"
+                        mAccum6 = mAccum6 + mResta
                     ElseIf mDatavenc >= mDFr99 Then
                         mSemana = "Semanas Seguintes"
                         mSem = "7"
+                        mAccum99 = mAccum99 + mResta
                     End If
                     ' These checkboxes filter only the detail list: cb0 is overdue, cb1 to cb6 are
                     ' the six weeks and cb7 the later weeks. The summary ignores them.
@@ -623,6 +631,7 @@ Public Class PCF576_Print_Previsão_de_Cobranças
         Dim mDate As Date
         mDate = sInicio.Text
         Dim w_weekday = DatePart(DateInterval.Weekday, mDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+        If w_weekday = 1 Then w_weekday = 8
         ' DatePart with Sunday as first day numbers Monday as 2, so this steps back to the Monday
         ' of the chosen week. A Wednesday gives 4 and moves back 2 days.
         Dim mDFr = DateAdd(DateInterval.Day, (w_weekday - 2) * -1, mDate)
