@@ -5,6 +5,11 @@ Partial Public Class PCFN01_Main_Ver4
 
     ' Initializa as variaveis utilizadas no ficheiro xml
 
+    ' True when the stored country is part of the name or holds it.
+    Private Function xCountryIn(ByVal mCountry As String, ByVal mName As String) As Boolean
+        Return InStr(mName, mCountry) > 0 Or InStr(mCountry, mName) > 0
+    End Function
+
     ''' <summary>
     ''' Writes AddressDetail, City, PostalCode and Country in that fixed order. Blank or
     ''' whitespace-only values become "Desconhecido", so each element is always written and never
@@ -47,18 +52,21 @@ Partial Public Class PCFN01_Main_Ver4
         End If
         xml1.WriteStartElement("Country")
         If Len(Trim(mCountry)) > 0 Then
-            ' The first matching test wins, so the order of the checks decides the code. A value
-            ' that matches none of them is written as "PT".
-            xml1.WriteString(If(InStr("PORTUGAL", mCountry) > 0, "PT", _
-                            If(InStr("ESPANHA", mCountry) > 0 Or InStr("ESPANÃ", mCountry) > 0, "ES", _
-                            If(InStr("FRANÇA", mCountry) > 0 Or InStr("FRANCE", mCountry) > 0, "FR", _
-                            If(InStr("UK", mCountry) > 0 Or InStr("U.K.", mCountry) Or InStr("UNITED KINGDOM", mCountry) > 0 Or InStr("REINO UNIDO", mCountry), "GB", _
-                            If(InStr("USA", mCountry) > 0 Or InStr("U.S.A.", mCountry) > 0 Or InStr("ESTADOS UNIDOS", mCountry) Or InStr("UNITED STATES", mCountry), "US", _
-                            If(InStr("ANGOLA", mCountry) > 0, "AO", _
-                            If(InStr("MOÇAMBIQUE", mCountry) > 0 Or InStr("MOCAMBIQUE", mCountry) > 0, "MZ", _
-                            If(InStr("ITALIA", mCountry) > 0 Or InStr("ITALY", mCountry) > 0, "IT", _
-                            If(InStr("SUECIA", mCountry) > 0 Or InStr("SUÉCIA", mCountry) > 0 Or InStr("SWEDEN", mCountry) > 0, "SE", _
-                            If(InStr("GERMAN", mCountry) > 0 Or InStr("ALEMANHA", mCountry) > 0, "DE", _
+            ' The stored value, trimmed and upper-cased, matches a name when it is part of it (a
+            ' field cut to 3 or 8 characters, e.g. "ESP" or "UNITED K") or holds it (e.g.
+            ' "GERMANY"). The first matching test wins, so the order of the checks decides the
+            ' code. A value that matches none of them is written as "PT".
+            mCountry = UCase(Trim(mCountry))
+            xml1.WriteString(If(xCountryIn(mCountry, "PORTUGAL"), "PT", _
+                            If(xCountryIn(mCountry, "ESPANHA") Or xCountryIn(mCountry, "ESPANÃ"), "ES", _
+                            If(xCountryIn(mCountry, "FRANÇA") Or xCountryIn(mCountry, "FRANCE"), "FR", _
+                            If(xCountryIn(mCountry, "UK") Or xCountryIn(mCountry, "U.K.") Or xCountryIn(mCountry, "UNITED KINGDOM") Or xCountryIn(mCountry, "REINO UNIDO"), "GB", _
+                            If(xCountryIn(mCountry, "USA") Or xCountryIn(mCountry, "U.S.A.") Or xCountryIn(mCountry, "ESTADOS UNIDOS") Or xCountryIn(mCountry, "UNITED STATES"), "US", _
+                            If(xCountryIn(mCountry, "ANGOLA"), "AO", _
+                            If(xCountryIn(mCountry, "MOÇAMBIQUE") Or xCountryIn(mCountry, "MOCAMBIQUE"), "MZ", _
+                            If(xCountryIn(mCountry, "ITALIA") Or xCountryIn(mCountry, "ITALY"), "IT", _
+                            If(xCountryIn(mCountry, "SUECIA") Or xCountryIn(mCountry, "SUÉCIA") Or xCountryIn(mCountry, "SWEDEN"), "SE", _
+                            If(xCountryIn(mCountry, "GERMAN") Or xCountryIn(mCountry, "ALEMANHA"), "DE", _
                             "PT")))))))))))
         Else
             ' A blank country is written as "PT", the same as an unmatched one.
