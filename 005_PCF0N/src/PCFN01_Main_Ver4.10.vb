@@ -78,7 +78,7 @@ Partial Public Class PCFN01_Main_Ver4
         If Len(Trim(sCompany2.Text)) > 0 Then xWriterBox(sCompany2.Text)
         xWriterBox("-")
         xWriterBox("JalvoTro - SAFT-PT versão 1.04_01 (Validação de dados)")
-        xWriterBox("Verificação em: " & Date.Today.ToLongDateString & " " & Date.Today.ToShortTimeString)
+        xWriterBox("Verificação em: " & Date.Today.ToLongDateString & " " & Date.Now.ToShortTimeString)
         xWriterBox("-")
         ' check identification
         xWriterBox("Verificando Identificação da Empresa - início...")
@@ -414,6 +414,8 @@ Partial Public Class PCFN01_Main_Ver4
             mDocTp = ApolloAPI.sx_GetString("F_TYPE")
             sStatus = ApolloAPI.sx_GetString("F_STATUS")
             sStockTp = ApolloAPI.sx_GetString("F_STOCK_TP")  ' SAZONAL
+            sClient = ApolloAPI.sx_GetString("F_CLIENT")
+            mNumber = ApolloAPI.sx_GetString("F_NUMBER")
             ' Only document types in "FCDGT$" with status B, C, D or X and stock type "S" get the
             ' client and tax-number checks.
             If InStr("FCDGT$", mDocTp) > 0 And InStr("BCDX", sStatus) And sStockTp = "S" Then
@@ -536,6 +538,8 @@ Partial Public Class PCFN01_Main_Ver4
             ' reported as having no valued lines.
             nID = 0
             While ApolloAPI.sx_GetString("A_TYPE") = "2" And ApolloAPI.sx_GetString("A_NUMBER") = mNumber And ApolloAPI.sx_Eof() = 0
+                sPr = ApolloAPI.sx_GetString("A_PRODUCT")
+                sLn = ApolloAPI.sx_GetString("A_LINHA")
                 If ApolloAPI.sx_GetDouble("A_QUANT") > 0 And ApolloAPI.sx_GetDouble("A_UNIT") > 0 Then
                     nID += 1
                     sPr = ApolloAPI.sx_GetString("A_PRODUCT")
@@ -578,11 +582,11 @@ Partial Public Class PCFN01_Main_Ver4
                     ' check Tax %
                     If sAno.Text >= "2023" Then
 
-                        xIsento = "M01_M02_M04_M05_M06_M07_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M2_M43_M99"
+                        xIsento = "M01_M02_M04_M05_M06_M07_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M42_M43_M99"
 
                     Else
 
-                        xIsento = "M01_M02_M04_M05_M06_M07_M08_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M2_M43_M99"
+                        xIsento = "M01_M02_M04_M05_M06_M07_M08_M09_M10_M11_M12_M13_M14_M15_M16_M19_M20_M21_M25_M30_M31_M32_M33_M40_M41_M42_M43_M99"
 
                     End If
                     If pValor = 0 And InStr(xIsento, xIsen) = 0 Then
@@ -767,7 +771,8 @@ Partial Public Class PCFN01_Main_Ver4
                 pValor = ApolloAPI.sx_GetDouble("A_IVA")
                 ' Any rate outside this list is reported. A 0 rate passes here but still needs a
                 ' justification below.
-                If pValor <> 23 And pValor <> 21 And pValor <> 20 And _
+                If pValor <> 23 And pValor <> 22 And pValor <> 18 And pValor <> 16 And pValor <> 9 And pValor <> 4 And _
+                   pValor <> 21 And pValor <> 20 And _
                    pValor <> 13 And pValor <> 12 And pValor <> 6 And _
                    pValor <> 5 And pValor <> 0 Then
                     buff = sClient & " " & sNumber & " linha " & sLn & ": item com Iva a " & pValor & "%"
