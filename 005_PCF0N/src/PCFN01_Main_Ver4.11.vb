@@ -316,7 +316,7 @@ Partial Public Class PCFN01_Main_Ver4
         ' rewrite PCFDIR.
         If Trim(mPath1) <> Trim(sPath.Text) Then
             mPath1 = sPath.Text
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then
                 mPath1 = mPath1 & "\"
             End If
             Select Case sx_Use(mTempFolder & "\PCFDIR", "PCFDIR", OPEN_EXCLUSIVE, SDEFOX)
@@ -341,6 +341,13 @@ Partial Public Class PCFN01_Main_Ver4
         Dim myDocumentsFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         Dim mDate
         Dim mDateFn
+
+        'Alocação automatica do último dia do mês
+
+        Dim mlastday = (Date.DaysInMonth(sDt1.Value.Year, sDt1.Value.Month) - 1)
+        sDt2.Value = DateAdd(DateInterval.Day, CDbl(mlastday), sDt1.Value).ToString
+        sDt2.Refresh()
+
         If cbMensal.Checked Then
             mDate = sDt1.Value.Year.ToString & Mid((sDt1.Value.Month + 100).ToString, 2, 2)
             mSAFTFile = myDocumentsFolder & "\SAF_" & Trim(mUContrib) & "_" & mDate & ".xml"
@@ -349,12 +356,6 @@ Partial Public Class PCFN01_Main_Ver4
         End If
 
         sFich.Text = mSAFTFile
-
-        'Alocação automatica do último dia do mês
-
-        Dim mlastday = (Date.DaysInMonth(sDt1.Value.Year, sDt1.Value.Month) - 1)
-        sDt2.Value = DateAdd(DateInterval.Day, CDbl(mlastday), sDt1.Value).ToString
-        sDt2.Refresh()
     End Sub
 #End Region
 
