@@ -40,8 +40,8 @@ Partial Public Class PCFN01_Main_Ver4
             sx_GoTop()
             mPath1 = Trim(sx_GetString("D_PATH1"))
             ' Ensures D_PATH1 ends with a backslash so file names can be appended directly. An
-            ' empty D_PATH1 makes Substring(-1) throw here.
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\"
+            ' empty D_PATH1 is left empty.
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\"
             mPath9 = Trim(sx_GetString("D_PATH9")) & "\"
             sx_CloseAll()
             Dim UserGuideFile As String = mSAFT_ProgramFolder & "Help\LASER_SAFT.chm"
@@ -60,7 +60,7 @@ Partial Public Class PCFN01_Main_Ver4
             nSts = sx_Use(mTempFolder & "\PCFDIR", "PCFDIR", OPEN_READONLY, SDEFOX)
             sx_GoTop()
             mPath1 = Trim(sx_GetString("D_PATH1"))
-            If mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\"
+            If mPath1.Length > 0 AndAlso mPath1.Substring(mPath1.Length - 1) <> "\" Then mPath1 = mPath1 & "\"
             sx_CloseAll()
             mPath9 = "E:\AA2000_SAFT2\PCF0N\bin\Release"
             If My.Application.CommandLineArgs.Count > 0 Then
