@@ -173,6 +173,7 @@ Partial Public Class PCFN01_Main_Ver4
                 For Each lnode In node.ChildNodes
                     GetXMLData2(lnode, level + 1)
                 Next
+                Return
             End If
         End If
 
@@ -284,9 +285,9 @@ Partial Public Class PCFN01_Main_Ver4
             Dim Hoje As New DateTime(sAno.Text, Date.Today.Month, 1)
 
             If Hoje.Month = 1 Then
-                ' January has no earlier month in the same year. December is taken instead, using
-                ' today's year minus one rather than sAno.
-                fa = Date.Today.Year - 1
+                ' January has no earlier month in the same year. December of the chosen year is
+                ' taken instead.
+                fa = CInt(sAno.Text)
                 sDt1.Value = "01/12/" & fa.ToString
                 sDt2.Value = "31/12/" & fa.ToString
                 fm = fa.ToString
