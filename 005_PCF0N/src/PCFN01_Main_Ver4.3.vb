@@ -17,8 +17,9 @@ Partial Public Class PCFN01_Main_Ver4
     ''' <summary>
     ''' Writes, into the caller's open writer, NumberOfEntries, TotalDebit and TotalCredit, then one
     ''' Payment element per receipt of type R or P whose entry date falls between sDt1 and sDt2. It
-    ''' runs three passes in order. The first reads PCFRPG lines for the totals, the second reads
-    ''' PCFREC for the count, and the third reads PCFREC again, joined to PCFRPG, for the Payments.
+    ''' runs three passes in order. The first lists PCFRPG lines on screen, the second reads PCFREC
+    ''' for the count and, from their PCFRPG lines, the totals, and the third reads PCFREC again,
+    ''' joined to PCFRPG, for the Payments.
     ''' The totals and count are gathered first because the writer is forward-only and they must
     ''' come before the Payments.
     ''' </summary>
@@ -174,19 +175,18 @@ Partial Public Class PCFN01_Main_Ver4
         mTextCredit = Space(15 - mLenOfNumber) + mTextCredit
         xWriterBox("")
         xWriterBox("TOTAIS PCFRPG S/IVA" + Space(6) + mTextDebit + "      " + mTextCredit)
-        ' Rounded before being stored because these fields feed the TotalDebit and TotalCredit
-        ' elements and the closing screen totals.
-        mTotDebit = Math.Round(mTotDebit, 2)
-        mTotCredit = Math.Round(mTotCredit, 2)
         mNumberOfEntriesPCFREC = 0
-        mTotDebitPCFREC = mTotDebit
-        mTotCreditPCFREC = mTotCredit
+        mTotDebitPCFREC = 0
+        mTotCreditPCFREC = 0
         xWriterBox("")
         xWriterBox("FICHEIRO DE RECIBOS PCFREC")
         xWriterBox("==========================")
         ' Opened read-write because the Payment pass below writes default times back into PCFREC.
         Dim fPCFREC1 = xSAFT_USE(fPCFREC, "RW")
         sx_SetOrder(sx_TagArea("PCFREC5"))
+        Dim fPCFRPG0 = xSAFT_USE(fPCFRPG, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFRPG1"))
+        sx_Select((fPCFREC1))
         sx_SetDeleted(-1)
         sx_SetSoftSeek(-1)
         sx_Seek(mStartDate)
@@ -201,6 +201,25 @@ Partial Public Class PCFN01_Main_Ver4
             mTextCredit = sx_GetString("R_TRANSF")
             If mTextDOC_TP = "R" Or mTextDOC_TP = "P" Then
                 mNumberOfEntriesPCFREC = mNumberOfEntriesPCFREC + 1
+                mTextRECNUM = sx_GetString("R_RECNUM")
+                sx_Select((fPCFRPG0))
+                sx_Seek(mTextRECNUM)
+                Do While sx_GetString("R_RECNUM") = mTextRECNUM And sx_Eof() = 0
+                    If sx_GetString("R_STATUS") <> "D" Then
+                        Dim mTaxPercent0 = sx_GetDouble("R_AMOUNT") / sx_GetDouble("R_TOTLIQ")
+                        For Each mIncidField As String In New String() {"R_INCID23", "R_INCID13", "R_INCID06", "R_INCID00"}
+                            If sx_GetDouble(mIncidField) > 0 Then
+                                If sx_GetString("R_DOC_TP") = "C" Then
+                                    mTotCreditPCFREC = mTotCreditPCFREC + Math.Round(sx_GetDouble(mIncidField) * mTaxPercent0, 2)
+                                Else
+                                    mTotDebitPCFREC = mTotDebitPCFREC + Math.Round(sx_GetDouble(mIncidField) * mTaxPercent0, 2)
+                                End If
+                            End If
+                        Next
+                    End If
+                    sx_Skip(1)
+                Loop
+                sx_Select((fPCFREC1))
             End If
             Call sx_Skip(1)
             If sx_Eof() = 0 Then
@@ -211,6 +230,8 @@ Partial Public Class PCFN01_Main_Ver4
             End If
         Loop
         Call sx_CloseAll()
+        mTotDebitPCFREC = Math.Round(mTotDebitPCFREC, 2)
+        mTotCreditPCFREC = Math.Round(mTotCreditPCFREC, 2)
 
         Dim mStringTotCredit As String
         Dim mStringTotDebit As String
@@ -223,10 +244,10 @@ Partial Public Class PCFN01_Main_Ver4
         xml1.WriteString(mNumberOfEntriesPCFREC.ToString())
 
         xml1.WriteEndElement() ' NumberOfEntries
-        ' TotalDebit and TotalCredit come from the first pass over PCFRPG, which skips status D,
-        ' not from the Line amounts of the Payments. ToString without a format has no group
-        ' separators, so replacing the comma only turns a culture decimal comma into the dot the
-        ' XML needs.
+        ' TotalDebit and TotalCredit come from the PCFRPG lines of the receipts counted above,
+        ' skipping status D, not from the Line amounts of the Payments. ToString without a format
+        ' has no group separators, so replacing the comma only turns a culture decimal comma into
+        ' the dot the XML needs.
         mStringTotCredit = mTotDebitPCFREC.ToString().Replace(",", ".")
         xml1.WriteStartElement("TotalDebit")
         xml1.WriteString(mStringTotCredit)
@@ -722,7 +743,8 @@ Partial Public Class PCFN01_Main_Ver4
 
 
                     ' The zero-rate line is exempt. It writes a fixed exemption reason and code
-                    ' and adds nothing to mTotIva or mRunningVatCre.
+                    ' and adds nothing to mTotIva; a row with no taxed base adds its amount to
+                    ' mRunningVatCre here.
                     If (mR_INCID00_2 > 0) Then
                         mRunningLiquidValue = mRunningLiquidValue + (mRpgAmount * mRPGTaxPercent)
                         i2 = i2 + 1
@@ -744,12 +766,14 @@ Partial Public Class PCFN01_Main_Ver4
                         xml1.WriteString(mRunningSettlementAmount)
                         xml1.WriteEndElement() ' SettlementAmount
                         If (mTextDOP_TP2 = "C") Then
+                            If Not (mR_INCID23_2 > 0 Or mR_INCID13_2 > 0 Or mR_INCID06_2 > 0) Then mRunningVatCre = mRunningVatCre - mRpgAmount
                             xml1.WriteStartElement("CreditAmount")
                             mRunningTotalCreditRPG = Math.Round(mR_INCID00_2 * mRPGTaxPercent, 2)
                             Dim mStringtestCredit00 = mRunningTotalCreditRPG.ToString("#######0.00").Replace(",", ".")
                             xml1.WriteString(mStringtestCredit00)
                             xml1.WriteEndElement() ' CreditAmount
                         Else
+                            If Not (mR_INCID23_2 > 0 Or mR_INCID13_2 > 0 Or mR_INCID06_2 > 0) Then mRunningVatCre = mRunningVatCre + mRpgAmount
                             xml1.WriteStartElement("DebitAmount")
                             mRunningTotalDebitRPG = Math.Round(mR_INCID00_2 * mRPGTaxPercent, 2)
                             Dim mStringtestDebit00 = mRunningTotalDebitRPG.ToString("#######0.00").Replace(",", ".")
@@ -865,7 +889,7 @@ Partial Public Class PCFN01_Main_Ver4
         Loop
 
         Call sx_CloseAll()
-        ' These are the rounded first-pass figures, the same ones written to TotalDebit and
+        ' These are the rounded count-pass figures, the same ones written to TotalDebit and
         ' TotalCredit.
         mTextDebit = mTotDebitPCFREC.ToString("###,###,##0.00")
         mTextCredit = mTotCreditPCFREC.ToString("###,###,##0.00")
