@@ -98,10 +98,10 @@ Partial Public Class PCFN01_Main_Ver4
             SAFT2.mDocTp = sx_GetString("F_TYPE")       'tipo documento Sales Invoice
 
             If InStr("FCD$X", SAFT2.mDocTp) > 0 Then
-                ' Status "A" and numbers starting "ZZ" are left out of the count. Cancelled (D)
-                ' documents are still counted, but the empty Case "D" keeps their amounts out of
-                ' every total.
-                If Not (sx_GetString("F_STATUS") = "A" Or Mid(sx_GetString("F_NUMBER"), 1, 2) = "ZZ") Then
+                ' Only statuses B, C, D and X are counted, as in the record pass, and numbers
+                ' starting "ZZ" are left out. Cancelled (D) documents are still counted, but the
+                ' empty Case "D" keeps their amounts out of every total.
+                If Not (InStr("BCDX", sx_GetString("F_STATUS")) = 0 Or Mid(sx_GetString("F_NUMBER"), 1, 2) = "ZZ") Then
                     mNumberOfEntriesPCFFCT += 1
                     mBrutoLiquido = sx_GetDouble("F_TOTLIQ")
                     mIVA_Amt = sx_GetDouble("F_IVA")
@@ -191,6 +191,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(-1)
         sx_Seek(SAFT2.mStartDate)
         sx_SetSoftSeek(False)
+        If sx_GetString("F_INV_DT") > SAFT2.mEndDate Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
 
         SAFT2.mTotGross = 0
         SAFT2.mTotDesct1 = 0
@@ -229,10 +233,10 @@ Partial Public Class PCFN01_Main_Ver4
             SAFT2.mDocTp = sx_GetString("F_TYPE")       'Tipo de Documento
             sStatus = sx_GetString("F_STATUS")
 
-            ' Only statuses B, C, D and X are written as Invoice elements. This differs from the
-            ' first-pass filter, so a change to either filter changes whether NumberOfEntries
-            ' matches the elements written.
-            If InStr("FCD$X", SAFT2.mDocTp) > 0 And InStr("BCDX", sStatus) > 0 Then        'Só inclui os documentos com estado em "BCD ou X"
+            ' Only statuses B, C, D and X are written as Invoice elements, and numbers starting
+            ' "ZZ" are left out, as in the first pass, so NumberOfEntries matches the elements
+            ' written.
+            If InStr("FCD$X", SAFT2.mDocTp) > 0 And InStr("BCDX", sStatus) > 0 And Mid(sx_GetString("F_NUMBER"), 1, 2) <> "ZZ" Then        'Só inclui os documentos com estado em "BCD ou X"
                 sInvoiceType = True
                 ' sDocStr is only assigned for these five types. Any type added to "FCD$X" needs
                 ' its own mapping here, or it keeps the previous document's value.
@@ -332,6 +336,7 @@ Partial Public Class PCFN01_Main_Ver4
                         sDCargMovTm = Replace(CStr(sDCargMovTm), ".", ":")
                     End If
                 Else
+                    sDCargMov = ""
                     sDCargMovTm = ""
                 End If
 
@@ -643,7 +648,7 @@ Partial Public Class PCFN01_Main_Ver4
                         sIVA = sx_GetString("A_IVA")
                         mRound = sx_GetInteger("A_ROUND")
                         sMoeda = sx_GetString("A_MOEDA")
-                        sExchangeRate = sx_GetDouble("A_CAMBIO")
+                        Dim sLineExchangeRate As Double = sx_GetDouble("A_CAMBIO")
                         sEcovalor = sx_GetDouble("A_ECOVALOR")
                         sUnit = Trim(sx_GetString("A_UN"))          'Unidade de medida
 
@@ -674,7 +679,7 @@ Partial Public Class PCFN01_Main_Ver4
                             SAFT2.mDescontoDeLinha = 0
                             SAFT2.mDescontoGlobal = 0
                             SAFT2.mIvaAmt = 0
-                            xSAFT_CalcItem(CDbl(iQuant), CDbl(iUnit), CDbl(mDescontoDeLinha), CDbl(mDescontoDeLinha2), CDbl(mDescontoDeLinha3), CDbl(mDescontoDeLinha4), CStr(sIvaLine), CDbl(mIvaPercent), CStr(sMoeda), sExchangeRate, CInt(sRound.Text))
+                            xSAFT_CalcItem(CDbl(iQuant), CDbl(iUnit), CDbl(mDescontoDeLinha), CDbl(mDescontoDeLinha2), CDbl(mDescontoDeLinha3), CDbl(mDescontoDeLinha4), CStr(sIvaLine), CDbl(mIvaPercent), CStr(sMoeda), sLineExchangeRate, CInt(sRound.Text))
                             mIVAamtINV = SAFT2.mIvaAmt
 
                             SAFT2.mAccumDescontoGlobal1 = xSAFT_Round(SAFT2.mAccumDescontoGlobal1 + SAFT2.mDescontoGlobal, 2)
@@ -731,11 +736,16 @@ Partial Public Class PCFN01_Main_Ver4
                             xml1.WriteEndElement()
 
                             'Desconto Global
-                            SAFT2.mDesctGlobal = Math.Round(SAFT2.mUnitAfterDiscount * (SAFT2.mDown / 100), 2)
+                            If SAFT2.mDownTp = "2" Then
+                                SAFT2.mDesctGlobal = Math.Round(SAFT2.mUnitAfterDiscount * (SAFT2.mDown / 100), 2)
+                            Else
+                                SAFT2.mDesctGlobal = 0
+                            End If
 
-                            ' The global discount is taken per unit, to 2 decimals, from the price
-                            ' after line discounts. Example: 10.00 with F_DOWN 5 gives 0.50, so
-                            ' UnitPrice is 9.50. This recomputation replaces the document-level
+                            ' For down type "2" (a percentage), the global discount is taken per
+                            ' unit, to 2 decimals, from the price after line discounts. Example:
+                            ' 10.00 with F_DOWN 5 gives 0.50, so UnitPrice is 9.50. Any other type
+                            ' gives no discount. This recomputation replaces the document-level
                             ' value set at 303, so after any written line mDesctGlobal holds that
                             ' line's per-unit figure.
                             Dim sSAFT_UnitPrice As Double = SAFT2.mUnitAfterDiscount - SAFT2.mDesctGlobal
@@ -954,10 +964,8 @@ Partial Public Class PCFN01_Main_Ver4
                 xml1.WriteString(sValor)
                 xml1.WriteEndElement()
 
-                ' At this point sExchangeRate holds A_CAMBIO of the last line read (it was
-                ' overwritten at 578), and holds F_CAMBIO only when no line was read. Both
-                ' Doubles, so a zero rate gives Infinity rather than an error. Example: 123.00 /
-                ' 1.1 gives 111.81818.
+                ' sExchangeRate holds F_CAMBIO, a Double, so a zero rate gives Infinity rather
+                ' than an error. Example: 123.00 / 1.1 gives 111.81818.
                 If sCurrency <> "EUR" Then
                     xml1.WriteStartElement("Currency")
                     xml1.WriteStartElement("CurrencyCode")
