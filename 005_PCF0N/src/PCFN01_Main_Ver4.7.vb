@@ -118,6 +118,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(-1)
         sx_Seek(SAFT2.mStartDate)
         sx_SetSoftSeek(0)
+        If sx_GetString("F_INV_DT") > SAFT2.mEndDate Then
+            sx_GoBottom()
+            Call sx_Skip(1)
+        End If
 
         SAFT2.i = 0
         Dim mClient As Object
