@@ -552,7 +552,7 @@ Partial Public Class PCFN01_Main_Ver4
                     xml1.WriteString(mTextBox)
                     xml1.WriteEndElement()
                     xml1.WriteStartElement("ExchangeRate ")
-                    xml1.WriteString(mExchangeRate)
+                    xml1.WriteString(mExchangeRate.ToString.Replace(",", "."))
                     xml1.WriteEndElement()
                     xml1.WriteEndElement() 'end Currency
                 End If
