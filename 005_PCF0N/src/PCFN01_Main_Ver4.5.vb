@@ -268,7 +268,7 @@ Partial Public Class PCFN01_Main_Ver4
                     sx_Commit()
                     mNumberOfEntriesPCFFCT = mNumberOfEntriesPCFFCT + 1
                 Else  'mete mais documentos para a mesmoa entity
-                    mText = sx_GetString("C_VENDAS")
+                    mText = Trim(sx_GetString("C_VENDAS"))
                     ' Document numbers accumulate comma-separated, e.g. "101" then "101,205",
                     ' inside a fixed 200-character field.
                     sx_PutString("C_VENDAS", mText + "," + mNumber)
@@ -315,7 +315,7 @@ Partial Public Class PCFN01_Main_Ver4
             '  'CLIENTES
             mNewSIN = sx_GetString("C_CODE")
             mNewName = sx_GetString("C_NAME")
-            mNewTel = sx_GetString("C_PHONE1")
+            mNewTel = ""
 
             'Morada
             mNewAddr = Trim(sx_GetString("C_ADDR"))
