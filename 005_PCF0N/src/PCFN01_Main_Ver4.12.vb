@@ -140,6 +140,7 @@ Partial Public Class PCFN01_Main_Ver4
             End If
 
             li_file = xSAFT_USE(fPCFINV, "EXCLUSIVE")
+            sx_SetOrder(sx_TagArea("PCFINV1"))
             li_area = xSAFT_USE(fPCFPRO, "SHARE")
             sx_SetOrder(sx_TagArea("PCFPRO1"))
 
@@ -177,8 +178,8 @@ Partial Public Class PCFN01_Main_Ver4
                     'Apuramento de Quantidades Inventário
                     'Code 29/05/2020
                     While Trim(sx_GetString("I_PRODUCT")) = lproduct And sx_Eof() = 0
-                        ' Only consecutive rows with the same I_PRODUCT are summed, so the record
-                        ' order in use decides whether a product's lines merge into one total.
+                        ' Only consecutive rows with the same I_PRODUCT are summed; the PCFINV1
+                        ' order keeps a product's lines together, so they merge into one total.
                         lstock = lstock + sx_GetDouble("I_QUANT")
                         sx_Skip(1)
                     End While
