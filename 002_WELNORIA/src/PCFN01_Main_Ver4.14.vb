@@ -22,7 +22,6 @@ Partial Public Class PCFN01_Main_Ver4
         Dim rsStocks As Object
         Dim mInvfileExists
         Dim mY As Object
-        Dim mTaxRegistrationNumber
         Dim xInvFile
 
         btnCancel.Visible = True
@@ -88,7 +87,7 @@ Partial Public Class PCFN01_Main_Ver4
             .WriteEndElement()
 
             .WriteStartElement("ns:TaxRegistrationNumber")
-            .WriteValue(mTaxRegistrationNumber)
+            .WriteValue(Trim(sContrib.Text))
             .WriteEndElement()
 
             .WriteStartElement("ns:FiscalYear")
