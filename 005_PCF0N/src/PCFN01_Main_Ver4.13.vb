@@ -415,14 +415,21 @@ xExit:
 
         mSuccess = True
 
-        Do While objXmlValReader.Read()
-            ' Keeps the value of the node just read; the callback appends it to each error so the
-            ' log shows the offending value.
-            mXmlVal = objXmlValReader.Value
-            mXmlName = objXmlValReader.Name
-        Loop
-
-        objXmlValReader.Close()
+        ' A malformed file makes Read throw: the error is logged, the file reported as invalid and
+        ' the reader closed.
+        Try
+            Do While objXmlValReader.Read()
+                ' Keeps the value of the node just read; the callback appends it to each error so
+                ' the log shows the offending value.
+                mXmlVal = objXmlValReader.Value
+                mXmlName = objXmlValReader.Name
+            Loop
+        Catch ex As Exception
+            Call xWriterBox(ex.Message)
+            mSuccess = False
+        Finally
+            objXmlValReader.Close()
+        End Try
 
         Return mSuccess
 
