@@ -158,8 +158,8 @@ Partial Public Class PCFN01_Main_Ver4
     End Sub
 
     ''' <summary>
-    ''' Rewrites header and item fields for each quotation from the start date on. It logs one line
-    ''' per quotation and a grand total line.
+    ''' Rewrites header and item fields for each quotation of the period. It logs one line per
+    ''' quotation and a grand total line.
     ''' </summary>
     Public Function xRecalcOrc()
 
@@ -284,6 +284,7 @@ Partial Public Class PCFN01_Main_Ver4
                 sx_Select(marea1)
 
                 sx_PutString("I_VEND", mVend)
+                mWorkNo = sx_GetString("I_OBRA")
                 sx_PutString("I_OBRA", mWorkNo)
                 sx_PutString("I_TAXA", mTaxa)
                 sx_PutString("I_CAMBIO", mCambio)
@@ -411,17 +412,16 @@ nextOrcamento:
                 sx_PutDouble("K_TOTDES", Math.Round(mTotDesTotal, 2))
 
                 ' Columns are padded to 10 characters. This holds while the formatted value fits,
-                ' up to 999,999.99. A longer value gives Space a negative count, which raises
-                ' ArgumentException.
+                ' up to 999,999.99. A longer value is left unpadded.
                 Dim stringmGrossTotal As String = mGrossTotal.ToString("###,###,##0.00")
                 Dim stringmTotDesTotal As String = mTotDesTotal.ToString("###,##0.00")
                 Dim stringmValsemIvaTotal As String = mValSemVatTotal.ToString("###,###,##0.00")
                 r = Len(Microsoft.VisualBasic.LTrim((stringmGrossTotal)))
-                stringmGrossTotal = Space(10 - r) & stringmGrossTotal
+                stringmGrossTotal = Space(Math.Max(0, 10 - r)) & stringmGrossTotal
                 z = Len(Microsoft.VisualBasic.LTrim((stringmTotDesTotal)))
-                stringmTotDesTotal = Space(10 - z) & stringmTotDesTotal
+                stringmTotDesTotal = Space(Math.Max(0, 10 - z)) & stringmTotDesTotal
                 y = Len(Microsoft.VisualBasic.LTrim((stringmValsemIvaTotal)))
-                stringmValSemIvaTotal = Space(10 - y) & stringmValsemIvaTotal
+                stringmValSemIvaTotal = Space(Math.Max(0, 10 - y)) & stringmValsemIvaTotal
 
                 xWriterBox(mNumber & " Gross: " & stringmGrossTotal & "    Disct: " & stringmTotDesTotal & "    Val Sem IVA: " & stringmValSemIvaTotal)
 
@@ -432,6 +432,12 @@ nextOrcamento:
 
             sx_Select(mArea)
             sx_Skip(1)
+            If sx_Eof() = 0 Then
+                If sx_GetString("K_ORC_DT") > mEndDate Then
+                    sx_GoBottom()
+                    sx_Skip(1)
+                End If
+            End If
 
         End While
 
