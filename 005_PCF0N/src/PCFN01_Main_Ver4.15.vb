@@ -90,6 +90,7 @@ Partial Public Class PCFN01_Main_Ver4
                         sx_PutString("K_HASH_STR", M_HASH_STR)
                         sx_PutString("K_HASH_ANT", W_PREV_HASH)
                         sx_Commit()
+                        sx_Unlock(sx_RecNo())
                         M_PROG = sx_GetString("K_CLIENT") + " " + sx_GetString("K_ORCAM") + " " & xx_GetDateString("K_ORC_DT") & " Assinatura CORRIGIDA"
                         xWriterBox(M_PROG)
                     End If
