@@ -605,14 +605,13 @@ Public Class PCFACP_Actualiza_Tallator_Excel
         ' This closes PCFPRO, PCFECO and the temp table before the report can read the temp table.
         SX_CLOSEALL()
 
-        ' With zero changes lblDescription keeps its previous text, yet the print panel is still
+        ' With zero changes lblDescription shows the zero counts, and the print panel is still
         ' shown below.
         If n_Actualizados = 0 And n_Adicionados = 0 Then
             MsgBox("Zero entradas alteradas e/ou adicionadas. Não fez nada!", MsgBoxStyle.Information)
-        Else
-            Dranovik1.mMsg = n_Actualizados & " registos do Ficheiro de Produtos foram actualizados. " & n_Adicionados & " registos adicionados. Imprime mapa?"
-            lblDescription.Text = Dranovik1.mMsg
         End If
+        Dranovik1.mMsg = n_Actualizados & " registos do Ficheiro de Produtos foram actualizados. " & n_Adicionados & " registos adicionados. Imprime mapa?"
+        lblDescription.Text = Dranovik1.mMsg
 
         mMapName.Text = "Importação de Tabela de Preços"
 
