@@ -390,12 +390,11 @@ Public Class PCFACP_Actualiza_Talberel_Excel
         ' Zero means no sheet reference matched any product. The print panel still opens.
         If w_cnt_Parcial = 0 Then
             MsgBox("Zero produtos alterados. Não fez nada!", MsgBoxStyle.Information)
-        Else
-            mMsg = w_cnt_Parcial & " registos do Ficheiro de Produtos foram actualizados. Imprime mapa?"
-
-            lblDescription.Text = mMsg
-
         End If
+        mMsg = w_cnt_Parcial & " registos do Ficheiro de Produtos foram actualizados. Imprime mapa?"
+
+        lblDescription.Text = mMsg
+
 
         mMapName.Text = "Importação de Tabela de Preços (Talberel)"
 
