@@ -527,6 +527,7 @@ Public Class PCFOPE_Lista
             Grid1.HighLight = HighLightEnum.Never
             Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
             Grid1.ShowCursor = False
+            mGridActive = False
             Dim mRefreshGrid As Object = False 'para verificar se foi feita alguma alteração
             If mFunction = "Modify" Then
                 Dim nextForm = New PCFOPE_Modify
