@@ -261,6 +261,7 @@ Public Class PCFOPE_Lista
             ' Arrow keys wrap around. Up on the top row goes to the bottom row.
             If Grid1.Row = Grid1.TopRow Then
                 Grid1.Row = Grid1.BottomRow
+                e.Handled = True
             End If
 
         ElseIf e.KeyCode = Keys.Down Then
