@@ -279,6 +279,7 @@ Public Class PCFLOG_Lista
             ' Up on the top row wraps to the bottom row.
             If Grid1.Row = Grid1.TopRow Then
                 Grid1.Row = Grid1.BottomRow
+                e.Handled = True
             End If
         ElseIf e.KeyCode = Keys.Down Then
             ' Down on the bottom row wraps to row 0.
