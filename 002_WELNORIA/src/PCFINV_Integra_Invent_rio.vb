@@ -224,6 +224,8 @@ Public Class PCFINV_Integra_Inventário
                     ErrorText = "Ligação Terminada"
             End Select
             MsgBox("Resultado da Ligação: " & ErrorText & " não pode transferir o ficheiro", vbCritical)
+            SregoCETPx1.TerminateConnection()
+            Exit Function
         End If
 
         If SregoCETPx1.PullFile(mOrigin, mDestination, True) Then
