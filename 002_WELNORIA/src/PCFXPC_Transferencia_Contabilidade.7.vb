@@ -65,8 +65,8 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
         Dim mVLRBRUTO As Double = 0
 
-        ' The grid is reset and frozen while the export runs. Redraw is turned back on at the
-        ' normal end and on cancel.
+        ' The grid is reset and frozen while the export runs. Redraw is turned back on at every
+        ' exit.
         With Grid2
             ' Leaves only the header row, so nothing from a previous run stays on screen.
             .Rows.Count = 1
@@ -111,6 +111,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             MsgBox("Não existem Recebimentos para essa data")
             ' Only the receipts file is open at this point, so closing the current area is enough.
             Apollo.ApolloAPI.sx_Close()
+            Grid2.Redraw = True
             Return (False)
 
         Else
