@@ -91,6 +91,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             ' files.
             If lCancel Then
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
@@ -217,6 +220,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
             If lCancel Then
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
@@ -315,6 +321,9 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
 
             If lCancel Then
                 sx_CloseAll()
+                Grid2.Redraw = True
+                UltraProgressBar1.Visible = False
+                lExtract.Visible = False
                 MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
