@@ -232,6 +232,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
             Dranovik1.mRepName = "Tabela de Contas de Lançamento"
             Dim CRPrint As New CRPrint
             CRPrint.ShowDialog()
+            CRPrint.Dispose()
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
         End If
