@@ -228,6 +228,7 @@ Public Class PCFXPP_Tabela_de_Contas
             Dranovik1.mRepName = "Tabela de Contas de Lançamento"
             Dim MyBox As New CRPrint
             MyBox.ShowDialog()
+            MyBox.Dispose()
         End If
     End Sub
     Private Sub Grid1_DoubleClick(sender As Object, e As EventArgs) Handles Grid3.DoubleClick
@@ -286,6 +287,7 @@ Public Class PCFXPP_Tabela_de_Contas
             Dranovik1.mRepName = "Tabela de Contas de Lançamento"
             Dim MyBox As New CRPrint
             MyBox.ShowDialog()
+            MyBox.Dispose()
         End If
     End Sub
 
