@@ -103,11 +103,13 @@ Partial Module Lasernet2
                 If Not (sx_GetString("F_MOEDA") = "EUR") Then
                     mTotLiq = Round(mTotLiq / mEscEcu, 2)
                 End If
-                ' Type "C" is subtracted, so a credit of 50 with nothing received adds -50.
+                ' Type "C" is subtracted with what was received on it, so a credit of 50 with 20
+                ' received adds -30.
                 If sx_GetString("F_TYPE") = "C" Then
                     mTotLiq = mTotLiq * -1
                 End If
                 mRecvd = sx_GetDouble("F_RECVD")
+                If sx_GetString("F_TYPE") = "C" Then mRecvd = mRecvd * -1
                 x = mTotLiq - mRecvd
                 If Trim(mContrib) = "502884347" Then
                     If mI <= DateSerial(2012, 3, 31) Then
