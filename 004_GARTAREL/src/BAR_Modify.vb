@@ -29,6 +29,7 @@ Public Class BAR_Modify
         End If
         If Len(Trim(sProd.Text)) <> 8 Then
             MsgBox("Cod de Prod tem de ter 8 caracteres")
+            Exit Sub
         End If
         If Trim(sBarras.Text) = "" Then
             MsgBox("Código de Barras necessita ser introduzido")
@@ -36,6 +37,7 @@ Public Class BAR_Modify
         End If
         If Len(Trim(sBarras.Text)) <> 13 Then
             MsgBox("Cod de Barras tem de ter 13 caracteres")
+            Exit Sub
         End If
         If Trim(sNome.Text) = "" Then
             MsgBox("Nome do Produto necessita ser introduzido")
