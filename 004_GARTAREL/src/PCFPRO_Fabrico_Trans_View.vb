@@ -281,7 +281,7 @@ Public Class PCFPRO_Fabrico_Trans_View
                     sx_Rlock(sx_RecNo())
                     sx_PutString("A_UOPER", mOper)
                     sx_PutString("A_UTERM", mTermId)
-                    sx_PutDateString("A_UDATE", VB.DateAndTime.Now.ToLongDateString)
+                    sx_PutDateString("A_UDATE", VB.DateAndTime.Now.ToShortDateString)
                     sx_PutString("A_UTIME", VB.DateAndTime.Now.ToShortTimeString)
                     sx_PutString("A_UPROG", "W/TRF")
 
