@@ -54,6 +54,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
             Do While S4 = True
                 XUSE(fPCFCNF, "RW")
                 sx_GoTop()
+                sx_Rlock(sx_RecNo())
                 Dim S6 As Object = sx_GetString("R_ACTIVNUM")
                 ' Characters 4 to 8 must be digits, or CInt throws.
                 Dim S7 As Object
@@ -69,6 +70,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
                     S8 = Mid(S6, 1, 3) & Mid(100001 + S7, 2, 5)
                 End If
                 sx_PutString("R_ACTIVNUM", S8)
+                sx_Commit()
                 sx_Close()
 
                 XUSE(fPCFMKT, "SHARE")
