@@ -17,6 +17,7 @@ Public Class NORVALIA_CRM_Add_Actividade
         While mFound = True
             XUSE(fPCFCNF, "RW")
             sx_GoTop()
+            sx_Rlock(sx_RecNo())
             mX = sx_GetString("R_ACTIVNUM")
             ' A blank prefix means no number has been issued yet, so numbering starts at ACT00001.
             If Mid(mX, 1, 3) = Space(3) Then
@@ -31,6 +32,7 @@ Public Class NORVALIA_CRM_Add_Actividade
             ' The counter is written back before the seek. Each number that is already in use is
             ' consumed, and the next pass moves past it.
             sx_PutString("R_ACTIVNUM", mNumber)
+            sx_Commit()
             sx_Close()
             XUSE(fPCFMKT, "SHARE")
             sx_SetOrder(sx_TagArea("PCFMKT2"))
