@@ -24,6 +24,7 @@ Public Class NORVALIA_CRM_Telefonema
         While mOK1
             DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
             Apollo.ApolloAPI.sx_GoTop()
+            Apollo.ApolloAPI.sx_Rlock(Apollo.ApolloAPI.sx_RecNo())
             mNum = Apollo.ApolloAPI.sx_GetString("R_ACTIVNUM")
             If Mid(mNum, 1, 3) = Space(3) Then
                 mActNum = "ACT00001"
@@ -37,6 +38,7 @@ Public Class NORVALIA_CRM_Telefonema
             ' The counter is written back before the existence check, so each pass of the loop
             ' consumes one number.
             Apollo.ApolloAPI.sx_PutString("R_ACTIVNUM", mActNum)
+            Apollo.ApolloAPI.sx_Commit()
             Apollo.ApolloAPI.sx_Close()
 
             DranovikX.XUSE(Dranovik1.fPCFMKT, "SHARE")
