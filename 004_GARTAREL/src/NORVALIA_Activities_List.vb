@@ -217,9 +217,10 @@ Public Class NORVALIA_Activities_List
             sx_Unlock(sx_RecNo())
             sx_Close()
 
-            ' Notes are written only when the trimmed text differs from mOrigNotes.
+            ' Notes are written only when the trimmed text differs from mOrigNotes, the text last loaded or saved.
             If mOrigNotes <> Trim(sNotes.Text) Then
                 Call xSaveNotes("C", zCliCode, Trim(sNotes.Text))
+                mOrigNotes = Trim(sNotes.Text)
             End If
 
             MsgBox("Salvou alterações", MsgBoxStyle.Information)
