@@ -118,9 +118,9 @@ Partial Public Class NORVALIA_Ficha
             sx_Commit()
             sx_Unlock(sx_RecNo()) : sx_Close()
 
-            ' Notes are saved only when their trimmed text differs from mOrigNotes, so an
-            ' unchanged note causes no write.
-            If Not Trim(sNotes.Text) = mOrigNotes Then xSaveNotes("C", zCliCode, Trim(sNotes.Text))
+            ' Notes are saved only when their trimmed text differs from mOrigNotes, the text last
+            ' loaded or saved, so an unchanged note causes no write.
+            If Not Trim(sNotes.Text) = mOrigNotes Then xSaveNotes("C", zCliCode, Trim(sNotes.Text)) : mOrigNotes = Trim(sNotes.Text)
             ' After a save the form goes back to read-only, with Edit shown and Save hidden.
             xProtect()
             btnEdita.Visible = True
