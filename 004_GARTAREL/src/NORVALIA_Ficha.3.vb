@@ -7,7 +7,7 @@ Partial Public Class NORVALIA_Ficha
 
     ''' <summary>
     ''' Checks run first and add their messages to mMsg. Nothing is written unless mMsg is still
-    ''' empty at the check below. The two tax-number failures instead leave at once, with focus on
+    ''' empty at the check below. The tax-number failures instead leave at once, with focus on
     ''' sSin and nothing saved.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -23,9 +23,9 @@ Partial Public Class NORVALIA_Ficha
             If Len(Trim(mVAT)) > 0 And Len(Trim(mVAT)) <> 9 Then mMsg = mMsg & "Nº de Contribuinte tem de ser espaços ou ter 9 caracteres" & vbCrLf
             ' The text is trimmed first, so only inner spaces are caught here.
             If InStr(Trim(mVAT), Space(1)) > 0 Then mMsg = mMsg & "O Número de Contribuinte não pode conter espaços" & vbCrLf
-            ' The checksum only runs on 9 characters. Val turns a non-digit character into 0, so
-            ' letters count as zero digits here.
+            ' The checksum only runs on 9 characters, and only on digits: any other character is refused.
             If Len(Trim(mVAT)) = 9 Then
+                If Not (mVAT Like "#########") Then mMsg = mMsg & "Número de Contribuinte inválido" : MsgBox(mMsg) : sSin.Focus() : Exit Sub
                 d1 = Val(Mid(mVAT, 1, 1))
                 d2 = Val(Mid(mVAT, 2, 1))     ' Weights are 9 to 2
                 d3 = Val(Mid(mVAT, 3, 1))
