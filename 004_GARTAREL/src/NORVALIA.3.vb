@@ -132,6 +132,7 @@ Partial Public Class NORVALIA
                 mFunction = "Cli"
                 Dim ds As New PCFGRA_162_Totais_de_Vendas
                 ds.ShowDialog()
+                ds.Dispose()
             ElseIf mFunction = "Docs" Then
                 mCallFrom = "C"
                 Dim k As New PCFSYS_List_Documents
