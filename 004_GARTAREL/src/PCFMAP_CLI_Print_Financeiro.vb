@@ -139,7 +139,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
         sx_CreateField("STATUS", "C", 1, 0)
         sx_CreateField("CLASSE", "C", 1, 0)
         sx_CreateField("NIVEL", "C", 1, 0)
-        sx_CreateField("REGIAO", "C", 1, 0)
+        sx_CreateField("REGIAO", "C", 4, 0)
         sx_CreateField("DIAS_PP", "N", 3, 0)
         sx_CreateField("DESCT_PP", "N", 5, 2)
         sx_CreateField("VEND", "C", 4, 0)
