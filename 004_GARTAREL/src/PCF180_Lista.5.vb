@@ -224,6 +224,7 @@ Partial Public Class PCF180_Lista
             mCliCode = ""
             Dim X As New PCFGRA_162_Totais_de_Vendas
             X.ShowDialog()
+            X.Dispose()
             Exit Sub
         End If
 
