@@ -306,11 +306,9 @@ Public Class PCF183_Modify_NonEssential
 
         sLocal.Clear()
         sLocal.AllHeaderCaptions = "Cod;Local"
-        XUSE(fPCFALT, "EXCLUSIVE")
+        ' The table is opened shared so other workstations can keep using it.
+        XUSE(fPCFALT, "SHARE")
         sx_SetOrder(sx_TagArea("PCFALT1"))
-        ' The index is rebuilt on every call before the seek, with the table open for exclusive
-        ' use.
-        sx_Reindex()
         sx_Seek(mCliCode)
         Dim xIRow As Object = 0
         Do Until sx_GetString("A_CLIENT") <> mCliCode Or sx_Eof
