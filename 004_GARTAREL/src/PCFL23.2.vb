@@ -356,7 +356,7 @@ Partial Public Class PCFL23
         XUSE(fPCFECL, "SHARE")
         sx_Go(mPointer1)
         sx_Skip(-1)
-        If sx_Eof() Then
+        If sx_Bof() Then
             MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
