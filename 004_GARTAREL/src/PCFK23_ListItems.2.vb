@@ -344,14 +344,14 @@ Partial Public Class PCFK23_ListItems
     End Sub
 
     ''' <summary>
-    ''' This mirrors Next, one record back. The same end-of-file check decides whether the grid is
+    ''' This mirrors Next, one record back. A beginning-of-file check decides whether the grid is
     ''' reloaded.
     ''' </summary>
     Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         XUSE(fPCFORC, "SHARE")
         sx_Go(mPointer1)
         sx_Skip(-1)
-        If sx_Eof() Then
+        If sx_Bof() Then
             MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
             sx_Close()
             Exit Sub
