@@ -298,7 +298,7 @@ Public Class PCFF23_ListItems
 		XUSE(fPCFENC, "SHARE")                          'fPCFENC
 		sx_Go(mPointer1)                                'fPCFENC
 		sx_Skip(-1)                                     'fPCFENC
-		If sx_Eof() Then
+		If sx_Bof() Then
 			MsgBox("Início do Ficheiro", 64)
 			sx_Close()
 			Exit Sub
