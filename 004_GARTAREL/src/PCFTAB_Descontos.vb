@@ -1004,7 +1004,7 @@ Public Class PCFTAB_Descontos
                 XUSE(fNORVALIA, "SHARE")
                 sx_Go(mPointerP1)
                 sx_Skip(-1)
-                If sx_Eof = True Then
+                If sx_Bof = True Then
                     sx_Close()
                     MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
                     Exit Sub
@@ -1018,7 +1018,7 @@ Public Class PCFTAB_Descontos
                 XUSE(fPCFFOR, "SHARE")
                 sx_Go(mPointerP1)
                 sx_Skip(-1)
-                If sx_Eof = True Then
+                If sx_Bof = True Then
                     sx_Close()
                     MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
                     Exit Sub
