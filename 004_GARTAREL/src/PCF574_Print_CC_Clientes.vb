@@ -946,7 +946,7 @@ Public Class PCF574_Print_CC_Clientes
                     If w_Currency = "ESC" Then
                         mValue = mValue / 200.482
                     ElseIf w_Currency = "PTS" Then
-                        mValue = mValue / 196.123
+                        mValue = mValue / 166.386
                     Else
                         mValue = mValue / mCambio
                     End If
