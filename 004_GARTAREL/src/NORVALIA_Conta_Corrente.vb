@@ -153,7 +153,7 @@ Public Class NORVALIA_Conta_Corrente
                 Case "ESC"
                     zValue = Round(zValue / 200.482, 2)
                 Case "PTS"
-                    zValue = Round(zValue / 166, 2)
+                    zValue = Round(zValue / 166.386, 2)
             End Select
 
 
@@ -460,7 +460,7 @@ Public Class NORVALIA_Conta_Corrente
                 If xModo = "ESC" Then
                     zValue = zValue / 200.482
                 ElseIf xModo = "PTS" Then
-                    zValue = zValue / 196.123
+                    zValue = zValue / 166.386
                 Else
                     zValue = zValue / Dranovik1.mCambio
                 End If
