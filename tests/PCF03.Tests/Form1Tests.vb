@@ -111,6 +111,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ConfigurationSavesAKeyTheFileLacks()
+        Dim here = Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath), cfg = Path.Combine(Application.StartupPath, "PCF03.exe.config")
+        File.Copy(Path.Combine(here, "PCF03.exe"), Path.Combine(Application.StartupPath, "PCF03.exe"), True)
+        File.WriteAllText(cfg, File.ReadAllText(Path.Combine(here, "PCF03.exe.config")).Replace("<add key=""Pw"" value="""" />", ""))
+        Try
+            F.ConfiguraçãoToolStripMenuItem.PerformClick()
+            Dim c = Application.OpenForms.OfType(Of Form2)().Single()
+            c.TextBox4.Text = "pw"
+            c.btnSave.PerformClick()
+            Dim v = XDocument.Load(cfg).Descendants("add").ToDictionary(Function(e) e.@key, Function(e) e.@value)
+            Assert.Equal("pw", v("Pw"))
+            c.btnExit.PerformClick()
+        Finally
+            File.Delete(cfg) : File.Delete(Path.Combine(Application.StartupPath, "PCF03.exe"))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SaidaEndsTheProgram()
         F.SaídaToolStripMenuItem.PerformClick()
         Application.DoEvents()

@@ -88,6 +88,26 @@ Public Class SaftTests
     End Sub
 
     <Fact>
+    Public Sub Extrai_writes_the_country_of_a_customer_abroad()
+        sx_Use(Data & "NORVALIA", "NORVALIA", 0, 2)
+        sx_PutString("C_COUNTRY", "Espanha") : sx_Commit() : sx_Close()
+        If File.Exists(F.sFich.Text) Then File.Delete(F.sFich.Text)
+        F.btnExtract.PerformClick()
+        Dim x As New XmlDocument
+        x.Load(F.sFich.Text)
+        Assert.Equal("ES", Val(x, "BillingAddress", "Country"))
+    End Sub
+
+    <Fact>
+    Public Sub Valida_of_a_cut_short_file_reports_it_invalid()
+        ' an export stopped halfway leaves the file unclosed
+        File.WriteAllText(F.sFich.Text, "<?xml version=""1.0""?><AuditFile><Header>")
+        Dialogs.Press("OK")
+        F.btnValida.PerformClick()
+        Assert.Contains("CONTEM ERROS", F.sLog.Text)
+    End Sub
+
+    <Fact>
     Public Sub A_receipt_made_in_GARTAREL_is_exported_with_its_lines_and_totals()
         ' the invoice's tax bases as GARTAREL's invoicing writes them: 100 at 23%, 6 at 6%
         sx_Use(Data & "PCFFCT", "PCFFCT", 0, 2)
@@ -270,6 +290,14 @@ Public Class SaftTests
         Dim key = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "L2000Temp", "L2000Pri.pem")
         Dim p = Process.Start(New ProcessStartInfo("openssl", "dgst -sha1 -prverify """ & key & """ -signature """ & sig & """ """ & signed & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Assert.Equal("Verified OK", p.StandardOutput.ReadToEnd().Trim())
+    End Sub
+
+    <Fact>
+    Public Sub Recalc_of_a_quote_of_a_million()
+        Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_SERIE", "ORC25")
+        Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 1000.0, "I_UNIT", 1000.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
+        F.btnRecalc.PerformClick()
+        Assert.Equal("1000000.00", Field("PCFORC", "PCFORC1", "OR-00002", "K_GROSS"))
     End Sub
 
     <Fact>
