@@ -241,6 +241,15 @@ Public Class WelnoriaTests
     End Sub
 
     <Fact>
+    Public Sub Hub_semaphores_release_every_other_terminal()
+        Add(fPCFTER, "T_TERMID", "T8", "T_OPER", "OUT")
+        Add(fPCFTER, "T_TERMID", "T9", "T_OPER", "OUT2")
+        Dialogs.Press("Yes")
+        Hub().btnSemaforos.PerformClick()
+        Assert.Equal(0, Count(fPCFTER, Function() Trim(sx_GetString("T_OPER")) <> ""))
+    End Sub
+
+    <Fact>
     Public Sub Hub_price_adjustment()
         Add(fPCFPRO, "P_PRODUCT", "P1", "P_VEN1E", 10.0)
         Answer(Of PCFPRC_Ajusta_Preços)(Sub(f)
@@ -279,6 +288,43 @@ Public Class WelnoriaTests
     End Sub
 
     <Fact>
+    Public Sub Inventory_add_item_saves_the_row_picked_once()
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Add_Item)(Sub(f)
+                                       ' a prefix that lists both products; the second row is picked
+                                       f.sProd.Text = "P"
+                                       f.Grid1.ActiveRow = f.Grid1.Rows(1)
+                                       GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Grid1, {EventArgs.Empty})
+                                       f.btnSave.PerformClick()
+                                       ' Save again with nothing picked: "Nada para fazer Save"
+                                       f.btnSave.PerformClick()
+                                       f.btnCancel.PerformClick()
+                                   End Sub)
+        inv.AdicionaToolStripMenuItem.PerformClick()
+        Assert.Equal(1, Count(fPCFINV))
+        Assert.Equal("P2", Field(fPCFINV, "I_PRODUCT"))
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Nada para fazer Save"))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_delete_removes_only_the_row_picked_while_armed()
+        For Each p In {"A1", "B1", "C1"}
+            Add(fPCFINV, "I_PRODUCT", p)
+        Next
+        Dim inv = Inventory()
+        inv.EliminaToolStripMenuItem.PerformClick()
+        inv.Grid1.Row = 1
+        Key(inv.Grid1, ChrW(13))
+        ' the grid is no longer armed: Enter on another row deletes nothing
+        inv.Grid1.Row = 2
+        Key(inv.Grid1, ChrW(13))
+        sx_SetDeleted(True)
+        Dim left = Count(fPCFINV)
+        sx_SetDeleted(False)
+        Assert.Equal(2, left)
+    End Sub
+
+    <Fact>
     Public Sub Inventory_print_writes_the_report_table()
         Dim inv = Inventory()
         Add(fPCFINV, "I_PRODUCT", "P1", "I_NAME", "Parafuso", "I_QUANT", 4.0, "I_UNIT", 2.0)
@@ -307,6 +353,27 @@ Public Class WelnoriaTests
         Dialogs.Press("Yes")
         inv.IntegraStocksToolStripMenuItem.PerformClick()
         Assert.Equal(12.0, Val(Field(fPCFINV, "I_QUANT", "PCFINV1", "P2")))
+    End Sub
+
+    <Fact>
+    Public Sub Inventory_integrates_the_psion_file_chosen_in_the_dialog()
+        ' a PSIINV.DBF in another folder, chosen with "..."; the default PSIINV stays empty
+        Dim other = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "Psion")
+        Directory.CreateDirectory(other)
+        File.Copy(fPSIINV & ".DBF", Path.Combine(other, "PSIINV.DBF"))
+        Add(Path.Combine(other, "PSIINV"), "I_PRODUCT", "P1", "I_NAME", "Parafuso", "I_QUANT", 4.0)
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Integra_Inventário)(Sub(f)
+                                                 Dialogs.Answer(Sub(d)
+                                                                    Dialogs.Find(Of ComboBox)(d, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(other, "PSIINV.DBF")
+                                                                    Dialogs.Find(Of Button)(d, Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                                                                End Sub)
+                                                 f.btnFileDialog.PerformClick()
+                                                 Dialogs.Press("Yes")
+                                                 f.btnIntegra.PerformClick()
+                                             End Sub)
+        inv.IntegraStocksToolStripMenuItem.PerformClick()
+        Assert.Equal(4.0, Val(Field(fPCFINV, "I_QUANT", "PCFINV1", "P1")))
     End Sub
 
     <Fact>
