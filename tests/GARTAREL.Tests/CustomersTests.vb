@@ -383,6 +383,20 @@ Public Class CustomersTests
         Assert.Contains("[T0000VEN] 3 linhas", text)
     End Sub
 
+    ' The card printed with an open credit note of 100 with 30 received: it lists -100, -30 received and -70 unpaid.
+    <Fact>
+    Public Sub Card_printed_with_a_credit_note_partly_received()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fPCFFCT, "F_CLIENT", Code, "F_TYPE", "C", "F_NUMBER", "NC00001", "F_STATUS", "B", "F_INV_DT", "2026/01/10", "F_PREV_DT", "2026/02/10", "F_TOTLIQ", 100.0, "F_RECVD", 30.0)
+        Dim export = ""
+        Customers(Sub(l) Run(l, "Ficha", Sub(f)
+                                             export = ReportExport()
+                                             DirectCast(f, NORVALIA_Ficha).btnPrint.PerformClick()
+                                         End Sub))
+        Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Contains(Code & " | NC00001 | C | 10/01/2026 | 10/02/2026 | -100 | -30 | -70 |", File.ReadAllText(export))
+    End Sub
+
     ' Context menu "Notas" and a double click open the customer's notes; Guardar keeps them in C_WARN.
     <Fact>
     Public Sub Notes_saved()
