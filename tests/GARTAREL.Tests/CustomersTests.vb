@@ -364,6 +364,21 @@ Public Class CustomersTests
         Assert.Contains("RC1", File.ReadAllText(export))
     End Sub
 
+    ' "Conta Corrente" -> Seguinte on the last customer: "Fim do Ficheiro", and Seguinte stays usable.
+    <Fact>
+    Public Sub Account_next_at_the_end_stays_enabled()
+        Customer()
+        Dim enabled = False
+        Customers(Sub(l) Run(l, "Conta Corrente", Sub(f)
+                                                      Dim c = DirectCast(f, NORVALIA_Conta_Corrente)
+                                                      Dialogs.Press("OK")
+                                                      c.btnNext.PerformClick()
+                                                      enabled = c.btnNext.Enabled
+                                                  End Sub))
+        Assert.Contains(Dialogs.Seen, Function(m) m.Contains("Fim do Ficheiro"))
+        Assert.True(enabled)
+    End Sub
+
     ' "Ficha" and a double click open the card; Imprime prints it (CR_PCFGEN): the customer (T0000GEN), its open invoice
     ' (T0000FCT) and its sales by month (T0000VEN).
     <Fact>
@@ -475,6 +490,20 @@ Public Class CustomersTests
                                                        End Sub))
         Assert.Equal("Cliente de Teste", name)
         Assert.Equal("VIS|Visita anual", act)
+    End Sub
+
+    ' "Informação Genérica" -> Seguinte: the next customer of the list is shown.
+    <Fact>
+    Public Sub Generic_info_steps_to_the_next_customer()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C09002", "C_NAME", "Outro Cliente", "C_STATUS", "A")
+        Dim name = ""
+        Customers(Sub(l) Run(l, "Informação Genérica", Sub(f)
+                                                           Dim g = DirectCast(f, NORVALIA_Generic_Info)
+                                                           g.btnNext.PerformClick()
+                                                           name = Trim(g.sCliName.Text)
+                                                       End Sub))
+        Assert.True(name = "Outro Cliente", name & "; " & String.Join("; ", Dialogs.Seen))
     End Sub
 
     ' CRM -> Imprime (NORVALIA_CRM_Imprime_Actividades): with "Completo" unticked and técnico V01 only his open activity of
@@ -712,6 +741,30 @@ Public Class CustomersTests
                                       End Sub))
         Assert.Equal(1, left)
         Assert.Equal(If(chosen = "ACT00001", "ACT00002", "ACT00001"), Jobs.Records(Lasernet1.fPCFMKT, "K_NUMBER").Single()("K_NUMBER"))
+    End Sub
+
+    ' Key "CRM" (the customer's activities) -> Seguinte: the next customer and his activities; Modifica opens his
+    ' activity with the times and subject it was saved with.
+    <Fact>
+    Public Sub Customer_activities_follow_the_next_customer()
+        Customer()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C09002", "C_NAME", "Outro Cliente", "C_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFTAB, "T_TABELA", "K", "T_CODE", "VIS", "T_DESCR", "Visita")
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", Code, "K_NUMBER", "ACT00001", "K_ASSUNTO", "Primeiro", "K_ENTRY_DT", "2026/01/10")
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", "C09002", "K_NUMBER", "ACT00002", "K_ASSUNTO", "Segundo", "K_ENTRY_DT", "2026/01/10",
+                       "K_TYPE_ACT", "VIS", "K_INICIO", "14:00", "K_FIM", "15:30", "K_PLANO", "N", "K_STATUS", "A")
+        Dim shown = "", opened = ""
+        Customers(Sub(l) Run(l, "CRM", Sub(f)
+                                          Dim a = DirectCast(f, NORVALIA_Activities_List)
+                                          a.btnNext.PerformClick()
+                                          For Each r In a.Grid1.Rows
+                                              shown &= r.Cells("Ident").Text
+                                          Next
+                                          Answer(Of NORVALIA_CRM_Actividade_Tipo1)(Sub(k) opened = String.Join("|", Trim(k.sAssunto.Text), Trim(k.sStart.Text), Trim(k.sEnd.Text), k.sPlano.Checked))
+                                          a.ModificaToolStripMenuItem.PerformClick()
+                                      End Sub))
+        Assert.Equal("ACT00002", shown)
+        Assert.Equal("Segundo|14:00|15:30|False", opened)
     End Sub
 
     ' Pesquisa > Parte do Nome, "Gama" and then "Alfa": each time the list starts at the customer found.
