@@ -162,15 +162,18 @@ Public Class SalesDocumentTests
         Dialogs.Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
     End Sub
 
-    ' Lines (PCF120) of an open invoice: M + Enter on the first line > PCF124, quantity 3, Salva; E + Enter on the
-    ' second > Elimina? Yes: one line is left with its new quantity and the totals follow.
+    ' Lines (PCF120) of an open invoice: M + Enter on the first line (from an order, kept in warehouse B) > PCF124,
+    ' quantity 3, Salva; E + Enter on the second > Elimina? Yes: one line is left with its new quantity, its order
+    ' number and its warehouse, and the totals follow.
     <Fact>
     Public Sub Lines_modified_and_deleted()
+        Put(Lasernet1.fPCFARM, "A_CODE", "B", "A_NAME", "ARMAZEM DOIS")
         Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
             "F_STOCK_TP", "N", "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
         For Each n In {"002", "003"}
             Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", n, "A_CLIENT", "00000001", "A_PRODUCT", Prod, "A_DOC_TP", "F",
-                "A_STOCK_TP", "N", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
+                "A_STOCK_TP", "N", "#A_QUANT", "1", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"),
+                "A_ENCNUM", If(n = "002", "ENC00001", ""), "A_LOC", If(n = "002", "B", "A"))
         Next
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
         Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
@@ -189,7 +192,7 @@ Public Class SalesDocumentTests
               "Elimina", CType(AddressOf Yes, Action(Of Form)))
         f180.mxDetails.PerformClick()
         Key(g, ChrW(13))
-        Assert.Equal({"002 3"}, Rows(Lasernet1.fPCFMOV, "A_LINHA", "#A_QUANT").Select(Function(r) r("A_LINHA") & " " & r("#A_QUANT")).ToArray())
+        Assert.Equal({"002 3 ENC00001 B"}, Rows(Lasernet1.fPCFMOV, "A_LINHA", "#A_QUANT", "A_ENCNUM", "A_LOC").Select(Function(r) String.Join(" ", r.Values)).ToArray())
         Assert.Equal("36,9", Rows(Lasernet1.fPCFFCT, "#F_TOTLIQ").Single()("#F_TOTLIQ"))
     End Sub
 
