@@ -186,6 +186,28 @@ Public Class PurchasingTests
         Assert.Equal({"3", "3"}, Jobs.Records(Lasernet1.fPCFPRO, "#P_STK_QUA", "#P_QUAN_A").Single().Values.ToArray())
     End Sub
 
+    ' Compras -> Adiciona novo Documento > Guia de Remessa -> PCF210 with another salesperson chosen: the guide's
+    ' header keeps its number in F_GUIA and the chosen salesperson in F_VEND.
+    <Fact>
+    Public Sub Purchase_guide_header_keeps_number_and_salesperson()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F001", "F_NAME", "FORNECEDOR UM", "F_STATUS", "A")
+        Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
+                                                  f.sForCode.Text = "F001"
+                                                  Jobs.Click(f.btnOK)
+                                              End Sub)
+        Jobs.Answer(Of PCF210_FctHdr_Add)(Sub(f)
+                                              f.sNumber.Text = "GR 1" : f.sPrazo.Text = "30" : f.sVend.EditText = "V002"
+                                              Jobs.Click(f.btnOK)
+                                          End Sub)
+        Dialogs.Press("Yes")
+        Jobs.Answer(Of PCF220_ListItens)(Sub(f) Jobs.Click(f.btnReturn))
+        Jobs.Click(l.GuiaDeRemessaToolStripMenuItem1)
+        Dim ent = Jobs.Records(Lasernet1.fPCFENT, "F_TYPE", "F_GUIA", "F_VEND")
+        Assert.True(ent.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"G", "GR 1", "V002"}, ent(0).Values.ToArray())
+    End Sub
+
     ' Encomendas Forn -> Adiciona Encomenda -> PCFF11 (supplier) -> PCFF21 (header) -> PCFF23 (lines) -> Adiciona ->
     ' PCFF24 (product, quantity) -> Salva -> Retorna: PCFENC with the totals of its PCFEIT line (xCalcEncFor).
     <Fact>
