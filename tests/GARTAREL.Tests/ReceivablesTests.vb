@@ -101,6 +101,54 @@ Public Class ReceivablesTests
         Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
     End Sub
 
+    ' PCF510 paid by credit note (type NC, which greys out the bank): the payment is posted without a bank.
+    <Fact>
+    Public Sub Payment_by_credit_note_through_PCF510()
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Assert.True(Until(Function() f590.Grid1.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF510_Cobrança)
+                           p.sTipoCob.CheckedIndex = 4
+                           p.sValor.Text = "100" : p.sCheque.Text = "NC1"
+                           p.Grid2.ActiveRow = p.Grid2.Rows(0)
+                           Raise(p.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                           Raise(p.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Tool(f590.Toolbar1, "Cobrança")
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+        Assert.DoesNotContain(Dialogs.Seen, Function(m) m.Contains("Falta código de Banco"))
+    End Sub
+
+    ' A credit note of 150 (dated first, so first in PCF510's list) used for 10 beside the invoice: it stays open.
+    <Fact>
+    Public Sub Partly_used_credit_note_stays_open_through_PCF510()
+        Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "C", "F_NUMBER", "C0000001", "F_CLIENT", Cli, "F_NAME", "",
+            "F_INV_DT", "10/01/2026", "F_TOTLIQ", "150", "F_RECVD", "0", "F_MOEDA", "EUR")
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Assert.True(Until(Function() f590.Grid1.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF510_Cobrança)
+                           p.sValor.Text = "10" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
+                           For Each i In {0, 1}
+                               p.Grid2.ActiveRow = p.Grid2.Rows(i)
+                               Raise(p.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                               Raise(p.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Next
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Tool(f590.Toolbar1, "Cobrança")
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        ' the invoice (20 of 100) and the credit note (10 of 150), both still open
+        Assert.Equal({"20", "10"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+        Assert.Equal({"B", "B"}, Rows(Lasernet1.fPCFFCT, "F_STATUS"))
+    End Sub
+
     ' A receipt of the invoice above: the receipt, its link to the invoice, the invoice marked paid.
     Private Shared Sub Paid()
         Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00001", "R_CLIENT", Cli, "R_TYPE", "R", "R_DOCUM", "123456", "R_ENTRY_DT", "10/01/2026",
@@ -305,6 +353,20 @@ Public Class ReceivablesTests
         Dim text = Report(Of PCF574_Print_CC_Clientes)(Sub() Tool(f580.MainMenu05, "miSaldos"), Sub(p) p.btnPrint.PerformClick())
         Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000574", "VALOR"))
         Assert.Contains(Cli, text)
+    End Sub
+
+    ' Saldos for the client chosen in the combo, another client's entry before it in the ledger: only the chosen one.
+    <Fact>
+    Public Sub Client_balances_report_of_one_client()
+        Add(Lasernet1.fPCFCUR, "C_CLIENT", "C0000", "C_TYPE", "F", "C_DOCUM", "F0000000", "C_ENTRY_DT", "15/01/2026", "C_VALUE", "50", "C_MODO", "EUR")
+        Add(Lasernet1.fPCFCUR, "C_CLIENT", Cli, "C_TYPE", "F", "C_DOCUM", "F0000001", "C_ENTRY_DT", "15/01/2026", "C_VALUE", "100", "C_MODO", "EUR")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Report(Of PCF574_Print_CC_Clientes)(Sub() Tool(f580.MainMenu05, "miSaldos"),
+                                            Sub(p)
+                                                p.sCliCode.Text = Cli
+                                                p.btnPrint.PerformClick()
+                                            End Sub)
+        Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000574", "VALOR"))
     End Sub
 
     ' Mapa de Comissões (PCF575) since January: Calcula, then Imprime; the paid invoice counted in T0000575 (under 95 days).
