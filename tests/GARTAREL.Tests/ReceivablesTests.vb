@@ -398,6 +398,24 @@ Public Class ReceivablesTests
         Assert.Contains("F0000001", text)
     End Sub
 
+    ' Previsão de Cobranças: Calcula, Detalhe, then Resumo: the summary (T0000576) still holds the open invoice's 100.
+    <Fact>
+    Public Sub Collections_forecast_summary_after_the_detail()
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF576_Print_Previsão_de_Cobranças)
+                           p.btnCalc.PerformClick()
+                           Dialogs.Answer(AddressOf Export)
+                           p.btnPrintDet.PerformClick()
+                           Dialogs.Answer(AddressOf Export)
+                           p.btnPrintSum.PerformClick()
+                           p.Close()
+                       End Sub)
+        Tool(f580.MainMenu05, "miPrevisao")
+        Dim total = {"ACCUM0", "ACCUM1", "ACCUM2", "ACCUM3", "ACCUM4", "ACCUM5", "ACCUM6", "ACCUM99"}.Sum(Function(a) CDbl(Rows(Lasernet1.mTempFolder & "T0000576", a).Single()))
+        Assert.Equal(100.0, total)
+    End Sub
+
     ' Folha de Pré-datados (PCF577): a post-dated cheque due next week in T0000577.
     <Fact>
     Public Sub Post_dated_cheques_report()
