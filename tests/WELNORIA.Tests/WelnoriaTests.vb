@@ -433,7 +433,8 @@ Public Class WelnoriaTests
 
     <Fact>
     Public Sub Hub_supplier_price_list_from_Excel()
-        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_REF_GEN", "GEN-P1", "P_VEN1E", 1.0)
+        ' a four-column sheet has no units, English name or discount class columns: the product keeps its own
+        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_REF_GEN", "GEN-P1", "P_VEN1E", 1.0, "P_UNIT", "UN", "P_NAME_ENG", "Screw", "P_DESCT_CD", "A")
         Dim xlsx = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "Tabela.xlsx")
         Dim wb As New NPOI.XSSF.UserModel.XSSFWorkbook, sh = wb.CreateSheet("Folha1")
         For r = 0 To 1
@@ -460,36 +461,6 @@ Public Class WelnoriaTests
         Hub().miImportaExcel.PerformClick()
         Assert.Equal(3.25, Val(Field(fPCFPRO, "P_VEN1E")))
         Assert.Equal("Parafuso Inox", Field(fPCFPRO, "P_NAME"))
-    End Sub
-
-    <Fact>
-    Public Sub Hub_supplier_price_list_keeps_the_fields_the_sheet_lacks()
-        ' a four-column sheet has no units, English name or discount class columns: the product keeps its own
-        Add(fPCFPRO, "P_PRODUCT", "P1", "P_NAME", "Parafuso", "P_REF_GEN", "GEN-P1", "P_VEN1E", 1.0, "P_UNIT", "UN", "P_NAME_ENG", "Screw", "P_DESCT_CD", "A")
-        Dim xlsx = Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "Tabela.xlsx")
-        Dim wb As New NPOI.XSSF.UserModel.XSSFWorkbook, sh = wb.CreateSheet("Folha1")
-        For r = 0 To 1
-            Dim row = sh.CreateRow(r)
-            row.CreateCell(0).SetCellValue(If(r = 0, "Ref", "GEN-P1")) : row.CreateCell(1).SetCellValue(If(r = 0, "Produto", "P1"))
-            If r = 0 Then row.CreateCell(2).SetCellValue("Preco") Else row.CreateCell(2).SetCellValue(3.25)
-            row.CreateCell(3).SetCellValue(If(r = 0, "Nome", "Parafuso Inox"))
-        Next
-        Using fs = File.Create(xlsx)
-            wb.Write(fs)
-        End Using
-        Answer(Of PCFACP_Actualiza_Produtos_Excel)(Sub(f)
-                                                        Dialogs.Answer(Sub(d)
-                                                                           Dialogs.Find(Of ComboBox)(d, Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = xlsx
-                                                                           Dialogs.Find(Of Button)(d, Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                                                                       End Sub)
-                                                        f.btnFileDialog.PerformClick()
-                                                        f.RefGen.Checked = True
-                                                        Dialogs.Press("Yes")
-                                                        f.btnActualiza.PerformClick()
-                                                        f.btnReturn.PerformClick()
-                                                    End Sub)
-        Hub().miImportaExcel.PerformClick()
-        Assert.Equal(3.25, Val(Field(fPCFPRO, "P_VEN1E")))
         Assert.Equal("UN|Screw|A", Field(fPCFPRO, "P_UNIT") & "|" & Field(fPCFPRO, "P_NAME_ENG") & "|" & Field(fPCFPRO, "P_DESCT_CD"))
     End Sub
 
