@@ -175,7 +175,7 @@ Public Class PCF577_Lista_de_Predatados
         sx_Seek(mDt)
         sx_SetSoftSeek(0)
         If sx_Eof() = True Then
-            sx_Close()
+            sx_CloseAll()
             MsgBox("Não existem Cheques pre datados com data de vencimento superior a " & sInicio.Value, MsgBoxStyle.Exclamation)
             GoTo point999
         End If
@@ -306,9 +306,10 @@ point999:
 
         WW_ORIG_DATE = CDate(sInicio.Value)
         mWeek = DatePart(DateInterval.Weekday, WW_ORIG_DATE, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+        If mWeek = 1 Then mWeek = 8
         ' Weekday counts from Sunday as 1, so Monday is 2 and (mWeek - 2) is the step back to
-        ' Monday. Wednesday gives 4 and moves back two days, while Sunday gives 1 and moves one
-        ' day forward to the following Monday.
+        ' Monday. Wednesday gives 4 and moves back two days, while Sunday is taken as 8 and moves
+        ' six days back to the Monday before.
         mWeekBegin = DateAdd(DateInterval.Day, (mWeek - 2) * (-1), WW_ORIG_DATE)
 
         ' ************************
@@ -363,10 +364,19 @@ point999:
         sx_SetSoftSeek(-1)
         sx_Seek(mDt)
         sx_SetSoftSeek(0)
-        ' With nothing from the start date on, the fields keep their previous values and btnPrint
-        ' is not enabled.
+        ' With nothing from the start date on, the fields are set to zero and btnPrint
+        ' is disabled.
         If sx_Eof() = True Then
             sx_Close()
+            sR1.Text = Format(0, "###,##0.00")
+            sR2.Text = Format(0, "###,##0.00")
+            sR3.Text = Format(0, "###,##0.00")
+            sR4.Text = Format(0, "###,##0.00")
+            sR5.Text = Format(0, "###,##0.00")
+            sR6.Text = Format(0, "###,##0.00")
+            sR99.Text = Format(0, "###,##0.00")
+            sRTot.Text = Format(0, "###,##0.00")
+            btnPrint.Enabled = False
             MsgBox("Não existem Cheques pre datados com data de vencimento superior a " & sInicio.Value, MsgBoxStyle.Exclamation)
             GoTo point999
         End If
