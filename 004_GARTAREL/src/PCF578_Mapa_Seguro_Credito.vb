@@ -57,12 +57,15 @@ Public Class PCF578_Mapa_Seguro_Credito
 
       If System.IO.File.Exists(mReport) = False Then
         MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+        btnPrint.Enabled = True
         Return
       End If
 
       Dim wfrmCRPrint As New GARTAREL.CRPrint
       Dim f As New GARTAREL.CRPrint
       f.ShowDialog()
+      f.Dispose()
+      wfrmCRPrint.Dispose()
       Me.Dispose()
     End If
 
@@ -147,7 +150,7 @@ Public Class PCF578_Mapa_Seguro_Credito
     sx_SetSoftSeek(-1)
     sx_Seek(w_data)
 
-    If sx_Eof() = -1 Then
+    If sx_Eof() = -1 OrElse (Mid(sx_GetString("F_INV_DT"), 1, 1) <> Space(1) AndAlso xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value)) Then
       sx_SetSoftSeek(0)
       MsgBox("Não existem transacções para essa data")
       sx_Close()
@@ -215,6 +218,8 @@ Public Class PCF578_Mapa_Seguro_Credito
       If w_moeda <> "EUR" Then w_tot_liq = Round(w_tot_liq / mEscEcu, 2)
       w_iva = sx_GetDouble("F_IVA")
       w_recvd = sx_GetDouble("F_RECVD")
+      If w_moeda <> "EUR" Then w_iva = Round(w_iva / mEscEcu, 2)
+      If w_moeda <> "EUR" Then w_recvd = Round(w_recvd / mEscEcu, 2)
 
       ' Type "C" amounts are stored negative so they subtract in the report totals.
       If mDocTp = "C" Then
@@ -247,7 +252,7 @@ Public Class PCF578_Mapa_Seguro_Credito
         Do While sx_GetString("P_SIN") = w_sin And sx_Eof() = 0
 
           ' This takes the last row's number for the SIN, whether or not that row is still valid.
-          w_sin_num = CInt(sx_GetString("P_CCNUM"))
+          w_sin_num = Val(sx_GetString("P_CCNUM"))
 
           Dim w_p_end As String = DTOS(sx_GetString("P_END"))
 
