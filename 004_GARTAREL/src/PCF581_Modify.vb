@@ -226,6 +226,8 @@ Public Class PCF581_Modify
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
+        Dim mValueD As Double = CDbl(sValue.Text)
+        Dim mDesctD As Double = CDbl(sDesct.Text)
         Call xUse(fPCFREC, "RW")
         Call sx_Go(mPointer1)
         ' The record is locked before the fields are written and committed.
@@ -241,7 +243,7 @@ Public Class PCF581_Modify
         Else
             Call sx_PutString("R_TRANSF", Space(1))
         End If
-        Call sx_PutString("R_DOCNUM", sPagNum.Text)
+        Call sx_PutString("R_DOCUM", sPagNum.Text)
         Call sx_PutString("R_DESCR", sCheque.Text)
         Call sx_PutDateString("R_ENTRY_DT", sDateRec.Text)
         ' Notes are split into three 30-character fields, and anything past 90 characters is
@@ -250,8 +252,8 @@ Public Class PCF581_Modify
         Call sx_PutString("R_COMM_1", Mid(sObs.Text, 1, 30))
         Call sx_PutString("R_COMM_2", Mid(sObs.Text, 31, 30))
         Call sx_PutString("R_COMM_3", Mid(sObs.Text, 61, 30))
-        Call sx_PutDouble("R_VALUE", sValue.Text)
-        Call sx_PutDouble("R_DESCT", sDesct.Text)
+        Call sx_PutDouble("R_VALUE", mValueD)
+        Call sx_PutDouble("R_DESC", mDesctD)
         Call sx_Commit()
         Call sx_Close()
 
@@ -263,9 +265,9 @@ Public Class PCF581_Modify
         If Not sx_Eof() Then
             Call sx_Rlock(sx_RecNo())
             ' The ledger holds the gross amount, received plus discount; for example 950 received
-            ' and 50 discount store 1000. Empty or non-numeric text makes CDbl throw after the
-            ' receipt is already committed.
-            Call sx_PutDouble("C_VALUE", CDbl(sValue.Text) + CDbl(sDesct.Text))
+            ' and 50 discount store 1000. Empty or non-numeric text makes CDbl throw before any
+            ' table is opened.
+            Call sx_PutDouble("C_VALUE", mValueD + mDesctD)
             Call sx_PutString("C_DOCUM", sPagNum.Text)
             Call sx_PutDateString("C_ENTRY_DT", sDateRec.Text)
         End If
