@@ -159,6 +159,7 @@ Public Class PCF583_Elimina_Item_Recebido
                 ApolloAPI.sx_Delete()
                 ApolloAPI.sx_Close()
                 Me.Dispose()
+                Exit Sub
             End If
 
             mRpgArea = XUSE(fPCFRPG, "EXCLUSIVE")
