@@ -253,7 +253,7 @@ Partial Public Class PCF590_Lista
         sx_Skip(w_Skip)
         mPointer = sx_RecNo()
         Select Case mSeq
-            Case 1 : w_Str = xx_GetDateString("CLIENTE")
+            Case 1 : w_Str = sx_GetString("CLIENTE")
             Case 2 : w_Str = sx_GetString("NUMERO")
             Case 3 : w_Str = sx_GetString("DATA")
         End Select
