@@ -64,12 +64,12 @@ Partial Public Class PCF590_Lista
                 mPointer1 = 0
                 Dim wFrmCobr As New PCF510_Cobrança
                 wFrmCobr.ShowDialog()
+                mCRFiltro = "All"
                 xCriaFich()
                 xExtraiDados()
 
                 mPointer = 0
                 mSeq = 1
-                mCRFiltro = "All"
                 Show_Data()
             ElseIf mFunction = "PedePag" Then
                 Dim wFrmPedePag As New PCF593_Pede_Pagamento
