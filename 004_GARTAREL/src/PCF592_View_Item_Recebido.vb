@@ -32,7 +32,11 @@ Public Class PCF592_View_Item_Recebido
 
         'Fim de Preenchimento de Campos com dados default
 
-        Dim mMode As String = "R"
+        ' The labels follow the type of the receipt being shown.
+        DranovikX.XUSE(fPCFREC, "SHARE")
+        sx_Go(mPointer1)
+        Dim mMode As String = sx_GetString("R_TYPE")
+        sx_Close()
         Select Case mMode
             Case Is = "R"
                 Label2.Text = "Nº de Cheque"
