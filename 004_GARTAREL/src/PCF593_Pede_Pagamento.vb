@@ -99,7 +99,6 @@ Public Class PCF593_Pede_Pagamento
         ' The date is set before xValDivida, which compares the due dates with it (an empty box fails the comparison).
         sDateMin.Text = New Date(2005, 1, 1)
         xValDivida()
-        lAtrasado.Text = Format(mTotal, "###,##0.00")
 
 
     End Sub
@@ -205,7 +204,7 @@ Public Class PCF593_Pede_Pagamento
             mCity = Trim(sx_GetString("C_CITY"))
             mPostal = Trim(sx_GetString("C_POSTAL"))
             mPostName = Trim(sx_GetString("C_PTL_NM"))
-            mText = Trim(sx_GetString("C_TITLE"))
+            mTitle = Trim(sx_GetString("C_TITLE"))
             mPhone = Trim(sx_GetString("C_PHONE2"))
             mCountry = Trim(sx_GetString("C_COUNTRY"))
 
@@ -240,6 +239,7 @@ Public Class PCF593_Pede_Pagamento
                  Not sx_Eof()
             mValor = sx_GetDouble("F_TOTLIQ")
             mRecebido = sx_GetDouble("F_RECVD")
+            mType = sx_GetString("F_TYPE")
             If mType = "C" Then
                 mValor = mValor * -1
                 mRecebido = mRecebido * -1
@@ -261,7 +261,7 @@ Public Class PCF593_Pede_Pagamento
 
             If w_include = True Then
                 mOrdem = mOrdem + 1
-                mTotal = mTotal + mValor
+                mTotal = mTotal + mDebito
             End If
             sx_Skip(1)
         Loop
@@ -320,7 +320,7 @@ Public Class PCF593_Pede_Pagamento
     End Function
 
     ''' <summary>
-    ''' Deletes any old .DBF and .CDX, creates the six-field table, then builds TmpCdx1 on
+    ''' Deletes any old .DBF and .CDX, creates the seven-field table, then builds TmpCdx1 on
     ''' DTOS(DATA) so rows read in invoice date order. File.Delete does nothing when the file is
     ''' absent.
     ''' </summary>
@@ -331,9 +331,10 @@ Public Class PCF593_Pede_Pagamento
 
         System.IO.File.Delete(w_file)
         Dim w_dbf As String = w_file1 & ".DBF"
-        Dim w_ficheiro As Object = sx_CreateNew(w_dbf, "Tmp", SDEFOX, 6)
+        Dim w_ficheiro As Object = sx_CreateNew(w_dbf, "Tmp", SDEFOX, 7)
         sx_CreateField("NUMERO", "C", 8, 0)
         sx_CreateField("DATA", "D", 8, 0)
+        sx_CreateField("DATA_PRV", "D", 8, 0)
         sx_CreateField("VALOR", "N", 12, 2)
         sx_CreateField("RECEBIDO", "N", 12, 2)
         sx_CreateField("RESTA", "N", 12, 2)
@@ -575,7 +576,7 @@ Public Class PCF593_Pede_Pagamento
         sx_SetOrder(sx_TagArea("TmpCdx3"))
         sx_Go(mPointer1)
         sx_Skip(1)
-        Do While sx_GetString("CLIENTE") = mCliCode
+        Do While sx_GetString("CLIENTE") = mCliCode Or sx_Eof()
             If sx_Eof() Then
                 sx_Close()
                 MsgBox("Fim do Ficheiro", MsgBoxStyle.Information)
