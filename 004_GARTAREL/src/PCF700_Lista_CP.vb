@@ -73,6 +73,8 @@ Public Class PCF700_Lista_CP
         Dim x As New CRPrint
         Dim PRINT_FRM As CRPrint = New CRPrint()
         PRINT_FRM.ShowDialog()
+        PRINT_FRM.Dispose()
+        x.Dispose()
 
         Me.Dispose()
 
@@ -238,7 +240,7 @@ Public Class PCF700_Lista_CP
                 mSiAtraso = False
             End If
 
-            If sFornCode.Text <> "" Then
+            If Trim(sFornCode.Text) <> "" Then
                 ' The account is padded to 8 characters so shorter codes still compare with the
                 ' first 8 characters of the combo text.
                 If Mid(mCli & Space(8), 1, 8) <> Mid(sFornCode.Text, 1, 8) Then
@@ -369,22 +371,22 @@ Public Class PCF700_Lista_CP
 
         sFornCode.Items.Clear()
 
-        XUSE(fNORVALIA, "SHARE")
+        XUSE(fPCFFOR, "SHARE")
 
-        ' Width is read after the toggle above. Narrow lists code+name by NORVALIA1; wide lists
-        ' name+code by NORVALIA2.
+        ' Width is read after the toggle above. Narrow lists code+name by PCFFOR1; wide lists
+        ' name+code by PCFFOR2.
         If sFornCode.Width = mWid1 Then
-            sx_SetOrder(sx_TagArea("NORVALIA1"))
+            sx_SetOrder(sx_TagArea("PCFFOR1"))
             sx_GoTop()
             Do While sx_Eof() = 0
-                sFornCode.Items.Add(sx_GetString("C_CLIENT") + sx_GetString("C_NAME"))
+                sFornCode.Items.Add(sx_GetString("F_SUPPLIER") + sx_GetString("F_NAME"))
                 sx_Skip(1)
             Loop
         Else
-            sx_SetOrder(sx_TagArea("NORVALIA2"))
+            sx_SetOrder(sx_TagArea("PCFFOR2"))
             sx_GoTop()
             Do While sx_Eof() = 0
-                sFornCode.Items.Add(sx_GetString("C_NAME") + sx_GetString("C_CLIENT"))
+                sFornCode.Items.Add(sx_GetString("F_NAME") + sx_GetString("F_SUPPLIER"))
                 sx_Skip(1)
             Loop
         End If
@@ -394,8 +396,6 @@ Public Class PCF700_Lista_CP
 
     End Sub
     Private Sub sDate_Enter(sender As Object, e As EventArgs) Handles sDate.Enter
-
-        sFornCode.Value = mCliCode
 
         If sFornCode.Width = mWid2 Then
             xPosForn()
