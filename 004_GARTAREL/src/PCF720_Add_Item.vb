@@ -60,7 +60,22 @@ Public Class PCF720_Add_Item
 
     Private Sub sDocum_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles sDocum.Enter
         ' Tabbing on without the button still resolves a name search.
-        If sFornCode.Width = mWid2 Then xPosForn()
+        If sFornCode.Width = mWid2 Then
+            xPosForn()
+            xLoadCodeList()
+        End If
+    End Sub
+
+    Private Sub xLoadCodeList()
+        sFornCode.Items.Clear()
+        Call XUSE(fPCFFOR, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFFOR1"))
+        sx_GoTop()
+        While sx_Eof() = 0
+            sFornCode.Items.Add(sx_GetString("F_SUPPLIER") & sx_GetString("F_NAME"))
+            sx_Skip(1)
+        End While
+        sx_Close()
     End Sub
 
     Public Function xPosForn() As Object
