@@ -297,6 +297,25 @@ Partial Public Class PCF770_Lista
 
     End Sub
 
+    Private Function xFiltroPP() As String
+        Dim mSoPP As String
+        If mSoPorPagar = "Sim" Then
+            mSoPP = "(P_TOTAL - P_PAID # 0)"
+        ElseIf mSoPorPagar = "Não" Then
+            mSoPP = "(P_TOTAL - P_PAID = 0)"
+        Else
+            mSoPP = ""
+        End If
+        If mCPFiltro = "F" Or mCPFiltro = "D" Or mCPFiltro = "L" Then
+            If Trim(mSoPP) = "" Then
+                mSoPP = "P_TYPE = '" & mCPFiltro & "'"
+            Else
+                mSoPP = mSoPP & ".AND. (P_TYPE = '" & mCPFiltro & "')"
+            End If
+        End If
+        Return mSoPP
+    End Function
+
     Private Sub Page_Down()
 
         Me.Cursor = Cursors.WaitCursor
@@ -304,6 +323,7 @@ Partial Public Class PCF770_Lista
         Dim dummy
         dummy = XUSE(fPCFPay, "SHARE")
         Dim mSoPP
+        mSoPP = xFiltroPP()
         Dim I
         Select Case mSeq
             Case 1
