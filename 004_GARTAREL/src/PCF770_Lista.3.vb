@@ -372,6 +372,7 @@ Partial Public Class PCF770_Lista
             mTipoConta = CStr(Grid1.GetData(Grid1.Row, 1))
             ' Selection mode is switched off before the dialog opens, so a later Enter does
             ' nothing until a letter key arms it again.
+            mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
             Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
@@ -423,6 +424,7 @@ Partial Public Class PCF770_Lista
                     Dim f As New PCFFOR_Conta_Corrente
                     f.ShowDialog()
                 Else
+                    sx_Close()
                     MsgBox("Erro: não encontra fornecedor " & mRow, MsgBoxStyle.Critical)
                     Exit Function
                 End If
@@ -497,7 +499,7 @@ Partial Public Class PCF770_Lista
             m_next_prg = "PCF780"
             Exit Sub
         ElseIf mGrupo = "A Pagar" Then
-            mForFiltro = "All"
+            mCPFiltro = "All"
             m_next_prg = "PCF770"
             Exit Sub
         End If
