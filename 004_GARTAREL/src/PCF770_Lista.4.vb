@@ -44,6 +44,7 @@ Partial Public Class PCF770_Lista
         ' ShowDialog is modal, so Show_Data runs only after the dialog closes, whatever its
         ' result.
         MyChild.ShowDialog()
+        MyChild.Dispose()
         Show_Data()
 
     End Sub
@@ -125,6 +126,7 @@ Partial Public Class PCF770_Lista
 
         Dim MyChild As New PCF710_Registo_de_Pagamento
         MyChild.ShowDialog()
+        MyChild.Dispose()
         ' The list is reloaded once the payment dialog closes, whether or not a payment was
         ' registered.
         Show_Data()
