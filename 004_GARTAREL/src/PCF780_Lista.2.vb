@@ -511,6 +511,12 @@ Partial Public Class PCF780_Lista
         End Select
 
 
+        If mPGFiltro = "All" Then
+            sx_Query("")
+        Else
+            sx_Query("R_TYPE = '" & mPGFiltro & "'")
+        End If
+
         sx_GoTop()
         sx_Skip(mPos)
         mPointer = sx_RecNo()
