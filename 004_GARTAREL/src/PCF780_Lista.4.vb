@@ -38,7 +38,7 @@ Partial Public Class PCF780_Lista
                 ' Bof and Eof both true means the table has no records, so the areas opened so far
                 ' are closed before leaving.
                 If sx_Bof() And sx_Eof() Then
-                    sx_Close()
+                    sx_CloseAll()
                     MsgBox(xLang("Ficheiro vazio", "Empty file", "Fichero Vacio", "???"), MsgBoxStyle.Exclamation)
                     Exit Function
                 End If
@@ -180,6 +180,7 @@ Partial Public Class PCF780_Lista
                     Dim CCorrForm As New PCFFOR_Conta_Corrente
                     CCorrForm.ShowDialog()
                 Else
+                    sx_Close()
                     MsgBox("Erro: não encontra fornecedor " & mAccount, MsgBoxStyle.Critical)
                     Exit Function
                 End If
