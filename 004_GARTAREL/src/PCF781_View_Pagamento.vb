@@ -191,7 +191,7 @@ Public Class PCF781_View_Pagamento
             Label11.Text = ("Pagamento em Cheque/Dinheiro")
         ElseIf sMethod.Text = "L" Then
             Label11.Text = ("Pagamento por Letra")
-        ElseIf sMethod.Text = "L" Then
+        ElseIf sMethod.Text = "V" Then
             Label11.Text = ("Pagamento por Cartão de Crédito")
         Else
             ' Other codes show the raw method code.
