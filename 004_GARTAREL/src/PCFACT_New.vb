@@ -78,10 +78,13 @@ Public Class PCFACT_New
             Dim mLastNumberC = CInt(Mid(mLastNumberA, 4, 5))                ' Retira o número sequencial do código
             Dim mNewNumberA
 
-            ' Steps the counter back by one, e.g. ACT00042 gives 100041, "00041", ACT00041.
+            ' Steps the counter back by one, e.g. ACT00042 gives 100041, "00041", ACT00041, only while
+            ' it still holds this form's number (another form may hold the next one).
             mNewNumberA = Mid(mLastNumberA, 1, 3) & Mid(100000 + mLastNumberC - 1, 2, 5)            ' Cria Novo Número
 
-            sx_PutString("R_ACTIVNUM", mNewNumberA)                         ' Grava o novo número de Actividade
+            If Trim(mLastNumberA) = Trim(lNumber.Text) Then
+                sx_PutString("R_ACTIVNUM", mNewNumberA)                     ' Grava o novo número de Actividade
+            End If
             sx_Close()
 
         End If
