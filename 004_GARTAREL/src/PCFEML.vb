@@ -83,9 +83,8 @@ Public Class PCFEML
             WindowState = FormWindowState.Maximized
         End If
 
-        ' This runs for every function, but mTabelaAttachments holds the file only in "Mail
-        ' Report" mode.
-        txtAttachments.Text = mAttachFileName
+        ' Only "Mail Report" mode attaches mAttachFileName (above). In any other mode it may still
+        ' hold an earlier report's file, so the box starts empty, as the Outlook list does.
     End Sub
 
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOutlook.Click
@@ -229,7 +228,7 @@ Public Class PCFEML
         Dim xFullname As Object
         Dim tIndex As Object
         tReg = Registry.LocalMachine.OpenSubKey("Software\\microsoft\\windows\\currentversion\\app paths\\OUTLOOK.EXE")
-        If tReg.GetValue("Path") = vbNullString Then
+        If tReg Is Nothing OrElse tReg.GetValue("Path") = vbNullString Then
             MsgBox("O Microsoft Outlook não está instalado neste computador!", MsgBoxStyle.Critical)
             Exit Function
         End If
@@ -288,8 +287,8 @@ Public Class PCFEML
         objMailItem.[To] = txtTo.Text
         objMailItem.Subject = txtSubject.Text
 
-        ' The body is inserted as HTML, so line breaks typed in txtBody are not shown as breaks.
-        objMailItem.HTMLBody = txtBody.Text & "<br><br>" & tAlign
+        ' The body is inserted as HTML, so txtBody is encoded and its line breaks become breaks.
+        objMailItem.HTMLBody = System.Net.WebUtility.HtmlEncode(txtBody.Text).Replace(vbCrLf, vbLf).Replace(vbLf, "<br>") & "<br><br>" & tAlign
 
         Dim iCount As Integer = mTabelaAttachments.Count
 
