@@ -42,6 +42,7 @@ Partial Class PCFEMP
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents sDate As AxPOWEREDITLib.AxPowerEdit
     Friend WithEvents lDate As System.Windows.Forms.Label
     Friend WithEvents AxPowerEdit12 As AxPOWEREDITLib.AxPowerEdit
@@ -85,6 +86,7 @@ Partial Class PCFEMP
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.RadioButton3 = New System.Windows.Forms.RadioButton
         Me.RadioButton4 = New System.Windows.Forms.RadioButton
+        Me.Panel1 = New System.Windows.Forms.Panel
         Me.sDate = New AxPOWEREDITLib.AxPowerEdit
         Me.lDate = New System.Windows.Forms.Label
         Me.AxPowerEdit12 = New AxPOWEREDITLib.AxPowerEdit
@@ -347,7 +349,7 @@ Partial Class PCFEMP
         '
         'RadioButton3
         '
-        Me.RadioButton3.Location = New System.Drawing.Point(384, 368)
+        Me.RadioButton3.Location = New System.Drawing.Point(88, 0)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(88, 24)
         Me.RadioButton3.TabIndex = 305
@@ -355,11 +357,20 @@ Partial Class PCFEMP
         '
         'RadioButton4
         '
-        Me.RadioButton4.Location = New System.Drawing.Point(296, 368)
+        Me.RadioButton4.Location = New System.Drawing.Point(0, 0)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(88, 24)
         Me.RadioButton4.TabIndex = 304
         Me.RadioButton4.Text = "Masculino"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.RadioButton3)
+        Me.Panel1.Controls.Add(Me.RadioButton4)
+        Me.Panel1.Location = New System.Drawing.Point(296, 368)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(176, 24)
+        Me.Panel1.TabIndex = 304
         '
         'sDate
         '
@@ -476,8 +487,7 @@ Partial Class PCFEMP
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.sDate)
         Me.Controls.Add(Me.lDate)
-        Me.Controls.Add(Me.RadioButton3)
-        Me.Controls.Add(Me.RadioButton4)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.RadioButton2)
