@@ -57,7 +57,11 @@ Public Class PCFF11_Nova_Encomenda
         ' example "ABC" becomes "ABC" followed by 32 spaces.
         Call sx_Seek(Mid(mStr1 & Space(35), 1, 35))
         ' Turns the chosen name back into a supplier code, so the combo holds a code again.
-        mForCode = sx_GetString("F_SUPPLIER")
+        If sx_Found() = -1 Then
+            mForCode = sx_GetString("F_SUPPLIER")
+        Else
+            mForCode = ""
+        End If
         Call sx_Close()
 
         sForCode.Text = mForCode
