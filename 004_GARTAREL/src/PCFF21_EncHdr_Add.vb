@@ -165,9 +165,9 @@ Public Class PCFF21_EncHdr_Add
                 End If
             End If
 
-            sx_Close()
-
         End If
+
+        sx_Close()
 
         XUSE(Dranovik1.fPCFCNF, "SHARE")
         sEntregaAddr1.Text = sx_GetString("R_SIGLA")
@@ -180,6 +180,15 @@ Public Class PCFF21_EncHdr_Add
     End Function
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
+        ' CType throws on non-numeric text, so these are converted before the orders table is
+        ' opened.
+        Dim mDaysPP = CType(sPrazoPag.Text, Double)
+        Dim mCambio, mRound As Double
+        If sMoeda.Text <> "EUR" Then
+            mCambio = CType(sCambio.Text, Double)
+            mRound = CType(sRound.Text, Double)
+        End If
+
         XUSE(Dranovik1.fPCFENC, "RW")
         Call sx_AppendBlank()
 
@@ -191,8 +200,8 @@ Public Class PCFF21_EncHdr_Add
         sx_PutDateString("E_DATE", sDate.Text)
         sx_PutString("E_METHOD", sMethod.EditText)
         sx_PutString("E_CLASS", sClass.EditText)
-        ' CType throws on non-numeric text, while Val on the next line gives 0.
-        sx_PutDouble("E_DAYS_PP", CType(sPrazoPag.Text, Double))
+        ' E_DAYS_PP was converted above, while Val on the next line gives 0.
+        sx_PutDouble("E_DAYS_PP", mDaysPP)
         sx_PutDouble("E_PRAZO", Val(sPrazoEnt.Text))
         sx_PutDateString("E_PREVISTA", sPrevista.Text)
 
@@ -204,8 +213,8 @@ Public Class PCFF21_EncHdr_Add
             sx_PutDouble("E_CAMBIO", CType(1.0, Double))
             sx_PutDouble("E_ROUND", CType(2.0, Double))
         Else
-            sx_PutDouble("E_CAMBIO", CType(sCambio.Text, Double))
-            sx_PutDouble("E_ROUND", CType(sRound.Text, Double))
+            sx_PutDouble("E_CAMBIO", mCambio)
+            sx_PutDouble("E_ROUND", mRound)
         End If
 
         sx_PutString("E_LOCAL1", sEntregaAddr1.Text)
@@ -248,7 +257,7 @@ Public Class PCFF21_EncHdr_Add
     End Sub
 
     ''' <summary>
-    ''' This reads whatever counter is stored now and steps it back by one. For example, 00042
+    ''' This steps the stored counter back by one, only while it still holds this form's number. For example, 00042
     ''' becomes 100041, which becomes "00041".
     ''' </summary>
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
@@ -260,10 +269,12 @@ mOrdNum:
         XUSE(Dranovik1.fPCFCNF, "RW")
         sx_GoTop()
         Dim mLast = sx_GetString("R_ORDENUM")
-        Dim mTopOrd = CType(Mid(mLast, 4, 5), Integer)
-        Dim mNext = Mid(mLast, 1, 3) + Mid(100001 + mTopOrd - 2, 2, 5)
-        sx_PutString("R_ORDENUM", mNext)
-        sx_Commit()
+        If Trim(mLast) = Trim(Dranovik1.mNumber) Then
+            Dim mTopOrd = CType(Mid(mLast, 4, 5), Integer)
+            Dim mNext = Mid(mLast, 1, 3) + Mid(100001 + mTopOrd - 2, 2, 5)
+            sx_PutString("R_ORDENUM", mNext)
+            sx_Commit()
+        End If
         sx_Close()
         Dispose()
 
