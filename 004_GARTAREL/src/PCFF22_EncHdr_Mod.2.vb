@@ -35,8 +35,8 @@ Partial Public Class PCFF22_EncHdr_Mod
         ' Val reads the leading number and ignores the rest: "15 dias" gives 15 and an empty field
         ' gives 0, making the expected date equal to the order date.
         Pedido = Val(sPrazoEnt.Text)
-        ' The implicit String-to-Date conversion throws if sDate does not hold a valid date, and
-        ' the lead time is then not applied.
+        ' If sDate does not hold a valid date, the lead time is not applied.
+        If Not IsDate(sDate.Text) Then Exit Sub
         Dim Data As Date = sDate.Text
         ' With an order date and "30" in the lead time, sPrevista becomes the order date plus 30
         ' days.
