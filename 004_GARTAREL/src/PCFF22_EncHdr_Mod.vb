@@ -151,7 +151,7 @@ Partial Public Class PCFF22_EncHdr_Mod
         ' Only works because index PCFEIT5 keeps an order's lines together after the seek. The
         ' loop stops at end of file or at the first line of another order. An order with no lines
         ' leaves the grid empty.
-        While sx_Eof() = 0 And sx_GetString("I_NUMBER") = mNumber
+        While sx_Eof() = 0 And Trim(sx_GetString("I_NUMBER")) = mNumber
 
             Dim row As DataRow = dataTable2.NewRow()
             mQuant = sx_GetDouble("I_QUANT")
@@ -188,6 +188,15 @@ Partial Public Class PCFF22_EncHdr_Mod
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
+        ' A blank payment term, rate or rounding counts as 0. Other text that is not a number
+        ' throws here, before the orders table is opened or any field is written.
+        Dim mDaysPP As Double = If(Trim(sPrazoPag.Text) = "", 0.0, CDbl(sPrazoPag.Text))
+        Dim mCambio, mRound As Double
+        If sMoeda.Text <> "EUR" Then
+            mCambio = If(Trim(sCambio.Text) = "", 0.0, CDbl(sCambio.Text))
+            mRound = If(Trim(sRound.Text) = "", 0.0, CDbl(sRound.Text))
+        End If
+
         XUSE(fPCFENC, "RW")
 
         sx_Go(mPointer1)
@@ -201,7 +210,7 @@ Partial Public Class PCFF22_EncHdr_Mod
         sx_PutDateString("E_DATE", sDate.Text)
         sx_PutString("E_METHOD", sMethod.EditText)
         sx_PutString("E_CLASS", sClass.EditText)
-        sx_PutDouble("E_DAYS_PP", sPrazoPag.Text)
+        sx_PutDouble("E_DAYS_PP", mDaysPP)
         ' Val gives 0 for text that is not a number, so a blank delivery term is saved as 0.
         sx_PutDouble("E_PRAZO", Val(sPrazoEnt.Text))
         sx_PutDateString("E_PREVISTA", sPrevista.Text)
@@ -213,8 +222,8 @@ Partial Public Class PCFF22_EncHdr_Mod
             sx_PutDouble("E_CAMBIO", 1.0)
             sx_PutDouble("E_ROUND", 2.0)
         Else
-            sx_PutDouble("E_CAMBIO", sCambio.Text)
-            sx_PutDouble("E_ROUND", sRound.Text)
+            sx_PutDouble("E_CAMBIO", mCambio)
+            sx_PutDouble("E_ROUND", mRound)
         End If
 
         sx_PutString("E_OBS_1", sObs1.Text)
