@@ -23,6 +23,7 @@ Public Class PCFF24_AddItem
     Dim mPlafond As Double
     Dim mPmc As Double
     Dim mIvaTp As String
+    Dim mEncNum As String
 
     Private Sub PCFF24_AddItem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -60,7 +61,7 @@ Public Class PCFF24_AddItem
         mCambio = sx_GetDouble("E_CAMBIO")
         Dim mTaxaX As String = sx_GetString("E_TAXA")
         mRound = sx_GetInteger("E_ROUND")
-        Dim mEncNum As String = sx_GetString("E_ENCNUM")
+        mEncNum = sx_GetString("E_ENCNUM")
         mLocalX = sx_GetString("E_LOCAL")
         sx_Close()
         xUse(fPCFFOR, "SHARE")
@@ -434,9 +435,9 @@ Public Class PCFF24_AddItem
         ' Set Prevista
         Prevista = sPrevista.Text
         ' ToOADate counts days, so this is the number of days from order date to due date. For
-        ' example, order on the 1st and due on the 31st gives 30. It uses the header dates read at
-        ' load, not the text in sPrevista.
-        Dim mPrazo = mPrevDt.ToOADate() - mEncDt.ToOADate()
+        ' example, order on the 1st and due on the 31st gives 30. It uses the order date read at
+        ' load and the due date in sPrevista.
+        Dim mPrazo = Prevista.ToOADate() - mEncDt.ToOADate()
         ' I_IVA_TP is always written as "+". xCalcItem above was given mIvaTp as it stood before
         ' this assignment.
         mIvaTp = "+"
@@ -551,7 +552,7 @@ Public Class PCFF24_AddItem
         sx_PutString("I_IVA_TP", mIvaTp)
         sx_PutDateString("I_DATE", mEncDt)
         sx_PutInteger("I_PRAZO", mPrazo)
-        sx_PutDateString("I_PREVISTA", mPrevDt)
+        sx_PutDateString("I_PREVISTA", Prevista)
         sx_PutDouble("I_CUSTO", CDbl(sCusto.Text))
         sx_PutString("I_REMARKS", sNotes.Text)
         sx_PutDouble("I_ENTREGUE", 0)
@@ -562,7 +563,6 @@ Public Class PCFF24_AddItem
         sx_PutString("I_TAXA", "C")
         ' Stores the current decimals setting mDec, not the header's E_ROUND held in mRound.
         sx_PutInteger("I_ROUND", Val(mDec))
-        Dim mEncNum As Object
         sx_PutString("I_ENCNUM", mEncNum)
         sx_PutString("I_FLAG", "C")
         sx_PutString("I_STATUS", "A") ' A default status of A for Aberta
@@ -873,6 +873,14 @@ Public Class PCFF24_AddItem
         ' COVA for direct access
         xUse(fPCFPRO, "SHARE")
         sx_Go(mRecNo)
+
+        ' Possible STATUS = X check --- discontinued product
+        If sx_GetString("P_STATUS") = "X" Then
+            sx_Close()
+            MsgBox("Produto na situação X - Não pode ser usado")
+            Exit Sub
+        End If
+
         mProduct = sx_GetString("P_PRODUCT")
         Dim mName = sx_GetString("P_NAME")
         mPmc = sx_GetDouble("P_EPMC")
