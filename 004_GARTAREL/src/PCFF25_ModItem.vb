@@ -159,9 +159,9 @@ Public Class PCFF25_ModItem
 
         ' The net unit price shows 2 decimals when mDec is 2 and 5 otherwise.
         If mDec = 2 Then
-            sUnitCom.Text = Format((mLiq / sQuant.Text), "###,##0.00")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / sQuant.Text), "###,##0.00")
         Else
-            sUnitCom.Text = Format((mLiq / sQuant.Text), "###,##0.00000")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / sQuant.Text), "###,##0.00000")
         End If
         ' Closed items ("C") are always read-only. Other items can be edited only when mFunction
         ' is "Modify Item".
@@ -182,13 +182,18 @@ Public Class PCFF25_ModItem
         ' closing.
         Call XUSE(fPCFEIT, "RW")
         Call ApolloAPI.sx_Go(mEncRec)
-        ApolloAPI.sx_Rlock(ApolloAPI.sx_RecNo)
+        If ApolloAPI.sx_Rlock(ApolloAPI.sx_RecNo) = 0 Then
+            ApolloAPI.sx_Close()
+            MsgBox("Registo em uso por outro utilizador")
+            Exit Sub
+        End If
         ApolloAPI.sx_PutString("I_DESC_1", sDesc1.Text)
         ApolloAPI.sx_PutString("I_DESC_2", sDesc2.Text)
         ApolloAPI.sx_PutString("I_DESC_3", sDesc3.Text)
         ApolloAPI.sx_PutString("I_DESC_4", sDesc4.Text)
         ApolloAPI.sx_PutDouble("I_QUANT", sQuant.Text)
         ApolloAPI.sx_PutString("I_UN", sUn.Text)
+        ApolloAPI.sx_PutString("I_EMBALA", sEmbala.Text)
         ApolloAPI.sx_PutString("I_LINHA", sLinha.Text)
         If sKm.Checked = True Then
             ApolloAPI.sx_PutString("I_KM", "K")
@@ -317,15 +322,16 @@ Public Class PCFF25_ModItem
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         Dim mIvaTp As Object
+        mIvaTp = IIf(sIvaTp.Checked, "-", "+")
         ' Recalculates from the current control text without touching the database.
         Call xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text, mIvaTp, sTaxaIva.Text, mMoeda, mCambio)
         sComDesc.Text = Format(mLiq, "###,##0.00")
         sSemDesc.Text = Format((sQuant.Text * sUnit.Text), "###,##0.00")
         sDesconto.Text = Format((sSemDesc.Text - sComDesc.Text), "###,##0.00")
         If mDec = 2 Then
-            sUnitCom.Text = Format((mLiq / sQuant.Text), "###,##0.00")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / sQuant.Text), "###,##0.00")
         Else
-            sUnitCom.Text = Format((mLiq / sQuant.Text), "###,##0.00000")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / sQuant.Text), "###,##0.00000")
         End If
 
     End Sub
