@@ -59,7 +59,7 @@ Public Class PCFF27_Elimina_Encomenda
 		Apollo.ApolloAPI.sx_Seek(Dranovik1.mNumber)
 		' Each pass seeks the order number again instead of skipping, so the next item is found
 		' through the index after every deletion.
-		Do While Apollo.ApolloAPI.sx_Eof() = 0
+		Do While Apollo.ApolloAPI.sx_Eof() = 0 And Apollo.ApolloAPI.sx_GetString("I_NUMBER") = Dranovik1.mNumber
 			Apollo.ApolloAPI.sx_Delete()
 			Apollo.ApolloAPI.sx_Seek(Dranovik1.mNumber)
 		Loop
