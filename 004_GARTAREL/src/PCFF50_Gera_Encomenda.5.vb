@@ -93,6 +93,11 @@ Partial Public Class PCFF50_Gera_Encomenda
             Exit Function
         End If
 
+        If Not IsNumeric(sDaysPP.Text) Or Not IsNumeric(sPrazo.Text) Then
+            MsgBox("Número de dias inválido.", MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, mSystemName)
+            Exit Function
+        End If
+
         ' The counter is advanced and committed before the header is appended, so if a later step
         ' fails the number is still used up.
         XUSE(fPCFCNF, "RW")
@@ -121,8 +126,8 @@ Partial Public Class PCFF50_Gera_Encomenda
         sx_PutString("E_TRANSP", mTransp)
         sx_PutString("E_SEGURO", mSeguro)
         sx_PutString("E_EMBALA", mEmbala)
-        ' CDbl raises an error on an empty or non-numeric field, and the header is already
-        ' appended by then.
+        ' The days fields were checked as numeric before the counter was advanced, so CDbl does
+        ' not raise an error here.
         sx_PutDouble("E_DAYS_PP", CDbl(sDaysPP.Text))
         sx_PutString("E_METHOD", mMetodo)
         sx_PutString("E_OBS_1", sObs1.Text)
@@ -144,6 +149,8 @@ Partial Public Class PCFF50_Gera_Encomenda
         mEncRec = sx_RecNo()
         sx_Commit()
         sx_Close()
+        ' Only a header written here lets btnConfirm go on to the lines.
+        xCriaHeader = True
 
     End Function
 

@@ -58,8 +58,7 @@ Partial Public Class PCFF50_Gera_Encomenda
     End Sub
 
     Private Sub btnConfirm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConfirm.Click
-        xCriaHeader()
-        xCriaDetails()
+        If xCriaHeader() Then xCriaDetails()
     End Sub
 
     Private Sub miAnalise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAnalise.Click
