@@ -373,6 +373,7 @@ Public Class PCFF79_Controlo_de_Encomendas
                     mV_OBRA = sx_GetString("I_OBRA")
                     mV_LOC = sx_GetString("I_LOC")
 
+                    mDesct1 = mV_DESCT
                     xCalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, mV_IVA_TP, mTaxaIva, mMoeda, mCambio)
                     mOk1 = True
 
