@@ -143,11 +143,11 @@ Partial Public Class PCFF80_Lista
             sx_Query("")
         ElseIf Dranovik1.mEncFiltro = "Pend" Then
             Dim mFiltro As Object = "E_STATUS = 'A'"
-            mQuery = ""
+            mQuery = "A"
             sx_Query(mFiltro)
         ElseIf Dranovik1.mEncFiltro = "Closed" Then
             Dim mFiltro As Object = "E_STATUS = 'C'"
-            mQuery = ""
+            mQuery = "C"
             sx_Query(mFiltro)
         End If
 
@@ -193,7 +193,7 @@ Partial Public Class PCFF80_Lista
                         sx_SetOrder(sx_TagArea("PCFENC1"))
                         sx_GoBottom()
                         Do While Not sx_Bof()
-                            If sx_GetString("E_STATUS") = mQuery Then
+                            If mQuery = "" Or sx_GetString("E_STATUS") = mQuery Then
                                 For x = 1 To Dranovik1.NumRows - 6
                                     sx_Skip(-1)
                                 Next
@@ -224,7 +224,8 @@ Partial Public Class PCFF80_Lista
                         Dranovik1.mPointer = sx_RecNo()
                     Else
                         sx_SetOrder(sx_TagArea("PCFENC3"))
-                        sx_Seek(mQuery)
+                        ' The status filter is active, so the top is the first order with that status.
+                        sx_GoTop()
                         Dranovik1.mPointer = sx_RecNo()
                         sx_SetOrder(sx_TagArea("PCFENC3"))
                     End If
@@ -435,6 +436,14 @@ Partial Public Class PCFF80_Lista
                 sx_SetOrder(sx_TagArea("PCFENC3"))
         End Select
 
+        If Dranovik1.mEncFiltro = "All" Then
+            sx_Query("")
+        ElseIf Dranovik1.mEncFiltro = "Pend" Then
+            sx_Query("E_STATUS = 'A'")
+        ElseIf Dranovik1.mEncFiltro = "Closed" Then
+            sx_Query("E_STATUS = 'C'")
+        End If
+
         sx_GoTop()
         sx_Skip(mInt)
         Dranovik1.mPointer = sx_RecNo()
@@ -465,14 +474,14 @@ Partial Public Class PCFF80_Lista
             Exit Sub
         ElseIf e.KeyCode = Keys.Up Then
             ' Up on the top visible row jumps to the bottom row, and Down on the bottom row jumps
-            ' to row 0. Other arrow presses fall through to the grid.
+            ' to the top visible row. Other arrow presses fall through to the grid.
             If Grid1.Row = Grid1.TopRow Then
                 Grid1.Row = Grid1.BottomRow
                 Exit Sub
             End If
         ElseIf e.KeyCode = Keys.Down Then
             If Grid1.Row = Grid1.BottomRow Then
-                Grid1.Row = 0
+                Grid1.Row = Grid1.TopRow
                 Exit Sub
             End If
         ElseIf e.Alt And e.KeyCode = Keys.F Then
