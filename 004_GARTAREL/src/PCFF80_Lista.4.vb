@@ -352,7 +352,7 @@ Partial Public Class PCFF80_Lista
         mFindInd = "Date" : mEncFiltro = "All"
         NicePanel1.HeaderText = "Encontra Data" : sChave.Visible = False : sDate.Visible = True
         ' The date field starts at today's date.
-        sDate.Text = Today : NicePanel1.Visible = True : sChave.Focus()
+        sDate.Text = Today : NicePanel1.Visible = True : sDate.Focus()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
