@@ -75,7 +75,7 @@ Partial Public Class PCFFCT_Faturas_de_Cliente
     End Sub
 
     Private Sub btnTxn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTxn.Click
-        btnCRec.Enabled = False
+        btnTxn.Enabled = False
         Dim nTxn = New NORVALIA_Transacções
         nTxn.ShowDialog()
         Me.Dispose()
