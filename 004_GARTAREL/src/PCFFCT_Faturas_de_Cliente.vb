@@ -111,6 +111,7 @@ Partial Public Class PCFFCT_Faturas_de_Cliente
                 ' 200 and a credit note of 50 give ValorT 150.
                 If mType = "C" Then mTotLiq *= -1 'Nota de Crédito
                 mIvaAmt = ApolloAPI.sx_GetDouble("F_IVA")
+                If mType = "C" Then mIvaAmt *= -1 'Nota de Crédito
                 Dim Recebido As Object = ApolloAPI.sx_GetDouble("F_RECVD")
                 Dim Saldo As Object = mTotLiq - Recebido
                 mLiq = mTotLiq - mIvaAmt
