@@ -137,11 +137,11 @@ Public Class PCFFOR_Encomendas
                             Dranovik1.mDesct1, Dranovik1.mDesct2, Dranovik1.mDesct3, _
                             Dranovik1.mDesct4, mIvaTp, Dranovik1.mTaxaIva, Dranovik1.mMoeda, Dranovik1.mCambio)
 
-                    ' Only status "A" lines add to the pending total. They add the whole-line
-                    ' mLiq, not the remaining quantity: 100 ordered with 60 delivered still adds
-                    ' the value of 100.
-                    If Dranovik1.mStatus = "A" Then
-                        mTotLiq = mTotLiq + Dranovik1.mLiq
+                    ' Only status "A" lines add to the pending total. They add the share of mLiq
+                    ' for the remaining quantity: 100 ordered with 60 delivered adds the value of
+                    ' 40.
+                    If Dranovik1.mStatus = "A" And Dranovik1.mQuant <> 0 Then
+                        mTotLiq = mTotLiq + Dranovik1.mLiq * mFalta / Dranovik1.mQuant
                     End If
 
 
@@ -373,10 +373,10 @@ Public Class PCFFOR_Encomendas
         sDocDt.Text = Dranovik4.xx_GetDateString("I_DOC_DT")
         sEncDt.Text = Dranovik4.xx_GetDateString("I_DATE")
         sPrevDt.Text = Dranovik4.xx_GetDateString("I_PREVISTA")
-        Dim mQuantEnt As Object = Format(sx_GetDouble("I_ENTREGUE"), "###,###,##0")
+        Dim mQuantEnt As Double = sx_GetDouble("I_ENTREGUE")
         Dim mFalta As Object
 
-        sEntregue.Text = mQuantEnt
+        sEntregue.Text = Format(mQuantEnt, "###,###,##0")
 
         mFalta = Dranovik1.mQuant - mQuantEnt
         sFalta.Text = Format(mFalta, "###,###,##0")
@@ -403,6 +403,7 @@ Public Class PCFFOR_Encomendas
         sUn.Text = ""
         sEmbala.Text = ""
         sUnit.Text = 0
+        sUnit2.Text = 0
         sKm.Checked = False
         sDesct1.Text = 0
         sDesct2.Text = 0
@@ -548,9 +549,10 @@ Public Class PCFFOR_Encomendas
             VB.MsgBox("O mapa " + Dranovik1.mReport + " não existe", MsgBoxStyle.Critical)
             Exit Sub
         End If
-        Dim F As New CRPrint
+        Dim F As CRPrint
         F = New CRPrint
         F.ShowDialog()
+        F.Dispose()
 
         Me.Dispose()
     End Sub
@@ -708,6 +710,7 @@ Public Class PCFFOR_Encomendas
             Dranovik1.mDesct4 = sx_GetDouble("I_DESCT4")
             Dranovik1.mMoeda = sx_GetString("I_MOEDA")
             Dranovik1.mCambio = sx_GetDouble("I_CAMBIO")
+            mIvaTp = sx_GetString("I_IVA_TP")
 
             Dim mFlag = "n"
             If rb1.Checked = True Then
@@ -772,8 +775,7 @@ Public Class PCFFOR_Encomendas
                 ' Para os Pendentes e Atrazadas deve ser passada a quantidade em falta como argumento porque no mapa, o valor Liq já está calculado com a Quant-QuantEnt
                 ' mas na função de calculo, é a Quant que preenche o Liq
                 If Dranovik1.mFunction = "Pendentes" Or Dranovik1.mFunction = "Atrazadas" Then
-                    ' mIvaTp is not read in this loop. It carries the value last set by xShowEncs
-                    ' or UltraGrid1_AfterRowActivate.
+                    ' mIvaTp is read from the current line above.
                     Dranovik1.xCalcItem(mTotQuant, Dranovik1.mUnit, _
                             Dranovik1.mDesct1, Dranovik1.mDesct2, Dranovik1.mDesct3, _
                             Dranovik1.mDesct4, mIvaTp, Dranovik1.mTaxaIva, Dranovik1.mMoeda, Dranovik1.mCambio)
