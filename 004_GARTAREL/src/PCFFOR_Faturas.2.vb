@@ -117,6 +117,7 @@ Partial Public Class PCFFOR_Faturas
                     Dranovik1.mTotLiq = Dranovik1.mTotLiq * -1
                 End If
                 Dranovik1.mIvaAmt = sx_GetDouble("F_IVA")
+                If Dranovik1.mType = "C" Then Dranovik1.mIvaAmt = Dranovik1.mIvaAmt * -1
                 mValor2 = sx_GetDouble("F_RECVD")
                 ' Balance is total minus received. For example, 1,230.00 invoiced with 500.00
                 ' received gives 730.00.
