@@ -42,7 +42,7 @@ Partial Public Class PCFFOR_Faturas
     End Sub
 
     Private Sub btnTxn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTxn.Click
-        btnCRec.Enabled = False
+        btnTxn.Enabled = False
         Me.Hide()
         Dim MF As New PCFFOR_Transacções
         MF.ShowDialog()
