@@ -415,6 +415,11 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
 
         Dim zCode As Object
 
+        Call XUSE(fPCFFOR, "SHARE")
+        Call sx_Go(mPointerP2)
+        zCode = sx_GetString("F_STATUS")
+        Call sx_Close()
+
         If zCode = "C" Then
             MsgBox("Fornecedor Fechado. Não pode ser editado", vbExclamation)
             Exit Sub
@@ -427,10 +432,11 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
 
     End Sub
     ''' <summary>
-    ''' The checks below only build up mMsg. The write to the table follows in any case.
+    ''' The checks below build up mMsg. If any of them fails, the messages are shown and nothing is written.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
+        mMsg = ""
         If Len(Trim(sFornNm.Text)) = 0 Then
 
             mMsg = mMsg & "Nome do Cliente tem de ser entrado" & vbCrLf
@@ -445,6 +451,15 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
             If InStr(Trim(sSin.Text), Space(1)) > 0 Then
                 mMsg = mMsg & "Nº de Contribuinte não pode conter espaços" & vbCrLf
             End If
+        End If
+
+        If Not IsNumeric(sPrazo.Text) Then
+            mMsg = mMsg & "Prazo tem de ser numérico" & vbCrLf
+        End If
+
+        If Len(mMsg) > 0 Then
+            MsgBox(mMsg, vbExclamation)
+            Exit Sub
         End If
 
         ' This is the only place the supplier table is opened for writing. Every other open here
