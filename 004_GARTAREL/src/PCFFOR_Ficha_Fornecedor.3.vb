@@ -252,18 +252,18 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
         ' comma. The test uses the untrimmed text, so a field holding only spaces still adds an
         ' empty part followed by ",+".
         If sAddr1.Text <> String.Empty Then
-            ' Only spaces are turned into "+"; any other character goes into the URL as typed.
-            sSearchAddress1 = Trim(sAddr1.Text).Replace(" ", "+")
+            ' Spaces are turned into "+"; other characters with meaning in a URL are escaped.
+            sSearchAddress1 = System.Uri.EscapeDataString(Trim(sAddr1.Text)).Replace("%20", "+")
             sb.Append(sSearchAddress1 + "," & "+")
         End If
 
         If sCity.Text <> String.Empty Then
-            sSearchAddress2 = Trim(sCity.Text).Replace(" ", "+")
+            sSearchAddress2 = System.Uri.EscapeDataString(Trim(sCity.Text)).Replace("%20", "+")
             sb.Append(sSearchAddress2 + "," & "+")
         End If
 
         If sPtlNm.Text <> String.Empty Then
-            sSearchAddress3 = Trim(sPtlNm.Text).Replace(" ", "+")
+            sSearchAddress3 = System.Uri.EscapeDataString(Trim(sPtlNm.Text)).Replace("%20", "+")
             sb.Append(sSearchAddress3 + "," & "+")
         End If
 
@@ -271,7 +271,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
         ' URL ends in ",+" after the last filled field. If all four fields are empty, the query
         ' after "q=" is empty.
         If sCountry.Text <> String.Empty Then
-            sSearchAddress4 = Trim(sCountry.Text).Replace(" ", "+")
+            sSearchAddress4 = System.Uri.EscapeDataString(Trim(sCountry.Text)).Replace("%20", "+")
             sb.Append(sSearchAddress4)
         End If
 
