@@ -98,7 +98,7 @@ Partial Class PCFFOR_Novo
         Me.sEmail.Name = "sEmail"
         Me.sEmail.OcxState = CType(resources.GetObject("sEmail.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sEmail.Size = New System.Drawing.Size(302, 22)
-        Me.sEmail.TabIndex = 11
+        Me.sEmail.TabIndex = 12
         '
         'sFornCode
         '
@@ -130,7 +130,7 @@ Partial Class PCFFOR_Novo
         Me.sPhone.Name = "sPhone"
         Me.sPhone.OcxState = CType(resources.GetObject("sPhone.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sPhone.Size = New System.Drawing.Size(150, 22)
-        Me.sPhone.TabIndex = 9
+        Me.sPhone.TabIndex = 10
         '
         'Label1
         '
@@ -178,15 +178,15 @@ Partial Class PCFFOR_Novo
         Me.sCountry.Name = "sCountry"
         Me.sCountry.OcxState = CType(resources.GetObject("sCountry.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sCountry.Size = New System.Drawing.Size(262, 22)
-        Me.sCountry.TabIndex = 8
+        Me.sCountry.TabIndex = 9
         '
         'sPtlNm
         '
-        Me.sPtlNm.Location = New System.Drawing.Point(299, 224)
+        Me.sPtlNm.Location = New System.Drawing.Point(397, 224)
         Me.sPtlNm.Name = "sPtlNm"
         Me.sPtlNm.OcxState = CType(resources.GetObject("sPtlNm.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sPtlNm.Size = New System.Drawing.Size(208, 22)
-        Me.sPtlNm.TabIndex = 7
+        Me.sPtlNm.TabIndex = 8
         '
         'sSin
         '
@@ -202,7 +202,7 @@ Partial Class PCFFOR_Novo
         Me.sPostal.Name = "sPostal"
         Me.sPostal.OcxState = CType(resources.GetObject("sPostal.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sPostal.Size = New System.Drawing.Size(94, 22)
-        Me.sPostal.TabIndex = 3
+        Me.sPostal.TabIndex = 7
         '
         'sCity
         '
@@ -410,7 +410,7 @@ Partial Class PCFFOR_Novo
         Me.sFax.Name = "sFax"
         Me.sFax.OcxState = CType(resources.GetObject("sFax.OcxState"), System.Windows.Forms.AxHost.State)
         Me.sFax.Size = New System.Drawing.Size(147, 22)
-        Me.sFax.TabIndex = 10
+        Me.sFax.TabIndex = 11
         '
         'PCFFOR_Novo
         '
