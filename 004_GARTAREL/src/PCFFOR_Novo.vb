@@ -20,6 +20,7 @@ Public Class PCFFOR_Novo
             sx_GoBottom()
             ' On an empty table no code is proposed.
             If sx_Eof() = True Then
+                sx_Close()
             Else
                 Aux1 = sx_GetString("F_SUPPLIER")
                 sx_Close()
