@@ -144,7 +144,7 @@ Public Class PCFFOR_Transacções
                 Dranovik1.mDesct4 = sx_GetDouble("A_DESCT4")
 
                 'IVA
-                w_ivaTp = sx_GetString("I_IVA_TP")
+                w_ivaTp = sx_GetString("A_IVA_TP")
                 Dranovik1.mTaxaIva = sx_GetDouble("A_IVA")
 
                 'MOEDA
@@ -381,7 +381,7 @@ Public Class PCFFOR_Transacções
         Dranovik1.mDesct4 = sx_GetDouble("A_DESCT4")
 
         'IVA
-        w_prod1 = sx_GetString("I_IVA_TP")
+        w_prod1 = sx_GetString("A_IVA_TP")
         Dranovik1.mTaxaIva = sx_GetDouble("A_IVA")
 
         'MOEDA
