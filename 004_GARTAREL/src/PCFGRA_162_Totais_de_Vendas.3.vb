@@ -212,6 +212,7 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
             sx_Seek("$")
             Do While sx_GetString("F_TYPE") = "$" And Not sx_Eof()
                 xType = "s"
+                mStatus = sx_GetString("F_STATUS")
                 If xCount > 50 Then : Label1.Text = "Faturas/Recibo " & xx_GetDateString("F_INV_DT") : Label1.Refresh() : End If
 
                 xType = "s"
@@ -257,7 +258,7 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
             Label1.Text = "Completo"
         Else : mFunction = "Cli"
             XUSE(fPCFFCT, "SHARE")
-            sx_SetFilter("F_TYPE $ 'FCD'")
+            sx_SetFilter("F_TYPE $ 'FCD$X'")
             sx_SetOrder(sx_TagArea("PCFFCT2"))
             sx_Seek(mCliCode)
             ' The scan stops at the first record of another client, so it relies on PCFFCT2
