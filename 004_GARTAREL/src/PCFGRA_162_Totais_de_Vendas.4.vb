@@ -115,7 +115,7 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
             Chart1.Series("Vendas").Type = SeriesChartType.StackedBar
             Chart1.Series("Vendas")("DrawingStyle") = "Cylinder"
         ElseIf mGraphType = "Linha" Then
-            Chart1.Series("Vendas").Type = SeriesChartType.Bubble
+            Chart1.Series("Vendas").Type = SeriesChartType.Line
         ElseIf mGraphType = "Area" Then
             Chart1.Series("Vendas").Type = SeriesChartType.StackedColumn
         ElseIf mGraphType = "Curva" Then
@@ -393,6 +393,8 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
         sf.Alignment = StringAlignment.Center
         'DRAW TITLE
         ev.Graphics.DrawString(s, f, Brushes.Blue, 200, 150)
+        f.Dispose()
+        sf.Dispose()
 
         'CALCULATE THE MAX WIDTH OR HEIGHT RATE
         Dim r2 As New Rectangle(ev.MarginBounds.X, 200, Chart1.Size.Width, Chart1.Size.Height)
