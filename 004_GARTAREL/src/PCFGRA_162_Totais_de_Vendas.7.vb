@@ -183,6 +183,16 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
     Private Sub btnCalc_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalc.Enter
         If sCliCode.Width = mWid2 Then
             xPosCli()
+            sCliCode.Items.Clear()
+            DranovikX.XUSE(Dranovik1.fNORVALIA, "SHARE")
+            sx_SetOrder(sx_TagArea("NORVALIA1"))
+            sx_GoTop()
+            Do While sx_Eof() = 0
+                sCliCode.Items.Add(sx_GetString("C_CLIENT"))
+                sx_Skip(1)
+            Loop
+            sx_Close()
+            sCliCode.Text = mCliCode
         End If
     End Sub
     Private Sub sMapType_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sMapType.ValueChanged
