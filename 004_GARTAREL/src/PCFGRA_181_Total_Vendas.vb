@@ -268,12 +268,18 @@ Public Class PCFGRA_181_Total_Vendas
             ' Example: 25,000 / 100,000 shows 25.0%.
             If TotVen(2) <> 0 Then
                 Pct1.Text = Format(TotLuc(2) / TotVen(2), "##.0%")
+            Else
+                Pct1.Text = ""
             End If
             If TotVen(1) <> 0 Then
                 Pct2.Text = Format(TotLuc(1) / TotVen(1), "##.0%")
+            Else
+                Pct2.Text = ""
             End If
             If TotVen(0) <> 0 Then
                 Pct3.Text = Format(TotLuc(0) / TotVen(0), "##.0%")
+            Else
+                Pct3.Text = ""
             End If
 
         End If
