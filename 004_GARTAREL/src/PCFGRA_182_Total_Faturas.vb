@@ -272,16 +272,18 @@ Public Class PCFGRA_182_Total_Faturas
 
         Dim xQuery As String
         Dim xValue As Object
-        ' The xBase $ operator tests containment. The client and salesperson filters therefore
-        ' match when the trimmed field appears inside the typed text, not by equality. Quotes are
+        ' The xBase $ operator tests containment. The client and salesperson filters test it both
+        ' ways, so they match only when the trimmed field equals the typed text. Quotes are
         ' stripped so the typed text cannot end the literal.
         xQuery = "F_TYPE $ 'FCD$' .AND. F_STATUS $ 'BCX' .AND. DTOS(F_INV_DT) >= '20120101'"
         If Me.sCliCode.Text <> "" Then
-            xQuery = xQuery & ".AND. TRIM(F_CLIENT) $ '" & Replace(Trim(Me.sCliCode.Text), "'", "") & "'"
+            xQuery = xQuery & ".AND. TRIM(F_CLIENT) $ '" & Replace(Trim(Me.sCliCode.Text), "'", "") & "'" & _
+                " .AND. '" & Replace(Trim(Me.sCliCode.Text), "'", "") & "' $ TRIM(F_CLIENT)"
         End If
 
         If Me.sVendCode.Text <> "" Then
-            xQuery = xQuery & ".AND. TRIM(F_VEND) $ '" & Replace(Trim(Me.sVendCode.Text), "'", "") & "'"
+            xQuery = xQuery & ".AND. TRIM(F_VEND) $ '" & Replace(Trim(Me.sVendCode.Text), "'", "") & "'" & _
+                " .AND. '" & Replace(Trim(Me.sVendCode.Text), "'", "") & "' $ TRIM(F_VEND)"
         End If
 
         sx_Query(xQuery)
@@ -678,12 +680,12 @@ Public Class PCFGRA_182_Total_Faturas
 
                 ' All six points are first set back to fixed colours, so only the point under the
                 ' mouse stays highlighted.
-                Chart1.Series("Vendas").Points(0).Color = mCor0
-                Chart1.Series("Vendas").Points(1).Color = mCor1
-                Chart1.Series("Vendas").Points(2).Color = mCor2
-                Chart1.Series("Lucro").Points(0).Color = mCor3
-                Chart1.Series("Lucro").Points(1).Color = mCor4
-                Chart1.Series("Lucro").Points(2).Color = mCor5
+                Chart1.Series("Vendas").Points(0).Color = mCor1
+                Chart1.Series("Vendas").Points(1).Color = mCor2
+                Chart1.Series("Vendas").Points(2).Color = mCor3
+                Chart1.Series("Lucro").Points(0).Color = mCor4
+                Chart1.Series("Lucro").Points(1).Color = mCor5
+                Chart1.Series("Lucro").Points(2).Color = mCor6
 
                 If xTips = "Vendas" Then
                     ' PointIndex selects one of the three tooltip strings, matching the three
