@@ -251,12 +251,14 @@ Public Class PCFK21_OrcHdr_Add
             Dim mKeyValue = CInt(Mid(mKey, 4, 5))
             Dim mPrefix = Mid(mKey, 1, 3)
             ' Subtracting 2 from the same padding trick steps the counter back by one. For
-            ' example, 42 gives 100041, which becomes "00041". This uses whatever the counter
-            ' holds now, not Dranovik1.mNumber.
+            ' example, 42 gives 100041, which becomes "00041". This only happens while the counter
+            ' still holds Dranovik1.mNumber.
             Dim mSufix = Mid(100001 + mKeyValue - 2, 2, 5)
             Dim mValue = mPrefix & mSufix
-            sx_PutString("R_QUOTNUM", mValue)
-            sx_Commit()
+            If Trim(mKey) = Trim(Dranovik1.mNumber) Then
+                sx_PutString("R_QUOTNUM", mValue)
+                sx_Commit()
+            End If
             sx_Close()
             MsgBox("Erro: não encontra cliente!", MsgBoxStyle.Critical)
             Dispose()
@@ -345,8 +347,10 @@ Public Class PCFK21_OrcHdr_Add
         ' becomes "00041".
         Dim mSufix = Mid(100001 + mKeyValue - 2, 2, 5)
         Dim mValue = mPrefix & mSufix
-        sx_PutString("R_QUOTNUM", mValue)
-        sx_Commit()
+        If Trim(mKey) = Trim(Dranovik1.mNumber) Then
+            sx_PutString("R_QUOTNUM", mValue)
+            sx_Commit()
+        End If
         sx_Close()
         Dispose()
     End Sub
