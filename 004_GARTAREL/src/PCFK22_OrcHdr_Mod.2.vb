@@ -276,6 +276,9 @@ Partial Public Class PCFK22_OrcHdr_Mod
             sEmail.Text = sx_GetString("C_PHONE3")
             sMovel.Text = sx_GetString("C_PHONE4")
             mWarning = sx_GetString("C_WARN")
+            If Trim(mWarning) <> "" Then
+                MsgBox(mWarning, MsgBoxStyle.Information)
+            End If
             mPlafMoe = sx_GetString("C_PLAF_MOE")
             mPlafond = sx_GetDouble("C_PLAFOND")
             mPlafInt = sx_GetDouble("C_PLAF_INT")
@@ -291,9 +294,6 @@ Partial Public Class PCFK22_OrcHdr_Mod
 
     Public Function xLoadOrcData()
         Dim lTotal
-        If Trim(mWarning) <> "" Then
-            MsgBox(mWarning, MsgBoxStyle.Information)
-        End If
 
         xCalcOrcCli(mNumber)
         XUSE(fPCFORC, "SHARE")
