@@ -153,11 +153,11 @@ Partial Public Class PCFK22_OrcHdr_Mod
         sEmailAddr.Locked = False
 
         UltraTabPageControl1.Focus()
-        ' Focus goes to sCompany when TabIndex is 0 and to sObs1 when it is 1. Any other value
-        ' leaves focus on the tab page.
-        If UltraTabPageControl1.TabIndex = 0 Then
+        ' Focus goes to sCompany when the header tab (0) is shown and to sObs1 when the notes tab
+        ' (2) is shown. The e-mail tab leaves focus on the tab page.
+        If UltraTabControl1.SelectedTab.Index = 0 Then
             sCompany.Focus()
-        ElseIf UltraTabPageControl1.TabIndex = 1 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 2 Then
             sObs1.Focus()
         End If
 
