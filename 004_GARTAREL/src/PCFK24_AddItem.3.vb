@@ -8,6 +8,7 @@ Partial Public Class PCFK24_AddItem
         ' The button is disabled to block a second click while saving. Every early Exit Sub below
         ' re-enables it, and any new exit path must do the same.
         btnSave.Enabled = False
+        Try
 
         ' Saving always calculates and stores the line with VAT type "+", whatever mIvaTp held
         ' before.
@@ -155,6 +156,10 @@ Partial Public Class PCFK24_AddItem
         Call xCalcOrcCli(mNumber)
         mFilter = ""
         Me.Dispose()
+        Catch
+            btnSave.Enabled = True
+            Throw
+        End Try
 
     End Sub
 
