@@ -9,7 +9,10 @@ Partial Public Class PCFK24_AddItem
     Inherits System.Windows.Forms.Form
 
     Private Sub Grid1_DoubleClick(sender As Object, e As EventArgs) Handles Grid1.DoubleClick
-        ' Assumes Grid1 has an active row and that its Recno cell holds numeric text for CDbl.
+        ' Acts only on a double-click over a row with Grid1 having an active row. Assumes its Recno
+        ' cell holds numeric text for CDbl.
+        Dim xElem = Grid1.DisplayLayout.UIElement.ElementFromPoint(Grid1.PointToClient(Control.MousePosition))
+        If xElem Is Nothing OrElse xElem.GetContext(GetType(UltraGridRow)) Is Nothing OrElse Grid1.ActiveRow Is Nothing Then Exit Sub
         Dim mRow = Grid1.ActiveRow.Index
         sProduct.Text = Grid1.Rows(mRow).Cells("Produto").Text
         mRecNo = CDbl(Grid1.Rows(mRow).Cells("Recno").Text)
@@ -308,8 +311,10 @@ Partial Public Class PCFK24_AddItem
     Private Sub sPrazoEnt_Change(sender As Object, e As EventArgs) Handles sPrazoEnt.Change
         ' The delivery date is the quote date plus Int of the day count. For a quote dated the
         ' 1st, "10" gives the 11th and "7.9" counts as 7. Text that is not a number cannot be
-        ' converted.
-        sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(mOrcDt))
+        ' converted, so the date is left as it was.
+        If IsNumeric(sPrazoEnt.Text) Then
+            sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(mOrcDt))
+        End If
     End Sub
 
     Private Sub Grid1_SelectionDrag(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Grid1.SelectionDrag
