@@ -158,7 +158,7 @@ Partial Public Class PCFK24_AddItem
         sx_SetOrder(sx_TagArea("PCFPRO1"))
         sx_Seek(mBobinId)
 
-        If Not sx_Eof() Then
+        If sx_Eof() = 0 Then
             mNewPrice = sx_GetDouble("P_VEN1E")
             mPmc = sx_GetDouble("P_EPMC")
             sx_Close()
