@@ -118,7 +118,7 @@ Public Class PCFK25_Modify
 		mDesct2 = sx_GetDouble("I_DESCT2")
 		mDesct3 = sx_GetDouble("I_DESCT3")
 		mDesct4 = sx_GetDouble("I_DESCT4")
-		mIvaTp = sx_GetDouble("I_IVA_TP")
+		mIvaTp = sx_GetString("I_IVA_TP")
 		mTaxaIva = sx_GetDouble("I_IVA")
 		mMoeda = sx_GetString("I_MOEDA")
 		mCambio = sx_GetDouble("I_CAMBIO")
@@ -205,12 +205,14 @@ Public Class PCFK25_Modify
 		Call sx_Go(mOrcRec)
 		' The record is locked before the writes and unlocked only after the commit.
 		Call sx_RLock(sx_RecNo())
+		Try
 		Call sx_PutString("I_DESC_1", sDesc1.Text)
 		Call sx_PutString("I_DESC_2", sDesc2.Text)
 		Call sx_PutString("I_DESC_3", sDesc3.Text)
 		Call sx_PutString("I_DESC_4", sDesc4.Text)
 		Call sx_PutDouble("I_QUANT", CDbl(sQuant.Text))
         Call sx_PutString("I_UN", sUn.Text)
+        Call sx_PutString("I_EMBALA", sEmbala.Value)
 		Call sx_PutString("I_LINHA", sLinha.Text)
 		If sKm.Checked = True Then
 			Call sx_PutString("I_KM", "K")
@@ -234,8 +236,10 @@ Public Class PCFK25_Modify
 		Call sx_PutString("I_OBS_EXT", sObsExt.Text)
 		Call sx_PutDouble("I_PRAZOENT", CDbl(sPrazoEnt.Text))
 		Call sx_Commit()
+		Finally
 		Call sx_Unlock(sx_RecNo())
 		Call sx_Close()
+		End Try
 		Me.Dispose()
 	End Sub
 
