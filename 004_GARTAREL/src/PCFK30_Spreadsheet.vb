@@ -13,6 +13,8 @@ Public Class PCFK30_Spreadsheet
     Dim mOrcCambio As Double
     Dim mOrcIvaTp As String
     Dim mOrcTaxaIva As Integer
+    Dim mLinIvaTp(299) As String
+    Dim mLinTaxaIva(299) As Integer
 
     Private Sub PCFK30_Spreadsheet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sVaria.Checked = True        ' Set default
@@ -135,8 +137,7 @@ Public Class PCFK30_Spreadsheet
                 mCusto = sx_GetDouble("I_CUSTO")
                 mMoeda = sx_GetString("I_MOEDA")
                 mCambio = sx_GetDouble("I_CAMBIO")
-                ' These keep the values of the last line read, and xRecalc uses them for every
-                ' row.
+                ' These keep the values of the last line read.
                 mOrcMoeda = mMoeda
                 mOrcCambio = mCambio
                 mOrcIvaTp = mIvaTp
@@ -175,6 +176,8 @@ Public Class PCFK30_Spreadsheet
                 FpSpread1.Sheets(0).Cells(mRow, 14).Value = mDect3 / 100
                 FpSpread1.Sheets(0).Cells(mRow, 15).Value = mDect4 / 100
             End If
+            mLinIvaTp(mRow) = mOrcIvaTp
+            mLinTaxaIva(mRow) = mOrcTaxaIva
             sx_Skip(1)
             mRow = mRow + 1
         Loop
@@ -216,10 +219,11 @@ Public Class PCFK30_Spreadsheet
     End Function
 
     Private Sub btnRepoe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRepoe.Click
-        ' xLoadOrcamentoOriginal does not turn the flag back on. After a reload, cell edits do not
-        ' recalc until a recalc runs from the button or the menu.
+        ' xLoadOrcamentoOriginal does not turn the flag back on, so it is turned on here after the
+        ' reload.
         mDetectChange = False
         xLoadOrcamentoOriginal()
+        mDetectChange = True
     End Sub
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
@@ -372,7 +376,7 @@ ExcelOpenFile:  MsgBox("Erro de Abertura do ficheiro em Excel", MsgBoxStyle.Crit
             ' mUnitAfterDiscount, mDesctAmt and mIvaAmt are not set in this class. They are read
             ' right after this call for the same row, so the call must stay ahead of the sums
             ' below.
-            xCalcItem(mQuant, mNewUnit, mDect1, mDect2, mDect3, mDect4, mOrcIvaTp, mOrcTaxaIva, mOrcMoeda, mOrcCambio)
+            xCalcItem(mQuant, mNewUnit, mDect1, mDect2, mDect3, mDect4, mLinIvaTp(A), mLinTaxaIva(A), mOrcMoeda, mOrcCambio)
             mTotGross = mTotGross + Round(mQuant * mNewUnit, mDec)
             mTotLiq = mTotLiq + Round(mQuant * mUnitAfterDiscount, mDec)
             mTotDesct = mTotDesct + Round(mQuant * mDesctAmt, mDec)
@@ -470,7 +474,7 @@ ExcelOpenFile:  MsgBox("Erro de Abertura do ficheiro em Excel", MsgBoxStyle.Crit
             For A = 0 To mRow - 2
                 Dim mCodigo = Trim(CStr(FpSpread1.Sheets(0).Cells(A, 1).Value))
                 ' A blank code, or a product not found in PCFPRO, gives a unit price of 0.
-                Dim mPMCNew = 0
+                Dim mPMCNew As Double = 0
                 If Trim(mCodigo) <> "" Then
                     sx_Seek(mCodigo)
                     If sx_Found() <> 0 Then
@@ -496,6 +500,7 @@ ExcelOpenFile:  MsgBox("Erro de Abertura do ficheiro em Excel", MsgBoxStyle.Crit
     Private Sub xRepoe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xRepoe.Click
         mDetectChange = False
         xLoadOrcamentoOriginal()
+        mDetectChange = True
     End Sub
 
     Private Sub xForçaPMC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles xForçaPMC.Click
@@ -710,7 +715,7 @@ ExcelOpenFile:  MsgBox("Erro de Abertura do ficheiro em Excel", MsgBoxStyle.Crit
                     Dim mXDct2 = FpSpread1.ActiveSheet.GetValue(A, 13) * 100        ' Desconto2
                     Dim mXDct3 = FpSpread1.ActiveSheet.GetValue(A, 14) * 100        ' Desconto3
                     Dim mXDct4 = FpSpread1.ActiveSheet.GetValue(A, 15) * 100        ' Desconto4
-                    Dim mXDesc2, mXDesc3, mXDesc4, mXIva, mXIvaTp, mXUn, mXKm, mXEmbala, mXCusto, mXObs, mXObsExt, mXTaxa, mXRound, mXEcoValor
+                    Dim mXDesc2 = Nothing, mXDesc3 = Nothing, mXDesc4 = Nothing, mXIva = Nothing, mXIvaTp = Nothing, mXUn = Nothing, mXKm = Nothing, mXEmbala = Nothing, mXCusto = Nothing, mXObs = Nothing, mXObsExt = Nothing, mXTaxa = Nothing, mXRound = Nothing, mXEcoValor = Nothing
                     ' The key is quote number, line and product joined. When it is found, fields
                     ' not shown on the sheet are copied from the original line.
                     sx_Seek(mNumber & mXLinha & mXProd)       ' Already exists a record?
