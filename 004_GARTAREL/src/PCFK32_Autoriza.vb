@@ -99,12 +99,6 @@ Public Class PCFK32_Autoriza
             'Observações
             sx_PutString("K_COMM_7", Trim(sObs1.Text))
 
-            ' gravar e desbloquear registo.
-            sx_Commit()
-
-            ' fechar ficheiro.
-            sx_Close()
-
             ' caracteristicas
             If sAprova.CheckedIndex = 0 Then
                 sx_PutString("K_AUTORIZA", "?")
@@ -113,6 +107,12 @@ Public Class PCFK32_Autoriza
             ElseIf sAprova.CheckedIndex = 2 Then
                 MsgBox("Orçamento NÃO Autorizado", MsgBoxStyle.Critical)
             End If
+
+            ' gravar e desbloquear registo.
+            sx_Commit()
+
+            ' fechar ficheiro.
+            sx_Close()
 
             MyBase.Dispose()
 
