@@ -47,6 +47,7 @@ Public Class PCFK40_Lista_FollowUps
                 ' Records come back from the temp copy, which keeps the old data if the rebuild
                 ' stops partway.
                 sx_AppendFrom(mTempFolder & "TMPFLU.DBF", SDEFOX, 0)
+                sx_Close()
                 xIndexFlu()
             End If
             sx_Close()
@@ -212,6 +213,7 @@ Public Class PCFK40_Lista_FollowUps
             ' The record number is read before the grid style is reset and before any dialog
             ' opens.
             mFlupRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
+            mGridActive = False
 
             Grid1.FocusRect = 0
             Grid1.HighLight = 0
