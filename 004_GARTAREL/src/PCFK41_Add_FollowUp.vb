@@ -169,7 +169,9 @@ Public Class PCFK41_Add_FollowUp
 
     Private Sub sDias_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sDias.Change
         ' Counts from today, not from the contact date: entering 10 gives today plus 10 days.
-        sSdate.Text = DateAdd(DateInterval.Day, CInt(sDias.Text), Today)
+        If IsNumeric(sDias.Text) Then
+            sSdate.Text = DateAdd(DateInterval.Day, CInt(sDias.Text), Today)
+        End If
         sSdate.Refresh()
     End Sub
 End Class
