@@ -61,9 +61,9 @@ Public Class PCFK42_Print_FollowUps
         Dim w_fStruct_area As Object
 
         Dim mNumFields As Integer
-        mNumFields = 10
+        mNumFields = 11
 
-        ' The field count passed here must match the sx_CreateField calls below: 10.
+        ' The field count passed here must match the sx_CreateField calls below: 11.
         w_fStruct_area = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, mNumFields)
 
         sx_CreateField("NUMERO", "C", 8, 0)
@@ -77,6 +77,7 @@ Public Class PCFK42_Print_FollowUps
         sx_CreateField("MES", "C", 7, 0)
         sx_CreateField("LIQ", "N", 12, 2)
         sx_CreateField("FLUPS", "N", 5, 0)
+        sx_CreateField("SIT", "C", 1, 0)
 
         sx_CreateExec()
         sx_Close()
@@ -297,7 +298,7 @@ Public Class PCFK42_Print_FollowUps
 
         UltraProgressBar1.Visible = True
         UltraProgressBar1.Maximum = 0
-        UltraProgressBar1.Maximum = CInt(mCount / 50)
+        UltraProgressBar1.Maximum = CInt(sx_RecCount() / 50)
 
         While sx_Eof() = 0
 
