@@ -102,6 +102,7 @@ Public Class PCFK70_Totais
         Me.Dispose()
     End Sub
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        If sCliCode.Width = mWid2 Then xPosCli()
         xDefineDatas()
         xCalcOrc()
         xShowChart()
@@ -597,11 +598,11 @@ Public Class PCFK70_Totais
         ' Escala Maxima e minima
         '
         Chart1.ChartAreas("Area1").AxisY.Minimum = 0
-        Chart1.ChartAreas("Area1").AxisY.Maximum = Round((dgmax * 1.25), -2) + 5
+        Chart1.ChartAreas("Area1").AxisY.Maximum = Math.Ceiling(CDbl(dgmax) * 1.25 / 100) * 100 + 5
         Chart1.ChartAreas("Area2").AxisY.Minimum = 0
-        Chart1.ChartAreas("Area2").AxisY.Maximum = Round((dgmax * 1.25), -2) + 5
+        Chart1.ChartAreas("Area2").AxisY.Maximum = Math.Ceiling(CDbl(dgmax) * 1.25 / 100) * 100 + 5
         Chart1.ChartAreas("Area3").AxisY.Minimum = 0
-        Chart1.ChartAreas("Area3").AxisY.Maximum = Round((dgmax * 1.25), -2) + 5
+        Chart1.ChartAreas("Area3").AxisY.Maximum = Math.Ceiling(CDbl(dgmax) * 1.25 / 100) * 100 + 5
         '
         Chart1.DataBind()
         Chart1.Refresh()
@@ -726,7 +727,9 @@ Public Class PCFK70_Totais
         XUSE(fPCFVEN, "SHARE")
         ' A name with no exact match leaves the box empty, which drops the salesperson filter on
         ' the next calculation.
-        If sx_Locate("A_NAME = '" + wVen + "'", 0, 0) Then
+        Dim wQ As String = "'"
+        If wVen.Contains("'") Then wQ = """"
+        If sx_Locate("A_NAME = " + wQ + wVen + wQ, 0, 0) Then
             wVen = sx_GetString("A_CODE")
         Else
             wVen = ""
