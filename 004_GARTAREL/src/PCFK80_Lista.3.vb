@@ -164,6 +164,9 @@ Partial Public Class PCFK80_Lista
 						Apollo.ApolloAPI.sx_SetSoftSeek(0)
 						If Apollo.ApolloAPI.sx_Eof() Then
 							Dranovik1.mPointer = 0
+							Apollo.ApolloAPI.sx_GoBottom()
+							Apollo.ApolloAPI.sx_Skip(-Dranovik1.NumRows + 1)
+							VScroll1.Value = VScroll1.Maximum
 						Else
 							If mTp <> "" Then
 								Do While Apollo.ApolloAPI.sx_GetString("K_STATUS") <> mTp And Apollo.ApolloAPI.sx_Eof() = 0
