@@ -308,6 +308,7 @@ Partial Public Class PCFK80_Lista
                 mCallFrom = "X"
                 Dim xList As New PCFK29_Muda_Situação()
                 xList.ShowDialog()
+                xGridSwitch = True
 
             ElseIf mFunction = "Account" Then
                 ' Client code "99999999" has no account, so it is turned away before the client
