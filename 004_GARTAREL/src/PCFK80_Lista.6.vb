@@ -86,6 +86,7 @@ Partial Public Class PCFK80_Lista
 
         W_KENN4.ConnectionString = connectionString
 
+        Try
         If W_KENN4.State <> ConnectionState.Open Then W_KENN4.Open()
 
         mResult = 0
@@ -114,8 +115,8 @@ Partial Public Class PCFK80_Lista
 
             If sx_Eof = 0 Then
                 mLogo = sx_GetString("P_PHOTO")
-                ' Products with a blank photo path are neither counted nor written.
-                If Trim(mLogo) <> "" Then
+                ' Products with a blank or missing photo path are neither counted nor written.
+                If Trim(mLogo) <> "" AndAlso IO.File.Exists(Trim(mLogo)) Then
                     Contador = Contador + 1
                     mProduct = sx_GetString("P_PRODUCT")
                     mName = sx_GetString("P_NAME")
@@ -126,13 +127,17 @@ Partial Public Class PCFK80_Lista
                     mPVen4 = sx_GetDouble("P_VEN4E")
                     mPVen5 = sx_GetDouble("P_VEN5E")
                     mPVen6 = sx_GetDouble("P_VEN6E")
-                    Dim fm = New System.IO.FileStream(mLogo, IO.FileMode.OpenOrCreate, IO.FileAccess.Read)
+                    Dim fm = New System.IO.FileStream(mLogo, IO.FileMode.Open, IO.FileAccess.Read)
                     ' The bound in New Byte(n) is the upper index, so the array holds Length + 1
                     ' bytes and the read fills only the first Length. CInt throws
                     ' OverflowException for a photo file over Integer.MaxValue bytes.
-                    Dim Photo1 As Byte() = New Byte(CInt(fm.Length)) {}
-                    fm.Read(Photo1, 0, CInt(fm.Length))
-                    fm.Close()
+                    Dim Photo1 As Byte()
+                    Try
+                        Photo1 = New Byte(CInt(fm.Length)) {}
+                        fm.Read(Photo1, 0, CInt(fm.Length))
+                    Finally
+                        fm.Close()
+                    End Try
 
                     Dim Produtos_adapter As New OleDbDataAdapter(w_KWERY, W_KENN4)
                     Dim W_the_builder As New OleDbCommandBuilder(Produtos_adapter)
@@ -167,6 +172,7 @@ Partial Public Class PCFK80_Lista
             sx_Skip(1)
 
         Loop
+        Finally
         sx_CloseAll()
 
         If W_KENN4 Is Nothing = False Then
@@ -177,6 +183,7 @@ Partial Public Class PCFK80_Lista
             W_KENN4.Dispose()
 
         End If
+        End Try
 
         ' The result is "0" with no product written. xPrintCat then skips both the label update
         ' and the report.
