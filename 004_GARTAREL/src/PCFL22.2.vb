@@ -150,6 +150,7 @@ Partial Public Class PCFL22
             ' The order record stays locked from here until the unlock after the commit. Every
             ' header field is written while it is held.
             sx_Rlock(sx_RecNo)
+            Try
             sx_PutString("E_CLIENT", mCliCode)
             sx_PutString("E_NUMBER", mNumber)
             sx_PutString("E_NAME", mCliName)
@@ -202,8 +203,10 @@ Partial Public Class PCFL22
 
             End If
             sx_Commit()
+            Finally
             sx_Unlock(sx_RecNo)
             sx_Close()
+            End Try
             ' The header table is closed first because the sx_ calls act on the table last opened
             ' with XUSE.
             xCalcEncCli(mNumber)
@@ -297,8 +300,8 @@ Partial Public Class PCFL22
         mStatus = sx_GetString("E_STATUS")
         sPedeOp.EditText = sx_GetString("E_PEDE_OP")
         sPedeDt.Text = xx_GetDateString("E_PEDE_DT")
-        sAuthOp.EditText = sx_GetString("E_AUTH_OP")
-        sAuthDt.Text = xx_GetDateString("E_AUTH_DT")
+        sAuthOp.EditText = sx_GetString("E_AUTO_OP")
+        sAuthDt.Text = xx_GetDateString("E_AUTO_DT")
         sObs1.Text = sx_GetString("E_OBS_1")
         sObs2.Text = sx_GetString("E_OBS_2")
         sObs3.Text = sx_GetString("E_OBS_3")
