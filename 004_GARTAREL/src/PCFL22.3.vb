@@ -180,15 +180,15 @@ Partial Public Class PCFL22
 
         UltraTabPageControl1.Focus()
 
-        ' Focus goes to the first field of the page matched by TabIndex. Any value above 3 leaves
+        ' Focus goes to the first field of the selected tab page. Any index above 3 leaves
         ' focus on the page control.
-        If UltraTabPageControl1.TabIndex = 0 Then
+        If UltraTabControl1.SelectedTab.Index = 0 Then
             sCompany.Focus()
-        ElseIf UltraTabPageControl1.TabIndex = 1 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 1 Then
             sLocal.Focus()
-        ElseIf UltraTabPageControl1.TabIndex = 2 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 2 Then
             sControlo.Focus()
-        ElseIf UltraTabPageControl1.TabIndex = 3 Then
+        ElseIf UltraTabControl1.SelectedTab.Index = 3 Then
             sObs1.Focus()
         End If
 
