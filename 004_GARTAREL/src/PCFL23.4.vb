@@ -296,7 +296,7 @@ Exit_Sub:
         Dranovik1.mMoeda = mMoeda
         Dim mCambio = sx_GetDouble("I_CAMBIO")
         Dranovik1.mCambio = mCambio
-        Dim mCusto = sx_GetDouble("I_CUSTOS")
+        Dim mCusto = sx_GetDouble("I_CUSTO")
         Dranovik1.xCalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, mTaxId, mTaxa, mMoeda, mCambio)
 
         NicePanel5.HeaderText = Trim(sx_GetString("I_PRODUCT")) + " " + Trim(sx_GetString("I_DESC_1"))
@@ -338,12 +338,12 @@ Exit_Sub:
         sTotal.Text = Format(Dranovik1.mValComIva, "##,###,##0.00")
         sIVA.Text = mTaxa
         sCusto.Text = Format(mCusto, "##,###,##0.00")
-        ' Profit is the net value less cost times quantity, read back from the formatted labels.
+        ' Profit is the net value less cost times quantity, taken from the record values.
         ' For example, net 120, cost 8 and quantity 10 give a profit of 40.
-        Dranovik2.mLucro = Dranovik1.mLiq - (sCusto.Text * sQuant.Text)
+        Dranovik2.mLucro = Dranovik1.mLiq - (mCusto * mQuant)
         sLucro.Text = Format(Dranovik2.mLucro, "###,##0.00")
         ' Margin is profit as a percentage of net. The example above gives 33.3.
-        sMargem.Text = Format((Dranovik2.mLucro / Dranovik1.mLiq) * 100, "###.#")
+        sMargem.Text = If(Dranovik1.mLiq <> 0, Format((Dranovik2.mLucro / Dranovik1.mLiq) * 100, "###.#"), "")
         sEncCli.Text = sx_GetString("I_ENCCLI")
         sEmb.Text = sx_GetString("I_EMBALA")
 
