@@ -112,7 +112,7 @@ Partial Public Class PCFL24
         mArrayt(8) = "PEC"
         mArrayt(9) = "ROL"
 
-        For f = 0 To 10
+        For f = 0 To 9
             sCorte.AddRow()
             sCorte.ItemText(f, 0) = mArrayt(f)
         Next
