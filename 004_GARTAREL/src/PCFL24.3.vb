@@ -182,6 +182,7 @@ Partial Public Class PCFL24
               Dim f As New PCFSYS_Pede_Password
               f.ShowDialog()
               If Dranovik1.mAutorizado = False Then
+                btnSave.Enabled = True
                 Exit Sub
               Else
                 Dranovik1.mAlreadyAsked = True
@@ -199,6 +200,7 @@ Partial Public Class PCFL24
               Dim f As New PCFSYS_Pede_Password
               f.ShowDialog()
               If Dranovik1.mAutorizado = False Then
+                btnSave.Enabled = True
                 Exit Sub
               Else
                 Dranovik1.mAlreadyAsked = True
@@ -218,6 +220,7 @@ Partial Public Class PCFL24
               Dim f As New PCFSYS_Pede_Password
               f.ShowDialog()
               If Dranovik1.mAutorizado = False Then
+                btnSave.Enabled = True
                 Exit Sub
               Else
                 Dranovik1.mAlreadyAsked = True
@@ -233,6 +236,7 @@ Partial Public Class PCFL24
               Dim f As New PCFSYS_Pede_Password
               f.ShowDialog()
               If Dranovik1.mAutorizado = False Then
+                btnSave.Enabled = True
                 Exit Sub
               Else
                 Dranovik1.mAlreadyAsked = True
