@@ -140,6 +140,7 @@ Partial Public Class PCFL24
                 ' sQuant must hold a number here, or CDbl throws. This is gross with no discount,
                 ' e.g. 3 × 12.50 = 37.50.
                 mLiq = CDbl(sQuant.Text) * mUnit
+                xCalcItem(CDbl(sQuant.Text), CDbl(sUnit.Text), CDbl(sDesct1.Text), CDbl(sDesct2.Text), CDbl(sDesct3.Text), CDbl(sDesct4.Text), mIvaTp, CDbl(sTaxaIva.EditText), mMoeda, mCambio)
 
                 ' With mDec = 5 the unit shows five decimals; any other value shows two.
                 If mDec = 5 Then
