@@ -72,6 +72,7 @@ Partial Public Class PCFL24
     ''' </summary>
     Private Sub Grid2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid2.DoubleClick
 
+        If Grid2.ActiveRow Is Nothing Then Exit Sub
         Dim mRecno = Grid2.ActiveRow.Index
         Dim mRecno2 = Grid2.Rows(mRecno).Cells("Recno").Text
         Dim mAduanaCode
@@ -171,7 +172,6 @@ Partial Public Class PCFL24
             Exit Sub
         End If
 
-        Call xCalcDescontos()
         '****
         Call XUSE(fPCFBOB, "SHARE")
         ' Goes back to the chosen coil to read its code and location.
@@ -242,6 +242,7 @@ Partial Public Class PCFL24
         Else
             sUnitCom.Text = Format(mUnitAfterDiscount, "##,###,##0.00")
         End If
+        Call xCalcDescontos()
 
         xOriginalUnit = mUnit
 
