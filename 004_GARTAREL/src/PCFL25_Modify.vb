@@ -44,7 +44,7 @@ Public Class PCFL25_Modify
             mSour1(7) = "B06"
             mSour1(8) = "PEC"
             mSour1(9) = "ROL"
-            For i = 0 To 10
+            For i = 0 To 9
                 .AddRow()
                 .set_ItemText(i, 0, mSour1(i))
             Next
@@ -212,9 +212,9 @@ Public Class PCFL25_Modify
         sDesconto.Text = Format(CDbl(sSemDesc.Text) - CDbl(sComDesc.Text), "###,##0.00")
         sLucro.Text = Format((CDbl(sComDesc.Text) - (CDbl(sCusto.Text) * CDbl(sQuant.Text))), "###,##0.00")
         If mDec = 2 Then
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / CDbl(sQuant.Text)), "###,##0.00")
         Else
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00000")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / CDbl(sQuant.Text)), "###,##0.00000")
         End If
         sIVAValue.Text = Format(mIvaAmt, "###,##0.00")
         sTotal.Text = Format(mValComIva, "###,##0.00")
@@ -235,7 +235,7 @@ Public Class PCFL25_Modify
         Return mDoc_DT
     End Function
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim mChkUnit As Object
+        Dim mChkUnit As Object = CDbl(sCusto.Text)
         xCalcItem(sQuant.Text, sUnit.Text, sDesct1.Text, sDesct2.Text, sDesct3.Text, sDesct4.Text,
         mIvaTp, sTaxaIva.EditText, mMoeda, mCambio)
         Dim mChkValComIva = mValComIva
@@ -320,7 +320,7 @@ Public Class PCFL25_Modify
                             mMsg = "O Cliente " & Trim(mCliCode) & " excedeu o Limite de Crédito 2 standard em mais de " & mFactor & "%"
                             mAutorizado = False
                             Dim mGiro As New PCFSYS_Pede_Password
-                            mAutorizado = True
+                            mGiro.ShowDialog()
                             If mAutorizado = False Then
                                 Exit Sub
                             Else
@@ -335,7 +335,7 @@ Public Class PCFL25_Modify
                             mMsg = "O Cliente " & Trim(mCliCode) & " excedeu o Limite de Crédito 2 standard mais o Plafond Extra"
                             mAutorizado = False
                             Dim mGiro As New PCFSYS_Pede_Password
-                            mAutorizado = True
+                            mGiro.ShowDialog()
                             If mAutorizado = False Then
                                 Exit Sub
                             Else
@@ -353,7 +353,7 @@ Public Class PCFL25_Modify
                             mMsg = "O Cliente " & Trim(mCliCode) & " excedeu o Limite de Crédito standard"
                             mAutorizado = False
                             Dim mGiro As New PCFSYS_Pede_Password
-                            mAutorizado = True
+                            mGiro.ShowDialog()
                             If mAutorizado = False Then
                                 Exit Sub
                             Else
@@ -368,7 +368,7 @@ Public Class PCFL25_Modify
                             mMsg = "O Cliente " & Trim(mCliCode) & " excedeu o Limite de Crédito standard mais o Plafond Extra"
                             mAutorizado = False
                             Dim mGiro As New PCFSYS_Pede_Password
-                            mAutorizado = True
+                            mGiro.ShowDialog()
                             If mAutorizado = False Then
                                 Exit Sub
                             Else
@@ -382,6 +382,7 @@ Public Class PCFL25_Modify
         xUse(fPCFICL, "RW")
         sx_Go(mIclRec)
         sx_Rlock(sx_RecNo())
+        Try
         sx_PutString("I_DESC_1", sDesc1.Text)
         sx_PutString("I_DESC_2", sDesc2.Text)
         sx_PutString("I_DESC_3", sDesc3.Text)
@@ -416,6 +417,11 @@ Public Class PCFL25_Modify
         sx_Commit()
         sx_Unlock(sx_RecNo())
         sx_Close()
+        Catch
+            sx_Unlock(sx_RecNo())
+            sx_Close()
+            Throw
+        End Try
         Me.Dispose()
     End Sub
     Private Sub btnNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNext.Click
@@ -532,9 +538,9 @@ Public Class PCFL25_Modify
         sDesconto.Text = Format(CDbl(sSemDesc.Text) - CDbl(sComDesc.Text), "###,##0.00")
         sLucro.Text = Format((CDbl(sComDesc.Text) - (CDbl(sCusto.Text) * CDbl(sQuant.Text))), "###,##0.00")
         If mDec = 2 Then
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / CDbl(sQuant.Text)), "###,##0.00")
         Else
-            sUnitCom.Text = Format(mLiq / CDbl(sQuant.Text), "###,##0.00000")
+            sUnitCom.Text = Format(If(CDbl(sQuant.Text) = 0, 0, mLiq / CDbl(sQuant.Text)), "###,##0.00000")
         End If
         sIVAValue.Text = Format(mIvaAmt, "###,##0.00")
         sTotal.Text = Format(mValComIva, "###,##0.00")
