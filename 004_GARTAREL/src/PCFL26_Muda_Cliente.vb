@@ -159,7 +159,11 @@ Public Class PCFL26_Muda_Cliente
             ' Stops at the first record with a different number, or at end of file. If no item has
             ' this number, nothing is written.
             While sx_GetString("I_NUMBER") = mNumber And sx_Eof() = 0
-                sx_Rlock(sx_RecNo())
+                If sx_Rlock(sx_RecNo()) = 0 Then
+                    sx_Close()
+                    MsgBox("Registo em uso noutro posto. Tente novamente.", MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
                 sx_PutString("I_CLIENT", mCliCode)
                 sx_PutString("I_FLAG", "C")
                 sx_Skip(1)
@@ -169,7 +173,11 @@ Public Class PCFL26_Muda_Cliente
             ' Update Encomendas File
             XUSE(fPCFECL, "RW")
             sx_Go(CType(mPointer1, Integer))
-            sx_Rlock(sx_RecNo())
+            If sx_Rlock(sx_RecNo()) = 0 Then
+                sx_Close()
+                MsgBox("Registo em uso noutro posto. Tente novamente.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             sx_PutString("E_CLIENT", mCliCode)
             sx_PutString("E_NAME", mCliName)
             sx_PutString("E_CONTACT", mC_CONTACT)
@@ -192,7 +200,11 @@ Public Class PCFL26_Muda_Cliente
             sx_SetOrder(sx_TagArea("PCFITE1"))
             sx_Seek(mNumber)
             While sx_GetString("I_ORCAM") = mNumber And sx_Eof() = 0
-                sx_Rlock(sx_RecNo())
+                If sx_Rlock(sx_RecNo()) = 0 Then
+                    sx_Close()
+                    MsgBox("Registo em uso noutro posto. Tente novamente.", MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
                 sx_PutString("I_CLIENT", mCliCode)
                 sx_PutString("I_FLAG", "C")
                 sx_Skip(1)
@@ -202,7 +214,11 @@ Public Class PCFL26_Muda_Cliente
             ' Update Orçamentos File
             XUSE(fPCFORC, "RW")
             sx_Go(CType(mPointer1, Integer))
-            sx_Rlock(sx_RecNo())
+            If sx_Rlock(sx_RecNo()) = 0 Then
+                sx_Close()
+                MsgBox("Registo em uso noutro posto. Tente novamente.", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             sx_PutString("K_CLIENT", mCliCode)
             sx_PutString("K_NAME", mCliName)
             sx_PutString("K_CONTACT", mC_CONTACT)
@@ -244,7 +260,11 @@ Public Class PCFL26_Muda_Cliente
         ' Names are padded to the 35-character key of NORVALIA2. For example, "ANA" is followed by
         ' 32 spaces.
         sx_Seek(Mid(ExactCode + Space(35), 1, 35))
-        mCliCode = sx_GetString("C_CLIENT")
+        If sx_Found() = -1 Then
+            mCliCode = sx_GetString("C_CLIENT")
+        Else
+            mCliCode = ExactCode
+        End If
         sx_Close()
         sCliCode.Text = mCliCode
         sCliCode.Refresh()
