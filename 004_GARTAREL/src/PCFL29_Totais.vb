@@ -73,6 +73,10 @@ Public Class PCFL29_Totais
 
     Private Sub PCFL27_Totais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Reaches here even when a child control has focus, because KeyPreview is set on the form.
-        If e.KeyCode = Keys.Escape Then Me.Dispose()
+        If e.KeyCode = Keys.Escape Then
+            ' Cleared so the next opening does not take the quick-quote branch.
+            mCallFrom = ""
+            Me.Dispose()
+        End If
     End Sub
 End Class
