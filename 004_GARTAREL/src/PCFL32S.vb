@@ -137,6 +137,8 @@ Public Class PCFL32S
         Dim CrForm As New CRPrint()
         Dim frmPrint As New CRPrint
         frmPrint.ShowDialog()
+        frmPrint.Dispose()
+        CrForm.Dispose()
         ' The screen closes once the report dialog returns.
         Dispose()
 
@@ -259,8 +261,8 @@ Public Class PCFL32S
             mStatus = sx_GetString("E_STATUS")
             mVend = sx_GetString("E_VEND")
 
-            Dim mTotal = 0
-            Dim mActual = 0
+            Dim mTotal As Double = 0
+            Dim mActual As Double = 0
             sx_Select(wnum1)
             sx_Seek(mNumber)
             ' Items for one order are contiguous on PCFICL5; the loop stops at the first other
