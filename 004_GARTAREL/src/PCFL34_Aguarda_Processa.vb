@@ -287,7 +287,10 @@ Public Class PCFL34_Aguarda_Processa
     End Sub
 
     Private Sub btnPrint_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.GotFocus
-        ' Moving to Print while vendors are listed by name converts the name to its code first.
+        ' Moving to Print while clients or vendors are listed by name converts the name to its code first.
+        If sCliCode.Width = mWid2 Then
+            xPosCli()
+        End If
         If sVendCode.Width = mWid2 Then
             xPosVend()
         End If
