@@ -1559,11 +1559,11 @@ Partial Public Class PCFL80_Lista
         ButtonTool27b.SharedPropsInternal.AppearancesLarge.Appearance = Appearance4
         ButtonTool27b.SharedPropsInternal.Caption = "Cli"
         ButtonTool27b.SharedPropsInternal.ToolTipText = "Ficheiro de Clientes"
-        Appearance6.Image = CType(resources.GetObject("Appearance5.Image"), Object)
+        Appearance6.Image = CType(resources.GetObject("Appearance6.Image"), Object)
         ButtonTool28b.SharedPropsInternal.AppearancesLarge.Appearance = Appearance6
         ButtonTool28b.SharedPropsInternal.Caption = "Forn"
         ButtonTool28b.SharedPropsInternal.ToolTipText = "Ficheiro de Fornecedores"
-        Appearance5.Image = CType(resources.GetObject("Appearance6.Image"), Object)
+        Appearance5.Image = CType(resources.GetObject("Appearance5.Image"), Object)
         ButtonTool29b.SharedPropsInternal.AppearancesLarge.Appearance = Appearance5
         ButtonTool29b.SharedPropsInternal.Caption = "Prod"
         ButtonTool29b.SharedPropsInternal.ToolTipText = "Ficheiro de Produtos"
