@@ -80,6 +80,8 @@ Partial Public Class PCFL80_Lista
                 .Item("miUtilLangSpa").SharedProps.Caption = "Espanhol"
                 .Item("miUtilLangFre").SharedProps.Caption = "Francês"
                 .Item("miUtilConfig").SharedProps.Caption = "Localização da Base de Dados"
+                .Item("miUtilMessage").SharedProps.Caption = "Envia Mensagem"
+                .Item("miUtilMelhores").SharedProps.Caption = "Melhores Clientes"
 
                 .Item("miHelp").SharedProps.Caption = "Ajuda"
                 .Item("miHelpManual").SharedProps.Caption = "Manual"
@@ -107,8 +109,7 @@ Partial Public Class PCFL80_Lista
 
             End With
 
-            ' Tooltips are set only in this branch. After a switch to English or Spanish they keep
-            ' the last text assigned, which is the Portuguese text if this branch ran earlier.
+            ' Tooltips are set in every branch, each in its own language.
             With Toolbar1.Toolbars(0).Tools
                 .Item("Ajuda").SharedProps.ToolTipText = "Manual Online"
                 .Item("Clientes").SharedProps.ToolTipText = "Ficheiro de Clientes"
@@ -124,7 +125,7 @@ Partial Public Class PCFL80_Lista
             End With
 
             ' Context menu entries are addressed by position, not by name. Indices 3, 5 and 9 are
-            ' skipped, and 12 and 13 are skipped here as well. Inserting, removing or reordering
+            ' skipped, and 12 is skipped as well. Inserting, removing or reordering
             ' items in the menu shifts every caption after that point onto the wrong entry in all
             ' three branches.
             With ContextL80
@@ -137,6 +138,7 @@ Partial Public Class PCFL80_Lista
                 .MenuItems(8).Text = "Total de Encomendas"
                 .MenuItems(10).Text = "Pesquisa"
                 .MenuItems(11).Text = "Sequência de Visualização"
+                .MenuItems(13).Text = "Digitalização de Documentos"
             End With
 
             ' Submenus are also addressed by position under their parent's index. Entry 1 under
@@ -151,6 +153,8 @@ Partial Public Class PCFL80_Lista
                 .Item(2).MenuItems(0).Text = "Nota de Encomenda"
                 .Item(2).MenuItems(1).Text = "Carta em Word"
                 .Item(2).MenuItems(2).Text = "Posição da Encomenda"
+                .Item(2).MenuItems(4).Text = "Imprime Código de Barras"
+                .Item(2).MenuItems(5).Text = "Códigos de Barras para um Documento"
 
                 .Item(10).MenuItems(0).Text = "Encomenda"
                 .Item(10).MenuItems(1).Text = "Cliente"
@@ -193,8 +197,7 @@ Partial Public Class PCFL80_Lista
 
         ElseIf mLang = "e" Then
             ' This branch also sets "miUtilMessage", "miUtilMelhores", context item 13 and print
-            ' submenu entries 4 and 5. The other branches do not set any of these, so after a
-            ' later switch to Portuguese or Spanish they still show the English text.
+            ' submenu entries 4 and 5, which the other branches set in their own languages.
             MyBase.Text = "Lasernet 2000 - Client Orders"
 
             With MainMenu0L.Tools
@@ -241,8 +244,7 @@ Partial Public Class PCFL80_Lista
 
                 .Item("miUtil").SharedProps.Caption = "Utilities"
                 .Item("miUtilEmail").SharedProps.Caption = "Send Mail"
-                ' This key is set in this branch only. In the other languages it keeps its last
-                ' text.
+                ' This key is also set in the other languages.
                 .Item("miUtilMessage").SharedProps.Caption = "Send Message"
                 .Item("miUtilCalc").SharedProps.Caption = "Calculator"
                 .Item("miUtilCalend").SharedProps.Caption = "Calendar"
@@ -252,8 +254,7 @@ Partial Public Class PCFL80_Lista
                 .Item("miUtilLangSpa").SharedProps.Caption = "Spanish"
                 .Item("miUtilLangFre").SharedProps.Caption = "Franch"
                 .Item("miUtilConfig").SharedProps.Caption = "Database Location"
-                ' This key is set in this branch only. In the other languages it keeps its last
-                ' text.
+                ' This key is also set in the other languages.
                 .Item("miUtilMelhores").SharedProps.Caption = "Best Clients"
 
                 .Item("miHelp").SharedProps.Caption = "Help"
@@ -263,14 +264,28 @@ Partial Public Class PCFL80_Lista
                 .Item("miHelpVersion").SharedProps.Caption = "Version"
             End With
 
-            ' This block sets only five toolbar captions and no tooltips. The other tools keep
-            ' their current captions, and all tooltips keep their current text.
+            ' This block sets only five toolbar captions. The other tools keep their current
+            ' captions.
             With Toolbar1.Toolbars(0).Tools
                 .Item("Ajuda").SharedProps.Caption = "Help"
                 .Item("Forn").SharedProps.Caption = "Supp"
                 .Item("Calend").SharedProps.Caption = "Calen"
                 .Item("Notas").SharedProps.Caption = "Notes"
                 .Item("Saída").SharedProps.Caption = "Exit"
+            End With
+
+            With Toolbar1.Toolbars(0).Tools
+                .Item("Ajuda").SharedProps.ToolTipText = "Online Manual"
+                .Item("Clientes").SharedProps.ToolTipText = "Clients File"
+                .Item("Prod").SharedProps.ToolTipText = "Products File"
+                .Item("Forn").SharedProps.ToolTipText = "Suppliers File"
+                .Item("Pg Up").SharedProps.ToolTipText = "Previous Page"
+                .Item("Pg Dn").SharedProps.ToolTipText = "Next Page"
+                .Item("Calc").SharedProps.ToolTipText = "Calculator"
+                .Item("Calend").SharedProps.ToolTipText = "Calendar"
+                .Item("Notas").SharedProps.ToolTipText = "Miscellaneous Remarks"
+                .Item("Email").SharedProps.ToolTipText = "Send EMails"
+                .Item("Saída").SharedProps.ToolTipText = "Exit this program"
             End With
 
             With ContextL80
@@ -283,8 +298,7 @@ Partial Public Class PCFL80_Lista
                 .MenuItems(8).Text = "Order Totals"
                 .MenuItems(10).Text = "Search"
                 .MenuItems(11).Text = "Change View Sequence"
-                ' Index 13 is set only in this branch, so in the other languages it keeps its last
-                ' text.
+                ' Index 13 is set in every branch.
                 .MenuItems(13).Text = "Document Scanning"
             End With
 
@@ -298,7 +312,7 @@ Partial Public Class PCFL80_Lista
                 .Item(2).MenuItems(0).Text = "Order Form"
                 .Item(2).MenuItems(1).Text = "Word Document"
                 .Item(2).MenuItems(2).Text = "Order Status"
-                ' Print submenu entries 4 and 5 are set only in this branch. Entry 3 is skipped.
+                ' Print submenu entries 4 and 5 are set in every branch. Entry 3 is skipped.
                 .Item(2).MenuItems(4).Text = "Print a Barcode"
                 .Item(2).MenuItems(5).Text = "Barcodes for a Document"
 
@@ -336,8 +350,8 @@ Partial Public Class PCFL80_Lista
             End With
 
         ElseIf mLang = "s" Then
-            ' This branch follows the same shape as the English one, minus the English-only keys
-            ' and indices. It shares the same gaps in the toolbar captions and tooltips.
+            ' This branch follows the same shape as the English one. It shares the same gaps in
+            ' the toolbar captions.
             MyBase.Text = "Lasernet 2000 - Pedidos de Clientes"
 
             With MainMenu0L.Tools
@@ -392,6 +406,8 @@ Partial Public Class PCFL80_Lista
                 .Item("miUtilLangSpa").SharedProps.Caption = "Espanhol"
                 .Item("miUtilLangFre").SharedProps.Caption = "Francês"
                 .Item("miUtilConfig").SharedProps.Caption = "Localização da Base de Dados"
+                .Item("miUtilMessage").SharedProps.Caption = "Enviar Mensaje"
+                .Item("miUtilMelhores").SharedProps.Caption = "Mejores Clientes"
 
                 .Item("miHelp").SharedProps.Caption = "Ajuda"
                 .Item("miHelpManual").SharedProps.Caption = "Manual"
@@ -400,8 +416,8 @@ Partial Public Class PCFL80_Lista
                 .Item("miHelpVersion").SharedProps.Caption = "Versão"
             End With
 
-            ' Like the English block, this sets five captions and no tooltips. The rest keep
-            ' whatever text they last had.
+            ' Like the English block, this sets five captions. The rest keep whatever text they
+            ' last had.
             With Toolbar1.Toolbars(0).Tools
                 .Item("Ajuda").SharedProps.Caption = "Ayuda"
                 .Item("Forn").SharedProps.Caption = "Prov"
@@ -410,7 +426,21 @@ Partial Public Class PCFL80_Lista
                 .Item("Saída").SharedProps.Caption = "Salida"
             End With
 
-            ' This uses the same positional indices as the other branches, and 13 is not set here.
+            With Toolbar1.Toolbars(0).Tools
+                .Item("Ajuda").SharedProps.ToolTipText = "Manual en Linea"
+                .Item("Clientes").SharedProps.ToolTipText = "Fichero de Clientes"
+                .Item("Prod").SharedProps.ToolTipText = "Fichero de Productos"
+                .Item("Forn").SharedProps.ToolTipText = "Fichero de Proveedores"
+                .Item("Pg Up").SharedProps.ToolTipText = "Pagina Anterior"
+                .Item("Pg Dn").SharedProps.ToolTipText = "Pagina Siguiente"
+                .Item("Calc").SharedProps.ToolTipText = "Calculadora"
+                .Item("Calend").SharedProps.ToolTipText = "Calendario"
+                .Item("Notas").SharedProps.ToolTipText = "Anotaciones Diversas"
+                .Item("Email").SharedProps.ToolTipText = "Envio de EMails"
+                .Item("Saída").SharedProps.ToolTipText = "Salir de este programa"
+            End With
+
+            ' This uses the same positional indices as the other branches.
             With ContextL80
                 .MenuItems(0).Text = "Nuevo Pedido"
                 .MenuItems(1).Text = "Ver un Pedido"
@@ -421,6 +451,7 @@ Partial Public Class PCFL80_Lista
                 .MenuItems(8).Text = "Total de Pedidos"
                 .MenuItems(10).Text = "Pesquisar"
                 .MenuItems(11).Text = "Cambia la Sequencia"
+                .MenuItems(13).Text = "Escaneo de Documentos"
             End With
 
             With ContextL80.MenuItems
@@ -433,6 +464,8 @@ Partial Public Class PCFL80_Lista
                 .Item(2).MenuItems(0).Text = "Formulario del Pedido"
                 .Item(2).MenuItems(1).Text = "Documento en Word"
                 .Item(2).MenuItems(2).Text = "Situacione del Pedido"
+                .Item(2).MenuItems(4).Text = "Imprimir Codigo de Barras"
+                .Item(2).MenuItems(5).Text = "Codigos de Barras para un Documento"
 
                 .Item(10).MenuItems(0).Text = "Pedido"
                 .Item(10).MenuItems(1).Text = "Cliente"
