@@ -154,6 +154,7 @@ Partial Public Class PCFL80_Lista
                 ' Engine Type=5 makes Jet create a Jet 4.0 format database.
                 Dim m As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\NewMDB.mdb;Jet OLEDB:Engine Type=5"
                 catNewMDB.Create(m)
+                CType(catNewMDB.ActiveConnection, ADODB.Connection).Close()
                 MsgBox("Ficheiro c:\NewMDB.mdb foi criado!")
             Case "Teste Y Cria Tabela"
                 MsgBox("Vai criar uma tabela Produtos no ficheiro C:\NewMDB.mdb usando o ADOX Catalog", vbInformation)
@@ -163,6 +164,7 @@ Partial Public Class PCFL80_Lista
                 ' The file must already exist, normally created by Teste X Cria MDB. Nothing here
                 ' checks for it before opening.
                 CN.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\NewMDB.mdb")
+                Try
                 ' The catalog works through this open connection. The table is only written to the
                 ' file by Cat.Tables.Append below.
                 Cat.ActiveConnection = CN
@@ -179,7 +181,9 @@ Partial Public Class PCFL80_Lista
                 tbl.Keys.Append("PrimaryKey", ADOX.KeyTypeEnum.adKeyPrimary, "Codigo")
                 Cat.Tables.Append(tbl)
                 tbl = Nothing
+                Finally
                 CN.Close()
+                End Try
                 CN = Nothing
                 MsgBox("Tabela Produtos adicionada ao c:\NewMDB.mdb!")
             Case "Teste C POS"
