@@ -463,7 +463,7 @@ Public Class PCFL81_Podem_Ser_Entregues
 
             If mTstBob = False Then
                 sx_CloseAll()
-                MsgBox("Faltam matrículas e locais - Não pode transferir", MsgBoxStyle.YesNo, mSystemName)
+                MsgBox("Faltam matrículas e locais - Não pode transferir", MsgBoxStyle.Exclamation, mSystemName)
                 Exit Sub
             Else
                 ' Valida Bobines e locais
@@ -604,6 +604,8 @@ Public Class PCFL81_Podem_Ser_Entregues
             sEncDt.Text = xx_GetDateString("P_ENC_DT")
             sVend.Text = sx_GetString("P_VEND")
             sObs1.Text = sx_GetString("P_NOTAS1")
+            sOF.Text = sx_GetString("P_OF")
+            sBobCli.Checked = (sx_GetString("P_BOBCLI") = "C")
 
             sx_Close()
 
@@ -986,7 +988,7 @@ Public Class PCFL81_Podem_Ser_Entregues
         Grid3.DisplayLayout.Bands(0).Columns("Recno").Width = 50
         Grid3.DisplayLayout.Bands(0).Columns("Quant").CellAppearance.TextHAlign = HAlign.Right
         Grid3.DisplayLayout.Bands(0).Columns("Recno").CellAppearance.TextHAlign = HAlign.Right
-        Grid3.DisplayLayout.Bands(0).Columns("Quant").SortIndicator = SortIndicator.Descending
+        Grid3.DisplayLayout.Bands(0).Columns("Quantx").SortIndicator = SortIndicator.Descending
 
     End Sub
 
@@ -1004,6 +1006,7 @@ Public Class PCFL81_Podem_Ser_Entregues
 
         Dim mOfx As Object
 
+        If Grid3.ActiveRow Is Nothing Then Exit Sub
         i = Grid3.ActiveRow.Index
         mx = Grid3.Rows(i).Cells("RecNo").Text
 
@@ -1030,11 +1033,11 @@ Public Class PCFL81_Podem_Ser_Entregues
 
         sx_Go(mPointer1)
 
-        mQuanty = sx_GetDouble("P_QTY_PED")
+        mQuanty = CDbl(sQuant.Text)
 
-        ' The stored ordered quantity must fit within what the bobine has left. For example, 500
+        ' The ordered quantity on screen must fit within what the bobine has left. For example, 500
         ' left and 600 ordered is refused with nothing written.
-        If sx_GetDouble("P_QTY_PED") > mQuantx Then
+        If mQuanty > mQuantx Then
             sx_Close()
             MsgBox("Quantidade insuficiênte", MsgBoxStyle.Exclamation, mSystemName)
             Exit Sub
@@ -1140,13 +1143,14 @@ Public Class PCFL81_Podem_Ser_Entregues
         ' These values are read before sx_AppendBlank because the appended blank record becomes
         ' the current record. After that, the original line's price, tax and discount fields can
         ' no longer be reached.
-        Dim mEmb As Object, mDesc As Object, mUn As Object, mKm As Object, mEncCli As Object
+        Dim mEmb As Object, mDesc As Object, mUn As Object, mKm As Object, mEncCli As Object, mCliStat As Object
 
         mEmb = sx_GetString("P_EMBALA")
         mDesc = sx_GetString("P_DESC")
         mUn = sx_GetString("P_UN")
         mKm = sx_GetString("P_KM")
         mEncCli = sx_GetString("P_ENCCLI")
+        mCliStat = sx_GetString("P_CLISTAT")
         mLocalX = sx_GetString("P_LOCAL")
         mUnit = sx_GetDouble("P_UNIT")
         mTaxaIva = sx_GetDouble("P_IVA")
@@ -1189,6 +1193,7 @@ Public Class PCFL81_Podem_Ser_Entregues
         sx_PutDouble("P_DESCT3", mDesct3)
         sx_PutDouble("P_DESCT4", mDesct4)
         sx_PutString("P_ENCCLI", mEncCli)
+        sx_PutString("P_CLISTAT", mCliStat)
         If sBobCli.Checked = True Then
             sx_PutString("P_BOBCLI", "C")
         Else
