@@ -149,7 +149,8 @@ Public Class PCFMAP_K34_Status_Orçamentos
         xUse(fPCFVEN, "SHARE")
         ' The name is turned back into a code. With no match the text becomes blank, which drops
         ' the salesperson filter.
-        If sx_Locate("A_NAME = '" & wVend & "'", 0, 0) Then
+        Dim wQ As String = If(InStr(wVend, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & wQ & wVend & wQ, 0, 0) Then
             wVend = sx_GetString("A_CODE")
         Else
             wVend = ""
@@ -407,6 +408,9 @@ Public Class PCFMAP_K34_Status_Orçamentos
     ''' before the filter is built.
     ''' </summary>
     Private Sub btnPrint_GotFocus(sender As Object, e As System.EventArgs) Handles btnPrint.GotFocus
+        If sCliCode.Width = mWid2 Then
+            Call xPosCli()
+        End If
         If sVendCode.Width = mWid2 Then
             Call xPosVend()
         End If
