@@ -122,6 +122,7 @@ Public Class PCFMAP_150_Documentos_Cliente
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        If sCliCode.Width = mWid2 Then xPosCli()
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
         w_file = mTempFolder + "T0000150"
@@ -147,9 +148,10 @@ Public Class PCFMAP_150_Documentos_Cliente
         ' Report settings live in module-level variables set above, and CRPrint is shown after
         ' this form is disposed.
         Me.Hide()
-        Dim mForm As New CRPrint
+        Dim mForm As CRPrint
         mForm = New CRPrint
         mForm.ShowDialog()
+        mForm.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
@@ -288,6 +290,7 @@ Public Class PCFMAP_150_Documentos_Cliente
             sx_Close()
             Exit Function
         End If
+        sx_SetSoftSeek(0)
         lExtract.Visible = True
         UltraProgressBar1.Visible = True
         lExtract.Refresh()
@@ -421,8 +424,8 @@ Public Class PCFMAP_150_Documentos_Cliente
 
             ' This is a minimum age. With 30 days, a document issued 20 days before today is
             ' dropped. Zero turns the test off.
-            If Int(sDias.Text) > 0 Then
-                If DateDiff(DateInterval.Day, w_invdt, Today) < Int(sDias.Text) Then
+            If Int(Val(sDias.Text)) > 0 Then
+                If DateDiff(DateInterval.Day, w_invdt, Today) < Int(Val(sDias.Text)) Then
                     w_append = False
                 End If
             End If
@@ -593,7 +596,7 @@ Public Class PCFMAP_150_Documentos_Cliente
     End Sub
 
     Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = System.Windows.Forms.Keys.Escape Then Me.Dispose()
+        If e.KeyCode = System.Windows.Forms.Keys.Escape Then lCancel = True : Me.Dispose()
     End Sub
 
     Function set_prompts(ByVal mLang As String)
