@@ -61,13 +61,17 @@ Public Class PCFMAP_151_Vendas_por_Vendedor
 
         ' The same temporary file name is used every time, and xCriaTempFile recreates it.
         w_file = mTempFolder + "T0000151"
+        btnPrint.Enabled = False
         xCriaTempFile(w_file)
 
         ' False means no transactions and Nothing means cancelled; CBool turns both into False, so
         ' both exit here.
         Dim mRetVal As Boolean = CBool(xExtraiDados())
 
-        If mRetVal = False Then Exit Sub
+        If mRetVal = False Then
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
+            Exit Sub
+        End If
 
         btnPrint.Enabled = False
 
@@ -217,7 +221,14 @@ Public Class PCFMAP_151_Vendas_por_Vendedor
         End If
 
         sx_Seek(Format(sDateFrom.Value, "yyyyMMdd"))
-        If sx_Eof() = True Then
+        If sx_Eof() = 0 Then
+            If sMapType.CheckedIndex = 0 Then
+                If Not Trim(sx_GetString("F_INV_DT")) = "" Then mProxMes = xx_GetDateString("F_INV_DT")
+            Else
+                If Not Trim(sx_GetString("F_RECVD_DT")) = "" Then mProxMes = xx_GetDateString("F_RECVD_DT")
+            End If
+        End If
+        If sx_Eof() = True Or mProxMes > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
