@@ -43,6 +43,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
             ' The button stays disabled because DoEvents inside the extraction would otherwise let
             ' a second click start another run on the same temp file.
             btnPrint.Enabled = False
+            lCancel = False
 
 
             If Me.sMapType.CheckedIndex = 0 Then
@@ -104,13 +105,15 @@ Public Class PCFMAP_152_Lista_de_Pesos
             ' screen open with the message.
             If File.Exists(mReport) = False Then
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+                btnPrint.Enabled = True
                 Exit Sub
             End If
             Me.Hide()
 
             Dim y As New CRPrint
-            Dim x As New CRPrint
+            Dim x As CRPrint = y
             x.ShowDialog()
+            x.Dispose()
 
         Finally
         End Try
@@ -246,7 +249,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
         Dim w_selstatus = "BC"
         Dim w_seldoctp = "G"
 
-        Call XUSE(fPCFMOV, "SHARE")
+        w_movarea = XUSE(fPCFMOV, "SHARE")
         Call sx_SetOrder(sx_TagArea("PCFMOV2"))
         Dim w_seek0 As String
         w_seek0 = Format(sDateFrom.Value, "yyyyMMdd")
@@ -417,10 +420,10 @@ Public Class PCFMAP_152_Lista_de_Pesos
             Call sx_Skip(1)
             If sx_Eof <> 0 Then
             Else
-                If Mid(sx_GetString("F_INV_DT"), 1, 1) = Space(1) Then
+                If Mid(sx_GetString("A_DATE"), 1, 1) = Space(1) Then
                     w_date = xNodate
                 Else
-                    w_date = xx_GetDateString("F_INV_DT")
+                    w_date = xx_GetDateString("A_DATE")
                 End If
 
                 ' Same early stop as in the invoice extraction: a record dated past sDateTo forces
@@ -445,8 +448,8 @@ Public Class PCFMAP_152_Lista_de_Pesos
 
         Dim w_nr_from = Format(sDateFrom.Value, "yyyyMMdd")
         Dim w_nr_to = Format(sDateTo.Value, "yyyyMMdd")
-        Dim w_selstatus = "BC"
-        Dim w_seldoctp = "G"
+        Dim w_selstatus = "BCX"
+        Dim w_seldoctp = "FCD$"
 
         Dim w_fctarea = XUSE(fPCFFCT, "SHARE")
         Call sx_SetOrder(sx_TagArea("PCFFCT3"))
@@ -461,6 +464,8 @@ Public Class PCFMAP_152_Lista_de_Pesos
             Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
 
@@ -560,7 +565,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
             ' Selecao de transaccoes
             '-----------------------------------
             Dim lSel = True
-            ' Only document type G with status B or C is written. Other records are still read so
+            ' Only document types F, C, D or $ with status B, C or X are written. Other records are still read so
             ' the loop can reach the end of the range.
             If InStr(w_seldoctp, mDocTp) <= 0 Then
                 lSel = False
@@ -772,13 +777,13 @@ Public Class PCFMAP_152_Lista_de_Pesos
             Dim w_weight As Double = 0
 
             Dim w_prodmov = sx_GetString("A_PRODUCT")
-            Dim w_dateMov = DTOS(CDate(xx_GetDateString("A_DATE")))
+            Dim w_dateMov = xMovDateKey()
 
             Dim w_weightline
             ' The loop relies on PCFMOV3 holding each product's movements together in date order.
             ' Dates are compared as eight-digit year-month-day text, which sorts in the same order
             ' as the dates themselves.
-            Do While sx_GetString("A_PRODUCT") = w_prod And DTOS(CDate(xx_GetDateString("A_DATE"))) >= w_nr_from And DTOS(CDate(xx_GetDateString("A_DATE"))) <= w_nr_to And sx_Eof() = 0
+            Do While sx_GetString("A_PRODUCT") = w_prod And xMovDateKey() >= w_nr_from And xMovDateKey() <= w_nr_to And sx_Eof() = 0
 
 
                 '----------------------------------
@@ -799,9 +804,9 @@ Public Class PCFMAP_152_Lista_de_Pesos
                         w_weightline = 0
                     Else
                         mQuant = sx_GetDouble("A_QUANT")
-                        ' P_WEIGHT is scaled per 100 of quantity here. For example, a P_WEIGHT of
+                        ' P_WEIGHT2 is scaled per 100 of quantity here. For example, a P_WEIGHT2 of
                         ' 30 and a quantity of 200 give 30 / 100 × 200 = 60.
-                        w_weightline = mQuant * (w_peso / 100)
+                        w_weightline = mQuant * (w_peso2 / 100)
                     End If
 
                     If sx_GetString("A_DOC_TP") = "C" Then
@@ -818,7 +823,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
                 Dim w_mvrecno = sx_RecNo()
                 ' The record is already skipped at this point, so leaving here stops before a
                 ' movement dated after the range is counted.
-                If DTOS(CDate(xx_GetDateString("A_DATE"))) > w_nr_to Then Exit Do
+                If xMovDateKey() > w_nr_to Then Exit Do
             Loop
 
             ' Only products with a non-zero total are written. A product whose credits exactly
@@ -843,6 +848,11 @@ Public Class PCFMAP_152_Lista_de_Pesos
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
 
+    End Function
+
+    Private Function xMovDateKey() As String
+        If Mid(sx_GetString("A_DATE"), 1, 1) = Space(1) Then Return ""
+        Return DTOS(CDate(xx_GetDateString("A_DATE")))
     End Function
 
     Private Sub sMapType_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sMapType.ValueChanged
