@@ -102,7 +102,9 @@ Public Class PCFMAP_153_Invoices
     Private Sub btnPrint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnPrint.Click
 
         btnPrint.Enabled = False
-        ' Resets both combos to code mode before extraction reads their text.
+        ' Resolves a client name to a code and resets both combos to code mode before extraction
+        ' reads their text.
+        If sCliCode.Width = mWid2 Then xPosCli()
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
 
@@ -110,9 +112,13 @@ Public Class PCFMAP_153_Invoices
         w_file = Lasernet1.mTempFolder & "T0000153"
         Call xCriaTempFile(w_file)
 
-        Call xExtraiDados()
+        Dim lHasData As Boolean = xExtraiDados()
 
         If lCancel Then Exit Sub
+        If Not lHasData Then
+            btnPrint.Enabled = True
+            Exit Sub
+        End If
 
         ' The report settings are placed in Lasernet1 before the form is disposed, since the
         ' report form takes them from there.
@@ -125,14 +131,15 @@ Public Class PCFMAP_153_Invoices
         Me.Cursor = Cursors.Default
         If Not File.Exists(Lasernet1.mReport) Then
             MsgBox("O mapa " & Lasernet1.mReport & " não existe", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
 
         Me.Hide()
 
-        Dim CRPrint As New CRPrint
         Dim mFrm As New CRPrint
         mFrm.ShowDialog()
+        mFrm.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCancel.Click
@@ -166,7 +173,8 @@ Public Class PCFMAP_153_Invoices
         LasernetX.XUSE(Lasernet1.fPCFVEN, "SHARE")
         Dim w_code
         ' A name that is not found clears the code, which removes the vendor filter.
-        If sx_Locate("A_NAME = '" & w_name & "'", 0, 0) <> 0 Then
+        Dim w_q As String = If(InStr(w_name, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & w_q & w_name & w_q, 0, 0) <> 0 Then
             w_code = sx_GetString("A_CODE")
         Else
             w_code = ""
@@ -259,12 +267,13 @@ Public Class PCFMAP_153_Invoices
         ' start there.
         sx_SetSoftSeek(-1)              'fica no registo anterior se nao encontrar exacto
         sx_Seek(lKey)
-        ' End of file here means nothing is stored at or after the start date.
-        If sx_Eof() = -1 Then
+        sx_SetSoftSeek(0)
+        ' End of file here, or a first date past the end date, means nothing is stored in the range.
+        If sx_Eof() = -1 OrElse xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value) Then
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
-            Exit Function
+            Return False
         End If
 
         lExtract.Visible = True
@@ -332,12 +341,16 @@ Public Class PCFMAP_153_Invoices
             Dim w_stocktp = sx_GetString("F_STOCK_TP")
             Dim w_recnum = sx_GetString("F_RECNUM")
             Dim w_total = sx_GetDouble("F_TOTLIQ")
-            ' Only F_TOTLIQ is divided by mEscEcu; IVA, cost and received amounts are copied as
-            ' read.
+            ' F_TOTLIQ, IVA, cost and received amounts are all divided by mEscEcu.
             If w_moeda <> "EUR" Then w_total = Lasernet1.Round(w_total / Lasernet1.mEscEcu, 2)
             Dim w_iva = sx_GetDouble("F_IVA")
             Dim w_custo = sx_GetDouble("F_TOTCUS")
             Dim w_recvd = sx_GetDouble("F_RECVD")
+            If w_moeda <> "EUR" Then
+                w_iva = Lasernet1.Round(w_iva / Lasernet1.mEscEcu, 2)
+                w_custo = Lasernet1.Round(w_custo / Lasernet1.mEscEcu, 2)
+                w_recvd = Lasernet1.Round(w_recvd / Lasernet1.mEscEcu, 2)
+            End If
 
             ' Credit notes are stored negative so that report totals come out net.
             If Lasernet1.mDocTp = "C" Then
@@ -491,6 +504,7 @@ Public Class PCFMAP_153_Invoices
 
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
+        Return True
 
     End Function
 
