@@ -74,11 +74,13 @@ Public Class PCFMAP_154_Vendas_por_Cliente
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        lCancel = True
         Dispose()
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        If sCliCode.Width = mWid2 Then Call xPosCli()
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
 
@@ -224,9 +226,10 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         sx_Seek(mSeek)
         sx_SetSoftSeek(0)
         ' Eof here means no record has a key at or after the start date.
-        If sx_Eof() = -1 Then
+        If sx_Eof() = -1 OrElse xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value) Then
             MsgBox("Não existem transacções para essa data")
             sx_Close()
+            lCancel = True
             Exit Function
         End If
         lExtract.Visible = True
@@ -285,11 +288,13 @@ Public Class PCFMAP_154_Vendas_por_Cliente
             mDp = sx_GetString("F_DEPT")
             mVa = sx_GetDouble("F_TOTLIQ")
             ' Amounts not in EUR are divided by the conversion rate and rounded to 2 decimals.
-            If mMoeda <> "EUR" Then
-                mVa = Round(mVa / Dranovik1.mEscEcu, 2)
-            End If
             mIv = sx_GetDouble("F_IVA")
             mCu = sx_GetDouble("F_TOTCUS")
+            If mMoeda <> "EUR" Then
+                mVa = Round(mVa / Dranovik1.mEscEcu, 2)
+                mIv = Round(mIv / Dranovik1.mEscEcu, 2)
+                mCu = Round(mCu / Dranovik1.mEscEcu, 2)
+            End If
             ' Credit notes are negated so they subtract from the customer's totals. For example,
             ' an invoice of 100 and a credit note of 30 leave 70.
             If mDocTp = "C" Then
@@ -351,10 +356,10 @@ Public Class PCFMAP_154_Vendas_por_Cliente
                 ' The temporary table holds one row per customer, keyed on CLIENTE. The first
                 ' matching document supplies the name, seller, department, class and type. Later
                 ' documents only add their amounts.
+                If mCodigo = "99999999" Then mCodigo = "F.R."
                 sx_Seek(mCodigo)
                 If sx_Found() = 0 Then
                     sx_AppendBlank()
-                    If mCodigo = "99999999" Then mCodigo = "F.R."
                     sx_PutString("CLIENTE", mCodigo)
                     sx_PutString("NOME", mCliName)
                     sx_PutString("VEND", mVend)
@@ -497,7 +502,10 @@ Public Class PCFMAP_154_Vendas_por_Cliente
     End Sub
 
     Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Escape Then Dispose()
+        If e.KeyCode = Keys.Escape Then
+            lCancel = True
+            Dispose()
+        End If
     End Sub
 
 End Class
