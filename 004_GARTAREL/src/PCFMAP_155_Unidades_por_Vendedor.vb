@@ -47,6 +47,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
         Label3.Text = Dranovik1.mMsg
     End Sub
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        lCancel = True
         Dispose()
     End Sub
 
@@ -195,6 +196,18 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
         Dim j As Object
         Dim nSel As Object
         sx_Select(w_f4)
+        If sx_Eof() = 0 Then
+            Dim mData0 As Date
+            If Trim(sx_GetString("F_INV_DT")) = "" Then
+                mData0 = Dranovik1.mNodate
+            Else
+                mData0 = xx_GetDateString("F_INV_DT")
+            End If
+            If mData0 > CDate(sDateTo.Value) Then
+                sx_GoBottom()
+                sx_Skip(1)
+            End If
+        End If
         i = 0
         j = 0
         nSel = 0
