@@ -422,7 +422,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
 
                     sx_PutDouble("LIQUIDO", mLiq)
                     Dim myPrcUnR, PrcUnR, myPrcUnSC, PrcUnSC, myPrcUnSRD, PrcUnSRD, mNRP, mNRP_vs_GIT, mNRP_vs_Y As Object
-                    myPrcUnR = mLiq / mPeso_T
+                    myPrcUnR = If(mPeso <> 0, mLiq / mPeso_T, 0)
                     ' This is the net price per 1000 units, e.g. 148.14 / 120 * 1000 = 1234.5.
                     PrcUnR = mLiq / mQuant * 1000
                     ' The client rebate percent is taken off, e.g. 5% of 1234.5 leaves 1172.775.
@@ -430,13 +430,13 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
                     myPrcUnSRD = mPrcX * 1000
                     ' This is the relative gap to the first price, e.g. against 1150 it is
                     ' (1172.775 - 1150) / 1150 = about 0.0198.
-                    mNRP = ((myPrcUnSC - myPrcUnSRD) / myPrcUnSRD)
+                    mNRP = If(mPrcX <> 0, ((myPrcUnSC - myPrcUnSRD) / myPrcUnSRD), 0)
 
                     PrcUnSC = mPrcY * 1000
                     PrcUnSRD = mPrcZ * 1000
 
-                    mNRP_vs_GIT = ((myPrcUnSC - PrcUnSC) / PrcUnSC)
-                    mNRP_vs_Y = ((myPrcUnSC - PrcUnSRD) / PrcUnSRD)
+                    mNRP_vs_GIT = If(mPrcY <> 0, ((myPrcUnSC - PrcUnSC) / PrcUnSC), 0)
+                    mNRP_vs_Y = If(mPrcZ <> 0, ((myPrcUnSC - PrcUnSRD) / PrcUnSRD), 0)
 
                     sx_PutDouble("PERCENT2", mNRP_vs_GIT)
                     sx_PutDouble("PERCENT3", mNRP_vs_Y)
@@ -450,7 +450,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
 
                     Dim myTotFact, myTotNrp, myKgCuKm, myKgCu, myPrcEurKg As Object
 
-                    myTotFact = (PrcUnR / mQuant) * 10 'total facturação
+                    myTotFact = (PrcUnR * mQuant) / 1000 'total facturação
                     ' Total NRP is the per-1000 price times quantity over 1000, e.g. 1172.775 *
                     ' 120 / 1000 = 140.733.
                     myTotNrp = (myPrcUnSC * mQuant) / 1000  'total nrp
@@ -458,7 +458,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
                     ' 1000 × mPeso per 1000 units gives mPeso × mQuant in total, the same as
                     ' mPeso_T.
                     myKgCu = (myKgCuKm * mQuant) / 1000
-                    myPrcEurKg = myTotNrp / myKgCu
+                    myPrcEurKg = If(mPeso <> 0, myTotNrp / myKgCu, 0)
 
                     sx_PutDouble("TOT_FACT", myTotFact)
                     sx_PutDouble("TOT_NRP", myTotNrp)
@@ -497,8 +497,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
         ' All areas are closed first so the temp table can be reopened exclusively for the
         ' exclusion pass.
         sx_CloseAll()
-        ' The exclusion pass, the record count and the completion labels run only when an
-        ' exclusion list is given.
+        ' The exclusion pass runs only when an exclusion list is given.
         If VB.Trim(mExclude) <> "" Then
             If InStr(mExclude, ",") - 1 < 0 Then
                 lenx = Len(VB.Trim(mExclude))
@@ -516,21 +515,21 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
                 sx_Skip(1)
             End While
             sx_Close()
-
-            fTemp = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
-            ' Deleted records are removed only when the table is packed. The table is reopened for
-            ' this step, so mItems counts only the rows that remain.
-            sx_Pack()
-            mItems = sx_RecCount()
-            sx_Close()
-
-
-            Label3.Text = "Processamento"
-            Label2.Text = "Completo"
-            Label5.Text = mItems.ToString & " registos seleccionados"
-            Label3.Refresh()
-            Label2.Refresh()
         End If
+
+        fTemp = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
+        ' Deleted records are removed only when the table is packed. The table is reopened for
+        ' this step, so mItems counts only the rows that remain.
+        sx_Pack()
+        mItems = sx_RecCount()
+        sx_Close()
+
+
+        Label3.Text = "Processamento"
+        Label2.Text = "Completo"
+        Label5.Text = mItems.ToString & " registos seleccionados"
+        Label3.Refresh()
+        Label2.Refresh()
     End Function
 
 End Class
