@@ -87,7 +87,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
 
         Grid1.Cols(11).Format = "dd/MM/yyyy"
         Grid1.Cols(13).Format = "###,##0"
-        Grid1.Cols(15).Format = "###,##0.000"
+        Grid1.Cols(14).Format = "###,##0.000"
         Grid1.Cols(15).Format = "€###,##0.00"
         ' With 1234.5, this format shows €1,234.50. The group and decimal separators follow the
         ' current culture.
