@@ -329,6 +329,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
             ' before this line.
             mGroupI = "Sub Total Grupo " & mGroup
             sheet(mRow_xls, 19).Value = mGroupI
+            sheet(mRow_xls, 14).Formula = mMESTART
             sheet(mRow_xls, 20).Formula = mMEEND
             sheet(mRow_xls, 21).Formula = mMEEND2
             sheet(mRow_xls, 23).Formula = mMEEUUR
@@ -373,6 +374,8 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
         ' Total row.
         mRow_xls = mRow_xls + 1
         sheet(mRow_xls, 19).Value = "Total"
+        sheet(mRow_xls, 14).Formula = mGroup
+        sheet(mRow_xls, 14).Style = mStyle_contentS_number
         sheet(mRow_xls, 20).Formula = mGroupI
         sheet(mRow_xls, 21).Formula = mGroupS
         sheet(mRow_xls, 23).Formula = mMEEND
