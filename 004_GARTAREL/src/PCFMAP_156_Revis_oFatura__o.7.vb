@@ -386,6 +386,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
 
             ' The label goes in column T so that it sits next to the totals in U onward.
             sheet(mRow, 19).Value = xGrup
+            sheet(mRow, 14).Formula = xaux
             sheet(mRow, 20).Formula = xaux2
             sheet(mRow, 21).Formula = xaux3
             sheet(mRow, 23).Formula = xaux4
@@ -433,6 +434,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
         mRow = mRow + 1
 
         sheet(mRow, 19).Value = "Total"
+        sheet(mRow, 14).Formula = aux1
         sheet(mRow, 20).Formula = aux2
         sheet(mRow, 21).Formula = aux3
         sheet(mRow, 23).Formula = aux4
