@@ -318,7 +318,8 @@ Public Class PCFMAP_190_Vendas_Produto
         t1 = Trim(sVendCode.Text)
         Call XUSE(fPCFVEN, "SHARE")
         ' A vendor name that is not found leaves an empty code, which disables the vendor filter.
-        If sx_Locate("A_NAME = '" & t1 & "'", 0, 0) <> 0 Then
+        Dim q As String = If(InStr(t1, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & q & t1 & q, 0, 0) <> 0 Then
 
             Vend = sx_GetString("A_CODE")
 
@@ -479,7 +480,8 @@ Public Class PCFMAP_190_Vendas_Produto
         ' is no exact match. EOF here therefore means no movements on or after that date.
         Call sx_SetSoftSeek(-1)
         Call sx_Seek(mDateSeek)
-        If sx_Eof() = -1 Then
+        Call sx_SetSoftSeek(0)
+        If sx_Eof() = -1 OrElse (Mid(sx_GetString("A_DATE"), 1, 1) <> Space(1) AndAlso xx_GetDateString("A_DATE") > sDateTo.Value) Then
             Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
@@ -825,7 +827,7 @@ Public Class PCFMAP_190_Vendas_Produto
                 Call sx_PutString("DESC3", prodDesc3)
                 Call sx_PutString("DESC4", prodDesc4)
                 Call sx_PutString("CLIENTE", cliCode)
-                Call sx_PutString("NOME", Trim(cliCode) & " " & cliName)
+                Call sx_PutString("NOME", cliCode)
                 Call sx_PutString("NUMERO", mNumber)
                 Call sx_PutDateString("DATA", docDate)
 
