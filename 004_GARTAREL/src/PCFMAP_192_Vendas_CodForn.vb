@@ -126,12 +126,13 @@ Public Class PCFMAP_192_Vendas_CodForn
         IO.File.Delete(w_file + ".DBF")
         tmpIndex = w_file + ".CDX"
         IO.File.Delete(tmpIndex)
-        ' The array length passed to sx_CreateNew is 27, one per field below. Adding a field needs
+        ' The array length passed to sx_CreateNew is 28, one per field below. Adding a field needs
         ' this bound raised.
-        ReDim Lista(26)
+        ReDim Lista(27)
 
         i = sx_CreateNew(w_file + ".DBF", "Tmp", SDEFOX, Lista.Length)
         sx_CreateField("DOCTP", "C", 1, 0)
+        sx_CreateField("STOCK_TP", "C", 1, 0)
         sx_CreateField("PRODUTO", "C", 12, 0)
         sx_CreateField("ARTICULO", "C", 12, 0)
         sx_CreateField("NOMBRE", "C", 35, 0)
@@ -246,7 +247,7 @@ Public Class PCFMAP_192_Vendas_CodForn
         ' must lead with the date in that form.
         sx_Seek(sDate)
 
-        If sx_Eof = True Then
+        If sx_Eof = True OrElse xx_GetDateString("A_DATE") > CDate(Me.sDateTo.Value) Then
 
             sx_SetSoftSeek(0)
 
@@ -257,6 +258,7 @@ Public Class PCFMAP_192_Vendas_CodForn
             Exit Function
 
         End If
+        sx_SetSoftSeek(0)
 
         lExtract.Visible = True
         lExtract.Refresh()
@@ -333,16 +335,10 @@ Public Class PCFMAP_192_Vendas_CodForn
 
             xCalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, sIvaTp, mTaxaIva, mMoeda, mCambio)
 
-            mUnitAfterDiscount = mUnitAfterDiscount * (100 - sSizeAfterDisc) / 100
-
             ' When A_DOWN_TP is 2, A_DOWN is a percentage taken off the net. A_DOWN 5 on 200 gives
             ' 190.
             If sx_GetString("A_DOWN_TP") = "2" Then
                 mLiq = mLiq * (100 - sx_GetDouble("A_DOWN")) / 100
-            End If
-
-            If sSizeAfterDisc > 0 Then
-                mLiq = mLiq * (100 - sSizeAfterDisc) / 100
             End If
 
             lPass = True
@@ -397,6 +393,12 @@ Public Class PCFMAP_192_Vendas_CodForn
                     sSizeAfterDisc = 0
                 End If
 
+                mUnitAfterDiscount = mUnitAfterDiscount * (100 - sSizeAfterDisc) / 100
+
+                If sSizeAfterDisc > 0 Then
+                    mLiq = mLiq * (100 - sSizeAfterDisc) / 100
+                End If
+
                 sPeso = 0
                 sPesoTotal = 0
 
@@ -415,6 +417,8 @@ Public Class PCFMAP_192_Vendas_CodForn
                             sPeso = 0
                         End If
                     Else
+                        sStock = ""
+                        sNombre = ""
                         sPeso = 0
                     End If
                 End If
@@ -576,7 +580,7 @@ Public Class PCFMAP_192_Vendas_CodForn
                 sx_Select(tempo)
                 sx_AppendBlank()
                 sx_PutString("PRODUTO", aProduto)
-                sx_PutString("FAMILIA", Mid(aArticulo, 1, mFamLen))
+                sx_PutString("FAMILIA", aFam)
                 sx_PutString("DESC1", aDesc1)
                 sx_PutString("ARTICULO", aArticulo)
                 sx_PutString("NOMBRE", aNome)
