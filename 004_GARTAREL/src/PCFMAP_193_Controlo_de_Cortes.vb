@@ -47,7 +47,10 @@ Public Class PCFMAP_193_Controlo_de_Cortes
         xExtraiDados()
         ' No report is shown if the operator cancelled or nothing was selected.
         If lCancel Then Return
-        If mSelected <= 0 Then Return
+        If mSelected <= 0 Then
+            btnPrint.Enabled = True
+            Return
+        End If
 
 
         ' Cabeçalho
@@ -66,6 +69,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
 
         If Not File.Exists(mReport) Then
             MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+            btnPrint.Enabled = True
             Return
         End If
         Me.Hide()
@@ -310,6 +314,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
 
                     ' Cliente
 
+                    wNome = ""
                     w_err = sx_Seek(wClient)
                     If sx_Eof() = False Then
                         wNome = Trim(sx_GetString("C_NAME"))  ' Verifica nome
@@ -543,6 +548,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
         Do While sx_Eof() = False
 
             mType = sx_GetString("A_TYPE")
+            mStatus = sx_GetString("A_STATUS")
             mStockTp = sx_GetString("A_STOCK_TP")
             mDocTp = sx_GetString("A_DOC_TP")
 
@@ -550,7 +556,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
 
             '  Guia de Remessa  &&&& TEM QUE SER SERVIÇO
 
-            If mType = "2" And mDocTp = "G" And wCABO = "S" And mStockTp = "S" Then
+            If mType = "2" And mDocTp = "G" And wCABO = "S" And mStockTp = "S" And InStr("BCX", mStatus) > 0 Then
 
                 Dim wprodct As String = sx_GetString("A_PRODUCT")
                 Dim wDesc1 As String = sx_GetString("A_DESC_1")
