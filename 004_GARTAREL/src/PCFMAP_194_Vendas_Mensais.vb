@@ -103,6 +103,8 @@ Public Class PCFMAP_194_Vendas_Mensais
         r = Lasernet1.mReport
         If Not System.IO.File.Exists(r) Then
             MsgBox("O mapa " & Lasernet1.mReport & " não existe", MsgBoxStyle.Critical)
+            Gauge2.Visible = False
+            btnPrint.Enabled = True
         Else
             Me.Hide()
             Dim oPrinter As New CRPrint
@@ -122,7 +124,13 @@ Public Class PCFMAP_194_Vendas_Mensais
         ' The NORVALIA2 key is the name padded to 35 characters. The seek turns the chosen name back
         ' into its client code.
         sx_Seek(Mid(B1 & Space(35), 1, 35))
-        mCliCode = sx_GetString("C_CLIENT")
+        If Trim(B1) = "FATURAS/RECIBO" Then
+            mCliCode = "99999999"
+        ElseIf sx_Eof() = 0 And Mid(sx_GetString("C_NAME") & Space(35), 1, 35) = Mid(B1 & Space(35), 1, 35) Then
+            mCliCode = sx_GetString("C_CLIENT")
+        Else
+            mCliCode = ""
+        End If
         sx_Close()
 
         sCliCode.Text = mCliCode
@@ -136,7 +144,7 @@ Public Class PCFMAP_194_Vendas_Mensais
         mCol = Trim(sVendCode.Text)
         XUSE(fPCFVEN, "SHARE")
         ' If no salesperson has that name, the code is cleared, which means all salespeople.
-        If sx_Locate("A_NAME = '" & mCol & "'", 0, 0) <> 0 Then
+        If sx_Locate("A_NAME = '" & Replace(mCol, "'", "' + CHR(39) + '") & "'", 0, 0) <> 0 Then
             w_cli = sx_GetString("A_CODE")
         Else
             w_cli = ""
@@ -227,7 +235,7 @@ Public Class PCFMAP_194_Vendas_Mensais
 
         '           Lê os clientes
 
-        If Trim(sCliCode.Text) = "" Then
+        If Trim(sCliCode.Text) = "" Or Mid(sCliCode.Text, 1, 8) = "99999999" Then
             sx_GoTop()
         Else
             sx_Seek(Mid(sCliCode.Text, 1, 8))
@@ -237,7 +245,7 @@ Public Class PCFMAP_194_Vendas_Mensais
         Dim L0 As Object
 
         Y1 = 0 : xCont = 0
-        L0 = False
+        L0 = (Mid(sCliCode.Text, 1, 8) = "99999999")
 
         While sx_Eof() = 0
             ' Lets a Desiste click run mid-extraction so lCancel is seen on the next pass.
@@ -407,14 +415,16 @@ SkipQ:
                         If sx_GetString("A_DOWN_TP") = "2" Then
                             mLiq = mLiq * (100 - sx_GetDouble("A_DOWN")) / 100
                         End If
-                        mLiq = mLiq - (sx_GetDouble("A_QUANT") * sx_GetDouble("A_CUSTOS"))
+                        mLiq = mLiq - (mQuant * sx_GetDouble("A_CUSTOS"))
                     ElseIf Me.TipoMapa.CheckedIndex = 2 Then
                         ' Vai buscar o Liquido ao PCFPRO
                         mProduct = sx_GetString("A_PRODUCT")
                         mLiq = 0
                         If Trim(mProduct) <> "" Then
                             sx_Select(K)
+                            sx_SetSoftSeek(0)
                             sx_Seek(mProduct)
+                            sx_SetSoftSeek(-1)
                             If sx_Eof() = 0 Then
                                 If sx_GetString("P_CABO") = "S" Then
                                     ' Only products with P_CABO = "S" count, at P_WEIGHT / 100 per
