@@ -87,6 +87,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        lCancel = False
         '----- START EXTRACTION ---------------------------------
         w_file = mTempFolder & "T0000264"
         ' The temp DBF and CDX are rebuilt on every print, so rows from a previous run never carry
@@ -107,6 +108,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
 
         If Not IO.File.Exists(mReport) Then
             MsgBox("O mapa " & mReport & " não existe", VB.MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
         ' The report runs from the globals set above and the temp file, so the form can be
@@ -227,6 +229,8 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
         lExtract.Visible = True          ' mostra o progresso
@@ -285,6 +289,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
                 xDt = xx_GetDateString("A_DATE")
             End If
             xDate = Format(xDt, "yyyyMMdd")
+            If xDate > mDateTo Then Exit Do
             mDocTp = sx_GetString("A_DOC_TP")
             mStatus = sx_GetString("A_STATUS")
             mVend = sx_GetString("A_VEND")
@@ -332,9 +337,11 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
 
             '-----Exclude----------------------------
             If Trim(sExclude.Text) <> "" Then
-                ' This is a substring test on the raw exclude text, not a per-code match. Family
-                ' "43" is excluded by the text "340,431" because "43" appears inside it.
-                If InStr(sExclude.Text, xFamilia) > 0 Then mOK = False
+                ' Each code in the exclude text (separated by commas or line breaks) is trimmed and
+                ' compared with the whole family code.
+                For Each xCode As String In Split(Replace(sExclude.Text, vbCrLf, ","), ",")
+                    If Trim(xCode) = Trim(xFamilia) Then mOK = False
+                Next
             End If
 
             If mOK = True Then
