@@ -106,7 +106,7 @@ Public Class PCFMAP_197_Vendas_Diarias
         ' One blank row per day, both ends included; 1 to 31 March gives 31 rows. If From is after
         ' To, no rows exist and nothing is totalled.
         While xData <= sDateTo.Value
-            xD = WeekdayName(Weekday(xData, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System)
+            xD = WeekdayName(Weekday(xData, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday)
             xMes = DTOS(xData)
             sx_AppendBlank()
             sx_PutDateString("DATA", xData)
