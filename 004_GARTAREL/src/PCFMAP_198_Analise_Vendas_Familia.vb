@@ -140,9 +140,10 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
             Exit Sub
         End If
         '
-        Dim _Form As New CRPrint
+        Dim _Form As CRPrint
         _Form = New CRPrint
         _Form.ShowDialog()
+        _Form.Dispose()
         Me.Dispose()
 
     End Sub
@@ -181,7 +182,8 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
         '
         XUSE(fPCFVEN, "SHARE")
         ' A name that is not found leaves the box empty, which turns the seller filter off.
-        If sx_Locate("A_NAME = '" + lVendName + "'", 0, 0) Then
+        Dim lQuote As String = If(InStr(lVendName, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " + lQuote + lVendName + lQuote, 0, 0) Then
             lVendCode = sx_GetString("A_CODE")
         Else
             lVendCode = ""
@@ -457,9 +459,9 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
                     sx_AppendBlank()
                     sx_PutString("FAMILIA", familia)
                     sx_PutString("FAM_NOME", F_name)
-                    sx_PutString("ANO1", mAno1)
+                    sx_PutString("ANO1", mAno3)
                     sx_PutString("ANO2", mAno2)
-                    sx_PutString("ANO3", mAno3)
+                    sx_PutString("ANO3", mAno1)
                     svsum1 = 0
                     svsum2 = 0
                     svsum3 = 0
@@ -626,7 +628,7 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
         End If
         '
         If sMapType.CheckedIndex = 0 Then
-            sDate.Text = CDate(Today.Day & "/" & Today.Month & "/" & CStr(sAno.Value))
+            sDate.Text = DateAdd(DateInterval.Year, CInt(sAno.Value) - Today.Year, Today)
         Else
             sDate.Value = CDate("31/12/" & CStr(sAno.Value))
         End If
@@ -640,7 +642,7 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
         mAno3 = sAno.Value - 2
         '
         If sMapType.CheckedIndex = 0 Then
-            sDate.Text = CDate(Today.Day & "/" & Today.Month & "/" & CStr(sAno.Value))
+            sDate.Text = DateAdd(DateInterval.Year, CInt(sAno.Value) - Today.Year, Today)
         Else
             sDate.Value = CDate("31/12/" & CStr(sAno.Value))
         End If
