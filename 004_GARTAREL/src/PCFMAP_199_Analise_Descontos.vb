@@ -17,7 +17,7 @@ Public Class PCFMAP_199_Analise_Descontos
     Dim w_file As String
 
     ''' <summary>
-    ''' Set by Desiste and checked during extraction and after it.
+    ''' Set by Desiste, or when no transactions are found, and checked during extraction and after it.
     ''' </summary>
     Dim lCancel As Boolean = False
 
@@ -290,8 +290,10 @@ Public Class PCFMAP_199_Analise_Descontos
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
+            lCancel = True
             Exit Function
         End If
+        sx_SetSoftSeek(0)
         lExtract.Visible = True
         lExtract.Refresh()
 
@@ -316,6 +318,14 @@ Public Class PCFMAP_199_Analise_Descontos
         ' records. For example, 10,000 records give a maximum of 200. The bar is therefore filled
         ' to the maximum at the end.
         UltraProgressBar1.Maximum = w_recCount / 50
+
+        ' The first record's date is checked the same way as the peek at the end of the loop.
+        Dim w_firstDate As Date = mNodate
+        If Mid("" & (sx_GetString("A_DATE")), 1, 1) <> Space(1) Then w_firstDate = xx_GetDateString("A_DATE")
+        If w_firstDate > CDate(sDateTo.Value) Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
 
         'Store PCFMOV detail into the temporary file
         Do While sx_Eof() = 0
@@ -419,6 +429,7 @@ Public Class PCFMAP_199_Analise_Descontos
             If w_include = True Then
 
                 sx_Select(w_file_cli)
+                w_cliName = ""
                 sx_Seek(w_cliCode)
                 If sx_Eof() = 0 Then
                     w_cliName = Trim(sx_GetString("C_NAME"))
@@ -459,7 +470,7 @@ Public Class PCFMAP_199_Analise_Descontos
                 sx_PutString("TERMID", mTermId)
                 sx_PutString("DEPT", w_dept)
                 sx_PutString("CLASSE", w_class)
-                sx_PutString("MOEDA", w_currency)
+                sx_PutString("MOEDA", mMoeda)
 
                 sx_PutDouble("CAMBIO", mCambio)
                 sx_PutDouble("QUANT", mQuant)
@@ -592,10 +603,11 @@ Public Class PCFMAP_199_Analise_Descontos
     End Sub
 
     ''' <summary>
-    ''' Runs before the click, so the vendor filter compares against a code rather than a name.
+    ''' Runs before the click, so the client and vendor filters compare against codes rather than names.
     ''' </summary>
     Private Sub btnPrint_GotFocus(sender As Object, e As EventArgs) Handles btnPrint.GotFocus
 
+        If sCliCode.Width = mWid2 Then xPosCli()
         If sVendCode.Width = mWid2 Then xPosVend()
 
 
