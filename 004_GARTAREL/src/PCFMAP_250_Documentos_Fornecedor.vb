@@ -63,10 +63,10 @@ Public Class PCFMAP_250_Documentos_Fornecedor
         Call xCriaTempFile(w_file)
 
         'Extrai dados ja
+        lCancel = False
         Call xExtraiDados()
 
-        ' An extraction that stops on "no transactions" still reaches this point, because only
-        ' Cancel sets lCancel.
+        ' An extraction that stops on "no transactions" sets lCancel, so the report is not opened.
         If lCancel = False Then
 
             ' These shared settings are filled in before the CRPrint dialog is opened.
@@ -82,12 +82,15 @@ Public Class PCFMAP_250_Documentos_Fornecedor
             ' The file is checked before Dispose, so a missing report leaves the form open.
             If My.Computer.FileSystem.FileExists(mReport) = False Then
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+                btnPrint.Enabled = True
                 Exit Sub
             End If
             Me.Hide()
             Dim f As New CRPrint
             Dim fprt As New CRPrint
             fprt.ShowDialog()
+            fprt.Dispose()
+            f.Dispose()
 
         End If
 
@@ -209,6 +212,8 @@ Public Class PCFMAP_250_Documentos_Fornecedor
             Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
         lExtract.Visible = True
@@ -330,6 +335,9 @@ Public Class PCFMAP_250_Documentos_Fornecedor
 
             'Tipo Documentos
             If InStr(w_types, mDocTp) <= 0 Then
+                SelectINV = False
+            End If
+            If w_schedtd_dt > CDate(sDateTo.Value) Then
                 SelectINV = False
             End If
 
