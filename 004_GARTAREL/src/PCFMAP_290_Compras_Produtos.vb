@@ -82,6 +82,7 @@ Public Class PCFMAP_290_Compras_Produtos
         Else
             MsgBox("Lista de Pesos não está implementada", MsgBoxStyle.Critical)
             mReport = mPath8 & "CR_PCF291" & ".rpt"
+            btnPrint.Enabled = True
             Exit Sub
         End If
         mSubRep = ""
@@ -91,6 +92,7 @@ Public Class PCFMAP_290_Compras_Produtos
         Cursor = Cursors.Default
         If System.IO.File.Exists(mReport) = False Then
             MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+            btnPrint.Enabled = True
             Exit Sub
         End If
         ' The print form is opened after this form is disposed. It reads the report settings
@@ -248,6 +250,9 @@ Public Class PCFMAP_290_Compras_Produtos
             Else
                 w_Date = xx_GetDateString("A_DATE")
             End If
+            If w_Date > CDate(sDateTo.Value) Then
+                Exit While
+            End If
             Dim w_Class = sx_GetString("A_CLASS")
             Dim w_Obra = sx_GetString("A_OBRA")
             mMoeda = sx_GetString("A_MOEDA")
@@ -335,6 +340,7 @@ Public Class PCFMAP_290_Compras_Produtos
             If w_continue = True Then
                 sx_Select(CShort(w_FileFor))
                 sx_Seek(w_cliente)
+                w_Name = ""
                 If sx_Eof() = False Then
                     w_Name = Trim(sx_GetString("C_NAME"))
                     w_cliente = w_cliente
@@ -359,7 +365,7 @@ Public Class PCFMAP_290_Compras_Produtos
                 Dim w_QPeso = mQuant * w_Peso
                 sx_Select(CShort(w_file1))
                 sx_AppendBlank()
-                sx_PutString("TYPE", mType)
+                sx_PutString("TIPO", mType)
                 sx_PutString("DOCTP", mDocTp)
                 sx_PutString("STOCK_TP", mStockTp)
                 sx_PutString("PRODUTO", w_product)
