@@ -287,8 +287,9 @@ Public Class PCFMAP_CLI_Imprime_Contactos
             Exit Sub
         End If
         Dim Report As New CRPrint()
-        Dim _printForm As New CRPrint()
+        Dim _printForm As CRPrint = Report
         _printForm.ShowDialog()
+        _printForm.Dispose()
         ' Closes this screen once the report dialog returns.
         MyBase.Dispose()
     End Sub
