@@ -236,7 +236,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
 
 
             If oPass = True Then
-                If Trim(Me.sRegion.EditText) <> "" AndAlso mRegiao <> Mid(Me.sRegion.EditText, 1, 4) Then
+                If Trim(Me.sRegion.EditText) <> "" AndAlso mRegiao <> Mid(Me.sRegion.EditText, 1, 3) Then
                     oPass = False
                 End If
             End If
@@ -352,6 +352,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
             ' Only types F and D are counted; statuses A, D and X are excluded.
             If InStr("FD", sx_GetString("F_TYPE")) = 0 Then oPass = False
             If InStr("ADX", sx_GetString("F_STATUS")) > 0 Then oPass = False
+            If Mid(CObj(sx_GetString("F_INV_DT")), 1, 1) <> Space(1) AndAlso CDate(xx_GetDateString("F_INV_DT")) > CDate(Me.sDateTo.Value) Then oPass = False
 
             If oPass = True Then
                 ' A leading blank marks an empty date. mNodate lets the tests below skip it.
@@ -380,6 +381,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
                 'Converter para Euros
                 If zMoeda <> "EUR" Then
                     zTot = Round(zTot / mEscEcu, 2)
+                    zSld = Round(zSld / mEscEcu, 2)
                 End If
                 'Determinar Número de Dias
                 oDias = 0
