@@ -127,7 +127,7 @@ Public Class PCFMAP_CLI_Seguradora
         sx_SetSoftSeek(-1)
         sx_Seek(w_date)
         ' After this exit, btnPrint still goes on to open the report over the empty temp table.
-        If sx_Eof() = -1 Then
+        If sx_Eof() = -1 OrElse (Mid(sx_GetString("F_INV_DT"), 1, 1) <> Space(1) AndAlso xx_GetDateString("F_INV_DT") > CDate(sDateTo.Value)) Then
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
