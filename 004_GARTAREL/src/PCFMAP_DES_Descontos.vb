@@ -99,6 +99,8 @@ Public Class PCFMAP_DES_Descontos
         Dim rep0 As New CRPrint
         Dim frm As New CRPrint
         frm.ShowDialog()
+        frm.Dispose()
+        rep0.Dispose()
 
         Me.Dispose()
 
