@@ -81,9 +81,9 @@ Public Class PCFMAP_FOR_Lista_Fornecedores
 
         Me.Hide()
 
-        frm = New CRPrint()
         frm = CType(New CRPrint(), Form)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -209,9 +209,9 @@ Public Class PCFMAP_FOR_Lista_Fornecedores
 
                 w_cod = sx_GetString("F_SUPPLIER")
                 w_nome = sx_GetString("F_NAME")
-                ' mGrupo is reloaded from F_GROUP, so the value written is not the F_GRUPO value
+                ' mGrupo is reloaded from F_GRUPO, so the value written is the F_GRUPO value
                 ' tested above.
-                mGrupo = sx_GetString("F_GROUP")
+                mGrupo = sx_GetString("F_GRUPO")
                 w_classe = sx_GetString("F_CLASS")
                 mNivel = sx_GetString("F_NIVEL")
                 w_region = sx_GetString("F_REGION")
