@@ -130,11 +130,12 @@ Public Class PCFMAP_K32_Orçamentos
         End If
 
         Dim RepFrom As New CRPrint
-        Dim RepOBJ As New CRPrint
+        Dim RepOBJ As CRPrint
 
         RepOBJ = RepFrom
         ' ShowDialog blocks, so this form is disposed only after the report window closes.
         RepFrom.ShowDialog()
+        RepFrom.Dispose()
 
         Me.Dispose()
 
@@ -174,7 +175,8 @@ Public Class PCFMAP_K32_Orçamentos
         xuse(fPCFVEN, "SHARE")
         ' This searches by name without an index. If the name is not found, the combo is left
         ' empty.
-        If sx_Locate("A_NAME = '" & lVendName & "'", 0, 0) Then
+        Dim lQ As String = IIf(InStr(lVendName, "'") > 0, """", "'")
+        If sx_Locate("A_NAME = " & lQ & lVendName & lQ, 0, 0) Then
             lVendCode = sx_GetString("A_CODE")
         Else
             lVendCode = ""
@@ -428,7 +430,7 @@ Public Class PCFMAP_K32_Orçamentos
 
     End Sub
 
-    Private Sub sVendCode_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sVendCode.Enter
+    Private Sub sVendCode_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sVendCode.Enter, btnPrint.Enter
         If sCliCode.Width = mWid2 Then
             xPosCli()
         End If
