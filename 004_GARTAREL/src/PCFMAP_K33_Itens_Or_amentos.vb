@@ -188,9 +188,10 @@ Public Class PCFMAP_K33_Itens_Orçamentos
         End If
 
 
-        Dim form As New CRPrint()
+        Dim form As CRPrint
         form = New CRPrint()
         form.ShowDialog()
+        form.Dispose()
 
         ' The form closes after one report, so each print needs a new opening of this screen.
         Me.Dispose()
