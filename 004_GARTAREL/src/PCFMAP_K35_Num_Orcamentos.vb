@@ -49,22 +49,22 @@ Public Class PCFMAP_K35_Num_Orcamentos
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         mPrtFilter = ""
         mRepName = "Orçamentos por Operador"
+        mReport = mPath8 & "CR_PCFK35.rpt"
+        ' The report opens only if its layout file exists under mPath8.
+        If Not File.Exists(mReport) Then
+            MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         xExtraiDados()
         ' When the scan was interrupted the report is not opened.
         If lCancel = True Then
             Exit Sub
         End If
         mSelectedSort = ""
-        mReport = mPath8 & "CR_PCFK35.rpt"
         mSubRep = ""
         mPrtFilter = ""
         mChangeSeq = True
         Me.Cursor = System.Windows.Forms.Cursors.Default
-        ' The report opens only if its layout file exists under mPath8.
-        If Not File.Exists(mReport) Then
-            MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
-            Exit Sub
-        End If
         Dim objCR As New CRPrint
         objCR = New CRPrint
         objCR.ShowDialog()
@@ -140,14 +140,20 @@ Public Class PCFMAP_K35_Num_Orcamentos
 
         fTmp = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
         sx_SetOrder(sx_TagArea("TmpCdx1"))
+        sx_GoTop()
+        Do While sx_Eof = 0
+            sx_PutString("LAST_YR", sAno1.Text)
+            sx_PutString("CURR_YR", sAno2.Text)
+            sx_Skip(1)
+        Loop
 
         Dim counter As Object = 0
         Dim nTmp As Object = 0
         sx_Select(fOrc)
         sx_SetSoftSeek(-1)
         ' Soft seek is switched on only for this seek, so it stops at the first key at or after
-        ' "20170101" instead of hitting end of file when no key matches exactly.
-        sx_Seek("20170101")
+        ' January 1 of the earlier chosen year instead of hitting end of file when no key matches exactly.
+        sx_Seek(If(sAno1.Text < sAno2.Text, sAno1.Text, sAno2.Text) & "0101")
         sx_SetSoftSeek(0)
         Do While sx_Eof = 0
             ' DoEvents lets a click on Desiste set lCancel while the scan runs, and the loop
