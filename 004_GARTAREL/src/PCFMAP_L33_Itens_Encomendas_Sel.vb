@@ -88,7 +88,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
         XUSE(Dranovik1.fPCFVEN, "SHARE")
         ' The wide combo holds a vendor name. The name is converted back to its code, and the
         ' field is emptied when no vendor has that name.
-        If sx_Locate("A_NAME = '" & mCode & "'", 0, 0) Then
+        If sx_Locate("A_NAME = '" & Replace(mCode, "'", "'+CHR(39)+'") & "'", 0, 0) Then
             mCode = sx_GetString("A_CODE")
         Else
             mCode = ""
@@ -290,7 +290,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
             mPos = mPos + 1
             ' The bar is refreshed only every 50 records to keep redraws few on large files.
             If (mPos Mod 50) = 0 Then
-                UltraProgressBar1.Value = CInt(mPos / 50)
+                UltraProgressBar1.Value = CInt(mPos)
                 UltraProgressBar1.Refresh()
             End If
 
