@@ -75,7 +75,7 @@ Public Class PCFMAP_Lista_de_Estruturas
 
         'create dbf table in order to create an index
         Dim SDEFAULT As Integer = SDEFOX
-        XX_TMP = sx_CreateNew(XX_Ficheiro, "Tmp", SDEFAULT, 8)
+        XX_TMP = sx_CreateNew(XX_Ficheiro, "Tmp", SDEFAULT, 9)
 
         'criação dos campos
         sx_CreateField("PRODUTO", "C", 12, 0)
@@ -87,6 +87,7 @@ Public Class PCFMAP_Lista_de_Estruturas
         sx_CreateField("CUSTO", "N", 12, mDec)
         sx_CreateField("DESCR", "C", 250, 0)
         sx_CreateField("DATA", "C", 20, 0)
+        sx_CreateField("DATE", "D", 8, 0)
         sx_CreateField("DEC", "N", 1, 0)
         'cria
         sx_CreateExec()
@@ -94,7 +95,7 @@ Public Class PCFMAP_Lista_de_Estruturas
 
         ' The new table is reopened exclusively to build its CDX index tag.
         XX_TMP = sx_Use(w_file, "Tmp", OPEN_EXCLUSIVE, SDEFOX)
-        XX_TMP = sx_IndexTag(w_cdx, "TmpCdx1", "GRUPO+ESTRUTURA", 0, 0, "")
+        XX_TMP = sx_IndexTag(w_cdx, "TmpCdx1", "GRUPO+PRODUTO", 0, 0, "")
         sx_Close()
         Return True
     End Function
@@ -116,6 +117,7 @@ Public Class PCFMAP_Lista_de_Estruturas
         Dim w_recs = 0
         Dim w_pro
         Dim w_date
+        Dim w_date1
         Dim w_desc
         Dim w_time1
         Dim w_nome
@@ -148,7 +150,7 @@ Public Class PCFMAP_Lista_de_Estruturas
             w_desc = sx_GetString("E_DESCR")
             mCusto = sx_GetDouble("E_CUSTO")
             mTabela = sx_GetDouble("E_TABELA")
-            w_date = xx_GetDateString("E_DATE1")
+            w_date1 = xx_GetDateString("E_DATE1")
             w_time1 = sx_GetString("E_TIME1")
 
             ' Le Produtos
@@ -181,7 +183,7 @@ Public Class PCFMAP_Lista_de_Estruturas
                 sx_PutString("DESCR", w_desc)
                 sx_PutDouble("CUSTO", mCusto)
                 sx_PutDouble("TABELA", mTabela)
-                sx_PutString("DATA", w_date & " " & w_time1)
+                sx_PutString("DATA", w_date1 & " " & w_time1)
                 sx_PutDouble("DEC", mDec)
             End If
 
