@@ -153,6 +153,8 @@ Public Class PCFMAP_PRO_Catalogo
             Me.Cursor = Cursors.Default
             If System.IO.File.Exists(Lasernet1.mReport) = False Then
                 MsgBox("O mapa " + Lasernet1.mReport + " não existe", MsgBoxStyle.Critical)
+                btnPrint.Enabled = True
+                btnReturn.Enabled = True
                 Return
             End If
             Me.Dispose()
@@ -486,17 +488,14 @@ Public Class PCFMAP_PRO_Catalogo
 
         Call ApolloAPI.sx_CloseAll()
 
-        ' The connection is disposed and finalizers are run before the file check below, so the
-        ' handle on the file is released first.
+        ' The connection is disposed and finalizers are run here, so the handle on the file is
+        ' released before the report reads it.
         myOleDbConnection.Close()
         myOleDbConnection.ResetState()
         myOleDbConnection.Dispose()
         myOleDbConnection = Nothing
         GC.Collect()
         GC.WaitForPendingFinalizers()
-        If File.Exists(w_file) = True Then
-            File.Delete(w_file)
-        End If
 
 
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
