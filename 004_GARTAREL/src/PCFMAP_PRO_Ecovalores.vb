@@ -277,9 +277,8 @@ Public Class PCFMAP_PRO_Ecovalores
                     w_sel = False
                 End If
             ElseIf sSelType.CheckedIndex = 2 Then
-                ' A product is kept when its family occurs anywhere in the list text, not only as
-                ' a whole comma-separated entry.
-                If InStr(Trim(sFam.Text), w_fam) = 0 Then
+                ' A product is kept when its family equals a whole comma-separated entry of the list.
+                If InStr("," & Replace(Replace(Trim(sFam.Text), " ,", ","), ", ", ",") & ",", "," & w_fam & ",") = 0 Then
                     w_sel = False
                 End If
             End If
