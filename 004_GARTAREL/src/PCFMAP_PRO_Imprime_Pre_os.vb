@@ -191,6 +191,8 @@ Public Class PCFMAP_PRO_Imprime_Preços
 
             If Not File.Exists(mReport) Then
                 MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
+                btnPrint.Enabled = True
+                btnReturn.Enabled = True
                 Exit Sub
             End If
 
@@ -204,6 +206,8 @@ Public Class PCFMAP_PRO_Imprime_Preços
 
             KK.ShowDialog()
 
+        Else
+            Me.Cursor = Cursors.Default
         End If
     End Sub
     Function xCriaTempFile(ByRef w_file As String)
