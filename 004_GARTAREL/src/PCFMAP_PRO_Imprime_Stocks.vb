@@ -138,6 +138,8 @@ Public Class PCFMAP_PRO_Imprime_Stocks
             Dim w_rep = New CRPrint
             w_rep = New CRPrint
             w_rep.ShowDialog()
+        Else
+            Cursor = Cursors.Default
         End If
     End Sub
     Function xCriaTempFile(ByRef w_file As String) As Object
@@ -361,9 +363,9 @@ Public Class PCFMAP_PRO_Imprime_Stocks
             ElseIf sArm.CheckedIndex = 8 Then
                 w_stock = sx_GetDouble("P_INIT_H") + sx_GetDouble("P_QUAN_H")
             ElseIf sArm.CheckedIndex = 9 Then
-                w_stock = sx_GetDouble("P_INIT_G") + sx_GetDouble("P_QUAN_I")
+                w_stock = sx_GetDouble("P_INIT_I") + sx_GetDouble("P_QUAN_I")
             ElseIf sArm.CheckedIndex = 10 Then
-                w_stock = sx_GetDouble("P_INIT_H") + sx_GetDouble("P_QUAN_J")
+                w_stock = sx_GetDouble("P_INIT_J") + sx_GetDouble("P_QUAN_J")
             End If
 
 
@@ -601,18 +603,18 @@ TrataErro:
         ' Rows are sampled until w_lim of them are accepted, so w_lim is the sample size rather
         ' than a margin limit.
         Do While w_ind < w_lim
+            w_rec = sx_RecCount()
+            Randomize()
+            ' Int(w_rec * Rnd() + 1) gives a record number from 1 to w_rec. For example, 1000
+            ' records with Rnd 0.4567 gives record 457.
+            sx_Go(Int((w_rec * Rnd()) + 1))
+
             Dranovik1.mProduct = sx_GetString("P_PRODUCT")
             w_descr = sx_GetString("P_NAME")
             w_stock = sx_GetDouble("P_STK_INI") + sx_GetDouble("P_STK_QUA")
             w_weight = sx_GetDouble("P_WEIGHT")
             w_ref = sx_GetString("P_REF")
             w_nome_ing = sx_GetString("P_NAME_ENG")
-
-            w_rec = sx_RecCount()
-            Randomize()
-            ' Int(w_rec * Rnd() + 1) gives a record number from 1 to w_rec. For example, 1000
-            ' records with Rnd 0.4567 gives record 457.
-            sx_Go(Int((w_rec * Rnd()) + 1))
 
             w_accept = "S"
 
@@ -829,9 +831,9 @@ TrataErro:
                 ElseIf sArm.CheckedIndex = 8 Then
                     w_stock = sx_GetDouble("P_INIT_H") + sx_GetDouble("P_QUAN_H")
                 ElseIf sArm.CheckedIndex = 9 Then
-                    w_stock = sx_GetDouble("P_INIT_G") + sx_GetDouble("P_QUAN_I")
+                    w_stock = sx_GetDouble("P_INIT_I") + sx_GetDouble("P_QUAN_I")
                 ElseIf sArm.CheckedIndex = 10 Then
-                    w_stock = sx_GetDouble("P_INIT_H") + sx_GetDouble("P_QUAN_J")
+                    w_stock = sx_GetDouble("P_INIT_J") + sx_GetDouble("P_QUAN_J")
                 End If
 
                 w_weight = sx_GetDouble("P_WEIGHT")
