@@ -42,6 +42,7 @@ Public Class PCFMAP_PRO_Minimos
         xExtraiDados()
         ' Validation sets mResult to "0", which keeps the dialog open for correction.
         If mResult <> "1" Then
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
         'Codigo para impressao do mapa
