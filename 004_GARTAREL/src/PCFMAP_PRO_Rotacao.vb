@@ -68,6 +68,9 @@ Public Class PCFMAP_PRO_Rotacao
         ' The temp table must exist before the extraction opens it.
         xCriaTempFile(w_file)
         xExtraiDados()
+        If lCancel Then
+            Return
+        End If
 
         'abro o mapa de memória Nome, e também dos SubRep nele contidos
         Dranovik1.mReport = Dranovik1.mPath8 & "CR_PCFROT.rpt"
@@ -269,7 +272,7 @@ Public Class PCFMAP_PRO_Rotacao
                 sx_Skip(1)
             End While
 
-            Dim w_vendas = 0
+            Dim w_vendas As Double = 0
             Dim w_lastBuy = Dranovik1.mNodate
             ' Products without positive opening stock can never be listed, so their second scan is
             ' skipped.
@@ -278,7 +281,7 @@ Public Class PCFMAP_PRO_Rotacao
                 Dim w_product = Dranovik1.mProduct & Dranovik4.DTOS(sDateFrom.Value)
                 'Posiciona-se no P_product
                 sx_SetSoftSeek(-1)
-                sx_Seek(Dranovik1.mProduct)
+                sx_Seek(w_product)
                 sx_SetSoftSeek(0)
                 While Trim(sx_GetString("A_PRODUCT")) = Trim(Dranovik1.mProduct) And sx_Eof() = 0
                     If Dranovik4.DTOS(Dranovik4.xx_GetDateString("A_DATE")) > Dranovik4.DTOS(sDateTo.Value) OrElse (nFam > 0 AndAlso Mid(sx_GetString("A_PRODUCT"), 1, nFam) <> w_Fam) Then
