@@ -195,7 +195,7 @@ Public Class PCFOPE_Modify
                 If File.Exists(mImageFile) = True Then
                     nImageID = Imaging1.CreateImageFromFile(mImageFile)
                     Viewer1.ZoomMode = CType(2, GdPicturePro4.ViewerZoomMode)
-                    Dim mParam = Viewer1.DisplayFromFile(nImageID)
+                    Dim mParam = Viewer1.DisplayFromFile(mImageFile)
                 Else : Viewer1.Clear()
                 End If
             Else : Viewer1.Clear()
@@ -378,14 +378,16 @@ Public Class PCFOPE_Modify
         sPhoto.Refresh()
         Viewer1.Clear()
         Imaging1.CloseImage(nImageID)
-        File.Delete(mImageFile)
-        XUSE(fPCFOPP, "RW")
-        sx_SetOrder(sx_TagArea("PCFOPP"))
-        sx_Go(mPointer2)
-        sx_Rlock(sx_RecNo)
-        sx_PutString("O_PHOTO", sPhoto.Text)
-        sx_Commit()
-        sx_Close()
+        If mPointer2 <> 0 Then
+            File.Delete(mImageFile)
+            XUSE(fPCFOPP, "RW")
+            sx_SetOrder(sx_TagArea("PCFOPP"))
+            sx_Go(mPointer2)
+            sx_Rlock(sx_RecNo)
+            sx_PutString("O_PHOTO", sPhoto.Text)
+            sx_Commit()
+            sx_Close()
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -399,6 +401,7 @@ Public Class PCFOPE_Modify
     End Sub
 
     Private Sub btnSavePic_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePic.Click
+        If Not File.Exists(mScanFile) OrElse String.IsNullOrEmpty(mImageFile) OrElse mPointer2 = 0 Then Exit Sub
         File.Copy(mScanFile, mImageFile, True)
         XUSE(fPCFOPP, "RW")
         sx_SetOrder(sx_TagArea("PCFOPP"))
