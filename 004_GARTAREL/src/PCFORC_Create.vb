@@ -230,7 +230,7 @@ Public Class PCFORC_Create
         Dim n, x
 
         sx_PutString("E_CLIENT", pCliCode)
-        sx_PutString("E_NUMBER", n)
+        sx_PutString("E_NUMBER", sEncNum.Text)
 
         sx_PutString("E_NAME", pCliName)
         sx_PutString("E_SIN", x)
