@@ -17,6 +17,11 @@ Public Class PCFPRO_ActualizaPesos
 
     Private Sub btnActualiza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActualiza.Click
 
+        If String.IsNullOrEmpty(w_file) Then
+            MsgBox("Não encontra o ficheiro de Pesos", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
         Dim w_file1, w_cdx As Object
         w_file1 = mPath1 & "PCFPROX.CDX"
         ' PCFPROX.CDX is deleted and rebuilt so the seek below matches on the first five
