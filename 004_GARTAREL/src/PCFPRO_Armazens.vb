@@ -122,7 +122,7 @@ Public Class PCFPRO_Armazens
     Function xShowStocks()
         Dim xSpace As Object
         Dim xI_a, xI_b, xI_c, xI_d, xI_e, xI_f, xI_g, xI_h, xI_i, xI_j As Object
-        Dim xStK, xStockInit, xStockQuant, xTI, Y As Object
+        Dim xStK, xStockInit, xStockQuant, xTI, Y, xInvDt As Object
         Dim xA_a, xA_b, xA_c, xA_d, xA_e, xA_f, xA_g, xA_h, xA_i, xA_j As Object
         Dim xI_x, xM_x As Object
 
@@ -135,7 +135,7 @@ Public Class PCFPRO_Armazens
 
         xStockInit = sx_GetDouble("P_STK_INI")
         xStockQuant = sx_GetDouble("P_STK_QUA")
-        xSpace = xx_GetDateString("P_INV_DT")
+        xInvDt = xx_GetDateString("P_INV_DT")
         xI_a = sx_GetDouble("P_INIT_A")
         xI_b = sx_GetDouble("P_INIT_B")
         xI_c = sx_GetDouble("P_INIT_C")
@@ -238,13 +238,13 @@ Public Class PCFPRO_Armazens
 
         sIx.Text = xI_x + Y
         sMx.Text = xM_x
-        sAx.Text = Y + xM_x
+        sAx.Text = xI_x + xM_x
 
         ' The total is initial plus quantity from the product record, not the sum of the columns
         ' shown.
         sArmTot.Text = xStockInit + xStockQuant
 
-        sInvDt.Text = mInvDt
+        sInvDt.Text = xInvDt
 
         Me.NicePanel1.HeaderText = xLang("Stocks por Armazém", "Stocks by Warehouse ", "Stocks por Almacen", "???") & Trim(mProduct) & " - " & Trim(mProdName)
 
