@@ -25,8 +25,8 @@ Public Class PCFPRO_Bobines
 
         Call set_prompts(mlang)
 
-        ' Columns added by name alone are String columns. Stock values are therefore held as text,
-        ' and a header sort on them compares text.
+        ' Columns added by name alone are String columns. The stock columns are typed Double, so
+        ' a header sort on them compares numbers.
         dataTable1.Columns.Add("Tip")
         dataTable1.Columns.Add("Matricula")
         dataTable1.Columns.Add("Data")
@@ -34,9 +34,9 @@ Public Class PCFPRO_Bobines
         dataTable1.Columns.Add("Forn")
         dataTable1.Columns.Add("Pas")
         dataTable1.Columns.Add("Res")
-        dataTable1.Columns.Add("Inicial")
-        dataTable1.Columns.Add("Cortes")
-        dataTable1.Columns.Add("Actual")
+        dataTable1.Columns.Add("Inicial", GetType(Double))
+        dataTable1.Columns.Add("Cortes", GetType(Double))
+        dataTable1.Columns.Add("Actual", GetType(Double))
         dataTable1.Columns.Add("Recno")
 
         dataTable2.Columns.Add("Data")
