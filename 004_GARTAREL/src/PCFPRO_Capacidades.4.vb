@@ -26,14 +26,14 @@ Partial Public Class PCFPRO_Capacidades
         ' available stock is stock plus supplier orders minus customer orders. For example,
         ' capacity 500, minimum 4, stock 800, supplier 300 and customer 400 gives 2000 - 700 =
         ' 1300.
-        Var1 = (sCap1.Text * sMin1.Text) - ((mStock_B16 + mEncFor_B16) - mEncCli_B16)
-        Var2 = (sCap2.Text * sMin2.Text) - ((mStock_B14 + mEncFor_B14) - mEncCli_B14)
-        Var3 = (sCap3.Text * sMin3.Text) - ((mStock_B13 + mEncFor_B13) - mEncCli_B13)
-        Var4 = (sCap4.Text * sMin4.Text) - ((mStock_B12 + mEncFor_B12) - mEncCli_B12)
-        Var5 = (sCap5.Text * sMin5.Text) - ((mStock_B10 + mEncFor_B10) - mEncCli_B10)
-        Var6 = (sCap6.Text * sMin6.Text) - ((mStock_B08 + mEncFor_B08) - mEncCli_B08)
-        Var7 = (sCap7.Text * sMin7.Text) - ((mStock_B06 + mEncFor_B06) - mEncCli_B06)
-        Var8 = (sCap8.Text * sMin8.Text) - ((mStock_PEC + mEncFor_PEC) - mEncCli_PEC)
+        Var1 = (Val(sCap1.Text) * Val(sMin1.Text)) - ((mStock_B16 + mEncFor_B16) - mEncCli_B16)
+        Var2 = (Val(sCap2.Text) * Val(sMin2.Text)) - ((mStock_B14 + mEncFor_B14) - mEncCli_B14)
+        Var3 = (Val(sCap3.Text) * Val(sMin3.Text)) - ((mStock_B13 + mEncFor_B13) - mEncCli_B13)
+        Var4 = (Val(sCap4.Text) * Val(sMin4.Text)) - ((mStock_B12 + mEncFor_B12) - mEncCli_B12)
+        Var5 = (Val(sCap5.Text) * Val(sMin5.Text)) - ((mStock_B10 + mEncFor_B10) - mEncCli_B10)
+        Var6 = (Val(sCap6.Text) * Val(sMin6.Text)) - ((mStock_B08 + mEncFor_B08) - mEncCli_B08)
+        Var7 = (Val(sCap7.Text) * Val(sMin7.Text)) - ((mStock_B06 + mEncFor_B06) - mEncCli_B06)
+        Var8 = (Val(sCap8.Text) * Val(sMin8.Text)) - ((mStock_PEC + mEncFor_PEC) - mEncCli_PEC)
 
         ' When available stock already covers the target, nothing is suggested, not a negative
         ' amount.
@@ -50,79 +50,79 @@ Partial Public Class PCFPRO_Capacidades
 
 
         ' A partial unit is rounded up to a whole one. For example, 1300 / 500 = 2.6 becomes 3
-        ' units, so the suggestion is 1500.
-        If Var1 > 0 Then
+        ' units, so the suggestion is 1500. A blank capacity leaves the shortfall as it is.
+        If Var1 > 0 AndAlso Val(sCap1.Text) > 0 Then
             divisor = sCap1.Text
             r1 = Var1 / divisor
             i1 = Int(r1)
             If r1 > i1 Then
                 Var1 = divisor * (i1 + 1)
-                BS1 = Var1 / divisor
             End If
+            BS1 = Var1 / divisor
         End If
-        If Var2 > 0 Then
+        If Var2 > 0 AndAlso Val(sCap2.Text) > 0 Then
             divisor = sCap2.Text
             r2 = Var2 / divisor
             i2 = Int(r2)
             If r2 > i2 Then
                 Var2 = divisor * (i2 + 1)
-                BS2 = Var2 / divisor
             End If
+            BS2 = Var2 / divisor
         End If
-        If Var3 > 0 Then
+        If Var3 > 0 AndAlso Val(sCap3.Text) > 0 Then
             divisor = sCap3.Text
             r3 = Var3 / divisor
             i3 = Int(r3)
             If r3 > i3 Then
                 Var3 = divisor * (i3 + 1)
-                BS3 = Var3 / divisor
             End If
+            BS3 = Var3 / divisor
         End If
-        If Var4 > 0 Then
+        If Var4 > 0 AndAlso Val(sCap4.Text) > 0 Then
             divisor = sCap4.Text
             r4 = Var4 / divisor
             i4 = Int(r4)
             If r4 > i4 Then
                 Var4 = divisor * (i4 + 1)
-                BS4 = Var4 / divisor
             End If
+            BS4 = Var4 / divisor
         End If
-        If Var5 > 0 Then
+        If Var5 > 0 AndAlso Val(sCap5.Text) > 0 Then
             divisor = sCap5.Text
             r5 = Var5 / divisor
             i5 = Int(r5)
             If r5 > i5 Then
                 Var5 = divisor * (i5 + 1)
-                BS5 = Var5 / divisor
             End If
+            BS5 = Var5 / divisor
         End If
-        If Var6 > 0 Then
+        If Var6 > 0 AndAlso Val(sCap6.Text) > 0 Then
             divisor = sCap6.Text
             r6 = Var6 / divisor
             i6 = Int(r6)
             If r6 > i6 Then
                 Var6 = divisor * (i6 + 1)
-                BS6 = Var6 / divisor
             End If
+            BS6 = Var6 / divisor
         End If
-        If Var7 > 0 Then
+        If Var7 > 0 AndAlso Val(sCap7.Text) > 0 Then
             divisor = sCap7.Text
             r7 = Var7 / divisor
             i7 = Int(r7)
             If r7 > i7 Then
                 Var7 = divisor * (i7 + 1)
-                BS7 = Var7 / divisor
             End If
+            BS7 = Var7 / divisor
         End If
-        If Var8 > 0 Then
+        If Var8 > 0 AndAlso Val(sCap8.Text) > 0 Then
             divisor = sCap8.Text
             r8 = Var8 / divisor
             i8 = Int(r8)
             If r8 > i8 Then
                 Var8 = divisor * (i8 + 1)
-                BS8 = Var8 / divisor
 
             End If
+            BS8 = Var8 / divisor
         End If
 
         ' The "#" placeholders show a zero as an empty box, not "0".
