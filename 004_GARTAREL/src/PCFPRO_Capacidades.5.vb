@@ -26,6 +26,8 @@ Partial Public Class PCFPRO_Capacidades
         Dim CrPrintForm2 As New CRPrint
 
         CrPrintForm2.ShowDialog()
+        CrPrintForm2.Dispose()
+        CrPrintForm.Dispose()
 
 
     End Sub
