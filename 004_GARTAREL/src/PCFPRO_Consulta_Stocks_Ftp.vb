@@ -121,7 +121,10 @@ Public Class PCFPRO_Consulta_Stocks_Ftp
         mhost = Trim(sIP.Text)
         muser = Trim(sUser.Text)
         mpass = Trim(sPass.Text)
-        mPorta = Trim(sPorta.Text)
+        If Not Integer.TryParse(Trim(sPorta.Text), mPorta) Then
+            MsgBox("Porta inválida", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         On Error GoTo L1
 S5:
         View1.Visible = True
@@ -166,8 +169,10 @@ S5:
             System.Threading.Thread.Sleep(1000)
         End While
         Me.Label3.Text = "Transferindo os dados ..."
+        mret = 0
         mret = myFtp.GetFile(mfileseg, w_file & ".dbf")
         If mret < 20 Then
+            myFtp.Disconnect()
             mcontato = MsgBox("Transferência falhou - tenta novamente?", MsgBoxStyle.YesNo)
             If mcontato = MsgBoxResult.Yes Then
                 GoTo S5
@@ -196,6 +201,8 @@ L1:
             End If
             If InStr(mMsg, "Nenhuma ligação pôde ser feita") Then
                 MsgBox("Servidor de FTP não responde", MsgBoxStyle.Critical)
+                View1.Visible = False
+                myFtp.Dispose()
                 Exit Sub
             End If
             If InStr(mMsg, "Cannot DELE") Then
@@ -209,18 +216,22 @@ L1:
             End If
 
             If InStr(mMsg, "Timeout exceeded") Then
+                myFtp.Dispose()
                 mcontato = MsgBox("Ligação lenta - tenta novamente?", MsgBoxStyle.YesNo)
                 If mcontato = MsgBoxResult.Yes Then
-                    GoTo S5
+                    Resume S5
                 Else
+                    View1.Visible = False
                     Exit Sub
                 End If
             End If
             If InStr(mMsg, "Uma tentativa de ligação falhou") Then
+                myFtp.Dispose()
                 mcontato = MsgBox("Falha de ligação - tenta novamente?", MsgBoxStyle.YesNo)
                 If mcontato = MsgBoxResult.Yes Then
-                    GoTo S5
+                    Resume S5
                 Else
+                    View1.Visible = False
                     Exit Sub
                 End If
             End If
