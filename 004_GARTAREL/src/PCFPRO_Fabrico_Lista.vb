@@ -300,7 +300,7 @@ Public Class PCFPRO_Fabrico_Lista
         ToolTip2.SetToolTip(vScroll2, position & vbNewLine & mDate & vbNewLine & f)
 
         rc = CodeBase.code4initUndo(cb)
-        mAfterScroll1 = True
+        mAfterScroll2 = True
     End Sub
 
     '********************************************************************************************
@@ -382,6 +382,7 @@ Public Class PCFPRO_Fabrico_Lista
                     ' Pack is called right after the delete, so record numbers in PCFTRS change
                     ' from this point.
                     Call sx_Pack()
+                    Dranovik1.mPointerG1 = 0
                     Call sx_Close()
 
                     ' Removes the component lines stored under this structure identifier in
@@ -768,6 +769,7 @@ Public Class PCFPRO_Fabrico_Lista
     Private Sub AdicionaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdicionaToolStripMenuItem1.Click
         Dim mAddT As New PCFPRO_Fabrico_Trans_New
         mAddT.ShowDialog()
+        Show_Grid2()
     End Sub
 
     Private Sub VisualizaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisualizaToolStripMenuItem1.Click
