@@ -439,6 +439,7 @@ Public Class PCFPRO_Fabrico_Modify
         sx_PutDouble("I_UNIT", CDbl(sUnit.Text))
         sx_Commit()
         sx_Close()
+        sx_Select(mTmp) : sx_Close()
 
         XUSE(Dranovik1.fPCFTRS, "RW")
         sx_Go(Dranovik1.mPointerG1)
@@ -446,7 +447,7 @@ Public Class PCFPRO_Fabrico_Modify
         sx_PutString("T_IDENT", mStruId)
         sx_PutString("T_DESCR", sNomeEstrutura.Text)
         sx_PutString("T_OPER", Dranovik1.mOperID)
-        sx_PutDateString("T_DATE", Now.ToLongDateString())
+        sx_PutDateString("T_DATE", Today)
         sx_PutString("T_TIME", Now.ToShortTimeString())
         ' The header record is overwritten in place at mPointerG1 and marked with T_FLAG "X".
         sx_PutString("T_FLAG", "X")
@@ -573,7 +574,13 @@ Public Class PCFPRO_Fabrico_Modify
     Private Sub sQuant_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles sQuant.Change
         If mLoaded Then
             ' The mLoaded guard keeps this from running while the load sets sQuant.
-            sCustoTot.Text = sQuant.Text * sUnit.Text
+            If CDbl(sQuant.Text) > 0 Then
+                If mDec = "2" Then
+                    sUnit.Text = Format(mTotal / CDbl(sQuant.Text), "###,##0.00")
+                Else
+                    sUnit.Text = Format(mTotal / CDbl(sQuant.Text), "###,##0.00000")
+                End If
+            End If
         End If
     End Sub
 
