@@ -32,7 +32,7 @@ Partial Module Lasernet1
 
         ' Lines are read in PCFEIT4 order, so the seek lands on the first line of the order and
         ' the loop ends at the first line of a different order or at end of file.
-        While (EncNum = sx_GetString("I_NUMBER")) And Not sx_Eof()
+        While (Trim(EncNum) = Trim(sx_GetString("I_NUMBER"))) And Not sx_Eof()
 
             Dim mxQuant = sx_GetDouble("I_QUANT")          'Quantidade
             Dim mxUnit = sx_GetDouble("I_UNIT")            'Valor unitário

@@ -176,7 +176,7 @@ Partial Public Class PCFF22_EncHdr_Mod
         sx_Seek(Dranovik1.mNumber)
         ' The seek lands on the first item of this order in the PCFEIT5 order, and the loop stops
         ' at the first item with a different number.
-        Do While (sx_Eof() = 0) And (sx_GetString("I_NUMBER") = Dranovik1.mNumber)
+        Do While (sx_Eof() = 0) And (Trim(sx_GetString("I_NUMBER")) = Dranovik1.mNumber)
             sx_Rlock(sx_RecNo)
             ' Every item of the order is flagged "F" when the checkbox is ticked and "I"
             ' otherwise.

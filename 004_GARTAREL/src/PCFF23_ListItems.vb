@@ -346,7 +346,7 @@ Public Class PCFF23_ListItems
 		sx_Seek(mNumber)
 		' Every line of the order is rewritten before printing. I_MAP becomes "F" or "I" depending
 		' on mContrib.
-		While sx_Eof() = False And sx_GetString("I_NUMBER") = mNumber
+		While sx_Eof() = False And Trim(sx_GetString("I_NUMBER")) = mNumber
 			sx_Rlock(sx_RecNo())
 			If Trim(mContrib) = "500000000" Then
 				sx_PutString("I_MAP", "F")

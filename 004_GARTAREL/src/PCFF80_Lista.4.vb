@@ -53,7 +53,7 @@ Partial Public Class PCFF80_Lista
                 sx_Seek(mNumber)
                 ' The loop relies on PCFEIT5 keeping an order's lines together: it stops at the
                 ' first record whose I_NUMBER differs from mNumber.
-                Do While sx_Eof() = 0 And sx_GetString("I_NUMBER") = mNumber
+                Do While sx_Eof() = 0 And Trim(sx_GetString("I_NUMBER")) = mNumber
                     ' Each line is locked before it is written, because the area is shared.
                     sx_Rlock(sx_RecNo)
                     ' Every line of the order is rewritten on each print. It gets "F" when
