@@ -61,7 +61,11 @@ Public Class PCF211_Novo_Documento
         ' The name index compares fixed-width keys, so the typed name is padded with spaces and
         ' cut to 35 characters; "ABC" is sought as "ABC" followed by 32 spaces.
         sx_Seek(Mid(mNParam + Space(35), 1, 35))
-        mForCode = sx_GetString("F_SUPPLIER")
+        If sx_Found() = -1 Then
+            mForCode = sx_GetString("F_SUPPLIER")
+        Else
+            mForCode = ""
+        End If
         sx_Close()
         sForCode.Text = mForCode
         sForCode.Refresh()
