@@ -697,6 +697,12 @@ Public Class PCFF23_ListItems
         mIva_tp = sx_GetString("P_IVA_TP")
         mTaxaIva = sx_GetDouble("P_IVA")
         mDesctCd = sx_GetString("P_DESCT_CD")
+        ' A discontinued product (STATUS X) is refused here too, as PCFF24 refuses it.
+        If sx_GetString("P_STATUS") = "X" Then
+            sx_Close()
+            MsgBox("Produto na situação X - Não pode ser usado")
+            Exit Sub
+        End If
         sx_Close()                              'fPCFPRO
         If MsgBox("Adiciona " & Trim(mProduct) & " " & Trim(mDescr) & " à Encomenda?", 4) = MsgBoxResult.Yes Then   ' Adds Item to PCFEIT
             XUSE(fPCFENC, "SHARE")                         'fPCFENC
