@@ -378,6 +378,75 @@ Public Class PurchasingTests2
         Assert.Contains("00000001", title)
     End Sub
 
+    ' Encomendas Forn -> Cabeçalho of order E1 (a number shorter than the field) -> PCFF22: its two lines are listed and
+    ' the order keeps its total of 60.
+    <Fact>
+    Public Sub Order_header_of_a_short_number()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "E1", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0, "E_TOTAL", 60.0)
+        For Each p In {({"001", "P001", 4.0}), ({"002", "P002", 2.0})}
+            Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "E1", "I_LINHA", p(0), "I_SUPPLIER", "F001", "I_PRODUCT", p(1), "I_QUANT", p(2), "I_UNIT", 10.0,
+                           "I_MOEDA", "EUR", "I_CAMBIO", 1.0, "I_STATUS", "A")
+        Next
+        Dim rows = -1
+        Jobs.Click(l.miSeqNum)
+        Jobs.Answer(Of PCFF22_EncHdr_Mod)(Sub(f)
+                                              rows = f.Grid2.Rows.Count
+                                              Jobs.Click(f.btnReturn)
+                                          End Sub)
+        Jobs.Click(l.miHeader)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(rows = 2, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal("60", Jobs.Records(Lasernet1.fPCFENC, "#E_TOTAL").Single()("#E_TOTAL"))
+    End Sub
+
+    ' Encomendas Forn -> Detalhes -> Adiciona -> PCFF24 (P001, its own delivery date) -> Salva: the new line keeps the
+    ' date typed and the order's reference number (E_ENCNUM).
+    <Fact>
+    Public Sub Supplier_order_line_with_its_delivery_date()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Supplier()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_IVA", 23.0)
+        Dim d = Format(Today, "yyyyMMdd")
+        Jobs.AddRecord(Lasernet1.fPCFENC, "E_NUMBER", "00000001", "E_SUPPLIER", "F001", "E_STATUS", "A", "E_MOEDA", "EUR", "E_CAMBIO", 1.0,
+                       "E_DATE", d, "E_PREVISTA", d, "E_ENCNUM", "REF7")
+        Dim due = DateSerial(Today.Year + 1, 1, 15)
+        OrderLines(l, Sub(f) Jobs.Click(f.btnAdd),
+                   Sub() Jobs.Answer(Of PCFF24_AddItem)(Sub(a)
+                                                            a.sProduct.Text = "P001"
+                                                            Jobs.Click(a.btnFam)
+                                                            Jobs.Raise(a.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                                            a.sQuant.Text = "2" : a.sPrevista.Text = Format(due, "dd/MM/yyyy")
+                                                            Jobs.Click(a.btnSave)
+                                                        End Sub))
+        Dim eit = Jobs.Records(Lasernet1.fPCFEIT, "I_PRODUCT", "I_PREVISTA", "I_ENCNUM")
+        Assert.True(eit.Count = 1, String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"P001", Format(due, "yyyyMMdd"), "REF7"}, eit(0).Values.ToArray())
+    End Sub
+
+    ' Encomendas Forn -> Muda Fornecedor -> PCFF26 -> code F009 typed, no such supplier -> OK: told so, and after Desiste
+    ' the order and its lines still belong to F001 under its name.
+    <Fact>
+    Public Sub Supplier_order_not_moved_to_an_unknown_supplier()
+        Dim l = Jobs.OpenList(Of PCFF80_Lista)("Encomendas Forn")
+        Order()
+        Jobs.Click(l.miSeqNum)
+        Jobs.Answer(Of PCFF26_Muda_Supplier)(Sub(f)
+                                                 f.sForCode.Text = "F009"
+                                                 Jobs.Click(f.btnOK)
+                                                 Jobs.Click(f.btnCancel)
+                                             End Sub)
+        Dialogs.Press("OK")
+        Jobs.Click(l.miMudaNum)
+        l.Grid1.Row = 1
+        Jobs.Raise(l.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Contains("Fornecedor não encontrado", String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal({"F001", "FORNECEDOR UM"}, Jobs.Records(Lasernet1.fPCFENC, "E_SUPPLIER", "E_NAME").Single().Values.ToArray())
+        Assert.Equal({"F001", "F001"}, Jobs.Records(Lasernet1.fPCFEIT, "I_SUPPLIER").Select(Function(x) x("I_SUPPLIER")).ToArray())
+    End Sub
+
     ' A payment PG 1 of 20 to F001 from bank B1 (its PCFCBA movement) paid on an invoice of 36,9.
     Private Shared Sub Payment()
         Supplier()
