@@ -254,6 +254,7 @@ Partial Public Class PCFL23
             If mDesc4 <> 0 Then
                 mTotDesc = mTotDesc & "+" & Trim(Format(mDesc4, "#0.0"))
             End If
+            If Mid(mTotDesc, 1, 1) = "+" Then mTotDesc = Mid(mTotDesc, 2)
             ' Each row is one tab-separated string. The leading tab leaves column 0 empty. The
             ' field order must match the grid's columns, and the record number must stay last
             ' because it is read back from the last column.
