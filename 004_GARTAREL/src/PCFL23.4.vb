@@ -329,6 +329,7 @@ Exit_Sub:
         If mD4 <> 0 Then
             mT = mT + "+" + Trim(Format(mD4, "#0.0"))
         End If
+        If Mid(mT, 1, 1) = "+" Then mT = Mid(mT, 2)
         If Trim(mT) = "" Then
             mT = "0%"
         End If
