@@ -171,7 +171,7 @@ Public Class PCFL32S
         XUSE(fPCFVEN, "SHARE")
         ' Only an exact name match gives a code. Otherwise the combo is emptied, which removes the
         ' salesperson limit.
-        If sx_Locate("A_NAME = '" & Replace(mSearch, "'", "") & "'", 0, 0) <> 0 Then
+        If sx_Locate("A_NAME = '" & Replace(mSearch, "'", "'+CHR(39)+'") & "'", 0, 0) <> 0 Then
             mDummyA = sx_GetString("A_CODE")
         Else
             mDummyA = ""

@@ -89,9 +89,9 @@ Public Class PCFL34_Aguarda_Processa
         Dim mDesc As String
         Dim mCode As String = Trim(sVendCode.Text)
         XUSE(Dranovik1.fPCFVEN, "SHARE")
-        ' Quotes are removed so the name cannot end the string literal in the locate expression.
-        ' When no name matches, the field is cleared.
-        If sx_Locate("A_NAME = '" & Replace(mCode, "'", "") & "'", 0, 0) Then
+        ' Each quote closes the literal and is added back as CHR(39), so a name holding one still
+        ' matches. When no name matches, the field is cleared.
+        If sx_Locate("A_NAME = '" & Replace(mCode, "'", "'+CHR(39)+'") & "'", 0, 0) Then
             mDesc = sx_GetString("A_CODE")
         Else
             mDesc = ""
