@@ -136,12 +136,12 @@ Public Class NORVALIA_Orçamentos
                 j2 = sx_GetDouble("I_DESCT3")
                 j3 = sx_GetDouble("I_DESCT4")
                 Dim j9 As String = ""
-                ' Discounts are joined with "+", e.g. 10, 0, 5, 0 gives "10.0+5.0"; a zero first
-                ' discount leaves a leading "+".
+                ' Discounts are joined with "+", e.g. 10, 0, 5, 0 gives "10.0+5.0"; 0, 5 gives "5.0".
                 If j0 <> 0 Then j9 = Trim(Format(j0, "#0.0"))
                 If j1 <> 0 Then j9 = j9 + "+" + Trim(Format(j1, "#0.0"))
                 If j2 <> 0 Then j9 = j9 + "+" + Trim(Format(j2, "#0.0"))
                 If j3 <> 0 Then j9 = j9 + "+" + Trim(Format(j3, "#0.0"))
+                If Mid(j9, 1, 1) = "+" Then j9 = Mid(j9, 2)
                 Dim dataRow2 = dataTable2.NewRow()
                 dataRow2.Item("Orçamento") = sx_GetString("I_ORCAM")
                 dataRow2.Item("Produto") = sx_GetString("I_PRODUCT")

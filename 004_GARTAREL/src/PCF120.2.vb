@@ -268,8 +268,8 @@ Partial Public Class PCF120
             mDesc4 = sx_GetDouble("A_DESCT4")
 
             ' Nonzero discounts are joined with "+", one decimal each. For example 10, 5, 0, 2
-            ' gives "10.0+5.0+2.0". When the first discount is zero and a later one is not, the
-            ' text starts with "+", as in "+5.0".
+            ' gives "10.0+5.0+2.0". When the first discount is zero, 0, 5 gives "5.0", with
+            ' no leading "+".
             mDiscTot = ""
 
             If mDesc1 <> 0 Then
@@ -287,6 +287,7 @@ Partial Public Class PCF120
             If mDesc4 <> 0 Then
                 mDiscTot = mDiscTot & "+" & Trim(Format(mDesc4, "#0.0"))
             End If
+            If Mid(mDiscTot, 1, 1) = "+" Then mDiscTot = Mid(mDiscTot, 2)
 
             mLinha = vbTab
             mLinha = mLinha & sx_GetString("A_LINHA") & vbTab

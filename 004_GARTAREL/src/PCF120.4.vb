@@ -357,6 +357,7 @@ Partial Public Class PCF120
         If mDescB <> 0 Then mDiscount = mDiscount & "+" & Trim(Format(mDescB, "#0.0"))
         If mDescC <> 0 Then mDiscount = mDiscount & "+" & Trim(Format(mDescC, "#0.0"))
         If mDescD <> 0 Then mDiscount = mDiscount & "+" & Trim(Format(mDescD, "#0.0"))
+        If Mid(mDiscount, 1, 1) = "+" Then mDiscount = Mid(mDiscount, 2)
         If Trim$(mDiscount) = "" Then mDiscount = "0%"
 
         sDesct.Text = mDiscount

@@ -101,6 +101,7 @@ Partial Public Class PCF220_ListItens
             If vDesct2 <> 0 Then sDescts = sDescts & "+" & Trim(Format(vDesct2, "#0.0"))
             If vDesct3 <> 0 Then sDescts = sDescts & "+" & Trim(Format(vDesct3, "#0.0"))
             If vDesct4 <> 0 Then sDescts = sDescts & "+" & Trim(Format(vDesct4, "#0.0"))
+            If Mid(sDescts, 1, 1) = "+" Then sDescts = Mid(sDescts, 2)
             ' The leading tab fills the grid's first column. The record number is appended last,
             ' and later code reads it from Cols.Count - 1.
             sLine = Chr(9)

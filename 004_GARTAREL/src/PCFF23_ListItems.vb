@@ -199,7 +199,7 @@ Public Class PCFF23_ListItems
                 mDESCT4 = sx_GetDouble("I_DESCT4")                     'fPCFEIT
                 mDESC = ""
                 ' Only non-zero discounts are listed, joined by "+". For example, 10 and 5 give
-                ' "10.0+5.0". When the first is zero and the second is 5, the text is "+5.0".
+                ' "10.0+5.0". When the first is zero and the second is 5, the text is "5.0".
                 If mDESCT <> 0 Then
                     mDESC = Trim(Format(mDESCT, "#0.0"))
                 End If
@@ -212,6 +212,7 @@ Public Class PCFF23_ListItems
                 If mDESCT4 <> 0 Then
                     mDESC = mDESC & "+" & Trim(Format(mDESCT4, "#0.0"))
                 End If
+                If Mid(mDESC, 1, 1) = "+" Then mDESC = Mid(mDESC, 2)
 
                 ' The leading tab leaves column 0 empty for the fixed column. The record number in
                 ' fPCFEIT must stay the last field, because the details view and the action code
@@ -898,6 +899,7 @@ Public Class PCFF23_ListItems
         If mDESCT4 <> 0 Then
             mDESC = mDESC & "+" & Trim(Format(mDESCT4, "#0.0"))
         End If
+        If Mid(mDESC, 1, 1) = "+" Then mDESC = Mid(mDESC, 2)
         ' An order line with no discounts shows "0%" instead of an empty box.
         If Trim(mDESC) = "" Then
             mDESC = "0%"

@@ -193,11 +193,12 @@ Partial Public Class PCFK23_ListItems
         Dim mDDesct = ""
 
         ' Non-zero discounts are joined with "+". For example, 10 and 5 show "10.0+5.0". If only
-        ' the second is set, the text is "+5.0". If none are set, it shows "0%".
+        ' the second is set, the text is "5.0". If none are set, it shows "0%".
         If mDesct <> 0 Then mDDesct = Trim(Format(mDesct, "#0.0"))
         If mItemDesct2 <> 0 Then mDDesct = mDDesct + "+" + Trim(Format(mItemDesct2, "#0.0"))
         If mItemDesct3 <> 0 Then mDDesct = mDDesct + "+" + Trim(Format(mItemDesct3, "#0.0"))
         If mItemDesct4 <> 0 Then mDDesct = mDDesct + "+" + Trim(Format(mItemDesct4, "#0.0"))
+        If Mid(mDDesct, 1, 1) = "+" Then mDDesct = Mid(mDDesct, 2)
 
         If Trim(mDDesct) = "" Then
             mDDesct = "0%"

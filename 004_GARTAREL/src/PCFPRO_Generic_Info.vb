@@ -389,12 +389,13 @@ Public Class PCFPRO_Generic_Info
             Dim xDesc4 As Double = sx_GetDouble("I_DESCT4")
             Dim xDesco As String = ""
             ' The discounts are joined with "+", for example 10, 0, 5, 0 gives "10.0+5.0". When
-            ' the first discount is zero and a later one is not, the text starts with "+", for
-            ' example "+5.0".
+            ' the first discount is zero and a later one is not, the text has no leading "+", for
+            ' example "5.0".
             If xDesc1 <> 0 Then xDesco = Trim(Format(xDesc1, "#0.0"))
             If xDesc2 <> 0 Then xDesco = xDesco & "+" & Trim(Format(xDesc2, "#0.0"))
             If xDesc3 <> 0 Then xDesco = xDesco & "+" & Trim(Format(xDesc3, "#0.0"))
             If xDesc4 <> 0 Then xDesco = xDesco & "+" & Trim(Format(xDesc4, "#0.0"))
+            If Mid(xDesco, 1, 1) = "+" Then xDesco = Mid(xDesco, 2)
             'OrcData
             Dim xClient As String
             xClient = sx_GetString("I_CLIENT")

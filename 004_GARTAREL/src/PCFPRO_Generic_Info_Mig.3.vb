@@ -150,11 +150,12 @@ Partial Public Class PCFPRO_Generic_Info_Mig
             'juntar e formatar
             mDesc = ""
             ' Zero discounts are left out. With 10, 0, 5 and 0 this gives "10.0+5.0". A zero first
-            ' discount with a later non-zero one leaves a leading "+".
+            ' discount with a later non-zero one leaves no leading "+".
             If mDesct1 <> 0 Then mDesc = Trim(Format((mDesct1), "#0.0"))
             If mDesct2 <> 0 Then mDesc = mDesc & "+" & Trim(Format((mDesct2), "#0.0"))
             If mDesct3 <> 0 Then mDesc = mDesc & "+" & Trim(Format((mDesct3), "#0.0"))
             If mDesct4 <> 0 Then mDesc = mDesc & "+" & Trim(Format((mDesct4), "#0.0"))
+            If Mid(mDesc, 1, 1) = "+" Then mDesc = Mid(mDesc, 2)
 
             mCliente = SX_GETSTRING("I_CLIENT")
 

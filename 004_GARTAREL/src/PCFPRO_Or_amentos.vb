@@ -135,11 +135,12 @@ Public Class PCFPRO_Orçamentos
             Dim wDesct4 = sx_GetDouble("I_DESCT4")
             Dim mDesct = ""
             ' Nonzero discounts are joined with "+": 10, 0, 5, 0 gives "10.0+5.0"; 0, 5 gives
-            ' "+5.0".
+            ' "5.0".
             If Not wDesct = 0 Then mDesct = Trim(Format(wDesct, "#0.0"))
             If Not wDesct2 = 0 Then mDesct = mDesct & "+" & Trim(Format(wDesct2, "#0.0"))
             If Not wDesct3 = 0 Then mDesct = mDesct & "+" & Trim(Format(wDesct3, "#0.0"))
             If Not wDesct4 = 0 Then mDesct = mDesct & "+" & Trim(Format(wDesct4, "#0.0"))
+            If Mid(mDesct, 1, 1) = "+" Then mDesct = Mid(mDesct, 2)
             Dim ROW2 As DataRow = dataTable2.NewRow()
             ROW2("Orçamento") = sx_GetString("I_ORCAM")
             ROW2("Cliente") = sx_GetString("I_CLIENT")

@@ -159,6 +159,7 @@ Partial Class PCFPRO_SpeedQuote
             If mDesct4 <> 0 Then
                 mExtDisc = mExtDisc & "+" & Trim(Format(mDesct4, "#0.0"))
             End If
+            If Mid(mExtDisc, 1, 1) = "+" Then mExtDisc = Mid(mExtDisc, 2)
 
             ' The leading tab leaves column 0 empty.
             w_liq = vbTab

@@ -90,7 +90,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             xCalcItem(mQuant, mUnit, mDesct1, mDesct2, mDesct3, mDesct4, mIvaTp, mTaxaIva, mMoeda, mCambio)
 
             ' Non-zero discounts are joined with "+". Example: 10 and 5 in DESCT1 and DESCT3 give
-            ' "10.0+5.0". A zero DESCT1 with 5 in DESCT2 gives "+5.0".
+            ' "10.0+5.0". A zero DESCT1 with 5 in DESCT2 gives "5.0".
             vDescs = ""
             If mDesct1 <> 0 Then
                 vDescs = Trim(Format(mDesct1, "#0.0"))
@@ -104,6 +104,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             If mDesct4 <> 0 Then
                 vDescs = vDescs & "+" & Trim(Format(mDesct4, "#0.0"))
             End If
+            If Mid(vDescs, 1, 1) = "+" Then vDescs = Mid(vDescs, 2)
 
             vLine = vbTab 'não mostramos o código de artigo mas temos que começar com tab vazio
             vLine = vLine & sx_GetString("PRODUTO") & vbTab
