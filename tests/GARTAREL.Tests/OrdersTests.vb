@@ -1,8 +1,8 @@
 ' Customer orders (Encomendas Cli, PCFL80_Lista), from the login and the navigator: the context menu's
 ' Sequência → Cliente / Encomenda items each set their own order of the list; a new order (key A: PCFL11 → pcfL21
-' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli), a line modified (PCFL25), totals
-' (T → PCFL86), printing (I → CR_PCFL70), the order and order-line lists (PCFL32S, PCFMAP_L33) and the deliverable
-' lines (PCFL81 → PCFL34 → PCFL82 warehouse request).
+' → PCFL23, A → PCFL24 line) whose header total comes from its lines (xCalcEncCli), a line modified (PCFL25), the
+' header viewed (PCFL22), totals (T → PCFL86), printing (I → CR_PCFL70), the order and order-line lists (PCFL32S,
+' PCFMAP_L33) and the deliverable lines (PCFL81 → PCFL34 → PCFL82 warehouse request).
 Imports GARTAREL
 Imports Xunit
 
@@ -218,6 +218,26 @@ Public Class OrdersTests
         Assert.True(chosen = 2, String.Join("; ", Dialogs.Seen))
         Assert.Equal({2.0, 7.0}, q)
         Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
+    End Sub
+
+    ' V → Cabeçalho, Enter on the chosen order → PCFL22: the authoriser and the date saved with the order (E_AUTO_OP,
+    ' E_AUTO_DT, as pcfL21 and PCFL22's Salva write them) are shown; Escape closes it.
+    <Fact>
+    Public Sub Order_header_shows_its_authoriser()
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A",
+                       "E_DATE", Format(Today, "yyyyMMdd"), "E_PREVISTA", Format(Today, "yyyyMMdd"), "E_AUTO_OP", "ADM", "E_AUTO_DT", Format(Today, "yyyyMMdd"))
+        Dim shown As String() = Nothing
+        FL80.mxSeqNum.PerformClick()
+        FL80.Grid1.Row = 1
+        FL80.MenuItem6.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim l22 = DirectCast(f, PCFL22)
+                           shown = {Trim(l22.sAuthOp.EditText), CDate(l22.sAuthDt.Text).ToString("dd/MM/yyyy")}
+                           SalesStart.Key(l22, Keys.Escape)
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ADM", Format(Today, "dd/MM/yyyy")}, shown)
     End Sub
 
     ' Lista de Encomendas → Pendentes → PCFL32S, Imprime: T0000L32 holds the open order only, with its ordered value
