@@ -262,6 +262,8 @@ Public Class PCFMAP_152_Lista_de_Pesos
             Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
 
