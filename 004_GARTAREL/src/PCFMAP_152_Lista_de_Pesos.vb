@@ -266,6 +266,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
             btnPrint.Enabled = True
             Exit Function
         End If
+        Call sx_SetSoftSeek(0)
 
         lExtract.Visible = True
         UltraProgressBar1.Visible = True
@@ -470,6 +471,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
             btnPrint.Enabled = True
             Exit Function
         End If
+        Call sx_SetSoftSeek(0)
 
         lExtract.Visible = True
         UltraProgressBar1.Visible = True

@@ -233,6 +233,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
             btnPrint.Enabled = True
             Exit Function
         End If
+        sx_SetSoftSeek(0)
         lExtract.Visible = True          ' mostra o progresso
         lExtract.Refresh()
         w_hnd = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
