@@ -128,7 +128,7 @@ Public Class PCFMAP_150_Documentos_Cliente
         w_file = mTempFolder + "T0000150"
         xCriaTempFile(w_file)
         xExtraiDados()
-        ' A cancelled extraction skips the report.
+        ' A cancelled extraction, or one that found no transactions, skips the report.
         If lCancel Then Exit Sub
         mReport = mPath8 + "CR_PCF150.rpt"
         mRepName = "Documentos de Clientes entre " + sDateFrom.Text + " e " + sDateTo.Text
@@ -288,6 +288,7 @@ Public Class PCFMAP_150_Documentos_Cliente
             sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data", MsgBoxStyle.OkOnly)
             sx_Close()
+            lCancel = True
             Exit Function
         End If
         sx_SetSoftSeek(0)

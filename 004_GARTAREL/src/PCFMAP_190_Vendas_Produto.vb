@@ -236,8 +236,7 @@ Public Class PCFMAP_190_Vendas_Produto
 
         Call xExtraiDados()
 
-        ' Only an operator cancel stops here. An extraction that found no transactions still goes
-        ' on to the report.
+        ' An operator cancel, or an extraction that found no transactions, stops here.
         If lCancel = True Then
 
             Exit Sub
@@ -485,6 +484,8 @@ Public Class PCFMAP_190_Vendas_Produto
             Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
 
