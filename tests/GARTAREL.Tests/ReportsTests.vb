@@ -28,6 +28,25 @@ Public Class ReportsTests
         Assert.Contains("98,4", text) : Assert.Contains("61,5", text)
     End Sub
 
+    ' Vendas por Cliente -> PCFMAP_154: the cash sales of the generic client 99999999 add up in one F.R. row; then a
+    ' client picked by name ("?", CLIENTE UM) and Imprime straight away: that client's row alone.
+    <Fact>
+    Public Sub Sales_by_client_generic_and_by_name()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        For Each r In {({"00000005", 12.3, 2.3}), ({"00000006", 24.6, 4.6})}
+            Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", "$", "F_NUMBER", r(0), "F_STATUS", "C", "F_CLIENT", "99999999", "F_NAME", "CLIENTE FINAL",
+                           "F_INV_DT", Format(Today, "yyyy/MM/dd"), "F_MOEDA", "EUR", "F_TOTLIQ", r(1), "F_IVA", r(2))
+        Next
+        Print(Of PCFMAP_154_Vendas_por_Cliente)("miPrtVendasCli", Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"F.R.", "36,9"}, Temp("T0000154", "CLIENTE", "#VALOR").SkipWhile(Function(x) x <> "F.R.").ToArray())
+        Print(Of PCFMAP_154_Vendas_por_Cliente)("miPrtVendasCli", Sub(f)
+                                                                   Jobs.Click(f.CliControl)
+                                                                   f.sCliCode.Text = "CLIENTE UM"
+                                                                   Jobs.Click(f.btnPrint)
+                                                               End Sub)
+        Assert.Equal({"C001", "80"}, Temp("T0000154", "CLIENTE", "#VALOR"))
+    End Sub
+
     ' This month's sales: clients C001/C002, seller V1, families 01/02 (a product code's first two characters), products
     ' 01001/02001 (group D01.05, supplier refs REF1/REF2, prices 60/12, 10 in stock (warehouse A), minimum 20); invoice 1 and credit note 2 of C001, invoice 3 of C002 and
     ' the annulled invoice 4 (documents in PCFFCT, the closed ones paid today, lines in PCFMOV, cost 5 a unit) and a purchase line left out.
@@ -208,6 +227,7 @@ Public Class ReportsTests
         Assert.Equal(Today.Day, rows.Count)
         Assert.Equal({Format(Today, "yyyyMMdd"), "100,1", "29,9", "130"}, rows.Last().Values.ToArray())
         Assert.Contains("[T0000197] " & Today.Day & " linhas", text)
+        Assert.Equal(Format(Today, "dddd"), Temp("T0000197", "DIA").Last()) ' the day's own name
     End Sub
 
     ' Imprime -> Análise de Vendas por Família -> PCFMAP_198 (1 Jan to today): each family's sales of this year.
@@ -216,6 +236,7 @@ Public Class ReportsTests
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Dim text = Print(Of PCFMAP_198_Analise_Vendas_Familia)("miPrtAnaliseFam", Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01", "FAMILIA UM", "80", "02", "FAMILIA DOIS", "50"}, Temp("T0000ANF", "FAMILIA", "FAM_NOME", "#ANO3_VENDA"))
+        Assert.Equal({CStr(Today.Year - 2), CStr(Today.Year)}, Temp("T0000ANF", "ANO1", "ANO3").Take(2).ToArray()) ' the years of those columns
         Assert.Contains("[T0000ANF] 2 linhas", text)
     End Sub
 
