@@ -380,6 +380,21 @@ Public Class ReportsTests
         Assert.Equal({Today.Year - 2 & "=0", Today.Year - 1 & "=0", Today.Year & "=100,1"}, pts)
     End Sub
 
+    ' Toolbar Totais -> PCFGRA_182, client C0011 -> Calcula: that client's invoice alone (not C001's, whose code lies
+    ' inside it).
+    <Fact>
+    Public Sub Total_invoices_chart_of_a_client()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "00000007", "F_STATUS", "C", "F_CLIENT", "C0011", "F_NAME", "CLIENTE ONZE",
+                       "F_INV_DT", Format(Today, "yyyy/MM/dd"), "F_MOEDA", "EUR", "F_TOTLIQ", 12.3, "F_IVA", 2.3, "F_VEND", "V1")
+        Dim pts = Points(Of PCFGRA_182_Total_Faturas)(Sub(l) Jobs.Tool(l.Toolbar1, "Totais"),
+                                                      Sub(f)
+                                                          f.sCliCode.Text = "C0011"
+                                                          Jobs.Click(f.btnCalcula)
+                                                      End Sub, Function(f) f.Chart1, "Vendas")
+        Assert.Equal(Today.Year & "=10", pts(2))
+    End Sub
+
     ' Imprime -> Revisão de Faturação -> PCFMAP_156 (this month, price P4, layout `mapa`) -> Extrai -> Excel, saved where
     ' the file dialog is told (and the new file's creation confirmed); returns the saved sheet's cells, a row a line.
     Private Function Review(mapa As Integer) As String()
