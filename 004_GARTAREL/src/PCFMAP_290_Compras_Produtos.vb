@@ -69,9 +69,10 @@ Public Class PCFMAP_290_Compras_Produtos
 
         xCriaTempFile(w_file)
 
+        lCancel = False
         xExtraiDados()
 
-        ' A cancelled extraction stops here without printing.
+        ' A cancelled extraction, or one that found no transactions, stops here without printing.
         If lCancel = True Then
             Exit Sub
         End If
@@ -191,6 +192,8 @@ Public Class PCFMAP_290_Compras_Produtos
             sx_SetSoftSeek(False)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
+            lCancel = True
+            btnPrint.Enabled = True
             Exit Function
         End If
 
