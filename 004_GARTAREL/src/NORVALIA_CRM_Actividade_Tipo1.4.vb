@@ -3,7 +3,7 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
 
     ''' <summary>
     ''' Closing the form undoes the counter increment for a new activity ("A") that was never saved,
-    ''' so the next new activity reuses the number.
+    ''' when no other form has taken a number since, so the next new activity reuses the number.
     ''' </summary>
     Private Sub btnReturn_Click(sender As System.Object, e As System.EventArgs) Handles btnReturn.Click
 
@@ -24,7 +24,11 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
             ' example, "ABC00042" gives 100000 + 42 - 1 = 100041, and Mid keeps "00041", so the
             ' result is "ABC00041".
             mNEWACTIVNUM = Mid(RecActivNUM, 1, 3) & Mid((100000 + mACTIVNUM) - 1, 2, 5)
-            Call Apollo.ApolloAPI.sx_PutString("R_ACTIVNUM", mNEWACTIVNUM)
+            ' Only while the counter still holds this form's number: another form may already hold
+            ' the next one.
+            If Trim(RecActivNUM) = Trim(lNumber.Text) Then
+                Call Apollo.ApolloAPI.sx_PutString("R_ACTIVNUM", mNEWACTIVNUM)
+            End If
             Call Apollo.ApolloAPI.sx_Close()
         End If
 
