@@ -223,22 +223,22 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
         Dim strSanitizedAddress As String
 
         If sAddr1.Text <> String.Empty Then
-            strSanitizedAddress = Trim(sAddr1.Text).Replace(" ", "+")
+            strSanitizedAddress = System.Uri.EscapeDataString(Trim(sAddr1.Text)).Replace("%20", "+")
             stGoogleMaps.Append(strSanitizedAddress + "," + "+")
         End If
 
         If sCity.Text <> String.Empty Then
-            strSanitizedAddress = Trim(sCity.Text).Replace(" ", "+")
+            strSanitizedAddress = System.Uri.EscapeDataString(Trim(sCity.Text)).Replace("%20", "+")
             stGoogleMaps.Append(strSanitizedAddress + "," + "+")
 
         End If
         If sPtlNm.Text <> String.Empty Then
-            strSanitizedAddress = Trim(sPtlNm.Text).Replace(" ", "+")
+            strSanitizedAddress = System.Uri.EscapeDataString(Trim(sPtlNm.Text)).Replace("%20", "+")
             stGoogleMaps.Append(strSanitizedAddress + "," + "+")
 
         End If
         If sCountry.Text <> String.Empty Then
-            strSanitizedAddress = Trim(sCountry.Text).Replace(" ", "+")
+            strSanitizedAddress = System.Uri.EscapeDataString(Trim(sCountry.Text)).Replace("%20", "+")
             stGoogleMaps.Append(strSanitizedAddress)
 
         End If

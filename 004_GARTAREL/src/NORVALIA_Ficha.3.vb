@@ -388,24 +388,24 @@ Partial Public Class NORVALIA_Ficha
         ' The empty test uses the untrimmed text. A field holding only spaces still adds an empty
         ' part followed by ",+".
         If sAddr1.Text <> String.Empty Then
-            Dim address As String = Trim(sAddr1.Text).Replace(" ", "+")
+            Dim address As String = System.Uri.EscapeDataString(Trim(sAddr1.Text)).Replace("%20", "+")
             sql.Append(address + "," + "+")
         End If
 
         If sCity.Text <> String.Empty Then
-            Dim city As String = Trim(sCity.Text).Replace(" ", "+")
+            Dim city As String = System.Uri.EscapeDataString(Trim(sCity.Text)).Replace("%20", "+")
             sql.Append(city + "," + "+")
         End If
 
         ' This uses sPtlNm, not sPostal.
         If sPtlNm.Text <> String.Empty Then
-            Dim postal As String = Trim(sPtlNm.Text).Replace(" ", "+")
+            Dim postal As String = System.Uri.EscapeDataString(Trim(sPtlNm.Text)).Replace("%20", "+")
             sql.Append(postal + "," + "+")
         End If
 
         ' Country is appended without a separator. If it is empty, the query ends in ",+".
         If sCountry.Text <> String.Empty Then
-            Dim country As String = Trim(sCountry.Text).Replace(" ", "+")
+            Dim country As String = System.Uri.EscapeDataString(Trim(sCountry.Text)).Replace("%20", "+")
             sql.Append(country)
         End If
         Dim final As String = sql.ToString

@@ -14,9 +14,9 @@ Public Class PCFLOC_Google_Map
         Dim sql As New StringBuilder
         sql.Append("http://maps.google.com/maps?q=")
         For i As Integer = 0 To 2
-            If Trim(zParts(i)) <> "" Then sql.Append(Trim(zParts(i)).Replace(" ", "+") & ",+")
+            If Trim(zParts(i)) <> "" Then sql.Append(System.Uri.EscapeDataString(Trim(zParts(i))).Replace("%20", "+") & ",+")
         Next
-        If Trim(zParts(3)) <> "" Then sql.Append(Trim(zParts(3)).Replace(" ", "+"))
+        If Trim(zParts(3)) <> "" Then sql.Append(System.Uri.EscapeDataString(Trim(zParts(3))).Replace("%20", "+"))
         lblAddress.Text = sql.ToString
         Try
             WebBrowser1.Navigate(lblAddress.Text)
