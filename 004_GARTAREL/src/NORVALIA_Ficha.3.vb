@@ -14,6 +14,7 @@ Partial Public Class NORVALIA_Ficha
         mMsg = ""
         If Len(Trim(sCliNm.Text)) = 0 Then mMsg = mMsg & "Nome do Cliente tem de ser entrado" & vbCrLf
         If Len(Trim(sCountry.Text)) = 0 Then mMsg = mMsg & "País tem de ser entrado" & vbCrLf
+        If Not IsNumeric(sPrazo.Text) Or Not IsNumeric(sPrazo2.Text) Then mMsg = mMsg & "Prazo tem de ser numérico" & vbCrLf
         Dim mVAT As String, d1, d2, d3, d4, d5, d6, d7, d8, d9, calc, check, remainder
         mVAT = Trim(sSin.Text)
         ' The tax number is only checked when the country text is exactly "PORTUGAL" after
