@@ -212,12 +212,11 @@ Public Class PCFFOR_Labels
         End If
 
 
-        Dim frm As New CRPrint
-
         ' Setting Print Screen Options
         ' -----------------------------------------------
         Dim acsRep As New CRPrint()
         acsRep.ShowDialog()
+        acsRep.Dispose()
         '-----------------------------------------------------------------------------------------------
         ' printing 
         '-----------------------------------------------------------------------------------------------

@@ -100,8 +100,8 @@ Public Class PCFMAP_290_Compras_Produtos
         ' assigned above.
         Me.Hide()
         Dim fPrint As New CRPrint
-        fPrint = New CRPrint
         fPrint.ShowDialog()
+        fPrint.Dispose()
 
 
     End Sub
