@@ -489,6 +489,18 @@ Public Class ProductsTests
         Assert.Equal("VIS", Trim(Field(Lasernet1.fPCFMKT, "PCFMKT2", num, "K_TYPE_ACT")))
     End Sub
 
+    ' PCFACT_New opened by two users in turn (ACT00001, then ACT00002), the first leaving with "Cancela": the one opened
+    ' next takes ACT00003, not the number the second still holds.
+    <Fact>
+    Public Sub Activity_number_held_by_another_form_is_not_given_again()
+        Dim a As New PCFACT_New, b As New PCFACT_New, c As New PCFACT_New
+        a.Show() : b.Show()
+        Dim held = {a.lNumber.Text, b.lNumber.Text}
+        a.btnCancel.PerformClick()
+        c.Show()
+        Assert.Equal({"ACT00001", "ACT00002", "ACT00003"}, {held(0), held(1), c.lNumber.Text})
+    End Sub
+
     ' "Bobines" on the product: its coil (500 in, 120 cut for a client; the test's own records of PCFBOB/PCFCOR) is listed
     ' with what is left; choosing it lists its cuts with the client's name.
     <Fact>

@@ -586,6 +586,26 @@ Public Class PurchasingTests2
         Assert.Contains("PRODUTO UM", Text(export))
     End Sub
 
+    ' Compras -> Imprime > Lista de Documentos, then Compras por Produto, each with the period ending yesterday: the
+    ' invoice of today is in neither T0000250 nor T0000290.
+    <Fact>
+    Public Sub Purchase_lists_leave_out_a_document_after_the_period()
+        Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
+        Invoice()
+        Jobs.Answer(Of PCFMAP_250_Documentos_Fornecedor)(Sub(f)
+                                                             f.sDateTo.Value = Today.AddDays(-1)
+                                                             Jobs.Click(f.btnPrint)
+                                                         End Sub)
+        Jobs.Tool(l.MainMenu02, "miPrtDocs")
+        Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f)
+                                                        f.sDateTo.Value = Today.AddDays(-1)
+                                                        Jobs.Click(f.btnPrint)
+                                                    End Sub)
+        Jobs.Tool(l.MainMenu02, "miPrtCompras1")
+        Assert.Empty(Jobs.Records(Lasernet1.mTempFolder & "T0000250", "NUMERO"))
+        Assert.Empty(Jobs.Records(Lasernet1.mTempFolder & "T0000290", "NUMERO"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub

@@ -60,6 +60,40 @@ Public Class SuppliersTests
         Assert.Equal({"F001", "FORNECEDOR NOVO", "PORTO", "A"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY", "F_STATUS").Single().Values.ToArray())
     End Sub
 
+    ' The card, Edita with the name emptied, Salva: the card says the name is missing and PCFFOR keeps the supplier.
+    <Fact>
+    Public Sub Supplier_card_not_saved_without_a_name()
+        Dim l = Start()
+        Suppliers(l, Sub(f) OnSupplier(Of PCFFOR_Ficha_Fornecedor)(f, Sub() Jobs.Click(f.VisualizaToolStripMenuItem),
+                                                                     Sub(c)
+                                                                         Jobs.Click(c.btnEdita)
+                                                                         c.sFornNm.Text = "" : c.sCity.Text = "PORTO"
+                                                                         Jobs.Click(c.btnSave)
+                                                                     End Sub))
+        Assert.Contains(Dialogs.Seen, Function(m) m.Contains("Nome do Cliente tem de ser entrado"))
+        Assert.Equal({"F001", "FORNECEDOR UM", "LISBOA"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY").Single().Values.ToArray())
+    End Sub
+
+    ' Transacções shows a line priced with VAT included (A_IVA_TP "-", 23%) at its net value; Faturas shows a credit
+    ' note's net and VAT negative, as its total.
+    <Fact>
+    Public Sub Supplier_amounts_net_of_VAT()
+        Dim l = Start()
+        Dim d = Format(Today, "yyyy/MM/dd")
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_PRODUCT", "P001", "A_DATE", d,
+                       "A_QUANT", 3.0, "A_UNIT", 12.3, "A_IVA", 23.0, "A_IVA_TP", "-")
+        Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_TYPE", "C", "F_NUMBER", "NC 1", "F_STATUS", "A", "F_INV_DT", d, "F_TOTLIQ", 24.6, "F_IVA", 4.6)
+        Dim lines As String() = Nothing, docs As String() = Nothing
+        Suppliers(l, Sub(f)
+                         OnSupplier(Of PCFFOR_Transacções)(f, Sub() Jobs.Tool(f.Toolbar1, "Transacções"),
+                                                           Sub(s) lines = Cells(s.UltraGrid1.Rows.Cast(Of Object), "Numero", "Valor"))
+                         OnSupplier(Of PCFFOR_Faturas)(f, Sub() Jobs.Tool(f.Toolbar1, "Faturas"),
+                                                       Sub(s) docs = Cells(s.UltraGrid1.Rows.Cast(Of Object), "Numero", "Liquido", "IVA", "Valor"))
+                     End Sub)
+        Assert.Equal({"FT 1/30,00"}, lines)
+        Assert.Equal({"NC 1/-20,00/-4,60/-24,60"}, docs)
+    End Sub
+
     ' Toolbar Faturas, double click: PCFFOR_Faturas lists the supplier's documents, a credit note as a negative value.
     <Fact>
     Public Sub Supplier_invoices()
