@@ -242,7 +242,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
             End If
 
             If oPass = True Then
-                If Trim(Me.sDpt.EditText) <> "" AndAlso mDPT <> Mid(Me.sDpt.EditText, 1, 2) Then
+                If Trim(Me.sDpt.EditText) <> "" AndAlso mDPT <> Mid(Me.sDpt.EditText, 1, 3) Then
                     oPass = False
                 End If
             End If
