@@ -44,9 +44,9 @@ Public Class PCFPRO_Bobines
         dataTable2.Columns.Add("Cliente/Forn")
         dataTable2.Columns.Add("Nome")
         dataTable2.Columns.Add("Documento")
-        dataTable2.Columns.Add("Entrada")
-        dataTable2.Columns.Add("Cortes")
-        dataTable2.Columns.Add("Actual")
+        dataTable2.Columns.Add("Entrada", GetType(Double))
+        dataTable2.Columns.Add("Cortes", GetType(Double))
+        dataTable2.Columns.Add("Actual", GetType(Double))
         dataTable2.Columns.Add("Recno")
 
         ' Reads the current product's code and name from the record at mPointerP2. The lists below
