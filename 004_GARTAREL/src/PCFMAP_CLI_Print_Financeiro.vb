@@ -117,6 +117,7 @@ Public Class PCFMAP_CLI_Print_Financeiro
         End If
         Dim F As New CRPrint
         F.ShowDialog()
+        F.Dispose()
         Me.Dispose()
 
     End Sub

@@ -65,6 +65,7 @@ Public Class PCFMAP_CLI_Seguradora
         Else
             Dim frmImp As New CRPrint()
             frmImp.ShowDialog()
+            frmImp.Dispose()
         End If
         ' The form closes after the report dialog. When the report file is missing, the form stays
         ' open.

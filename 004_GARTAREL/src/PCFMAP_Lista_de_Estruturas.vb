@@ -53,6 +53,8 @@ Public Class PCFMAP_Lista_de_Estruturas
             Dim New_CRPrint As New CRPrint
             Dim HB_calc01 As New CRPrint()
             HB_calc01.ShowDialog()
+            HB_calc01.Dispose()
+            New_CRPrint.Dispose()
 
         End If
     End Sub

@@ -87,8 +87,8 @@ Public Class PCFMAP_PRO_Ecovalores
             Me.Hide()
             '
             Dim Form As New CRPrint
-            Form = New CRPrint
             Form.ShowDialog()
+            Form.Dispose()
 
         Else
             Me.Cursor = Cursors.Default

@@ -205,6 +205,8 @@ Public Class PCFMAP_PRO_Imprime_Preços
             Dim KK As New CRPrint
 
             KK.ShowDialog()
+            KK.Dispose()
+            RPT.Dispose()
 
         Else
             Me.Cursor = Cursors.Default

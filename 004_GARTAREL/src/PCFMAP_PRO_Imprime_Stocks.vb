@@ -136,8 +136,8 @@ Public Class PCFMAP_PRO_Imprime_Stocks
 
             Me.Hide()
             Dim w_rep = New CRPrint
-            w_rep = New CRPrint
             w_rep.ShowDialog()
+            w_rep.Dispose()
         Else
             Cursor = Cursors.Default
         End If

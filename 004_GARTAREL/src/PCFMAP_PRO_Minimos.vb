@@ -59,8 +59,8 @@ Public Class PCFMAP_PRO_Minimos
         End If
         Me.Hide()
         Dim oPrint As New CRPrint
-        oPrint = New CRPrint
         oPrint.ShowDialog()
+        oPrint.Dispose()
     End Sub
 
     Function xCriaTempFile(ByRef w_file As String)

@@ -93,6 +93,7 @@ Public Class PCFMAP_PRO_Rotacao
             If mNumRecs > 0 Then
                 Dim FormCR As New CRPrint
                 FormCR.ShowDialog()
+                FormCR.Dispose()
                 Me.Dispose()
             Else
                 MsgBox("ZERO REGISTOS SELECCIONADOS - NADA A IMPRIMIR", MsgBoxStyle.Critical)
