@@ -669,6 +669,24 @@ Public Class ProductsTests
         Assert.Equal(2000.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_STK_MIN")))
     End Sub
 
+    ' "Capacidades": a capacity of 500 with 2 units minimum and the next size's capacity cleared, "Sugere": the 1000
+    ' short (no stock) is 2 whole units of 500, and the cleared box counts as none.
+    <Fact>
+    Public Sub Capacities_suggest_whole_units()
+        Dim units = ""
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiCapacidades", Sub(f)
+                                                 Dim c = DirectCast(f, PCFPRO_Capacidades)
+                                                 c.sCap1.Text = "500" : c.sMin1.Text = "2" : c.sCap2.Text = ""
+                                                 Dialogs.Press("OK")
+                                                 c.btnSugere.PerformClick()
+                                                 units = c.sSg1.Text
+                                             End Sub)
+                 End Sub)
+        Assert.Equal("2", units)
+    End Sub
+
     ' "Stocks Fábrica" (PCFPRO_Leon): the generic references are built into PCFTAB ("X") from the products on first
     ' use; choosing the generic lists its products with a supplier reference, choosing one shows it.
     <Fact>

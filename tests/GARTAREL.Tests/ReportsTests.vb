@@ -494,6 +494,19 @@ Public Class ReportsTests
         Assert.Contains("[T0000PR2] 2 linhas", text)
     End Sub
 
+    ' The same list for warehouse I: a product's stock there is its initial stock in I plus its movements in I.
+    <Fact>
+    Public Sub Stock_list_of_warehouse_I()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "03001", "P_NAME", "PRODUTO 03001", "P_STATUS", "A", "P_INIT_G", 9.0, "P_INIT_I", 4.0, "P_QUAN_I", 1.0)
+        ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Stocks)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"),
+                                                              Sub(f)
+                                                                  f.sArm.CheckedIndex = 9
+                                                                  Jobs.Click(f.btnPrint)
+                                                              End Sub, "OK")
+        Assert.Equal({"03001", "5"}, Temp("T0000PR2", "PRODUTO", "#STOCK"))
+    End Sub
+
     ' Prod -> Lista de Stocks Mínimos -> PCFMAP_PRO_Minimos: the products whose stock is under their minimum.
     <Fact>
     Public Sub Minimum_stocks()
@@ -550,6 +563,26 @@ Public Class ReportsTests
         Dim text = ListPrint(Of NORVALIA, PCFMAP_CLI_Print_Financeiro)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Controlo Financeiro"), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"C001", "1", "100", "100", "C002", "1", "50", "50"}, Temp("T0000CLI", "CODIGO", "#JA_LIQ_N", "#JA_LIQ_V", "#VENDAS"))
         Assert.Contains("[T0000CLI] 2 linhas", text)
+    End Sub
+
+    ' The same map with a region and a department picked: only the client of both (C003); C004, of both too, has its
+    ' one invoice dated after the period's end, so it has no sales in it.
+    <Fact>
+    Public Sub Client_financial_control_by_region_and_department()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFREG, "R_CODE", "N", "R_NAME", "NORTE")
+        Jobs.AddRecord(Lasernet1.fPCFDPT, "A_CODE", "D1", "A_NAME", "DEPARTAMENTO UM")
+        For Each r In {({"C003", "00000005", Format(Today, "yyyy/MM/dd")}), ({"C004", "00000006", Format(Today.AddDays(1), "yyyy/MM/dd")})}
+            Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", r(0), "C_NAME", "CLIENTE " & r(0), "C_STATUS", "A", "C_REGION", "N", "C_DPT", "D1")
+            Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", r(1), "F_STATUS", "C", "F_CLIENT", r(0), "F_INV_DT", r(2), "F_MOEDA", "EUR",
+                           "F_TOTLIQ", 30.0, "F_RECVD_DT", r(2))
+        Next
+        ListPrint(Of NORVALIA, PCFMAP_CLI_Print_Financeiro)("Clientes", Sub(l) Jobs.Tool(l.MainMenu01, "Controlo Financeiro"),
+                                                            Sub(f)
+                                                                f.sRegion.SelectedIndex = 0 : f.sDpt.SelectedIndex = 0
+                                                                Jobs.Click(f.btnPrint)
+                                                            End Sub)
+        Assert.Equal({"C003", "30"}, Temp("T0000CLI", "CODIGO", "#VENDAS"))
     End Sub
 
     ' Clientes -> Seguradora -> PCFMAP_CLI_Seguradora (this month, clients with a risk group): the documents of C001
