@@ -320,7 +320,7 @@ Public Class NORVALIA_Imprime
 
             If mYes = True Then
                 ' A blank picker means no filter. Otherwise the field is compared with the leading
-                ' characters of the picker text: 4 for seller, 1 for type, 4 for region, 2 for
+                ' characters of the picker text: 4 for seller, 1 for type, 3 for region, 3 for
                 ' department and 7 for group.
                 If Trim(sVend.EditText) <> "" Then
                     If mVend <> Mid(sVend.EditText, 1, 4) Then
@@ -341,7 +341,7 @@ Public Class NORVALIA_Imprime
 
             If mYes = True Then
                 If Trim(sRegion.EditText) <> "" Then
-                    If mRegion <> Mid(sRegion.EditText, 1, 4) Then
+                    If mRegion <> Mid(sRegion.EditText, 1, 3) Then
                         mYes = False
                     End If
                 End If
@@ -350,7 +350,7 @@ Public Class NORVALIA_Imprime
 
             If mYes = True Then
                 If Trim(sDpt.EditText) <> "" Then
-                    If mDpt <> Mid(sDpt.EditText, 1, 2) Then
+                    If mDpt <> Mid(sDpt.EditText, 1, 3) Then
                         mYes = False
                     End If
                 End If
