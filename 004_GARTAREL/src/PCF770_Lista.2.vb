@@ -365,6 +365,7 @@ Partial Public Class PCF770_Lista
         Dim dummy
         dummy = XUSE(fPCFPay, "SHARE")
         Dim mSoPP
+        mSoPP = xFiltroPP()
         Dim I
         Select Case mSeq
             Case 1
@@ -426,6 +427,7 @@ Partial Public Class PCF770_Lista
             Case 3
                 Call sx_SetOrder(sx_TagArea("PCFPAY1"))
         End Select
+        Call sx_Query(xFiltroPP())
         Call sx_GoTop()
         Call sx_Skip(dummy)
         mPointer = sx_RecNo()
