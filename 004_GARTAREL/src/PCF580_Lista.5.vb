@@ -347,6 +347,7 @@ Partial Public Class PCF580_Lista
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             ' The grid is put back in its idle look before any dialog opens, so one pick runs one
             ' action; a new action needs the toolbar or menu to arm the grid again.
+            mGridActive = False
             Grid1.FocusRect = 0
             Grid1.HighLight = 0
             Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow

@@ -11,6 +11,7 @@ Partial Public Class PCF590_Lista
             ' The last grid column holds the record number in the temporary table, which is used
             ' by sx_Go below.
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
+            mGridActive = False
             Me.Grid1.FocusRect = FocusRectEnum.None
             Me.Grid1.HighLight = HighLightEnum.Never
             Me.Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow

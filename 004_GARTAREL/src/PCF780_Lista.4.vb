@@ -16,6 +16,7 @@ Partial Public Class PCF780_Lista
             ' to reach the same row in the payments table.
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             mTipoConta = Grid1.GetData(Grid1.Row, 1)
+            mGridActive = False
             ' Undoes the highlight the menu handlers set, so the grid looks idle again while the
             ' dialog is open.
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
