@@ -397,8 +397,18 @@ Public Class PCF700_Lista_CP
     End Sub
     Private Sub sDate_Enter(sender As Object, e As EventArgs) Handles sDate.Enter
 
+        ' Leaving name mode also brings back the code-first list.
         If sFornCode.Width = mWid2 Then
             xPosForn()
+            sFornCode.Items.Clear()
+            XUSE(fPCFFOR, "SHARE")
+            sx_SetOrder(sx_TagArea("PCFFOR1"))
+            sx_GoTop()
+            Do While sx_Eof() = 0
+                sFornCode.Items.Add(sx_GetString("F_SUPPLIER") + sx_GetString("F_NAME"))
+                sx_Skip(1)
+            Loop
+            sx_Close()
         End If
 
     End Sub
