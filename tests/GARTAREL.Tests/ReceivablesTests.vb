@@ -257,6 +257,27 @@ Public Class ReceivablesTests
         Assert.Equal({"100"}, Rows(Lasernet1.fPCFREC, "R_VALUE"))
     End Sub
 
+    ' Modifica (PCF581) of the second receipt, reached with Next: the new number and discount are stored.
+    <Fact>
+    Public Sub Receipt_modified_through_PCF581_stores_number_and_discount()
+        Paid()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00002", "R_CLIENT", Cli, "R_TYPE", "R", "R_DOCUM", "222222", "R_ENTRY_DT", "20/01/2026",
+            "R_VENC_DT", "20/01/2026", "R_VALUE", "50")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF581_Modify)
+                           p.btnNext.PerformClick()
+                           p.sPagNum.Text = "654321" : p.sDesct.Text = "5"
+                           p.btnSave.PerformClick()
+                           p.btnReturn.PerformClick()
+                       End Sub)
+        f580.miModify.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal({"123456", "654321"}, Rows(Lasernet1.fPCFREC, "R_DOCUM"))
+        Assert.Equal({"0", "5"}, Rows(Lasernet1.fPCFREC, "R_DESC"))
+    End Sub
+
     ' Main menu "Pedido de Pagamento", double-click on the client's row: PCF593 shows the debt; Word builds T0000WRD
     ' with the client's overdue invoices (the letter's texts and template are the user's files).
     <Fact>
@@ -278,6 +299,32 @@ Public Class ReceivablesTests
         Assert.True(shown = "100,00", String.Join("; ", Dialogs.Seen))
         Assert.Equal({"F0000001"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "NUMERO"))
         Assert.Equal({"100"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "RESTA"))
+    End Sub
+
+    ' Pedido de Pagamento for the invoice with 95 of 100 received: 5,00 shown as overdue, the confirmation under 10
+    ' asked, and T0000WRD keeps the invoice's due date.
+    <Fact>
+    Public Sub Payment_request_of_a_partly_paid_invoice_through_PCF593()
+        sx_Use(Lasernet1.fPCFFCT, "T", OPEN_READWRITE, SDEFOX)
+        sx_GoTop() : sx_PutDouble("F_RECVD", 95) : sx_Commit() : sx_Close()
+        IO.File.WriteAllText(Lasernet1.mPath9 & "C1.TXT", "Exmos Senhores")
+        IO.File.WriteAllText(Lasernet1.mPath9 & "C2.TXT", "Cumprimentos")
+        IO.Directory.CreateDirectory("E:\pcf32")
+        IO.File.WriteAllText("E:\pcf32\Laser2.dot", "")
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Dim shown As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF593_Pede_Pagamento)
+                           shown = p.lAtrasado.Text
+                           Dialogs.Press("Yes")
+                           p.btnWord.PerformClick()
+                       End Sub)
+        Tool(f590.MainMenu05, "miPedePag")
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(shown = "5,00", shown & " " & String.Join("; ", Dialogs.Seen))
+        Assert.Contains(Dialogs.Seen, Function(m) m.Contains("Total de débitos"))
+        Assert.Equal({"20260214"}, Rows(Lasernet1.mTempFolder & "T0000WRD", "DATA_PRV"))
     End Sub
 
     ' Queues the answers to a report screen (fill sets its fields and presses its print button) and to the report
@@ -427,6 +474,25 @@ Public Class ReceivablesTests
         Assert.Contains("777777", text)
     End Sub
 
+    ' Folha de Pré-datados from a Sunday: a cheque due that Sunday counts in week 1 (the Monday before to it).
+    <Fact>
+    Public Sub Post_dated_cheques_from_a_Sunday()
+        Dim sunday = Today.AddDays(7 - Today.DayOfWeek)
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00002", "R_CLIENT", Cli, "R_TYPE", "P", "R_DOCUM", "777777", "R_ENTRY_DT", Format(Today, "dd/MM/yyyy"),
+            "R_VENC_DT", Format(sunday, "dd/MM/yyyy"), "R_VALUE", "80", "R_MODO", "EUR")
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dim week1 As String = Nothing
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF577_Lista_de_Predatados)
+                           p.sInicio.Value = sunday
+                           p.btnCalc.PerformClick()
+                           week1 = Trim(p.sR1.Text)
+                           p.btnCancel.PerformClick()
+                       End Sub)
+        Tool(f580.MainMenu05, "miFolha")
+        Assert.True(week1 = "80,00", week1 & " " & String.Join("; ", Dialogs.Seen))
+    End Sub
+
     ' Mapa de Seguro de Crédito (PCF578, main menu of the receivables list) for January: the invoice in T0000578.
     <Fact>
     Public Sub Credit_insurance_map_report()
@@ -484,6 +550,24 @@ Public Class ReceivablesTests
         f580.Grid1.Row = 1
         Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("REC00001|123456|100", seen)
+    End Sub
+
+    ' Visualiza Recibo (PCF592) of a pre-dated cheque: the pre-dated cheque's labels.
+    <Fact>
+    Public Sub Post_dated_cheque_view_through_PCF592()
+        Add(Lasernet1.fPCFREC, "R_RECNUM", "REC00002", "R_CLIENT", Cli, "R_TYPE", "P", "R_DOCUM", "777777", "R_ENTRY_DT", "10/01/2026",
+            "R_VENC_DT", "10/02/2026", "R_VALUE", "80")
+        Dim seen As String = Nothing
+        Dim f580 = DirectCast(Open("Recebido"), PCF580_Lista)
+        Dialogs.Answer(Sub(d)
+                           Dim v = DirectCast(d, PCF592_View_Item_Recebido)
+                           seen = v.Label6.Text & "|" & v.Label8.Text
+                           v.btnReturn.PerformClick()
+                       End Sub)
+        f580.miView.PerformClick()
+        f580.Grid1.Row = 1
+        Raise(f580.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("Data Pagamento|Depositar em", seen)
     End Sub
 
     ' Exporta (PCF590 toolbar): the list written as an Excel file in the user's documents.
