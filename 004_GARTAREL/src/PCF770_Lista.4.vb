@@ -57,6 +57,7 @@ Partial Public Class PCF770_Lista
         Dranovik1.mCallFrom = "F"
         Dim MyChild As New NORVALIA_Pesquisa
         MyChild.ShowDialog()
+        MyChild.Dispose()
         Show_Data()
     End Sub
 
@@ -65,6 +66,7 @@ Partial Public Class PCF770_Lista
         Dranovik1.mCPFiltro = "All"
         Dim MyChild As New PCFL84_Pesquisa
         MyChild.ShowDialog()
+        MyChild.Dispose()
         Show_Data()
     End Sub
 
