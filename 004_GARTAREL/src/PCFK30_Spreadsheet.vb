@@ -128,7 +128,7 @@ Public Class PCFK30_Spreadsheet
             Else
                 mQuant = sx_GetDouble("I_QUANT")
                 mUnit = sx_GetDouble("I_UNIT")
-                Dim mIvaTp = sx_GetDouble("I_IVA_TP")
+                Dim mIvaTp = sx_GetString("I_IVA_TP")
                 mTaxaIva = sx_GetDouble("I_IVA")
                 Dim mDect1 = sx_GetDouble("I_DESCT")
                 Dim mDect2 = sx_GetDouble("I_DESCT2")
@@ -728,7 +728,7 @@ ExcelOpenFile:  MsgBox("Erro de Abertura do ficheiro em Excel", MsgBoxStyle.Crit
                         mXDesc4 = sx_GetString("I_DESC_4")
                         mPrazoEnt = sx_GetDouble("I_PRAZOENT")
                         mXIva = sx_GetDouble("I_IVA")
-                        mXIvaTp = sx_GetDouble("I_IVA_TP")
+                        mXIvaTp = sx_GetString("I_IVA_TP")
                         mXUn = sx_GetString("I_UN")
                         mXKm = sx_GetString("I_KM")
                         mXEmbala = sx_GetString("I_EMBALA")

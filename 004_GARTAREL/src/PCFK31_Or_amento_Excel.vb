@@ -248,7 +248,7 @@ Public Class PCFK31_Orçamento_Excel
                 Apollo.ApolloAPI.sx_Select(X)
                 Dranovik1.mQuant = Apollo.ApolloAPI.sx_GetDouble("I_QUANT")
                 Dranovik1.mUnit = Apollo.ApolloAPI.sx_GetDouble("I_UNIT")
-                l_Cabo = Apollo.ApolloAPI.sx_GetDouble("I_IVA_TP")
+                l_Cabo = Apollo.ApolloAPI.sx_GetString("I_IVA_TP")
                 Dranovik1.mTaxaIva = Apollo.ApolloAPI.sx_GetDouble("I_IVA")
                 Desct1 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT")
                 Desct2 = Apollo.ApolloAPI.sx_GetDouble("I_DESCT2")

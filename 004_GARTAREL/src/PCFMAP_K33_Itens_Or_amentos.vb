@@ -334,7 +334,7 @@ Public Class PCFMAP_K33_Itens_Orçamentos
                 mCusto = sx_GetDouble("I_CUSTO")
 
                 mTaxaIva = sx_GetInteger("I_IVA")
-                mTaxaIvaTp = sx_GetDouble("I_IVA_TP")
+                mTaxaIvaTp = sx_GetString("I_IVA_TP")
                 mFlag = "s"
 
 
