@@ -477,14 +477,16 @@ Public Class pcfL21
 
         Dim A As Object = CInt(Mid(C, 4, 5))
 
-        ' This steps the stored counter back by one. For example, 00042 gives 100041, which
-        ' becomes "00041". It acts on whatever value is stored now, not on this window's number.
-        ' At 00000 the sum is 99999, which yields only four digits.
+        ' This steps the stored counter back by one, only while it still holds this window's
+        ' number. For example, 00042 gives 100041, which becomes "00041". At 00000 the sum is
+        ' 99999, which yields only four digits.
         Dim B As Object = Mid(C, 1, 3) & Mid(100001 + A - 2, 2, 5)
 
-        sx_PutString("R_ENCNUM", B)
+        If Trim(C) = Trim(Dranovik1.mNumber) Then
+            sx_PutString("R_ENCNUM", B)
 
-        sx_Commit()
+            sx_Commit()
+        End If
 
         sx_Close()
 

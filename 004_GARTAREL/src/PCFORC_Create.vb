@@ -150,13 +150,12 @@ Public Class PCFORC_Create
         Dim eo = CInt(Mid(ex, 4, 5))
 
         ' Subtracting 2 from 100001 lowers the stored counter by one, e.g. "00042" becomes
-        ' "00041". It lowers whatever is stored now, so it only restores the number reserved in
-        ' Load if nothing else changed the counter in between.
+        ' "00041". This only happens while the counter still holds the number reserved in Load.
         Dim y = Mid(ex, 1, 3) & Mid(100001 + eo - 2, 2, 5)
 
         'UPDATE ENCOMENDA NUMBER
         'e_iniciais + e_ano + e_num
-        sx_PutString("R_ENCNUM", y)
+        If Trim(ex) = Trim(sEncNum.Text) Then sx_PutString("R_ENCNUM", y)
 
         sx_Close()
 
