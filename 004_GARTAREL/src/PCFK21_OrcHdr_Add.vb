@@ -396,8 +396,8 @@ Public Class PCFK21_OrcHdr_Add
     Private Sub sValid_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sValid.Change
         Dim mData = sDate.Text
         ' A date starting with a blank, or the empty mask, is skipped so that DateValue is never
-        ' called on an empty date.
-        If Mid(mData, 1, 1) = " " Or mData = "__/__/____" Then
+        ' called on an empty date; so is a day count that is not a number.
+        If Mid(mData, 1, 1) = " " Or mData = "__/__/____" Or Not IsNumeric(sValid.Text) Then
 
         Else
             ' Int truncates a fractional day count before it is added.
@@ -407,7 +407,7 @@ Public Class PCFK21_OrcHdr_Add
 
     Private Sub sPrazoEnt_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sPrazoEnt.Change
         Dim mData = sDate.Text
-        If Mid(mData, 1, 1) = " " Or mData = "__/__/____" Then
+        If Mid(mData, 1, 1) = " " Or mData = "__/__/____" Or Not IsNumeric(sPrazoEnt.Text) Then
 
         Else
             sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(sDate.Text))

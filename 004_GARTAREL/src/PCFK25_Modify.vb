@@ -455,8 +455,8 @@ Public Class PCFK25_Modify
 	End Function
 	
 	Private Sub sPrazoEnt_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sPrazoEnt.Change
-		' Same formula as on load, re-run on every edit of the day count.
-		sPrazoEntDt.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, Int(sPrazoEnt.Text), DateValue(CStr(mDate)))
+		' Same formula as on load, re-run on every edit of the day count that is a number.
+		If IsNumeric(sPrazoEnt.Text) Then sPrazoEntDt.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, Int(sPrazoEnt.Text), DateValue(CStr(mDate)))
 	End Sub
 
 	Private Sub sDesct1_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sDesct1.Change
