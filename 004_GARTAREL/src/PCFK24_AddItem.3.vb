@@ -98,7 +98,9 @@ Partial Public Class PCFK24_AddItem
             End If
         End If
         ' Every rejection happens before this point, so a cancelled line never appends a row. The
-        ' order append, lock, write fields, commit, unlock, close must be kept.
+        ' order append, lock, write fields, commit, unlock, close must be kept. The delivery days
+        ' are converted first, so a value that is not a number stops the save before the append.
+        Dim mPrazo As Double = CDbl(sPrazoEnt.Text)
         Call XUSE(fPCFITE, "RW")
         sx_AppendBlank()
         sx_Rlock(sx_RecNo)
@@ -110,7 +112,7 @@ Partial Public Class PCFK24_AddItem
         Call sx_PutString("I_DESC_3", sDesc3.Text)
         Call sx_PutString("I_DESC_4", sDesc4.Text)
         Call sx_PutString("I_LINHA", mLinha)
-        Call sx_PutDouble("I_PRAZOENT", CDbl(sPrazoEnt.Text))
+        Call sx_PutDouble("I_PRAZOENT", mPrazo)
         If sAlter.Checked Then
             Call sx_PutString("I_TYPE", "*")
         Else
