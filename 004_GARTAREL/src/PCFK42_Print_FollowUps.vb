@@ -441,9 +441,9 @@ Public Class PCFK42_Print_FollowUps
             Return
         End If
 
-        Dim nForm As New CRPrint
         Dim nForm1 As New CRPrint
         nForm1.ShowDialog()
+        nForm1.Dispose()
 
         ' The form is disposed only after the report dialog has closed.
         Me.Dispose()

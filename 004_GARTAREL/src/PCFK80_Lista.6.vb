@@ -55,9 +55,9 @@ Partial Public Class PCFK80_Lista
                 Exit Function
             End If
 
-            Dim CRPV As New CRPrint
             Dim CRPrint As New CRPrint
             CRPrint.ShowDialog()
+            CRPrint.Dispose()
             ' This disposes the list form itself once the report dialog returns.
             Dispose()
         End If

@@ -116,9 +116,9 @@ Public Class PCFMAP_K34_Status_Orçamentos
         If Not File.Exists(mReport) Then
             MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
         Else
-            Dim sCRPrint As New CRPrint
             Dim viewer As New CRPrint
             viewer.ShowDialog()
+            viewer.Dispose()
             ' The screen closes itself once the report viewer is dismissed.
             MyBase.Dispose()
             Exit Sub

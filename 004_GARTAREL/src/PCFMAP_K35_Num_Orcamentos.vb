@@ -66,8 +66,8 @@ Public Class PCFMAP_K35_Num_Orcamentos
         mChangeSeq = True
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Dim objCR As New CRPrint
-        objCR = New CRPrint
         objCR.ShowDialog()
+        objCR.Dispose()
         Me.Dispose()
 
     End Sub
