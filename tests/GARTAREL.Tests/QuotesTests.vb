@@ -1,10 +1,10 @@
 ' Quotes (Orçamentos, PCFK80_Lista), from the login and the navigator: a new quote (key A: PCFL11 → PCFK21,
 ' whose OK writes the header and opens the lines PCFK23), the chosen quote's lines (V → Itens, Enter → PCFK23,
-' M and Enter on a line → PCFK25), status B on the chosen quote (Muda Situação, Enter → PCFK29), the search submenu
-' (key P), copying another quote's lines (PCFK28), totals (T → PCFK70; the lines' T → PCFK27), printing (I → CR_PCFK70)
-' and follow-ups (F → PCFK40: add through PCFK41, print through PCFK42). On the lines: Adiciona and A (PCFK24),
-' F5/F6/F7, a product dragged from the catalogue, a closed quote's refusal, Marca Aceite/Não Aceite, and the list
-' after a product search.
+' M and Enter on a line → PCFK25), status B and X on the chosen quote (Muda Situação, Enter → PCFK29), the search
+' submenu (key P), copying another quote's lines (PCFK28), totals (T → PCFK70; the lines' T → PCFK27), printing
+' (I → CR_PCFK70; quotes by operator, PCFMAP_K35) and follow-ups (F → PCFK40: add through PCFK41, print through
+' PCFK42). On the lines: Adiciona and A (PCFK24), F5/F6/F7, a product dragged from the catalogue, a closed quote's
+' refusal, Marca Aceite/Não Aceite, and the list after a product search.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -179,6 +179,57 @@ Public Class QuotesTests
         Assert.True(chosen > 0, String.Join("; ", Dialogs.Seen))
         Assert.Equal(7, q7(chosen - 1))
         Assert.Equal(1, q7.Count(Function(x) x = 7))
+    End Sub
+
+    ' M and Enter on a line whose price includes VAT (I_IVA_TP "-"): PCFK25 shows it net of the 23% (12,30 → 10,00);
+    ' BOB chosen as its packaging and Salva: the line keeps it.
+    <Fact>
+    Public Sub Line_with_VAT_included_modified_with_its_packaging()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 1, "I_UNIT", 12.3,
+                       "I_IVA", 23, "I_IVA_TP", "-")
+        Dim net = ""
+        OnLines(1, Sub(k23)
+                       Jobs.Answer(Of PCFK25_Modify)(Sub(k25)
+                                                         net = k25.sComDesc.Text
+                                                         k25.sEmbala.SelectedIndex = 1
+                                                         k25.btnSave.PerformClick()
+                                                     End Sub)
+                       k23.Grid1.Row = 1
+                       SalesStart.Key(k23.Grid1, Keys.M, "M"c)
+                       SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
+                   End Sub)
+        Assert.True(net = "10,00", net & " " & String.Join("; ", Dialogs.Seen))
+        Assert.Equal("BOB", SalesStart.Rows(Lasernet1.fPCFITE, "I_EMBALA").Single()("I_EMBALA"))
+    End Sub
+
+    ' Muda Situação > X and Enter on the chosen quote: the list shows it as X.
+    <Fact>
+    Public Sub Status_X_on_the_chosen_quote_shown_in_the_list()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        FK80.mxStatusX.PerformClick()
+        Dialogs.Answer(Sub(f) DirectCast(f, PCFK29_Muda_Situação).btnOK.PerformClick())
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Assert.Equal("X", SalesStart.Rows(Lasernet1.fPCFORC, "K_STATUS").Single()("K_STATUS"))
+        Assert.Equal("X", Trim(CStr(FK80.Grid1(1, 5))))
+    End Sub
+
+    ' Imprime > Orçamentos por Operador (PCFMAP_K35) with the years typed as 2015 and 2016, Imprime: T0000K35 counts
+    ' the operator's quote of March 2016 under those years.
+    <Fact>
+    Public Sub Quotes_by_operator_of_the_typed_years()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A", "K_OPER", "ADM", "K_ORC_DT", "20160310")
+        Jobs.Answer(Of PCFMAP_K35_Num_Orcamentos)(Sub(f)
+                                                      f.sAno1.Text = "2015" : f.sAno2.Text = "2016"
+                                                      Jobs.Click(f.btnPrint)
+                                                  End Sub)
+        Dim export = ReportExport()
+        Jobs.Tool(FK80.MainMenu0K, "miOrcByOper")
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000K35", "OPER", "LAST_YR", "CURR_YR", "#M03_C", "#CURR_TOT")
+        Assert.True(IO.File.Exists(export), String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ADM", "2015", "2016", "1", "1"}, rows.Single(Function(r) r("OPER") = "ADM").Values.ToArray())
     End Sub
 
     ' Copía Orçamento on the lines of an empty quote: PCFK28 takes the other quote's number and, confirmed, appends
