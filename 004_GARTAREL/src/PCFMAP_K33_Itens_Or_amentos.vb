@@ -562,8 +562,9 @@ Public Class PCFMAP_K33_Itens_Orçamentos
 
     Private Sub btnPrint_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.GotFocus
 
-        ' Converts a salesperson name back to its code before printing. Otherwise the name would
-        ' be compared against I_VEND codes.
+        ' Converts a client or salesperson name back to its code before printing. Otherwise the
+        ' name would be compared against I_CLIENT or I_VEND codes.
+        If sCliCode.Width = mWid2 Then Call xPosCli()
         If sVendCode.Width = mWid2 Then Call xPosVend()
 
     End Sub
