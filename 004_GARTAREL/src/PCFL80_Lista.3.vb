@@ -205,6 +205,9 @@ Partial Public Class PCFL80_Lista
                         sx_SetSoftSeek(0)
                         If sx_Eof() Then
                             mPointer = 0
+                            sx_GoBottom()
+                            sx_Skip(-NumRows + 1)
+                            VScroll1.Value = VScroll1.Maximum
                         Else
                             If qFiltro <> "" Then
                                 ' This skips forward to the first record that passes the status
