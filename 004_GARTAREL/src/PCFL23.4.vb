@@ -288,7 +288,7 @@ Exit_Sub:
         Dranovik1.mDesct3 = mDesct3
         Dim mDesct4 = sx_GetDouble("I_DESCT4")
         Dranovik1.mDesct4 = mDesct4
-        Dim mTaxId = sx_GetDouble("I_IVA_TP")
+        Dim mTaxId = sx_GetString("I_IVA_TP")
         Dim mTaxa = sx_GetDouble("I_IVA")
         Dranovik1.mTaxaIva = mTaxa
         Dranovik1.mRound = sx_GetInteger("I_ROUND")
