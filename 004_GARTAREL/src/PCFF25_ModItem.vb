@@ -383,8 +383,8 @@ Public Class PCFF25_ModItem
 
     Private Sub sPrazoEnt_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sPrazoEnt.Change
         ' DateValue drops any time part of the order date before the days are added. sPrazoEntDt
-        ' is always derived here and never saved.
-        sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(mDate))
+        ' is always derived here and never saved. Text that is not a number leaves it as it was.
+        If IsNumeric(sPrazoEnt.Text) Then sPrazoEntDt.Text = DateAdd(DateInterval.Day, Int(sPrazoEnt.Text), DateValue(mDate))
     End Sub
 
     Private Sub sDesct1_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sDesct1.Change
