@@ -134,7 +134,7 @@ Public Class PCFGRA_182_Total_Faturas
 
         xWho = sVendCode.Text
         XUSE(fPCFVEN, "SHARE")
-        sx_Locate("A_NAME = '" & Replace(xWho, "'", "") & "'", 0, 0)
+        sx_Locate("A_NAME = '" & Replace(xWho, "'", "'+CHR(39)+'") & "'", 0, 0)
         xFound = sx_GetString("A_CODE")
         sx_Close()
         sVendCode.Text = xFound
