@@ -121,7 +121,7 @@ Public Class PCFFOR_Labels
 
             'Group Type.
             If sGrupo.Text <> "" Then
-                If sGrupo.Text <> Apollo.ApolloAPI.sx_GetString("F_GROUP") Then ok = False
+                If sGrupo.Text <> Apollo.ApolloAPI.sx_GetString("F_GRUPO") Then ok = False
             End If
 
             ' verifica se status
