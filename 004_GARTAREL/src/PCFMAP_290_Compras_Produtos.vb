@@ -345,7 +345,7 @@ Public Class PCFMAP_290_Compras_Produtos
                 sx_Seek(w_cliente)
                 w_Name = ""
                 If sx_Eof() = False Then
-                    w_Name = Trim(sx_GetString("C_NAME"))
+                    w_Name = Trim(sx_GetString("F_NAME"))
                     w_cliente = w_cliente
                 End If
                 w_Peso = 0
