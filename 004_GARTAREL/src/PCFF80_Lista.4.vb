@@ -366,13 +366,13 @@ Partial Public Class PCFF80_Lista
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         DranovikX.XUSE(fPCFENC, "SHARE")
         If mFindInd = "Num" Then
-            sx_SetOrder(sx_TagArea("PCFENC1")) : mSeq = 1
+            sx_SetOrder(sx_TagArea("PCFENC1")) : mSeq = 2
             sx_Seek(Trim(sChave.Text))
         ElseIf mFindInd = "For" Then
             sx_SetOrder(sx_TagArea("PCFENC3")) : mSeq = 3
             sx_Seek(Trim(sChave.Text))
         ElseIf mFindInd = "Date" Then
-            sx_SetOrder(sx_TagArea("PCFENC2")) : mSeq = 2
+            sx_SetOrder(sx_TagArea("PCFENC2")) : mSeq = 1
             ' DTOS turns the entered date into the string form the date index is keyed on.
             sx_Seek(Trim(DTOS(sDate.Text)))
         End If
