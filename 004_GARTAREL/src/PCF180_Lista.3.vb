@@ -284,7 +284,15 @@ Partial Public Class PCF180_Lista
                         sx_SetSoftSeek(-1)
                         sx_Seek(mSearchDate)
                         sx_SetSoftSeek(0)
-                        If mInvFiltroType <> "" Then
+                        If sx_Eof() Then
+                            ' No record of the list on or after the date: the last page is shown,
+                            ' as the list opens.
+                            sx_GoBottom()
+                            For iCont = 1 To NumRows - 6
+                                sx_Skip(-1)
+                            Next iCont
+                            VScroll1.Value = VScroll1.Maximum
+                        ElseIf mInvFiltroType <> "" Then
                             ' Moves forward past records of other types and stops at the end of
                             ' the file.
                             Do While sx_GetString("F_TYPE") <> mInvFiltroType And sx_Eof() = 0

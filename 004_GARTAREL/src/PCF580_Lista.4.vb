@@ -253,7 +253,15 @@ Partial Public Class PCF580_Lista
                         Apollo.ApolloAPI.sx_Seek(mSearchDate)
                         Apollo.ApolloAPI.sx_SetSoftSeek(0)
 
-                        If mFiltro <> "" Then
+                        If Apollo.ApolloAPI.sx_Eof() Then
+                            ' No receipt of the list on or after the date: the last page is shown,
+                            ' as the list opens.
+                            Apollo.ApolloAPI.sx_GoBottom()
+                            For i = 1 To (NumRows - 6)
+                                Apollo.ApolloAPI.sx_Skip(-1)
+                            Next i
+                            VScroll1.Value = VScroll1.Maximum
+                        ElseIf mFiltro <> "" Then
                             Do While (Apollo.ApolloAPI.sx_GetString("R_TYPE") <> mFiltro) And Apollo.ApolloAPI.sx_Eof() = False
                                 Apollo.ApolloAPI.sx_Skip(1)
                             Loop

@@ -277,6 +277,24 @@ Public Class SalesDocumentTests
         Assert.Contains(text.Skip(items), Function(l) l.Contains("| " & number & " |") AndAlso l.Contains("| PROD1 |") AndAlso l.Contains("| PRODUTO UM |"))
     End Sub
 
+    ' Faturas (the navigator's filter), the scrollbar dragged to the bottom, onto a guide dated after the last invoice:
+    ' no invoice is on or after that date, and the list shows its last page instead of an empty one.
+    <Fact>
+    Public Sub Invoices_scrolled_past_the_last_one()
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "FAT00001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
+            "F_MOEDA", "EUR", "=F_INV_DT", Format(Today.AddDays(-1), "dd/MM/yyyy"))
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "G", "F_NUMBER", "GR000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "C",
+            "F_MOEDA", "EUR", "=F_INV_DT", Format(Today, "dd/MM/yyyy"))
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        Dim click = DirectCast(GetType(PureComponents.Navigator.Navigator).GetField("NodeMouseClickEvent", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f180.eBar), [Delegate])
+        click.DynamicInvoke(EventArgs.Empty, f180.eBar.Groups.SelectMany(Function(n) n.Nodes).First(Function(n) n.Text = "Faturas"))
+        Jobs.Raise(f180.VScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbTrack, 91))
+        Jobs.Raise(f180.VScroll1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal(2, g.Rows.Count)
+        Assert.Contains("FAT00001", Enumerable.Range(0, g.Cols.Count).Select(Function(c) Trim(CStr(g(1, c)))))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
