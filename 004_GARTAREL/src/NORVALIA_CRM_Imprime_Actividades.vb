@@ -169,6 +169,7 @@ Public Class NORVALIA_CRM_Imprime_Actividades
         ' The report settings above must all be assigned before the preview opens.
         Dim w_preview As CRPrint = New CRPrint
         w_preview.ShowDialog()
+        w_preview.Dispose()
         ' The form is closed once the preview dialog returns.
         Me.Dispose()
     End Sub

@@ -37,6 +37,7 @@ Public Class NORVALIA_CRM_Imprime_Campanhas
         If Not File.Exists(mReport) Then MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical) : Exit Sub
         Dim w_preview As New CRPrint
         w_preview.ShowDialog()
+        w_preview.Dispose()
         Me.Dispose()
     End Sub
 

@@ -385,6 +385,8 @@ Public Class NORVALIA_Conta_Corrente
             Dim oform = New CRPrint
             Dim layout = New CRPrint
             layout.ShowDialog()
+            layout.Dispose()
+            oform.Dispose()
         End If
     End Function
 

@@ -571,6 +571,8 @@ Public Class NORVALIA_Encomendas
 
         Dim mForm = New CRPrint
         mForm.ShowDialog()
+        mForm.Dispose()
+        mPrint.Dispose()
         ' The form is disposed only after the report dialog closes.
         Me.Dispose()
 

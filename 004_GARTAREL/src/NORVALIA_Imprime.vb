@@ -165,6 +165,7 @@ Public Class NORVALIA_Imprime
         mCRY = New CRPrint
 
         mCRY.ShowDialog()
+        mCRY.Dispose()
 
         Me.Dispose()
 

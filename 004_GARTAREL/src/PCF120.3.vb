@@ -213,6 +213,7 @@ Partial Public Class PCF120
                 Me.Cursor = Cursors.WaitCursor
                 Dim frmPrint As New CRPrint
                 frmPrint.ShowDialog()
+                frmPrint.Dispose()
                 Me.Cursor = Cursors.Default
             End If
 
@@ -232,6 +233,7 @@ Partial Public Class PCF120
                 Me.Cursor = Cursors.WaitCursor
                 Dim frmPrint As New CRPrint
                 frmPrint.ShowDialog()
+                frmPrint.Dispose()
                 Me.Cursor = Cursors.Default
             End If
         End If

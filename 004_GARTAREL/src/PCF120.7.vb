@@ -86,6 +86,7 @@ Partial Class PCF120
         End If
         mReport = mPath8 + "CR_PCFLBX.rpt" : mPrtFilter = "" : mSubRep = "" : mChangeSeq = False : mRepName = ""
         Dim m As New CRPrint : m.ShowDialog()
+        m.Dispose()
     End Sub
 
 End Class

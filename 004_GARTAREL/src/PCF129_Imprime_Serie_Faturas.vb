@@ -355,6 +355,7 @@ Public Class PCF129_Imprime_Serie_Faturas
         ' Once the print dialog closes, every document in the range gets its print count raised by
         ' one and its last print date set to today.
         RptPrint.ShowDialog()
+        RptPrint.Dispose()
 
         Dim w_pages As Object
 

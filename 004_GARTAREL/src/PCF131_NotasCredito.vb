@@ -978,6 +978,7 @@ Public Class PCF131_NotasCredito
         Dim xCRPrint = New CRPrint
         xCRPrint = New CRPrint
         xCRPrint.ShowDialog()
+        xCRPrint.Dispose()
 
     End Function
 

@@ -60,6 +60,7 @@ Partial Public Class PCF180_Lista
                 mChangeSeq = False
                 mRepName = "Etiquetas"
                 Cursor = Cursors.WaitCursor : Dim p As New CRPrint : p.ShowDialog() : Cursor = Cursors.Default
+                p.Dispose()
 
             ElseIf mFunction = "Print Etiquetas Conteudo" Then
 
@@ -87,6 +88,7 @@ Partial Public Class PCF180_Lista
                 mChangeSeq = False
                 mRepName = ""
                 Cursor = Cursors.WaitCursor : Dim m As New CRPrint : m.ShowDialog() : Cursor = Cursors.Default
+                m.Dispose()
 
 
             ElseIf mFunction = "Print Barras P" Then

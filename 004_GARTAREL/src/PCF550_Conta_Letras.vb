@@ -356,6 +356,8 @@ Public Class PCF550_Conta_Letras
         Dim XXXX As New CRPrint
         Dim CRPrint1 As New CRPrint ' Carrega formulário de impressão de acordo com parâmetros * 
         CRPrint1.ShowDialog()
+        CRPrint1.Dispose()
+        XXXX.Dispose()
 
 
     End Function

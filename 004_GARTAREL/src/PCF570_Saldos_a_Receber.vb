@@ -769,6 +769,8 @@ Public Class PCF570_Saldos_a_Receber
         Dim Crp1 = New CRPrint()
         Dim Crp As CRPrint = New CRPrint()
         Crp.ShowDialog()
+        Crp.Dispose()
+        Crp1.Dispose()
         Me.Cursor = Cursors.Default
         Me.Dispose()
     End Sub

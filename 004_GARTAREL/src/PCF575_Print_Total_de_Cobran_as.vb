@@ -213,6 +213,7 @@ Public Class PCF575_Print_Total_de_Cobranças
 
         f = New CRPrint
         f.ShowDialog()
+        f.Dispose()
 
 
         Me.Cursor = System.Windows.Forms.Cursors.Default

@@ -260,6 +260,8 @@ Public Class PCF576_Print_Previsão_de_Cobranças
         Dim cp As New CRPrint
         Dim frm As New CRPrint
         frm.ShowDialog()
+        frm.Dispose()
+        cp.Dispose()
 
         Me.Cursor = Cursors.Default
 
@@ -714,6 +716,8 @@ Public Class PCF576_Print_Previsão_de_Cobranças
         Dim cp As New CRPrint
         Dim frm As New CRPrint
         frm.ShowDialog()
+        frm.Dispose()
+        cp.Dispose()
 
         Me.Cursor = Cursors.Default
 

@@ -108,6 +108,8 @@ Public Class PCF577_Lista_de_Predatados
         Dim mPrintForm As New CRPrint
         Dim CRPrint As New CRPrint
         CRPrint.ShowDialog()
+        CRPrint.Dispose()
+        mPrintForm.Dispose()
         Cursor = Cursors.Default
         ' The form closes as soon as the print dialog is closed.
         Me.Dispose()

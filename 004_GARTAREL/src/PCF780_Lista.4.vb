@@ -136,6 +136,7 @@ Partial Public Class PCF780_Lista
                 End If
                 Dim CRPrnt As New CRPrint
                 CRPrnt.ShowDialog()
+                CRPrnt.Dispose()
 
             ElseIf mFunction = "Modify" Then
 

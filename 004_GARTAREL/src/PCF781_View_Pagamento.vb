@@ -376,6 +376,7 @@ Public Class PCF781_View_Pagamento
         ' Modal, so this handler waits until the report window is closed.
         Dim f As New CRPrint
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 

@@ -206,6 +206,7 @@ Public Class PCFDCT_Dicionario_de_Dados
 
             Dim QR As New CRPrint
             QR.ShowDialog()
+            QR.Dispose()
         Else
             MsgBox("O mapa " & mReport & " ainda não está definido", MsgBoxStyle.Critical)
         End If
@@ -322,6 +323,7 @@ Public Class PCFDCT_Dicionario_de_Dados
 
             Dim QR As New CRPrint
             QR.ShowDialog()
+            QR.Dispose()
         Else
             MsgBox("O mapa " & mReport & " ainda não está definido", MsgBoxStyle.Critical)
         End If

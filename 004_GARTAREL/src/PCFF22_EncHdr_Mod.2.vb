@@ -209,6 +209,7 @@ Partial Public Class PCFF22_EncHdr_Mod
         If Dranovik1.rc = MsgBoxResult.Ok Then
             Dim CRPrint As New CRPrint
             CRPrint.ShowDialog()
+            CRPrint.Dispose()
         End If
         NicePanel5.Visible = False
     End Sub

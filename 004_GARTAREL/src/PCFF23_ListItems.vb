@@ -382,6 +382,7 @@ Public Class PCFF23_ListItems
 		If rc = 1 Then
 			Dim F99 As New CRPrint
 			F99.ShowDialog()
+			F99.Dispose()
 		End If
 
 	End Sub

@@ -252,6 +252,7 @@ Partial Public Class PCFF50_Gera_Encomenda
 
         Dim fPrint As New CRPrint
         fPrint.ShowDialog()
+        fPrint.Dispose()
 
     End Function
 

@@ -68,6 +68,8 @@ Public Class PCFF79_Controlo_de_Encomendas
                 Dim mRen As New CRPrint
                 Dim mForm As New CRPrint
                 mForm.ShowDialog()
+                mForm.Dispose()
+                mRen.Dispose()
 
             End If
 

@@ -88,6 +88,7 @@ Partial Public Class PCFF80_Lista
                 If rc = 1 Then
                     Dim obj As New CRPrint
                     obj.ShowDialog()
+                    obj.Dispose()
                 End If
 
             ElseIf mFunction = "Change Supplier" Then

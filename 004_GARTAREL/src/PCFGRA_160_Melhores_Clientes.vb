@@ -925,6 +925,7 @@ Public Class PCFGRA_160_Melhores_Clientes
             Dim oPrt As New CRPrint
             oPrt = New CRPrint
             oPrt.ShowDialog()
+            oPrt.Dispose()
             ' The form closes once the print dialog returns.
             Me.Dispose()
         End If

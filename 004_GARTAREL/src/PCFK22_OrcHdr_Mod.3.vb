@@ -205,6 +205,7 @@ Partial Public Class PCFK22_OrcHdr_Mod
 
         Dim Dialog = New CRPrint
         Dialog.ShowDialog()
+        Dialog.Dispose()
         Cursor = Cursors.Default
     End Sub
 

@@ -483,6 +483,7 @@ Partial Public Class PCFK23_ListItems
         Me.Cursor = Cursors.WaitCursor
         Dim dia As New CRPrint
         dia.ShowDialog()
+        dia.Dispose()
         Me.Cursor = Cursors.Default
 
     End Sub

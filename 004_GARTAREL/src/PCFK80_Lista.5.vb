@@ -205,6 +205,7 @@ Partial Public Class PCFK80_Lista
                         Me.Cursor = Cursors.WaitCursor
                         Dim xCRPrint As New CRPrint()
                         xCRPrint.ShowDialog()
+                        xCRPrint.Dispose()
                         Me.Cursor = Cursors.Default
 
                         mSubFilter = ""

@@ -219,6 +219,7 @@ Partial Public Class PCFL22
         ' All the report settings above are assigned before CRPrint is created and shown.
         Dim f As New CRPrint
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 

@@ -413,6 +413,7 @@ Partial Public Class PCFL23
         mRepName = "Encomenda de Cliente"
         Dim rpt As New CRPrint
         rpt.ShowDialog()
+        rpt.Dispose()
     End Sub
 
     Private Sub PCFL23_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -269,6 +269,7 @@ Public Class PCFL34_Aguarda_Processa
         With frmPrint
             .ShowDialog()
         End With
+        frmPrint.Dispose()
         '
         Dispose()
 

@@ -160,6 +160,7 @@ Partial Public Class PCFL80_Lista
                     Me.Cursor = Cursors.WaitCursor
                     Dim x As New CRPrint
                     x.ShowDialog()
+                    x.Dispose()
                     Me.Cursor = Cursors.Default
                 End If
 
@@ -188,6 +189,7 @@ Partial Public Class PCFL80_Lista
                 Me.Cursor = Cursors.WaitCursor
                 Dim x As New CRPrint
                 x.ShowDialog()
+                x.Dispose()
                 Me.Cursor = Cursors.Default
 
 
@@ -204,6 +206,7 @@ Partial Public Class PCFL80_Lista
                 Me.Cursor = Cursors.WaitCursor
                 Dim xx As New CRPrint
                 xx.ShowDialog()
+                xx.Dispose()
                 Me.Cursor = Cursors.Default
 
             ElseIf mFunction = "Print Position" Then
@@ -218,6 +221,7 @@ Partial Public Class PCFL80_Lista
                 Me.Cursor = Cursors.WaitCursor
                 Dim x As New CRPrint
                 x.ShowDialog()
+                x.Dispose()
                 Me.Cursor = Cursors.Default
 
             ElseIf mFunction = "Change Client" Then

@@ -212,6 +212,7 @@ Public Class PCFL82_Processa_Pedido
             End If
             Dim yyForm1 As New CRPrint
             yyForm1.ShowDialog()
+            yyForm1.Dispose()
         End If
 
         If sPrintEti.Checked = True Then
@@ -220,6 +221,7 @@ Public Class PCFL82_Processa_Pedido
             Me.Cursor = Cursors.WaitCursor
             Dim yyForm1 As New CRPrint
             yyForm1.ShowDialog()
+            yyForm1.Dispose()
         End If
 
         Me.Dispose()

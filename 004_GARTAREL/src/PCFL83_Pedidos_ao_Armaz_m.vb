@@ -242,6 +242,7 @@ Public Class PCFL83_Pedidos_ao_Armazém
 
                 Dim f As CRPrint = New CRPrint()
                 f.ShowDialog()
+                f.Dispose()
 
             ElseIf mSubFunction2 = "Print Eti Teste" Then
                 mNivel = "2"
@@ -265,6 +266,7 @@ Public Class PCFL83_Pedidos_ao_Armazém
 
                 Dim f As CRPrint = New CRPrint()
                 f.ShowDialog()
+                f.Dispose()
 
             ElseIf mSubFunction2 = "Delete" Then
 
@@ -322,6 +324,7 @@ Public Class PCFL83_Pedidos_ao_Armazém
         mRepName = "Lista de Pedidos Pendentes"
         Dim f As CRPrint = New CRPrint()
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
@@ -339,6 +342,7 @@ Public Class PCFL83_Pedidos_ao_Armazém
         mRepName = "Lista de Bobines Vazias"
         Dim f As CRPrint = New CRPrint()
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub btnLabels_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLabels.Click

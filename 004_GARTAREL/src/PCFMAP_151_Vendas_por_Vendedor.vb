@@ -95,6 +95,7 @@ Public Class PCFMAP_151_Vendas_por_Vendedor
         Dim CRF As New CRPrint
         CRF = New CRPrint
         CRF.ShowDialog()
+        CRF.Dispose()
 
     End Sub
 

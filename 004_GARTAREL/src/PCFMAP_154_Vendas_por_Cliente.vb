@@ -108,6 +108,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         Dim PCFMAP_154 As CRPrint = New CRPrint
         PCFMAP_154 = New CRPrint
         PCFMAP_154.ShowDialog()
+        PCFMAP_154.Dispose()
     End Sub
 
     ''' <summary>

@@ -84,6 +84,8 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
                 Dim f1 As New CRPrint
                 Dim f As New CRPrint
                 f.ShowDialog()
+                f.Dispose()
+                f1.Dispose()
             End If
         End If
     End Sub

@@ -281,6 +281,7 @@ Public Class PCFMAP_190_Vendas_Produto
         Dim f As New CRPrint
         f = New CRPrint
         f.ShowDialog()
+        f.Dispose()
 
     End Sub
 

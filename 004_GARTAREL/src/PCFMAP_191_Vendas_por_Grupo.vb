@@ -43,6 +43,8 @@ Public Class PCFMAP_191_Vendas_por_Grupo
                 Dim W As New CRPrint
                 Dim mfrm As New CRPrint
                 mfrm.ShowDialog()
+                mfrm.Dispose()
+                W.Dispose()
             End If
         Else
             btnPrint.Enabled = True

@@ -106,6 +106,8 @@ Public Class PCFMAP_192_Vendas_CodForn
             Dim aa As New CRPrint
             Dim Frm As New CRPrint
             Frm.ShowDialog()
+            Frm.Dispose()
+            aa.Dispose()
 
         Else
 

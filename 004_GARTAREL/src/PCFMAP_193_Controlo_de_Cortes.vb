@@ -77,6 +77,7 @@ Public Class PCFMAP_193_Controlo_de_Cortes
         Dim REP As New CRPrint
         REP = New CRPrint
         REP.ShowDialog()
+        REP.Dispose()
 
 
         ' The correction runs only after the report has been seen. rb1 chooses linking existing

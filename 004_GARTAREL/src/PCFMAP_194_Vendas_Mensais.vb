@@ -110,6 +110,8 @@ Public Class PCFMAP_194_Vendas_Mensais
             Dim oPrinter As New CRPrint
             Dim oPrinter2 As New CRPrint
             oPrinter2.ShowDialog()
+            oPrinter2.Dispose()
+            oPrinter.Dispose()
         End If
     End Sub
 

@@ -117,6 +117,8 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
         Dim crt As New CRPrint
         Dim PCFP As New CRPrint
         PCFP.ShowDialog()
+        PCFP.Dispose()
+        crt.Dispose()
     End Sub
 
     Function xCriaTempFile(ByRef w_file As String)

@@ -82,6 +82,8 @@ Public Class PCFMAP_196_Ecovalores
                 Me.Hide() : Dim F As New CRPrint
                 Dim fPrint As New CRPrint
                 fPrint.ShowDialog()
+                fPrint.Dispose()
+                F.Dispose()
             End If
         End If
 

@@ -66,6 +66,8 @@ Public Class PCFMAP_197_Vendas_Diarias
             Dim CRPrint1 As New CRPrint
             Dim CRPrint As New CRPrint
             CRPrint.ShowDialog()
+            CRPrint.Dispose()
+            CRPrint1.Dispose()
         End If
     End Sub
     Function xCriaTempFile(ByRef w_file As String)

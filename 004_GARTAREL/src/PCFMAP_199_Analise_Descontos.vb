@@ -124,6 +124,8 @@ Public Class PCFMAP_199_Analise_Descontos
         Dim tmpPrint As New CRPrint
         Dim mCRPrint As New CRPrint
         mCRPrint.ShowDialog()
+        mCRPrint.Dispose()
+        tmpPrint.Dispose()
 
     End Sub
 

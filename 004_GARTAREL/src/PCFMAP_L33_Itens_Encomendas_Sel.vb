@@ -190,6 +190,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
 
         Dim mST As New CRPrint
         mST.ShowDialog()
+        mST.Dispose()
         ' The form is disposed only after the report dialog closes.
         Me.Dispose()
 

@@ -50,6 +50,8 @@ Public Class PCFMAP_PRO_Stocks_Armazem
                 Dim rpt As New CRPrint
                 Dim Crp = New CRPrint
                 Crp.ShowDialog()
+                Crp.Dispose()
+                rpt.Dispose()
             End If
         End If
     End Sub

@@ -29,6 +29,7 @@ Public Class PCFPRO_Fabrico_Print
             ' it closes (under Mono a ShowDialog that follows a modal form's Dispose returns at once).
             Dim Preview As New CRPrint
             Preview.ShowDialog()
+            Preview.Dispose()
             Me.Dispose()
         End If
     End Sub

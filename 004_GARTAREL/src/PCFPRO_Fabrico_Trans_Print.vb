@@ -48,6 +48,7 @@ Public Class PCFPRO_Fabrico_Trans_Print
             prt = New CRPrint()
 
             prt.ShowDialog()
+            prt.Dispose()
             Me.Dispose()
 
         End If

@@ -265,6 +265,7 @@ Partial Public Class PCFPRO_Lista
 				Me.Cursor = Cursors.WaitCursor
 				With New CRPrint
 					.ShowDialog()
+					.Dispose()
 				End With
 
 			ElseIf mFunction = "Memoriza" Then

@@ -170,6 +170,7 @@ Partial Public Class PCFPRO_SpeedQuote
 
         Dim rep As New CRPrint
         rep.ShowDialog()
+        rep.Dispose()
     End Sub
 
     Private Sub miDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miDel.Click
@@ -400,5 +401,6 @@ Partial Public Class PCFPRO_SpeedQuote
 
         Dim rep As New CRPrint
         rep.ShowDialog()
+        rep.Dispose()
     End Sub
 End Class

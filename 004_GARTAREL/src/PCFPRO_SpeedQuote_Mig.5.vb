@@ -461,6 +461,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
 
         Dim CRPrnt As New CRPrint
         CRPrnt.ShowDialog()
+        CRPrnt.Dispose()
     End Sub
 
     Private Sub miDel_Click(sender As Object, e As EventArgs) Handles miDel.Click

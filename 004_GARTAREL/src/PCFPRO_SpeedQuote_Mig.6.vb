@@ -323,6 +323,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
 
         Dim New_MDI As New CRPrint
         New_MDI.ShowDialog()
+        New_MDI.Dispose()
 
     End Sub
 

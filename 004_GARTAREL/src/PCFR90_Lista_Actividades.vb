@@ -509,6 +509,7 @@ Public Class PCFR90_Lista_Actividades
         Dim CrPrint_1 As New CRPrint
         CrPrint_1 = New CRPrint
         CrPrint_1.ShowDialog()
+        CrPrint_1.Dispose()
         Me.Cursor = System.Windows.Forms.Cursors.Default
 
     End Function

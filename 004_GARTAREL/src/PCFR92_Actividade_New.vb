@@ -1191,6 +1191,7 @@ Public Class PCFR92_Actividade_New
         Dim mForm2 As New CRPrint
         mForm2 = New CRPrint
         mForm2.ShowDialog()
+        mForm2.Dispose()
 
     End Sub
 

@@ -799,6 +799,8 @@ Public Class PCFR93_Actividade_Mod
         Dim msg As New CRPrint
         Dim ac As New CRPrint
         ac.ShowDialog()
+        ac.Dispose()
+        msg.Dispose()
 
     End Sub
 
@@ -1005,6 +1007,8 @@ Public Class PCFR93_Actividade_Mod
         Dim msg As New CRPrint
         Dim ac As New CRPrint
         ac.ShowDialog()
+        ac.Dispose()
+        msg.Dispose()
 
     End Sub
     Private Sub miFicha_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFicha.Click

@@ -375,5 +375,6 @@ Public Class PCFS50_Imprime_Transacções
         Dim x_vis As New CRPrint
         x_vis = New CRPrint
         x_vis.ShowDialog()
+        x_vis.Dispose()
     End Function
 End Class

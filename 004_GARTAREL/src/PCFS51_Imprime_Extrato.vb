@@ -308,6 +308,7 @@ Public Class PCFS51_Imprime_Extrato
         Dim w_print As CRPrint = New CRPrint()
         w_print = New CRPrint()
         w_print.ShowDialog() ''Reports are always modal, deal with result in CRPrint form.
+        w_print.Dispose()
         Dispose() ''Close winform
 
     End Function

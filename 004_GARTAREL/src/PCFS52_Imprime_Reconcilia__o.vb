@@ -388,6 +388,7 @@ Public Class PCFS52_Imprime_Reconciliação
                 Dim psc As New CRPrint()
                 psc = New CRPrint()
                 psc.ShowDialog()
+                psc.Dispose()
             End If
 
         End If

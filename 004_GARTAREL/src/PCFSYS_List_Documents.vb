@@ -206,6 +206,7 @@ Public Class PCFSYS_List_Documents
 
             Dim myCRPrint As New CRPrint
             myCRPrint.ShowDialog()
+            myCRPrint.Dispose()
             Exit Sub
         Else
             MsgBox("O mapa " & mReport & " ainda não está definido", MsgBoxStyle.Critical)
@@ -308,6 +309,7 @@ Public Class PCFSYS_List_Documents
 
             Dim myCRPrint As New CRPrint
             myCRPrint.ShowDialog()
+            myCRPrint.Dispose()
         End If
     End Sub
 
@@ -338,6 +340,7 @@ Public Class PCFSYS_List_Documents
 
             Dim myCRPrint As New CRPrint
             myCRPrint.ShowDialog()
+            myCRPrint.Dispose()
             Exit Sub
         Else
             MsgBox("O mapa " & mReport & " ainda não está definido", MsgBoxStyle.Critical)

@@ -139,6 +139,7 @@ Public Class PCFTAB_Armazens
             mRepName = "Tabela de Armazéns"
             Dim objList = New CRPrint
             objList.ShowDialog()
+            objList.Dispose()
 
         Else
 
@@ -284,6 +285,7 @@ Public Class PCFTAB_Armazens
                 mRepName = "Tabela de Armazéns"
                 Dim objList = New CRPrint
                 objList.ShowDialog()
+                objList.Dispose()
 
             Else
 

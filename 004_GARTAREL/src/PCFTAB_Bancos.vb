@@ -147,6 +147,7 @@ Public Class PCFTAB_Bancos
             mRepName = "Tabela de Bancos"
             Dim frmPrint As New CRPrint
             frmPrint.ShowDialog()
+            frmPrint.Dispose()
             frmPrint = Nothing
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
@@ -267,6 +268,7 @@ Public Class PCFTAB_Bancos
                 mRepName = "Tabela de Bancos"
                 Dim frmPrint As New CRPrint
                 frmPrint.ShowDialog()
+                frmPrint.Dispose()
                 frmPrint = Nothing
             Else
                 MsgBox("Mapa não definido", MsgBoxStyle.Information)

@@ -151,6 +151,7 @@ Public Class PCFTAB_Capacidades
 
             Dim vwr As New CRPrint
             vwr.ShowDialog()
+            vwr.Dispose()
 
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
@@ -316,6 +317,7 @@ Public Class PCFTAB_Capacidades
 
                     Dim vwr As New CRPrint
                     vwr.ShowDialog()
+                    vwr.Dispose()
 
                 Else
                     MsgBox("Mapa não definido", MsgBoxStyle.Information)

@@ -81,6 +81,7 @@ Public Class PCFTAB_Codigos_de_Barra
         If System.IO.File.Exists(mReport) Then
             Dim x = New CRPrint
             x.ShowDialog()
+            x.Dispose()
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
         End If

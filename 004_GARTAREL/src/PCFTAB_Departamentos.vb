@@ -124,6 +124,7 @@ Public Class PCFTAB_Departamentos
             Dranovik1.mRepName = "Tabela de Departamentos"
             Dim CRPrintDlg As New CRPrint
             CRPrintDlg.ShowDialog()
+            CRPrintDlg.Dispose()
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
         End If
@@ -227,6 +228,7 @@ Public Class PCFTAB_Departamentos
                     Dranovik1.mRepName = "Tabela de Departamentos"
                     Dim CRPrintDlg As New CRPrint
                     CRPrintDlg.ShowDialog()
+                    CRPrintDlg.Dispose()
                 Else
                     MsgBox("Mapa não definido", MsgBoxStyle.Information)
                 End If

@@ -486,6 +486,7 @@ Public Class PCFTAB_Descontos
                 Dim frmPrint As New CRPrint
                 frmPrint = New CRPrint
                 frmPrint.ShowDialog()
+                frmPrint.Dispose()
             Else
                 MsgBox("Mapa não definido", MsgBoxStyle.Information)
             End If

@@ -109,6 +109,7 @@ Public Class PCFTAB_Familias
             mRepName = "Tabela de Famílias"
             Dim mCRWiz As New CRPrint
             mCRWiz.ShowDialog()
+            mCRWiz.Dispose()
         Else
             MsgBox("Mapa não definido", MsgBoxStyle.Information)
         End If
@@ -200,6 +201,7 @@ Public Class PCFTAB_Familias
                     mRepName = "Tabela de Famílias"
                     Dim mCRWiz As New CRPrint
                     mCRWiz.ShowDialog()
+                    mCRWiz.Dispose()
                 Else
                     MsgBox("Mapa não definido", MsgBoxStyle.Information)
                 End If

@@ -122,6 +122,7 @@ Public Class PCFTAB_Metodos_Pag
             mRepName = "Tabela de Métodos de Pagamento"
             Dim FrmCRPrint As New CRPrint
             FrmCRPrint.ShowDialog()
+            FrmCRPrint.Dispose()
         Else
             MsgBox("Falta definir este mapa " & mReport, MsgBoxStyle.Exclamation)
         End If
@@ -230,6 +231,7 @@ Public Class PCFTAB_Metodos_Pag
                 mRepName = "Tabela de Métodos de Pagamento"
                 Dim FrmCRPrint As New CRPrint
                 FrmCRPrint.ShowDialog()
+                FrmCRPrint.Dispose()
             Else
                 MsgBox("Falta definir este mapa " & mReport, MsgBoxStyle.Exclamation)
             End If

@@ -148,6 +148,7 @@ Public Class PCFTAB_Moedas
             Dranovik1.mRepName = "Tabela de Moedas"
             Dim frmReportProc As New CRPrint
             frmReportProc.ShowDialog()
+            frmReportProc.Dispose()
         Else
             MsgBox("Falta definir este mapa " & Dranovik1.mReport, 48)
         End If
@@ -274,6 +275,7 @@ Public Class PCFTAB_Moedas
                     Dranovik1.mRepName = "Tabela de Moedas"
                     Dim frmReportProc As New CRPrint
                     frmReportProc.ShowDialog()
+                    frmReportProc.Dispose()
                 Else
                     MsgBox("Falta definir este mapa " & Dranovik1.mReport, 48)
                 End If

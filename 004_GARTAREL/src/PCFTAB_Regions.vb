@@ -127,6 +127,7 @@ Public Class PCFTAB_Regions
             mRepName = "Tabela de Regiões"
             Dim Printer As CRPrint = New CRPrint
             Printer.ShowDialog()
+            Printer.Dispose()
 
         Else
             MsgBox("Falta definir este mapa " & mReport, MsgBoxStyle.Exclamation)
@@ -241,6 +242,7 @@ Public Class PCFTAB_Regions
                     mRepName = "Tabela de Regiões"
                     Dim Printer As CRPrint = New CRPrint
                     Printer.ShowDialog()
+                    Printer.Dispose()
 
                 Else
                     MsgBox("Falta definir este mapa " & mReport, MsgBoxStyle.Exclamation)

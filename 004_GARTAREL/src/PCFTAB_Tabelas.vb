@@ -285,6 +285,7 @@ Public Class PCFTAB_Tabelas
             Dim mCRPrint As New CRPrint
 
             mCRPrint.ShowDialog()
+            mCRPrint.Dispose()
         End If
     End Sub
     Function xEditUpdate()
@@ -480,6 +481,7 @@ Public Class PCFTAB_Tabelas
             Dim mCRPrint As New CRPrint
 
             mCRPrint.ShowDialog()
+            mCRPrint.Dispose()
         Else
             MsgBox("Falta definir este mapa " & mReport, 48)
         End If

@@ -118,6 +118,7 @@ Public Class PCFTAB_Tipos_Cli
             mRepName = "Tipos de Cliente"
             Dim Impres As New CRPrint()
             Impres.ShowDialog()
+            Impres.Dispose()
         Else
             MsgBox("Falta definir este mapa " + mReport, vbExclamation + vbOKOnly)
         End If
@@ -205,6 +206,7 @@ Public Class PCFTAB_Tipos_Cli
                     mRepName = "Tabela de Tipos de Cliente"
                     Dim Impres As New CRPrint()
                     Impres.ShowDialog()
+                    Impres.Dispose()
                 Else
                     MsgBox("Falta definir este mapa " + mReport, vbExclamation + vbOKOnly)
                 End If

@@ -216,6 +216,7 @@ Public Class PCFTAB_Vendedores
                 mRepName = "Tabela de Vendedores"
                 Dim oForm = New CRPrint
                 oForm.ShowDialog()
+                oForm.Dispose()
             Else
                 Call MsgBox("Falta definir este mapa " & mReport, vbExclamation)
             End If
@@ -371,6 +372,7 @@ Public Class PCFTAB_Vendedores
             mRepName = "Tabela de Vendedores"
             Dim oForm = New CRPrint
             oForm.ShowDialog()
+            oForm.Dispose()
         Else
             Call MsgBox("Falta definir este mapa " & mReport, vbExclamation)
         End If
