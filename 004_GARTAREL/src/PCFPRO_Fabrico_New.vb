@@ -296,7 +296,11 @@ Public Class PCFPRO_Fabrico_New
         '  ==================================
         '  Actualiza o último no ficheiro CNF
         '  ==================================
-        Call sx_PutString("R_STRUNUM", CStr(F2))
+        If Trim(w_NumeroSeq) = Trim(sEstrutura.Text) Then
+            Call sx_Rlock(sx_RecNo())
+            Call sx_PutString("R_STRUNUM", CStr(F2))
+            Call sx_Commit()
+        End If
         Call sx_Close()
         Me.Dispose()
 
@@ -641,6 +645,8 @@ Public Class PCFPRO_Fabrico_New
         Call sx_PutDouble("I_UNIT", CDbl(sUnit.Text))
         Call sx_Commit()
         Call sx_Close()
+        Call sx_Select(w_TMPI)
+        Call sx_Close()
 
 
         '  ========================================================
@@ -859,8 +865,15 @@ Public Class PCFPRO_Fabrico_New
         ' Guarded so that the initial quantity set in Load does not trigger a calculation while
         ' sUnit is still empty.
         If mLoaded Then
-            ' Keeps the unit cost and rescales the total. For example, 4 × 7.50 = 30.00.
-            sCustoTot.Text = CDbl(sQuant.Text) * CDbl(sUnit.Text)
+            ' Keeps the total and recomputes the unit cost. For example, 30.00 / 4 = 7.50.
+            If CDbl(sQuant.Text) > 0 Then
+                mCusto = mTotal / CDbl(sQuant.Text)
+                If mDec = "2" Then
+                    sUnit.Text = Format(mCusto, "###,##0.00")
+                Else
+                    sUnit.Text = Format(mCusto, "###,##0.00000")
+                End If
+            End If
         End If
 
     End Sub
