@@ -314,7 +314,8 @@ Public Class PCFPRO_Fabrico_Trans_View
         Dim mNewDate = sTranDate.Text
 
         Dim x = XUSE(fPCFTRA, "RW")
-        sx_Go(mPointerG2)
+        sx_SetOrder(sx_TagArea("PCFTRA1"))
+        sx_Seek(mTransfNum)
         sx_Rlock(sx_RecNo)
         sx_PutString("T_DESCR", sTranName.Text)
         sx_PutDateString("T_DATE", sTranDate.Text)
