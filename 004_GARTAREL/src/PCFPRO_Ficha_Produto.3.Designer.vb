@@ -1372,7 +1372,7 @@ Partial Class PCFPRO_Ficha_Produto
         '
         Appearance3.TextHAlignAsString = "Right"
         Me.sIVA.Appearance = Appearance3
-        Me.sIVA.EditAs = Infragistics.Win.UltraWinMaskedEdit.EditAsType.DateTime
+        Me.sIVA.EditAs = Infragistics.Win.UltraWinMaskedEdit.EditAsType.Integer
         Me.sIVA.InputMask = "nn"
         Me.sIVA.Location = New System.Drawing.Point(200, 511)
         Me.sIVA.Name = "sIVA"
