@@ -321,9 +321,9 @@ Partial Public Class PCFPRO_Ficha_Produto
         Dim sResult As Object
         sResult = sPhoto.Text
 
-        ' Every one of these characters is removed from anywhere in the path, including spaces,
-        ' before the file is looked for.
-        Dim invalidChars As Char() = "!@#$%^&*(){}[]""+<>? ".ToCharArray()
+        ' Every one of these characters is removed from anywhere in the path before the file is
+        ' looked for.
+        Dim invalidChars As Char() = "*""<>?".ToCharArray()
         Dim buffer As New StringBuilder()
         ' Test that every character in the string is an accepted char.
         For Each c As Char In sResult
@@ -365,6 +365,8 @@ Partial Public Class PCFPRO_Ficha_Produto
         sNotes.Text = mNotesText
         mOrigNotes = Trim(mNotesText)
 
+        mSum6 = CDbl(sEncFor.Text)
+        mSum7 = CDbl(sEncCli.Text)
         mSum5 = (mSum4 + mSum6) - mSum7
         sStkVirtual.Text = mSum5
 
