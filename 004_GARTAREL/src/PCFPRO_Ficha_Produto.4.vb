@@ -157,7 +157,10 @@ Partial Public Class PCFPRO_Ficha_Produto
         sx_Close()
     End Sub
 
+    Private mFornLoaded As Boolean
+
     Private Sub sForn_DropDown(sender As Object, e As EventArgs) Handles sForn.DropDown
+        If mFornLoaded Then Exit Sub
         XUSE(fPCFFOR, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFOR1")) : sx_SetTurboRead(1)
         sForn.AllHeaderCaptions = "Cod;Fornecedor"
@@ -190,6 +193,7 @@ Partial Public Class PCFPRO_Ficha_Produto
             sx_Skip(1)
         End While
         sx_Close()
+        mFornLoaded = True
         Gauge2.Visible() = False
 
     End Sub
@@ -288,11 +292,12 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         Imaging1.CloseImage(nImageID)
 
-        ' mImageFile is set only when a photo is saved, so this removes the file saved last.
-        File.Delete(mImageFile)
         XUSE(fPCFPRO, "RW")
         sx_Go(mPointerP2)
         sx_Rlock(sx_RecNo)
+        ' The file removed is the one recorded in P_PHOTO for this product, if any.
+        Dim mPhotoFile As String = Trim(sx_GetString("P_PHOTO"))
+        If mPhotoFile <> "" Then File.Delete(mPhotoFile)
         ' Clearing P_PHOTO keeps the record from pointing at the deleted file.
         sx_PutString("P_PHOTO", "")
         sx_Commit()
