@@ -214,7 +214,9 @@ Public Class PCFPRO_Generic_Info
         mOrigNotes = Trim(mNotesText)
 
         Dim sStkV, mgEncCli, mgEncFor
-        sStkV = xSA + mgEncCli - mgEncFor
+        mgEncCli = CDbl(sEncCli.Text)
+        mgEncFor = CDbl(sEncFor.Text)
+        sStkV = xSA + mgEncFor - mgEncCli
         sStkVirtual.Text = sStkV
     End Function
 
@@ -507,6 +509,7 @@ Public Class PCFPRO_Generic_Info
 
         GridMov.DataSource = dataTable4
 
+        If GridMov.Rows.Count > 0 Then GridMov.ActiveRow = GridMov.Rows(0)
         'determina se no final fica 15 linhas no grid (visual)
         If xPos = "final" Then
             Dim rowCount
@@ -516,7 +519,6 @@ Public Class PCFPRO_Generic_Info
                 GridMov.ActiveRow = row
             End If
         End If
-        If GridMov.Rows.Count > 0 Then GridMov.ActiveRow = GridMov.Rows(0)
 
         Cursor.Current = Cursors.Default
         Return True
