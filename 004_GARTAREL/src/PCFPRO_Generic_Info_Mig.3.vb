@@ -291,7 +291,7 @@ Partial Public Class PCFPRO_Generic_Info_Mig
             End If
         End If
 
-        If GridMov.Rows.Count > 0 Then
+        If GridMov.Rows.Count > 0 And Not (xPos = "final" And GridMov.Rows.Count > 20) Then
             GridMov.ActiveRow = GridMov.Rows(0)
         End If
 
