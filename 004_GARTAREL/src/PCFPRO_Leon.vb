@@ -6,9 +6,9 @@ Public Class PCFPRO_Leon
     Dim mFields As Double = 0
     Dim DT3 As New DataTable("Fabrica")
     Dim mRef As String, mEAN As String, mCurrProRec As Integer
-    Dim UserName As Object = "user01"
-    Dim Password As Object = "<password>"
-    Dim ComputerName As Object = "203.0.113.10"
+    Dim UserName As Object = Environment.GetEnvironmentVariable("PCF_USERNAME")
+    Dim Password As Object = Environment.GetEnvironmentVariable("PCF_PASSWORD")
+    Dim ComputerName As Object = Environment.GetEnvironmentVariable("PCF_COMPUTERNAME")
     Dim mT1 As Double = 0, mT2 As Double = 0, mT3 As Double = 0, mT4 As Double = 0, mT5 As Double = 0, mT6 As Double = 0, mT7 As Double = 0, mT8 As Double = 0
 
     Private Sub Teste11_Lawson_Connect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
