@@ -15,6 +15,7 @@ Partial Public Class PCFPRO_Lista
         mPointerP1 = 0
         mSeqP = 1
         mFilter = ""
+        mFilterPro = ""
         ' Load always starts at the top of the list, in order 1, with no filter left from a
         ' previous opening.
         Me.MinimumSize = New Size(i / 2, j / 2)
