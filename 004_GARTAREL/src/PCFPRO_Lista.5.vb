@@ -325,7 +325,7 @@ Partial Public Class PCFPRO_Lista
             Case "Descobre"
                 xDescobre()
             Case "Gen"
-                mFindInd = "Ref"
+                mFindInd = "Gen"
                 xPesquisa()
             Case "Limpa"
                 ' The filter must be cleared before Show_Data, because the reload uses whatever
