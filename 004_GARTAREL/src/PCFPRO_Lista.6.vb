@@ -56,7 +56,7 @@ Partial Public Class PCFPRO_Lista
         ' length; otherwise P_PRODUCT is matched on at most four characters, e.g. "AB12" gives
         ' SUBSTR(P_PRODUCT, 1, 4) = 'AB12'. Either way the stock filter is replaced and the sort
         ' switches to generic.
-        If Trim(mContrib) = "502884347" Then Dim myQ = Len(Trim(sGen.Text)) : mFilterPro = "SUBSTR(P_REF_GEN, 1, " & myQ & ") = '" & SqlLiteral(Trim(sGen.Text)) & "'" : mSeqP = 4 Else Dim myQ = Len(Trim(Mid(sGen.Text, 1, 4))) : mFilterPro = "SUBSTR(P_PRODUCT, 1, " & myQ & ") = '" & SqlLiteral(Trim(sGen.Text)) & "'" : mSeqP = 4
+        If Trim(mContrib) = "502884347" Then Dim myQ = Len(Trim(sGen.Text)) : mFilterPro = "SUBSTR(P_REF_GEN, 1, " & myQ & ") = '" & SqlLiteral(Trim(sGen.Text)) & "'" : mSeqP = 4 Else Dim myQ = Len(Trim(Mid(sGen.Text, 1, 4))) : mFilterPro = "SUBSTR(P_PRODUCT, 1, " & myQ & ") = '" & SqlLiteral(Trim(Mid(sGen.Text, 1, 4))) & "'" : mSeqP = 4
         Show_Data()
     End Sub
 
