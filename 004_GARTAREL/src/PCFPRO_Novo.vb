@@ -80,6 +80,7 @@ Public Class PCFPRO_Novo
 
         X_REF = Trim(sRef.Text)
         X_VEN1E = sVen1E.Text
+        X_IVA = CDbl(sTaxaIva.EditText)
 
         Call XUSE(fPcfPro, "RW")
         Call sx_SetOrder(sx_TagArea("PCFPRO1"))
@@ -93,7 +94,7 @@ Public Class PCFPRO_Novo
             Call sx_PutString("P_NAME", CStr(X_NAME))
             Call sx_PutString("P_REF", CStr(X_REF))
             Call sx_PutDouble("P_VEN1E", CDbl(X_VEN1E))
-            Call sx_PutDouble("P_IVA", CDbl(sTaxaIva.EditText))
+            Call sx_PutDouble("P_IVA", CDbl(X_IVA))
             Call sx_PutString("P_WARN", CStr(sAvisos.Text))
 
             '' NOVOS CAMPOS PCFPRO PARA GESTAO DE BOBINAS E DE MATERIAIS/SERVICOS/OUTROS_
@@ -103,23 +104,23 @@ Public Class PCFPRO_Novo
                 Call sx_PutString("P_CABO", CStr("N"))
             End If
 
-            ' Option index 0, 1 and 2 give M, S and O.
+            ' Option index 0, 1 and 2 give P, S and O.
             If sMatSer.CheckedIndex = 0 Then
-                Call sx_PutString("P_MATSER", CStr("M"))
+                X_MATSER = "P"
             ElseIf sMatSer.CheckedIndex = 1 Then
-                Call sx_PutString("P_MATSER", CStr("S"))
+                X_MATSER = "S"
             ElseIf sMatSer.CheckedIndex = 2 Then
-                Call sx_PutString("P_MATSER", CStr("O"))
+                X_MATSER = "O"
             End If
 
             ''--------------------------------------------------------------------------------------------
             'ALTERADO O CODIGO --  DIA 18 DE NOV.2015
             Call sx_PutDateString("P_DATE", CStr(Today))
             Call sx_PutString("P_IVA_TP", CStr("+"))
-            ' ALTERADO PARA 23%
-            Call sx_PutDouble("P_IVA", CDbl(23))
+            ' TAXA DE IVA ESCOLHIDA
+            Call sx_PutDouble("P_IVA", CDbl(X_IVA))
             ''----------------------------------------------------------------------------------------------
-            Call sx_PutString("P_MATSER", CStr("P"))
+            Call sx_PutString("P_MATSER", CStr(X_MATSER))
             ' ALTERADO O CODIGO -- DIA 11 DE NOV. 2015
             Call sx_PutString("P_MODO", CStr("EUR"))
             Call sx_PutString("P_STK_MOE", CStr("EUR"))
