@@ -73,6 +73,7 @@ Public Class PCFPRO_Recalc
         sx_SetSoftSeek(False) ' as the other soft seeks do: the statistics seeks below and later screens seek exactly
 
         Dim DocOKKey As Object, LastDocOKKey As Object, NewDate As Object
+        LastDocOKKey = mStatus
         Dim mProcessados As Double = 0
 
         While sx_Eof() = False
@@ -81,7 +82,7 @@ Public Class PCFPRO_Recalc
                 DocOKKey = True
                 ' InStr returns 0 when the document type is not in the list, which rejects it.
                 If InStr(mListDocs, mDocTp) <= 0 Then DocOKKey = False
-                If InStr(LastDocOKKey, mStatus) < 0 Then DocOKKey = False
+                If InStr(LastDocOKKey, mStatus) <= 0 Then DocOKKey = False
                 If Trim(mProduct) = "" Then DocOKKey = False
                 If DocOKKey = True Then
                     If Mid(sx_GetString("A_DATE"), 1, 1) = Space(1) Then NewDate = xNodate Else NewDate = CDate(Dranovik4.xx_GetDateString("A_DATE"))
