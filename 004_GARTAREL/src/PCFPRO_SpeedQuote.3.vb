@@ -164,6 +164,7 @@ Partial Public Class PCFPRO_SpeedQuote
     End Sub
 
     Private Sub GridProds_DoubleClick(sender As Object, e As EventArgs) Handles GridProds.DoubleClick
+        If GridProds.ActiveRow Is Nothing Then Exit Sub
         Dim i = GridProds.ActiveRow.Index
         sProduct.Text = GridProds.Rows(i).Cells("Produto").Text
         mRecno = GridProds.Rows(i).Cells("Recno").Text
@@ -292,17 +293,22 @@ Partial Public Class PCFPRO_SpeedQuote
         ' Each tooltip shows the net unit price as a discount on that tier. Example: tier 20, net
         ' 17 gives 15%. A tier of zero or text that is not a number shows "0.0" and skips the
         ' division.
-        Dim mDesc1 = IIf(Val(P1.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P1.Text), 2) & "%", "0.0")
-        Dim mDesc2 = IIf(Val(P2.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P2.Text), 2) & "%", "0.0")
-        Dim mDesc3 = IIf(Val(P3.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P3.Text), 2) & "%", "0.0")
-        Dim mDesc4 = IIf(Val(P4.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P4.Text), 2) & "%", "0.0")
-        Dim mDesc5 = IIf(Val(P5.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P5.Text), 2) & "%", "0.0")
-        Dim mDesc6 = IIf(Val(P6.Text) > 0, Round(100 - Val(sUnitCom.Text) * 100 / Val(P6.Text), 2) & "%", "0.0")
+        Dim mDesc1 = IIf(xNum(P1.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P1.Text), 2) & "%", "0.0")
+        Dim mDesc2 = IIf(xNum(P2.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P2.Text), 2) & "%", "0.0")
+        Dim mDesc3 = IIf(xNum(P3.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P3.Text), 2) & "%", "0.0")
+        Dim mDesc4 = IIf(xNum(P4.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P4.Text), 2) & "%", "0.0")
+        Dim mDesc5 = IIf(xNum(P5.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P5.Text), 2) & "%", "0.0")
+        Dim mDesc6 = IIf(xNum(P6.Text) > 0, Round(100 - xNum(sUnitCom.Text) * 100 / xNum(P6.Text), 2) & "%", "0.0")
         ToolTip1.SetToolTip(P1, mDesc1)
         ToolTip1.SetToolTip(P2, mDesc2)
         ToolTip1.SetToolTip(P3, mDesc3)
         ToolTip1.SetToolTip(P4, mDesc4)
         ToolTip1.SetToolTip(P5, mDesc5)
         ToolTip1.SetToolTip(P6, mDesc6)
+    End Function
+    Private Function xNum(ByVal s As String) As Double
+        Dim d As Double
+        If Double.TryParse(s, System.Globalization.NumberStyles.Any, System.Globalization.CultureInfo.CurrentCulture, d) Then Return d
+        Return 0
     End Function
 End Class
