@@ -201,7 +201,7 @@ Partial Class PCFPRO_SpeedQuote
 
         ' Column 1 of the first data row holds the product code, so an empty cell means no item
         ' was listed.
-        If Grid5.GetData(1, 1) = Nothing Then
+        If Grid5.Rows.Count < 2 OrElse Grid5.GetData(1, 1) = Nothing Then
             MsgBox("Orçamento vazio. Não pode Salvar.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -248,7 +248,7 @@ Partial Class PCFPRO_SpeedQuote
         sx_SetOrder(sx_TagArea("NORVALIA1"))
         sx_Seek(mOrcCliCode)
         ' If the client is not found, only a message is shown. The header is still written, with
-        ' the name and address fields left unset.
+        ' the name blank and the address fields left unset.
         If sx_Eof() = 0 Then
             mOrcCliName = sx_GetString("C_NAME")
             XCLI_C_CONTACT = sx_GetString("C_CONTACT")
@@ -265,6 +265,7 @@ Partial Class PCFPRO_SpeedQuote
             mVend = sx_GetString("C_VEND")
         Else
             MsgBox("Não encontra Cliente " & mOrcCliCode, MsgBoxStyle.Critical)
+            mOrcCliName = ""
 
         End If
         sx_CloseAll()
@@ -278,15 +279,15 @@ Partial Class PCFPRO_SpeedQuote
         ' Runs exactly once.
         For g = 1 To 1
             Dim xNum_O1, xNum_O2, xNum_O3 As Object
+            ' The record is locked before the counter is read, and the new number is written back
+            ' and committed, so the counter is stored before the quote itself is written.
+            sx_Rlock(sx_RecNo())
             xNum_O1 = sx_GetString("R_QUOTNUM")
             ' R_QUOTNUM is a 3-character prefix followed by a 5-digit counter.
             xNum_O2 = CInt(Mid(xNum_O1, 4, 5))
             ' Adding 100001 and dropping the first digit gives the next number, zero-padded to 5
             ' digits. "ABC00041" becomes "ABC00042". A counter of 99999 wraps to "00000".
             xNum_O3 = Mid(xNum_O1, 1, 3) & Mid(100001 + xNum_O2, 2, 5)
-            ' The record is locked before the new number is written back and committed, so the
-            ' counter is stored before the quote itself is written.
-            sx_Rlock(sx_RecNo())
             sx_PutString("R_QUOTNUM", xNum_O3)
             sx_Commit()
             mOrcNum = CStr(xNum_O3)
