@@ -237,7 +237,7 @@ Partial Public Class PCFPRO_SpeedQuote
         End If
         mCliCode = mOrcCliCode
         ' An empty first data cell is taken to mean the quote has no lines.
-        If Grid5.GetData(1, 1) = Nothing Then
+        If Grid5.Rows.Count <= 1 OrElse Grid5.GetData(1, 1) = Nothing Then
             MsgBox("Orçamento vazio. Não pode Salvar.", vbExclamation)
             Exit Sub
         End If
