@@ -182,12 +182,16 @@ Partial Public Class PCFPRO_SpeedQuote
         If Trim(sFile.EditText) <> "" Then
             Dim mFile = Trim(sFile.EditText)
             mOTNum = mFile
+            Dim mOldFile = w_file1
             w_file1 = mTempFolder & mOTNum
             NicePanel6.HeaderText = "Orçamento Temporário " & mOTNum
             NicePanel6.Refresh()
 
             If System.IO.File.Exists(mTempFolder & mFile & ".DBF") Then
-                System.IO.File.Delete(w_file1 + ".dbf")
+                ' The session's own temporary quote makes way for the loaded one; a quote loaded earlier is kept.
+                If Not mOTLoad AndAlso mOldFile <> w_file1 Then
+                    System.IO.File.Delete(mOldFile + ".dbf")
+                End If
                 ' w_file1 holds the path without an extension; callers append ".DBF" themselves.
                 w_file1 = mTempFolder & mFile ' NÃO TEM EXTENSÃO .DBF
                 mFile = ""
