@@ -233,7 +233,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         mBobine(5) = "B10"
         mBobine(6) = "B08"
         mBobine(7) = "B06"
-        For I = 0 To 8
+        For I = 0 To 7
             sBobine.Items.Add(mBobine(I))
         Next
 
