@@ -339,7 +339,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
 
     Private Sub Grid4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Grid4.Click
 
-        If Grid4.Rows.Count > 0 Then
+        If Grid4.Rows.Count > 0 AndAlso Grid4.ActiveRow IsNot Nothing Then
 
             Dim mRow As Object = Grid4.ActiveRow.Index
 
