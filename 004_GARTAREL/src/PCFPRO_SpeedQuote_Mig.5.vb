@@ -152,7 +152,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         Dim mCampo As Object
 
         'teste grid vazia
-        mCampo = Grid5.GetData(1, 1)
+        mCampo = If(Grid5.Rows.Count > 1, Grid5.GetData(1, 1), Nothing)
         ' Row 1 is the first line under the header, and column 1 holds the product.
         If mCampo = Nothing Then
             MsgBox("Orçamento vazio. Não pode Salvar.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
@@ -237,6 +237,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             Dim mQuotNum As String
             Dim mNumVal As Object
             Dim mNumSeq As Object
+            sx_Rlock(sx_RecNo())
             mQuotNum = sx_GetString("R_QUOTNUM")
             mNumVal = CInt(Mid(mQuotNum, 4, 5)) 'pega nos ultimo 5 numeros
             ' Add 1 to the last five digits and keep five digits with leading zeros by adding to
@@ -245,7 +246,6 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             mNumSeq = Mid(mQuotNum, 1, 3) & Mid(100001 + mNumVal, 2, 5)
             ' The counter lives in the first record of PCFCNF. It is locked and committed before
             ' use, so the next quote reads the number already advanced.
-            sx_Rlock(sx_RecNo())
             sx_PutString("R_QUOTNUM", mNumSeq)
             sx_Commit()
             mOrcNum = mNumSeq 'return var with Quotnumber
@@ -395,7 +395,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             sx_PutDouble("I_DESCT2", mDesct2)
             sx_PutDouble("I_DESCT3", mDesct3)
             sx_PutDouble("I_DESCT4", mDesct4)
-            If Date.Today >= mIva7Changed Then  'iva aumentou
+            If Date.Today > mIva7Changed Then  'iva aumentou
                 sx_PutDouble("I_IVA", 23)
             Else
                 sx_PutDouble("I_IVA", 21)
