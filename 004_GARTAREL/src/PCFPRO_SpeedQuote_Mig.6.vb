@@ -356,7 +356,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         ' Discounts are chained, not added: each applies to what remains after the earlier ones. A
         ' later discount counts only while every earlier one is non-zero. So a 0 in the first
         ' field leaves the global figure at 0, whatever the others hold.
-        Dim wDiscount = 100
+        Dim wDiscount As Double = 100.0
         If sDesct1.Text <> 0 Then
             wDiscount = wDiscount * (100 - sDesct1.Text) / 100
             If sDesct2.Text <> 0 Then
