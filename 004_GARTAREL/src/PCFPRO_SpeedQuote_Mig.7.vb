@@ -26,15 +26,15 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         If Trim(sFile.Text) <> "" Then
 
             Dim x = Trim(sFile.Text)
-            mOTNum = x
-            ' The header and mOTNum take the typed number before the file is checked, so they
-            ' change even when the file does not exist.
-            w_file1 = mTempFolder & mOTNum
-            NicePanel6.HeaderText = "Orçamento Temporário " & mOTNum
-            NicePanel6.Refresh()
             Dim w1 = mTempFolder & x
 
             If System.IO.File.Exists(mTempFolder & x & ".DBF") Then
+
+                mOTNum = x
+                ' The header and mOTNum take the typed number only once the file is found to exist.
+                w_file1 = mTempFolder & mOTNum
+                NicePanel6.HeaderText = "Orçamento Temporário " & mOTNum
+                NicePanel6.Refresh()
 
                 If w_file1 <> w1 Then
                     System.IO.File.Delete(w_file1 & ".dbf")
@@ -317,29 +317,29 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
                 End If
                 sUnit.Text = P2.Text
             ElseIf rbSelPrice.CheckedIndex = 2 Then
-                sUnit.Text = P3.Text
                 If P3.Text = 0 Then
                     MsgBox("P3 é igual a zero: não pode ser usado", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
+                sUnit.Text = P3.Text
             ElseIf rbSelPrice.CheckedIndex = 3 Then
-                sUnit.Text = P4.Text
                 If P4.Text = 0 Then
                     MsgBox("P4 é igual a zero: não pode ser usado", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
+                sUnit.Text = P4.Text
             ElseIf rbSelPrice.CheckedIndex = 4 Then
-                sUnit.Text = P5.Text
                 If P5.Text = 0 Then
                     MsgBox("P5 é igual a zero: não pode ser usado", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
+                sUnit.Text = P5.Text
             ElseIf rbSelPrice.CheckedIndex = 5 Then
-                sUnit.Text = P6.Text
                 If P6.Text = 0 Then
                     MsgBox("P6 é igual a zero: não pode ser usado", MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
+                sUnit.Text = P6.Text
             End If
         End If
 
@@ -356,7 +356,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
 
         ' A lone "-" or "+" while typing a signed number is not numeric, so it is skipped until a
         ' digit follows.
-        If sAdjust.Text <> "-" And sAdjust.Text <> "+" Then
+        If sAdjust.Text <> "-" And sAdjust.Text <> "+" And IsNumeric(sAdjust.Text) Then
             sGauge1.CircularGauges("Default").Knobs("Default").Value = sAdjust.Text
             sGauge1.Refresh()
             ' The dial value always becomes discount 1.
