@@ -223,6 +223,10 @@ nxt_A:
         ' Binding fires InitializeLayout and InitializeRow for the new rows.
         UltraGrid1.DataSource = dataTable1
 
+        ' Activating a row fires AfterRowActivate, which fills the detail panel for that movement.
+        If UltraGrid1.Rows.Count > 0 Then
+            UltraGrid1.ActiveRow = UltraGrid1.Rows(0)
+        End If
         If xPos = "final" Then
             vDoc = UltraGrid1.Rows.Count
             If vDoc > 20 Then
@@ -233,10 +237,6 @@ nxt_A:
             End If
 
 
-        End If
-        ' Activating a row fires AfterRowActivate, which fills the detail panel for that movement.
-        If UltraGrid1.Rows.Count > 0 Then
-            UltraGrid1.ActiveRow = UltraGrid1.Rows(0)
         End If
         Cursor.Current = Cursors.Default
         Return True
@@ -445,7 +445,7 @@ nxt_A:
                 sMarMedia.Visible = False
             Case "2", "3"
                 sCustoTot.Text = (mUnitAfterDiscount - mCusto)
-                If mType = "2" And InStr("F$G", mDocTp) > 0 Then
+                If mType = "2" And InStr("F$G", mDocTp) > 0 And mUnitAfterDiscount <> 0 Then
                     lMarMedia.Visible = True
                     sMarMedia.Visible = True
                     Dim vMargem = (((mUnitAfterDiscount - mCusto) * 100) / mUnitAfterDiscount)
