@@ -42,6 +42,7 @@ Public Class PCFPRT_Print_Word
             MsgBox("Código de Operador " & Dranovik1.mOper & " inválido", MsgBoxStyle.Critical)
             ' The operator record must exist. Otherwise the dialog is disposed after the message.
             Me.Dispose()
+            Exit Sub
         End If
 
         If Trim(sFormat.Text) = "" Then
@@ -267,7 +268,7 @@ Public Class PCFPRT_Print_Word
         If Not Apollo.ApolloAPI.sx_Eof Then
             mNameVend = Trim(Apollo.ApolloAPI.sx_GetString("A_NAME"))
         Else
-            Dranovik1.xLang("Departamento Comercial", "Sales Department", "Departamento Comericiale", "???")
+            mNameVend = Dranovik1.xLang("Departamento Comercial", "Sales Department", "Departamento Comericiale", "???")
         End If
         Apollo.ApolloAPI.sx_Close()
         mHeader = ""
@@ -340,7 +341,7 @@ Public Class PCFPRT_Print_Word
                                 "Fecha: ", "???") & FormatDateTime(mDate, DateFormat.ShortDate)
 
         mCompany = Dranovik1.xLang("Referência: ", "Reference: ", _
-                               "Referencia: ", "???") & mVend
+                               "Referencia: ", "???") & Dranovik1.mVend
         mCompany = "Fax: " & mTele
 
         '-- Create temporary file to store item Lines and totals
@@ -466,7 +467,7 @@ Exit_Sub:
                 ' The unit price shown is the net line value divided by quantity, so discounts are
                 ' spread per unit. With "K" lines it is scaled by 1000: net 90 over quantity 3000
                 ' gives 0.03, shown as 30.00/Km.
-                mUnit = mLiq / mQuant
+                If mQuant <> 0 Then mUnit = mLiq / mQuant
                 If w_unittp = "K" Then
                     ' preco por Km
                     mUnit = mUnit * 1000
@@ -525,7 +526,7 @@ Exit_Sub:
                 w_desc1 = Trim(Apollo.ApolloAPI.sx_GetString("I_DESC_1"))
                 w_quant = Format(Apollo.ApolloAPI.sx_GetDouble("I_QUANT"), "###,###")
                 w_obs = Trim(Apollo.ApolloAPI.sx_GetString("I_OBS"))
-                mUnit = mLiq / mQuant
+                If mQuant <> 0 Then mUnit = mLiq / mQuant
                 If w_unittp = "K" Then
                     ' preco por Km
                     mUnit = mUnit * 1000
