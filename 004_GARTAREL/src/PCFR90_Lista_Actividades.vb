@@ -71,7 +71,7 @@ Public Class PCFR90_Lista_Actividades
             Proximo = Math.Round(Proximo, 2)
             Grid4.Rows(0).HeightDisplay = Proximo
         Else
-            NumRows = CInt(Grid4.Height / 20.2) - 1
+            mxNumRows = CInt(Grid4.Height / 20.2) - 1
         End If
 
         ' The number of rows that fit has changed, so the page is read again.
