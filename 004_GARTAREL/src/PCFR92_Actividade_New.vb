@@ -1161,12 +1161,12 @@ Public Class PCFR92_Actividade_New
     End Sub
 
     ''' <summary>
-    ''' Uses the same checks as the save. The report settings are passed to CRPrint only through
-    ''' these shared fields.
+    ''' Uses the same checks as the save, and prints only the activity saved last here (the report
+    ''' reads PCFEDP). The report settings are passed to CRPrint only through these shared fields.
     ''' </summary>
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
 
-        If Trim(sProd.Text) = "" Or Grid5.Rows.Count = 1 Or Len(Trim(sProd.Text)) <> mProdlen Then
+        If Trim(sProd.Text) = "" Or Grid5.Rows.Count = 1 Or Len(Trim(sProd.Text)) <> mProdlen Or Trim(mTransformId) <> Trim(sProd.Text) Then
             MsgBox("Actividade não definida - não pode imprimir", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
