@@ -178,14 +178,24 @@ Public Class PCFS50_Imprime_Transacções
         ApolloAPI.sx_SetSoftSeek(False)
         If ApolloAPI.sx_Eof() = True Then
             MsgBox("Não existem transacções para essa data")
-            ApolloAPI.sx_Close()
+            ApolloAPI.sx_CloseAll()
             Exit Function
         End If
         Dim totalReg, w_recno, w_temp, w_passo As Object
         Dim l_TmStamp As Date
+        If Mid(Dranovik4.xx_GetDateString("DATA"), 1, 1) = Space(1) Then
+            l_TmStamp = Dranovik1.xNodate
+        Else
+            l_TmStamp = Dranovik4.xx_GetDateString("DATA")
+        End If
+        If l_TmStamp > CDate(sDateTo.Value) Then
+            ApolloAPI.sx_GoBottom()
+            ApolloAPI.sx_Skip(1)
+        End If
 
         Dim w_creclco, w_deb, w_cred, w_mes, w_cod, w_recind, extracto, extr_dt As Object, w_data As Date, w_descr As String, w_cheque As String
         totalReg = 0
+        Dim totalExtr As Integer = 0
         Do While ApolloAPI.sx_Eof() = False
             w_creclco = ApolloAPI.sx_GetString("TIPO")
             ' Records of type B are never extracted nor counted.
@@ -251,6 +261,7 @@ Public Class PCFS50_Imprime_Transacções
 
                 If (l_flagOk = True) Then
                     totalReg = totalReg + 1
+                    totalExtr = totalExtr + 1
                     ' The bar moves one step per 50 matches. At 12,500 matches totalReg\50 reaches
                     ' 250, so totalReg drops back to 50, the bar restarts at 0 and lblFase shows
                     ' the next phase.
@@ -350,7 +361,7 @@ Public Class PCFS50_Imprime_Transacções
             Exit Function
         End If
 
-        MsgBox("Extraiu " & totalReg & " itens", MsgBoxStyle.Information)
+        MsgBox("Extraiu " & totalExtr & " itens", MsgBoxStyle.Information)
 
         '** IMPRESSAO
         Dranovik1.mReport = Dranovik1.mPath8 & "CR_PCFS50.rpt"
