@@ -22,7 +22,7 @@ Public Class PCFS51_Imprime_Extrato
         End If
         sx_Close()
         sCode.Text = mBank
-        sName.Text = w_aux
+        sName.Text = mBankName
 
         Dim w_txt = "Este mapa imprime um Extracto de Conta para o Banco correntemente seleccionado." & vbCrLf & vbCrLf
         w_txt += "O operador indicar a data a partir da qual pretende imprimir o Extracto." & vbCrLf & vbCrLf
@@ -281,6 +281,7 @@ Public Class PCFS51_Imprime_Extrato
 
         UltraProgressBar1.Value = UltraProgressBar1.Maximum
         UltraProgressBar1.Refresh()
+        [Cursor] = Cursors.Default
 
         ' This holds when no record falls on or after the start date; the temporary table is then
         ' left empty.
