@@ -172,6 +172,7 @@ Public Class PCFS52_Imprime_Reconciliação
         ' When nothing matches, the loop condition fails at once and x stays 0.
         Apollo.ApolloAPI.sx_Seek(Trim(sNumber.Text))
         Dim x As Integer = 0
+        Dim w_total As Integer = 0
 
 
         Dim w_Banco As Object
@@ -234,6 +235,8 @@ Public Class PCFS52_Imprime_Reconciliação
 
                     If Not Apollo.ApolloAPI.sx_Eof Then
                         w_Nome = Apollo.ApolloAPI.sx_GetString("C_NAME")
+                    Else
+                        w_Nome = ""
                     End If
 
                 Else
@@ -253,6 +256,7 @@ Public Class PCFS52_Imprime_Reconciliação
                 Apollo.ApolloAPI.sx_Select(Hndl1)
 
                 x += 1
+                w_total += 1
 
 
                 ' Every 50 rows advance the bar one step. At 250 steps (12,500 rows) the bar
@@ -338,6 +342,7 @@ Public Class PCFS52_Imprime_Reconciliação
                 Apollo.ApolloAPI.sx_PutDouble("CREDITO", w_Valor)
 
                 Apollo.ApolloAPI.sx_PutString("CLIFOR", w_CliFor)
+                Apollo.ApolloAPI.sx_PutString("NOME", w_Nome)
                 Apollo.ApolloAPI.sx_PutString("EXTRATO", w_Extracto)
                 Apollo.ApolloAPI.sx_PutDateString("EXTR_DT", w_Dt_Extracto)
 
@@ -363,7 +368,7 @@ Public Class PCFS52_Imprime_Reconciliação
             MsgBox("Não existem itens para imprimir.", MsgBoxStyle.Critical)
         Else
 
-            MsgBox("Extraiu " & x & " itens", MsgBoxStyle.Information)
+            MsgBox("Extraiu " & w_total & " itens", MsgBoxStyle.Information)
 
             Dranovik1.mReport = Dranovik1.mPath8 & "CR_PCFS52.rpt"
             If Not System.IO.File.Exists(Dranovik1.mReport) Then
