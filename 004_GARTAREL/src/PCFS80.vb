@@ -94,6 +94,7 @@ Partial Public Class PCFS80_Lista_Transacções
         If sx_Bof() And sx_Eof() Then
             ' Both assignments and the Exit Sub belong to the If. Leaving here keeps mLoaded
             ' False, so SizeChanged will not try to show data.
+            sx_Close()
             MsgBox("Defina a Tabela de Bancos", MsgBoxStyle.Critical) : mInvFiltro = "All" : m_next_prg = "PCF180" : Exit Sub
         End If
         ' Only 20 click handlers exist, so at most 20 banks are listed. Only account type "1" is
