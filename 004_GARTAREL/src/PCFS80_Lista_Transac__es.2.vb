@@ -327,6 +327,7 @@ Partial Public Class PCFS80_Lista_Transacções
 
         DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mStr As Object = sx_GetString("R_PAGNUM")
         ' R_PAGNUM holds a three-character prefix followed by a five-digit counter in positions 4
         ' to 8, so any stored value must keep that layout or CInt fails.
@@ -338,6 +339,7 @@ Partial Public Class PCFS80_Lista_Transacções
         ' The counter is written back right away. A number issued here is used up even if the
         ' entry is never saved.
         sx_PutString("R_PAGNUM", mString)
+        sx_Commit()
         sx_Close()
 
         sCheque1.Text = mString
