@@ -35,18 +35,23 @@ Partial Public Class PCFS80_Lista_Transacções
 		' The file is opened "RW" because blank account types are written back further down.
 		DranovikX.XUSE(Dranovik1.fPCFBAN, "RW")
 		
-		sx_SetOrder(sx_TagArea("PCFBAN2"))
+		' Blank B_ACCT_TP values are stored as "1" first, in natural record order, so the
+		' PCFBAN2 scan below sees them as type "1" and keeps its place.
+		sx_SetOrder(0)
 		sx_GoTop()
 		Do While sx_Eof() = 0
-			b_type = sx_GetString("B_ACCT_TP")
-			' A blank B_ACCT_TP is stored as "1". b_type still holds the blank value read
-			' before the write, so this record falls to the skip below on this pass and is
-			' counted as type "1" only on a later load.
-			If Trim(b_type) = "" Then
+			If Trim(sx_GetString("B_ACCT_TP")) = "" Then
 				sx_Rlock(sx_RecNo())
 				sx_PutString("B_ACCT_TP", "1")
 				sx_Commit()
 			End If
+			sx_Skip(1)
+		Loop
+		
+		sx_SetOrder(sx_TagArea("PCFBAN2"))
+		sx_GoTop()
+		Do While sx_Eof() = 0
+			b_type = sx_GetString("B_ACCT_TP")
 			If b_type = "1" Or b_type = "2" Then
 				' This inner loop consumes the whole run of records that share the type just
 				' read. Records of one type must sit next to each other in PCFBAN2 order. When
@@ -306,8 +311,7 @@ Partial Public Class PCFS80_Lista_Transacções
 					sx_Skip(1)
 				Loop
 			Else
-				' Records whose type is neither "1" nor "2", including those just defaulted
-				' from blank, are passed over one at a time.
+				' Records whose type is neither "1" nor "2" are passed over one at a time.
 				sx_Skip(1)
 			End If
 		Loop
