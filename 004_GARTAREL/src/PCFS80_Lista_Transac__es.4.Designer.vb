@@ -927,7 +927,7 @@ Partial Public Class PCFS80_Lista_Transacções
         UltraStatusPanel1.Style = Infragistics.Win.UltraWinStatusBar.PanelStyle.DateTime
         Appearance15.Image = CType(resources.GetObject("Appearance15.Image"), Object)
         UltraStatusPanel2.Appearance = Appearance15
-        UltraStatusPanel2.Style = Infragistics.Win.UltraWinStatusBar.PanelStyle.CryptoKey
+        UltraStatusPanel2.Style = Infragistics.Win.UltraWinStatusBar.PanelStyle.Time
         UltraStatusPanel2.Width = 60
         UltraStatusPanel3.KeyStateInfo.DisplayStyle = Infragistics.Win.UltraWinStatusBar.KeyStateDisplayStyle.LargeGraphic
         UltraStatusPanel3.Style = Infragistics.Win.UltraWinStatusBar.PanelStyle.KeyState
