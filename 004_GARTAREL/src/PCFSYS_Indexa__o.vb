@@ -315,9 +315,9 @@ Public Class PCFSYS_Indexação
                 {"PCFMET", "PCFMET1", "C_CODE"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFMKT", "PCFMKT1", "K_CLIENT+DTOS(K_ENTRY_DT)+K_NUMBER"}, _
-                {"PCFMKT", "PCFMKT1", "K_NUMBER"}, _
-                {"PCFMKT", "PCFMKT1", "K_VEND+DTOS(K_ENTRY_DT)+K_NUMBER"}, _
-                {"PCFMKT", "PCFMKT1", "K_CAMPANHA+K_STATUS"}, _
+                {"PCFMKT", "PCFMKT2", "K_NUMBER"}, _
+                {"PCFMKT", "PCFMKT3", "K_VEND+DTOS(K_ENTRY_DT)+K_NUMBER"}, _
+                {"PCFMKT", "PCFMKT4", "K_CAMPANHA+K_STATUS"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFMOV", "PCFMOV1", "A_TYPE+A_CLIENT+A_NUMBER+A_DOC_TP+A_LINHA"}, _
                 {"PCFMOV", "PCFMOV2", "A_TYPE+A_NUMBER+A_PRODUCT"}, _
@@ -412,12 +412,12 @@ Public Class PCFSYS_Indexação
                 {"PCFPNI", "PCFPNI1", "I_NUMBER+I_PRODUCT"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPOT", "PCFPOT1", "C_ACCOUNT+DTOS(C_ENTRY_DT)+STR(C_SEQ,4,0)"}, _
-                {"PCFPOT", "PCFPOT1", "C_ACCOUNT+C_TYPE+C_DOCUM"}, _
+                {"PCFPOT", "PCFPOT2", "C_ACCOUNT+C_TYPE+C_DOCUM"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPRC", "PCFPRC1", "C_GROUP+C_COMPANY1"}, _
-                {"PCFPRC", "PCFPRC1", "C_NAME"}, _
-                {"PCFPRC", "PCFPRC1", "C_COMPANY1+C_NAME"}, _
-                {"PCFPRC", "PCFPRC1", "C_CONTRIB"}, _
+                {"PCFPRC", "PCFPRC2", "C_NAME"}, _
+                {"PCFPRC", "PCFPRC3", "C_COMPANY1+C_NAME"}, _
+                {"PCFPRC", "PCFPRC4", "C_CONTRIB"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPRO", "PCFPRO1", "P_PRODUCT"}, _
                 {"PCFPRO", "PCFPRO2", "SUBSTR(P_NAME,1,35)"}, _
@@ -426,62 +426,62 @@ Public Class PCFSYS_Indexação
                 {"PCFPRO", "PCFPRO5", "P_BARRAS"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPRS", "PCFPRS1", "P_NUMBER"}, _
-                {"PCFPRS", "PCFPRS1", "DTOS(P_DATE)"}, _
-                {"PCFPRS", "PCFPRS1", "P_CLIENT+DTOS(P_DATE)"}, _
-                {"PCFPRS", "PCFPRS1", "P_STATUS+DTOS(P_DATE)"}, _
+                {"PCFPRS", "PCFPRS2", "DTOS(P_DATE)"}, _
+                {"PCFPRS", "PCFPRS3", "P_CLIENT+DTOS(P_DATE)"}, _
+                {"PCFPRS", "PCFPRS4", "P_STATUS+DTOS(P_DATE)"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPRX", "PCFPRX1", "A_NAME"}, _
-                {"PCFPRX", "PCFPRX1", "A_ORIGEM+A_NAME"}, _
-                {"PCFPRX", "PCFPRX1", "A_GRUPO+A_SYS+A_NAME"}, _
+                {"PCFPRX", "PCFPRX2", "A_ORIGEM+A_NAME"}, _
+                {"PCFPRX", "PCFPRX3", "A_GRUPO+A_SYS+A_NAME"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPSB", "PCFPSB1", "P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSB", "PCFPSB1", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSB", "PCFPSB1", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSB", "PCFPSB1", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSB", "PCFPSB2", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSB", "PCFPSB3", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSB", "PCFPSB4", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPSO", "PCFPSO1", "P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSO", "PCFPSO1", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSO", "PCFPSO1", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSO", "PCFPSO1", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSO", "PCFPSO2", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSO", "PCFPSO3", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSO", "PCFPSO4", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPSP", "PCFPSP1", "P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSP", "PCFPSP1", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSP", "PCFPSP1", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
-                {"PCFPSP", "PCFPSP1", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSP", "PCFPSP2", "P_PRODUCT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSP", "PCFPSP3", "P_CLIENT+P_ENCNUM+P_ENCLIN"}, _
+                {"PCFPSP", "PCFPSP4", "P_PED_STA+P_ENCNUM+P_ENCLIN"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFPVI", "PCFPVI1", "V_BANK+DTOS(V_ENTRY_DT)"}, _
-                {"PCFPVI", "PCFPVI1", "V_ACCOUNT+V_TYPE+V_DOCUM"}, _
-                {"PCFPVI", "PCFPVI1", "V_ACCOUNT+DTOS(V_ENTRY_DT)+STR(V_SEQ,4,0)"}, _
+                {"PCFPVI", "PCFPVI2", "V_ACCOUNT+V_TYPE+V_DOCUM"}, _
+                {"PCFPVI", "PCFPVI3", "V_ACCOUNT+DTOS(V_ENTRY_DT)+STR(V_SEQ,4,0)"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFRBA", "PCFRBA1", "R_BANK+R_EXTRATO"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFREC", "PCFREC1", "R_CLIENT+DTOS(R_VENC_DT)"}, _
-                {"PCFREC", "PCFREC1", "R_DOCUM+R_CLIENT+R_TYPE"}, _
-                {"PCFREC", "PCFREC1", "DTOS(R_VENC_DT)+R_CLIENT"}, _
-                {"PCFREC", "PCFREC1", "R_RECNUM"}, _
-                {"PCFREC", "PCFREC1", "DTOS(R_ENTRY_DT)+R_CLIENT"}, _
-                {"PCFREC", "PCFREC1", "R_TYPE+R_CLIENT+DTOS(R_ENTRY_DT)"}, _
-                {"PCFREC", "PCFREC1", "R_CLIENT+DTOS(R_ENTRY_DT)"}, _
+                {"PCFREC", "PCFREC2", "R_DOCUM+R_CLIENT+R_TYPE"}, _
+                {"PCFREC", "PCFREC3", "DTOS(R_VENC_DT)+R_CLIENT"}, _
+                {"PCFREC", "PCFREC4", "R_RECNUM"}, _
+                {"PCFREC", "PCFREC5", "DTOS(R_ENTRY_DT)+R_CLIENT"}, _
+                {"PCFREC", "PCFREC6", "R_TYPE+R_CLIENT+DTOS(R_ENTRY_DT)"}, _
+                {"PCFREC", "PCFREC7", "R_CLIENT+DTOS(R_ENTRY_DT)"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFREG", "PCFREG1", "R_CODE"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFREN", "PCFREN1", "R_NUMBER+DTOS(R_DATE)"}, _
-                {"PCFREN", "PCFREN1", "R_PRODUCT+DTOS(R_DATE)"}, _
-                {"PCFREN", "PCFREN1", "DTOS(R_DATE)+R_PRODUCT"}, _
+                {"PCFREN", "PCFREN2", "R_PRODUCT+DTOS(R_DATE)"}, _
+                {"PCFREN", "PCFREN3", "DTOS(R_DATE)+R_PRODUCT"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFRES", "PCFRES1", "R_BOBINE"}, _
-                {"PCFRES", "PCFRES1", "R_CLIENT"}, _
+                {"PCFRES", "PCFRES2", "R_CLIENT"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFRFA", "PCFRFA1", "C_REF+C_EMBALA"}, _
-                {"PCFRFA", "PCFRFA1", "C_PRODUCT+C_EMBALA"}, _
+                {"PCFRFA", "PCFRFA2", "C_PRODUCT+C_EMBALA"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFRPG", "PCFRPG1", "R_RECNUM+R_DOCUM"}, _
-                {"PCFRPG", "PCFRPG1", "R_CLIENT+R_RECNUM"}, _
-                {"PCFRPG", "PCFRPG1", "DTOS(R_DATE)+R_RECNUM"}, _
+                {"PCFRPG", "PCFRPG2", "R_CLIENT+R_RECNUM"}, _
+                {"PCFRPG", "PCFRPG3", "DTOS(R_DATE)+R_RECNUM"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFSER", "PCFSER1", "S_ITEM"}, _
-                {"PCFSER", "PCFSER1", "S_PRODUCT+DTOS(S_DATE)+S_TYPE"}, _
-                {"PCFSER", "PCFSER1", "S_PRODUCT+S_SERIAL+S_TYPE"}, _
+                {"PCFSER", "PCFSER2", "S_PRODUCT+DTOS(S_DATE)+S_TYPE"}, _
+                {"PCFSER", "PCFSER3", "S_PRODUCT+S_SERIAL+S_TYPE"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFSFA", "PCFSFA1", "S_PRODUCT"}, _
                 {"------", "-------", "--------------------------"}, _
@@ -498,8 +498,8 @@ Public Class PCFSYS_Indexação
                 {"PCFTRA", "PCFTRA1", "T_NUMBER"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFTRF", "PCFTRF1", "A_PRODUCT+DTOS(A_DATE)"}, _
-                {"PCFTRF", "PCFTRF1", "A_NUMBER+A_PRODUCT"}, _
-                {"PCFTRF", "PCFTRF1", "DTOS(A_DATE)+A_NUMBER"}, _
+                {"PCFTRF", "PCFTRF2", "A_NUMBER+A_PRODUCT"}, _
+                {"PCFTRF", "PCFTRF3", "DTOS(A_DATE)+A_NUMBER"}, _
                 {"------", "-------", "--------------------------"}, _
                 {"PCFTRS", "PCFTRS1", "T_IDENT"}, _
                 {"------", "-------", "--------------------------"}, _
@@ -548,7 +548,7 @@ Public Class PCFSYS_Indexação
         ' The gauge works in percent, matching the values sent to Button1_KeyDown.
         GaugeBox.Maximum = 100
         ' Create new indexes
-        mCurTime = TimeValue(Now)
+        mCurTime = Now
 
         ' Length counts every element of the two-dimensional array. Dividing by the three columns
         ' gives the row count, and subtracting one gives the last row index. With 4 rows, Length
@@ -632,9 +632,9 @@ Public Class PCFSYS_Indexação
             End If
         Loop
 
-        ' TimeValue keeps only the time of day. For example, a start of 10:15:00 and an end of
+        ' Both times keep the full date and time. For example, a start of 10:15:00 and an end of
         ' 10:17:05 give 125 seconds, which TimeSpan.ToString prints as "00:02:05".
-        Dim mEndTime = TimeValue(Now)
+        Dim mEndTime = Now
         Dim diff2 As TimeSpan = TimeSpan.FromSeconds(DateDiff(DateInterval.Second, mCurTime, mEndTime))
         Dim strDiff As String = diff2.ToString()
         MsgBox("Indexação completa!" & vbCrLf & "Duração: " & strDiff & " segundos", MsgBoxStyle.Information, mSystemName)
@@ -667,7 +667,7 @@ Public Class PCFSYS_Indexação
 
         ' ProgressBar.Value must lie between Minimum and Maximum, 0 to 100 here, or it throws
         ' ArgumentOutOfRangeException.
-        GaugeBox.Value = key
+        GaugeBox.Value = Math.Min(key, GaugeBox.Maximum)
         ' xIndex runs on the UI thread, so without Refresh the button text would repaint only
         ' after indexing ends.
         Button1.Refresh()
