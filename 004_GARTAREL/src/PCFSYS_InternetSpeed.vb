@@ -60,7 +60,7 @@ Public Class PCFSYS_InternetSpeed
         Catch ex As Exception
             Request = Nothing
             MsgBox("Ligação à Internet não parece estar disponível", MsgBoxStyle.Critical, mSystemName)
-            Exit Function
+            Return False
         End Try
 
         Dim mStartTime, mEndTime As Integer
@@ -86,6 +86,7 @@ Public Class PCFSYS_InternetSpeed
         ' Calculate Upload
         mFase = "Up"
         Timer1.Enabled = True
+        Try
 
         Dim cf As String = mTestFile
         Dim uri As String = (Trim("/Backups/") & "SpeedTest.txt")
@@ -163,6 +164,14 @@ Public Class PCFSYS_InternetSpeed
         Me.sDownloadGauge.CircularGauges("Default").Pointers("Default").Value = DownSpeed
         Me.sDownloadGauge.NumericIndicators("NumericIndicator1").Value = DownSpeed
         Me.sDownloadGauge.Refresh()
+        Finally
+            Timer1.Enabled = False
+            Try
+                myFtp.Disconnect()
+            Catch
+            End Try
+        End Try
+        Return True
     End Function
 
     Public Sub FtpProgress(ByVal sender As Object, ByVal e As Rebex.Net.FtpTransferProgressChangedEventArgs)
@@ -237,7 +246,7 @@ Public Class PCFSYS_InternetSpeed
     End Sub
 
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
-        xSpeedTest()
+        If Not xSpeedTest() Then Exit Sub
 
         ' Actualiza ..PCFTER
         Dim mQuery = "T_TERMID = '" & mTermId & "'"
