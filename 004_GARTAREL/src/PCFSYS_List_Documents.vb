@@ -218,7 +218,7 @@ Public Class PCFSYS_List_Documents
         xDecideWhatToDo()
     End Sub
     Function xDecideWhatToDo()
-        If mGridActive = True And Grid3.Rows.Count > 0 Then
+        If mGridActive = True And Grid3.Rows.Count > 1 Then
             ' The last grid column must be the one that receives sx_RecNo() in Get_Table_Items,
             ' because View and Delete go back to the PCFDOC record by that number. Adding a column
             ' after it breaks both.
@@ -302,6 +302,10 @@ Public Class PCFSYS_List_Documents
 
         ElseIf CStr(e.KeyChar) = "I" Or CStr(e.KeyChar) = "i" Then
             mReport = mPath8 & "CR_PCFDOC.rpt"
+            If Not File.Exists(mReport) Then
+                MsgBox("O mapa " & mReport & " ainda não está definido", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
             mFilter = ""
             mSubRep = ""
             mChangeSeq = True
