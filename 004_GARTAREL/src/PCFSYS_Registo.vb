@@ -149,12 +149,12 @@ Public Class PCFSYS_Registo
         mPath3 = Trim(sDrive.EditText) + "PCFFILES\SYST"
         If Not Directory.Exists(mPath1) Then
             System.IO.Directory.CreateDirectory(mPath1)
-            If Not Directory.Exists(mPath2) Then
-                System.IO.Directory.CreateDirectory(mPath2)
-            End If
-            If Not Directory.Exists(mPath3) Then
-                System.IO.Directory.CreateDirectory(mPath3)
-            End If
+        End If
+        If Not Directory.Exists(mPath2) Then
+            System.IO.Directory.CreateDirectory(mPath2)
+        End If
+        If Not Directory.Exists(mPath3) Then
+            System.IO.Directory.CreateDirectory(mPath3)
         End If
         'copia ficheiros para PCFFILES\DATA
         Dim DirectoryFrom, DirectoryTo2 As String
@@ -368,6 +368,8 @@ Public Class PCFSYS_Registo
         xPutRegDbf()
         Dim FileName As String = mTempFolder + "LaserWinRegisto.pdf"
         C1Pdf.Save(FileName)
+        myImage.Dispose()
+        myStream.Dispose()
         Process.Start(FileName)
     End Sub
 
@@ -394,7 +396,11 @@ Public Class PCFSYS_Registo
     Public Function xPutRegDbf()
         Dim rc
         rc = sx_Use(mTempFolder + "RegDbf.DBF", "RegDbf", OPEN_EXCLUSIVE, SDEFOX)
-        sx_AppendBlank()
+        If sx_RecCount() = 0 Then
+            sx_AppendBlank()
+        Else
+            sx_GoTop()
+        End If
         sx_PutString("R_COMPANY1", sCompany1.Text)
         sx_PutString("R_COMPANY2", sCompany2.Text)
         sx_PutString("R_CONTRIB", sContrib.Text)
