@@ -459,8 +459,12 @@ TryAgain:
                     Viewer1.DisplayFromPdfFile(mScanFile)
                     Imaging1.SetNativeImage(Viewer1.GetNativeImage())
                     '
-                    Imaging1.TwainCloseSource()
+                Else
+                    ' No page was scanned: the empty document is written and removed, so btnSave finds no file.
+                    Imaging1.PdfSavePdf()
+                    If File.Exists(mScanFile) Then File.Delete(mScanFile)
                 End If
+                Imaging1.TwainCloseSource()
             Else
                 MsgBox("Não consegue abrir o scanner seleccionado: " & Trim(Str(Imaging1.TwainGetState())), MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Dranovik1.mSystemName)
             End If
