@@ -91,6 +91,7 @@ Public Class PCFTAB_Armazens
 
 
     Private Sub miAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mxAdd.Click
+        mFunction = ""
 
         GroupBox1.Visible = True
         Grid1.Height = 320
@@ -243,6 +244,7 @@ Public Class PCFTAB_Armazens
 
 
         If e.KeyChar = "A" Or e.KeyChar = "a" Then ' This key is like Insert record
+            mFunction = ""
             GroupBox1.Visible = True
             Grid1.Height = 320
             sCode.Text = Space(4)
@@ -311,8 +313,8 @@ Public Class PCFTAB_Armazens
 
         End If
 
-        ' Compared as strings: "C" passes, "K" and "0" are rejected.
-        If Trim(sCode.Text) < "A" Or Trim(sCode.Text) > "J" Then
+        ' One letter, compared as strings: "C" passes, "K", "0" and "B1" are rejected.
+        If Len(Trim(sCode.Text)) <> 1 Or Trim(sCode.Text) < "A" Or Trim(sCode.Text) > "J" Then
 
             MsgBox("Código de Armazém tem de ser A a J", MsgBoxStyle.Exclamation)
             sCode.Focus()
