@@ -101,6 +101,7 @@ Public Class PCFTAB_Capacidades
 
         sDescr.Text = Space(12)
         sEmbala.Text = Space(12)
+        Dranovik1.mFunction = ""
 
         sDescr.Focus()
 
@@ -258,6 +259,7 @@ Public Class PCFTAB_Capacidades
 
             If e.KeyChar = "A" Or e.KeyChar = "a" Then
 
+                Dranovik1.mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 268
 
