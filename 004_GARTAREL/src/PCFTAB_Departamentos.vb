@@ -88,6 +88,7 @@ Public Class PCFTAB_Departamentos
     Private Sub miAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miAdd.Click
         GroupBox1.Visible = True
         Grid1.Height = 320
+        Dranovik1.mFunction = ""
         ' Prefills both boxes with spaces.
         sCode.Text = VB.Space(4)
         sName.Text = VB.Space(30)
@@ -141,6 +142,7 @@ Public Class PCFTAB_Departamentos
             ' The last grid column must hold the record number that Get_Table_Items writes after
             ' the name, because Modify and Delete use it to find the row. Adding a column after it
             ' would break both.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -192,6 +194,7 @@ Public Class PCFTAB_Departamentos
         Else
             ' The letter keys do the same as the menu items: Adiciona, Modifica, Elimina, Imprime.
             If e.KeyChar = "A" Or e.KeyChar = "a" Then
+                Dranovik1.mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 320
                 sCode.Text = VB.Space(4)
