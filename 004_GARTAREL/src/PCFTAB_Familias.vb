@@ -67,6 +67,7 @@ Public Class PCFTAB_Familias
     End Sub
 
     Private Sub miAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
+        mFunction = ""
         GroupBox1.Visible = True
         Grid1.Height = 320
         ' Fields start filled with spaces; xEditUpdate trims them, so leaving them blank is
@@ -170,6 +171,7 @@ Public Class PCFTAB_Familias
             ' The letter keys repeat the context menu actions; M and E keep the current row
             ' instead of jumping to the top row.
             If e.KeyChar = "A" Or e.KeyChar = "a" Then  'Add 
+                mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 320
                 sCode.Text = Space(4)
