@@ -85,6 +85,7 @@ Public Class PCFTAB_Metodos_Pag
         ' empty.
         sCode.Text = Space(4)
         sName.Text = Space(30)
+        mFunction = ""
         sCode.Focus()
     End Sub
 
@@ -189,13 +190,13 @@ Public Class PCFTAB_Metodos_Pag
             End If
         End If
 
-        ' Add leaves mFunction as it is. The save takes the append path only because mFunction is
-        ' not "Modify".
+        ' Add clears mFunction, so the save takes the append path.
         If e.KeyChar = "A" Or e.KeyChar = "a" Then
             GroupBox1.Visible = True
             Grid1.Height = 320
             sCode.Text = Space(4)
             sName.Text = Space(30)
+            mFunction = ""
             sCode.Focus()
             Exit Sub
         End If
@@ -246,11 +247,17 @@ Public Class PCFTAB_Metodos_Pag
             sCode.Focus()
             Exit Function
         End If
-        ' Modify writes back to mTblRec and does not repeat the duplicate seek done for new
-        ' entries.
+        ' Modify writes back to mTblRec after the same duplicate seek done for new entries; a
+        ' match on its own record is allowed.
         If mFunction = "Modify" Then
             rCode = XUSE(fPCFMET, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFMET1"))
+            sx_Seek(sCode.Text)
+            If sx_Eof() = 0 AndAlso Trim(sx_GetString("C_CODE")) = Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
             sx_Go(mTblRec)
             sx_PutString("C_CODE", sCode.Text)
             sx_PutString("C_NAME", sName.Text)
