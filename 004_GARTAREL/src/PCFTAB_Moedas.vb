@@ -75,8 +75,8 @@ Public Class PCFTAB_Moedas
 
         Grid1.Refresh()
 
-        ' Clearing mFunction here is what makes xEditUpdate treat the next save as an add, since
-        ' the add paths never set it themselves.
+        ' Clearing mFunction here, as the add paths also do, makes xEditUpdate treat the next save
+        ' as an add.
         Dranovik1.mFunction = ""
 
         Me.Focus()
@@ -108,6 +108,7 @@ Public Class PCFTAB_Moedas
 
     Private Sub miAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miAdd.Click
 
+        Dranovik1.mFunction = ""
         GroupBox1.Visible = True
         Grid1.Height = 336
         sMoeda.Text = Space(3)
@@ -234,10 +235,13 @@ Public Class PCFTAB_Moedas
             End If
         Else
             If e.KeyChar = "A" Or e.KeyChar = "a" Then          'Adicionar nova entrada
+                Dranovik1.mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 336
                 sMoeda.Text = Space(4)
                 sPais.Text = Space(30)
+                sCambio.Text = 0
+                sData.Text = DateAndTime.Today
                 sMoeda.Focus()
                 Exit Sub
             End If
@@ -291,6 +295,8 @@ Public Class PCFTAB_Moedas
             MsgBox("Código e nome têm de ser entrados", 48)
             sMoeda.Focus()
         ElseIf Dranovik1.mFunction = "Modify" Then
+            ' An empty or non-numeric rate makes CDbl raise an error here, before the table is opened.
+            Dim _Cambio As Double = CDbl(sCambio.Text)
             DranovikX.xUse(Dranovik1.fPCFCMB, "EXCLUSIVE")
 
             Call ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFCMB1"))
@@ -298,8 +304,7 @@ Public Class PCFTAB_Moedas
 
             Call ApolloAPI.sx_PutString("C_MOEDA", sMoeda.Text)
             Call ApolloAPI.sx_PutString("C_PAIS", sPais.Text)
-            ' An empty or non-numeric rate makes CDbl raise an error here.
-            Call ApolloAPI.sx_PutDouble("C_CAMBIO", CDbl(sCambio.Text))
+            Call ApolloAPI.sx_PutDouble("C_CAMBIO", _Cambio)
             Call ApolloAPI.sx_PutDateString("C_DATA", sData.Text)
 
             Call ApolloAPI.sx_Commit()
@@ -313,6 +318,7 @@ Public Class PCFTAB_Moedas
             Grid1.Focus()
         Else
 
+            Dim _Cambio As Double = CDbl(sCambio.Text)
             DranovikX.xUse(Dranovik1.fPCFCMB, "EXCLUSIVE")
 
             Call ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFCMB1"))
@@ -331,7 +337,7 @@ Public Class PCFTAB_Moedas
 
                 Call ApolloAPI.sx_PutString("C_MOEDA", sMoeda.Text)
                 Call ApolloAPI.sx_PutString("C_PAIS", sPais.Text)
-                Call ApolloAPI.sx_PutDouble("C_CAMBIO", CDbl(sCambio.Text))
+                Call ApolloAPI.sx_PutDouble("C_CAMBIO", _Cambio)
                 Call ApolloAPI.sx_PutDateString("C_DATA", sData.Text)
 
                 Call ApolloAPI.sx_Commit()
