@@ -82,6 +82,7 @@ Public Class PCFTAB_Regions
     End Sub
 
     Private Sub miAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
+        mFunction = ""
         GroupBox1.Visible = True
         Grid1.Height = 320
         ' The fields start as blanks of the field widths (4 and 30). xEditUpdate trims them, so
@@ -204,6 +205,7 @@ Public Class PCFTAB_Regions
             End If
         Else
             If e.KeyChar = "A" Or e.KeyChar = "a" Then
+                mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 320
                 sCode.Text = Space(4)
