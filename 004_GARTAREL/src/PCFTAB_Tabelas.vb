@@ -62,9 +62,14 @@ Public Class PCFTAB_Tabelas
     Function xLoadActividades()
         XUSE(fPCFTAB, "EXCLUSIVE")
         sx_SetOrder(sx_TagArea("PCFTAB1"))
-        ' sx_Zap empties the whole file, every table letter included, before the marketing
-        ' activities are written.
-        sx_Zap()
+        ' Only the existing marketing activity entries are removed before the standard ones are
+        ' written.
+        sx_Seek("K")
+        Do While sx_Eof() = 0
+            sx_Delete()
+            sx_Seek("K")
+        Loop
+        sx_Pack()
         sx_AppendBlank()
         sx_PutString("T_TABELA", "K")
         sx_PutString("T_CODE", "NOT")
@@ -185,6 +190,7 @@ Public Class PCFTAB_Tabelas
     End Sub
     Function xDecideWhatToDo()
         If mGridActive = True Then
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect() = 0
             Grid1.HighLight = 0
@@ -310,16 +316,18 @@ Public Class PCFTAB_Tabelas
             sx_PutString("T_DESCR", sName.Text)
             sx_Commit()
             sx_Close()
+            mTblRec = 0
             Get_Table_Items()
             Grid1.Focus()
+            xEditUpdate = True
             Exit Function
         End If
         XUSE(fPCFTAB, "EXCLUSIVE")
         sx_SetOrder(sx_TagArea("PCFTAB1"))
-        ' The key is the table letter followed by the code as typed; any match counts as an
-        ' existing entry.
+        ' The key is the table letter followed by the code as typed; only an entry whose code
+        ' equals the typed one counts as an existing entry.
         sx_Seek(mTabela & sCode.Text)
-        If Not sx_Eof() Then
+        If Not sx_Eof() AndAlso Trim(sx_GetString("T_CODE")) = Trim(sCode.Text) Then
             sx_Close()
             MsgBox("Essa entrada já existe", 48)
         Else
@@ -332,6 +340,7 @@ Public Class PCFTAB_Tabelas
             Get_Table_Items()
             mFunction = "Modify"
             Grid1.Focus()
+            xEditUpdate = True
         End If
     End Function
     Private Sub sCode_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
@@ -421,9 +430,10 @@ Public Class PCFTAB_Tabelas
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        xEditUpdate()
-        sCode.Text = ""
-        sName.Text = ""
+        If xEditUpdate() = True Then
+            sCode.Text = ""
+            sName.Text = ""
+        End If
     End Sub
     Private Sub AdicionaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AdicionaToolStripMenuItem.Click
         sCode.Text = Space(sCode.MaxLength)
