@@ -84,6 +84,7 @@ Public Class PCFTAB_Tipos_Cli
     End Sub
 
     Private Sub miAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
+        mFunction = ""
         GroupBox1.Visible = True
         Grid1.Height = 320
         sCode.Text = Space(1)
@@ -180,6 +181,7 @@ Public Class PCFTAB_Tipos_Cli
             End If
         Else
             If e.KeyChar = "A" Or e.KeyChar = "a" Then
+                mFunction = ""
                 GroupBox1.Visible = True
                 Grid1.Height = 320
                 sCode.Text = Space(1)
