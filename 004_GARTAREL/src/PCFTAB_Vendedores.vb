@@ -144,6 +144,7 @@ Public Class PCFTAB_Vendedores
                     ' Pack compacts the file, so record numbers held in the grid are stale until
                     ' Get_Table_Items reloads them just below.
                     sx_Pack()
+                    mTblRec = 0
 
                     sx_Close()
 
@@ -233,6 +234,7 @@ Public Class PCFTAB_Vendedores
         ' Code and name are required; nothing is written when either is blank after trimming.
         If Trim(sCode.Text) = "" Or Trim(sName.Text) = "" Then
             MsgBox("Código e nome têm de ser entrados", vbExclamation)
+            Valid = False
             sCode.Focus()
             Return Valid
         End If
@@ -383,11 +385,12 @@ Public Class PCFTAB_Vendedores
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-        Call xEditUpdate()
+        If xEditUpdate() Then
 
-        sCode.Text = ""
-        sName.Text = ""
-        sDept.Text = ""
+            sCode.Text = ""
+            sName.Text = ""
+            sDept.Text = ""
+        End If
 
     End Sub
 
