@@ -129,16 +129,16 @@ Public Class PCFUTL_Bonus
         xFam9 = Trim(Mid(sFam9.Text, 1, 5))
         xFam10 = Trim(Mid(sFam10.Text, 1, 5))
 
-        xFam1L = Len(Trim(sFam1.Text))
-        xFam2L = Len(Trim(sFam2.Text))
-        xFam3L = Len(Trim(sFam3.Text))
-        xFam4L = Len(Trim(sFam4.Text))
-        xFam5L = Len(Trim(sFam5.Text))
-        xFam6L = Len(Trim(sFam6.Text))
-        xFam7L = Len(Trim(sFam7.Text))
-        xFam8L = Len(Trim(sFam8.Text))
-        xFam9L = Len(Trim(sFam9.Text))
-        xFam10L = Len(Trim(sFam10.Text))
+        xFam1L = Len(xFam1)
+        xFam2L = Len(xFam2)
+        xFam3L = Len(xFam3)
+        xFam4L = Len(xFam4)
+        xFam5L = Len(xFam5)
+        xFam6L = Len(xFam6)
+        xFam7L = Len(xFam7)
+        xFam8L = Len(xFam8)
+        xFam9L = Len(xFam9)
+        xFam10L = Len(xFam10)
 
         ' The loop stops as soon as A_TYPE or A_CLIENT changes, so this supplier's type "1"
         ' records must sit together under the PCFMOV4 order.
