@@ -71,9 +71,9 @@ Public Class PCFUTL_Project
         Y4.Text = Format(TTT3, mMask)
         Y5.Text = Format(Tot1(2) + TTT3, mMask)
 
-        If Tot1(0) <> 0 And Tot1(1) <> 0 Then
+        If Tot1(0) <> 0 Then
             ' Growth of the year before last against the year before it. For example, 1000 to 1205
-            ' gives 20.5%. Both totals must be nonzero to avoid dividing by zero.
+            ' gives 20.5%. The earlier total must be nonzero to avoid dividing by zero.
             PCT1.Text = Format((((Tot1(1) - Tot1(0)) / Tot1(0)) * 100), "###.#") & "%"
         Else
             PCT1.Text = 0
@@ -154,7 +154,7 @@ Public Class PCFUTL_Project
         xShowPCT()
     End Sub
     Function xShowPCT()
-        If Tot1(1) <> 0 And (Tot1(2) + TTT3) <> 0 Then
+        If Tot1(1) <> 0 Then
             ' Growth of current actuals plus forecast against last year. For example, 2000 to 2310
             ' gives 15.5%.
             PCT2.Text = Format((((Tot1(2) + TTT3) - Tot1(1)) / Tot1(1)) * 100, "###.#") & "%"
