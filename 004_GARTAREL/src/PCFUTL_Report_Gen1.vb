@@ -68,10 +68,11 @@ Public Class PCFUTL_Report_Gen1
     End Sub
 
     Private Sub sFile_SelChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sFile.SelChange
-        ' Assumes six-character file names in the "NAME - description" rows built on Load, so the
-        ' description starts at position 10 and Trim drops the blank at position 9.
-        mFicheiro = mPath1 & Mid(sFile.EditText, 1, 6)
-        Dim w_file As Object = Trim(Mid(sFile.EditText, 9, 40))
+        ' Splits the "NAME - description" rows built on Load at the first " - ", so the
+        ' description starts right after the separator.
+        Dim mParts() As String = Split(sFile.EditText, " - ", 2)
+        mFicheiro = mPath1 & mParts(0)
+        Dim w_file As Object = Trim(Mid(sFile.EditText, Len(mParts(0)) + 4, 40))
         LasernetX.XUSE(mFicheiro, "SHARE")
 
         ' struct.dbf holds one row per field (FIELD_NAME, FIELD_TYPE, FIELD_LEN, FIELD_DEC). It
@@ -108,7 +109,7 @@ Public Class PCFUTL_Report_Gen1
         sCampo.AllHeaderCaptions = "Campo"
         sCampo.Clear()
         pData = ""
-        mTmp = Mid(Me.sFile.EditText, 1, 6)
+        mTmp = Split(Me.sFile.EditText, " - ")(0)
         mFidx = Apollo.ApolloAPI.sx_Use(mTempFolder & "struct.dbf", "struct", mOpt, SDEFOX)
         mFIdx_M = LasernetX.XUSE(fPCFDCT, "SHARE")
         Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFDCT1"))
@@ -196,7 +197,7 @@ Public Class PCFUTL_Report_Gen1
             Exit Sub
         End If
 
-        mTmpF = mPath1 & Mid(Me.sFile.EditText, 1, 6) & ".dbf"
+        mTmpF = mPath1 & Split(Me.sFile.EditText, " - ")(0) & ".dbf"
         '"Input" é a tabela com os dados que o utilizador seleccionou
         mFidx = Apollo.ApolloAPI.sx_Use(mTmpF, "Input", OPEN_READONLY, SDEFOX)
         'FILTRO outras condições do utilizador
@@ -274,6 +275,8 @@ Public Class PCFUTL_Report_Gen1
         Me.Cursor = Cursors.WaitCursor
         Me.pb1.Visible = True
         Me.pb1.Maximum = mCount
+        Me.btnCriaFich.Enabled = False
+        Me.sFile.Enabled = False
 
 
         Do While Apollo.ApolloAPI.sx_Eof = 0
@@ -286,6 +289,8 @@ Public Class PCFUTL_Report_Gen1
                 Me.btnCancel.Visible = False
                 Me.pb1.Visible = False
                 lCancel = False
+                Me.btnCriaFich.Enabled = True
+                Me.sFile.Enabled = True
                 Me.Grid2.Enabled = True
 
                 Me.Grid2.ScrollBars = ScrollBars.Both
@@ -318,6 +323,8 @@ Public Class PCFUTL_Report_Gen1
         Me.Grid2.Refresh()
         Me.pb1.Visible = False
         Me.btnCancel.Visible = False
+        Me.btnCriaFich.Enabled = True
+        Me.sFile.Enabled = True
         Me.Cursor = Cursors.Default
         MsgBox("Extraiu " & mCount & " registos", MsgBoxStyle.Information, mSystemName)
 
@@ -349,7 +356,7 @@ Public Class PCFUTL_Report_Gen1
             Exit Sub
         End If
 
-        Apollo.ApolloAPI.sx_Use(mPath1 & Mid(sFile.EditText, 1, 6) & ".dbf", "Input", mOpt, SDEFOX)
+        Apollo.ApolloAPI.sx_Use(mPath1 & Split(sFile.EditText, " - ")(0) & ".dbf", "Input", mOpt, SDEFOX)
         Dim mLocate = 1
         Dim mClessThan = 2
         Dim mEquality = 3
