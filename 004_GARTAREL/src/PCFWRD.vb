@@ -71,7 +71,7 @@ Public Class PCFWRD
     End Sub
 
     Private Sub FileDefaultDir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        mNewPath = FolderBrowserDialog1.ShowDialog
+        If (FolderBrowserDialog1.ShowDialog() = DialogResult.OK) Then mNewPath = FolderBrowserDialog1.SelectedPath
     End Sub
 
     Private Sub PedidoDePagamentoTipo1ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -107,9 +107,8 @@ Public Class PCFWRD
         OpenFileDialog1.DefaultExt = "TXT"
         OpenFileDialog1.Filter = "Text Files|*.TXT|HTML Files|*.HTM|All Files|*.*"
         OpenFileDialog1.FilterIndex = 1
-        OpenFileDialog1.ShowDialog()
 
-        If (OpenFileDialog1.FileName <> "") Then
+        If (OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "") Then
             fstr = New StreamReader(OpenFileDialog1.FileName)
             ' Setting Text also clears Modified, so the loaded file counts as unchanged.
             Editor.Text = fstr.ReadToEnd()
