@@ -29,6 +29,7 @@ Public Class Teste_01_Gera_Codigo
             mTipo = sx_FieldType(mCamp)
             sx_FieldWidth(mCamp)
             sx_FieldDecimals(mCamp)
+            mBuffer = ""
 
             If sEcran.Checked = True Then
                 ' The first two characters of the field name are dropped and at most 9 are kept
@@ -60,7 +61,7 @@ Public Class Teste_01_Gera_Codigo
             ' The first line gets no leading line break.
             If Trim(mResultado) = "" Then
                 mResultado = mBuffer
-            Else
+            ElseIf mBuffer <> "" Then
                 mResultado = mResultado & vbCrLf & mBuffer
             End If
         Next
@@ -94,6 +95,7 @@ Public Class Teste_01_Gera_Codigo
             mTipo = sx_FieldType(mCamp)
             sx_FieldWidth(mCamp)
             sx_FieldDecimals(mCamp)
+            mBuffer = ""
             If sEcran.Checked = True Then
                 ' The first two characters of the field name are dropped, the third is upper-cased
                 ' and up to 8 more are lower-cased. For example, ABNOME_X gives sNome_x.text, then
@@ -122,7 +124,7 @@ Public Class Teste_01_Gera_Codigo
             End If
             If Trim(mResultado) = "" Then
                 mResultado = mBuffer
-            Else
+            ElseIf mBuffer <> "" Then
                 mResultado = mResultado & vbCrLf & mBuffer
             End If
         Next
