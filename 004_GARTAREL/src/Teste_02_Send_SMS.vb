@@ -50,7 +50,7 @@ Public Class Teste_02_Send_SMS
 
 
         ' Check item selected
-        If sPhone.Text Is String.Empty Then
+        If String.IsNullOrEmpty(curFileName) Then
             MessageBox.Show("Seleccione um bitmap com o browse")
             Exit Sub
         End If
@@ -58,7 +58,7 @@ Public Class Teste_02_Send_SMS
         ' Open image file and read it into imageData
         Dim selImageStrm As New FileStream(curFileName, _
           FileMode.OpenOrCreate, FileAccess.Read)
-        Dim imageData As Byte() = New Byte(CInt(selImageStrm.Length)) {}
+        Dim imageData As Byte() = New Byte(CInt(selImageStrm.Length) - 1) {}
         selImageStrm.Read(imageData, 0, Convert.ToInt32(selImageStrm.Length))
         selImageStrm.Close()
 
@@ -68,6 +68,7 @@ Public Class Teste_02_Send_SMS
         ' Connect to db
         Dim connection As New OleDbConnection()
         connection.ConnectionString = connectionString
+        Try
 
         ' Open connection
         If connection.State <> ConnectionState.Open Then
@@ -101,13 +102,15 @@ Public Class Teste_02_Send_SMS
         imageDs.Tables("Produtos").Rows.Add(newRow)
         sqlDa.Update(imageDs, "Produtos")
 
-        ' Close connection
-        If connection IsNot Nothing Then
-            If connection.State = ConnectionState.Open Then
-                connection.Close()
+        Finally
+            ' Close connection
+            If connection IsNot Nothing Then
+                If connection.State = ConnectionState.Open Then
+                    connection.Close()
+                End If
+                connection.Dispose()
             End If
-            connection.Dispose()
-        End If
+        End Try
         MessageBox.Show("Guardou Produto com Imagem")
 
         Dispose()
@@ -144,16 +147,32 @@ Public Class Teste_02_Send_SMS
         Dim myDataReader As OleDbDataReader = _
             sqlCmd.ExecuteReader(System.Data.CommandBehavior.SequentialAccess)
 
-        myDataReader.Read()
+        If Not myDataReader.Read() Then
+            myDataReader.Close()
+            connection.Close()
+            connection.Dispose()
+            Exit Sub
+        End If
+
+        ' Release the previously loaded image so the file can be rewritten
+        If curImage IsNot Nothing Then
+            curImage.Dispose()
+            curImage = Nothing
+        End If
 
         savedImage = New FileStream(savedImageName, _
-            FileMode.OpenOrCreate, FileAccess.Write)
+            FileMode.Create, FileAccess.Write)
 
         Dim savedImageWriter As New BinaryWriter(savedImage)
 
         'Read image from database and save it to disk
-        myDataReader.GetBytes(0, 0, buff, 0, buffSize)
-        savedImageWriter.Write(buff)
+        Dim startIndex As Long = 0
+        Dim retval As Long = myDataReader.GetBytes(0, startIndex, buff, 0, buffSize)
+        Do While retval > 0
+            savedImageWriter.Write(buff, 0, CInt(retval))
+            startIndex += retval
+            retval = myDataReader.GetBytes(0, startIndex, buff, 0, buffSize)
+        Loop
         savedImageWriter.Flush()
         savedImageWriter.Close()
         savedImage.Close()
@@ -177,7 +196,7 @@ Public Class Teste_02_Send_SMS
 #Region "SendSMS"
 
     Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
-        Dim objWC As WebClient = New WebClient()
+        Using objWC As WebClient = New WebClient()
         Dim strResult As String
         Dim webURL As String
 
@@ -186,18 +205,23 @@ Public Class Teste_02_Send_SMS
         objWC.QueryString.Add("user", "sms_user")
         objWC.QueryString.Add("password", "<PASSWORD>")
         objWC.QueryString.Add("api_id", "<API_ID>")
-        objWC.QueryString.Add("to", "351900000001")
-        objWC.QueryString.Add("text", "This is an example message")
+        objWC.QueryString.Add("to", sPhone.Text)
+        objWC.QueryString.Add("text", sSMS.Text)
 
         webURL = "http://api.clickatell.com/http/sendmsg"
 
-        Dim strm As Stream = objWC.OpenRead(webURL)
-        Dim sr As StreamReader = New StreamReader(strm)
+        Using strm As Stream = objWC.OpenRead(webURL)
+            Using sr As StreamReader = New StreamReader(strm)
 
-        strResult = sr.ReadToEnd()
+                strResult = sr.ReadToEnd()
 
-        strm.Close()
-        sr.Close()
+                strm.Close()
+                sr.Close()
+            End Using
+        End Using
+
+        MessageBox.Show(strResult)
+        End Using
 
     End Sub
 #End Region
