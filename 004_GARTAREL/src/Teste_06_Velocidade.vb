@@ -18,6 +18,7 @@ Public Class Teste_06_Velocidade
 
     Private Sub btnApollo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApollo.Click
         ' Apollo runs on its own thread so that Stop can abort it while the read is in progress.
+        If t IsNot Nothing AndAlso t.IsAlive Then Exit Sub
         t = New Thread(AddressOf BackGroundProcess)
         t.Start()
     End Sub
@@ -33,16 +34,17 @@ Public Class Teste_06_Velocidade
 
         ' Whitespace-only text passes this check, but after Trim File.Exists is false, so
         ' "Ficheiro não existe" is shown.
-        If Fich.Text = "" Then
+        Dim textoFich As String = CStr(Me.Invoke(New Func(Of String)(Function() Fich.Text)))
+        If textoFich = "" Then
             MsgBox("Nome do Ficheiro tem de ser entrado")
             Exit Sub
         End If
-        If Not System.IO.File.Exists(Trim(Fich.Text)) Then
+        If Not System.IO.File.Exists(Trim(textoFich)) Then
             MsgBox("Ficheiro não existe")
             Exit Sub
         End If
 
-        fileName = Trim(Fich.Text)
+        fileName = Trim(textoFich)
         aliasName = "Testfile"
         ' The table is opened once to read the record count and closed before Start is taken, so
         ' counting is not timed.
@@ -52,6 +54,7 @@ Public Class Teste_06_Velocidade
         Ntregs = sx_RecCount
         sx_Close()
 
+        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
         ' Scaled to progress steps, for example 10,000 records / 200 gives a maximum of 50.
         PB.Maximum = Ntregs / razao
 
@@ -66,12 +69,14 @@ Public Class Teste_06_Velocidade
 
         Label2.Text = Ntregs
         Label2.Refresh()
+        End Sub))
 
 
         ' Start is taken before the reopen, so the timed figure includes opening the table.
         Start = Microsoft.VisualBasic.DateAndTime.Timer()
 
         rc = sx_Use(fileName, aliasName, OPEN_READONLY, SDEFOX)
+        Try
         sx_SetTurboRead(-1)
 
         sx_GoTop()
@@ -82,6 +87,7 @@ Public Class Teste_06_Velocidade
                 ' x is a multiple of razao here, so the division is exact, for example 400 / 200
                 ' gives 2.
                 M = CInt(x / razao)
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub()
                 PB.Value = M
                 PB.Refresh()
 
@@ -95,16 +101,19 @@ Public Class Teste_06_Velocidade
 
                 Gauge3.LinearGauges("Default").Pointers("Default").Value = M
                 Gauge3.Refresh()
+                End Sub))
             End If
             sx_Skip(1)
         End While
 
-        sx_Close()
+        Finally
+            sx_Close()
+        End Try
 
         Finish = Microsoft.VisualBasic.DateAndTime.Timer()
         TotalTime = Microsoft.VisualBasic.DateAndTime.Timer() - Start
 
-        Me.Label4.Text = "APPOLO " & x & " registos em " & Round(TotalTime, 2) & " segundos"
+        Me.Invoke(New System.Windows.Forms.MethodInvoker(Sub() Me.Label4.Text = "APPOLO " & x & " registos em " & Round(TotalTime, 2) & " segundos"))
 
     End Sub
 
