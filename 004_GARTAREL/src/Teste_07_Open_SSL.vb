@@ -77,12 +77,11 @@ Public Class Teste_07_Open_SSL
 
         ' Signs the raw bytes of Chave.txt, line breaks included, even though the check above
         ' ignored them. -binary keeps the signature unencoded for the next step.
-        Shell("e:\openssl\bin\openssl.exe dgst -sha1 -sign " & sHashFilePem & " -out " & f1 & " -binary " & sHashFile)
-        ' Shell returns without waiting, so this pause gives the signing step time to write f1
+        Shell("e:\openssl\bin\openssl.exe dgst -sha1 -sign " & sHashFilePem & " -out " & f1 & " -binary " & sHashFile, AppWinStyle.MinimizedFocus, True)
+        ' Shell waits for the signing step to finish writing f1
         ' before it is Base64-encoded.
-        Thread.Sleep(2000)
         ' -A writes the Base64 on a single line.
-        Shell("e:\openssl\bin\openssl.exe enc  -in " & f1 & " -out " & f2 & " -base64 -A")
+        Shell("e:\openssl\bin\openssl.exe enc  -in " & f1 & " -out " & f2 & " -base64 -A", AppWinStyle.MinimizedFocus, True)
 
         Try
             mHashCode = ""
@@ -98,6 +97,7 @@ Public Class Teste_07_Open_SSL
 
         Catch ex As Exception
             MsgBox("Erro de leitura do f2.txt" & ex.ToString)
+            Exit Sub
         End Try
 
 
