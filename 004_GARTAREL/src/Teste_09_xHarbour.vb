@@ -69,7 +69,7 @@ Public Class Teste_09_xHarbour
                 xListOfPrograms = xListOfPrograms & xLine.ToUpper & vbCrLf
                 ' A section matching none of these prefixes keeps the group of the section before
                 ' it, or whatever mGrupo already held.
-                If Mid(xLine.ToUpper, 1, 4) = "[CALVALIX" Then
+                If Mid(xLine.ToUpper, 1, 9) = "[CALVALIX" Then
                     mGrupo = 1
                 ElseIf Mid(xLine.ToUpper, 1, 2) = "[Z" Then
                     mGrupo = 2
@@ -105,7 +105,7 @@ Public Class Teste_09_xHarbour
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim xCol1 As Object
         xListOfPrograms = ""
-        For r As Integer = 0 To Grid1.Rows.Count - 1
+        For r As Integer = Grid1.Rows.Fixed To Grid1.Rows.Count - 1
             xCol1 = Grid1.GetData(r, 2)
             xListOfPrograms = xListOfPrograms & xCol1 & vbCrLf
         Next
@@ -129,6 +129,7 @@ Public Class Teste_09_xHarbour
         sBox2.Refresh()
 
         Grid1.Clear()
+        Grid1.Rows.Count = 1
         Grid1.Cols(0).Width = 20
         Grid1.Cols(1).Width = 45
         Grid1.Cols(2).Width = 250
