@@ -57,7 +57,7 @@ Public Class Teste_10_Memos
         Dim xnomes As Object
 
         xid = sx_Use("L:\H2O\ACT.DBF", "Act", OPEN_EXCLUSIVE, SDEFOX)
-        sx_SetOrder(sx_TagArea("ActCdx1"))
+        sx_SetOrder(0)
 
         xid1 = sx_Use("L:\H2O\X", "X", OPEN_EXCLUSIVE, SDEFOX)
         sx_SetOrder(sx_TagArea("XCdx1"))
@@ -99,7 +99,7 @@ Public Class Teste_10_Memos
                 Else
 
                     sx_SetOrder(sx_TagArea("XCdx2"))
-                    sx_Seek(xname)
+                    sx_Seek(UCase(xname))
                     If sx_Found() = -1 Then
                         mCliCode = sx_GetString("C_CLIENT")
                         xnomes = sx_GetString("LAST_RSLTS")
