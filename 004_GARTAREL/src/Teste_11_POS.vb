@@ -24,6 +24,7 @@ Public Class Teste_11_POS
 
     Private mGridFactorPOS As Double
     Private mRowHeightPOS As Double
+    Private mRowsTrimmed As Boolean = False
 
 
 #Region "Form Load"
@@ -70,6 +71,7 @@ Public Class Teste_11_POS
 #Region "Resize Grid"
     Private Sub Grid1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grid1.SizeChanged
         If mFormLoaded Then
+            mRowsTrimmed = False
             With Grid1
                 If .Rows.Count > 1 Then
                     ' Fits whole rows, each with 0.2 of slack, and leaves the rest to the header;
@@ -108,8 +110,9 @@ Public Class Teste_11_POS
         ' calling Show_Data again while it is running.
         mFormLoaded = False
 
-        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal Then
+        If Grid1.ScrollBarsVisible = ScrollBars.Horizontal And Not mRowsTrimmed Then
             NumRows = NumRows - 1
+            mRowsTrimmed = True
         End If
 
         ' Snaps the grid to whole rows of mGridFactorPOS; for example, 19 rows give a height of
@@ -347,7 +350,7 @@ Public Class Teste_11_POS
                     .Rows(I).Style = .Styles("Anuladas")
                 Else
                     If mStockTp = "S" Then
-                        .Rows(I).Style = .Styles("Stocks")
+                        .Rows(I).Style = .Styles("Stock")
                     Else
                         .Rows(I).Style = .Styles("NoStock")
                     End If
@@ -386,9 +389,9 @@ Public Class Teste_11_POS
             mFiltro = "F_TYPE $ '$'"
         ElseIf mInvFiltro = "GR" Then
             mFiltro = "F_TYPE $ 'G'"
-        ElseIf mInvFiltro = "Cred" Then
+        ElseIf mInvFiltro = "NC" Then
             mFiltro = "F_TYPE $ 'C'"
-        ElseIf mInvFiltro = "Deb" Then
+        ElseIf mInvFiltro = "ND" Then
             mFiltro = "F_TYPE $ 'D'"
         ElseIf mInvFiltro = "FP" Then
             mFiltro = "F_TYPE $ 'P'"
@@ -439,9 +442,9 @@ Public Class Teste_11_POS
             mFiltro = "F_TYPE $ '$'"
         ElseIf mInvFiltro = "GR" Then
             mFiltro = "F_TYPE $ 'G'"
-        ElseIf mInvFiltro = "Cred" Then
+        ElseIf mInvFiltro = "NC" Then
             mFiltro = "F_TYPE $ 'C'"
-        ElseIf mInvFiltro = "Deb" Then
+        ElseIf mInvFiltro = "ND" Then
             mFiltro = "F_TYPE $ 'D'"
         ElseIf mInvFiltro = "FP" Then
             mFiltro = "F_TYPE $ 'P'"
@@ -655,6 +658,7 @@ Public Class Teste_11_POS
 
     Private Function xDecideWhatToDo()
         If mGridActive = True Then 'Escape Key added
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
