@@ -258,7 +258,7 @@ Partial Public Class PCFPRO_Lista
 
 
 				mReport = mPath8 & "CR_PCFLBL.rpt"
-				mPrtFilter = "{pcfpro.P_PRODUCT}='" & vProduto & "'"
+				mPrtFilter = "{pcfpro.P_PRODUCT}='" & Replace(vProduto, "'", "''") & "'"
 				mSubRep = "" : mChangeSeq = False : mRepName = ""
 
 				' The wait cursor is set before the report dialog opens.
@@ -267,6 +267,7 @@ Partial Public Class PCFPRO_Lista
 					.ShowDialog()
 					.Dispose()
 				End With
+				Me.Cursor = Cursors.Default
 
 			ElseIf mFunction = "Memoriza" Then
 
