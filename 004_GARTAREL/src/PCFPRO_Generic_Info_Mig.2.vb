@@ -229,8 +229,8 @@ Partial Public Class PCFPRO_Generic_Info_Mig
         mOrigNotes = Trim(mNotesText)
 
 
-        Dim mStkProdQt As Object
-        Dim mStkProdEnt As Object
+        Dim mStkProdQt As Object = CDbl(sEncFor.Text)
+        Dim mStkProdEnt As Object = CDbl(sEncCli.Text)
         Dim mStkVirt As Object = mStkAct2 + mStkProdQt - mStkProdEnt
         sStkVirtual.Text = mStkVirt
     End Function
