@@ -752,11 +752,17 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
 
     Private Sub sQuant_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles sQuant.Change
 
-        ' This recomputes the total from quantity × unit, while Show_Data recomputes the unit from
-        ' the total. Example: a quantity of 3 and a unit of 7.5 show 22.5.
+        ' This keeps the total and recomputes the unit from it, as Show_Data does. Example: a
+        ' total of 22.5 and a quantity of 3 show 7.5.
         If mLoaded = True Then
             'ACERTO DE CUSTOS
-            sCustoTot.Text = sQuant.Text * sUnit.Text
+            If sQuant.Text > 0 Then
+                If mDec = "2" Then
+                    sUnit.Text = Format(mTotal / sQuant.Text, "###,##0.00")
+                Else
+                    sUnit.Text = Format(mTotal / sQuant.Text, "###,##0.00000")
+                End If
+            End If
         End If
 
     End Sub
