@@ -67,7 +67,7 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
 
     ''' <summary>
     ''' Hands back the reserved number by stepping the stored counter down by one. "ABC00042" gives
-    ''' 100041 and becomes "ABC00041".
+    ''' 100041 and becomes "ABC00041". A counter that another form has moved on since is left as it is.
     ''' </summary>
     Private Sub btnReturn_Click(sender As Object, e As EventArgs) Handles btnReturn.Click
         'Descobre o próximo numero
@@ -79,7 +79,7 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
         Dim mNum As Object = CInt(Mid$(mNext, 4, 5))
         Dim mNumber As Object = Mid$(mNext, 1, 3) & Mid$(100001 + mNum - 2, 2, 5)
 
-        sx_PutString("R_TRANSNUM", mNumber) 'actualiza o próximo numero da Transformação
+        If Trim(mNext) = Trim(sTransf.Text) Then sx_PutString("R_TRANSNUM", mNumber) 'actualiza o próximo numero da Transformação
         sx_Close()
 
         Me.Dispose()

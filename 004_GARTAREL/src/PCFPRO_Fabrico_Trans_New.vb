@@ -309,9 +309,10 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
             w_num = CInt(Mid(w_transnum, 4, 5))                                       'O numero de Transação 
             ' This subtracts 2 from the stored digits before the same padding is applied. Example:
             ' a stored "TRA00042" gives 100001 + 42 - 2 = 100041, which is written back as
-            ' "TRA00041". Nothing is written when the stored counter is blank.
+            ' "TRA00041". Nothing is written when the stored counter is blank, nor when another form
+            ' has taken a later number since.
             w_nseq = Mid(w_transnum, 1, 3) + Mid(100001 + w_num - 2, 2, 5)   'O numero de sequencia 
-            sx_PutString("R_TRANSNUM", w_nseq)
+            If Trim(w_transnum) = Trim(sTransf.Text) Then sx_PutString("R_TRANSNUM", w_nseq)
         End If
         sx_Close()
 
