@@ -137,7 +137,10 @@ Partial Public Class PCFPRO_Ficha_Produto
         Round(sStkAct.Text * mCustP, 2)
     End Sub
 
+    Private mVendLoaded As Boolean
+
     Private Sub sVend_DropDown(sender As Object, e As EventArgs) Handles sVend.DropDown
+        If mVendLoaded Then Exit Sub
         XUSE(fPCFVEN, "SHARE")
         sx_SetOrder(sx_TagArea("PCFVEN1"))
         sVend.AllHeaderCaptions = "Cod;Vendedor"
@@ -155,6 +158,7 @@ Partial Public Class PCFPRO_Ficha_Produto
             sx_Skip(1)
         End While
         sx_Close()
+        mVendLoaded = True
     End Sub
 
     Private mFornLoaded As Boolean
