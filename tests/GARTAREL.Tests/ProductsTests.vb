@@ -109,6 +109,23 @@ Public Class ProductsTests
         Assert.Equal("P", Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_MATSER")) ' the kind the new product got (Material)
     End Sub
 
+    ' "Novo Produto" with the rate 6 picked in the VAT list and the kind "Serviço": the product keeps both.
+    <Fact>
+    Public Sub New_product_keeps_the_chosen_VAT_rate_and_kind()
+        Products(Sub(l)
+                     Dialogs.Answer(Sub(n)
+                                        Dim nv = DirectCast(n, PCFPRO_Novo)
+                                        nv.sProduct.Text = Code : nv.sDescr1.Text = "Montagem" : nv.sVen1E.Text = "2,5"
+                                        nv.sTaxaIva.SelectedIndex = 1 : nv.sMatSer.CheckedIndex = 1
+                                        Dialogs.Press("OK")
+                                        nv.btnSave.PerformClick()
+                                    End Sub)
+                     Tool(l.MainMenuPro, "Novo Produto")
+                 End Sub)
+        Assert.Equal(6.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_IVA")))
+        Assert.Equal("S", Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_MATSER"))
+    End Sub
+
     ' The card's picture: "Escolher" takes a jpg through the file dialog, "Guardar" copies it to PIMAGES\PRO_<code>.jpg
     ' and records it in P_PHOTO, "Apagar" deletes the file and clears P_PHOTO.
     <Fact>
@@ -138,6 +155,23 @@ Public Class ProductsTests
         Assert.EndsWith("PRO_" & Code & ".jpg", saved)
         Assert.Equal(saved, Trim(afterSave))
         Assert.False(File.Exists(saved))
+        Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
+    End Sub
+
+    ' "Apagar" on the card of a product that has no picture: there is no file to delete and the card goes on.
+    <Fact>
+    Public Sub Card_picture_deleted_when_there_is_none()
+        Dim done = False
+        Products(Sub(l)
+                     AddProduct(l) : Tool(l.Toolbar1, "Limpa")
+                     Run(l, "xiView", Sub(f)
+                                          Dim c = DirectCast(f, PCFPRO_Ficha_Produto)
+                                          c.UltraPage2.SelectedTab = c.UltraPage2.Tabs("PNotas")
+                                          c.btnDeletePic.PerformClick()
+                                          done = True
+                                      End Sub)
+                 End Sub)
+        Assert.True(done, String.Join("; ", Dialogs.Seen))
         Assert.Equal("", Trim(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_PHOTO")))
     End Sub
 
@@ -183,6 +217,21 @@ Public Class ProductsTests
                  End Sub)
         Assert.Equal("ANILHA", found)
         Assert.Equal({"ABC000000003"}, filtered)
+    End Sub
+
+    ' A family picked in the list's family box (the test's own family ABC of PCFFAM): its products are listed, no other.
+    <Fact>
+    Public Sub Family_picked_lists_its_products()
+        Dim listed As New List(Of String)
+        XUSE(Lasernet1.fPCFFAM, "RW") : sx_AppendBlank() : sx_PutString("F_CODE", "ABC") : sx_PutString("F_NAME", "Parafusos") : sx_Commit() : sx_Close()
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "XYZ000000001", "Porca")
+                     l.sGen.SelectedIndex = 0 : Invoke(l.sGen, "OnSelectionChangeCommitted", EventArgs.Empty)
+                     For r = 1 To Grid(l).Rows.Count - 1
+                         listed.Add(Trim(Grid(l).GetData(r, 1)))
+                     Next
+                 End Sub)
+        Assert.Equal({Code}, listed)
     End Sub
 
     ' A sale of 3 at 4,5 from warehouse A this month (the test's own record of PCFMOV).
@@ -330,6 +379,64 @@ Public Class ProductsTests
                                 End Sub))
         Assert.Equal(1, lines)
         Assert.Equal(0.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC000000002", "P_QUAN_A")))
+    End Sub
+
+    ' A new structure whose screw costs 6 (edited in its line), then made 2 at a time (the quantity typed after the
+    ' lines): the kit's unit cost kept in the structure is 6 / 2 = 3.
+    <Fact>
+    Public Sub Structure_unit_cost_follows_the_quantity_made()
+        Products(Sub(l)
+                     AddProduct(l) : AddProduct(l, "ABC000000002", "Kit")
+                     Dialogs.Answer(Sub(f)
+                                        Dialogs.Answer(Sub(n)
+                                                           Dim nw = DirectCast(n, PCFPRO_Fabrico_New)
+                                                           nw.sNomeEstrutura.Text = "Kit de parafusos" : nw.sProduct.Text = "ABC"
+                                                           Invoke(nw.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                                           Drop(nw.Grid2, 0, nw.Grid1) : Drop(nw.Grid2, 1, nw.GroupBox1)
+                                                           nw.Grid1.SetData(1, 4, "6")
+                                                           Invoke(nw.Grid1, "OnCellEndEdit", New DataGridViewCellEventArgs(4, 0))
+                                                           nw.sQuant.Text = "2"
+                                                           Dialogs.Press("OK")
+                                                           nw.btnApply.PerformClick()
+                                                       End Sub)
+                                        DirectCast(f, PCFPRO_Fabrico_Lista).btnAdd.PerformClick()
+                                        f.Dispose()
+                                    End Sub)
+                     Tool(l.Toolbar1, "Compostos")
+                 End Sub)
+        Assert.Equal(3.0, Val(Field(Lasernet1.fPCFTRI, "PCFTRI1", "STR00001O", "I_UNIT")))
+    End Sub
+
+    ' The structure applied a second time, the first transformation viewed, "Seguinte" to the second, its name
+    ' changed and "Aplica": the second transformation is renamed, the first keeps its name.
+    <Fact>
+    Public Sub Transformation_renamed_after_moving_to_the_next()
+        Dim names As New List(Of String)
+        Products(Sub(l) Kits(l, Sub(fl)
+                                    Dialogs.Answer(Sub(a)
+                                                       Dialogs.Press("OK")
+                                                       DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
+                                                   End Sub)
+                                    fl.btnCria.PerformClick() : fl.Grid1.Row = 1
+                                    Invoke(fl.Grid1, "OnDoubleClick", EventArgs.Empty)
+                                    Assert.True(Jobs.Until(Function() fl.Enabled))
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim v = DirectCast(f, PCFPRO_Fabrico_Trans_View)
+                                                       v.btnNext.PerformClick()
+                                                       v.sTranName.Text = "Segunda"
+                                                       Dialogs.Press("OK")
+                                                       v.btnApply.PerformClick()
+                                                       v.btnReturn.PerformClick()
+                                                   End Sub)
+                                    fl.btnView.PerformClick() : fl.Grid2.Row = 1
+                                    Invoke(fl.Grid2, "OnDoubleClick", EventArgs.Empty)
+                                End Sub))
+        XUSE(Lasernet1.fPCFTRA, "SHARE") : sx_SetOrder(sx_TagArea("PCFTRA1")) : sx_GoTop()
+        While Not sx_Eof()
+            names.Add(Trim(sx_GetString("T_DESCR"))) : sx_Skip(1)
+        End While
+        sx_Close()
+        Assert.Equal({"Kit de parafusos", "Segunda"}, names)
     End Sub
 
     ' The structure modified ("Modifica" on it): the screw's quantity edited to 3 in the lines, "Salva": the structure's
