@@ -181,13 +181,13 @@ Partial Public Class PCFPRO_SpeedQuote
     Private Sub btnLoadTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadTemp.Click
         If Trim(sFile.EditText) <> "" Then
             Dim mFile = Trim(sFile.EditText)
-            mOTNum = mFile
-            Dim mOldFile = w_file1
-            w_file1 = mTempFolder & mOTNum
-            NicePanel6.HeaderText = "Orçamento Temporário " & mOTNum
-            NicePanel6.Refresh()
 
             If System.IO.File.Exists(mTempFolder & mFile & ".DBF") Then
+                mOTNum = mFile
+                Dim mOldFile = w_file1
+                w_file1 = mTempFolder & mOTNum
+                NicePanel6.HeaderText = "Orçamento Temporário " & mOTNum
+                NicePanel6.Refresh()
                 ' The session's own temporary quote makes way for the loaded one; a quote loaded earlier is kept.
                 If Not mOTLoad AndAlso mOldFile <> w_file1 Then
                     System.IO.File.Delete(mOldFile + ".dbf")
