@@ -182,6 +182,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
     Private Sub Grid1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Grid1.DoubleClick
 
 
+        If Grid1.ActiveRow Is Nothing Then Exit Sub
         Dim mr As Object = Grid1.ActiveRow.Index
 
         sProduct.Text = Grid1.Rows(mr).Cells("Produto").Text
