@@ -265,7 +265,7 @@ Partial Public Class PCFPRO_SpeedQuote
 
     End Function
     Private Sub Grid4_Click(sender As Object, e As EventArgs) Handles Grid4.Click
-        If Grid4.Rows.Count > 0 Then
+        If Grid4.Rows.Count > 0 AndAlso Grid4.ActiveRow IsNot Nothing Then
             Dim i As Object = Grid4.ActiveRow.Index
             If i >= 0 Then
                 Dim mDivEval As Object
