@@ -15,12 +15,12 @@ Partial Class PCFPRO_SpeedQuote
         ' Discount of the current net unit price against a past price: 100 - net * 100 / past.
         ' With a past price of 50.00 and a net of 40.00 this gives 20%. A net above the past price
         ' gives a negative figure.
-        ttt = IIf(Val(U1.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U1.Text), 2) & "%", "0.0")
-        Dim ttt2 As Object = IIf(Val(U2.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U2.Text), 2) & "%", "0.0")
-        Dim ttt3 As Object = IIf(Val(U3.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U3.Text), 2) & "%", "0.0")
-        Dim ttt4 As Object = IIf(Val(U4.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U4.Text), 2) & "%", "0.0")
-        Dim ttt5 As Object = IIf(Val(U5.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U5.Text), 2) & "%", "0.0")
-        Dim ttt6 As Object = IIf(Val(U6.Text) > 0, Round(100 - Val(mUnitLiq) * 100 / Val(U6.Text), 2) & "%", "0.0")
+        ttt = IIf(xNum(U1.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U1.Text), 2) & "%", "0.0")
+        Dim ttt2 As Object = IIf(xNum(U2.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U2.Text), 2) & "%", "0.0")
+        Dim ttt3 As Object = IIf(xNum(U3.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U3.Text), 2) & "%", "0.0")
+        Dim ttt4 As Object = IIf(xNum(U4.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U4.Text), 2) & "%", "0.0")
+        Dim ttt5 As Object = IIf(xNum(U5.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U5.Text), 2) & "%", "0.0")
+        Dim ttt6 As Object = IIf(xNum(U6.Text) > 0, Round(100 - xNum(mUnitLiq) * 100 / xNum(U6.Text), 2) & "%", "0.0")
 
         ToolTip1.SetToolTip(U1, "" & ttt)
         ToolTip1.SetToolTip(U2, "" & ttt2)

@@ -388,12 +388,12 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         Dim MostraDescontoCatalogo5 As Object
         Dim MostraDescontoCatalogo6 As Object
 
-        MostraDescontoCatalogo = IIf(Val(P1.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P1.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo2 = IIf(Val(P2.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P2.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo3 = IIf(Val(P3.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P3.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo4 = IIf(Val(P4.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P4.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo5 = IIf(Val(P5.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P5.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo6 = IIf(Val(P6.Text) > 0, Round(100 - (Val(sUnitCom.Text) * 100 / (Val(P6.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo = IIf(xNum(P1.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P1.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo2 = IIf(xNum(P2.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P2.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo3 = IIf(xNum(P3.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P3.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo4 = IIf(xNum(P4.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P4.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo5 = IIf(xNum(P5.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P5.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo6 = IIf(xNum(P6.Text) > 0, Round(100 - (xNum(sUnitCom.Text) * 100 / (xNum(P6.Text))), 2) & "%", "0.0")
 
         ToolTip1.SetToolTip(P1, MostraDescontoCatalogo)
         ToolTip1.SetToolTip(P2, MostraDescontoCatalogo2)
@@ -417,12 +417,12 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         Dim MostraDescontoCatalogo5 As Object
         Dim MostraDescontoCatalogo6 As Object
 
-        MostraDescontoCatalogo = IIf(Val(U1.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U1.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo2 = IIf(Val(U2.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U2.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo3 = IIf(Val(U3.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U3.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo4 = IIf(Val(U4.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U4.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo5 = IIf(Val(U5.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U5.Text))), 2) & "%", "0.0")
-        MostraDescontoCatalogo6 = IIf(Val(U6.Text) > 0, Round(100 - (Val(mUnitLiq) * 100 / (Val(U6.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo = IIf(xNum(U1.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U1.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo2 = IIf(xNum(U2.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U2.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo3 = IIf(xNum(U3.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U3.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo4 = IIf(xNum(U4.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U4.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo5 = IIf(xNum(U5.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U5.Text))), 2) & "%", "0.0")
+        MostraDescontoCatalogo6 = IIf(xNum(U6.Text) > 0, Round(100 - (xNum(mUnitLiq) * 100 / (xNum(U6.Text))), 2) & "%", "0.0")
 
         ToolTip1.SetToolTip(U1, MostraDescontoCatalogo)
         ToolTip1.SetToolTip(U2, MostraDescontoCatalogo2)
@@ -438,6 +438,12 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         xCalcItemDoOrc()
 
     End Sub
+
+    Private Function xNum(ByVal s As String) As Double
+        Dim d As Double
+        If Double.TryParse(s, System.Globalization.NumberStyles.Any, System.Globalization.CultureInfo.CurrentCulture, d) Then Return d
+        Return 0
+    End Function
 
 #End Region
 
