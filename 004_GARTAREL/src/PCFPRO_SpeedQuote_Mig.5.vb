@@ -203,8 +203,8 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         mCampoJunk = LasernetX.XUSE(fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))
         sx_Seek(mOrcCliCode)
-        ' A result of 0 means the seek found the client. When it is not found, only a message is
-        ' shown, and the header below is still written without the client fields read here.
+        ' A result of 0 means the seek found the client. When it is not found, a message is shown
+        ' and the name is blanked, and the header below is still written without the client fields.
         If sx_Eof() = 0 Then
             mOrcCliName = sx_GetString("C_NAME")
             sx_GetString("C_CONTACT")
@@ -221,6 +221,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
             mVend = sx_GetString("C_VEND")
         Else
             MsgBox("Não encontra Cliente " & mOrcCliCode, MsgBoxStyle.Critical)
+            mOrcCliName = ""
         End If
         sx_CloseAll()
 
