@@ -5,6 +5,8 @@
 ' (I → CR_PCFK70; quotes by operator, PCFMAP_K35) and follow-ups (F → PCFK40: add through PCFK41, print through
 ' PCFK42). On the lines: Adiciona and A (PCFK24), F5/F6/F7, a product dragged from the catalogue, a closed quote's
 ' refusal, Marca Aceite/Não Aceite, and the list after a product search.
+' From the toolbar, the quick quotation (PCFPRO_SpeedQuote): an empty list double-clicked, a tier's discount tooltip, a
+' temporary quote kept and loaded again.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
 Imports GARTAREL
@@ -516,6 +518,54 @@ Public Class QuotesTests
         Assert.Equal(1, found)
         Assert.Equal(2, FK80.Grid1.Rows.Count)
         Assert.Equal("ORC00007", Trim(CStr(FK80.Grid1(1, 3))))
+    End Sub
+
+    ' The quick quotation (toolbar "Orç Rápido", modeless); with a product, the customer picked in its list, family
+    ' CABO and Enter, a double click on the product.
+    Private Function SpeedQuote(Optional withProduct As Boolean = True) As PCFPRO_SpeedQuote
+        Jobs.Tool(FK80.Toolbar1, "Orç Rápido")
+        Dim q = Application.OpenForms.OfType(Of PCFPRO_SpeedQuote)().Single()
+        If Not withProduct Then Return q
+        q.sOrcCliCode.SelectedIndex = q.sOrcCliCode.FindString(SalesStart.Cli)
+        Jobs.Raise(q.sOrcCliCode, "OnDropDownClosed", EventArgs.Empty)
+        q.sGen.Text = "CABO"
+        SalesStart.Key(q.sGen, Keys.Enter, ChrW(13))
+        Jobs.Raise(q.GridProds, "OnDoubleClick", EventArgs.Empty)
+        Return q
+    End Function
+
+    ' A double click on the quick quotation's product list before any search: nothing is chosen, the screen stays.
+    <Fact>
+    Public Sub Quick_quotation_double_click_on_the_empty_product_list()
+        Dim q = SpeedQuote(False)
+        Jobs.Raise(q.GridProds, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("", q.sProduct.Text)
+        Assert.False(q.IsDisposed)
+    End Sub
+
+    ' A discount of 15% on the product of price 10: the first price tier's tooltip shows 15% (net 8,50 on 10).
+    <Fact>
+    Public Sub Quick_quotation_tier_tooltip_shows_the_discount()
+        Dim q = SpeedQuote()
+        q.sDesct1.Text = "15"
+        Assert.Equal("15%", q.ToolTip1.GetToolTip(q.P1))
+    End Sub
+
+    ' A line kept as temporary quote OT_OBRA1 ("Guarda Orçamento Temporário", Yes, the name), the screen left; a new
+    ' quick quotation loads it ("Carrega", OT_OBRA1, the load button): its line is shown and its file kept.
+    <Fact>
+    Public Sub Quick_quotation_loads_a_kept_temporary_quote()
+        Dim q = SpeedQuote()
+        q.btnSaveItem.PerformClick()
+        Dialogs.Press("Yes") : Dialogs.Press("OK", "ot_obra1")
+        q.miSaveTemp.PerformClick()
+        q.btnReturn.PerformClick()
+        q = SpeedQuote(False)
+        q.miLoadTemp.PerformClick()
+        q.sFile.SelectedIndex = q.sFile.FindItem(0, 0, "OT_OBRA1")
+        q.btnLoadTemp.PerformClick()
+        Assert.True(File.Exists(Lasernet1.mTempFolder & "OT_OBRA1.DBF"), String.Join("; ", Dialogs.Seen))
+        Assert.Equal(SalesStart.Prod, Trim(CStr(q.Grid5.GetData(1, 1))))
     End Sub
 
     ' The lines (V → Detalhes, Enter) of the list's row in number order; the action gets PCFK23, which is then left.
