@@ -27,7 +27,7 @@ Public Class PCFS52_Imprime_Reconciliação
             .sx_Close()
         End With
         sCode.Text = Dranovik1.mBank
-        sName.Text = w_swap
+        sName.Text = mBankName
         w_swap = "Este mapa imprime todas as transacções bancárias que pertencem a uma determinada Reconciliação." & vbCrLf & vbCrLf
         w_swap = w_swap & "O operador necessita intoduzir o Número de Reconciliação que pretende imprimir."
         Label2.Text = w_swap
