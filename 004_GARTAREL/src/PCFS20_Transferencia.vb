@@ -106,6 +106,7 @@ Public Class PCFS20_Transferencia
 
         XUSE(Dranovik1.fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mChequeNum As String 'ID do ultimo cheque
         Dim mChequeNum2
         Dim mChequeNumA
@@ -117,6 +118,7 @@ Public Class PCFS20_Transferencia
         ' 00000.
         mChequeNumA = Mid(mChequeNum, 1, 3) & Mid((100001 + mChequeNum2), 2, 5)
         sx_PutString("R_PAGNUM", mChequeNumA)
+        sx_Commit()
         sx_Close()
 
         sCheque1.Text = mChequeNumA

@@ -640,6 +640,7 @@ Public Class PCFS40_Reconciliação
         '
         x_Chain = DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
         Call sx_GoTop()
+        Call sx_Rlock(sx_RecNo())
         x_Pag_num = sx_GetString("R_PAGNUM")
         x_Temp = CInt(Mid(x_Pag_num, 4, 5))
         ' The last five characters count up and the first three are kept. Adding 100001 and
@@ -650,6 +651,7 @@ Public Class PCFS40_Reconciliação
         ' The counter is written back at once, so the number is used up even if the new entry is
         ' never saved.
         Call sx_PutString("R_PAGNUM", x_New_Pag_Num)
+        Call sx_Commit()
         Call sx_Close()
         sCheque1.Text = x_New_Pag_Num
         ' Nothing on this form enables the button again, so only one number is drawn while the
