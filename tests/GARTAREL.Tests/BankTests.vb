@@ -78,6 +78,20 @@ Public Class BankTests
         Assert.Equal({"B1/BANCO UM/0", "B2/BANCO DOIS/0", "B3/BANCO TRES/500"}, Rows(Lasernet1.fPCFBAN, "B_CODE", "B_NAME", "#B_BAL_INIT"))
     End Sub
 
+    ' Bancos with an account whose type was never stored (B_ACCT_TP blank) beside B1 and B2: the start panel lists all
+    ' three, the untyped one taken as type "1".
+    <Fact>
+    Public Sub Bank_account_without_type_listed()
+        Jobs.OpenList(Of PCF180_Lista)("")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B1", "B_NAME", "BANCO UM", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B2", "B_NAME", "BANCO DOIS", "B_ACCT_TP", "1")
+        Jobs.AddRecord(Lasernet1.fPCFBAN, "B_CODE", "B3", "B_NAME", "CAIXA")
+        Dialogs.Find(Of Button)(Lasernet1.F180, Function(b) b.Text = "Bancos").PerformClick()
+        Assert.True(Jobs.Until(Function() TypeOf Lasernet1.FS80 Is PCFS80_Lista_Transacções AndAlso Lasernet1.FS80.Visible), String.Join("; ", Dialogs.Seen))
+        Dim l = DirectCast(Lasernet1.FS80, PCFS80_Lista_Transacções)
+        Assert.Equal({"BANCO DOIS", "BANCO UM", "CAIXA"}, {l.BkNm1.Text, l.BkNm2.Text, l.BkNm3.Text})
+    End Sub
+
     ' Modifica uma Entrada, a double click on the movement, a new amount in the panel, Salva: PCFCBA's record changed.
     <Fact>
     Public Sub Bank_movement_modified()
@@ -152,6 +166,24 @@ Public Class BankTests
         l.miReconcile.PerformClick()
         Assert.Equal({"CH001/1/R001", "CH002/0/"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_STATUS", "C_EXTRATO"))
         Assert.Contains("Reconciliou 1 itens", String.Join("; ", Dialogs.Seen))
+    End Sub
+
+    ' Reconciliação > Executa Reconciliação -> PCFS40, Adiciona: a bank line with its payee, cheque and value, Salva; a
+    ' number, Salva: the line is a new PCFCBA movement, reconciled under the number, with its payee.
+    <Fact>
+    Public Sub Bank_reconciliation_line_added()
+        Dim l = OpenBank({"CH001", "C", 100, 1, ""})
+        Jobs.Answer(Of PCFS40_Reconciliação)(Sub(f) Later(Function() f.Grid2.Rows.Count = 2, Sub()
+                                                                                                 f.miAdd.PerformClick()
+                                                                                                 f.sPayee.Text = "F001" : f.sCheque1.Text = "CH009" : f.sValor.Text = "40"
+                                                                                                 Jobs.Click(f.btnSave)
+                                                                                                 f.sNumber.Text = "R001"
+                                                                                                 Dialogs.Press("OK")
+                                                                                                 f.miSave.PerformClick()
+                                                                                             End Sub))
+        Dialogs.Press("OK")
+        l.miReconcile.PerformClick()
+        Assert.Equal({"CH001/0//", "CH009/1/R001/F001"}, Rows(Lasernet1.fPCFCBA, "C_CHEQUE", "C_STATUS", "C_EXTRATO", "C_PAYEE"))
     End Sub
 
     ' Reconciliação > Anula Reconciliação, a double click on a movement of reconciliation R001, Yes: every movement of R001
