@@ -31,6 +31,7 @@ Public Class PCFTAB_Descontos
     ''' "Cli" or "For" selects the file that next/previous walk; it is empty in general mode.
     ''' </summary>
     Dim mFindInd As String
+    Dim mNivelFilled As Boolean
 
     Sub New()
         MyBase.New()
@@ -136,12 +137,14 @@ Public Class PCFTAB_Descontos
             If mSubFunction = "C" Then
                 XUSE(fNORVALIA, "SHARE")
                 sx_SetOrder(sx_TagArea("NORVALIA1"))
+                sx_Seek(mCliCd)
                 mCliNm = sx_GetString("C_NAME")
                 sx_Close()
                 NicePanel1.HeaderText = "Cliente: " & Trim(mCliCd) & " - " & mCliNm
             Else
                 XUSE(fPCFFOR, "SHARE")
                 sx_SetOrder(sx_TagArea("PCFFOR1"))
+                sx_Seek(mCliCd)
                 mCliNm = sx_GetString("F_NAME")
                 sx_Close()
                 NicePanel1.HeaderText = "Fornecedor: " & Trim(mCliCd) & " - " & mCliNm
@@ -304,7 +307,7 @@ Public Class PCFTAB_Descontos
         Dim w_Dummy
 
         ' Clicks act only after a modify or delete command has set mGridActive.
-        If mGridActive And Grid1.Rows.Count > 0 Then
+        If mGridActive And Grid1.Rows.Count > 1 And Grid1.Row > 0 Then
 
             ' This is the record number written as the last value of the row in Get_Table_Items.
             ' Delete and xModifica both go to this record, and xUpdate goes to it again on save.
@@ -363,9 +366,10 @@ Public Class PCFTAB_Descontos
         Dim i As Integer
 
         For i = 0 To 5
-            sNivel.AddRow()
+            If Not mNivelFilled Then sNivel.AddRow()
             sNivel.ItemText(i, 0) = w_array(i)
         Next
+        mNivelFilled = True
 
         ' The stored level is a single letter, as written by xUpdate, not the full list text.
         sNivel.EditText = Trim(sx_GetString("D_NIVEL"))
@@ -546,8 +550,9 @@ Public Class PCFTAB_Descontos
 
             XUSE(fPCFDES, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFDES1"))
-            ' Adding is refused when the seek finds an existing entry for this key.
-            sx_Seek(mCliCd & sClient.Text & sDesctCd.Text & sInicio.Text)
+            ' Adding is refused when the seek finds an existing entry for this key: type, partner,
+            ' class and start date, laid out as in PCFDES1.
+            sx_Seek(mSubFunction & Mid(sClient.Text & Space(8), 1, 8) & Mid(sDesctCd.Text & Space(3), 1, 3) & DTOS(sInicio.Text))
 
             If Not sx_Eof() Then
                 sx_Close()
@@ -614,9 +619,10 @@ Public Class PCFTAB_Descontos
         Dim i As Integer
 
         For i = 0 To 5
-            sNivel.AddRow()
+            If Not mNivelFilled Then sNivel.AddRow()
             sNivel.ItemText(i, 0) = w_array(i)
         Next
+        mNivelFilled = True
 
         sNivel.EditText = w_array(0)
 
@@ -714,8 +720,13 @@ Public Class PCFTAB_Descontos
         ' The temporary table is opened exclusive, as created by xCriaTempFile.
         nTmpArea = sx_Use(w_file, "Temp", OPEN_EXCLUSIVE, SDEFOX)
         sx_SetOrder(sx_TagArea("TmpCdx1"))
-        nCliArea = XUSE(fNORVALIA, "SHARE")
-        sx_SetOrder(sx_TagArea("NORVALIA1"))
+        If mSubFunction = "C" Then
+            nCliArea = XUSE(fNORVALIA, "SHARE")
+            sx_SetOrder(sx_TagArea("NORVALIA1"))
+        Else
+            nCliArea = XUSE(fPCFFOR, "SHARE")
+            sx_SetOrder(sx_TagArea("PCFFOR1"))
+        End If
         nFamArea = XUSE(fPCFFAM, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFAM1"))
 
@@ -751,7 +762,11 @@ Public Class PCFTAB_Descontos
             sx_Seek(mClient)
 
             If sx_Eof() = 0 Then
-                mNome = sx_GetString("C_NAME")
+                If mSubFunction = "C" Then
+                    mNome = sx_GetString("C_NAME")
+                Else
+                    mNome = sx_GetString("F_NAME")
+                End If
             Else
                 mNome = ""
             End If
