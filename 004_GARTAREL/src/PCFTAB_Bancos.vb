@@ -99,6 +99,7 @@ Public Class PCFTAB_Bancos
     End Sub
 
     Private Sub miAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
+        mFunction = ""
         Me.GroupBox1.Visible = True
         ' The grid spans 64 + 336 = 400, just above GroupBox1 at 408, so the edit fields show
         ' beneath it.
@@ -231,6 +232,7 @@ Public Class PCFTAB_Bancos
             End If
         ElseIf e.KeyChar = "A" Or e.KeyChar = "a" Then
             ' ADD ENTRY
+            mFunction = ""
             Me.GroupBox1.Visible = True
             Me.Grid1.Height = 336
 
