@@ -160,6 +160,7 @@ Public Class PCFTAB_Armazens
 
             ' The record number is read from the last column, so it must stay the last field
             ' written by Get_Table_Items.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

@@ -165,6 +165,7 @@ Public Class PCFTAB_Bancos
         If mGridActive = True Then
             ' This is the record number written by Get_Table_Items. It is only used with sx_Go to
             ' reopen that same record for modify or delete.
+            If Me.Grid1.Row < Me.Grid1.Rows.Fixed Then Exit Function
             mTblRec = Me.Grid1.GetData(Me.Grid1.Row, Me.Grid1.Cols.Count - 1)
             ' This restores the browse look once a row has been picked.
             Me.Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None

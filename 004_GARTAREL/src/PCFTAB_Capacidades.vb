@@ -174,6 +174,7 @@ Public Class PCFTAB_Capacidades
             ' This row's record number is the only link back to the file, since the table is
             ' closed after every read. GetData returns an object, so it is stored as Double and
             ' converted with CInt wherever it is used.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
 
             ' No Focus on active cell...

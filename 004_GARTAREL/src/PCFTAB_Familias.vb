@@ -123,6 +123,7 @@ Public Class PCFTAB_Familias
         If mGridActive Then
             ' The record number is read from the last grid column, so it must stay the last field
             ' that Get_Table_Items writes for each row.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = 0
             Grid1.HighLight = HighLightEnum.Never

@@ -136,6 +136,7 @@ Public Class PCFTAB_Metodos_Pag
         If mGridActive = True Then
             ' This record number was captured when the grid was last loaded. Delete reloads the
             ' grid so later picks use current numbers.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

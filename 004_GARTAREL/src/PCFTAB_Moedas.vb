@@ -165,6 +165,7 @@ Public Class PCFTAB_Moedas
         If Dranovik1.mGridActive = True Then
             ' This is the record number written by Get_Table_Items, not a grid index; it is kept
             ' in mTblRec so xEditUpdate can return to the same record later.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

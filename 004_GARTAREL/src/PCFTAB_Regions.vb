@@ -145,6 +145,7 @@ Public Class PCFTAB_Regions
         If mGridActive = True Then
             ' The grid row carries the file's record number in its last column; sx_Go uses it, and
             ' mTblRec keeps it for the later save in xEditUpdate.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

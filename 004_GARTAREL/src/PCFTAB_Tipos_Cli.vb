@@ -133,6 +133,7 @@ Public Class PCFTAB_Tipos_Cli
         If mGridActive Then
             ' The record number is read from the last grid column, which Get_Table_Items fills
             ' with sx_RecNo. Any column added after it would break Modify and Delete.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mTblRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
