@@ -315,10 +315,10 @@ Public Class PCFTAB_Bancos
         Else
             DranovikX.XUSE(fPCFBAN, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFBAN1"))
-            ' The seek uses the PCFBAN1 tag on B_CODE. A hit leaves Eof false and the entry is
-            ' refused as a duplicate.
+            ' The seek uses the PCFBAN1 tag on B_CODE. A hit on this same code (not on a longer one
+            ' that only starts with it) is refused as a duplicate.
             sx_Seek(Me.sCode.Text)
-            If Not sx_Eof() Then
+            If Not sx_Eof() AndAlso Trim(sx_GetString("B_CODE")) = Trim(Me.sCode.Text) Then
                 sx_Close()
                 MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
             Else

@@ -363,10 +363,10 @@ Public Class PCFTAB_Capacidades
             DranovikX.XUSE(Dranovik1.fPCFTCA, "EXCLUSIVE")
             Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFTCA1"))
 
-            ' The seek compares the description as typed, spaces included. Any match means nothing
-            ' is written.
+            ' The seek compares the description as typed, spaces included. A match on this same
+            ' description, not on a longer one that only starts with it, means nothing is written.
             Apollo.ApolloAPI.sx_Seek(sDescr.Text)
-            If Not Apollo.ApolloAPI.sx_Eof() Then
+            If Not Apollo.ApolloAPI.sx_Eof() AndAlso Trim(Apollo.ApolloAPI.sx_GetString("T_DESCR")) = Trim(sDescr.Text) Then
                 Apollo.ApolloAPI.sx_Close()
                 MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
 

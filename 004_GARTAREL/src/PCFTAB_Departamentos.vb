@@ -272,9 +272,9 @@ Public Class PCFTAB_Departamentos
         K = XUSE(Dranovik1.fPCFDPT, "EXCLUSIVE")
         Call sx_SetOrder(sx_TagArea("PCFDPT1"))
         Call sx_Seek(sCode.Text)
-        ' The code counts as already present when the seek does not end at end of file. The seek
-        ' uses the untrimmed text.
-        If Not sx_Eof() Then
+        ' The code counts as already present when the seek lands on an entry with that same code,
+        ' not on a longer one that only starts with it. The seek uses the untrimmed text.
+        If Not sx_Eof() AndAlso VB.Trim(sx_GetString("A_CODE")) = VB.Trim(sCode.Text) Then
             Call sx_Close()
             MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
             Exit Function

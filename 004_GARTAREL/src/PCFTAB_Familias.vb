@@ -235,10 +235,10 @@ Public Class PCFTAB_Familias
         Else
             XUSE(fPCFFAM, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFFAM1"))
-            ' Seeks the code on the PCFFAM1 tag; reaching end of file means the code is not yet in
-            ' the table.
+            ' Seeks the code on the PCFFAM1 tag; reaching end of file, or an entry with a longer code
+            ' that only starts with it, means the code is not yet in the table.
             sx_Seek(sCode.Text)
-            If Not sx_Eof() Then
+            If Not sx_Eof() AndAlso Trim(sx_GetString("F_CODE")) = Trim(sCode.Text) Then
                 sx_Close()
                 MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
             Else

@@ -273,9 +273,9 @@ Public Class PCFTAB_Metodos_Pag
             rCode = XUSE(fPCFMET, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFMET1"))
             sx_Seek(sCode.Text)
-            ' Eof = 0 after the seek means the code is already in the table, so nothing is
-            ' appended.
-            If sx_Eof() = 0 Then
+            ' Eof = 0 after the seek on an entry with this same code (not a longer one that only
+            ' starts with it) means the code is already in the table, so nothing is appended.
+            If sx_Eof() = 0 AndAlso Trim(sx_GetString("C_CODE")) = Trim(sCode.Text) Then
                 sx_Close()
                 MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
                 Exit Function

@@ -328,7 +328,7 @@ Public Class PCFTAB_Moedas
             Call ApolloAPI.sx_Seek(sMoeda.Text)
 
 
-            If Not ApolloAPI.sx_Eof Then
+            If Not ApolloAPI.sx_Eof AndAlso Trim(ApolloAPI.sx_GetString("C_MOEDA")) = Trim(sMoeda.Text) Then
                 ' The table is closed before the message box, so it is not held exclusively while
                 ' the user reads it.
                 Call ApolloAPI.sx_Close()

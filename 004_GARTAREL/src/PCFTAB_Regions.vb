@@ -285,9 +285,10 @@ Public Class PCFTAB_Regions
 
                 ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFREG1"))
                 ApolloAPI.sx_Seek(sCode.Text)
-                ' After sx_Seek, not being at end of file means the code is already present, so
-                ' the new entry is refused and the file is closed.
-                If Not ApolloAPI.sx_Eof() Then
+                ' After sx_Seek, landing on an entry with this same code (not a longer one that only
+                ' starts with it) means the code is already present, so the new entry is refused
+                ' and the file is closed.
+                If Not ApolloAPI.sx_Eof() AndAlso Trim(ApolloAPI.sx_GetString("R_CODE")) = Trim(sCode.Text) Then
                     ApolloAPI.sx_Close()
                     MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
 

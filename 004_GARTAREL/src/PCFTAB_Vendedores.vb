@@ -271,10 +271,10 @@ Public Class PCFTAB_Vendedores
 
             ' A seek that finds the code rewrites that record. Adding a code that already exists
             ' changes the existing entry instead of appending a second one. A seek that ends at
-            ' Eof appends a new record.
+            ' Eof, or on a longer code that only starts with this one, appends a new record.
             sx_Seek(sCode.Text)
 
-            If sx_Eof() = 0 Then
+            If sx_Eof() = 0 AndAlso Trim(sx_GetString("A_CODE")) = Trim(sCode.Text) Then
                 sx_PutString("A_CODE", sCode.Text)
                 sx_PutString("A_NAME", sName.Text)
                 sx_PutString("A_DEPT", sDept.Text)
