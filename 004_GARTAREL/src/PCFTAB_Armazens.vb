@@ -324,13 +324,19 @@ Public Class PCFTAB_Armazens
         End If
 
 
-        ' Modify writes to the record picked in the grid; the duplicate seek below runs only for
-        ' adds.
+        ' Modify writes to the record picked in the grid, unless another entry already has the
+        ' code; the duplicate seek below is for adds.
         If mFunction = "Modify" Then
 
             DranovikX.XUSE(fPCFARM, "EXCLUSIVE")
 
             sx_SetOrder(sx_TagArea("PCFARM1"))
+            sx_Seek(sCode.Text)
+            If Not sx_Eof() AndAlso Trim(sx_GetString("A_CODE")) = Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
             sx_Go(mTblRec)
             sx_PutString("A_CODE", sCode.Text)
             sx_PutString("A_NAME", sName.Text)

@@ -293,6 +293,12 @@ Public Class PCFTAB_Bancos
         If mFunction = "Modify" Then
             DranovikX.XUSE(fPCFBAN, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFBAN1"))
+            sx_Seek(Me.sCode.Text)
+            If Not sx_Eof() AndAlso Trim(sx_GetString("B_CODE")) = Trim(Me.sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
             sx_Go(mTblRec)
             sx_PutString("B_CODE", Me.sCode.Text)
             sx_PutString("B_NAME", Me.sName.Text)

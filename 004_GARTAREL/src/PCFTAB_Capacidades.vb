@@ -341,10 +341,16 @@ Public Class PCFTAB_Capacidades
 
         ElseIf Dranovik1.mFunction = "Modify" Then
 
-            ' The record is reached by number, so this path skips the duplicate check that the add
-            ' path makes.
+            ' The record is reached by number, after the add path's duplicate check, which lets a
+            ' match on this same record through.
             DranovikX.XUSE(Dranovik1.fPCFTCA, "EXCLUSIVE")
             Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFTCA1"))
+            Apollo.ApolloAPI.sx_Seek(sDescr.Text)
+            If Not Apollo.ApolloAPI.sx_Eof() AndAlso Trim(Apollo.ApolloAPI.sx_GetString("T_DESCR")) = Trim(sDescr.Text) AndAlso Apollo.ApolloAPI.sx_RecNo() <> mTblRec Then
+                Apollo.ApolloAPI.sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
 
             Apollo.ApolloAPI.sx_Go(CInt(mTblRec))
             Apollo.ApolloAPI.sx_PutString("T_DESCR", sDescr.Text)

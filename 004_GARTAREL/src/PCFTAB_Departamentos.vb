@@ -254,6 +254,12 @@ Public Class PCFTAB_Departamentos
         If Dranovik1.mFunction = "Modify" Then
             K = XUSE(Dranovik1.fPCFDPT, "EXCLUSIVE")
             Call sx_SetOrder(sx_TagArea("PCFDPT1"))
+            Call sx_Seek(sCode.Text)
+            If Not sx_Eof() AndAlso VB.Trim(sx_GetString("A_CODE")) = VB.Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                Call sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
             Call sx_Go(mTblRec)
 
             Call sx_PutString("A_CODE", sCode.Text)
@@ -268,7 +274,7 @@ Public Class PCFTAB_Departamentos
             Grid1.Focus()
             Exit Function
         End If
-        ' Only the add path looks for an existing code. Modify writes straight to mTblRec.
+        ' The add path looks for an existing code, as Modify does before it writes to mTblRec.
         K = XUSE(Dranovik1.fPCFDPT, "EXCLUSIVE")
         Call sx_SetOrder(sx_TagArea("PCFDPT1"))
         Call sx_Seek(sCode.Text)

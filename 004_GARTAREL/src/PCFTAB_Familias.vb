@@ -222,6 +222,12 @@ Public Class PCFTAB_Familias
         If mFunction = "Modify" Then
             XUSE(fPCFFAM, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFFAM1"))
+            sx_Seek(sCode.Text)
+            If Not sx_Eof() AndAlso Trim(sx_GetString("F_CODE")) = Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                Exit Function
+            End If
             ' Writes back to the record number taken when the row was picked.
             sx_Go(mTblRec)
             sx_PutString("F_CODE", sCode.Text)

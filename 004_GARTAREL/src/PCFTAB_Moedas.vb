@@ -301,6 +301,12 @@ Public Class PCFTAB_Moedas
             DranovikX.xUse(Dranovik1.fPCFCMB, "EXCLUSIVE")
 
             Call ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFCMB1"))
+            Call ApolloAPI.sx_Seek(sMoeda.Text)
+            If Not ApolloAPI.sx_Eof() AndAlso Trim(ApolloAPI.sx_GetString("C_MOEDA")) = Trim(sMoeda.Text) AndAlso ApolloAPI.sx_RecNo() <> mTblRec Then
+                Call ApolloAPI.sx_Close()
+                MsgBox("Essa entrada já existe", 48)
+                Exit Function
+            End If
             Call ApolloAPI.sx_Go(CInt(mTblRec))
 
             Call ApolloAPI.sx_PutString("C_MOEDA", sMoeda.Text)

@@ -262,12 +262,18 @@ Public Class PCFTAB_Regions
             MsgBox("Código e nome têm de ser entrados", MsgBoxStyle.Exclamation)
             sCode.Focus()
         Else
-            ' A modify writes straight over record mTblRec without looking for a duplicate code.
-            ' Only new entries are checked.
+            ' A modify writes over record mTblRec unless another entry already has the code, as a
+            ' new entry is checked.
             If mFunction = "Modify" Then
                 DranovikX.XUSE(Dranovik1.fPCFREG, "EXCLUSIVE")
 
                 ApolloAPI.sx_SetOrder(ApolloAPI.sx_TagArea("PCFREG1"))
+                ApolloAPI.sx_Seek(sCode.Text)
+                If Not ApolloAPI.sx_Eof() AndAlso Trim(ApolloAPI.sx_GetString("R_CODE")) = Trim(sCode.Text) AndAlso ApolloAPI.sx_RecNo() <> mTblRec Then
+                    ApolloAPI.sx_Close()
+                    MsgBox("Essa entrada já existe", MsgBoxStyle.Exclamation)
+                    Exit Function
+                End If
                 ApolloAPI.sx_Go(mTblRec)
 
                 ApolloAPI.sx_PutString("R_CODE", sCode.Text)

@@ -226,8 +226,14 @@ Public Class PCFTAB_Tipos_Cli
         ElseIf mFunction = "Modify" Then
             XUSE(fPCFTIP, "EXCLUSIVE")
             sx_SetOrder(sx_TagArea("PCFTIP1"))
-            ' This writes to the record number captured when the row was picked, not to the record
-            ' that has this code.
+            sx_Seek(sCode.Text)
+            If Not sx_Eof() AndAlso Trim(sx_GetString("T_CODE")) = Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", vbExclamation + vbOKOnly)
+                Exit Function
+            End If
+            ' This writes to the record number captured when the row was picked; another record
+            ' with this code refuses the change above.
             sx_Go(mTblRec)
             sx_PutString("T_CODE", sCode.Text)
             sx_PutString("T_NAME", sName.Text)

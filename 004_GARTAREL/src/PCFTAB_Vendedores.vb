@@ -247,6 +247,12 @@ Public Class PCFTAB_Vendedores
             XUSE(fPCFVEN, "EXCLUSIVE")
 
             sx_SetOrder(sx_TagArea("PCFVEN1"))
+            sx_Seek(sCode.Text)
+            If Not sx_Eof() AndAlso Trim(sx_GetString("A_CODE")) = Trim(sCode.Text) AndAlso sx_RecNo() <> mTblRec Then
+                sx_Close()
+                MsgBox("Essa entrada já existe", vbExclamation)
+                Return False
+            End If
 
             sx_Go(mTblRec)
 
