@@ -264,6 +264,7 @@ Public Class PCFTAB_Vendedores
             sx_Commit()
 
             sx_Close()
+            mTblRec = 0
 
             Call Get_Table_Items()
 
