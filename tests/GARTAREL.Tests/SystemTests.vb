@@ -98,6 +98,36 @@ Public Class SystemTests
         Assert.True(IO.File.Exists(Lasernet1.mTempFolder & "CR_PCFFAM.pdf"), String.Join("; ", Dialogs.Seen))
     End Sub
 
+    ' Families: a row picked for Modifica, then Adiciona: the new family is added beside the picked one.
+    <Fact>
+    Public Sub Families_add_after_a_modify_pick()
+        Jobs.AddRecord(Lasernet1.fPCFFAM, "F_CODE", "F01", "F_NAME", "Familia F01")
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Familias)
+                           f.miMod.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           f.miAdd.PerformClick()
+                           f.sCode.Text = "F02" : f.sName.Text = "Familia F02" : Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabFam")
+        Assert.Equal({"F01", "F02"}, Rows(Lasernet1.fPCFFAM, "F_CODE"))
+    End Sub
+
+    ' Salespeople: one deleted (the table packed), then a new code and name typed and saved: added, the others kept.
+    <Fact>
+    Public Sub Salespeople_new_entry_after_a_delete()
+        For Each c In {"V001", "V002", "V003"} : Jobs.AddRecord(Lasernet1.fPCFVEN, "A_CODE", c, "A_NAME", "Vendedor " & c) : Next
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Vendedores)
+                           Dialogs.Press("Yes")
+                           f.ToolStripMenuItem1.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnClick", EventArgs.Empty)
+                           f.sCode.Text = "V009" : f.sName.Text = "Vendedor Novo" : f.btnSave.PerformClick()
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabVend")
+        Assert.Equal({"V002", "V003", "V009"}, Rows(Lasernet1.fPCFVEN, "A_CODE"))
+    End Sub
+
     ' Configuration (PCFCNF) made permanent: PCFDIR gets the new reports folder and keeps the paths the screen doesn't show.
     <Fact>
     Public Sub Configuration_saved_in_PCFDIR()
@@ -650,6 +680,37 @@ Public Class SystemTests
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabMotivos")
         Assert.Equal({"GEN-A", "GEN-B"}, Rows(Lasernet1.fPCFTAB, "T_CODE", "T_TABELA='X'"))
         Assert.Equal({"Avariado"}, Rows(Lasernet1.fPCFTAB, "T_DESCR", "T_TABELA='M'"))
+    End Sub
+
+    ' Generic references: a code that starts a longer one already there ("GEN" beside "GEN-A") is added.
+    <Fact>
+    Public Sub Generic_reference_that_starts_another_added()
+        Jobs.AddRecord(Lasernet1.fPCFTAB, "T_TABELA", "X", "T_CODE", "GEN-A", "T_DESCR", "GEN-A")
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Tabelas)
+                           f.AdicionaToolStripMenuItem.PerformClick() : f.sCode.Text = "GEN" : f.sName.Text = "Genérico"
+                           Raise(f.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseTabGenericos")
+        Assert.Equal({"GEN-A", "GEN"}, Rows(Lasernet1.fPCFTAB, "T_CODE", "T_TABELA='X'"))
+    End Sub
+
+    ' Customers' discounts: the same customer's discount for the same family from the same day, added twice, is kept once.
+    <Fact>
+    Public Sub Customer_discount_added_twice_kept_once()
+        Dialogs.Answer(Sub(d)
+                           Dim f = DirectCast(d, PCFTAB_Descontos)
+                           For i = 1 To 2
+                               f.miAdd.PerformClick()
+                               f.sClient.Text = "C0001" : f.sDesctCd.Text = "F01" : f.sDesct1.Text = "12,5"
+                               f.btnSave.PerformClick()
+                           Next
+                           f.btnReturn.PerformClick()
+                       End Sub)
+        Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBaseDesctCli")
+        Assert.Equal({"C0001"}, Rows(Lasernet1.fPCFDES, "D_CLIENT"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Essa entrada já existe"))
     End Sub
 
     ' Customers' discounts (main menu): a family's discount for a customer, from today for a year, saved in PCFDES.
