@@ -1012,8 +1012,8 @@ Public Class PCFR92_Actividade_New
         sx_PutString("E_DESCR", Trim(sDescr.Text))
         sx_PutDouble("E_TABELA", mTabela)
         sx_PutDouble("E_CUSTO", sCusto.Text)
-        sx_PutDateString("I_DATE1", Today.ToShortDateString())
-        sx_PutString("I_TIME1", Now.ToLongTimeString)
+        sx_PutDateString("E_DATE1", Today.ToShortDateString())
+        sx_PutString("E_TIME1", Now.ToLongTimeString)
 
         sx_Commit()
         sx_Unlock(sx_RecNo())
