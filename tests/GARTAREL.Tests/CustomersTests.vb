@@ -286,7 +286,8 @@ Public Class CustomersTests
     End Sub
 
     ' Actividades -> PCFR90 -> Actividade Rápida (PCFR55): a product dragged in as component, the new code and name
-    ' -> Guardar writes the structure (PCFEDP, E_TIPO X), its line (PCFEDI) and the new product at the component's price.
+    ' -> Guardar writes the structure (PCFEDP, E_TIPO X, saved today), its line (PCFEDI) and the new product at the
+    ' component's price.
     <Fact>
     Public Sub Quick_activity_saved_with_its_product()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
@@ -307,6 +308,7 @@ Public Class CustomersTests
         Dim edp = Jobs.Records(Lasernet1.fPCFEDP, "E_TIPO", "E_ESTRUCT", "E_NAME", "#E_TABELA")
         Assert.True(edp.Count = 1, String.Join("; ", Dialogs.Seen))
         Assert.Equal({"X", act, "Montagem", "20"}, edp(0).Values.ToArray())
+        Assert.Equal(Today.ToString("yyyyMMdd"), Jobs.Records(Lasernet1.fPCFEDP, "E_DATE1").Single()("E_DATE1"))
         Assert.Equal({act, "P001", "2", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
         Assert.Contains(Jobs.Records(Lasernet1.fPCFPRO, "P_PRODUCT", "#P_VEN1E", "#P_VEN2E"), Function(r) r.Values.SequenceEqual({act, "20", "12"}))
     End Sub
@@ -345,6 +347,26 @@ Public Class CustomersTests
         Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
         Assert.Equal({act, "P001", "3", "10"}, Jobs.Records(Lasernet1.fPCFEDI, "I_ESTRUCT", "I_PROD1", "#I_QUANT", "#I_UNIT").Single().Values.ToArray())
         Assert.Equal({act, "30"}, Jobs.Records(Lasernet1.fPCFEDP, "E_ESTRUCT", "#E_TABELA").Single().Values.ToArray())
+    End Sub
+
+    ' Actividades -> PCFR90 -> Adiciona (PCFR92): a product dragged into the components, code and name, then Imprime
+    ' before Guardar: the activity is not saved, so it can't be printed (no other activity is printed instead).
+    <Fact>
+    Public Sub Activity_not_printed_before_it_is_saved()
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0, "P_CUSTO", 6.0)
+        Open(Of PCFR90_Lista_Actividades)("Actividades", Sub(l)
+            Answer(Of PCFR92_Actividade_New)(Sub(n)
+                n.sProduct.Text = "P0"
+                n.btnFam.PerformClick()
+                Jobs.Raise(n.Grid5, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                Jobs.Raise(n.Grid5, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                n.sProd.Text = "ACT000000003" : n.sName.Text = "Montagem"
+                n.btnPrint.PerformClick()
+                n.btnReturn.PerformClick()
+            End Sub)
+            l.miAdd.PerformClick()
+        End Sub)
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Actividade não definida"))
     End Sub
 
     ' Key "Conta Corrente" and a double click open the customer's account: each entry gets its running balance

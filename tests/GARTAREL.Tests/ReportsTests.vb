@@ -611,6 +611,27 @@ Public Class ReportsTests
         Assert.Contains("[T0000DES] 1 linhas", text)
     End Sub
 
+    ' Mini report generator (main menu) on a table whose name has seven letters (PCFINVB): its field ticked and the
+    ' extraction show that table's record, not PCFINV's.
+    <Fact>
+    Public Sub Report_generator_on_a_seven_letter_table()
+        Dim l = Jobs.OpenList(Of PCF180_Lista)("")
+        Jobs.AddRecord(Lasernet1.fPCFINV, "I_NAME", "INVENTARIO A")
+        Jobs.AddRecord(Lasernet1.fPCFINV & "B", "I_NAME", "INVENTARIO B")
+        Dim rows As New List(Of String)
+        Jobs.Answer(Of PCFUTL_Report_Gen1)(Sub(f)
+                                               f.sFile.SelectedIndex = Enumerable.Range(0, f.sFile.Items.Count).First(Function(i) f.sFile.ItemText(i, 0).StartsWith("PCFINVB "))
+                                               For r = 1 To f.Grid1.Rows.Count - 1
+                                                   If Trim(f.Grid1.GetData(r, 2)) = "I_NAME" Then Jobs.Raise(f.Grid1, "OnCellContentClick", New DataGridViewCellEventArgs(1, r - 1))
+                                               Next
+                                               Jobs.Click(f.btnCriaFich)
+                                               For r = 1 To f.Grid2.Rows.Count - 1 : rows.Add(Trim(CStr(f.Grid2.GetData(r, 1)))) : Next
+                                               Jobs.Click(f.btnReturn)
+                                           End Sub)
+        Jobs.Tool(l.MainMenu01, "miReportGen1")
+        Assert.Equal({"INVENTARIO B"}, rows)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Jobs.CloseAll()
     End Sub
