@@ -306,6 +306,7 @@ Partial Public Class PCFN01_Main_Ver4
                 ' A date string starting "  /" is treated as no load date.
                 If Mid(sTmpCARG_DT, 1, 3) <> "  /" Then
                     sTmpCARG_HR = sx_GetString("F_CARG_HR")
+                    If Len(Trim(sTmpCARG_HR)) = 0 Then sTmpCARG_HR = "00:00"
                     ' A one-digit hour is padded, so "9:30" becomes "09:30". Seconds and "Z" are
                     ' appended, and "." is turned into ":" for times stored like "09.30".
                     If Mid(sTmpCARG_HR, 2, 1) = ":" Then
@@ -365,9 +366,9 @@ Partial Public Class PCFN01_Main_Ver4
                     sPREV_DT = Format(CDate(xx_GetDateString("F_PREV_DT")), "yyyy-MM-dd")
                 End If
 
-                ' Only documents other than $ and X read the customer record for the ship-to
-                ' address.
-                If (SAFT2.mDocTp = "$") Or (SAFT2.mDocTp = "X") Then
+                ' Documents other than $ and X, and any document with location "00", read the
+                ' customer record for the ship-to address.
+                If ((SAFT2.mDocTp = "$") Or (SAFT2.mDocTp = "X")) And sLocation <> "00" Then
                     sx_Select(CShort(sTrDPT))
                 Else
                     sx_Select(CShort(rsNORVALIA))
