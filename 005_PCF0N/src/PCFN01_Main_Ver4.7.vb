@@ -281,7 +281,7 @@ Partial Public Class PCFN01_Main_Ver4
                 End If
                 ' Hours are stored with a period, so the Replace turns a stored "10.30" into
                 ' "10:30" in the time part, giving T10:30:00Z.
-                mC3 = Format(CDate(Lasernet4.xx_GetDateString("F_CARG_DT")), "yyyy-MM-dd") + "T" + sx_GetString("F_CARG_HR") + ":00Z"
+                mC3 = Format(CDate(Lasernet4.xx_GetDateString("F_CARG_DT")), "yyyy-MM-dd") + "T" + If(Len(Trim(sx_GetString("F_CARG_HR"))) = 0, "00:00", sx_GetString("F_CARG_HR")) + ":00Z"
                 mC3 = Replace(mC3, ".", ":")
                 If Mid(sx_GetString("F_DCARG_DT"), 1, 2) = Space(2) Then
                     mC5 = ""
