@@ -691,7 +691,7 @@ Partial Public Class PCFN01_Main_Ver4
                 ' document's date.
                 If mNumber = sDocT Then
                     MaxErr += 1
-                    buff = ApolloAPI.sx_GetString("F_CLIENT") & " " & mNumber & " " & xx_GetDateString("F_INV_DT") & " Sit:" & sStatus & " documento duplicado"
+                    buff = ApolloAPI.sx_GetString("F_CLIENT") & " " & mNumber & " " & xx_GetDateString("F_INV_DT") & " Sit:" & ApolloAPI.sx_GetString("F_STATUS") & " documento duplicado"
                     xWriterBox(buff)
                 ElseIf BuffDt <> mNumber Then
                     MaxErr += 1
