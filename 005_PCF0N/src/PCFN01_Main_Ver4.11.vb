@@ -53,13 +53,13 @@ Partial Public Class PCFN01_Main_Ver4
             LeftMargin, lneVal, New StringFormat)
 
             mLineM += 1
-            Linha = Leitor.ReadLine
+            If mLineM < LinesVal Then Linha = Leitor.ReadLine
 
         Loop
 
-        ' The line just read decides whether another page is requested. A Nothing line means the
-        ' log text is exhausted.
-        If Linha IsNot Nothing Then
+        ' Another page is requested while the log text holds lines not yet read; the next page
+        ' starts with the first of them.
+        If Leitor.Peek() <> -1 Then
             Texto.HasMorePages = True
         Else
             Texto.HasMorePages = False
@@ -399,9 +399,10 @@ Partial Public Class PCFN01_Main_Ver4
         ' mResult is reset first, so only xInventory setting it to "1" counts as success.
         mResult = "0"
         xInventory()
+        ' A cancel of the CSV sets mResult back to "0", so no XML is made after it.
+        If mResult = "1" Then xCriaCSV()
 
         If mResult = "1" Then
-            xCriaCSV()
             MsgBox("Extraiu os dados do Inventário. Vai agora criar o ficheiro para enviar à Autoridade Tributária", MsgBoxStyle.Information)
             ' The radio button chooses between the valued and the non-valued XML layout.
             If rbValorizado.Checked = True Then
@@ -462,8 +463,8 @@ Partial Public Class PCFN01_Main_Ver4
                 Application.DoEvents()
             End If
             i = i + 1
-            ' A cancel closes the table and the writer, which leaves a partial CSV on disk. mStop
-            ' is reset so the next run does not stop at once.
+            ' A cancel closes the table and the writer, which leaves a partial CSV on disk, and sets
+            ' mResult to "0". mStop is reset so the next run does not stop at once.
             If mStop Then
                 sx_CloseAll()
                 oWrite.Close()
@@ -471,6 +472,7 @@ Partial Public Class PCFN01_Main_Ver4
                 xWriterBox(mOutStr)
                 btnCancel.Visible = False
                 mStop = False
+                mResult = "0"
                 Exit Function
             End If
             mProdCat = sx_GetString("CAT")
