@@ -8,7 +8,7 @@ Partial Public Class PCFN01_Main_Ver4
     ''' <summary>
     ''' Fills the temp table mInvFile with one row per product that has positive stock. The stock
     ''' comes either from the chosen counted inventory file or from P_STK_INI plus the year's
-    ''' movements. Sets mResult to "1" when it finishes and "0" when input is rejected.
+    ''' movements. Sets mResult to "1" when it finishes and "0" when input is rejected or cancelled.
     ''' </summary>
     Function xInventory()
         Dim li_file, li_tag, li_area, li_stockArea, li_anuarioArea As Object
@@ -268,7 +268,7 @@ Partial Public Class PCFN01_Main_Ver4
                 Application.DoEvents()
 
                 ' Cancelling here leaves the loop at once, and the function still closes all areas
-                ' and sets mResult to "1".
+                ' and sets mResult to "0".
                 If lCancel = True Then
                     Exit While
                 End If
@@ -394,7 +394,7 @@ Partial Public Class PCFN01_Main_Ver4
         Label3.Text = "Completo"
         Label3.Refresh()
 
-        mResult = "1"
+        mResult = If(lCancel, "0", "1")
 
     End Function
 
