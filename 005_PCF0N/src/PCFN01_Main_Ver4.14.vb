@@ -213,7 +213,7 @@ Partial Public Class PCFN01_Main_Ver4
             Dim mRecno = sx_RecNo()
             Dim mOrdTaxa = "T"
             Dim mOrdCambio = 1.0
-            Dim mOrdRound
+            Dim mOrdRound = Val(mDec)
 
             ' Every header is rewritten with tax flag "T" and exchange rate 1.0 before these
             ' fields are read back below, so the items receive these values, not the earlier ones.
