@@ -273,7 +273,7 @@ Public Class SaftTests
     <Fact>
     Public Sub Recalc_rewrites_the_quotes()
         sx_Use(Data & "PCFORC", "PCFORC", 0, 2)
-        sx_PutDouble("K_GROSS", 0) : sx_Commit() : sx_Close()
+        sx_PutDouble("K_GROSS", 0) : sx_PutDouble("K_ROUND", 2) : sx_Commit() : sx_Close()
         ' the next quote of the series, not signed (the first of a series is not checked)
         Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_TOTLIQ", 12.3, "K_SERIE", "ORC25")
         ' an open quote keeps its totals
@@ -281,6 +281,8 @@ Public Class SaftTests
         Rec("PCFITE", "I_ORCAM", "OR-00003", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 5.0, "I_UNIT", 10.0, "I_DESCT", 10.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
         F.btnRecalc.PerformClick()
         Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
+        ' the first quote keeps the company's 2 decimals
+        Assert.Equal("2", Field("PCFORC", "PCFORC1", "OR-00001", "K_ROUND"))
         Assert.Equal("80.00", Field("PCFORC", "PCFORC1", "OR-00001", "K_GROSS"))
         Assert.Equal("50.00|5.00", Field("PCFORC", "PCFORC1", "OR-00003", "K_GROSS") & "|" & Field("PCFORC", "PCFORC1", "OR-00003", "K_TOTDES"))
         ' its signature is made again, with the start's key: openssl verifies it against the signed text
