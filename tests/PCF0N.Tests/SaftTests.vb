@@ -99,6 +99,21 @@ Public Class SaftTests
     End Sub
 
     <Fact>
+    Public Sub Extrai_writes_a_receipt_invoice_with_its_customer_address_and_load_time()
+        ' a fatura-recibo at the customer's address (location 00), loaded on 10/11/2025 at no hour given
+        Doc("$", "FR-00001", 12.3, 2.3, {"P1", 1.0, 10.0, 23.0})
+        sx_Use(Data & "PCFFCT", "PCFFCT", 0, 2)
+        sx_GoBottom() : sx_PutDateString("F_CARG_DT", Nov10) : sx_Commit() : sx_Close()
+        If File.Exists(F.sFich.Text) Then File.Delete(F.sFich.Text)
+        F.btnExtract.PerformClick()
+        Dim x As New XmlDocument, ns As New XmlNamespaceManager(x.NameTable)
+        x.Load(F.sFich.Text)
+        ns.AddNamespace("s", "urn:OECD:StandardAuditFile-Tax:PT_1.04_01")
+        Dim fr = x.SelectSingleNode("//s:Invoice[s:InvoiceNo='FR 2025/00001']", ns)
+        Assert.Equal("Porto|2025-11-10T00:00:00Z", fr.SelectSingleNode("s:ShipTo/s:Address/s:City", ns).InnerText & "|" & fr.SelectSingleNode("s:MovementStartTime", ns).InnerText)
+    End Sub
+
+    <Fact>
     Public Sub Valida_of_a_cut_short_file_reports_it_invalid()
         ' an export stopped halfway leaves the file unclosed
         File.WriteAllText(F.sFich.Text, "<?xml version=""1.0""?><AuditFile><Header>")
