@@ -193,6 +193,8 @@ Public Class PCFMAP_DES_Descontos
         sx_SetOrder(sx_TagArea("TmpCdx1"))
         w_cli = XUSE(fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))
+        Dim w_for = XUSE(fPCFFOR, "SHARE")
+        sx_SetOrder(sx_TagArea("PCFFOR1"))
         w_fich = XUSE(fPCFFAM, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFAM1"))
         ' The opens above leave the family table current, so the discount table is selected before
@@ -273,11 +275,12 @@ Public Class PCFMAP_DES_Descontos
                 w_p4 = sx_GetString("D_PROD4")
                 w_i4 = sx_GetDouble("D_PRE4")
 
-                sx_Select(CShort(w_cli))
+                ' A supplier's discount takes its name from the supplier file.
+                sx_Select(CShort(If(mType = "F", w_for, w_cli)))
                 sx_Seek(w_nome)
                 ' A client code not found in the client file leaves the name blank.
                 If sx_Eof = 0 Then
-                    w_com = sx_GetString("C_NAME")
+                    w_com = sx_GetString(If(mType = "F", "F_NAME", "C_NAME"))
                 Else
                     w_com = ""
                 End If
