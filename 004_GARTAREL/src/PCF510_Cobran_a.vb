@@ -555,6 +555,7 @@ Public Class PCF510_Cobrança
         ' Calcular nova letra
         XUSE(fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mNum As Object
         If sTipoCob.CheckedIndex = 2 Then
             Dim mLetNum = sx_GetString("R_LETNUM")
@@ -572,6 +573,7 @@ Public Class PCF510_Cobrança
             mNum = Mid(mPagNum, 1, 3) + Mid(100001 + mPagMult, 2, 5)
             sx_PutString("R_PAGNUM", mNum)
         End If
+        sx_Commit()
         sx_Close()
 
         sCheque.Text = mNum
