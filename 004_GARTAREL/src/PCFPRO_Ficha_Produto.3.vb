@@ -219,7 +219,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         If sStkIni.Text > 0 Then
             ' Average initial cost is stock value divided by initial stock. For example, 25.00 /
             ' 10 gives 2.5. An initial stock of zero or less shows 0 instead of dividing.
-            sPMCInit.Text = vPrecoCusto1 / Val(sStkIni.Text)
+            sPMCInit.Text = vPrecoCusto1 / CDbl(sStkIni.Text)
         Else
             sPMCInit.Text = 0
         End If
@@ -230,7 +230,7 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         ' Current stock is initial plus in minus out. For example, 10 + 5 - 3 gives 12. It is
         ' computed from the record, never stored.
-        mSum4 = (Val(sStkIni.Text) + Val(sStkIn.Text)) - Val(sStkOut.Text)
+        mSum4 = (CDbl(sStkIni.Text) + CDbl(sStkIn.Text)) - CDbl(sStkOut.Text)
 
         sStkAct.Text = mSum4
         sStkAct2.Text = mSum4

@@ -126,7 +126,7 @@ Partial Public Class PCFPRO_Ficha_Produto
     End Sub
 
     Private Sub sPMCInit_Change(sender As Object, e As EventArgs) Handles sPMCInit.Change
-        If Val(sPMCInit.Text) > 0 Then
+        If CDbl(sPMCInit.Text) > 0 Then
             sStkVal.Text() = sStkIni.Text * sPMCInit.Text
         Else
             sStkVal.Text() = 0
