@@ -213,6 +213,34 @@ Public Class DialogsTests
         Assert.Equal({"00000002"}, codes)
     End Sub
 
+    ' Indexing rebuilds each tag of a table with several under its own name: the receivables' seven (PCFREC3 of the
+    ' post-dated list, PCFREC4 of the receipts ...).
+    <Fact>
+    Public Sub Indexing_keeps_every_tag_of_a_table()
+        Dim f As New PCFSYS_Indexação
+        f.Show()
+        f.UltraButton1.PerformClick()
+        f.btnReturn.PerformClick()
+        Dim cdx = IO.File.ReadAllText(Lasernet1.mPath1 & "PCFREC.CDX")
+        For n = 1 To 7
+            Assert.Contains("TAG" & vbTab & "PCFREC" & n & vbTab, cdx)
+        Next
+        Assert.Contains("TAG" & vbTab & "PCFREC3" & vbTab & "DTOS(R_VENC_DT)+R_CLIENT" & vbTab, cdx)
+    End Sub
+
+    ' Documents archive (toolbar "Scanner") with no documents: Ver and a click on the grid open nothing.
+    <Fact>
+    Public Sub Empty_archive_views_nothing()
+        Job(Sub() Tool(F180.Toolbar1, "Scanner"), Sub(f)
+                                                     Dim l = DirectCast(f, PCFSYS_List_Documents)
+                                                     GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(l, {EventArgs.Empty})
+                                                     l.btnView.PerformClick()
+                                                     Raise(l.Grid3, "OnClick", EventArgs.Empty)
+                                                     l.btnReturn.PerformClick()
+                                                 End Sub)
+        Assert.True(Dialogs.Seen.Count = 1, String.Join("; ", Dialogs.Seen)) ' the archive itself
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Login.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
