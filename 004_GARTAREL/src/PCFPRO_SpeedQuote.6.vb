@@ -113,7 +113,7 @@ Partial Public Class PCFPRO_SpeedQuote
 
     Private Sub miSaveTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSaveTemp.Click
         Dim a1 As String
-        If Grid5.Rows.Count > 0 Then
+        If Grid5.Rows.Count > 1 AndAlso Grid5.GetData(1, 1) <> Nothing Then
             If MsgBox("Este Orçamento Temporário tem o nome " & mOTNum & vbCrLf & vbCrLf & "Quer mudar o nome?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' a1 has not been assigned yet, so the suggested name is always "OT_".
                 If Trim(a1) = "" Then
