@@ -16,6 +16,7 @@ Partial Public Class PCF180_Lista
         If mGridActive Then
 
             'data from the grid
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None : Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never : Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
             Grid1.ShowCursor = False

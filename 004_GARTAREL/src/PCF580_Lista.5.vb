@@ -344,6 +344,7 @@ Partial Public Class PCF580_Lista
         If mGridActive = True Then
             ' The last grid column holds the record number of the receipt in the receipts file,
             ' and sx_Go below moves to that record.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             ' The grid is put back in its idle look before any dialog opens, so one pick runs one
             ' action; a new action needs the toolbar or menu to arm the grid again.

@@ -368,6 +368,7 @@ Partial Public Class PCF770_Lista
             ' The record number sits in the grid's last column and column 1 holds the account
             ' type; both are read before any dialog opens, so the dialogs can use mPointer1 and
             ' mTipoConta.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = CDbl(Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1))
             mTipoConta = CStr(Grid1.GetData(Grid1.Row, 1))
             ' Selection mode is switched off before the dialog opens, so a later Enter does
