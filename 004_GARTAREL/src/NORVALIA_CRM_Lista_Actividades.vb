@@ -138,6 +138,7 @@ Public Class NORVALIA_CRM_Lista_Actividades
             ' The record number is read from the last grid column and the client code from column
             ' 1. Both rely on the row layout built in xShowActividades, where the record number is
             ' appended last.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Sub
             mActivRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             zCliCode = Grid1.GetData(Grid1.Row, 1)
 

@@ -212,6 +212,7 @@ Public Class PCFK40_Lista_FollowUps
         If mGridActive = True Then
             ' The record number is read before the grid style is reset and before any dialog
             ' opens.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mFlupRec = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             mGridActive = False
 

@@ -237,6 +237,7 @@ Public Class PCFR90_Lista_Actividades
         ' Actions run only after a menu item has armed the grid and set mSubFunction2; Escape
         ' disarms it.
         If mGridActive = True Then
+            If Grid4.Row < Grid4.Rows.Fixed Then Exit Function
             mPointerA1 = Grid4.GetData(Grid4.Row, Grid4.Cols.Count - 1)
 
             Grid4.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
