@@ -344,6 +344,7 @@ Public Class PCFPRO_Fabrico_Lista
         If mGridActive1 = True Then
             ' Takes the record number from the hidden last column. That is a physical record
             ' number, so sx_Go reaches it without seeking.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             Dranovik1.mPointerG1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -429,6 +430,7 @@ Public Class PCFPRO_Fabrico_Lista
         Dim mReturnVal As Object
         If mGridActive2 = True Then
             ' Same hidden last column as Grid1: the physical PCFTRA record number.
+            If Grid2.Row < Grid2.Rows.Fixed Then Exit Function
             Dranovik1.mPointerG2 = Grid2.GetData(Grid2.Row, Grid2.Cols.Count - 1)
             Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
