@@ -15,6 +15,7 @@ Partial Public Class PCF280_Lista
         'First we need to verify if a command was requested through grid (right click)
         If mGridActive = True Then
             'Fill variables needed 
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, (Grid1.Cols.Count - 1))
             ' Provisional value only: the record read below replaces mForCode with F_CLIENT.
             mForCode = Grid1.GetData(Grid1.Row, 2)

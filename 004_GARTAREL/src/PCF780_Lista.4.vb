@@ -14,6 +14,7 @@ Partial Public Class PCF780_Lista
 
             ' The last grid column holds the record number of the payment, which sx_Go uses below
             ' to reach the same row in the payments table.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             mTipoConta = Grid1.GetData(Grid1.Row, 1)
             mGridActive = False

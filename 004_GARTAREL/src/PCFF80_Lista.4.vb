@@ -15,6 +15,7 @@ Partial Public Class PCFF80_Lista
         If mGridActive = True Then
             ' The last grid column holds the record number that sx_Go uses below to reach the
             ' matching PCFENC record.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             ' Undoes the armed look (Heavy focus, DarkSeaGreen) set by the menu handlers, so the
             ' grid shows it is no longer waiting for a row.

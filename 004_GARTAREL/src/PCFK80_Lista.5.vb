@@ -102,6 +102,7 @@ Partial Public Class PCFK80_Lista
         If mGridActive = True Then
             ' The record number comes from the last grid column. sx_Go uses it later, so that
             ' column must hold Recno.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = CDbl(Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)) 'Recno
 
             ' The focus highlight is dropped and the cursor hidden while the action runs. The menu

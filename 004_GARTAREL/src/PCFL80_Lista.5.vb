@@ -115,6 +115,7 @@ Partial Public Class PCFL80_Lista
         If mGridActive = True Then
 
             ' The last grid column holds the record number used by sx_Go below.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
 
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
