@@ -250,6 +250,7 @@ Partial Public Class PCFIVL_Lista
             Case True
                 ' The selected row's last column holds the value passed to sx_Go below. CDbl
                 ' throws if that cell holds non-numeric text.
+                If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
                 mPointer1 = CDbl(Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1))
                 ' Restores the unarmed grid look before any dialog opens, so the highlight does
                 ' not stay on while the user works in it.

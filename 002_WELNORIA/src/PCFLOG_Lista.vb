@@ -494,6 +494,7 @@ Public Class PCFLOG_Lista
         If Lasernet1.mGridActive Then
             ' The record number is read from the last column, so Show_Data must keep sx_RecNo as
             ' the final field of each row or this picks up the wrong value.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             Lasernet1.mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

@@ -10,6 +10,7 @@ Partial Public Class PCF590_Lista
         If mGridActive = True Then
             ' The last grid column holds the record number in the temporary table, which is used
             ' by sx_Go below.
+            If Grid1.Row < Grid1.Rows.Fixed Then Exit Function
             mPointer1 = Grid1.GetData(Grid1.Row, Grid1.Cols.Count - 1)
             mGridActive = False
             Me.Grid1.FocusRect = FocusRectEnum.None
