@@ -1,4 +1,4 @@
-' The dialogs of issue 11 reached from their callers as the user does: the supervisor's password (PCF122, a price
+' The dialogs reached from their callers as the user does: the supervisor's password (PCF122, a price
 ' below cost), the calculator and calendar (list toolbar), the references table (main menu), the price input of a
 ' product with no list price (PCF120, a product dropped on the lines) and the customers' Descobre (NORVALIA).
 Imports System.Reflection

@@ -1,4 +1,4 @@
-' 003_PCF03's jobs from Form1, each through the form's own menu items and buttons.
+' PCF03's jobs from Form1, each through the form's own menu items and buttons.
 Imports PCF03
 Imports PdfSharp.Pdf
 Imports PdfSharp.Pdf.IO

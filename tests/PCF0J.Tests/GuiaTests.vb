@@ -1,4 +1,4 @@
-' 001_PCF0J's jobs on one guide, in the session its start sets up: PCFJ10 saves the guide's postal codes and plate,
+' PCF0J's jobs on one guide, in the session its start sets up: PCFJ10 saves the guide's postal codes and plate,
 ' PCFJ20 refuses a bad AT code and stores a good one; each checks PCFFCT and the PCFLOG line after.
 Imports Apollo.ApolloAPI
 Imports PCF0J

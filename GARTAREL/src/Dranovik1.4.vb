@@ -1,5 +1,5 @@
 ' Module routines that the callers use and no file of the first commit held, written from their callers and
-' from the routines beside them (xCalcDocForn, xCalcEncFor, 001's xLog, Teste_07_Open_SSL's signature).
+' from the routines beside them (xCalcDocForn, xCalcEncFor, PCF0J's xLog, Teste_07_Open_SSL's signature).
 Imports Apollo.ApolloAPI
 
 Partial Module Lasernet1
@@ -83,7 +83,7 @@ Partial Module Lasernet1
         Return mTotComIva
     End Function
 
-    ' Writes one line to the activity log PCFLOG (as 001's xLog does).
+    ' Writes one line to the activity log PCFLOG (as PCF0J's xLog does).
     Public Function xLog(ByVal Accao, ByVal Objecto, ByVal Documento, ByVal Cliente, ByVal Produto, ByVal Diversos, ByVal Actividade)
         XUSE(fPCFLOG, "RW")
         sx_AppendBlank()

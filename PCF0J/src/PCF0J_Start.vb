@@ -1,4 +1,4 @@
-' The start of 001_PCF0J: PCF0J <guide number> [J10|J20] opens the guide's data (PCFJ10, the default) or its AT code (PCFJ20).
+' The start of PCF0J: PCF0J <guide number> [J10|J20] opens the guide's data (PCFJ10, the default) or its AT code (PCFJ20).
 Imports Apollo.ApolloAPI
 Module PCF0J_Start
 

@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports Apollo.ApolloAPI
 
-' Built once, in 005_PCF0N (PCF0N.vbproj compiles this file as its module SAFT1; 001 uses it from there):
+' Built once, in PCF0N (PCF0N.vbproj compiles this file as its module SAFT1; 001 uses it from there):
 ' its routines work on the globals of 005's SAFT2, so the globals that SAFT2 also declares are declared there only.
 Module SAFT1
 
