@@ -1,6 +1,6 @@
 Imports Apollo.ApolloAPI
 
-' xVerify_Hash_ORC (btnRecalc) was held only by 002's copy of this form (WELNORIA/src/PCFN01_Main_Ver4.16.vb, left out
+' xVerify_Hash_ORC (btnRecalc) was held only by 002's copy of this form (WELNORIA/src/PCFN01_Main_Ver4.QuoteHashCheck.vb, left out
 ' of the build); it joins the built copy here, reading 005's globals (SAFT2) where 002 read Dranovik1's.
 Partial Public Class PCFN01_Main_Ver4
 
