@@ -16,7 +16,7 @@ Partial Module Lasernet2
     'xReceivables
     'xInvoiced
 
-    ' (these globals are declared once, in Dranovik2.vb)
+    ' (these globals are declared once, in Lasernet2.Globals.vb)
 
 
     'SUBPROGRAMA

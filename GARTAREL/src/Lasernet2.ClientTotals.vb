@@ -37,7 +37,7 @@ Partial Module Lasernet2
     '   Admin Functions
     '------------------------------------------------------------------------------------------------------------
 
-    ' (these globals are declared once, in Dranovik2.vb)
+    ' (these globals are declared once, in Lasernet2.Globals.vb)
 
     Function xComprasUltAno()
         zFactLastYear = 0.0

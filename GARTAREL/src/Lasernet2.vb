@@ -9,7 +9,7 @@ Imports System.Net.Mail
 
 Partial Module Lasernet2
 
-    ' (these globals are declared once, in Dranovik2.vb)
+    ' (these globals are declared once, in Lasernet2.Globals.vb)
 
     ''' <summary>
     ''' Creates the three empty tables. The customer table path comes from the parameter, but the

@@ -269,7 +269,7 @@ Public Class SalesDocumentTests
         Dim export = Jobs.ReportExport()
         f180.btnPrint.PerformClick()
         Assert.True(File.Exists(export), Seen())
-        Assert.DoesNotContain(Dialogs.Seen, Function(x) x.Contains("| Test ")) ' no test box per copy (Lasernet2.7)
+        Assert.DoesNotContain(Dialogs.Seen, Function(x) x.Contains("| Test ")) ' no test box per copy (Lasernet2.InvoiceHeader)
         Dim text = File.ReadAllLines(export).ToList(), items = text.FindIndex(Function(l) l.StartsWith("[F0000MOV]"))
         Assert.Equal("CR_PCF170.rpt", text(0))
         Assert.Equal({"[F0000FCT] 3 linhas", "[F0000MOV] 1 linhas"}, text.Where(Function(l) l.StartsWith("[")).ToArray())
