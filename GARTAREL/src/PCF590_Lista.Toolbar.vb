@@ -5,7 +5,7 @@ Imports Infragistics.Win
 Imports C1.Win.C1FlexGrid
 Imports Apollo.ApolloAPI
 
-' Main menu, toolbar and grid keys of the receivables list, joined as in PCF580_Lista.5.vb.
+' Main menu, toolbar and grid keys of the receivables list, joined as in PCF580_Lista.Toolbar.vb.
 Partial Public Class PCF590_Lista
     Inherits System.Windows.Forms.Form
 
