@@ -104,7 +104,7 @@ Partial Public Class PCFK23_ListItems
         Grid2.Rows(0).Selected = True
     End Function
 
-    ' The keys, buttons and menu items of the lines (models PCFL23.3.vb Grid1_KeyPress/KeyDown, PCFL23.2.vb m1Add/m1Tot/btnAdd).
+    ' The keys, buttons and menu items of the lines (models PCFL23.Keys.vb Grid1_KeyPress/KeyDown, PCFL23.Load.vb m1Add/m1Tot/btnAdd).
     Private Sub Grid1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Grid1.KeyPress
         Select Case UCase(e.KeyChar)
             Case Chr(27)

@@ -74,7 +74,7 @@ Partial Public Class PCFL24
     ''' </summary>
     Private mEncDt As Date
     Private mPrevDt As Date
-    ' Read from the order header on load (PCFL24.2.vb).
+    ' Read from the order header on load (PCFL24.Load.vb).
     Private mPrazo As Integer, mControl As String, mAutoriza As String, mTaxa As String, mEncNum As String
     Private mPmc As Double
     ''' <summary>
