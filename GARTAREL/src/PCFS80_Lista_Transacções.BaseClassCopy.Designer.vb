@@ -1,4 +1,0 @@
-Partial Class PCFS80_Lista_Transacções
-    Inherits System.Windows.Forms.Form
-
-End Class
