@@ -4,7 +4,7 @@ Public Class AbreFicheiro
     Inherits System.Windows.Forms.Form
     Dim mActive As Boolean
 
-    Private Sub Progress_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AbreFicheiro_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Label1.Text = "O ficheiro " + mFileid
         Label3.Visible = False
         mactive = True

@@ -7,7 +7,7 @@ Imports Apollo.ApolloAPI
 Public Class NORVALIA_Activity
     Private mActivNum As String = ""
 
-    Private Sub NORVALIA_New_Activity_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_Activity_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mCount As Object
         Dim xx As Object
 

@@ -8,7 +8,7 @@ Imports Apollo.ApolloAPI
 Partial Public Class NORVALIA_CRM_Actividade_Tipo1
     Inherits System.Windows.Forms.Form
 
-    Private Sub NORVALIA_CRM_Add_Contacto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_CRM_Actividade_Tipo1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         mCliCode = zCliCode
 

@@ -60,7 +60,7 @@ Public Class NORVALIA_CRM_Agenda
     Me.C1Schedule1.ViewType = C1.Win.C1Schedule.ScheduleViewEnum.DayView
   End Sub
 
-  Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+  Private Sub NORVALIA_CRM_Agenda_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     ' Saves on every close without asking, overwriting the file even when nothing changed.
     C1Schedule1.DataStorage.Export(fPCFAGE, C1.C1Schedule.FileFormatEnum.XML)
   End Sub

@@ -11,7 +11,7 @@ Public Class NORVALIA_CRM_Imprime_Actividades
 
     Dim w_file As String
 
-    Private Sub PCFMAP_CLI_Actividades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_CRM_Imprime_Actividades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' *******************************
         ' Executes when form is loaded ***
         ' *******************************

@@ -26,7 +26,7 @@ Public Class NORVALIA_CRM_Lista_Actividades
     ''' </summary>
     Private mFilterAct As String = ""
 
-    Private Sub NORVALIA_CRM_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_CRM_Lista_Actividades_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sSelect.Visible = False
         NicePanel1.Visible = False
 

@@ -7,7 +7,7 @@ Public Class NORVALIA_CRM_Lista_Campanhas
 
     Private mLoaded As Boolean = False
     Private mOperation As String
-    Private Sub NORVALIA_Campanhas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_CRM_Lista_Campanhas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Grid1.Rows.Count = 1
         Grid1.AllowEditing = False
         Grid1.ExtendLastCol = True

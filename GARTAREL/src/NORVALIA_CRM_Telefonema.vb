@@ -18,7 +18,7 @@ Public Class NORVALIA_CRM_Telefonema
     ''' Reserves the next activity number. It keeps incrementing the counter in R_ACTIVNUM until the
     ''' number is not already present in the PCFMKT2 index.
     ''' </summary>
-    Private Sub NORVALIA_CRM_Add_Telefonema_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_CRM_Telefonema_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mNum, mSeq, mActNum
         Dim mOK1 = True
         While mOK1

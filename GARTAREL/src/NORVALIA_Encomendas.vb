@@ -21,7 +21,7 @@ Public Class NORVALIA_Encomendas
     Dim dataTable1 As New DataTable("Orders")
 
 
-    Private Sub PCFENC_Encomendas_de_Clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_Encomendas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         set_prompts(mLang)
 
@@ -195,7 +195,7 @@ Public Class NORVALIA_Encomendas
 
     End Function
 
-    Private Sub PCFENC_Encomendas_de_Clientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub NORVALIA_Encomendas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' KeyPreview is on, so Escape reaches the form even while the grid has focus.
             Me.Dispose()

@@ -6,7 +6,7 @@ Partial Public Class NORVALIA_Generic_Info
     ''' xShowData does no calculation apart from the credit limit sums, so every loader and
     ''' calculation call below must run before it.
     ''' </summary>
-    Private Sub PCFGEN_Generic_Info_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub NORVALIA_Generic_Info_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If mSmallScreen = True Then
             Me.WindowState = FormWindowState.Maximized
         End If
@@ -217,7 +217,7 @@ Partial Public Class NORVALIA_Generic_Info
         myForm.ShowDialog()
     End Sub
 
-    Private Sub PCFGEN_Generic_Info_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub NORVALIA_Generic_Info_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
             Exit Sub

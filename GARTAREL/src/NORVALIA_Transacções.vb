@@ -158,7 +158,7 @@ Public Class NORVALIA_Transacções
         Return True
     End Function
 
-    Private Sub PCFENC_Encomendas_de_Clientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub NORVALIA_Transacções_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

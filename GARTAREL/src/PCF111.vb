@@ -10,7 +10,7 @@ Public Class PCF111
 
     Dim mTop As Integer = 88, mWid1 As Integer = 104, mLef1T As Integer = 120, mLef1B As Integer = 232, mWid2 As Integer = 304, mLef2T As Integer = 24, mLef2B As Integer = 336
 
-    Private Sub PCFL21_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF111_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call xSetTooltips()
 
@@ -126,7 +126,7 @@ Public Class PCF111
 
     End Sub
 
-    Private Sub PCFL21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF111_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             ' KeyPreview is on, so Escape closes the form from any control.

@@ -306,7 +306,7 @@ PULAR0:
     ''' Enter and Down move to the next control, Up moves to the previous one, and Escape closes the
     ''' form.
     ''' </summary>
-    Private Sub PCFL22_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF112_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Dispose()
         ElseIf e.KeyCode = Keys.Return Or e.KeyCode = Keys.Down Then

@@ -15,7 +15,7 @@ Imports System.Globalization.CultureInfo
 Partial Public Class PCF120
 	Inherits System.Windows.Forms.Form
 
-	Private Sub PCFL23_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub PCF120_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		xSetTooltips()
 		Dim DC1 As DataColumn
 		' Grid2 looks columns up by these same names below, so a rename must be made in both

@@ -11,7 +11,7 @@ Public Class PCF128_Copia_Itens
     ''' mFunction picks the source document kind, and the matching name is shown next to the number
     ''' box.
     ''' </summary>
-    Private Sub PCF128_Copia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCF128_Copia_Itens_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If mFunction = "Fact" Then
             xDoc = "Fatura"
         ElseIf mFunction = "GR" Then

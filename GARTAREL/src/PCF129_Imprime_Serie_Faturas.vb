@@ -15,7 +15,7 @@ Public Class PCF129_Imprime_Serie_Faturas
     Dim DT3 As New DataTable("Docs")
     Dim mLoading As Boolean = True
 
-    Private Sub PCF129_Serie_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF129_Imprime_Serie_Faturas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DT3.Columns.Add("Numero")
         DT3.Columns.Add("Data")

@@ -4,7 +4,7 @@ Public Class PCF132_Copia_Orçamento
 
     Dim DT1 As New DataTable("Orçamentos")
 
-    Private Sub PCFORC_Lista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF132_Copia_Orçamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim xcolumn As DataColumn
 

@@ -12,7 +12,7 @@ Partial Public Class PCF210_FctHdr_Add
 
     End Sub
 
-    Private Sub PCF210_Header_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF210_FctHdr_Add_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim vCount, vPos, vPosition As Object
         Dim vIndex As Integer
 
@@ -299,7 +299,7 @@ Partial Public Class PCF210_FctHdr_Add
 
     End Sub
 
-    Private Sub PCFL22_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF210_FctHdr_Add_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         ElseIf e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then

@@ -119,7 +119,7 @@ Public Class PCF211_Novo_Documento
         End If
     End Sub
 
-    Private Sub PCFL21_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF211_Novo_Documento_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' termina o programa
             Me.Dispose()

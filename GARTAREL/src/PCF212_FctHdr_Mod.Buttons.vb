@@ -14,7 +14,7 @@ Partial Public Class PCF212_FctHdr_Mod
             sCambio.Enabled = True
         End If
     End Function
-    Private Sub PCFL22_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF212_FctHdr_Mod_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         ElseIf e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then

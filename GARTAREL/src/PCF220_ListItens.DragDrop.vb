@@ -295,7 +295,7 @@ Partial Public Class PCF220_ListItens
         Dranovik1.mFilter = "Gen"
         Call xOpenProd(Dranovik1.mFilter)
     End Sub
-    Private Sub PCF224_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PCF220_ListItens_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Grid1.Focus()
     End Sub
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click

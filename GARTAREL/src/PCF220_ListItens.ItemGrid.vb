@@ -239,7 +239,7 @@ Partial Public Class PCF220_ListItens
 
     End Sub
 
-    Private Sub PCFL23_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF220_ListItens_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Dispose()
     End Sub
 

@@ -438,7 +438,7 @@ Public Class PCF222_AddItem
         End If
     End Sub
 
-    Private Sub PCF122_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Activated
+    Private Sub PCF222_AddItem_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Activated
         ' Each activation returns focus to the product field.
         sProduct.SetFocus()
     End Sub

@@ -38,7 +38,7 @@ Public Class PCF229_Totais
         Me.Dispose()
     End Sub
 
-    Private Sub PCFL27_Totais_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF229_Totais_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Dispose()
     End Sub
 

@@ -222,7 +222,7 @@ Partial Public Class PCF280_Lista
         mGridActive = True
     End Sub
 
-    Private Sub PCFF80_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+    Private Sub PCF280_Lista_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
     End Sub
 

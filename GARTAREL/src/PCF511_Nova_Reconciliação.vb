@@ -13,7 +13,7 @@ Public Class PCF511_Nova_Reconciliação
     Dim mLef2T As Integer = 24
     Dim mLef2B As Integer = 336
 
-    Private Sub PCF510_Nova_Reconciliação_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF511_Nova_Reconciliação_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '********************************************
         '*          Tooltips para os pontos de ajudo
         '********************************************
@@ -100,7 +100,7 @@ Public Class PCF511_Nova_Reconciliação
             xPosCli()
         End If
     End Sub
-    Private Sub PCFL21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF511_Nova_Reconciliação_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Key code 27 is Escape.
         If e.KeyCode = 27 Then
             Me.Dispose()

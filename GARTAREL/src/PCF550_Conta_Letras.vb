@@ -255,7 +255,7 @@ Public Class PCF550_Conta_Letras
         xShowAccount()
     End Sub
 
-    Private Sub NORVALIA_Conta_Corrente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF550_Conta_Letras_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -166,7 +166,7 @@ Public Class PCF570_Saldos_a_Receber
             xPosVend()
         End If
     End Sub
-    Private Sub PCFL32S_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF570_Saldos_a_Receber_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -208,7 +208,7 @@ Public Class PCF572_Lista_de_Cobranças
         If sVendCode.Width = mWid2 Then Call xPosVend()
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF572_Lista_de_Cobranças_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Dispose()
     End Sub
 

@@ -116,7 +116,7 @@ Public Class PCF573_Lista_de_Recibos
             xPosCli()
         End If
     End Sub
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF573_Lista_de_Recibos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Escape Then
             Me.Dispose()
         End If

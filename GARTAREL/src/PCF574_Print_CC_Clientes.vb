@@ -211,7 +211,7 @@ Public Class PCF574_Print_CC_Clientes
         End If
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCF574_Print_CC_Clientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Dispose()
     End Sub
 

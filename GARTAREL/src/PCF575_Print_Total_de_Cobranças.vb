@@ -25,7 +25,7 @@ Public Class PCF575_Print_Total_de_Cobranças
     Private mNumFacts As Object
     Private mTotalFact As Object
 
-    Private Sub PCF570_Print_Total_de_Cobranças_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF575_Print_Total_de_Cobranças_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         ' ** descarregar listas
         DranovikX.XUSE(Dranovik1.fPCFVEN, "SHARE")

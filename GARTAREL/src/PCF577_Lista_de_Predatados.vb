@@ -20,7 +20,7 @@ Public Class PCF577_Lista_de_Predatados
     Dim mDays As Integer
     Dim mVencDt As Date
 
-    Private Sub PCF571_Lista_de_Predatados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF577_Lista_de_Predatados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' *****************************
         ' * Racalcula constante Vendd *

@@ -112,7 +112,7 @@ Public Class PCF593_Pede_Pagamento
 
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCF593_Pede_Pagamento_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' Escape closes the form, the same as Desiste.
             Me.Dispose()

@@ -443,7 +443,7 @@ Partial Public Class PCF770_Lista
     End Function
 
 
-    Private Sub PCFF80_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub PCF770_Lista_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
 

@@ -49,7 +49,7 @@ Public Class PCF781_View_Pagamento
     ''' <summary>
     ''' Opens the payments file, shows the record at mPointer1, then closes the file.
     ''' </summary>
-    Private Sub PCF780_View_Pagamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCF781_View_Pagamento_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim retval As Object
 
         ' Abre Ficheiros

@@ -13,7 +13,7 @@ Public Class PCFF11_Nova_Encomenda
     Dim mLef2T As Integer = 24
     Dim mLef2B As Integer = 336
 
-    Private Sub PCFF10_Nova_Encomenda_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFF11_Nova_Encomenda_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ix As Integer
 
         '================================================================

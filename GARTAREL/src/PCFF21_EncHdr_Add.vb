@@ -280,7 +280,7 @@ mOrdNum:
 
     End Sub
 
-    Private Sub PCFL21_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFF21_EncHdr_Add_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         Select Case e.KeyCode
             Case Keys.Escape

@@ -253,7 +253,7 @@ Partial Public Class PCFF22_EncHdr_Mod
 
     End Sub
 
-    Private Sub PCFL21_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFF22_EncHdr_Mod_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         ElseIf e.KeyCode = Keys.Tab Then

@@ -13,7 +13,7 @@ Public Class PCFF23_ListItems
     Private mLoadingGrid As Boolean
     Dim mControlField As String
 
-	Private Sub PCFF21_Encomenda_Details_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub PCFF23_ListItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.xSetTooltips()
 

@@ -1098,7 +1098,7 @@ Public Class PCFF24_AddItem
     ''' <summary>
     ''' Each time the form is activated, focus goes back to sProduct.
     ''' </summary>
-    Private Sub PCFL24_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PCFF24_AddItem_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.sProduct.SetFocus()
     End Sub
 

@@ -308,7 +308,7 @@ Public Class PCFF25_ModItem
         sDesc1.Focus()
     End Function
 
-    Private Sub PCFL25_Modify_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFF25_ModItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         ElseIf e.KeyCode = Keys.Tab Then
@@ -398,7 +398,7 @@ Public Class PCFF25_ModItem
         sDesct4.Refresh()
     End Sub
 
-    Private Sub PCFK25_Modify_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub PCFF25_ModItem_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         sDesc1.SetFocus()
     End Sub
 

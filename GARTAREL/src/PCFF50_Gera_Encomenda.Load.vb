@@ -22,7 +22,7 @@ Partial Public Class PCFF50_Gera_Encomenda
     'Sequência seguida [ Load; activate; Enabled ]
 
 
-    Private Sub PCFF14_Gera_Encomenda_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFF50_Gera_Encomenda_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         dataTable1.Columns.Add("Matricula")
         dataTable1.Columns.Add("Res")

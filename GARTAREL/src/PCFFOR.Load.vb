@@ -6,7 +6,7 @@ Partial Public Class PCFFOR
 
 #End Region
 
-    Private Sub NORVALIA_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub PCFFOR_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Clear the filter so the list opens unfiltered next time.
         mFilter = ""

@@ -203,7 +203,7 @@ Public Class PCFFOR_Encomendas
 
     End Function
 
-    Private Sub PCFENC_Encomendas_de_Fornecedors_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFFOR_Encomendas_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

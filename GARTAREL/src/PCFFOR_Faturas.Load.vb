@@ -317,7 +317,7 @@ Partial Public Class PCFFOR_Faturas
 
     End Sub
 
-    Private Sub PCFENT_Faturas_de_Cliente_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFFOR_Faturas_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 Me.Dispose()

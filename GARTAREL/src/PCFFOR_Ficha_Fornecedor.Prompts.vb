@@ -207,7 +207,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
     ''' Keyboard navigation for the whole form. Keys pressed in child controls reach this handler
     ''' only when the form's KeyPreview is True.
     ''' </summary>
-    Private Sub PCFFOR_Ficha_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFFOR_Ficha_Fornecedor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Escape closes the form at once and does nothing to save edits.
         If e.KeyCode = Keys.Escape Then

@@ -215,7 +215,7 @@ Public Class PCFFOR_Transacções
 #End Region
 
 #Region " KEY DOWN **************************************"
-    Private Sub PCFENC_Encomendas_de_Clientes_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFFOR_Transacções_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' Escape disposes the form without any further step, the same as the Retorna button.
             Me.Dispose()

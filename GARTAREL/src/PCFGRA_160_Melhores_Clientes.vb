@@ -50,7 +50,7 @@ Public Class PCFGRA_160_Melhores_Clientes
     Dim origXAngle As Integer = 0
     Dim mCalcDone As Boolean = False
 
-    Private Sub PCFMAP_L37_Melhores_Clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFGRA_160_Melhores_Clientes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim w_ind As Object
 
         Call xUse(fPCFFAM, "SHARE")

@@ -37,7 +37,7 @@ Public Class PCFGRA_161_Vendas_por_Familia
     Dim xTotV As Double = 0
     Dim xTotL As Double = 0
 
-    Private Sub PCFMAP_Vendas_por_Familia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFGRA_161_Vendas_por_Familia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         XUSE(fPCFFAM, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFAM1"))
         sFam.MaxVisible = 8

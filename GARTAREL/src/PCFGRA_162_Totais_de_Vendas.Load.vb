@@ -33,7 +33,7 @@ Partial Public Class PCFGRA_162_Totais_de_Vendas
 
 #Region "Seccao de Codigo OnLoad"
 
-    Private Sub Teste4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFGRA_162_Totais_de_Vendas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         mMask = "c"
 

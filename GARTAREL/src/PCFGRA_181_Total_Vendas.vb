@@ -30,7 +30,7 @@ Public Class PCFGRA_181_Total_Vendas
         InitializeComponent()
     End Sub
 
-    Private Sub PCF180_Total_Vendas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFGRA_181_Total_Vendas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim zAno As Object
         Dim zMes As Object
         Dim zData As Object

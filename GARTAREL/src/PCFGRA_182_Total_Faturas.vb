@@ -44,7 +44,7 @@ Public Class PCFGRA_182_Total_Faturas
     Dim mCor8 As Color
     Dim mCor9 As Color
 
-    Private Sub PCF180_Total_Faturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFGRA_182_Total_Faturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim xYea, X1 As Object
         xYea = dates.Month(Today)
         xYea = dates.Year(Today)

@@ -209,7 +209,7 @@ Partial Public Class PCFK22_OrcHdr_Mod
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub PCFL22_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFK22_OrcHdr_Mod_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         ' Escape closes the form, Tab also sends Home, and every other key goes to xSetKey.
         If e.KeyCode = Keys.Escape Then

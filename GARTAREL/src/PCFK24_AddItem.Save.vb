@@ -165,7 +165,7 @@ Partial Public Class PCFK24_AddItem
 
     End Sub
 
-    Private Sub PCFL24_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFK24_AddItem_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
     End Sub
 

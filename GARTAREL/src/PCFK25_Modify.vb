@@ -355,7 +355,7 @@ Public Class PCFK25_Modify
 		
 	End Function
 
-	Private Sub PCFL25_Modify_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+	Private Sub PCFK25_Modify_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 		Dim eventArgs_KeyCode As System.Windows.Forms.Keys = eventArgs.KeyCode
 		' KeyPreview is on, so Escape closes the form from any field without saving.
 		If eventArgs_KeyCode = System.Windows.Forms.Keys.Escape Then

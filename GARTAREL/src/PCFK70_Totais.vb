@@ -698,7 +698,7 @@ Public Class PCFK70_Totais
     ''' <summary>
     ''' Escape closes the form the same way as Retorna.
     ''' </summary>
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFK70_Totais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Escape Then
             Me.Dispose()
         End If

@@ -448,7 +448,7 @@ Partial Public Class PCFK80_Lista
 
     End Sub
 
-    Private Sub PCFF80_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub PCFK80_Lista_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
     End Sub
     Public Function xSetTooltips()

@@ -187,7 +187,7 @@ Public Class PCFL27_Notas
     ''' KeyPreview is set on the form, so Escape closes it from any control, including the notes
     ''' editor.
     ''' </summary>
-    Private Sub PCFL27_sNotas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFL27_Notas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class PCFL29_Totais
 
-    Private Sub PCFL27_Totais_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL29_Totais_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The quick-quote branch runs no calculation, so it shows the totals the caller already
         ' set.
         If mCallFrom = "Orçamento Rápido" Then
@@ -71,7 +71,7 @@ Public Class PCFL29_Totais
         Me.Dispose()
     End Sub
 
-    Private Sub PCFL27_Totais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFL29_Totais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Reaches here even when a child control has focus, because KeyPreview is set on the form.
         If e.KeyCode = Keys.Escape Then
             ' Cleared so the next opening does not take the quick-quote branch.

@@ -14,7 +14,7 @@ Public Class PCFL34_Aguarda_Processa
     Private mBobine As String
     Private Bob, Cor As Double
 
-    Private Sub PCFL34_Criterio_Sel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL34_Aguarda_Processa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xSetToolTips()
         '
         sCliCode.Items.Clear()
@@ -297,7 +297,7 @@ Public Class PCFL34_Aguarda_Processa
         End If
     End Sub
 
-    Private Sub PCFL34_Criterio_Sel_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFL34_Aguarda_Processa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Dispose()
         End If

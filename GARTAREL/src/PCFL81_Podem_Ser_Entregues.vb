@@ -24,7 +24,7 @@ Public Class PCFL81_Podem_Ser_Entregues
         '
     End Sub
 
-    Private Sub PCFL81_PodemSerEntregues_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL81_Podem_Ser_Entregues_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Esconde o btnSalva
         Label1.Visible = False

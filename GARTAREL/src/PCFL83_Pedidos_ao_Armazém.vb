@@ -8,7 +8,7 @@ Public Class PCFL83_Pedidos_ao_Armazém
     Private mPedNum As String
     Private w_file As String
 
-    Private Sub Pedidos_ao_Armazém_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL83_Pedidos_ao_Armazém_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Grid5.Rows.Count = 1
         Grid5.AllowEditing = 0
 

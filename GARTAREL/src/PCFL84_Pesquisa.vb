@@ -2,7 +2,7 @@ Imports Apollo.ApolloAPI
 
 Public Class PCFL84_Pesquisa
 
-  Private Sub PCFL80_Pesquisa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub PCFL84_Pesquisa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     Call xSetTooltips()
     set_prompts(mLang)
@@ -207,7 +207,7 @@ Public Class PCFL84_Pesquisa
 
   End Sub
 
-  Private Sub PCFL80_Pesquisa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+  Private Sub PCFL84_Pesquisa_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
     ' This only fires because KeyPreview is set on the form.
     If e.KeyCode = Keys.Escape Then
@@ -284,7 +284,7 @@ Public Class PCFL84_Pesquisa
 
   End Function
 
-  Private Sub PCFL80_Pesquisa_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+  Private Sub PCFL84_Pesquisa_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
     If mFindInd = "Enc" Or mFindInd = "Orc" Or mFindInd = "Num" Then
       tbCliEnc.Focus()

@@ -18,7 +18,7 @@ Public Class PCFL85_Pesquisa_Cliente
     Dim mLef2B As Integer = 336
 
 
-    Private Sub PCFL80_Pesquisa_Cliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL85_Pesquisa_Cliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xSetTooltips()
         ' The list starts with codes, in code order, to match the narrow code layout.
         sCliCode.Items.Clear()
@@ -136,7 +136,7 @@ Public Class PCFL85_Pesquisa_Cliente
     ''' The form receives this before its controls because the designer sets KeyPreview to True.
     ''' Escape closes the dialog from any control.
     ''' </summary>
-    Private Sub PCFL21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFL85_Pesquisa_Cliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If
@@ -304,7 +304,7 @@ Public Class PCFL85_Pesquisa_Cliente
     ''' Focus returns to the combo every time the form is activated, not only when it is first
     ''' shown.
     ''' </summary>
-    Private Sub NORVALIA_Find_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PCFL85_Pesquisa_Cliente_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         sCliCode.Focus()
     End Sub
 

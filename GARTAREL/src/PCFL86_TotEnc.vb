@@ -53,7 +53,7 @@ Public Class PCFL86_TotEnc
     ''' Fills the client and salesperson lists in index order, then runs one calculation with the
     ''' range from January 1 to today.
     ''' </summary>
-    Private Sub PCFL80_TotEnc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFL86_TotEnc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         xSetTooltips()
 
@@ -440,7 +440,7 @@ Sair:
     ''' <summary>
     ''' Escape reaches this handler because the form has KeyPreview set.
     ''' </summary>
-    Private Sub PCFL80_TotEnc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFL86_TotEnc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -14,7 +14,7 @@ Public Class PCFMAP_150_Documentos_Cliente
     Dim w_file As String
     Dim lCancel As Boolean = False
 
-    Private Sub PCFMAP_150_Faturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_150_Documentos_Cliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         set_prompts(mLang)
 
         sCliCode.Items.Clear()
@@ -596,7 +596,7 @@ Public Class PCFMAP_150_Documentos_Cliente
         If sVendCode.Width = mWid2 Then xPosVend()
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFMAP_150_Documentos_Cliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = System.Windows.Forms.Keys.Escape Then lCancel = True : Me.Dispose()
     End Sub
 

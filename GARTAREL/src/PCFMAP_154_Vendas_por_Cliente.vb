@@ -502,7 +502,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         End If
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFMAP_154_Vendas_por_Cliente_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             lCancel = True
             Dispose()

@@ -36,7 +36,7 @@ Public Class PCFMAP_190_Vendas_Produto
     Dim x
 
     ' =====================================================================================
-    Private Sub PCFMAP_190_Itens_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_190_Vendas_Produto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Duplo tipo de itens por Valores : Pesos Cobre 
 

@@ -5,7 +5,7 @@ Imports Apollo.ApolloAPI
 Public Class PCFMAP_193_Controlo_de_Cortes
 
 
-    Private Sub CALVALIX193_Controlo_de_Cortes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_193_Controlo_de_Cortes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim stx As Object = "Esta opção verifica a sincronização entre o ficheiro de Guias de Remessa que actualizam o ficheiro de Bobines e os respectivos cortes no PCFCOR." & vbCrLf & vbCrLf
 
         stx = stx & "O sistema detecta 1) items de Guias sem número de corte (e sem o repectivo corte no PCFCOR), 2) Guias com numero de corte mas sem o respectivo corte no PCFCOR." & vbCrLf & vbCrLf

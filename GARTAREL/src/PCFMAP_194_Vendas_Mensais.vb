@@ -14,7 +14,7 @@ Public Class PCFMAP_194_Vendas_Mensais
     Dim mAno3 = Today.Year - 2
 
     Dim lCancel As Boolean = False
-    Private Sub PCFMAP_194_Vendas_Mensais_Cliente_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_194_Vendas_Mensais_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xSetToolTips()
 
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -727,7 +727,7 @@ SkipQ:
         End If
     End Sub
 
-    Private Sub CALVALIX265S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFMAP_194_Vendas_Mensais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Windows.Forms.Keys.Escape Then
             Me.Dispose()
         End If

@@ -18,7 +18,7 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
     ''' Both From and To combos are filled from the same table pass, so row i holds the same code in
     ''' each. The default dates run from 1 January of this year to today.
     ''' </summary>
-    Private Sub PCF264S_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_195_Vendas_Vendedor_Familia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xSetToolTips()
         Call set_prompts(Lasernet1.mLang)
 

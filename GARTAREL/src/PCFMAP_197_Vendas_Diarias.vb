@@ -5,7 +5,7 @@ Public Class PCFMAP_197_Vendas_Diarias
     Private w_file As String
     Private lCancel As Boolean = False
 
-    Private Sub PCFMAP_Vendas_Diarias_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_197_Vendas_Diarias_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Trim(mContrib) = "500000000" Then
             sInv.Checked = False
             sGR.Checked = True

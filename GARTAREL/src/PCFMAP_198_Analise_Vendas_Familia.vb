@@ -38,7 +38,7 @@ Public Class PCFMAP_198_Analise_Vendas_Familia
     Dim lCancel As Boolean = False
     Dim w_file As String
 
-    Private Sub PCFMAP_Analise_Vendas_Familia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_198_Analise_Vendas_Familia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         sAno.Value = Today.Year
         sMapType.CheckedIndex = 0

@@ -21,7 +21,7 @@ Public Class PCFMAP_199_Analise_Descontos
     ''' </summary>
     Dim lCancel As Boolean = False
 
-    Private Sub PCFMAP_195_Mapa_Descontos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_199_Analise_Descontos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         LasernetX.XUSE(fPCFFAM, "SHARE")
         sx_SetOrder(sx_TagArea("PCFFAM1"))

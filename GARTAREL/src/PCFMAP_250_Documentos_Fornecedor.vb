@@ -467,7 +467,7 @@ Public Class PCFMAP_250_Documentos_Fornecedor
 
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFMAP_250_Documentos_Fornecedor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Key code 27 is Escape.
         If e.KeyCode = 27 Then Dispose()
     End Sub

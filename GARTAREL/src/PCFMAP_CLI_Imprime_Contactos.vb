@@ -13,7 +13,7 @@ Public Class PCFMAP_CLI_Imprime_Contactos
     ''' the reads act on the table XUSE just opened, so each block must close before the next one
     ''' opens.
     ''' </summary>
-    Private Sub NORVALIA_Contactos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_CLI_Imprime_Contactos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DranovikX.XUSE(Dranovik1.fPCFTIP, "SHARE")
         sType.AllHeaderCaptions = "Cod;Tipo"

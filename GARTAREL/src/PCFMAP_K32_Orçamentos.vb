@@ -18,7 +18,7 @@ Public Class PCFMAP_K32_Orçamentos
     Dim w_file As String
     Dim lCancel As Boolean = False
 
-    Private Sub PCFK32_Orçamentos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_K32_Orçamentos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         set_prompts(mLang)
 
         'Carrega combos de Clientes e Vendedores
@@ -445,7 +445,7 @@ Public Class PCFMAP_K32_Orçamentos
 
     End Sub
 
-    Private Sub PCFL32S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFMAP_K32_Orçamentos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -569,7 +569,7 @@ Public Class PCFMAP_K33_Itens_Orçamentos
 
     End Sub
 
-    Private Sub PCFL33S_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFMAP_K33_Itens_Orçamentos_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()

@@ -416,7 +416,7 @@ Public Class PCFMAP_K34_Status_Orçamentos
         End If
     End Sub
 
-    Private Sub PCFL32S_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFMAP_K34_Status_Orçamentos_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         End If

@@ -19,7 +19,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
         InitializeComponent()
     End Sub
 
-    Private Sub PCFL33S_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_L33_Itens_Encomendas_Sel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         xSetToolTips()                              'Define ToolTips dos Controlos no Form
 
@@ -509,7 +509,7 @@ Public Class PCFMAP_L33_Itens_Encomendas_Sel
 
     End Sub
 
-    Private Sub PCFL33S_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFMAP_L33_Itens_Encomendas_Sel_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then Me.Dispose()
 

@@ -5,7 +5,7 @@ Public Class PCFMAP_Lista_de_Estruturas
 
     Private w_file As String
 
-    Private Sub PCFPRO_Fabrico_Print_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_Lista_de_Estruturas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim XX_Use = DranovikX.XUSE(fPCFTAB, "SHARE")
         sx_SetOrder(sx_TagArea("PCFTAB1"))
         sGrupo.AllHeaderCaptions = "Cod;Tipo de Actividade"

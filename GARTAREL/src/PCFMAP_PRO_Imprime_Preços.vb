@@ -27,7 +27,7 @@ Public Class PCFMAP_PRO_Imprime_Preços
 
     Dim w_file As String
 
-    Private Sub PCFPRO_Imprime_Preços_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_PRO_Imprime_Preços_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The family table fills both combos row by row with the same index, so sFamFrom and
         ' sFamTo stay aligned.
         Call XUSE(fPCFFAM, "SHARE")

@@ -7,7 +7,7 @@ Imports Apollo.ApolloAPI
 Public Class PCFMAP_PRO_Imprime_Stocks
     Dim w_file As String
 
-    Private Sub PCFPROSEL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFMAP_PRO_Imprime_Stocks_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim w_ind As Object
         Dim w_empty As Object
 

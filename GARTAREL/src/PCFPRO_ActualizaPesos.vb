@@ -5,7 +5,7 @@ Imports Apollo.ApolloAPI
 Public Class PCFPRO_ActualizaPesos
     Dim w_file As String
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_ActualizaPesos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
 

@@ -21,7 +21,7 @@ Public Class PCFPRO_Bobines
 
     Dim mInicial As Double
 
-    Private Sub PCFBOB_Lista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Bobines_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Call set_prompts(mlang)
 
@@ -403,7 +403,7 @@ Public Class PCFPRO_Bobines
 
     End Sub
 
-    Private Sub PCFBOB_Lista_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub PCFPRO_Bobines_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         ' KeyPreview is on, so Escape closes the form even when a child control has focus.
         If e.KeyCode = Keys.Escape Then

@@ -16,7 +16,7 @@ Public Class PCFPRO_Consulta_Stocks_Ftp
     ' Declare our global counter.
     Shared alarmCounter As Integer = 1
     Shared exitFlag As Boolean = False
-    Private Sub PCFPRO_Consulta1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Consulta_Stocks_Ftp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         dataTable1.Columns.Add("Res")
         dataTable1.Columns.Add("Matricula")

@@ -9,7 +9,7 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
     ''' checked against existing transformations, so each pass of the loop uses up one number and
     ''' tries the next until an unused one is found.
     ''' </summary>
-    Private Sub PCFPRO_Fabrico_Cria_Transformação_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Fabrico_Aplica_Transformação_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim mNext As Object
         Dim mNum As Object
         Dim mNumber As Object

@@ -11,7 +11,7 @@ Imports Apollo.ApolloAPI
 Imports System.DirectoryServices
 Public Class PCFPRO_Fabrico_Estruturas
 
-    Private Sub PCFPRO_Estruturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Fabrico_Estruturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '___ Preparar o numero de linhas do scrollbar_______________
         Dranovik1.NumRows = 27

@@ -48,7 +48,7 @@ Public Class PCFPRO_Fabrico_Lista
 
 #End Region
 
-    Private Sub PCFPRO_Lista_Fabricos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Fabrico_Lista_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Page size shared by both grids and by Page_Up and Page_Down. Changing it changes how
         ' many records each page shows and how far each page step moves.
         NumRows = 26

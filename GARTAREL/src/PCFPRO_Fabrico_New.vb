@@ -19,7 +19,7 @@ Public Class PCFPRO_Fabrico_New
     ''' </summary>
     Dim w_file As String = mTempFolder & "F0000STR"
 
-    Private Sub PCFPRO_Fabrico_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Fabrico_New_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         NicePanel2.HeaderText = "Estrutura de Produto Composto"
 

@@ -187,7 +187,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
 
     End Sub
 
-    Private Sub PCFPRO_Fabrico_New_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub PCFPRO_Fabrico_Trans_New_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
         sNomeTransf.SetFocus()
 

@@ -8,7 +8,7 @@ Imports VB = Microsoft.VisualBasic
 Public Class PCFPRO_Fabrico_Trans_View
     Dim mTransfNum As String
 
-    Private Sub PCFPRO_Fabrico_Transformação_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Fabrico_Trans_View_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         ' One row keeps only the grid's header row.
         Grid1.Rows.Count = 1

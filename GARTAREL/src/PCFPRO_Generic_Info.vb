@@ -13,7 +13,7 @@ Public Class PCFPRO_Generic_Info
     Dim dataTable3 As New DataTable("OrcProduto")
     Dim dataTable4 As New DataTable("Transacções")
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Generic_Info_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Posiciona os ficheiros
 

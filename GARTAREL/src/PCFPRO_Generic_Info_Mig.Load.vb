@@ -10,7 +10,7 @@ Partial Public Class PCFPRO_Generic_Info_Mig
     ''' Shows the product whose record number is in mPointerP2, so that must be set before the form
     ''' opens.
     ''' </summary>
-    Private Sub PCFPRO_Generic_info_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Generic_Info_Mig_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         mInterval = -180
         Dim mStatus As Object = XUSE(fPCFPRO, "SHARE")

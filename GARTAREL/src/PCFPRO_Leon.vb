@@ -11,7 +11,7 @@ Public Class PCFPRO_Leon
     Dim ComputerName As Object = Environment.GetEnvironmentVariable("PCF_COMPUTERNAME")
     Dim mT1 As Double = 0, mT2 As Double = 0, mT3 As Double = 0, mT4 As Double = 0, mT5 As Double = 0, mT6 As Double = 0, mT7 As Double = 0, mT8 As Double = 0
 
-    Private Sub Teste11_Lawson_Connect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_Leon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mTmpArea1
 
         DT3.Columns.Add("CAMU") : DT3.Columns.Add("STQT") : DT3.Columns.Add("DISP") : DT3.Columns.Add("BREF")

@@ -5,7 +5,7 @@ Imports C1.Win.C1FlexGrid
 Partial Public Class PCFPRO_Lista
     Inherits System.Windows.Forms.Form
 
-    Private Sub NORVALIA_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub PCFPRO_Lista_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         mFilter = ""
     End Sub
 

@@ -38,7 +38,7 @@ Partial Public Class PCFPRO_SpeedQuote
     Dim mOrcCliCode As String
     Dim mIvaTp As String
 
-    Private Sub PCFPRO_Speed_Quote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_SpeedQuote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim X As Object
 
         'Cliente

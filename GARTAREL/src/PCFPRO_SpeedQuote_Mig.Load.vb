@@ -9,7 +9,7 @@ Imports Apollo.ApolloAPI
 Partial Public Class PCFPRO_SpeedQuote_Mig
     Inherits System.Windows.Forms.Form
 
-    Private Sub PCFPRO_SpeedQuote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFPRO_SpeedQuote_Mig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '------- Clientes
         sOrcCliCode.Items.Clear()
         sCli2.Items.Clear()

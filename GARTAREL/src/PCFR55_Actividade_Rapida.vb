@@ -38,7 +38,7 @@ Public Class PCFR55_Actividade_Rapida
     Private mControlField As String
     Private mLoading As String = True
 
-    Private Sub PCFR55_New_Activity_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFR55_Actividade_Rapida_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim column As DataColumn
         column = New DataColumn("Produto", GetType(System.String))
         column.MaxLength = 16

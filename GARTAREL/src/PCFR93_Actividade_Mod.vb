@@ -20,7 +20,7 @@ Public Class PCFR93_Actividade_Mod
     ''' Builds the tables and grid, loads the activity named by mTransformId into the temp file and
     ''' fields, then fills the group combo.
     ''' </summary>
-    Private Sub PCF93_Actividade_Mod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFR93_Actividade_Mod_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dc As System.Data.DataColumn
 
         dc = New System.Data.DataColumn("Produto", GetType(System.String))

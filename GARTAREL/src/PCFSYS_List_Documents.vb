@@ -16,7 +16,7 @@ Public Class PCFSYS_List_Documents
     ''' </summary>
     Dim mGridActive As Boolean
 
-    Private Sub NORVALIA_Docs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFSYS_List_Documents_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The archive table is created before anything opens it.
         If File.Exists(mPath1 & "PCFDOC.DBF") = False Then xCreatePCFDOC()
         xSetTooltips()
@@ -317,7 +317,7 @@ Public Class PCFSYS_List_Documents
         End If
     End Sub
 
-    Private Sub NORVALIA_Docs_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub PCFSYS_List_Documents_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' The grid is reloaded every time the form regains focus, including after the first Load.
         ' Documents added through PCFSYS_Scan therefore appear once that dialog closes. Leaving
         ' the grid inactive cancels any pending View or Delete.

@@ -2,7 +2,7 @@ Imports Apollo.ApolloAPI
 
 Public Class PCFSYS_Pesquisa_CliFor
 
-    Private Sub PCFSYS_Pesquisa_Cliente_Fornecedor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFSYS_Pesquisa_CliFor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sClient.Items.Clear()
         ' Any value other than "C" lists suppliers.
         If mSubFunction = "C" Then

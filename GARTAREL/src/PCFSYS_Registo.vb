@@ -18,7 +18,7 @@ Public Class PCFSYS_Registo
     Private GaugePercent As Integer
     Private mActiva As String
     Private nSerial As Integer
-    Private Sub PCFX11_Cria_Database_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFSYS_Registo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sDrive.AllHeaderCaptions = "Drv"
         Dim ld, Serialc, [mE], mF, mG
 

@@ -10,7 +10,7 @@ Partial Public Class PCFSYS_Scan
     Private mDocNumber As String
     Private nNativeImageHandle As Integer
     '
-    Private Sub PCFD01_Scan_Doc_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFSYS_Scan_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         Dim NewNumber, StrNumber As Object
 

@@ -228,7 +228,7 @@ Public Class PCFSYS_View_Document
     ''' <summary>
     ''' Escape closes the form without writing the page count, unlike Return.
     ''' </summary>
-    Private Sub PCFEML_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub PCFSYS_View_Document_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
             Exit Sub

@@ -9,7 +9,7 @@ Public Class PCFTAB_Moedas
     Dim Tbl As New DataTable("Table")
     Dim mTblRec As Double
 
-    Private Sub PCFTAC_Moedas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFTAB_Moedas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call xSetTooltips()
         Call Get_Table_Items()
         Me.ContextMenu = TabContext

@@ -13,7 +13,7 @@ Public Class PCFTAB_Tabelas
     ''' </summary>
     Dim mFunction = "Modify"
 
-    Private Sub PCFTAB_Tipos_Obra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFTAB_Tabelas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xSetTooltips()
         Get_Table_Items()
         Grid1.Focus()

@@ -8,7 +8,7 @@ Partial Public Class Teste4
         InitializeComponent()
     End Sub
 
-    Private Sub PCFSYS_Print_References_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     Public Function xListaRefs()

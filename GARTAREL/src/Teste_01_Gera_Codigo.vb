@@ -8,7 +8,7 @@ Public Class Teste_01_Gera_Codigo
     ''' </summary>
     Private mCamp As Integer
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_01_Gera_Codigo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sEcran.Checked = True
         sFiles.Text = mFicheiro
     End Sub

@@ -20,7 +20,7 @@ Public Class Teste_02_Send_SMS
 #End Region
 
 #Region "Load Prog"
-    Private Sub Teste2_Bitmaps_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_02_Send_SMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sPhone.Text = "351900000000"
         sSMS.Text = "Olá, isto é um teste de envio de SMS pelo Dranovik"
     End Sub

@@ -9,7 +9,7 @@ Partial Public Class Teste_05_Word
         AddHandler btnCreateWordDoc.Click, AddressOf btnCreateWordDoc_Click
     End Sub
 
-    Private Sub Teste5_Word_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_05_Word_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub btnBrowseSQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseSQL.Click

@@ -11,7 +11,7 @@ Public Class Teste_06_Velocidade
         InitializeComponent()
     End Sub
 
-    Private Sub Teste6_Speed_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_06_Velocidade_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Fich.Text = "E:\PCFFILES\SYLEVIA\PCFPRO.DBF"
     End Sub
 

@@ -3,7 +3,7 @@ Public Class Teste_09_xHarbour
     Dim xListOfVariables As String = ""
     Dim xListOfPrograms As String = ""
     Dim xNewProject As String = ""
-    Private Sub Teste9_xHarbour_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_09_xHarbour_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sFiles.Text = mFicheiro
         Grid1.Rows.Count = 1
         Grid1.Rows.MinSize = 21

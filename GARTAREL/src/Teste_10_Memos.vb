@@ -3,7 +3,7 @@ Imports Apollo.ApolloAPI
 
 Public Class Teste_10_Memos
 
-    Private Sub Teste_10_Chat_Server_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Teste_10_Memos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -1,6 +1,6 @@
 Public Class Teste_11_POS_New
 
-    Private Sub Teste_11_POS_Doc_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Teste_11_POS_New_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

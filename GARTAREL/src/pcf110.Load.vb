@@ -12,7 +12,7 @@ Partial Public Class pcf110
         End If
     End Sub
 
-    Private Sub PCFL21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub pcf110_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call xSetTooltips()
 
         Dim x, mMax, mNewNum As Object

@@ -4,7 +4,7 @@ Imports Apollo.ApolloAPI
 
 Public Class pcfL21
 
-    Private Sub PCFL21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub pcfL21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         xSetTooltips()
 
@@ -494,7 +494,7 @@ Public Class pcfL21
 
     End Sub
 
-    Private Sub PCFL21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub pcfL21_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.Escape Then
 

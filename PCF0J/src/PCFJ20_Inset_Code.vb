@@ -1,7 +1,7 @@
 Imports Apollo.ApolloAPI
 Imports Dranovik_Classes
 Public Class PCFJ20_Inset_Code
-    Private Sub PCFJ10_Dados_da_Guia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFJ20_Inset_Code_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label2.Text = mGuiaNum
 
         xSAFT_USE(fPCFFCT, "SHARE")  ' FATURECAO Ficheiro

@@ -11,7 +11,7 @@ Imports Apollo.ApolloAPI
 Partial Public Class PCFN01_Main_Ver4
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PCFN01_Main_Ver4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim c As String
         Dim fo As Object, fi As Object
 

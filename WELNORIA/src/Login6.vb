@@ -23,7 +23,7 @@ Partial Public Class Login6
         Call System.Windows.Forms.Application.Exit()
     End Sub
 
-    Private Sub Login_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Login6_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call xInicializa()
         Call LasernetX.xTestApplicationsInstalled()
         xSetTooltips()
@@ -53,7 +53,7 @@ Partial Public Class Login6
         sOper.Focus()
     End Sub
 
-    Private Sub Login_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Login6_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If Asc(e.KeyChar) = 13 And mEnters = "on" Then
             SendKeys.Send(vbTab)
         End If

@@ -19,7 +19,7 @@ Public Class PCFBKF_Backups
     Private mFtpPass = "<FTP_PASSWORD>"
     Private mFileId As String = ""
 
-    Private Sub PCFBKF_BackupFTP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFBKF_Backups_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Grid1.ExtendLastCol = True
         Grid1.Visible = False
 

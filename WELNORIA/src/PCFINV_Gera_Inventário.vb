@@ -12,7 +12,7 @@ Public Class PCFINV_Gera_Inventário
     Private xLoc As String
 
 
-    Private Sub PCFINV_Gera_Pro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PCFINV_Gera_Inventário_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         DranovikX.XUSE(Dranovik1.fPCFFAM, "SHARE")
         Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFFAM1"))

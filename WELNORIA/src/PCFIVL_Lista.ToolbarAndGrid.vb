@@ -311,7 +311,7 @@ Partial Public Class PCFIVL_Lista
         Exit Function
     End Function
 
-    Private Sub PCFF80_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub PCFIVL_Lista_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Exit Sub
     End Sub
     Function xSetTooltips()
