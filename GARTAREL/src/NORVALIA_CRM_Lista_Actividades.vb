@@ -402,7 +402,7 @@ Public Class NORVALIA_CRM_Lista_Actividades
     ''' Add buttons set mSubFunction "A" and a three-letter type code, then reload the list after
     ''' the form closes.
     ''' </summary>
-    Private Sub UltraToolbarsManager1_ToolClick(sender As Object, e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
+    Private Sub Toolbar1_ToolClick(sender As Object, e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
 
         Select Case e.Tool.Key
 

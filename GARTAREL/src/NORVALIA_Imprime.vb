@@ -123,7 +123,7 @@ Public Class NORVALIA_Imprime
 
     End Sub
 
-    Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
 
         Me.Dispose()
 

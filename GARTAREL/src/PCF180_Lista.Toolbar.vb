@@ -19,7 +19,7 @@ Partial Public Class PCF180_Lista
     ''' leaves with Exit Sub, so only the first matching key acts and the rest are never tested. A
     ''' key that matches no branch falls through to the message at the end.
     ''' </summary>
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu01.ToolClick
+    Private Sub MainMenu01_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu01.ToolClick
 
         If e.Tool.Key = "miUtilCalc" Then
             Dim X As New PCFCAL

@@ -9,7 +9,7 @@ Partial Public Class PCF280_Lista
     ''' Tool keys are compared one after another and every matched branch must end with Exit Sub;
     ''' otherwise control reaches the closing "not defined" message.
     ''' </summary>
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu02.ToolClick
+    Private Sub MainMenu02_ToolClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu02.ToolClick
 
         If e.Tool.Key = "miUtilCalc" Then
             Dim f As New PCFCAL

@@ -7,7 +7,7 @@ Imports Apollo.ApolloAPI
 Partial Public Class PCF580_Lista
     Inherits System.Windows.Forms.Form
 
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu05.ToolClick
+    Private Sub MainMenu05_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu05.ToolClick
 
         Select Case e.Tool.Key
 

@@ -3,7 +3,7 @@ Imports Apollo.ApolloAPI
 Partial Public Class PCF770_Lista
     Inherits System.Windows.Forms.Form
 
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu07.ToolClick
+    Private Sub MainMenu07_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu07.ToolClick
 
         ' Each key opens its form modally and returns. A key that matches no branch reaches the
         ' message at the end.
@@ -530,7 +530,7 @@ Partial Public Class PCF770_Lista
     ''' <summary>
     ''' Does the same as the A key.
     ''' </summary>
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
+    Private Sub miAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miAdd.Click
         Dim f As New PCF720_Add_Item
         f.ShowDialog()
         Call Show_Data()

@@ -13,7 +13,7 @@ Partial Public Class PCF780_Lista
     Inherits System.Windows.Forms.Form
 
 
-   Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu07.ToolClick
+   Private Sub MainMenu07_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu07.ToolClick
 
         Select Case e.Tool.Key
 

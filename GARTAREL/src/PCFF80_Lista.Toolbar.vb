@@ -8,7 +8,7 @@ Partial Public Class PCFF80_Lista
     ''' One handler serves the whole main menu. Each case opens a modal dialog or shows a message,
     ''' and control comes back here only after the dialog closes.
     ''' </summary>
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0F.ToolClick
+    Private Sub MainMenu0F_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0F.ToolClick
         Select Case e.Tool.Key
 
                 '************

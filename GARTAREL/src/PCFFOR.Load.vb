@@ -99,7 +99,7 @@ Partial Public Class PCFFOR
 
     End Sub
 
-    Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miPrintList.Click
+    Private Sub miPrintList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miPrintList.Click
         Dim PCFMAP_FOR As New PCFMAP_FOR_Lista_Fornecedores
         PCFMAP_FOR.ShowDialog()
 

@@ -9,7 +9,7 @@ Partial Public Class PCFK80_Lista
     Inherits System.Windows.Forms.Form
 
     '-----------------------------------------------------------------------
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0K.ToolClick
+    Private Sub MainMenu0K_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0K.ToolClick
         Select Case e.Tool.Key
             Case "miUtilCalc"
                 Dim frm As New PCFCAL

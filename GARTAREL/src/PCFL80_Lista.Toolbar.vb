@@ -8,7 +8,7 @@ Partial Class PCFL80_Lista
     Inherits System.Windows.Forms.Form
 
     'Tool Click on Main Menu
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0L.ToolClick
+    Private Sub MainMenu0L_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0L.ToolClick
         ' Each branch opens a modal form; ShowDialog blocks until it closes, so any line after it
         ' runs only once the user has finished there.
         If e.Tool.Key = "miUtilCalc" Then

@@ -613,7 +613,7 @@ Public Class PCFMAP_PRO_Imprime_Preços
         End If
     End Sub
 
-    Private Sub UltraButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(sender As System.Object, e As System.EventArgs) Handles btnReturn.Click
         Call Me.Dispose()
     End Sub
 

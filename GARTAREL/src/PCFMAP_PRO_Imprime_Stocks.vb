@@ -940,7 +940,7 @@ TrataErro:
 
 TrataErro:
     End Function
-    Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
+    Private Sub btnReturn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturn.Click
         Dispose()
     End Sub
     ''' <summary>

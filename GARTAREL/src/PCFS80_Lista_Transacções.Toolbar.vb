@@ -138,7 +138,7 @@ Partial Public Class PCFS80_Lista_Transacções
     ''' Each recognised key opens its form and exits. Any key not matched here falls through to the
     ''' "not defined" message at the end.
     ''' </summary>
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0S.ToolClick
+    Private Sub MainMenu0S_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles MainMenu0S.ToolClick
         If e.Tool.Key = "miUtilCalc" Then
             Dim form As New PCFCAL
             form.ShowDialog()

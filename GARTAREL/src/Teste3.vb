@@ -89,7 +89,7 @@ Public Class Teste3
 
     End Sub
 
-    Private Sub UltraGrid1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraGrid3.DoubleClick
+    Private Sub UltraGrid3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UltraGrid3.DoubleClick
         UltraGrid3.Text = "Tabela de Produtos "
 
         dataTable3.Clear()

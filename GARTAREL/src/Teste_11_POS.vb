@@ -549,7 +549,7 @@ Public Class Teste_11_POS
         Show_Data()
     End Sub
 
-    Private Sub UltraToolbarsManager1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
+    Private Sub Toolbar1_ToolClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinToolbars.ToolClickEventArgs) Handles Toolbar1.ToolClick
         If e.Tool.Key = "Clientes" Then 'Visualiza Clientes
             MsgBox("Visualiza lista de Clientes")
 

@@ -461,7 +461,7 @@ nextOrcamento:
 
     End Function
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles btnMyDocuments.Click
+    Private Sub btnMyDocuments_Click(sender As Object, e As EventArgs) Handles btnMyDocuments.Click
 
         Dim MyDocuments As String
         MyDocuments = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
@@ -471,7 +471,7 @@ nextOrcamento:
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles TestScreenbtn.Click
+    Private Sub TestScreenbtn_Click(sender As Object, e As EventArgs) Handles TestScreenbtn.Click
 
         MsgBox("Só para Teste")
     End Sub
