@@ -31,7 +31,7 @@ Public Class SalesDocumentTests
 
     ' Appends one record: field/value pairs, a "#" before a name writes a number, "=" a date.
     Private Shared Sub Put(table As String, ParamArray fv() As String)
-        Dim a = sx_Use(table, "T" & Environment.TickCount, OPEN_READWRITE, SDEFOX)
+        sx_Use(table, "T" & Environment.TickCount, OPEN_READWRITE, SDEFOX)
         sx_AppendBlank()
         For i = 0 To fv.Length - 1 Step 2
             If fv(i).StartsWith("#") Then
