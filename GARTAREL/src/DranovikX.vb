@@ -20,7 +20,7 @@ Module DranovikX
             Loop Until mHeader Is Nothing
             mTempFile.Close()
         Catch excs As System.IO.IOException
-            MsgBox("O ficheiro não pode ser lido " & excs.Message, 16)
+            MsgBox("O ficheiro não pode ser lido " & excs.Message, MsgBoxStyle.Critical)
         End Try
         xReadTextFile = mRecord
     End Function
@@ -450,7 +450,7 @@ Module DranovikX
     Public Function XUSE(ByVal FileId As Object, ByVal w_useind As Object)
         Dim wAlias As Object
         If FileId = Nothing Then
-            MsgBox("Tentativa de abrir um ficheiro com o FileId não definido!", 16, mSystemName)
+            MsgBox("Tentativa de abrir um ficheiro com o FileId não definido!", MsgBoxStyle.Critical, mSystemName)
             Exit Function
         End If
         'Selecção do Nível de Erro
@@ -505,7 +505,7 @@ Module DranovikX
                 Dim my_form As AbreFicheiro = New AbreFicheiro()
                 my_form.ShowDialog()
             Else
-                MsgBox("Não consegue abrir o ficheiro " & FileId & Chr(13) & Chr(10) & "Tente o mapeamento em Utilitários/Localização da Base de Dados!", 16)
+                MsgBox("Não consegue abrir o ficheiro " & FileId & Chr(13) & Chr(10) & "Tente o mapeamento em Utilitários/Localização da Base de Dados!", MsgBoxStyle.Critical)
                 End
             End If
         Else
@@ -515,7 +515,7 @@ Module DranovikX
         End If
         Exit Function
 errop:
-        MsgBox("Erro de base de dados. Por favor avise a Beldavel." & Chr(13) & Chr(10) & FileId & Chr(13) & Chr(10) & rc, 16)
+        MsgBox("Erro de base de dados. Por favor avise a Beldavel." & Chr(13) & Chr(10) & FileId & Chr(13) & Chr(10) & rc, MsgBoxStyle.Critical)
         Resume Next
     End Function
     Public Function xGetNotes(ByVal Tipo, ByVal Chave)

@@ -148,7 +148,7 @@ Public Class NORVALIA_CRM_Modify_Activity
             sPhone4.Text = sx_GetString("C_TEL3")
             sMobile4.Text = sx_GetString("C_TELMOV3")
         Else
-            MsgBox("Erro: não encontra Cliente", 16)
+            MsgBox("Erro: não encontra Cliente", MsgBoxStyle.Critical)
         End If
         sx_Close()
     End Function
@@ -161,7 +161,7 @@ Public Class NORVALIA_CRM_Modify_Activity
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
         If Trim(sVend.EditText) = "" Then
-            MsgBox("Código de Vendedor tem de ser introduzido", 48)
+            MsgBox("Código de Vendedor tem de ser introduzido", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
@@ -233,7 +233,7 @@ Public Class NORVALIA_CRM_Modify_Activity
         sx_Skip(-1)
         If sx_Bof() Then
             sx_Close()
-            MsgBox("Inicio do Ficheiro", 64)
+            MsgBox("Inicio do Ficheiro", MsgBoxStyle.Information)
             Exit Sub
         End If
         mActivRec = sx_RecNo()
@@ -256,7 +256,7 @@ Public Class NORVALIA_CRM_Modify_Activity
         sx_Skip(1)
         If sx_Eof() Then
             sx_Close()
-            MsgBox("Fim do Ficheiro", 64)
+            MsgBox("Fim do Ficheiro", MsgBoxStyle.Information)
             Exit Sub
         End If
         mActivRec = sx_RecNo()
@@ -289,7 +289,7 @@ Public Class NORVALIA_CRM_Modify_Activity
             sx_PutString("C_PHONE4", sMobile1.Text)
             sx_Commit()
         Else
-            MsgBox("Erro: não encontra Cliente", 16)
+            MsgBox("Erro: não encontra Cliente", MsgBoxStyle.Critical)
         End If
         sx_Close()
 
@@ -313,7 +313,7 @@ Public Class NORVALIA_CRM_Modify_Activity
             sx_PutString("C_TELMOV1", sMobile2.Text)
             sx_Commit()
         Else
-            MsgBox("Erro: não encontra Cliente", 16)
+            MsgBox("Erro: não encontra Cliente", MsgBoxStyle.Critical)
         End If
         sx_Close()
 
@@ -337,7 +337,7 @@ Public Class NORVALIA_CRM_Modify_Activity
             sx_PutString("C_TELMOV2", sMobile3.Text)
             sx_Commit()
         Else
-            MsgBox("Erro: não encontra Cliente", 16)
+            MsgBox("Erro: não encontra Cliente", MsgBoxStyle.Critical)
         End If
         sx_Close()
 
@@ -360,7 +360,7 @@ Public Class NORVALIA_CRM_Modify_Activity
             sx_PutString("C_TELMOV3", sMobile4.Text)
             sx_Commit()
         Else
-            MsgBox("Erro: não encontra Cliente", 16)
+            MsgBox("Erro: não encontra Cliente", MsgBoxStyle.Critical)
         End If
         sx_Close()
     End Sub

@@ -160,7 +160,7 @@ Public Class PCF111
         Dim mName As Object
 
         If Trim(sCliCode.Text) = "" Then
-            MsgBox("Por favor, entre um Código de Cliente", 48)
+            MsgBox("Por favor, entre um Código de Cliente", MsgBoxStyle.Exclamation)
             Exit Function
         End If
 
@@ -169,7 +169,7 @@ Public Class PCF111
 
         If Trim(mCliCode) = "" Then
             mMsg = xLang("Codº de Cliente é obrigatório", "Client code is mandatory", "Cod de Cliente es necessario", "???")
-            MsgBox(mMsg, 48)
+            MsgBox(mMsg, MsgBoxStyle.Exclamation)
             Exit Function
 
         End If
@@ -186,7 +186,7 @@ Public Class PCF111
         Else
 
             Call sx_Close()
-            MsgBox("Cliente não existe", 48)
+            MsgBox("Cliente não existe", MsgBoxStyle.Exclamation)
             Exit Function
         End If
 

@@ -76,13 +76,13 @@ Partial Class PCF120
 
     Private Sub btnDoP_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDoP.Click
         If Mid(mNumber, 1, 2) = "ZZ" Then
-            MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é documentos ainda em fase de preparação)", 48)
+            MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é documentos ainda em fase de preparação)", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         Dim mFileN As String = mTempFolder + "F0000LBX"
         xCriaLabelsFile(mFileN)
         If xExtraiLabelsData(mFileN, mNumber) = False Then
-            MsgBox("Nada para imprimir numa etiqueta DoP.", 16) : Exit Sub
+            MsgBox("Nada para imprimir numa etiqueta DoP.", MsgBoxStyle.Critical) : Exit Sub
         End If
         mReport = mPath8 + "CR_PCFLBX.rpt" : mPrtFilter = "" : mSubRep = "" : mChangeSeq = False : mRepName = ""
         Dim m As New CRPrint : m.ShowDialog()

@@ -65,7 +65,7 @@ Partial Public Class PCF122
         ' This keeps the catalogue price 1 as loaded, before the user edits sUnit.
         xOriginalUnit = mUnit
         ' The product warning is shown only when it is not blank after trimming.
-        If Trim(mWarn) <> "" Then MsgBox(mWarn, 64 + 0, mSystemName)
+        If Trim(mWarn) <> "" Then MsgBox(mWarn, vbInformation + vbOKOnly, mSystemName)
         Call xUnProtect()
         NicePanel1.Focus()
         sQuant.Focus()

@@ -50,7 +50,7 @@ Public Class PCF128_Copia_Itens
                 sx_SetOrder(sx_TagArea("PCFFCT1"))
                 sx_Seek(sFromNum.Text)
                 If sx_Eof Then
-                    MsgBox("Fatura não existe", 48)
+                    MsgBox("Fatura não existe", MsgBoxStyle.Exclamation)
                     ' The table is closed on the failing path too, before returning, so no failed
                     ' lookup leaves it open.
                     sx_Close()
@@ -69,7 +69,7 @@ Public Class PCF128_Copia_Itens
             sx_SetOrder(sx_TagArea("PCFFCT1"))
             sx_Seek(sFromNum.Text)
             If sx_Eof Then
-                MsgBox("Guia de Remessa não existe", 48)
+                MsgBox("Guia de Remessa não existe", MsgBoxStyle.Exclamation)
                 sx_Close()
                 Return
             End If
@@ -81,7 +81,7 @@ Public Class PCF128_Copia_Itens
             sx_SetOrder(sx_TagArea("PCFECL1"))
             sx_Seek(sFromNum.Text)
             If sx_Eof Then
-                MsgBox("Encomenda não existe", 48)
+                MsgBox("Encomenda não existe", MsgBoxStyle.Exclamation)
                 sx_Close()
                 Return
             End If
@@ -93,7 +93,7 @@ Public Class PCF128_Copia_Itens
             sx_SetOrder(sx_TagArea("PCFORC1"))
             sx_Seek(sFromNum.Text)
             If sx_Eof Then
-                MsgBox("Orçamento não existe", 48)
+                MsgBox("Orçamento não existe", MsgBoxStyle.Exclamation)
                 sx_Close()
                 Return
             End If

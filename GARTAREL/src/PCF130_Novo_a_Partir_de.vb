@@ -35,7 +35,7 @@ Public Class PCF130_Novo_a_Partir_de
         End If
         sx_Close()
         If Not wFound Then
-            MsgBox(IIf(rbGR.Checked, "Guia de Remessa não existe", "Encomenda não existe"), 48)
+            MsgBox(IIf(rbGR.Checked, "Guia de Remessa não existe", "Encomenda não existe"), MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 

@@ -26,7 +26,7 @@ Partial Public Class PCF180_Lista
             ' Bof and Eof together mean the file has no records. The file is closed before
             ' returning so the area is not left open.
             If sx_Bof() And sx_Eof() Then
-                sx_Close() : MsgBox(xLang("Ficheiro vazio", "Empty file", "Fichero Vacio", "???"), 48) : Return Nothing
+                sx_Close() : MsgBox(xLang("Ficheiro vazio", "Empty file", "Fichero Vacio", "???"), MsgBoxStyle.Exclamation) : Return Nothing
             End If
 
             ' The fields are copied into module variables before sx_Close, because the branches
@@ -46,7 +46,7 @@ Partial Public Class PCF180_Lista
                 ' A "ZZ" prefix marks a temporary document still in preparation. Several actions
                 ' below test it.
                 If Mid(mNumber, 1, 2) = "ZZ" Then
-                    MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é, documentos ZZ ainda em fase de preparação)", 48)
+                    MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é, documentos ZZ ainda em fase de preparação)", MsgBoxStyle.Exclamation)
                 Else
                     xDefineDocName(mType)
                     NicePanel5.Visible = True
@@ -71,7 +71,7 @@ Partial Public Class PCF180_Lista
                 End If
 
                 If Mid(mNumber, 1, 2) = "ZZ" Then
-                    MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é documentos ainda em fase de preparação)", 48)
+                    MsgBox("Documentos temporários não podem ser impressos" + vbCrLf + "(isto é documentos ainda em fase de preparação)", MsgBoxStyle.Exclamation)
                     Exit Function
                 End If
 
@@ -79,7 +79,7 @@ Partial Public Class PCF180_Lista
                 xCriaLabelsFile(mFileN)
 
                 If xExtraiLabelsData(mFileN, mNumber) = False Then
-                    MsgBox("Nada para imprimir numa etiqueta DoP.", 16) : Exit Function
+                    MsgBox("Nada para imprimir numa etiqueta DoP.", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 mReport = mPath8 + "CR_PCFLBX.rpt"
@@ -157,7 +157,7 @@ Partial Public Class PCF180_Lista
 
                 Else
 
-                    MsgBox("Documento fechado; não pode modificar", 16)
+                    MsgBox("Documento fechado; não pode modificar", MsgBoxStyle.Critical)
 
                 End If
 
@@ -169,36 +169,36 @@ Partial Public Class PCF180_Lista
                 ' reopened.
                 If Mid(DTOS(mInvDt), 1, 4) > "2010" Then
                     If Mid(mNumber, 1, 2) <> "ZZ" Then
-                        MsgBox("A Reabertura de Documentos não é permitida", 16, mSystemName)
+                        MsgBox("A Reabertura de Documentos não é permitida", MsgBoxStyle.Critical, mSystemName)
                         Exit Function
                     Else
                         x = Mid(DTOS(mInvDt), 1, 4)
                         If Mid(mNumber, 1, 2) <> "ZZ" And Mid(DTOS(mInvDt), 1, 4) > "2010" Then
                             mMsg = "Operação não permitida em documentos a partir de 1 Jan 2011"
-                            MsgBox(mMsg, 16) : Exit Function
+                            MsgBox(mMsg, MsgBoxStyle.Critical) : Exit Function
                         End If
                     End If
                 End If
 
 
                 If mStatus = "A" Then
-                    MsgBox("O documento já se encontra na situação Aberto", 48, mSystemName)
+                    MsgBox("O documento já se encontra na situação Aberto", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
                 If opOperLim = "S" And InStr("GT$", mType) > 0 Then
-                    MsgBox("Acesso proíbido", 48, mSystemName)
+                    MsgBox("Acesso proíbido", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
                 If opMaster <> "S" Then
                     If mType = "G" And mStatus = "C" Then
-                        MsgBox("Guias de Remessa na situação C não podem ser re-abertas", 48, mSystemName)
+                        MsgBox("Guias de Remessa na situação C não podem ser re-abertas", MsgBoxStyle.Exclamation, mSystemName)
                         Exit Function
                     End If
                     '+++ Master permite abrir documento em mês fechado +++   
                     If mInvDt <= mMthClo Then
-                        MsgBox("Mês encontra-se fechado. Nao pode re-abrir documento.", 48, mSystemName)
+                        MsgBox("Mês encontra-se fechado. Nao pode re-abrir documento.", MsgBoxStyle.Exclamation, mSystemName)
                         Exit Function
                     End If
                 End If
@@ -213,12 +213,12 @@ Partial Public Class PCF180_Lista
                 ' Client code "99999999" is the invoice/receipt client, which has no current
                 ' account.
                 If mCliCode = "99999999" Then
-                    MsgBox("Cliente de Faturas/Recibo não tem Conta Corrente", 48, mSystemName)
+                    MsgBox("Cliente de Faturas/Recibo não tem Conta Corrente", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
                 If opOperLim = "S" Or mTab5 = "AD" Then
-                    MsgBox("Acesso proíbido", 48, mSystemName)
+                    MsgBox("Acesso proíbido", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
@@ -235,12 +235,12 @@ Partial Public Class PCF180_Lista
             ElseIf mFunction = "Generic" Then
 
                 If mCliCode = "99999999" Then
-                    MsgBox("Cliente de Faturas/Recibo não tem Informação Genérica", 48, mSystemName)
+                    MsgBox("Cliente de Faturas/Recibo não tem Informação Genérica", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
                 If opOperLim = "S" Or mTab5 = "AD" Then
-                    MsgBox("Acesso proíbido", 48, mSystemName)
+                    MsgBox("Acesso proíbido", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
@@ -257,18 +257,18 @@ Partial Public Class PCF180_Lista
                 ' Both conditions must hold: the document must be open and still have a ZZ number.
                 ' If either fails, the same message is shown.
                 If mStatus <> "A" Or Mid(mNumber, 1, 2) <> "ZZ" Then
-                    MsgBox("O documento já está fechado", 48, mSystemName) : Exit Function
+                    MsgBox("O documento já está fechado", MsgBoxStyle.Exclamation, mSystemName) : Exit Function
                 End If
 
                 If opOperLim = "S" And InStr("GT$", mType) > 0 Then
-                    MsgBox("Acesso proíbido", 48, mSystemName)
+                    MsgBox("Acesso proíbido", MsgBoxStyle.Exclamation, mSystemName)
                     Exit Function
                 End If
 
                 If opMaster <> "S" Then
                     '+++ Master permite fechar documento em mês fechado +++   
                     If mInvDt <= mMthClo Then
-                        MsgBox("Mês encontra-se fechado. Não pode fechar documento.", 48, mSystemName) : Exit Function
+                        MsgBox("Mês encontra-se fechado. Não pode fechar documento.", MsgBoxStyle.Exclamation, mSystemName) : Exit Function
                     End If
                 End If
 
@@ -280,7 +280,7 @@ Partial Public Class PCF180_Lista
                         If Mid(mNumber, 1, 2) = "ZZ" Then
                             xPermNumber()
                         Else
-                            MsgBox("Só pode fechar documentos TEMPORÁRIOS", 16) : Exit Function
+                            MsgBox("Só pode fechar documentos TEMPORÁRIOS", MsgBoxStyle.Critical) : Exit Function
                         End If
                     End If
                 End If
@@ -307,30 +307,30 @@ Partial Public Class PCF180_Lista
                     sx_Go(CInt(mPointer1)) : sx_Rlock(sx_RecNo) : sx_Delete() : sx_Close()
                     mConfirm = True
                 Else
-                    MsgBox("Elimine primeiro todos os items do documento", 16)
+                    MsgBox("Elimine primeiro todos os items do documento", MsgBoxStyle.Critical)
                 End If
 
 
             ElseIf mFunction = "Anula" Then
 
                 If mStatus = "A" Or Mid(mNumber, 1, 2) = "ZZ" Then
-                    MsgBox("Não pode anular um documento TEMPORARIO", 16) : Exit Function
+                    MsgBox("Não pode anular um documento TEMPORARIO", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 ' Cancelling is refused for documents dated before 2011.
                 If Mid(DTOS(mInvDt), 1, 4) < "2011" Then
-                    MsgBox("Opção só é possível a partir de 1 de Jan de 2011", 16) : Exit Function
+                    MsgBox("Opção só é possível a partir de 1 de Jan de 2011", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 If mDocTp = "F" And mStatus = "C" Then
-                    MsgBox("Fatura paga. Não pode anular. Faça antes uma Nota de Crédito", 16) : Exit Function
+                    MsgBox("Fatura paga. Não pode anular. Faça antes uma Nota de Crédito", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 ' Both sides are yyyyMMdd strings, so the text comparison follows date order. A
                 ' document dated 31 days before today is refused, and one dated exactly 30 days
                 ' before is accepted.
                 If DTOS(mInvDt) < DTOS(DateAdd(DateInterval.Day, -30, Today)) Then
-                    MsgBox("Não pode anular documentos com mais de 30 dias", 16) : Exit Function
+                    MsgBox("Não pode anular documentos com mais de 30 dias", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 mVal1 = 0 : mVal2 = 0 : mMsg = "ANULAÇÃO DE DOCUMENTO"
@@ -361,7 +361,7 @@ Partial Public Class PCF180_Lista
                 End If
 
                 If y > 0 Then
-                    MsgBox("A Guia de Remessa seleccionada já deu origem a Fatura - não pode ser Anulada", 16, mSystemName)
+                    MsgBox("A Guia de Remessa seleccionada já deu origem a Fatura - não pode ser Anulada", MsgBoxStyle.Critical, mSystemName)
                     Exit Function
                 End If
 
@@ -401,7 +401,7 @@ Partial Public Class PCF180_Lista
                 End If
 
                 mConfirm = True
-                MsgBox("Recalculou " + mNumber + vbCrLf + Trim(Format(mTotLiq + mTotIva, "##,###,##0.00")), 64)
+                MsgBox("Recalculou " + mNumber + vbCrLf + Trim(Format(mTotLiq + mTotIva, "##,###,##0.00")), MsgBoxStyle.Information)
 
             ElseIf mFunction = "Notes" Then
 
@@ -411,7 +411,7 @@ Partial Public Class PCF180_Lista
 
                 ' Open documents and those dated before 2011 have no signature to check.
                 If mStatus = "A" Or Mid(DTOS(mInvDt), 1, 4) < "2011" Then
-                    MsgBox("Documentos Abertos ou anteriores a 2011 não têm assinatura digital", 16) : Exit Function
+                    MsgBox("Documentos Abertos ou anteriores a 2011 não têm assinatura digital", MsgBoxStyle.Critical) : Exit Function
                 End If
 
                 mHashCode = "" : mHashString = ""
@@ -431,7 +431,7 @@ Partial Public Class PCF180_Lista
 
                     End If
                 Else
-                    MsgBox("Problema no cálculo da assinatura digital", 16)
+                    MsgBox("Problema no cálculo da assinatura digital", MsgBoxStyle.Critical)
                 End If
 
             Else

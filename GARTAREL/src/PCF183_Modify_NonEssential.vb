@@ -340,7 +340,7 @@ Public Class PCF183_Modify_NonEssential
         sx_Skip(1)
         If sx_Eof Then
             sx_Close()
-            MsgBox("Fim do Ficheiro", 64)
+            MsgBox("Fim do Ficheiro", MsgBoxStyle.Information)
             Exit Sub
         End If
         ' mPointer1 moves only when a record exists. At either end the current document stays
@@ -365,7 +365,7 @@ Public Class PCF183_Modify_NonEssential
         sx_Skip(-1)
         If sx_Bof Then
             sx_Close()
-            MsgBox("Início do Ficheiro", 64)
+            MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
             Exit Sub
         End If
         mPointer1 = sx_RecNo()

@@ -86,12 +86,12 @@ Public Class PCF240_Converte_Guia_em_Fatura
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         If (Trim(sNew.Text) = "") Then
-            MsgBox("Número de Fatura tem de ser introduzido.", 16)
+            MsgBox("Número de Fatura tem de ser introduzido.", MsgBoxStyle.Critical)
             Exit Sub
         End If
 
         If (Trim(sNew.Text) = mNumber) Then
-            MsgBox("Número de Fatura igual ao número da Guia de Remessa!", 16)
+            MsgBox("Número de Fatura igual ao número da Guia de Remessa!", MsgBoxStyle.Critical)
             Exit Sub
         End If
 
@@ -102,7 +102,7 @@ Public Class PCF240_Converte_Guia_em_Fatura
         Call sx_Seek(mForCode & sNew.Text)
         If (sx_Eof() = 0) Then
             Call sx_Close()
-            MsgBox("Número de Fatura já existe para esse fornecedor.", 16)
+            MsgBox("Número de Fatura já existe para esse fornecedor.", MsgBoxStyle.Critical)
             Exit Sub
         End If
         Call sx_Close()

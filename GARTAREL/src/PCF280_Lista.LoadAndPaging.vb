@@ -338,7 +338,7 @@ Partial Public Class PCF280_Lista
         Else
             sx_Close()
             Me.Cursor = Cursors.Default
-            MsgBox(xLang("Fim do ficheiro", "End of file", "Fin del fichero", "Fin du fichier"), 48, "Lasernet 2000")
+            MsgBox(xLang("Fim do ficheiro", "End of file", "Fin del fichero", "Fin du fichier"), MsgBoxStyle.Exclamation, "Lasernet 2000")
         End If
     End Sub
 
@@ -406,7 +406,7 @@ Partial Public Class PCF280_Lista
                 Call Show_Data()
             Else
                 sx_Close()
-                MsgBox(xLang("Inicio do ficheiro", "Beginning of file", "Inicio del fichero", "Comence du fichier"), 48, "Lasernet 2000")
+                MsgBox(xLang("Inicio do ficheiro", "Beginning of file", "Inicio del fichero", "Comence du fichier"), MsgBoxStyle.Exclamation, "Lasernet 2000")
             End If
         End If
         Me.Cursor = Cursors.Default

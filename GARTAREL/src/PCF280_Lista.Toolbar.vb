@@ -91,17 +91,17 @@ Partial Public Class PCF280_Lista
             Exit Sub
         End If
         If e.Tool.Key = "miUtilLangEng" Then
-            MsgBox("Reservado para uso futuro", 64)
+            MsgBox("Reservado para uso futuro", MsgBoxStyle.Information)
             Me.Refresh()
             Exit Sub
         End If
         If e.Tool.Key = "miUtilLangFre" Then
-            MsgBox("Reservado para uso futuro", 64)
+            MsgBox("Reservado para uso futuro", MsgBoxStyle.Information)
             Me.Refresh()
             Exit Sub
         End If
         If e.Tool.Key = "miUtilLangSpa" Then
-            MsgBox("Reservado para uso futuro", 64)
+            MsgBox("Reservado para uso futuro", MsgBoxStyle.Information)
             Me.Refresh()
             Exit Sub
         End If

@@ -21,10 +21,10 @@ Public Class PCF530_Recibo_Provisório
         Dim wType As String = IIf(wFound, sx_GetString("F_TYPE"), "")
         sx_Close()
         If Not wFound Or (wType <> "F" And wType <> "D") Then
-            MsgBox("Fatura não existe", 48)
+            MsgBox("Fatura não existe", MsgBoxStyle.Exclamation)
             Exit Sub
         ElseIf wStatus <> "B" And wStatus <> "C" Then
-            MsgBox("Documento não está em Contas a Receber", 48)
+            MsgBox("Documento não está em Contas a Receber", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         xPrintRec(wNum, IIf(rbFormat1.Checked, "1", "2"), sCopias.Value, "Fat")

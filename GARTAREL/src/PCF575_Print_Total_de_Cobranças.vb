@@ -205,7 +205,7 @@ Public Class PCF575_Print_Total_de_Cobranças
         ' *** se programa nao existe 
         If System.IO.File.Exists(Dranovik1.mReport) = False Then
             Me.Cursor = System.Windows.Forms.Cursors.Default
-            MsgBox("O mapa " & Dranovik1.mReport & " não existe", 16)
+            MsgBox("O mapa " & Dranovik1.mReport & " não existe", MsgBoxStyle.Critical)
             Exit Sub
         End If
 

@@ -282,7 +282,7 @@ Public Class PCFF23_ListItems
 		sx_Skip(1)                                              'fPCFENC
 		' At the last order a message is shown, and mPointer1 keeps the current order.
 		If sx_Eof() Then
-			MsgBox("Fim do Ficheiro", 64)
+			MsgBox("Fim do Ficheiro", MsgBoxStyle.Information)
 			sx_Close()
 			Exit Sub
 		End If
@@ -300,7 +300,7 @@ Public Class PCFF23_ListItems
 		sx_Go(mPointer1)                                'fPCFENC
 		sx_Skip(-1)                                     'fPCFENC
 		If sx_Bof() Then
-			MsgBox("Início do Ficheiro", 64)
+			MsgBox("Início do Ficheiro", MsgBoxStyle.Information)
 			sx_Close()
 			Exit Sub
 		End If
@@ -378,7 +378,7 @@ Public Class PCFF23_ListItems
 		mSubRep = "SubReport1"
 		mChangeSeq = False
 		' Style 1 is OK/Cancel, and the report is printed only when OK, value 1, is pressed.
-		rc = MsgBox("Confirma Impressão?", 1, "Dranovik")
+		rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, "Dranovik")
 		If rc = 1 Then
 			Dim F99 As New CRPrint
 			F99.ShowDialog()
@@ -513,7 +513,7 @@ Public Class PCFF23_ListItems
             If mFunction = "Delete Item" Then
                 ' MsgBox style 4 asks Yes/No, and the line is deleted only on Yes. Totals are then
                 ' recalculated before the grid reloads.
-                If MsgBox("Tem a certeza?", 4, "Elimina") = MsgBoxResult.Yes Then
+                If MsgBox("Tem a certeza?", MsgBoxStyle.YesNo, "Elimina") = MsgBoxResult.Yes Then
                     XUSE(fPCFEIT, "RW")                            'fPCFEIT
                     sx_Go(mEncRec)                                          'fPCFEIT
                     mNumber = sx_GetString("I_NUMBER")                      'fPCFEIT
@@ -582,7 +582,7 @@ Public Class PCFF23_ListItems
     Function xOpenProd()
         ' Filters GEN, FAM, NOM on the current filter
         If Trim(sProduct.Text) = "" Then
-            MsgBox("Por favor, indique a Família do Produto", 48)
+            MsgBox("Por favor, indique a Família do Produto", MsgBoxStyle.Exclamation)
             sProduct.Focus()
         Else   ' Displays all products from selected Family sorted by product
             DT1.Clear()
@@ -604,7 +604,7 @@ Public Class PCFF23_ListItems
             sx_Seek(Trim(sProduct.Text))
             If sx_Eof() = True Then
                 sx_Close()
-                MsgBox("Não existem produtos para essa família", 64)
+                MsgBox("Não existem produtos para essa família", MsgBoxStyle.Information)
                 Exit Function
             End If
             Dim MyLen As Object
@@ -706,7 +706,7 @@ Public Class PCFF23_ListItems
             Exit Sub
         End If
         sx_Close()                              'fPCFPRO
-        If MsgBox("Adiciona " & Trim(mProduct) & " " & Trim(mDescr) & " à Encomenda?", 4) = MsgBoxResult.Yes Then   ' Adds Item to PCFEIT
+        If MsgBox("Adiciona " & Trim(mProduct) & " " & Trim(mDescr) & " à Encomenda?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then   ' Adds Item to PCFEIT
             XUSE(fPCFENC, "SHARE")                         'fPCFENC
             sx_Go(mPointer1)                                'fPCFENC
             mNumber = sx_GetString("E_NUMBER")              'fPCFENC
@@ -917,7 +917,7 @@ Public Class PCFF23_ListItems
     Function xOpenProd(ByVal MyTypeSearch)
         ' Filters GEN, FAM, NOM
         If Trim(sProduct.Text) = "" Then
-            MsgBox("Necessário um Código", 48)
+            MsgBox("Necessário um Código", MsgBoxStyle.Exclamation)
             sProduct.Focus()
         Else   ' Displays all products sorted by Items
             DT1.Clear()
@@ -932,7 +932,7 @@ Public Class PCFF23_ListItems
                     sx_Seek(Trim(sProduct.Text))                   'fPCFPRO
                     If sx_Eof() = True Then
                         sx_Close()                                 'fPCFPRO
-                        MsgBox("Não existem produtos para essa família/produto", 64)
+                        MsgBox("Não existem produtos para essa família/produto", MsgBoxStyle.Information)
                         Exit Function
                     End If
                 Case "Gen"
@@ -940,7 +940,7 @@ Public Class PCFF23_ListItems
                     sx_Seek(Trim(sProduct.Text))                   'fPCFPRO
                     If sx_Eof() = True Then
                         sx_Close()                                 'fPCFPRO
-                        MsgBox("Não existem produtos para essa referência genérica", 64)
+                        MsgBox("Não existem produtos para essa referência genérica", MsgBoxStyle.Information)
                         Exit Function
                     End If
                 ' No seek is done for Nom because names are matched anywhere in P_NAME. The
@@ -1004,7 +1004,7 @@ Public Class PCFF23_ListItems
             ' mLast stays 0 only when the filter matched no product at all.
             If mLast = 0 Then
                 sx_Close()                                 'fPCFPRO
-                MsgBox("Não existem produtos para esse nome", 64)
+                MsgBox("Não existem produtos para esse nome", MsgBoxStyle.Information)
                 Exit Function
             End If
         Else

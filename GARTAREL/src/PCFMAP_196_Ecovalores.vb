@@ -75,7 +75,7 @@ Public Class PCFMAP_196_Ecovalores
                 mChangeSeq = True : mSelectedSort = "MES"
                 Me.Cursor = Cursors.Default
                 If Not IO.File.Exists(mReport) Then
-                    MsgBox("O mapa " & mReport & " não existe", 16) : Exit Sub
+                    MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical) : Exit Sub
                 End If
                 ' The report settings are passed through the shared variables set above before
                 ' CRPrint opens.

@@ -153,7 +153,7 @@ Public Class PCFMAP_PRO_Ecovalores
         ElseIf sSelType.CheckedIndex = 1 Then
             '
             If Trim(sFamFrom.EditText) = "" Or Trim(sFamTo.EditText) = "" Then
-                MsgBox("Tem de entrar familia desde / até", 48)
+                MsgBox("Tem de entrar familia desde / até", MsgBoxStyle.Exclamation)
                 ' Setting mResult to "0" makes btnPrint skip the report. Returning here leaves the
                 ' buttons enabled and no file open.
                 mResult = "0"
@@ -161,13 +161,13 @@ Public Class PCFMAP_PRO_Ecovalores
             End If
             '
             If Len(Trim(sFamFrom.EditText)) <> Len(Trim(sFamTo.EditText)) Then
-                MsgBox("Familia desde / até têm de ter o mesmo comprimento", 48)
+                MsgBox("Familia desde / até têm de ter o mesmo comprimento", MsgBoxStyle.Exclamation)
                 mResult = "0"
                 Return True
             End If
             '
             If Trim(sFamFrom.EditText) > Trim(sFamTo.EditText) Then
-                MsgBox("Familia desde não pode ser menor que Familia até", 48)
+                MsgBox("Familia desde não pode ser menor que Familia até", MsgBoxStyle.Exclamation)
                 mResult = "0"
                 Return True
             End If
@@ -175,7 +175,7 @@ Public Class PCFMAP_PRO_Ecovalores
             w_comp = Len(Trim(sFamFrom.EditText))
         ElseIf sSelType.CheckedIndex = 2 Then
             If Trim(sFam.Text) = "" Then
-                MsgBox("Tem de entrar lista de familias", 48)
+                MsgBox("Tem de entrar lista de familias", MsgBoxStyle.Exclamation)
                 mResult = "0"
                 Return True
             End If
@@ -187,7 +187,7 @@ Public Class PCFMAP_PRO_Ecovalores
             Else
                 w_comp = Len(Trim(sFam.Text))
                 If w_comp > 5 Then
-                    MsgBox("Comprimento máximo da Família é 5", 48)
+                    MsgBox("Comprimento máximo da Família é 5", MsgBoxStyle.Exclamation)
                     mResult = "0"
                     Return True
                 End If

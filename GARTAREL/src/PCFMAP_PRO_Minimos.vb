@@ -54,7 +54,7 @@ Public Class PCFMAP_PRO_Minimos
         mRepName = Trim(sMapName.Text)
         Me.Cursor = Cursors.Default
         If Not File.Exists(mReport) Then
-            MsgBox("O mapa " & mReport & " não existe", 16)
+            MsgBox("O mapa " & mReport & " não existe", vbCritical)
             Exit Sub
         End If
         Me.Hide()

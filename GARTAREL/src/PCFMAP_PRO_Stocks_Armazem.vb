@@ -42,7 +42,7 @@ Public Class PCFMAP_PRO_Stocks_Armazem
 
             Cursor = Cursors.Default
             If File.Exists(mReport) = False Then
-                MsgBox("O mapa " + mReport + " não existe", 16)
+                MsgBox("O mapa " + mReport + " não existe", MsgBoxStyle.Critical)
             Else
                 ' The report settings are held in shared variables set above, so this form can be
                 ' closed before the viewer opens.
@@ -132,7 +132,7 @@ Public Class PCFMAP_PRO_Stocks_Armazem
         Else
             ClassLen = Len(Trim(sExclude.Text))
             If ClassLen > 5 Then
-                MsgBox("Comprimento máximo da Família é 5", 48)
+                MsgBox("Comprimento máximo da Família é 5", MsgBoxStyle.Exclamation)
                 mResult = "0"
                 Exit Function
             End If
@@ -316,7 +316,7 @@ Public Class PCFMAP_PRO_Stocks_Armazem
             mResult = "1"
         End If
 
-        MsgBox("Extraiu " & Str(ncont1) & " registos", 64)
+        MsgBox("Extraiu " & Str(ncont1) & " registos", MsgBoxStyle.Information)
 
     End Function
 

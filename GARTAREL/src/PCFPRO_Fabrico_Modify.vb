@@ -346,15 +346,15 @@ Public Class PCFPRO_Fabrico_Modify
         Dim mProduct, mName, mQuant
 
         If Len(Trim(sNomeEstrutura.Text)) = 0 Then
-            MsgBox("Por favor, dê um nome à estrutura.", 48)
+            MsgBox("Por favor, dê um nome à estrutura.", vbExclamation)
             sNomeEstrutura.Focus()
             Return False
         ElseIf Grid1.Rows.Count <= 1 Then
-            MsgBox("Estrutura sem produtos.", 48)
+            MsgBox("Estrutura sem produtos.", vbExclamation)
             sNomeEstrutura.Focus()
             Return False
         ElseIf Len(Trim(sProd.Text)) = 0 Then
-            MsgBox("Falta indicar qual o produto que se pretende fabricar.", 48)
+            MsgBox("Falta indicar qual o produto que se pretende fabricar.", vbExclamation)
             sProd.Focus()
             Return False
 
@@ -388,7 +388,7 @@ Public Class PCFPRO_Fabrico_Modify
         End If
         sx_Close()
         If CDbl(sQuant.Text) <= 0 Then
-            MsgBox("Quantidade a fabricar tem de ser maior ou igual a zero", 48)
+            MsgBox("Quantidade a fabricar tem de ser maior ou igual a zero", vbExclamation)
             sQuant.Focus()
             Return False
         End If
@@ -479,7 +479,7 @@ Public Class PCFPRO_Fabrico_Modify
     Public Function xOpenProd(ByVal MyTypeSearch As String)
         Dim mLen, mWhat
         If Trim(sProduct.Text) = "" Then
-            MsgBox("Necessário um Código", 48) : sProduct.Focus() : Return True
+            MsgBox("Necessário um Código", vbExclamation) : sProduct.Focus() : Return True
         End If
         DT1.Clear()
         XUSE(Dranovik1.fPCFPRO, "SHARE")
@@ -491,7 +491,7 @@ Public Class PCFPRO_Fabrico_Modify
         sx_Seek(Trim(sProduct.Text))
         If sx_Eof() = -1 Then
             sx_Close()
-            MsgBox("Não existem produtos para essa família", 64)
+            MsgBox("Não existem produtos para essa família", vbInformation)
         Else
             mLen = Len(Trim(sProduct.Text))
             Select Case MyTypeSearch
@@ -502,7 +502,7 @@ Public Class PCFPRO_Fabrico_Modify
             sx_Seek(Trim(sProduct.Text))
             If sx_Eof() = -1 Then
                 sx_Close()
-                MsgBox("Não existem produtos para essa selecção", 48)
+                MsgBox("Não existem produtos para essa selecção", vbExclamation)
                 Exit Function
             End If
             sx_Close()

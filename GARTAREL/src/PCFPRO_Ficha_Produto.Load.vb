@@ -401,7 +401,7 @@ Partial Public Class PCFPRO_Ficha_Produto
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
 
-        MsgBox("Impressão da Ficha de Produto ainda não está implementado", 48)
+        MsgBox("Impressão da Ficha de Produto ainda não está implementado", MsgBoxStyle.Exclamation)
 
     End Sub
 
@@ -411,7 +411,7 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         ' Button style 4 shows Yes and No, and 6 is the Yes result. Any other answer skips the
         ' save but still protects the fields.
-        mRes = MsgBox("Tem a certeza que quer guardas as alterações?", 4)
+        mRes = MsgBox("Tem a certeza que quer guardas as alterações?", MsgBoxStyle.YesNo)
         If mRes = 6 Then        'yes
 
             XUSE(fPCFPRO, "RW")
@@ -512,7 +512,7 @@ Partial Public Class PCFPRO_Ficha_Produto
             If mImageFile <> "" Then
                 ' A missing image file only raises a warning. The path is saved anyway.
                 If File.Exists(mImageFile) = False Then
-                    mRes = MsgBox("Ficheiro Imagem " & mImageFile & " não existe", 48, mSystemName)
+                    mRes = MsgBox("Ficheiro Imagem " & mImageFile & " não existe", MsgBoxStyle.Exclamation, mSystemName)
                 End If
             End If
             sx_PutString("P_PHOTO", mImageFile)

@@ -760,7 +760,7 @@ Public Class PCFR90_Lista_Actividades
             Case 13                                                                                  'Enter
 
                 If Trim(sFind.Text) = "" Then
-                    MsgBox("Por favor introduza um código", 48)                                     'AVISO "Por favor introduza um código"
+                    MsgBox("Por favor introduza um código", MsgBoxStyle.Exclamation)                                     'AVISO "Por favor introduza um código"
                 Else
                     Dim mAbreEstrutura As Object
                     mAbreEstrutura = XUSE(fPCFEDP, "SHARE")                                         'Recorrer
@@ -776,7 +776,7 @@ Public Class PCFR90_Lista_Actividades
                         Show_Data()
                     Else                                                                            'Não Encontrou!
                         sx_Close()
-                        MsgBox("Não encontra esse código", 48)                                      'AVISO "Não encontra esse código"
+                        MsgBox("Não encontra esse código", MsgBoxStyle.Exclamation)                                      'AVISO "Não encontra esse código"
                     End If
                 End If
 

@@ -46,7 +46,7 @@ Partial Public Class PCFS41_Reconciliação_Global
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         If Trim(sNumber.Text) = "" Then
-            MsgBox("Por favor, entre primeiro o número de Reconciliação", 48)
+            MsgBox("Por favor, entre primeiro o número de Reconciliação", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
@@ -59,7 +59,7 @@ Partial Public Class PCFS41_Reconciliação_Global
         Else
             ' Close before the message so the early exit leaves no open area.
             sx_Close()
-            MsgBox("Esse número de Reconciliação já foi utilizado." & vbCrLf & "Por favor, use outro número.", 48)
+            MsgBox("Esse número de Reconciliação já foi utilizado." & vbCrLf & "Por favor, use outro número.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         sx_Close()
@@ -121,7 +121,7 @@ Partial Public Class PCFS41_Reconciliação_Global
 
         sx_CloseAll()
 
-        MsgBox("Reconciliou " & cnt & " itens", 64)
+        MsgBox("Reconciliou " & cnt & " itens", MsgBoxStyle.Information)
 
     End Function
 

@@ -286,15 +286,15 @@ Public Class PCFS51_Imprime_Extrato
         ' This holds when no record falls on or after the start date; the temporary table is then
         ' left empty.
         If w_bank_wk = 0 Then
-            MsgBox("Não existem itens para imprimir.", 16)
+            MsgBox("Não existem itens para imprimir.", MsgBoxStyle.Critical)
             Exit Function
         End If
 
-        MsgBox("Extraiu " & w_bank_wk & " itens", 64)
+        MsgBox("Extraiu " & w_bank_wk & " itens", MsgBoxStyle.Information)
 
         mReport = mPath8 & "CR_PCFS51.rpt" ''DranovikReport name
         If IO.File.Exists(mReport) = False Then ''Check for mReport existence
-            MsgBox("O mapa " & mReport & " não existe", 16)
+            MsgBox("O mapa " & mReport & " não existe", MsgBoxStyle.Critical)
             Exit Function
         End If
 

@@ -151,7 +151,7 @@ Public Class PCFTAB_Moedas
             frmReportProc.ShowDialog()
             frmReportProc.Dispose()
         Else
-            MsgBox("Falta definir este mapa " & Dranovik1.mReport, 48)
+            MsgBox("Falta definir este mapa " & Dranovik1.mReport, vbExclamation)
         End If
     End Sub
 
@@ -194,7 +194,7 @@ Public Class PCFTAB_Moedas
             End If
             If Dranovik1.mFunction = "Delete" Then                   'Remoção do registo
                 ' Style 4 shows Yes and No buttons; only Yes deletes.
-                If MsgBox("Tem a certeza?", 4, "Elimina") = vbYes Then
+                If MsgBox("Tem a certeza?", vbYesNo, "Elimina") = vbYes Then
                     DranovikX.xUse(Dranovik1.fPCFCMB, "RW")
                     ApolloAPI.sx_Go(CInt(mTblRec))
                     ApolloAPI.sx_Delete()
@@ -282,7 +282,7 @@ Public Class PCFTAB_Moedas
                     frmReportProc.ShowDialog()
                     frmReportProc.Dispose()
                 Else
-                    MsgBox("Falta definir este mapa " & Dranovik1.mReport, 48)
+                    MsgBox("Falta definir este mapa " & Dranovik1.mReport, vbExclamation)
                 End If
             End If
 
@@ -293,7 +293,7 @@ Public Class PCFTAB_Moedas
     Public Function xEditUpdate()
 
         If Trim(sMoeda.Text) = "" Or Trim(sPais.Text) = "" Then
-            MsgBox("Código e nome têm de ser entrados", 48)
+            MsgBox("Código e nome têm de ser entrados", vbExclamation)
             sMoeda.Focus()
         ElseIf Dranovik1.mFunction = "Modify" Then
             ' An empty or non-numeric rate makes CDbl raise an error here, before the table is opened.
@@ -304,7 +304,7 @@ Public Class PCFTAB_Moedas
             Call ApolloAPI.sx_Seek(sMoeda.Text)
             If Not ApolloAPI.sx_Eof() AndAlso Trim(ApolloAPI.sx_GetString("C_MOEDA")) = Trim(sMoeda.Text) AndAlso ApolloAPI.sx_RecNo() <> mTblRec Then
                 Call ApolloAPI.sx_Close()
-                MsgBox("Essa entrada já existe", 48)
+                MsgBox("Essa entrada já existe", vbExclamation)
                 Exit Function
             End If
             Call ApolloAPI.sx_Go(CInt(mTblRec))
@@ -338,7 +338,7 @@ Public Class PCFTAB_Moedas
                 ' The table is closed before the message box, so it is not held exclusively while
                 ' the user reads it.
                 Call ApolloAPI.sx_Close()
-                MsgBox("Essa entrada já existe", 48)
+                MsgBox("Essa entrada já existe", vbExclamation)
             Else
                 Call ApolloAPI.sx_AppendBlank()
 

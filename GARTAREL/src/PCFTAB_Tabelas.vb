@@ -47,7 +47,7 @@ Public Class PCFTAB_Tabelas
             sCode.MaxLength = 6
             sCode.Width = 50
         Else
-            MsgBox("Código de Tabela inválido " & mTabela, 16, mSystemName)
+            MsgBox("Código de Tabela inválido " & mTabela, vbCritical, mSystemName)
             ' An unknown table letter closes the screen.
             Me.Dispose()
         End If
@@ -297,13 +297,13 @@ Public Class PCFTAB_Tabelas
     Function xEditUpdate()
         ' Trim makes the space-filled fields left by Add count as empty.
         If Trim(sCode.Text) = "" Or Trim(sName.Text) = "" Then
-            MsgBox("Código e nome têm de ser entrados", 48)
+            MsgBox("Código e nome têm de ser entrados", vbExclamation)
             sCode.Focus()
             Exit Function
         End If
         ' Only marketing activities require an exact code length, three characters.
         If mTabela = "K" And Len(Trim(sCode.Text)) <> 3 Then
-            MsgBox("Código de Actividade tem de ter 3 caracteres", 48)
+            MsgBox("Código de Actividade tem de ter 3 caracteres", vbExclamation)
             sCode.Focus()
             Exit Function
         End If
@@ -329,7 +329,7 @@ Public Class PCFTAB_Tabelas
         sx_Seek(mTabela & sCode.Text)
         If Not sx_Eof() AndAlso Trim(sx_GetString("T_CODE")) = Trim(sCode.Text) Then
             sx_Close()
-            MsgBox("Essa entrada já existe", 48)
+            MsgBox("Essa entrada já existe", vbExclamation)
         Else
             sx_AppendBlank()
             sx_PutString("T_TABELA", mTabela)
@@ -380,7 +380,7 @@ Public Class PCFTAB_Tabelas
         sx_Close()
         xLoadRefGenericas()
         Get_Table_Items()
-        MsgBox("Fez reload das Referências Genéricas a partir do ficheiro de Produtos", 64, mSystemName)
+        MsgBox("Fez reload das Referências Genéricas a partir do ficheiro de Produtos", vbInformation, mSystemName)
     End Sub
 
     Function xLoadRefGenericas()
@@ -493,7 +493,7 @@ Public Class PCFTAB_Tabelas
             mCRPrint.ShowDialog()
             mCRPrint.Dispose()
         Else
-            MsgBox("Falta definir este mapa " & mReport, 48)
+            MsgBox("Falta definir este mapa " & mReport, vbExclamation)
         End If
 
     End Sub

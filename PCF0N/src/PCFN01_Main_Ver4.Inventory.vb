@@ -27,7 +27,7 @@ Partial Public Class PCFN01_Main_Ver4
         Else
             llenght = Len(Trim(sExclude.Text))
             If llenght > 5 Then
-                MsgBox("Comprimento máximo da Família é 5", 48)
+                MsgBox("Comprimento máximo da Família é 5", vbExclamation)
                 mResult = "0"
                 Exit Function
             End If
@@ -55,7 +55,7 @@ Partial Public Class PCFN01_Main_Ver4
         ldate1 = "31/12/" & sYearInv.Text
 
         If RBInventario.Checked AndAlso Len(Trim(sSelectInv.Text)) = 0 Then
-            MsgBox("Por favor, seleccione um Inventário", 48)
+            MsgBox("Por favor, seleccione um Inventário", vbExclamation)
             mResult = "0"
             Exit Function
         End If
@@ -113,7 +113,7 @@ Partial Public Class PCFN01_Main_Ver4
                 li_stockpath = mPath1 & "PCFINVL.CDX"
 
             Else
-                MsgBox("Erro: Ficheiro de Inventário Inválido: " & fPCFINV, 16)
+                MsgBox("Erro: Ficheiro de Inventário Inválido: " & fPCFINV, vbCritical)
                 mResult = "0"
                 Exit Function
 
@@ -132,7 +132,7 @@ Partial Public Class PCFN01_Main_Ver4
             ' The file is closed on both branches and opened again below for the main pass.
             If sx_RecCount() = 0 Then
                 sx_Close()
-                MsgBox("Ficheiro de Inventário está vazio", 48)
+                MsgBox("Ficheiro de Inventário está vazio", vbExclamation)
                 mResult = "0"
                 Exit Function
             Else
@@ -572,7 +572,7 @@ Partial Public Class PCFN01_Main_Ver4
         ' was set after the loop ended.
         If mStop Then
 
-            MsgBox("Extracção interrompida pelo Operador", 64, mSystem)
+            MsgBox("Extracção interrompida pelo Operador", vbInformation, mSystem)
 
         End If
 

@@ -62,7 +62,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 Me.Grid2.Redraw = True
                 Me.UltraProgressBar1.Visible = False
                 Me.lExtract.Visible = False
-                MsgBox("Operação interrompida pelo Operador", 48)
+                MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
 
@@ -168,7 +168,7 @@ Partial Public Class PCFXPC_Transferencia_Contabilidade
                 Me.Grid2.Redraw = True
                 Me.UltraProgressBar1.Visible = False
                 Me.lExtract.Visible = False
-                MsgBox("Operação interrompida pelo Operador", 48)
+                MsgBox("Operação interrompida pelo Operador", MsgBoxStyle.Exclamation)
                 Exit Function
             End If
 
