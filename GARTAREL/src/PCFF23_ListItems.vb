@@ -379,7 +379,7 @@ Public Class PCFF23_ListItems
 		mChangeSeq = False
 		' Style 1 is OK/Cancel, and the report is printed only when OK, value 1, is pressed.
 		rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, "Dranovik")
-		If rc = 1 Then
+		If rc = MsgBoxResult.Ok Then
 			Dim F99 As New CRPrint
 			F99.ShowDialog()
 			F99.Dispose()

@@ -86,7 +86,7 @@ Partial Public Class PCFF80_Lista
                 mChangeSeq = False
                 rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, "Dranovik")
                 ' 1 is the OK result, so Cancel skips the print dialog.
-                If rc = 1 Then
+                If rc = MsgBoxResult.Ok Then
                     Dim obj As New CRPrint
                     obj.ShowDialog()
                     obj.Dispose()

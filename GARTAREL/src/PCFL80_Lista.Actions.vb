@@ -157,7 +157,7 @@ Partial Public Class PCFL80_Lista
 
                 ' The OK button returns 1, so printing runs only on OK.
                 rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, mSystemName)
-                If rc = 1 Then
+                If rc = MsgBoxResult.Ok Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim x As New CRPrint
                     x.ShowDialog()
