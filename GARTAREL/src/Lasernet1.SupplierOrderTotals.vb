@@ -244,9 +244,9 @@ Partial Module Lasernet1
 
     Function xKey(tecla) As Object
         ' Enter (13) and Down arrow (40) move to the next field; Up arrow (38) moves back.
-        If tecla = 13 Or tecla = 40 Then
+        If tecla = Keys.Enter Or tecla = Keys.Down Then
             SendKeys.Send("{TAB}")
-        ElseIf tecla = 38 Then
+        ElseIf tecla = Keys.Up Then
             SendKeys.Send("+{TAB}")
         End If
     End Function

@@ -339,10 +339,10 @@ Partial Module Lasernet1
             ' Up arrow becomes Shift+Tab and moves focus to the previous control. SendKeys.Send
             ' goes to the active window, so it only takes effect while a form with a running
             ' message loop has focus.
-            Case 38
+            Case Keys.Up
                 SendKeys.Send("+{TAB}")
             ' Down arrow becomes Tab and moves focus to the next control.
-            Case 40
+            Case Keys.Down
                 SendKeys.Send("{TAB}")
             ' Escape, Home, End and Help are named with an empty body, so they do nothing here.
             ' Snapshot and any unlisted key behave the same way.

@@ -248,7 +248,7 @@ Partial Public Class NORVALIA
         Dim KeyAsc As Short
         KeyAsc = Asc(e.KeyChar)
         Select Case KeyAsc
-            Case 27
+            Case Keys.Escape
                 ' Esc first leaves action mode. Only a second Esc, with no action pending, clears
                 ' the filter and closes the form.
                 If Dranovik1.mGridActive = True Then
@@ -380,7 +380,7 @@ Partial Public Class NORVALIA
 
                 End If
                 ' Enter does nothing unless an action key has armed the grid first.
-                If KeyAsc = 13 Then
+                If KeyAsc = Keys.Enter Then
                     If Dranovik1.mGridActive = True Then
                         xDecideWhatToDo()
                     End If

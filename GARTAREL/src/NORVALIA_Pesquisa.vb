@@ -77,7 +77,7 @@ Public Class NORVALIA_Pesquisa
         Handles tbChave.KeyDown
 
         ' 13 is the Enter key.
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If mCallFrom = "C" Then
                 xEncontraCli()
             Else

@@ -46,7 +46,7 @@ Partial Public Class PCF120
         Dim KeyAscii As Short = Asc(e.KeyChar)
         ' ASCII 27 is Escape. It disarms the pending mode and restores the idle look without
         ' running anything.
-        If KeyAscii = 27 Then
+        If KeyAscii = Keys.Escape Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -56,7 +56,7 @@ Partial Public Class PCF120
         ' The menu opens at a fixed point on the form. "/" matches none of the keys below.
         If e.KeyChar = "/" Then Context120.Show(Me, New Point(550, 300))
         ' ASCII 13 is Enter, and it only acts when a mode is armed.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             If mGridActive Then
                 xDecideWhatToDo()
             End If
@@ -242,13 +242,13 @@ Partial Public Class PCF120
 
     Private Sub Grid1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grid1.KeyDown
         ' F7 opens the product list, F6 opens suppliers and F5 opens clients.
-        If e.KeyValue = 118 Then
+        If e.KeyValue = Keys.F7 Then
             Dim frmList As New PCFPRO_Lista
             frmList.ShowDialog()
-        ElseIf e.KeyValue = 117 Then
+        ElseIf e.KeyValue = Keys.F6 Then
             Dim frmSuppliers As New PCFFOR
             frmSuppliers.ShowDialog()
-        ElseIf e.KeyValue = 116 Then
+        ElseIf e.KeyValue = Keys.F5 Then
             Dim frmClients As New NORVALIA
             frmClients.ShowDialog()
         End If

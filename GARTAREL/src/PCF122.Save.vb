@@ -463,7 +463,7 @@ Partial Public Class PCF122
     Private Sub PCF122_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Dispose()
-        ElseIf e.KeyCode = 13 Or e.KeyCode = 40 Then
+        ElseIf e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
             SendKeys.Send("{TAB}")
 
         ElseIf e.KeyCode = Keys.Up Then

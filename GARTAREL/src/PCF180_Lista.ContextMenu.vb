@@ -132,11 +132,11 @@ Partial Public Class PCF180_Lista
         End If
         ' KeyCode 38 is the Up arrow. Up on the top visible row jumps to the bottom visible row,
         ' so the selection wraps instead of scrolling.
-        If e.KeyCode = 38 Then '(Seta UP)
+        If e.KeyCode = Keys.Up Then '(Seta UP)
             If Grid1.Row = Grid1.TopRow Then
                 Grid1.Row = Grid1.BottomRow
             End If
-        ElseIf e.KeyCode = 40 Then '(Seta DOWN) 
+        ElseIf e.KeyCode = Keys.Down Then '(Seta DOWN) 
             If Grid1.Row = Grid1.BottomRow Then
                 Grid1.Row = 0
             End If

@@ -6,7 +6,7 @@ Partial Public Class PCF180_Lista
         ' from the letter keys.
         Dim mKeyAscii As Short = Asc(e.KeyChar)
         'Button .. or that (in some keyboards) generates a MENU escape scancode when (VB6) pressed ESC- Escape
-        If mKeyAscii = 27 Then
+        If mKeyAscii = Keys.Escape Then
             ' Escape disarms any armed action and restores the unarmed grid look.
             Lasernet1.mGridActive = False
             Grid1.FocusRect = 0
@@ -73,7 +73,7 @@ Partial Public Class PCF180_Lista
             Lasernet1.mGridActive = True
         Else
             ' Enter acts only while an action is armed. Otherwise Enter does nothing here.
-            If mKeyAscii = 13 And Lasernet1.mGridActive = True Then xDecideWhatToDo()
+            If mKeyAscii = Keys.Enter And Lasernet1.mGridActive = True Then xDecideWhatToDo()
         End If
     End Sub
     Private Sub Grid1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Grid1.MouseUp

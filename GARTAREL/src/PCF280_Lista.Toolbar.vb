@@ -262,7 +262,7 @@ Partial Public Class PCF280_Lista
     Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         ' Character 27 is Escape; it cancels the pending grid action and restores the idle focus
         ' look.
-        If Asc(e.KeyChar) = 27 Then
+        If Asc(e.KeyChar) = Keys.Escape Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never

@@ -102,7 +102,7 @@ Public Class PCF511_Nova_Reconciliação
     End Sub
     Private Sub PCF511_Nova_Reconciliação_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Key code 27 is Escape.
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
             Me.Dispose()
         Else
             xSetKey(e.KeyCode)
@@ -118,9 +118,9 @@ Public Class PCF511_Nova_Reconciliação
     End Sub
 
     Private Sub tbCliCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
             Me.Dispose()
-        ElseIf e.KeyCode = 13 Then
+        ElseIf e.KeyCode = Keys.Enter Then
             xGoToNovoDocumento()
         End If
     End Sub

@@ -227,7 +227,7 @@ Partial Public Class PCF780_Lista
         Select Case True
             ' Escape disarms the mode: no focus rectangle, no highlight, and the yellow focus
             ' colour mark that no action is pending.
-            Case KeyAscii = 27
+            Case KeyAscii = Keys.Escape
                 mGridActive = False
                 Grid1.FocusRect = FocusRectEnum.None
                 Grid1.HighLight = HighLightEnum.Never
@@ -274,7 +274,7 @@ Partial Public Class PCF780_Lista
 
             ' Enter runs the action only while a mode is armed by V, M, E or C. Otherwise the key
             ' is ignored.
-            Case KeyAscii = 13
+            Case KeyAscii = Keys.Enter
                 If mGridActive Then xDecideWhatToDo()
         End Select
     End Sub

@@ -157,7 +157,7 @@ Public Class PCFACT_New
     Private Sub sCliCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sCliCode.KeyPress
 
         ' Only Enter triggers the lookup.
-        If CShort(Asc(e.KeyChar)) = 13 Then
+        If CShort(Asc(e.KeyChar)) = Keys.Enter Then
             ' Items read "code name", so the first 8 characters, upper-cased, are the code sought
             ' on the client + branch index.
             Dim sCode As String = Mid(CType(sCliCode.Value, String), 1, 8).ToUpper()

@@ -389,7 +389,7 @@ Public Class PCFF23_ListItems
 	Private Sub PCFF23_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
 		' Esc anywhere on the form closes it.
-		If e.KeyCode = 27 Then Me.Dispose()
+		If e.KeyCode = Keys.Escape Then Me.Dispose()
 
 	End Sub
 	Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
@@ -398,7 +398,7 @@ Public Class PCFF23_ListItems
 		Select Case Asc(e.KeyChar)
 
 			' Esc leaves active mode, so Enter no longer triggers an action.
-			Case 27 'Exit
+			Case Keys.Escape 'Exit
 				mGridActive = False
 				Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
 				Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -417,7 +417,7 @@ Public Class PCFF23_ListItems
 		Select Case Asc(e.KeyChar)
 
 			' Enter is ignored until an action has been chosen.
-			Case 13 'Enter
+			Case Keys.Enter 'Enter
 				If mGridActive = True Then Me.xDecideWhatToDo()
 
 			Case Asc("A"), Asc("a") ' Adicionar
@@ -540,15 +540,15 @@ Public Class PCFF23_ListItems
     End Function
 	Private Sub Grid1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Grid1.KeyDown
 
-		If e.KeyValue = 118 Then
+		If e.KeyValue = Keys.F7 Then
 			' F7 = List of Products
             Dim F14 As New PCFPRO_Lista
             F14.ShowDialog()
-		ElseIf e.KeyValue = 117 Then
+		ElseIf e.KeyValue = Keys.F6 Then
 			' F6 = List of Suppliers
             Dim F32 As New PCFFOR
             F32.ShowDialog()
-		ElseIf e.KeyValue = 116 Then
+		ElseIf e.KeyValue = Keys.F5 Then
 			' F5 = List of Clients
             Dim F31 As New NORVALIA
             F31.ShowDialog()

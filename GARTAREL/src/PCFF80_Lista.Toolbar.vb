@@ -288,7 +288,7 @@ Partial Public Class PCFF80_Lista
         ' KeyAscii is only used for the control codes 27 (Escape) and 13 (Enter). Letters are
         ' compared as characters, in upper and lower case.
         KeyAscii = Asc(e.KeyChar)
-        If KeyAscii = 27 Then
+        If KeyAscii = Keys.Escape Then
             mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -364,7 +364,7 @@ Partial Public Class PCFF80_Lista
 
         ' Enter only acts while a mode from E, M or R is armed. When no mode is armed, Enter is
         ' ignored here.
-        If KeyAscii = 13 AndAlso mGridActive = True Then
+        If KeyAscii = Keys.Enter AndAlso mGridActive = True Then
             xDecideWhatToDo()
         End If
     End Sub

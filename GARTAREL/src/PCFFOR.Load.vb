@@ -262,7 +262,7 @@ Partial Public Class PCFFOR
         Dim KeyAscii As Short = Asc(e.KeyChar)
         ' Esc first leaves action mode. A second Esc, with no action pending, clears the filter
         ' and closes the form.
-        If KeyAscii = 27 Then
+        If KeyAscii = Keys.Escape Then
             If mGridActive = True Then
                 mGridActive = False
                 Grid2.FocusRect = 0
@@ -364,7 +364,7 @@ Partial Public Class PCFFOR
             mGridActive = True
         ElseIf e.KeyChar = "D" Or e.KeyChar = "d" Then
             xDescobre()
-        ElseIf KeyAscii = 13 Then
+        ElseIf KeyAscii = Keys.Enter Then
             ' Enter does nothing unless an action key was pressed first.
             If mGridActive = True Then
                 xDecideWhatToDo()

@@ -89,7 +89,7 @@ Public Class PCFFOR_Novo
     End Sub
 
     Private Sub PCFFOR_Novo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = 27 Then 'Escape
+        If e.KeyCode = Keys.Escape Then 'Escape
             Me.Dispose()
         End If
     End Sub

@@ -226,7 +226,7 @@ Partial Public Class PCFK24_AddItem
     End Function
 
     Private Sub sProduct_KeyDownEvent(sender As Object, e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sProduct.KeyDownEvent
-        If e.keyCode = 113 Then  'F2
+        If e.keyCode = Keys.F2 Then  'F2
             Dim data As IDataObject = Clipboard.GetDataObject()
             If data.GetDataPresent(DataFormats.Text) Then
                 sProduct.Text = ""
@@ -235,10 +235,10 @@ Partial Public Class PCFK24_AddItem
                 sProduct.Paste()
                 SendKeys.Send(ChrW(9))
             End If
-        ElseIf e.keyCode = 114 Then ' F3
+        ElseIf e.keyCode = Keys.F3 Then ' F3
             MsgBox("F3 detected ...")
 
-        ElseIf e.keyCode = 121 Then ' F10
+        ElseIf e.keyCode = Keys.F10 Then ' F10
             If Trim(sProduct.Text) = "" Then
                 MsgBox("Entre parte do Código de Produto")
                 Exit Sub
@@ -246,7 +246,7 @@ Partial Public Class PCFK24_AddItem
             mFilter = "Fam"
             Call xOpenProds(mFilter)
 
-        ElseIf e.keyCode = 122 Then ' F11
+        ElseIf e.keyCode = Keys.F11 Then ' F11
             If Trim(sProduct.Text) = "" Then
                 MsgBox("Entre parte do Nome")
                 Exit Sub
@@ -254,7 +254,7 @@ Partial Public Class PCFK24_AddItem
             mFilter = "Nom"
             Call xOpenProds(mFilter)
 
-        ElseIf e.keyCode = 123 Then ' F12
+        ElseIf e.keyCode = Keys.F12 Then ' F12
             If Trim(sProduct.Text) = "" Then
                 MsgBox("Entre o Código Genérico")
                 Exit Sub
@@ -262,7 +262,7 @@ Partial Public Class PCFK24_AddItem
             mFilter = "Gen"
             Call xOpenProds(mFilter)
 
-        ElseIf e.keyCode = 13 Or e.keyCode = 9 Then
+        ElseIf e.keyCode = Keys.Enter Or e.keyCode = Keys.Tab Then
             If Trim(sProduct.Text) = "" Then
                 MsgBox("Item sem código de produto")
                 Call xUnProtect()

@@ -239,7 +239,7 @@ Partial Public Class PCFK80_Lista
 
         ' Esc disarms the mode and returns the grid to no focus rectangle, no highlight and the
         ' LightGoldenrodYellow focus color.
-        If mtest = 27 Then 'Esc
+        If mtest = Keys.Escape Then 'Esc
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -305,7 +305,7 @@ Partial Public Class PCFK80_Lista
             Grid1.Styles.Focus.BackColor = System.Drawing.Color.DarkSeaGreen
             mFunction = "Recalc"
             mGridActive = True
-        ElseIf mtest = 13 Then '13 Enter
+        ElseIf mtest = Keys.Enter Then '13 Enter
             ' Enter does nothing unless a mode is armed, so the row action always needs a letter
             ' key or toolbar button first.
             If mGridActive Then xDecideWhatToDo()

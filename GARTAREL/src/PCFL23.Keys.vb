@@ -12,7 +12,7 @@ Partial Public Class PCFL23
 
         Dim nkey As Short
         nkey = Asc(e.KeyChar)
-        If nkey = 27 Then
+        If nkey = Keys.Escape Then
             mGridActive = False
             Me.Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Me.Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -23,7 +23,7 @@ Partial Public Class PCFL23
         End If
         If e.KeyChar = "/" Then
             L23Context.Show(Me, New Point(550, 300))
-        ElseIf nkey = 13 Then
+        ElseIf nkey = Keys.Enter Then
             ' Enter acts only after V, M, E or Z has armed selection mode and set mFunction.
             If mGridActive = True Then
                 Call xDecideWhatToDo()

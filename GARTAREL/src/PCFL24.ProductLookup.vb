@@ -45,7 +45,7 @@ Partial Public Class PCFL24
             mFilter = "Gen"
             xOpenProds(mFilter)
 
-        ElseIf e.keyCode = 13 Or e.keyCode = 9 Then
+        ElseIf e.keyCode = Keys.Enter Or e.keyCode = Keys.Tab Then
 
             ' Enter (13) or Tab (9) commits the code. A blank code is accepted: it opens the
             ' fields for an item without a product and skips every lookup.

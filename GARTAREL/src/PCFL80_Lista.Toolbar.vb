@@ -394,7 +394,7 @@ Partial Class PCFL80_Lista
         Dim kAsc As Short = Asc(e.KeyChar)
         ' Escape disarms the grid and restores the idle focus colour, but it does not clear
         ' mFunction.
-        If kAsc = 27 Then 'Escape
+        If kAsc = Keys.Escape Then 'Escape
             mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -454,7 +454,7 @@ Partial Class PCFL80_Lista
             xMod.ShowDialog()
         ElseIf (e.KeyChar = "P") Or (e.KeyChar = "p") Then
             SubMenu2.Show(Me, New Point(550, 300))
-        ElseIf kAsc = 13 Then
+        ElseIf kAsc = Keys.Enter Then
             ' Enter does nothing until one of the arming letters has been pressed.
             If mGridActive Then
                 xDecideWhatToDo()

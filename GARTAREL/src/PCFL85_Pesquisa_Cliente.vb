@@ -151,9 +151,9 @@ Public Class PCFL85_Pesquisa_Cliente
     End Sub
 
     Private Sub tbCliCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        If e.KeyCode = 27 Then
+        If e.KeyCode = Keys.Escape Then
             Me.Dispose()
-        ElseIf e.KeyCode = 13 Then
+        ElseIf e.KeyCode = Keys.Enter Then
             xGoToNovaEncomenda()
         End If
     End Sub

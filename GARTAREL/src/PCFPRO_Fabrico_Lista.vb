@@ -519,7 +519,7 @@ Public Class PCFPRO_Fabrico_Lista
     Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
         ' Esc disarms the grid and removes the action highlight.
-        If KeyAscii = 27 Then
+        If KeyAscii = Keys.Escape Then
             mGridActive1 = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -537,7 +537,7 @@ Public Class PCFPRO_Fabrico_Lista
         End If
 
         ' Enter runs the armed action, the same as a double-click.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             If mGridActive1 = True Then
                 xDecideWhatToDo1()
             End If
@@ -547,7 +547,7 @@ Public Class PCFPRO_Fabrico_Lista
 
     Private Sub Grid2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid2.KeyPress
         Dim KeyAscii As Short = Asc(e.KeyChar)
-        If KeyAscii = 27 Then
+        If KeyAscii = Keys.Escape Then
             mGridActive2 = False
             Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid2.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -563,7 +563,7 @@ Public Class PCFPRO_Fabrico_Lista
             Exit Sub
         End If
 
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             If mGridActive2 = True Then
                 xDecideWhatToDo2()
             End If

@@ -623,7 +623,7 @@ Public Class PCFPRO_Fabrico_Modify
 
     Private Sub sProduct_KeyPressEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyPressEvent) Handles sProduct.KeyPressEvent
         ' Enter with a non-empty code always searches by family.
-        If e.keyAscii = 13 And Len(Trim(sProduct.Text)) > 0 Then
+        If e.keyAscii = Keys.Enter And Len(Trim(sProduct.Text)) > 0 Then
             Dranovik1.mFilter = "Fam"
             xOpenProd(Dranovik1.mFilter)
         End If

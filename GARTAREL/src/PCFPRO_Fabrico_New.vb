@@ -794,7 +794,7 @@ Public Class PCFPRO_Fabrico_New
         '  ===============
         '  ESCAPE
         '  ===============
-        If Tecla = 27 Then
+        If Tecla = Keys.Escape Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -813,7 +813,7 @@ Public Class PCFPRO_Fabrico_New
         '  ===============
         '  ENTER
         '  ===============
-        If Tecla = 13 AndAlso mGridActive Then
+        If Tecla = Keys.Enter AndAlso mGridActive Then
             xDecideWhatToDo()
         End If
 
@@ -927,7 +927,7 @@ Public Class PCFPRO_Fabrico_New
 
     Private Sub sProduct_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyPressEvent) Handles sProduct.KeyPressEvent
         ' 13 is Enter. It searches by family, the same as the Fam button.
-        If e.keyAscii = 13 And Len(Trim(sProduct.Text)) > 0 Then
+        If e.keyAscii = Keys.Enter And Len(Trim(sProduct.Text)) > 0 Then
             mFilter = "Fam"
             xOpenProd(mFilter)
         End If

@@ -38,7 +38,7 @@ Partial Public Class PCFPRO_Lista
 
 		' The first Escape only disarms a pending function. A second Escape, with nothing armed,
 		' closes the form.
-		If KeyAscii = 27 Then
+		If KeyAscii = Keys.Escape Then
 			If mGridActive Then
 				mGridActive = False
 				Grid2.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
@@ -150,7 +150,7 @@ Partial Public Class PCFPRO_Lista
 			mFunction = "Capacidades"
 			mGridActive = True
 
-		ElseIf KeyAscii = 13 Then
+		ElseIf KeyAscii = Keys.Enter Then
 			xDecideWhatToDo()
 		End If
 

@@ -240,7 +240,7 @@ Partial Public Class PCFPRO_SpeedQuote
     End Sub
     Private Sub sCliCode_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sOrcCliCode.KeyPress
         Dim A1 As String
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' The first 8 characters are used as the key into the NORVALIA1 index.
             A1 = Mid(sOrcCliCode.Value, 1, 8).ToUpper
             XUSE(fNORVALIA, "SHARE")

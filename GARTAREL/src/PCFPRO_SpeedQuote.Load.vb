@@ -344,7 +344,7 @@ Partial Public Class PCFPRO_SpeedQuote
 
     Private Sub sGen_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sGen.KeyPress
         ' Pressing Enter (character 13) runs the same family search as committing a selection.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             mQuickFilter = "Fam"
             xShowProducts()
         End If

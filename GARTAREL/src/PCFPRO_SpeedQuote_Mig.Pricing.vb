@@ -99,7 +99,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
 
     Private Sub sCliCode_KeyPress(sender As Object, e As KeyPressEventArgs) Handles sOrcCliCode.KeyPress
 
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             ' List items are the code followed directly by the name, so the first 8 characters are
             ' read back as the client code.

@@ -211,7 +211,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
     Private Sub sGen_KeyPress(sender As Object, e As KeyPressEventArgs) Handles sGen.KeyPress
 
         'Search Product
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             mQuickFilter = "Gen"
             xShowProducts()
         End If

@@ -343,7 +343,7 @@ Public Class PCFR90_Lista_Actividades
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
         ' Escape disarms the grid so Enter no longer runs the chosen action.
-        If KeyAscii = 27 Then                                                                        'Escape
+        If KeyAscii = Keys.Escape Then                                                                        'Escape
             mGridActive = False
             Grid4.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid4.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -357,7 +357,7 @@ Public Class PCFR90_Lista_Actividades
         End If
 
         ' Enter runs the armed action on the current row; with nothing armed it does nothing.
-        If KeyAscii = 13 Then
+        If KeyAscii = Keys.Enter Then
             If mGridActive Then                                                                      'Grid Selection
                 xDecideWhatToDo()
             End If
@@ -755,9 +755,9 @@ Public Class PCFR90_Lista_Actividades
     Private Sub sFind_KeyPressEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyPressEvent) Handles sFind.KeyPressEvent
         Select Case e.keyAscii
 
-            Case 27                                                                                  'Escape
+            Case Keys.Escape                                                                                  'Escape
 
-            Case 13                                                                                  'Enter
+            Case Keys.Enter                                                                                  'Enter
 
                 If Trim(sFind.Text) = "" Then
                     MsgBox("Por favor introduza um código", MsgBoxStyle.Exclamation)                                     'AVISO "Por favor introduza um código"

@@ -564,14 +564,14 @@ Public Class PCFR93_Actividade_Mod
         Dim key As Short = Asc(e.KeyChar)
         ' Esc (27) leaves the armed mode, "/" opens the menu, and Enter (13) runs the chosen
         ' action only while armed.
-        If key = 27 Then
+        If key = Keys.Escape Then
             mGridActive = False
             Grid5.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid5.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
             Grid5.Styles.Focus.BackColor = Color.LightGoldenrodYellow
         ElseIf e.KeyChar = "/" Then
             ContextMenu1.Show(Me, New Point(550, 300))
-        ElseIf key = 13 Then
+        ElseIf key = Keys.Enter Then
             If mGridActive Then
                 Call xDecideWhatToDo()
             End If

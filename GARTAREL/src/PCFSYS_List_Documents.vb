@@ -262,7 +262,7 @@ Public Class PCFSYS_List_Documents
         Dim Caracter As Short
         Caracter = Asc(e.KeyChar)
         'IF user presses Escape
-        If Caracter = 27 Then
+        If Caracter = Keys.Escape Then
             mGridActive = False
             Grid3.FocusRect = FocusRectEnum.None
             Grid3.HighLight = HighLightEnum.Never
@@ -273,7 +273,7 @@ Public Class PCFSYS_List_Documents
             ' The slash key opens the same menu as a right-click, at a fixed point on the form.
             ContextMenu1.Show(Me, New System.Drawing.Point(450, 200))
             'IF the user presses enter then query
-        ElseIf Caracter = 13 Then
+        ElseIf Caracter = Keys.Enter Then
             If mGridActive Then
                 xDecideWhatToDo()
             End If

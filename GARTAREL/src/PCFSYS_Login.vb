@@ -6,11 +6,11 @@ Imports Apollo.ApolloAPI
 Public Class PCFSYS_Login
 
     Private Sub sOper_KeyPress(sender As Object, e As KeyPressEventArgs) Handles sOper.KeyPress
-        If Asc(e.KeyChar) = 13 Then sPass.Focus() : e.Handled = True
+        If Asc(e.KeyChar) = Keys.Enter Then sPass.Focus() : e.Handled = True
     End Sub
 
     Private Sub sPass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles sPass.KeyPress
-        If Asc(e.KeyChar) = 13 Then e.Handled = True : xEntrar()
+        If Asc(e.KeyChar) = Keys.Enter Then e.Handled = True : xEntrar()
     End Sub
 
     Private Sub btnEntrar_Click(sender As Object, e As EventArgs) Handles btnEntrar.Click

@@ -209,13 +209,13 @@ TryAgain:
         ' Windows key codes for the arrow keys: 38 up, 40 down, 37 left, 39 right. Each press
         ' scrolls 20 units.
         Select Case eventArgs.keyCode
-            Case 38
+            Case Keys.Up
                 Viewer1.SetVScrollBarPosition(Viewer1.GetVScrollBarPosition() - 20)
-            Case 40
+            Case Keys.Down
                 Viewer1.SetVScrollBarPosition(Viewer1.GetVScrollBarPosition() + 20)
-            Case 37
+            Case Keys.Left
                 Viewer1.SetHScrollBarPosition(Viewer1.GetHScrollBarPosition() - 20)
-            Case 39
+            Case Keys.Right
                 Viewer1.SetHScrollBarPosition(Viewer1.GetHScrollBarPosition() + 20)
         End Select
     End Sub

@@ -384,7 +384,7 @@ Public Class PCFTAB_Armazens
     Private Sub sName_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
 
         ' Tab or Enter (13) in the name field saves; the code field has no save key, only Escape.
-        If e.keyCode = Keys.Tab Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
             Exit Sub
         End If

@@ -229,7 +229,7 @@ Public Class PCFTAB_Capacidades
         Dim sAsc As Short = Asc(e.KeyChar)
 
         ' Escape (27) leaves row selection but keeps mFunction.
-        If sAsc = 27 Then
+        If sAsc = Keys.Escape Then
 
             Dranovik1.mGridActive = False
 
@@ -249,7 +249,7 @@ Public Class PCFTAB_Capacidades
 
 
         'shortcuts
-        If sAsc = 13 Then
+        If sAsc = Keys.Enter Then
 
             'VK_ENTER
             If Dranovik1.mGridActive = True Then
@@ -398,10 +398,10 @@ Public Class PCFTAB_Capacidades
     Private Sub sEmbala_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sEmbala.KeyDownEvent
 
         ' Tab (9) or Enter (13) saves. Escape (27) drops the edit and reloads the grid.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
 
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
 
             GroupBox1.Visible = False
             Grid1.Height = 368
@@ -415,7 +415,7 @@ Public Class PCFTAB_Capacidades
 
     Private Sub sDescr_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sDescr.KeyDownEvent
 
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
 
             GroupBox1.Visible = False
             Grid1.Height = 368

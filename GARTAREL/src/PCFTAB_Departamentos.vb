@@ -175,7 +175,7 @@ Public Class PCFTAB_Departamentos
         Dim mKey As Short
         mKey = Asc(e.KeyChar)
         ' Escape stops clicks and Enter from acting on the grid, but leaves mFunction set.
-        If mKey = 27 Then ' Se Escape
+        If mKey = Keys.Escape Then ' Se Escape
             Dranovik1.mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -187,7 +187,7 @@ Public Class PCFTAB_Departamentos
             Exit Sub
         End If
         ' Enter acts on the current row only after Modify or Delete has been chosen.
-        If mKey = 13 Then
+        If mKey = Keys.Enter Then
             If Dranovik1.mGridActive = True Then
                 xDecideWhatToDo()
             End If
@@ -302,11 +302,11 @@ Public Class PCFTAB_Departamentos
     Private Sub sName_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
         ' Tab or Enter in the name box saves. The code box has no save key, so saving always
         ' happens from the name box.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
         End If
         ' Escape drops the edit without saving and reloads the grid.
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()
@@ -315,7 +315,7 @@ Public Class PCFTAB_Departamentos
     End Sub
 
     Private Sub sCode_KeyDownEvent(sender As Object, e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()

@@ -159,14 +159,14 @@ Public Class PCFTAB_Familias
     Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         Dim mKeyPressed As Int16
         mKeyPressed = Asc(e.KeyChar)
-        If mKeyPressed = 27 Then 'Esc
+        If mKeyPressed = Keys.Escape Then 'Esc
             mGridActive = False
             Grid1.FocusRect = 0
             Grid1.HighLight = HighLightEnum.Never
             Grid1.Styles.Focus.BackColor = LightGoldenrodYellow
         ElseIf e.KeyChar = "/" Then
             TabContext.Show(Me, New Point(450, 200))
-        ElseIf mKeyPressed = 13 Then  'Enter
+        ElseIf mKeyPressed = Keys.Enter Then  'Enter
             If mGridActive Then xDecideWhatToDo()
         Else
             ' The letter keys repeat the context menu actions; M and E keep the current row
@@ -263,10 +263,10 @@ Public Class PCFTAB_Familias
 
     Private Sub sName_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
         ' Tab or Enter in the name field saves; Esc in either field cancels and reloads the list.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
         End If
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()
@@ -275,7 +275,7 @@ Public Class PCFTAB_Familias
     End Sub
 
     Private Sub sCode_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()

@@ -168,7 +168,7 @@ Public Class PCFTAB_Metodos_Pag
     Private Sub Grid1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         Dim nAscCode As Short = Asc(e.KeyChar)
         ' Esc leaves row-pick mode without changing mFunction.
-        If nAscCode = 27 Then
+        If nAscCode = Keys.Escape Then
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -184,7 +184,7 @@ Public Class PCFTAB_Metodos_Pag
 
         ' Enter only acts while a row is being picked. Otherwise it falls through and matches no
         ' letter.
-        If nAscCode = 13 Then
+        If nAscCode = Keys.Enter Then
             If mGridActive = True Then
                 xDecideWhatToDo()
                 Exit Sub
@@ -297,9 +297,9 @@ Public Class PCFTAB_Metodos_Pag
     Private Sub sName_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
         ' Tab (9) or Enter (13) in the name field saves. Esc (27) discards the edit and reloads,
         ' which also clears mFunction.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()
@@ -308,7 +308,7 @@ Public Class PCFTAB_Metodos_Pag
     End Sub
 
     Private Sub sCode_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()

@@ -216,7 +216,7 @@ Public Class PCFTAB_Moedas
         Dim KeyAscii As Short = Asc(e.KeyChar)
 
 
-        If KeyAscii = 27 Then         'escape
+        If KeyAscii = Keys.Escape Then         'escape
             Dranovik1.mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -230,7 +230,7 @@ Public Class PCFTAB_Moedas
             Exit Sub
         End If
 
-        If KeyAscii = 13 Then         'ENTER
+        If KeyAscii = Keys.Enter Then         'ENTER
             If Dranovik1.mGridActive = True Then
                 Call xDecideWhatToDo()
             End If
@@ -364,7 +364,7 @@ Public Class PCFTAB_Moedas
 
     Private Sub sMoeda_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sMoeda.KeyDownEvent
         ' Escape cancels the edit and reloads the list, which also clears mFunction.
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 488
             Call Get_Table_Items()
@@ -376,9 +376,9 @@ Public Class PCFTAB_Moedas
     Private Sub sData_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sData.KeyDownEvent
 
         ' The date is the last field, so Tab or Enter here saves the entry.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             Call xEditUpdate()
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 488
             Call Get_Table_Items()

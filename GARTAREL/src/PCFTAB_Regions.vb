@@ -318,9 +318,9 @@ Public Class PCFTAB_Regions
 
         ' Tab or Enter in the name field saves. In the code field only Escape is handled, so
         ' saving happens from the name field.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             Call xEditUpdate()
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
             ' Cancelling reloads the grid, which also resets mFunction, so the next save is an
             ' add.
             GroupBox1.Visible = False
@@ -332,7 +332,7 @@ Public Class PCFTAB_Regions
     End Sub
 
     Private Sub sCode_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items()

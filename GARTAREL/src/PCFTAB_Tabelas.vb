@@ -227,7 +227,7 @@ Public Class PCFTAB_Tabelas
         KeyAsc = Asc(e.KeyChar)
 
         'ESC
-        If KeyAsc = 27 Then
+        If KeyAsc = Keys.Escape Then
             Grid1.FocusRect() = 0
             Grid1.HighLight = 0
             Grid1.Styles.Focus.BackColor = Color.LightGoldenrodYellow
@@ -235,7 +235,7 @@ Public Class PCFTAB_Tabelas
         ElseIf e.KeyChar = "/" Then
             ' Opens the same menu as a right click on the grid.
             ContextMenuStrip1.Show(Me, New Point(450, 200))
-        ElseIf KeyAsc = 13 Then
+        ElseIf KeyAsc = Keys.Enter Then
             If mGridActive = True Then
                 xDecideWhatToDo()
             End If
@@ -344,7 +344,7 @@ Public Class PCFTAB_Tabelas
         End If
     End Function
     Private Sub sCode_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             Get_Table_Items()
             Grid1.Focus()
             Exit Sub
@@ -352,10 +352,10 @@ Public Class PCFTAB_Tabelas
     End Sub
     Private Sub sName_KeyDownEvent(ByVal sender As Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
         ' Tab or Enter in the name field saves the entry.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
             Exit Sub
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
             Get_Table_Items()
             Grid1.Focus()
             Exit Sub

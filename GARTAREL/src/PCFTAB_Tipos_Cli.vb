@@ -163,7 +163,7 @@ Public Class PCFTAB_Tipos_Cli
     Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         Dim t As Short = Asc(e.KeyChar)
         ' Escape leaves selection mode, but mFunction keeps its value.
-        If t = 27 Then       'ESCAPE
+        If t = Keys.Escape Then       'ESCAPE
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -176,7 +176,7 @@ Public Class PCFTAB_Tipos_Cli
         End If
         ' Letter shortcuts are checked only when the key is not Enter. Enter outside selection
         ' mode does nothing.
-        If t = 13 Then       'ENTER
+        If t = Keys.Enter Then       'ENTER
             If mGridActive Then
                 xDecideWhatToDo() : Exit Sub
             End If
@@ -268,9 +268,9 @@ Public Class PCFTAB_Tipos_Cli
 
     Private Sub sName_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sName.KeyDownEvent
         ' Tab or Enter on the name saves, and Escape discards the edit and reloads the list.
-        If e.keyCode = 9 Or e.keyCode = 13 Then
+        If e.keyCode = Keys.Tab Or e.keyCode = Keys.Enter Then
             xEditUpdate()
-        ElseIf e.keyCode = 27 Then
+        ElseIf e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items() : Grid1.Focus()
@@ -279,7 +279,7 @@ Public Class PCFTAB_Tipos_Cli
 
     Private Sub sCode_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
         ' The code field only handles Escape, so saving always happens from the name field.
-        If e.keyCode = 27 Then
+        If e.keyCode = Keys.Escape Then
             GroupBox1.Visible = False
             Grid1.Height = 400
             Get_Table_Items() : Grid1.Focus()

@@ -168,14 +168,14 @@ Public Class PCFTAB_Vendedores
         '27 = Esc
         Dim lKeyCode As Int16 = Asc(e.KeyChar)
 
-        If lKeyCode = 27 Then '=> Esc
+        If lKeyCode = Keys.Escape Then '=> Esc
             ' After Esc, Enter and clicks do nothing until M, E or the context menu sets
             ' mGridActive again.
             mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
             Grid1.Styles.Focus.BackColor = System.Drawing.Color.LightGoldenrodYellow
-        ElseIf lKeyCode = 13 Then 'Cr
+        ElseIf lKeyCode = Keys.Enter Then 'Cr
             If mGridActive = True Then
                 Call xDecideWhatToDo()
             End If
@@ -322,7 +322,7 @@ Public Class PCFTAB_Vendedores
 
     Private Sub sCode_KeyDownEvent(ByVal sender As System.Object, ByVal e As AxPOWEREDITLib._DPowerEditEvents_KeyDownEvent) Handles sCode.KeyDownEvent
         ' Esc abandons the edit by reloading the grid, which also resets the mode to Modify.
-        If e.keyCode = 27 Then 'Esc
+        If e.keyCode = Keys.Escape Then 'Esc
             Call Get_Table_Items()
             Grid1.Focus()
         End If

@@ -607,7 +607,7 @@ Public Class Teste_11_POS
         Dim KeyASCII As Short = Asc(e.KeyChar)
 
         ' Esc disarms the grid and restores the look set at load.
-        If KeyASCII = 27 Then 'Esc
+        If KeyASCII = Keys.Escape Then 'Esc
             mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -636,7 +636,7 @@ Public Class Teste_11_POS
             mFunction = "Print Doc"
             mGridActive = True
 
-        ElseIf KeyASCII = 13 Then
+        ElseIf KeyASCII = Keys.Enter Then
             ' Enter acts only while the grid is armed by View or Print.
             If mGridActive = True Then
                 Call xDecideWhatToDo()

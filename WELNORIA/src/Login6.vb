@@ -54,7 +54,7 @@ Partial Public Class Login6
     End Sub
 
     Private Sub Login6_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If Asc(e.KeyChar) = 13 And mEnters = "on" Then
+        If Asc(e.KeyChar) = Keys.Enter And mEnters = "on" Then
             SendKeys.Send(vbTab)
         End If
     End Sub
@@ -179,7 +179,7 @@ Partial Public Class Login6
     End Sub
 
     Private Sub sPass_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles sPass.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             w_password = ""
             xPass(Mid(Trim(sPass.Text) & Space(8), 1, 8))
             If mOperPass = w_password And mOperOK = "s" Then

@@ -445,7 +445,7 @@ Public Class PCFLOG_Lista
 
         AsciiChar = Asc(e.KeyChar)
         ' Esc leaves grid-active mode; Enter below acts only while that mode is on.
-        If AsciiChar = 27 Then   ' esc
+        If AsciiChar = Keys.Escape Then   ' esc
             Lasernet1.mGridActive = False
             Grid1.FocusRect = C1.Win.C1FlexGrid.FocusRectEnum.None
             Grid1.HighLight = C1.Win.C1FlexGrid.HighLightEnum.Never
@@ -456,7 +456,7 @@ Public Class PCFLOG_Lista
         ElseIf CStr(e.KeyChar) = "I" Or CStr(e.KeyChar) = "i" Then
             Form_Print = New PCFLOG_Print
             Form_Print.ShowDialog()
-        ElseIf AsciiChar = 13 Then  ' enter
+        ElseIf AsciiChar = Keys.Enter Then  ' enter
             If Lasernet1.mGridActive Then
                 xDecideWhatToDo()
             End If

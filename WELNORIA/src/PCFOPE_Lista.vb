@@ -454,7 +454,7 @@ Public Class PCFOPE_Lista
     Private Sub Grid1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Grid1.KeyPress
         Dim mVal As Short = Asc(e.KeyChar)
         ' ESC disarms a pending Modify or Delete and restores the normal grid look.
-        If mVal = 27 Then        ' ESC
+        If mVal = Keys.Escape Then        ' ESC
             mGridActive = False
             Grid1.FocusRect = FocusRectEnum.None
             Grid1.HighLight = HighLightEnum.Never
@@ -484,7 +484,7 @@ Public Class PCFOPE_Lista
             mGridActive = True
         ElseIf CStr(e.KeyChar) = "I" Or CStr(e.KeyChar) = "i" Then
             MsgBox("Imprime Lista de Operadores ainda não está implementado", MsgBoxStyle.Critical)
-        ElseIf mVal = 13 Then    'Interpreta o RETURN como DOIBLE CLICK 
+        ElseIf mVal = Keys.Enter Then    'Interpreta o RETURN como DOIBLE CLICK 
             If mGridActive Then xDecideWhatToDo()
         End If
 
