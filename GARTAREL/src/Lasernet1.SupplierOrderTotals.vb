@@ -243,7 +243,7 @@ Partial Module Lasernet1
     End Function
 
     Function xKey(tecla) As Object
-        ' Enter (13) and Down arrow (40) move to the next field; Up arrow (38) moves back.
+        ' Enter and Down arrow move to the next field; Up arrow moves back.
         If tecla = Keys.Enter Or tecla = Keys.Down Then
             SendKeys.Send("{TAB}")
         ElseIf tecla = Keys.Up Then

@@ -331,8 +331,7 @@ Partial Module Lasernet1
     End Function
 
     ''' <summary>
-    ''' Shared key handler. x is compared against key codes, where 38 and 40 are Keys.Up and
-    ''' Keys.Down.
+    ''' Shared key handler. x is compared against key codes.
     ''' </summary>
     Public Sub xSetKey(ByVal x As Object)
         Select Case x

@@ -457,7 +457,7 @@ Partial Public Class PCF122
     End Sub
 
     ''' <summary>
-    ''' Escape closes without saving. Enter (13) and Down (40) move to the next control, and Up
+    ''' Escape closes without saving. Enter and Down move to the next control, and Up
     ''' moves back.
     ''' </summary>
     Private Sub PCF122_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

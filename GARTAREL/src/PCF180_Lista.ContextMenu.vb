@@ -130,7 +130,7 @@ Partial Public Class PCF180_Lista
             Page_Down()
             Exit Sub
         End If
-        ' KeyCode 38 is the Up arrow. Up on the top visible row jumps to the bottom visible row,
+        ' Up on the top visible row jumps to the bottom visible row,
         ' so the selection wraps instead of scrolling.
         If e.KeyCode = Keys.Up Then '(Seta UP)
             If Grid1.Row = Grid1.TopRow Then

@@ -377,7 +377,7 @@ Public Class PCFF23_ListItems
 		mSubFilter = "{PCFEIT.I_NUMBER}='" & mNumber & "'"
 		mSubRep = "SubReport1"
 		mChangeSeq = False
-		' Style 1 is OK/Cancel, and the report is printed only when OK, value 1, is pressed.
+		' The report is printed only when OK is pressed.
 		rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, "Dranovik")
 		If rc = MsgBoxResult.Ok Then
 			Dim F99 As New CRPrint

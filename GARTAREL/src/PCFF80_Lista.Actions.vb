@@ -85,7 +85,7 @@ Partial Public Class PCFF80_Lista
 
                 mChangeSeq = False
                 rc = MsgBox("Confirma Impressão?", MsgBoxStyle.OkCancel, "Dranovik")
-                ' 1 is the OK result, so Cancel skips the print dialog.
+                ' Cancel skips the print dialog.
                 If rc = MsgBoxResult.Ok Then
                     Dim obj As New CRPrint
                     obj.ShowDialog()

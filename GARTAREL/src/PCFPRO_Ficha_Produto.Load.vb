@@ -409,7 +409,7 @@ Partial Public Class PCFPRO_Ficha_Produto
 
         Dim mRes
 
-        ' Button style 4 shows Yes and No, and 6 is the Yes result. Any other answer skips the
+        ' Only Yes saves. Any other answer skips the
         ' save but still protects the fields.
         mRes = MsgBox("Tem a certeza que quer guardas as alterações?", MsgBoxStyle.YesNo)
         If mRes = MsgBoxResult.Yes Then        'yes
