@@ -76,7 +76,6 @@ Public Class NORVALIA_Pesquisa
         ByVal e As System.Windows.Forms.KeyEventArgs) _
         Handles tbChave.KeyDown
 
-        ' 13 is the Enter key.
         If e.KeyValue = Keys.Enter Then
             If mCallFrom = "C" Then
                 xEncontraCli()

@@ -468,7 +468,6 @@ Public Class PCFMAP_250_Documentos_Fornecedor
     End Sub
 
     Private Sub PCFMAP_250_Documentos_Fornecedor_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        ' Key code 27 is Escape.
         If e.KeyCode = Keys.Escape Then Dispose()
     End Sub
 
