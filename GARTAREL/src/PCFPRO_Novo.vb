@@ -99,9 +99,9 @@ Public Class PCFPRO_Novo
 
             '' NOVOS CAMPOS PCFPRO PARA GESTAO DE BOBINAS E DE MATERIAIS/SERVICOS/OUTROS_
             If sCabo.Checked Then
-                Call sx_PutString("P_CABO", CStr("S"))
+                Call sx_PutString("P_CABO", "S")
             Else
-                Call sx_PutString("P_CABO", CStr("N"))
+                Call sx_PutString("P_CABO", "N")
             End If
 
             ' Option index 0, 1 and 2 give P, S and O.
@@ -116,14 +116,14 @@ Public Class PCFPRO_Novo
             ''--------------------------------------------------------------------------------------------
             'ALTERADO O CODIGO --  DIA 18 DE NOV.2015
             Call sx_PutDateString("P_DATE", CStr(Today))
-            Call sx_PutString("P_IVA_TP", CStr("+"))
+            Call sx_PutString("P_IVA_TP", "+")
             ' TAXA DE IVA ESCOLHIDA
             Call sx_PutDouble("P_IVA", CDbl(X_IVA))
             ''----------------------------------------------------------------------------------------------
             Call sx_PutString("P_MATSER", CStr(X_MATSER))
             ' ALTERADO O CODIGO -- DIA 11 DE NOV. 2015
-            Call sx_PutString("P_MODO", CStr("EUR"))
-            Call sx_PutString("P_STK_MOE", CStr("EUR"))
+            Call sx_PutString("P_MODO", "EUR")
+            Call sx_PutString("P_STK_MOE", "EUR")
             ' --------------------------------------------
 
             Call sx_Commit()

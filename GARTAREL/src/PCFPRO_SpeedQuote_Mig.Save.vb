@@ -275,7 +275,7 @@ Partial Public Class PCFPRO_SpeedQuote_Mig
         sx_PutDouble("K_VALID", CDbl(sValid.Text))
         sx_PutString("K_VEND", mVend)
         sx_PutString("K_OPER", mOper) 'já não faz falta mas temos que pôr qq coisa pois campo é chave do index
-        sx_PutDouble("K_CAMBIO", CDbl(1))
+        sx_PutDouble("K_CAMBIO", 1)
         sx_PutString("K_MOEDA", "EUR")
         sx_PutString("K_TAXA", "C")
         sx_PutDouble("K_ROUND", 2)

@@ -134,8 +134,8 @@ Public Class PCFS40_Reconciliação
         x_Count1 = 0
         ' Show progress bar
         Gauge2.Visible = True
-        Gauge2.LinearGauges(CStr("Default")).Scales(CStr("Default")).Minimum = 0
-        Gauge2.LinearGauges(CStr("Default")).Scales(CStr("Default")).Maximum = Dranovik1.mTotRecs
+        Gauge2.LinearGauges("Default").Scales("Default").Minimum = 0
+        Gauge2.LinearGauges("Default").Scales("Default").Maximum = Dranovik1.mTotRecs
 
         While sx_Eof() = 0  ' LOOP START
             x_Tipo = sx_GetString("TIPO")   ' Get Data from File
@@ -191,7 +191,7 @@ Public Class PCFS40_Reconciliação
 
                 ' Update Progress Graph
                 If (x_Count1 Mod 10) = 0 Then
-                    Gauge2.LinearGauges(CStr("Default")).Pointers(CStr("Default")).Value = x_Count1
+                    Gauge2.LinearGauges("Default").Pointers("Default").Value = x_Count1
                     Gauge2.Refresh()
                 End If
 

@@ -147,7 +147,7 @@ Partial Public Class PCFN01_Main_Ver4
                 mStop = False
                 Exit Sub
             End If
-            msContrib = Trim(Trim(ApolloAPI.sx_GetString("C_SIN")))
+            msContrib = Trim(ApolloAPI.sx_GetString("C_SIN"))
             mClient = Trim(ApolloAPI.sx_GetString("C_CLIENT"))
             mDesc = ApolloAPI.sx_GetString("C_CLIENT")
             Label21.Text = mClient
@@ -258,7 +258,7 @@ Partial Public Class PCFN01_Main_Ver4
             mDesc = ApolloAPI.sx_GetString("F_SUPPLIER")
             Label21.Text = sClient
             Label21.Refresh()
-            If VB.Len(Trim(Trim(ApolloAPI.sx_GetString("F_NAME")))) = 0 Then
+            If VB.Len(Trim(ApolloAPI.sx_GetString("F_NAME"))) = 0 Then
                 buff = sClient & " fornecedor sem Nome"
                 xWriterBox(buff)
                 MaxErr += 1
@@ -441,7 +441,7 @@ Partial Public Class PCFN01_Main_Ver4
                     xWriterBox(buff)
                     MaxErr += 1
                 End If
-                If VB.Len(Trim(Trim(ApolloAPI.sx_GetString("F_NAME")))) = 0 Then
+                If VB.Len(Trim(ApolloAPI.sx_GetString("F_NAME"))) = 0 Then
                     buff = sClient & " " & mNumber & " " & xx_GetDateString("F_INV_DT") & " falta Nome de Cliente"
                     xWriterBox(buff)
                     MaxErr += 1
