@@ -2,8 +2,7 @@ Option Explicit On
 
 Imports Apollo.ApolloAPI
 
-' Built once, in PCF0N (PCF0N.vbproj compiles this file as its module SAFT1; 001 uses it from there):
-' its routines work on the globals of 005's SAFT2, so the globals that SAFT2 also declares are declared there only.
+' PCF0J uses this module from PCF0N: its routines work on the globals of SAFT2, so the globals that SAFT2 also declares are declared there only.
 Module SAFT1
 
     Public w_password As String = ""
@@ -294,7 +293,7 @@ XSAFT_USE_ERRO:
         Return Space(8)
     End Function
 
-    ' Signature of the PCFFCT record recno in the selected area, made as 004's xOpenSSL makes it: sets M_HASH_CODE
+    ' Signature of the PCFFCT record recno in the selected area, made as GARTAREL's xOpenSSL makes it: sets M_HASH_CODE
     ' and M_HASH_STR (the signed text), W_PREV_HASH; returns "1" when signed, else "0".
     Public Function xOpenSSL2(ByVal recno) As String
         Return xAssinaRegisto(recno, "F")
