@@ -16,7 +16,7 @@ Module PCF0J_Start
         End If
     End Sub
 
-    ' The session as 005's PCFN01_Main_Ver4 and 002's Login6 set it up: Apollo's dates, the data paths from PCFDIR.
+    ' The session as PCF0N's PCFN01_Main_Ver4 and WELNORIA's Login6 set it up: Apollo's dates, the data paths from PCFDIR.
     Public Sub xInicializa()
         sx_SetCentury(-1)
         sx_SetDateFormat(2)

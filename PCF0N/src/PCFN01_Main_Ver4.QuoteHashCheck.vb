@@ -1,7 +1,7 @@
 Imports Apollo.ApolloAPI
 
-' xVerify_Hash_ORC (btnRecalc) was held only by 002's copy of this form (WELNORIA/src/PCFN01_Main_Ver4.QuoteHashCheck.vb, left out
-' of the build); it joins the built copy here, reading 005's globals (SAFT2) where 002 read Dranovik1's.
+' xVerify_Hash_ORC (btnRecalc) was held only by WELNORIA's copy of this form (WELNORIA/src/PCFN01_Main_Ver4.QuoteHashCheck.vb, left out
+' of the build); it joins the built copy here, reading PCF0N's globals (SAFT2) where WELNORIA read Dranovik1's.
 Partial Public Class PCFN01_Main_Ver4
 
     Public Function xVerify_Hash_ORC()
@@ -116,7 +116,7 @@ Partial Public Class PCFN01_Main_Ver4
         xWriterBox(" ")
     End Function
 
-    ' The totals panel and its label: 002's copy holds these handlers, empty (the panel's btnOK "Continua" hides it).
+    ' The totals panel and its label: WELNORIA's copy holds these handlers, empty (the panel's btnOK "Continua" hides it).
     Private Sub NicePanel2_Click(sender As Object, e As EventArgs) Handles NicePanel2.Click
 
     End Sub

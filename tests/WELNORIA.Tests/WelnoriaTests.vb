@@ -1,4 +1,4 @@
-' The jobs of 002 (utilities): the operator logs in through Login6, the navigator (Login6's Timer1) opens each list,
+' The jobs of WELNORIA (utilities): the operator logs in through Login6, the navigator (Login6's Timer1) opens each list,
 ' the list's menus, keys and dialogs do the job, and the tables or files hold the result.
 Imports System.Reflection
 Imports Apollo.ApolloAPI
