@@ -269,7 +269,7 @@ NextRecord:
         w_file = mPath1 & "PCFSMS.DBF"
         Dim w_fileCDX As String = mPath1 & "PCFSMS.CDX"
         File.Delete(w_fileCDX)
-        Dim w_fields As Integer = 14
+        Dim w_fields As Integer = 12
         sx_CreateNew(w_file, "PCFSMS1", SDEFOX, w_fields)
         sx_CreateField("S_OPER", "C", 4, 0)
         sx_CreateField("S_DATE", "D", 8, 0)
