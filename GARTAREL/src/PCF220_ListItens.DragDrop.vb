@@ -128,7 +128,9 @@ Partial Public Class PCF220_ListItens
                                           MsgBoxStyle.YesNo)
         If xOption = MsgBoxResult.Yes Then
             xPcfPro = DranovikX.XUSE(Dranovik1.fPCFPRO, "SHARE")
-            Call Apollo.ApolloAPI.sx_Go(mRecNo)
+            ' Found by its code: a Grid3 line's mRecNo is the order line's record in PCFEIT, not the product's.
+            Call Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFPRO1"))
+            Call Apollo.ApolloAPI.sx_Seek(xNome)
             Dim xWeightUn As Object = Apollo.ApolloAPI.sx_GetDouble("P_WEIGHT")
             Dim xWeight2Un As Object = Apollo.ApolloAPI.sx_GetDouble("P_WEIGHT2")
             Dim xPmcUn As Object = Apollo.ApolloAPI.sx_GetDouble("P_PMC") / Dranovik1.mCambio

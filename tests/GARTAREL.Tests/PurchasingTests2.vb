@@ -226,7 +226,8 @@ Public Class PurchasingTests2
     End Sub
 
     ' Compras -> a new invoice of F001 -> its lines (PCF220) -> Grid3's Transfere todos -> Yes to each: both pending
-    ' lines of F001's order are received (two PCFMOV lines, both order lines delivered).
+    ' lines of F001's order are received (two PCFMOV lines, both order lines delivered), each with its own product's
+    ' weight (P002 is PCFPRO's first record, P001 its second).
     <Fact>
     Public Sub Transfer_all_pending_order_lines()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
@@ -236,6 +237,8 @@ Public Class PurchasingTests2
             Jobs.AddRecord(Lasernet1.fPCFEIT, "I_NUMBER", "00000001", "I_LINHA", If(p = "P001", "001", "002"), "I_SUPPLIER", "F001", "I_PRODUCT", p, "I_DESC_1", "PRODUTO " & p,
                            "I_QUANT", 4.0, "I_UNIT", 10.0, "I_IVA", 23.0, "I_MOEDA", "EUR", "I_STATUS", "A")
         Next
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P002", "P_NAME", "PRODUTO P002", "P_WEIGHT", 2.0)
+        Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO P001", "P_WEIGHT", 1.0)
         Jobs.Answer(Of PCF211_Novo_Documento)(Sub(f)
                                                   f.sForCode.Text = "F001"
                                                   Jobs.Click(f.btnOK)
@@ -251,9 +254,9 @@ Public Class PurchasingTests2
                                          End Sub)
         Dialogs.Press("Yes") : Dialogs.Press("Yes") : Dialogs.Press("Yes")
         Jobs.Click(l.FaturaToolStripMenuItem1)
-        Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT")
+        Dim mov = Jobs.Records(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "#A_QUANT", "#A_PESO")
         Assert.True(mov.Count = 2, String.Join(vbLf, Dialogs.Seen))
-        Assert.Equal({"FT 3", "P001", "4", "FT 3", "P002", "4"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
+        Assert.Equal({"FT 3", "P001", "4", "1", "FT 3", "P002", "4", "2"}, mov.OrderBy(Function(x) x("A_PRODUCT")).SelectMany(Function(x) x.Values).ToArray())
         Assert.Equal({"C", "C"}, Jobs.Records(Lasernet1.fPCFEIT, "I_STATUS").Select(Function(x) x("I_STATUS")).ToArray())
     End Sub
 
