@@ -33,10 +33,14 @@ Public Class NORVALIA_Activities_List
             sx_Go(mPointerP2)
             zCliCode = sx_GetString("F_SUPPLIER")
             zCliName = sx_GetString("F_NAME")
+            ' The details, Salva, the steps and the map are the client file's: for a supplier they would read
+            ' or write the client at the supplier's record number.
+            NicePanel1.HeaderText = "Actividades p/o Fornecedor " & zCliCode
+            btnSave.Enabled = False : btnPrev.Enabled = False : btnNext.Enabled = False : btnMapa.Enabled = False
         End If
         sx_Close()
 
-        Call xLoadClientDataToScreen(mPointerP2)
+        If mCallFrom = "C" Then Call xLoadClientDataToScreen(mPointerP2)
 
         Call xShowActividades()
     End Sub

@@ -156,6 +156,20 @@ Public Class SuppliersTests
         Assert.Equal({"FT 1/123,00", "PG 1/23,00"}, shown)
     End Sub
 
+    ' Menu > Actividades (CRM), double click: NORVALIA_Activities_List shows F001's activity, not that of the customer at
+    ' F001's record number in NORVALIA.
+    <Fact>
+    Public Sub Supplier_activities()
+        Dim l = Start()
+        Jobs.AddRecord(Lasernet1.fNORVALIA, "C_CLIENT", "C001", "C_NAME", "CLIENTE UM", "C_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", "F001", "K_NUMBER", "ACT00001", "K_ASSUNTO", "Do fornecedor", "K_ENTRY_DT", "2026/01/10")
+        Jobs.AddRecord(Lasernet1.fPCFMKT, "K_CLIENT", "C001", "K_NUMBER", "ACT00002", "K_ASSUNTO", "Do cliente", "K_ENTRY_DT", "2026/01/10")
+        Dim shown As String() = Nothing
+        Suppliers(l, Sub(f) OnSupplier(Of NORVALIA_Activities_List)(f, Sub() Jobs.Click(f.ActividadesCRMToolStripMenuItem),
+                                                                      Sub(a) shown = Cells(a.Grid1.Rows.Cast(Of Object), "Ident")))
+        Assert.Equal({"ACT00001"}, shown)
+    End Sub
+
     ' Main menu "Etiquetas para mailings" -> PCFFOR_Labels -> Imprime: T0000LBL holds the active suppliers with an
     ' address; the labels report exports them.
     <Fact>
