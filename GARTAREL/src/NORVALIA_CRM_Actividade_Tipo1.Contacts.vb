@@ -14,9 +14,10 @@ Partial Public Class NORVALIA_CRM_Actividade_Tipo1
             Dim mNEWACTIVNUM As Object
 
             ' The counter is on the first record of PCFCNF, which is opened read-write for the
-            ' update.
+            ' update, and read and written under the lock the load takes it with.
             Call LasernetX.XUSE(Lasernet1.fPCFCNF, "RW")
             Call Apollo.ApolloAPI.sx_GoTop()
+            Call Apollo.ApolloAPI.sx_Rlock(Apollo.ApolloAPI.sx_RecNo())
             ' R_ACTIVNUM is a 3-character prefix followed by a 5-digit number.
             RecActivNUM = Apollo.ApolloAPI.sx_GetString("R_ACTIVNUM")
             mACTIVNUM = CInt(Mid(RecActivNUM, 4, 5))

@@ -173,6 +173,7 @@ Public Class NORVALIA_CRM_Add_Actividade
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         XUSE(fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mX = sx_GetString("R_ACTIVNUM")
         Dim mY = CInt(Mid(mX, 4, 5))
         ' Steps the counter back by exactly one. For example, ACT00042 gives 100041, which becomes

@@ -79,6 +79,7 @@ Public Class NORVALIA_CRM_Telefonema
         MsgBox("RECUPERA NÚMERO SÓ SE FOR A ÚLTIMA")
         DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
         Apollo.ApolloAPI.sx_GoTop()
+        Apollo.ApolloAPI.sx_Rlock(Apollo.ApolloAPI.sx_RecNo())
         Dim mNum = Apollo.ApolloAPI.sx_GetString("R_ACTIVNUM")
             Dim mSeq = CInt(Mid(mNum, 4, 5))
             Dim mActNum = Mid(mNum, 1, 3) & Mid(100000 + mSeq - 1, 2, 5)
