@@ -286,7 +286,7 @@ Partial Public Class PCFF50_Gera_Encomenda
                 Dim dtVC As New DataTable("Table2")
                 Dim dtVC1 As New DataTable("Table3")
                 Dim Sx As String = mPath9 & "transmit.avi"
-                mConnString1 = "Driver={Client Access ODBC Driver (32-bit)};SYSTEM=192.168.168.136;UID=USER_PLACEHOLDER;PWD=PASSWORD_PLACEHOLDER;"
+                mConnString1 = Environment.GetEnvironmentVariable("AS400_ODBC") ' the AS400 and its user come from the setting AS400_ODBC, as ExecuteODBCQuery reaches it
                 ' Without a CAR code only coils are queried; otherwise coil and CAR lots are
                 ' listed together. Single quotes are doubled so a code cannot end the SQL literal.
                 If Len(Trim(BarCodeCAR)) = 0 Then

@@ -53,7 +53,7 @@ Partial Public Class PCFPRO_Generic_Info_Mig
 
                 GridStkFab.DataSource = Nothing
 
-                Dim mUser = "Driver={Client Access ODBC Driver (32-bit)};SYSTEM=192.168.168.136;UID=<user>;PWD=<password>;"
+                Dim mUser = Environment.GetEnvironmentVariable("AS400_ODBC") ' the AS400 and its user come from the setting AS400_ODBC, as ExecuteODBCQuery reaches it
 
                 Dim dsxls As New DataSet("DataSet1")
                 Dim mtable As New DataTable("Table1")
