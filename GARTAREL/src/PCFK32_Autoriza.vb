@@ -68,7 +68,13 @@ Public Class PCFK32_Autoriza
 
         Dim rc As Object
 
-        If Trim(sPass.Text).ToUpper = "PASSWORD" Then
+        ' The authorisation word is the company's setting R_PASS_AUT (PCFCNF), typed in any letter case; with
+        ' none set, no word authorises.
+        rc = DranovikX.XUSE(Dranovik1.fPCFCNF, "SHARE")
+        Dim mPassAut As String = Trim(sx_GetString("R_PASS_AUT"))
+        sx_Close()
+
+        If mPassAut <> "" And Trim(sPass.Text).ToUpper = mPassAut.ToUpper Then
 
             ' abre relações.
             rc = DranovikX.XUSE(Dranovik1.fPCFORC, "RW")
