@@ -10,9 +10,10 @@ Public Class PCFSYS_SMS
     Private mSMSPassword As String
     Private Sub PCFSYS_SMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NicePanel2.Visible = False
-        mSMSApi = "<SMS_API_ID>"
-        mSMSConta = "<SMS_USER>"
-        mSMSPassword = "<SMS_PASSWORD>"
+        ' The gateway account comes from the settings SMS_API_ID, SMS_USER and SMS_PASSWORD.
+        mSMSApi = If(Environment.GetEnvironmentVariable("SMS_API_ID"), "")
+        mSMSConta = If(Environment.GetEnvironmentVariable("SMS_USER"), "")
+        mSMSPassword = If(Environment.GetEnvironmentVariable("SMS_PASSWORD"), "")
         sPhone.Text = ""
         sName.Text = ""
         sAssunto.Text = ""
@@ -135,7 +136,7 @@ Public Class PCFSYS_SMS
             Exit Sub
         End If
         msmApi = New SMS
-        msmApi.Authenticate("<SMS_API_ID>", "<SMS_USER>", "<SMS_PASSWORD>", True)
+        msmApi.Authenticate(mSMSApi, mSMSConta, mSMSPassword, True)
         msmApi.smsFROM = "Beldavel"
         ' The number is stored without the "351" prefix, which is added only for the gateway.
         resp = msmApi.SendMsg(True, Trim(sTexto.Text), "351" & Trim(sPhone.Text))
@@ -305,7 +306,7 @@ Public Class PCFSYS_SMS
         Dim mVal1 As Object
         Dim mVal2 As Object
         msmApi = New SMS
-        msmApi.Authenticate("<SMS_API_ID>", "<SMS_USER>", "<SMS_PASSWORD>", True)
+        msmApi.Authenticate(mSMSApi, mSMSConta, mSMSPassword, True)
         ' The balance is divided by 1000, then a message range is shown. For example, 6000 gives
         ' 6, then CInt(6 / 2) = 3 to CInt(6 / 1.5) = 4 messages.
         mBalance = (msmApi.QueryBalance()) / 1000
@@ -437,7 +438,7 @@ Public Class PCFSYS_SMS
                     Dim mPos2 As Object
                     Dim mVal As Object
                     msmApi = New SMS
-                    msmApi.Authenticate("<SMS_API_ID>", "<SMS_USER>", "<SMS_PASSWORD>", True)
+                    msmApi.Authenticate(mSMSApi, mSMSConta, mSMSPassword, True)
                     result = msmApi.GetMsgCharge(True, mID)
                     mPos1 = InStr(result, "charge: ", CompareMethod.Binary) + 8
                     mPos2 = InStr(result, " status: ", CompareMethod.Binary)

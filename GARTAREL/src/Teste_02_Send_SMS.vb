@@ -202,15 +202,18 @@ Public Class Teste_02_Send_SMS
 
         objWC.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR1.0.3705;)")
 
-        objWC.QueryString.Add("user", "sms_user")
-        objWC.QueryString.Add("password", "<PASSWORD>")
-        objWC.QueryString.Add("api_id", "<API_ID>")
-        objWC.QueryString.Add("to", sPhone.Text)
-        objWC.QueryString.Add("text", sSMS.Text)
+        ' The account (the settings SMS_USER, SMS_PASSWORD and SMS_API_ID, as PCFSYS_SMS) and the message go in
+        ' the body of a POST over HTTPS, not in the address.
+        Dim values As New Specialized.NameValueCollection()
+        values.Add("user", Environment.GetEnvironmentVariable("SMS_USER"))
+        values.Add("password", Environment.GetEnvironmentVariable("SMS_PASSWORD"))
+        values.Add("api_id", Environment.GetEnvironmentVariable("SMS_API_ID"))
+        values.Add("to", sPhone.Text)
+        values.Add("text", sSMS.Text)
 
-        webURL = "http://api.clickatell.com/http/sendmsg"
+        webURL = "https://api.clickatell.com/http/sendmsg"
 
-        Using strm As Stream = objWC.OpenRead(webURL)
+        Using strm As Stream = New MemoryStream(objWC.UploadValues(webURL, values))
             Using sr As StreamReader = New StreamReader(strm)
 
                 strResult = sr.ReadToEnd()
