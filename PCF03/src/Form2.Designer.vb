@@ -131,6 +131,7 @@ Partial Class Form2
         '
         Me.TextBox4.Location = New System.Drawing.Point(369, 84)
         Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.TextBox4.Size = New System.Drawing.Size(93, 20)
         Me.TextBox4.TabIndex = 10
         '

@@ -31,7 +31,8 @@ Public Class Form2
         If asSettings.Settings.Item("UserID") Is Nothing Then asSettings.Settings.Add("UserID", "")
         asSettings.Settings.Item("UserID").Value = TextBox3.Text
         If asSettings.Settings.Item("Pw") Is Nothing Then asSettings.Settings.Add("Pw", "")
-        asSettings.Settings.Item("Pw").Value = TextBox4.Text
+        ' The password is kept protected for this Windows user (DPAPI), not as typed; xGetConfig reads it back.
+        asSettings.Settings.Item("Pw").Value = Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(TextBox4.Text), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
 
         ' Modified mode writes only changed entries; ForceSave makes the section be written
         ' anyway.
@@ -97,13 +98,25 @@ Public Class Form2
             TextBox3.Text = value
 
             value = appSettings("Pw")
-            If IsNothing(value) Then value = "Pw parameter Not found"
+            If IsNothing(value) Then value = "Pw parameter Not found" Else value = xUnprotect(value)
             TextBox4.Text = value
 
         Catch e As System.Configuration.ConfigurationErrorsException
             MessageBox.Show("Error reading app settings")
         End Try
 
+    End Function
+
+    ' A password saved protected, as it is typed; a config's plain one (an older save, or the one the program
+    ' ships) as it is.
+    Shared Function xUnprotect(ByVal value As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(value), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return value
+        Catch ex As System.Security.Cryptography.CryptographicException
+            Return value
+        End Try
     End Function
 
 

@@ -100,9 +100,12 @@ Public Class Form1Tests
             F.ConfiguraçãoToolStripMenuItem.PerformClick()
             Dim c = Application.OpenForms.OfType(Of Form2)().Single()
             c.TextBox1.Text = "C:\Pasta" : c.TextBox2.Text = "C:\Pasta\a.pfx" : c.TextBox3.Text = "user" : c.TextBox4.Text = "pw"
+            Assert.Equal("*"c, c.TextBox4.PasswordChar)
             c.btnSave.PerformClick()
             Dim v = XDocument.Load(cfg).Descendants("add").ToDictionary(Function(e) e.@key, Function(e) e.@value)
-            Assert.Equal({"C:\Pasta", "C:\Pasta\a.pfx", "user", "pw"}, {v("TempFolder"), v("PfxFile"), v("UserID"), v("Pw")})
+            ' the password is written protected, not as typed, and read back as typed
+            Assert.NotEqual("pw", v("Pw"))
+            Assert.Equal({"C:\Pasta", "C:\Pasta\a.pfx", "user", "pw"}, {v("TempFolder"), v("PfxFile"), v("UserID"), Form2.xUnprotect(v("Pw"))})
             Assert.True(Said("Dados guardados na App.config"))
             c.btnExit.PerformClick()
         Finally
@@ -114,14 +117,14 @@ Public Class Form1Tests
     Public Sub ConfigurationSavesAKeyTheFileLacks()
         Dim here = Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath), cfg = Path.Combine(Application.StartupPath, "PCF03.exe.config")
         File.Copy(Path.Combine(here, "PCF03.exe"), Path.Combine(Application.StartupPath, "PCF03.exe"), True)
-        File.WriteAllText(cfg, File.ReadAllText(Path.Combine(here, "PCF03.exe.config")).Replace("<add key=""Pw"" value="""" />", ""))
+        File.WriteAllText(cfg, File.ReadAllText(Path.Combine(here, "PCF03.exe.config")).Replace("<add key=""Pw"" value=""CERTIFICATE_PASSWORD"" />", ""))
         Try
             F.ConfiguraçãoToolStripMenuItem.PerformClick()
             Dim c = Application.OpenForms.OfType(Of Form2)().Single()
             c.TextBox4.Text = "pw"
             c.btnSave.PerformClick()
             Dim v = XDocument.Load(cfg).Descendants("add").ToDictionary(Function(e) e.@key, Function(e) e.@value)
-            Assert.Equal("pw", v("Pw"))
+            Assert.Equal("pw", Form2.xUnprotect(v("Pw")))
             c.btnExit.PerformClick()
         Finally
             File.Delete(cfg) : File.Delete(Path.Combine(Application.StartupPath, "PCF03.exe"))
