@@ -168,7 +168,8 @@ Public Class Form1
         Dim mPfxFile As String = "C:\L2000Temp\selvenor.pfx"
         If mUContrib = "500000019" Then mPfxFile = "C:\L2000Temp\assinante.pfx"
         If mUContrib = "500000035" Then mPfxFile = "C:\L2000Temp\500000035.pfx"
-        Dim mCertificado As New ceTe.DynamicPDF.Certificate(mPfxFile, "CERTIFICATE_PASSWORD")
+        ' The certificate's password is the setting Pw, which Configuração saves protected.
+        Dim mCertificado As New ceTe.DynamicPDF.Certificate(mPfxFile, Form2.xUnprotect(System.Configuration.ConfigurationManager.AppSettings("Pw")))
         ' With NoChangesAllowed, any later change to the saved file breaks the certification, so
         ' signing writes a separate copy.
         finalDocument.Certify("SigField", mCertificado, CertifyingPermission.NoChangesAllowed)
