@@ -7,7 +7,7 @@ Public Class PCFCNF
 
     Private Sub PCFCNF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = "USE F: \\fileserver.example\E /PERSISTENT:YES"
-        TextBox2.Text = "<password>"
+        TextBox2.Text = Environment.GetEnvironmentVariable("NET_PASSWORD") ' the share's password comes from the setting NET_PASSWORD
         TextBox3.Text = "utilizador"
 
         ' fPCFDIR is kept without an extension. ".DBF" is appended for the existence check and the
