@@ -10,6 +10,14 @@ Namespace Rebex.Net
         Binary = 1
     End Enum
 
+    ' Explicit: the client asks for TLS (AUTH TLS) on the control connection before the login, and the data
+    ' connections are encrypted too; Implicit: TLS from the first byte (port 990).
+    Public Enum SslMode
+        None = 0
+        Implicit = 1
+        Explicit = 2
+    End Enum
+
     Public Class FtpTransferProgressChangedEventArgs
         Inherits EventArgs
         Public Property BytesTransferred As Long
@@ -27,20 +35,22 @@ Namespace Rebex.Net
 
     Public Class Ftp
         Private client As FtpClient
-        Private host As String, port As Integer
+        Private host As String, port As Integer, security As SslMode
         Public Property Timeout As Integer = 60000
         Public Property Passive As Boolean = True
         Public Property TransferType As FtpTransferType = FtpTransferType.Binary
         Public Event TransferProgressChanged As EventHandler(Of FtpTransferProgressChangedEventArgs)
 
-        ' The connection is made by Login, when the credentials are known.
-        Public Sub Connect(serverName As String, Optional serverPort As Integer = 21)
-            host = If(Environment.GetEnvironmentVariable("FTP_HOST"), "127.0.0.1") : port = serverPort
+        ' The connection is made by Login, when the credentials are known; its server certificate must be valid
+        ' for FTP_HOST's name.
+        Public Sub Connect(serverName As String, Optional serverPort As Integer = 21, Optional security As SslMode = SslMode.None)
+            host = If(Environment.GetEnvironmentVariable("FTP_HOST"), "127.0.0.1") : port = serverPort : Me.security = security
         End Sub
 
         Public Sub Login(userName As String, password As String)
             client = New FtpClient(host, userName, password, port)
             client.Config.ConnectTimeout = Timeout
+            client.Config.EncryptionMode = If(security = SslMode.Explicit, FtpEncryptionMode.Explicit, If(security = SslMode.Implicit, FtpEncryptionMode.Implicit, FtpEncryptionMode.None))
             client.Connect()
         End Sub
 
