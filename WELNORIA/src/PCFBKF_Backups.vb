@@ -15,8 +15,9 @@ Public Class PCFBKF_Backups
 
     Private Shared myTimer As New Timer()
     Private mFtpSite = "ftp.storage.example"
-    Private mFtpUser = "user@storage.example"
-    Private mFtpPass = "<FTP_PASSWORD>"
+    ' The backup server's account comes from the settings FTP_USER and FTP_PASSWORD, not from the code.
+    Private mFtpUser = Environment.GetEnvironmentVariable("FTP_USER")
+    Private mFtpPass = Environment.GetEnvironmentVariable("FTP_PASSWORD")
     Private mFileId As String = ""
 
     Private Sub PCFBKF_Backups_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -63,7 +64,7 @@ Public Class PCFBKF_Backups
         On Error GoTo FTPError
 LOGIN:
         Dim myFtp As Ftp = New Ftp
-        myFtp.Connect(Site, Port)
+        myFtp.Connect(Site, Port, SslMode.Explicit)
         myFtp.Login(User, Pass)
         myFtp.Timeout = 15000
         myFtp.Passive = True ' em firewalls 
@@ -249,8 +250,8 @@ FTPError:
         Grid2.Visible = True
 
         mFtpSite = "ftp.storage.example"
-        mFtpUser = "user@storage.example"
-        mFtpPass = "<FTP_PASSWORD>"
+        mFtpUser = Environment.GetEnvironmentVariable("FTP_USER")
+        mFtpPass = Environment.GetEnvironmentVariable("FTP_PASSWORD")
         Dim getFileName As String = "/Backups/" & mFileId
         Dim getFileLaz As String = "C:\L2000Temp\" & mFileId
 
@@ -262,7 +263,7 @@ FTPError:
         On Error GoTo FTPError
 LOGIN:
         Dim myFtp As Ftp = New Ftp
-        myFtp.Connect(Site, Port)
+        myFtp.Connect(Site, Port, SslMode.Explicit)
         myFtp.Login(User, Pass)
         myFtp.Timeout = 15000
         myFtp.Passive = True ' em firewalls 
@@ -438,7 +439,7 @@ FTPError:
         On Error GoTo FTPError
 LOGIN:
         Dim myFtp As Ftp = New Ftp
-        myFtp.Connect(Site, Port)
+        myFtp.Connect(Site, Port, SslMode.Explicit)
         myFtp.Login(User, Pass)
         myFtp.Timeout = 15000
         myFtp.Passive = True ' em firewalls 
