@@ -93,11 +93,12 @@ Public Class PCFSYS_InternetSpeed
 
         Dim Port = 21
         Dim Host = "ftp.backupserver.example"
-        Dim username = "backupuser@backupserver.example"
-        Dim pass = "<FTP_PASSWORD>"
+        ' The account is the backup server's, from the settings FTP_USER and FTP_PASSWORD.
+        Dim username = Environment.GetEnvironmentVariable("FTP_USER")
+        Dim pass = Environment.GetEnvironmentVariable("FTP_PASSWORD")
 
 
-        myFtp.Connect(Host, Port)
+        myFtp.Connect(Host, Port, SslMode.Explicit)
         myFtp.Login(username, pass)
         myFtp.Timeout = 15000
         myFtp.Passive = True
@@ -139,7 +140,7 @@ Public Class PCFSYS_InternetSpeed
 
         AddHandler myFtp.TransferProgressChanged, AddressOf FtpProgress
 
-        myFtp.Connect(Host, Port)
+        myFtp.Connect(Host, Port, SslMode.Explicit)
         myFtp.Login(username, pass)
         myFtp.Timeout = 15000
         myFtp.Passive = True
