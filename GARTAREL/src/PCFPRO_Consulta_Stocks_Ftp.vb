@@ -137,7 +137,7 @@ S5:
             View1.Play()
         End If
         myFtp = New Rebex.Net.Ftp
-        myFtp.Connect(mhost, mPorta)                                        ' Connect to server. 
+        myFtp.Connect(mhost, mPorta, Rebex.Net.SslMode.Explicit)              ' Connect to server. 
         myFtp.Login(muser, mpass)
         myFtp.Timeout = 15000
         myFtp.Passive = False
@@ -397,40 +397,40 @@ L1:
             sIP.Text = "192.168.1.107"
             sPorta.Text = 21
             sUser.Text = "ftpuser"
-            sPass.Text = "<password-1>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_1")
         ElseIf sIPSel.CheckedIndex = 1 Then
             sIP.Text = "192.168.8.128"
             sPorta.Text = 22
             sUser.Text = "ftpuser"
-            sPass.Text = "<password-2>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_2")
         ElseIf sIPSel.CheckedIndex = 2 Then
             sIP.Text = "192.168.0.5"
             sPorta.Text = 21
             sUser.Text = "ftpuser"
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
         ElseIf sIPSel.CheckedIndex = 3 Then
             sIP.Text = "203.0.113.10"
             sPorta.Text = 21
             sUser.Text = "ftpuser"
-            sPass.Text = "<password-1>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_1")
         ElseIf sIPSel.CheckedIndex = 4 Then
             sIP.Text = "203.0.113.11"
             sPorta.Text = 22
             sUser.Text = "ftpuser"
 
-            sPass.Text = "<password-2>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_2")
         ElseIf sIPSel.CheckedIndex = 5 Then
             sIP.Text = "203.0.113.12"
             sPorta.Text = 21
             sUser.Text = "ftpuser"
 
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
         ElseIf sIPSel.CheckedIndex = 6 Then
             sIP.Text = "203.0.113.13"
             sPorta.Text = 21
             sUser.Text = "ftpuser"
 
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
         End If
     End Sub
 

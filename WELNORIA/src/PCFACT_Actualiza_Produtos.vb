@@ -92,7 +92,7 @@ L0:
 
         Dim myFtp As New Rebex.Net.Ftp
 
-        myFtp.Connect(mIP, mPorta)
+        myFtp.Connect(mIP, mPorta, Rebex.Net.SslMode.Explicit)
         myFtp.Login(mUser, mPass)
         myFtp.Timeout = 150000
         myFtp.Passive = False
@@ -225,25 +225,25 @@ errroFTP:
             sIP.Text = "192.168.1.107"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-1>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_1")
             sWaiting.Text = 30
         ElseIf sIPSel.CheckedIndex = 1 Then
             sIP.Text = "192.168.8.128"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-2>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_2")
             sWaiting.Text = 30
         ElseIf sIPSel.CheckedIndex = 2 Then
             sIP.Text = "192.168.0.5"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
             sWaiting.Text = 45
         ElseIf sIPSel.CheckedIndex = 3 Then
             sIP.Text = "203.0.113.10"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-1>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_1")
             If Trim(sFam.EditText) = "" Then
                 sWaiting.Text = 75
             Else
@@ -253,19 +253,19 @@ errroFTP:
             sIP.Text = "203.0.113.11"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
             sWaiting.Text = 20
         ElseIf sIPSel.CheckedIndex = 5 Then
             sIP.Text = "203.0.113.12"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-1>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_1")
             sWaiting.Text = 30
         ElseIf sIPSel.CheckedIndex = 6 Then
             sIP.Text = "203.0.113.13"
             sPorta.Text = 21
             sUser.Text = "soltanor"
-            sPass.Text = "<password-3>"
+            sPass.Text = Environment.GetEnvironmentVariable("FTP_PASSWORD_3")
             sWaiting.Text = 30
         End If
 
@@ -564,7 +564,7 @@ L0:
 
         Dim myFtp As New Rebex.Net.Ftp
 
-        myFtp.Connect(mIP, mPorta)
+        myFtp.Connect(mIP, mPorta, Rebex.Net.SslMode.Explicit)
         myFtp.Login(mUser, mPass)
 
         myFtp.Timeout = 15000
