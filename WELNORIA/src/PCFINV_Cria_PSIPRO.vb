@@ -167,19 +167,19 @@ nextrec:
 
         'OCX DEFINITIONS
 
-        Dim Ocx_CONNECT_SUCCESS As Object
-        Dim Ocx_SERVER_STATUS_RESPONDE As Object
-        Dim Ocx_SERVER_STATUS_DISCONNECTED As Object
-        Dim Ocx_SERVER_STATUS_ERROR As Object
-        Dim Ocx_CONNECT_TIMEOUT As Object
-        Dim Ocx_IP_ADDRESS_REFUSED As Object
-        Dim Ocx_SERVER_WAIT As Object
-        Dim Ocx_SERVER_ENDED As Object
+        Dim Ocx_CONNECT_SUCCESS As Object = AxSREGOCETPXLib.ConnectResult.CONNECT_SUCCESS
+        Dim Ocx_SERVER_STATUS_RESPONDE As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_RESPONDE
+        Dim Ocx_SERVER_STATUS_DISCONNECTED As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_DISCONNECTED
+        Dim Ocx_SERVER_STATUS_ERROR As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_ERROR
+        Dim Ocx_CONNECT_TIMEOUT As Object = AxSREGOCETPXLib.ConnectResult.CONNECT_TIMEOUT
+        Dim Ocx_IP_ADDRESS_REFUSED As Object = AxSREGOCETPXLib.ConnectResult.IP_ADDRESS_REFUSED
+        Dim Ocx_SERVER_WAIT As Object = AxSREGOCETPXLib.ConnectResult.SERVER_WAIT
+        Dim Ocx_SERVER_ENDED As Object = AxSREGOCETPXLib.ConnectResult.SERVER_ENDED
 
         SregoCETPx1.SetSerialNumber("SERIAL_NUMBER_PLACEHOLDER")
-        SregoCETPx1.InitializeConnection()
+        oConnectResult = SregoCETPx1.InitializeConnection()
 
-        If Ocx_CONNECT_SUCCESS Then
+        If oConnectResult <> Ocx_CONNECT_SUCCESS Then
 
             Select Case oConnectResult
 

@@ -189,22 +189,22 @@ Public Class PCFINV_Integra_Inventário
     End Sub
 
     Public Function xCopiaFicheiroDoPsion(ByVal mOrigin, ByVal mDestination)
-        Dim result
+        Dim result As Object = AxSREGOCETPXLib.ConnectResult.CONNECT_SUCCESS
         Dim mStatus
-        Dim kPsionAnswered
-        Dim kPsionDisconnected
-        Dim kStatusError
-        Dim kStatusInactiveConnection
-        Dim kStatusIPAddress
-        Dim kStatusListening
-        Dim kStatusTerminateConnection
+        Dim kPsionAnswered As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_RESPONDE
+        Dim kPsionDisconnected As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_DISCONNECTED
+        Dim kStatusError As Object = AxSREGOCETPXLib.ConnectResult.SERVER_STATUS_ERROR
+        Dim kStatusInactiveConnection As Object = AxSREGOCETPXLib.ConnectResult.CONNECT_TIMEOUT
+        Dim kStatusIPAddress As Object = AxSREGOCETPXLib.ConnectResult.IP_ADDRESS_REFUSED
+        Dim kStatusListening As Object = AxSREGOCETPXLib.ConnectResult.SERVER_WAIT
+        Dim kStatusTerminateConnection As Object = AxSREGOCETPXLib.ConnectResult.SERVER_ENDED
         Dim ErrorText As String = ""
 
         SregoCETPx1.SetSerialNumber("YOUR_SERIAL_NUMBER")
-        SregoCETPx1.InitializeConnection()
+        mStatus = SregoCETPx1.InitializeConnection()
 
 
-        If result Then
+        If mStatus <> result Then
             Select Case mStatus
                 Case result
                     ErrorText = "Psion Activo"

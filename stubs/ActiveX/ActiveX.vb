@@ -286,7 +286,20 @@ End Namespace
 
 Namespace AxSREGOCETPXLib
 
-    ' The link to a Windows CE handheld. No handheld is attached here: the connection and every transfer fail.
+    ' The connection states that InitializeConnection gives (their numbers are the stand-in's own).
+    Public Enum ConnectResult
+        CONNECT_SUCCESS = 0
+        SERVER_STATUS_RESPONDE = 1
+        SERVER_STATUS_DISCONNECTED = 2
+        SERVER_STATUS_ERROR = 3
+        CONNECT_TIMEOUT = 4
+        IP_ADDRESS_REFUSED = 5
+        SERVER_WAIT = 6
+        SERVER_ENDED = 7
+    End Enum
+
+    ' The link to a Windows CE handheld. No handheld is attached here: the connection gives SERVER_STATUS_DISCONNECTED
+    ' and every transfer fails.
     Public Class AxSregoCETPx
         Inherits Control
         Implements ISupportInitialize
@@ -295,8 +308,8 @@ Namespace AxSREGOCETPXLib
         Public Sub SetSerialNumber(serial As String)
             m_serial = serial
         End Sub
-        Public Function InitializeConnection() As Boolean
-            Return False
+        Public Function InitializeConnection() As ConnectResult
+            Return ConnectResult.SERVER_STATUS_DISCONNECTED
         End Function
         Public Sub TerminateConnection()
         End Sub

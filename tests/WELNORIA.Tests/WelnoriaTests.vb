@@ -346,6 +346,23 @@ Public Class WelnoriaTests
     End Sub
 
     <Fact>
+    Public Sub Psion_transfers_stop_at_the_handheld_not_connected()
+        ' no handheld is attached: each transfer, both ways, stops at the connection and says so
+        Dim inv = Inventory()
+        Answer(Of PCFINV_Cria_PSIPRO)(Sub(f)
+                                         f.miTransfInv.PerformClick()
+                                         f.btnReturn.PerformClick()
+                                     End Sub)
+        inv.ProdutosParaPsionToolStripMenuItem.PerformClick()
+        Answer(Of PCFINV_Integra_Inventário)(Sub(f)
+                                                 f.btnImport.PerformClick()
+                                                 f.btnReturn.PerformClick()
+                                             End Sub)
+        inv.IntegraStocksToolStripMenuItem.PerformClick()
+        Assert.Equal(3, Dialogs.Seen.Where(Function(d) d.Contains("Psion Desconectado não pode transferir")).Count())
+    End Sub
+
+    <Fact>
     Public Sub Inventory_integrates_the_psion_counts()
         Dim inv = Inventory()
         Add(fPSIINV, "I_PRODUCT", "P2", "I_NAME", "Porca", "I_BARRAS", "560123", "I_QUANT", 12.0)
