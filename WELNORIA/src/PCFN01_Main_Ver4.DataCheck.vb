@@ -15,7 +15,7 @@ Partial Public Class PCFN01_Main_Ver4
     ''' </summary>
     Private Sub xVerificaDados()
         Dim W_RESULT = 0
-        Dim g, h, Recno, W_CANCEL, i, j, k, No1, No2, No3, No4, No5, No6, No7, No8, No9, No10, No11, No As Object
+        Dim g, h, Recno, i, j, k, No1, No2, No3, No4, No5, No6, No7, No8, No9, No10, No11, No As Object
         Dim Info, l, wClient, W_Company, W_FD, W_FD_Alfa, W_Activity, W_ADDRESS, W_LOCAL, W_POSTAL, W_COUNTRY, W_CPA, W_CAE As Object
         Dim Start, w_Array_ResComp, w_Residente, W_TX_IVA, W_FT_TX_IVA As Object
         Dim W_SUPP_ADDRESS, W_SUPP_LOCAL, W_SUPP_POSTAL, W_SUPP_COUNTRY, W_FISICAL_ADDRESS, W_FISICAL_LOCAL As Object
@@ -293,7 +293,7 @@ Partial Public Class PCFN01_Main_Ver4
         i = 0
 
         Do While sx_Eof() = 0
-            ' DoEvents every 10 records keeps the form responsive and lets btnCancel set W_CANCEL
+            ' DoEvents every 10 records keeps the form responsive and lets btnCancel set mStop
             ' between records.
             If i Mod 10 = 0 Then
                 Application.DoEvents()
@@ -302,12 +302,12 @@ Partial Public Class PCFN01_Main_Ver4
 
             ' On cancel all areas are closed before leaving. The flag is reset and the button
             ' hidden so the next run does not stop at once.
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
 
@@ -434,12 +434,12 @@ Partial Public Class PCFN01_Main_Ver4
                 Application.DoEvents()
             End If
             i = i + 1
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
             W_SIN = Trim(sx_GetString("F_SUPPLIER"))
@@ -549,12 +549,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             i = i + 1
 
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
 
@@ -636,12 +636,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             i = i + 1
 
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
 
@@ -1052,12 +1052,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             i = i + 1
 
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
 
@@ -1175,12 +1175,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             i = i + 1
 
-            If (W_CANCEL = True) Then
+            If (mStop = True) Then
                 sx_CloseAll()
                 h = "***** Interrompido pelo Operador"
                 xWriterBox(h)
                 btnCancel.Visible = False
-                W_CANCEL = False
+                mStop = False
                 Exit Sub
             End If
 

@@ -467,10 +467,9 @@ Partial Public Class PCFN01_Main_Ver4
         _writer.WriteEndElement()
 
         ' Abrir ficheiro temporário
-        Dim _auxdoc As Boolean
         Dim ftmp As Object
         Dim _line As Integer
-        _auxdoc = False
+        mStop = False
 
         ' Temp is the table filled by xInventory. It has to be closed there before it can be
         ' opened exclusively here.
@@ -485,13 +484,13 @@ Partial Public Class PCFN01_Main_Ver4
             If _line Mod 10 = 0 Then Application.DoEvents()
             _line = _line + 1
 
-            If _auxdoc = True Then  ' Parar leitura do ficheiro xml.
+            If mStop = True Then  ' Parar leitura do ficheiro xml.
                 Apollo.ApolloAPI.sx_CloseAll()
                 Dim mMsgError As String
                 mMsgError = "***** Interrompido pelo Operador"
                 xWriterBox(mMsgError)
                 btnCancel.Visible = False
-                _auxdoc = False
+                mStop = False
                 Exit Function
             End If
 
@@ -559,7 +558,7 @@ Partial Public Class PCFN01_Main_Ver4
         _writer.Close()
         End Try
 
-        If _auxdoc = True Then
+        If mStop = True Then
             MsgBox("Extracção interrompida pelo Operador", MsgBoxStyle.Information, _title)
         End If
 

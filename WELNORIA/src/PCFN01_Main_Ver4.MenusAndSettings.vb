@@ -109,9 +109,7 @@ Partial Public Class PCFN01_Main_Ver4
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Dim bmsg As Boolean
-
-        bmsg = True
+        mStop = True
     End Sub
 
     Private Sub sSelect_Click(sender As Object, e As EventArgs) Handles sSelect.Click
@@ -442,7 +440,6 @@ Partial Public Class PCFN01_Main_Ver4
         Dim sTab, sPath, sFileName As String
         Dim mCat, mCode, mDescr, mEan, mUnit, sResult
         Dim mCount As Object
-        Dim mChanged As Object
 
         btnCancel.Visible = True
         sPath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
@@ -466,12 +463,12 @@ Partial Public Class PCFN01_Main_Ver4
                 Application.DoEvents()
             End If
             mCount += 1
-            If mChanged = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 sResult = "***** Interrompido pelo Operador"
                 xWriterBox(sResult)
                 btnCancel.Visible = False
-                mChanged = False
+                mStop = False
                 Exit Function
             End If
             mCat = sx_GetString("CAT")

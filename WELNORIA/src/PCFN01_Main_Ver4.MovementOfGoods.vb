@@ -11,7 +11,6 @@ Partial Public Class PCFN01_Main_Ver4
     Public Function xCreateMovementOfGoods(ByVal xml1 As XmlTextWriter)
 
         Dim xWrite As Object
-        Dim xAbortar As Object
         Dim xFileDtFrom As Object
         Dim xFileDtTo As Object
         Dim xNq As Object
@@ -138,12 +137,12 @@ Partial Public Class PCFN01_Main_Ver4
             If y Mod 10 = 0 Then Application.DoEvents()
             y = y + 1
 
-            If xAbortar = True Then
+            If mStop = True Then
                 Apollo.ApolloAPI.sx_CloseAll()
                 xWrite = "***** Interrompido pelo Operador"
                 xWriterBox(xWrite)
                 btnCancel.Visible = False
-                xAbortar = False
+                mStop = False
                 Exit Function
             End If
 
@@ -224,12 +223,12 @@ Partial Public Class PCFN01_Main_Ver4
             If y Mod 10 = 0 Then Application.DoEvents()
             y = y + 1
 
-            If xAbortar = True Then
+            If mStop = True Then
                 Apollo.ApolloAPI.sx_CloseAll()
                 xWrite = "***** Interrompido pelo Operador"
                 xWriterBox(xWrite)
                 btnCancel.Visible = False
-                xAbortar = False
+                mStop = False
                 Exit Function
             End If
 
@@ -555,12 +554,12 @@ Partial Public Class PCFN01_Main_Ver4
                         If y Mod 10 = 0 Then Application.DoEvents()
                         y = y + 1
 
-                        If xAbortar = True Then
+                        If mStop = True Then
                             Apollo.ApolloAPI.sx_CloseAll()
                             xWrite = "***** Interrompido pelo Operador"
                             xWriterBox(xWrite)
                             btnCancel.Visible = False
-                            xAbortar = False
+                            mStop = False
                             Exit Function
                         End If
 

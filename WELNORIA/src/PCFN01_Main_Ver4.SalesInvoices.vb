@@ -21,7 +21,6 @@ Partial Public Class PCFN01_Main_Ver4
 
         Dim xdataI As String = SAFT1.xSAFT_DTOS(sDt1.Value)
         Dim xdataF As String = SAFT1.xSAFT_DTOS(sDt2.Value)
-        Dim xCancelar As Object
 
         ' The totals are form fields, so they must be reset or a second run would add to the
         ' first.
@@ -63,12 +62,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             k += 1
 
-            If xCancelar = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 xM1 = "***** Interrompido pelo Operador"
                 xWriterBox(xM1)
                 btnCancel.Visible = False
-                xCancelar = False
+                mStop = False
                 Exit Function
             End If
 
@@ -199,12 +198,12 @@ Partial Public Class PCFN01_Main_Ver4
             End If
             k += 1
 
-            If xCancelar = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 xM1 = "***** Interrompido pelo Operador"
                 xWriterBox(xM1)
                 btnCancel.Visible = False
-                xCancelar = False
+                mStop = False
                 Exit Function
             End If
 
@@ -659,12 +658,12 @@ Partial Public Class PCFN01_Main_Ver4
                         End If
                         k += 1
 
-                        If xCancelar = True Then
+                        If mStop = True Then
                             sx_CloseAll()
                             xM1 = "***** Interrompido pelo Operador"
                             xWriterBox(xM1)
                             btnCancel.Visible = False
-                            xCancelar = False
+                            mStop = False
                             Exit Function
                         End If
 

@@ -29,7 +29,6 @@ Partial Public Class PCFN01_Main_Ver4
         '// xml1 -->        File to create.
 
         Dim xLinha      As Object
-        Dim xStop       As Object
         Dim xMensagem   As Object
 
         Dim xTaxID      As Object
@@ -64,7 +63,7 @@ Partial Public Class PCFN01_Main_Ver4
 
             '*** Escape
             '
-            If xStop = True Then
+            If mStop = True Then
 
                 sx_CloseAll()
 
@@ -76,7 +75,7 @@ Partial Public Class PCFN01_Main_Ver4
                 ' Activar Fechar
                 '
                 btnCancel.Visible = False
-                xStop = False
+                mStop = False
 
                 Exit Function
 
@@ -210,7 +209,6 @@ Partial Public Class PCFN01_Main_Ver4
         '// xml1 -->        File to create.
 
         Dim xLinha      As Object
-        Dim xStop       As Object
         Dim xMensagem   As Object
 
         Dim xCodigo     As Object
@@ -237,7 +235,7 @@ Partial Public Class PCFN01_Main_Ver4
 
             '*** Escape
             '
-            If xStop = True Then
+            If mStop = True Then
 
                 sx_CloseAll()
 
@@ -249,7 +247,7 @@ Partial Public Class PCFN01_Main_Ver4
                 ' Activar Fechar
                 '
                 btnCancel.Visible = False
-                xStop = False
+                mStop = False
 
                 Exit Function
 

@@ -41,7 +41,6 @@ Partial Public Class PCFN01_Main_Ver4
         Dim vOrigOn As Object, vProduto As Object
 
         Dim vBool As Object
-        Dim pAbort As Object
 
         'Special Header
         Dim vGrossTotal As Double
@@ -92,12 +91,12 @@ Partial Public Class PCFN01_Main_Ver4
             ' thread.
             If mCont1 Mod 10 = 0 Then System.Windows.Forms.Application.DoEvents()
             mCont1 = mCont1 + 1
-            If pAbort = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 sTemp = "***** Interrompido pelo Operador"
                 Me.xWriterBox(sTemp)
                 btnCancel.Visible = False
-                pAbort = False
+                mStop = False
 
                 Exit Function
             End If
@@ -191,12 +190,12 @@ Partial Public Class PCFN01_Main_Ver4
         Do While sx_Eof() = 0
             If mCont1 Mod 10 = 0 Then System.Windows.Forms.Application.DoEvents()
             mCont1 = mCont1 + 1
-            If pAbort = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 sTemp = "***** Interrompido pelo Operador"
                 Me.xWriterBox(sTemp)
                 btnCancel.Visible = False
-                pAbort = False
+                mStop = False
                 Exit Function
             End If
 
@@ -392,12 +391,12 @@ Partial Public Class PCFN01_Main_Ver4
                         If mCont1 Mod 10 = 0 Then System.Windows.Forms.Application.DoEvents()
                         mCont1 = mCont1 + 1
 
-                        If pAbort = True Then
+                        If mStop = True Then
                             sx_CloseAll()
                             sTemp = "***** Interrompido pelo Operador"
                             Me.xWriterBox(sTemp)
                             btnCancel.Visible = False
-                            pAbort = False
+                            mStop = False
                             Exit Function
                         End If
 
