@@ -40,7 +40,6 @@ Partial Public Class PCFN01_Main_Ver4
                 sx_CloseAll()
                 xWriterBox("***** Interrompido pelo Operador")
                 btnCancel.Visible = False
-                mStop = False
                 Exit Function
             End If
 
@@ -213,7 +212,6 @@ Partial Public Class PCFN01_Main_Ver4
                 sx_CloseAll()
                 xWriterBox("***** Interrompido pelo Operador")
                 btnCancel.Visible = False
-                mStop = False
                 Exit Function
             End If
 
@@ -309,7 +307,6 @@ Partial Public Class PCFN01_Main_Ver4
             If mStop = True Then
                 sx_CloseAll()
                 xWriterBox("***** Interrompido pelo Operador")
-                mStop = False
                 Exit Function
             End If
             '  'CLIENTES

@@ -515,6 +515,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         If mStop = True Then
             MsgBox("Extracção interrompida pelo Operador", MsgBoxStyle.Information, mSystem)
+            mStop = False
         End If
 
         btnCancel.Visible = False

@@ -58,7 +58,6 @@ Partial Public Class PCFN01_Main_Ver4
                 Text = "***** Interrompido pelo Operador"
                 Call xWriterBox(Text)
                 btnCancel.Visible = False
-                SAFT2.mStop = False
                 GoTo Salta
             End If
 
@@ -196,7 +195,6 @@ Partial Public Class PCFN01_Main_Ver4
                 Text = "***** Interrompido pelo Operador"
                 Call xWriterBox(Text)
                 btnCancel.Visible = False
-                SAFT2.mStop = False
                 GoTo Salta
             End If
 
@@ -541,7 +539,6 @@ Partial Public Class PCFN01_Main_Ver4
                             Text = "***** Interrompido pelo Operador"
                             Call xWriterBox(Text)
                             btnCancel.Visible = False
-                            SAFT2.mStop = False
                             GoTo Salta
                         End If
 

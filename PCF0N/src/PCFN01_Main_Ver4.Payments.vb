@@ -64,14 +64,13 @@ Partial Public Class PCFN01_Main_Ver4
             ' button set mStop while this loop runs.
             If i Mod 10 = 0 Then : System.Windows.Forms.Application.DoEvents() : End If
             i = i + 1
-            ' Cancelling closes every work area, hides the button and clears mStop so the next run
-            ' starts fresh. Output already sent to the writer stays there.
+            ' Cancelling closes every work area, hides the button and leaves mStop set for the
+            ' caller. Output already sent to the writer stays there.
             If mStop = True Then
                 Call sx_CloseAll()
                 Dim mLine = ("***** Interrompido pelo Operador")
                 xWriterBox(mLine)
                 btnCancel.Visible = False
-                mStop = False
                 Exit Function
             End If
             mTextDOC_TP = sx_GetString("R_TYPE")
@@ -288,7 +287,6 @@ Partial Public Class PCFN01_Main_Ver4
                 Dim mLine = ("***** Interrompido pelo Operador")
                 xWriterBox(mLine)
                 btnCancel.Visible = False
-                mStop = False
                 Exit Function
             End If
             mTextDOC_TP = sx_GetString("R_TYPE")

@@ -84,14 +84,13 @@ Partial Public Class PCFN01_Main_Ver4
                 System.Windows.Forms.Application.DoEvents()
             End If
             SAFT2.i += 1
-            ' Tables are closed and mStop is cleared so the next run starts fresh. The function
-            ' then ends with Nothing instead of True, leaving xml1 as written so far.
+            ' Tables are closed and mStop stays set, so the sections after this one are skipped. The
+            ' function then ends with Nothing instead of True, leaving xml1 as written so far.
             If SAFT2.mStop = True Then
                 sx_CloseAll()
                 sTmp = "***** Interrompido pelo Operador"
                 xWriterBox(sTmp)
                 btnCancel.Visible = False
-                SAFT2.mStop = False
                 Exit Function
             End If
 
@@ -217,7 +216,6 @@ Partial Public Class PCFN01_Main_Ver4
                 sTmp = "***** Interrompido pelo Operador"
                 xWriterBox(sTmp)
                 btnCancel.Visible = False
-                SAFT2.mStop = False
                 Exit Function
             End If
 
@@ -626,7 +624,6 @@ Partial Public Class PCFN01_Main_Ver4
                             sTmp = "***** Interrompido pelo Operador"
                             xWriterBox(sTmp)
                             btnCancel.Visible = False
-                            SAFT2.mStop = False
                             Exit Function
                         End If
 

@@ -43,8 +43,6 @@ Partial Public Class PCFN01_Main_Ver4
                 mT = "***** Interrompido pelo Operador"
                 xWriterBox(mT)
                 btnCancel.Visible = False
-                ' mStop is reset here so the next export does not stop as soon as it starts.
-                PCF0N.SAFT2.mStop = False
                 ' This exit never sets the return value, so the caller gets Nothing instead of
                 ' True and can tell a cancelled run from a finished one.
                 Exit Function
@@ -173,7 +171,6 @@ Partial Public Class PCFN01_Main_Ver4
                 mT = "***** Interrompido pelo Operador"
                 xWriterBox(mT)
                 btnCancel.Visible = False
-                PCF0N.SAFT2.mStop = False
                 Exit Function
             End If
             mProductCode = Trim(sx_GetString("P_PRODUCT"))

@@ -49,8 +49,6 @@ Partial Public Class PCFN01_Main_Ver4
                 mTextBox = "***** Interrompido pelo Operador"
                 xWriterBox(mTextBox)
                 btnCancel.Visible = False
-                ' The flag is cleared so the next export does not stop at once.
-                SAFT2.mStop = False
                 Exit Function
             End If
             ' Quotes numbered "ZZ..." or with status "A" are left out of the count and the totals.
@@ -138,7 +136,6 @@ Partial Public Class PCFN01_Main_Ver4
                 mTextBox = "***** Interrompido pelo Operador"
                 xWriterBox(mTextBox)
                 btnCancel.Visible = False
-                SAFT2.mStop = False
                 Exit Function
             End If
             SAFT2.mNumber = sx_GetString("K_ORCAM")
@@ -303,7 +300,6 @@ Partial Public Class PCFN01_Main_Ver4
                             mTextBox = "***** Interrompido pelo Operador"
                             xWriterBox(mTextBox)
                             btnCancel.Visible = False
-                            SAFT2.mStop = False
                             Exit Function
                         End If
                         SAFT2.mProduct = Trim(sx_GetString("I_PRODUCT"))

@@ -114,6 +114,16 @@ Public Class SaftTests
     End Sub
 
     <Fact>
+    Public Sub Extrai_stops_at_Cancel()
+        ' Cancel clicked as the export starts (handled at the customers' first pause): no later section is written
+        If File.Exists(F.sFich.Text) Then File.Delete(F.sFich.Text)
+        F.BeginInvoke(CType(Sub() F.btnCancel.PerformClick(), MethodInvoker))
+        F.btnExtract.PerformClick()
+        Assert.Contains(Dialogs.Seen, Function(d) d.Contains("Extracção interrompida pelo Operador"))
+        Assert.DoesNotContain("SalesInvoices", File.ReadAllText(F.sFich.Text))
+    End Sub
+
+    <Fact>
     Public Sub Valida_of_a_cut_short_file_reports_it_invalid()
         ' an export stopped halfway leaves the file unclosed
         File.WriteAllText(F.sFich.Text, "<?xml version=""1.0""?><AuditFile><Header>")
