@@ -11,7 +11,6 @@ Partial Public Class PCFN01_Main_Ver4
         Dim W_RECNO_REG As Double
         Dim M_PROG As Object
         Dim M_CNT As Object
-        Dim M_LABEL20 As Object
         Dim W_BITS_REG As String
         Dim W_STRING_REG, W_HASH_REG, mStatus As String
         M_D1 = xSAFT_DTOS(sDt1.Value)
@@ -33,12 +32,12 @@ Partial Public Class PCFN01_Main_Ver4
         Do While sx_Eof() = 0
             If M_COUNTINA Mod 10 = 0 Then : Application.DoEvents() : End If
             M_COUNTINA = M_COUNTINA + 1
-            If M_LABEL20 = True Then
+            If mStop = True Then
                 sx_CloseAll()
                 M_PROG = "***** Interrompido pelo Operador"
                 xWriterBox(M_PROG)
                 btnCancel.Visible = False
-                M_LABEL20 = False
+                mStop = False
                 Exit Function
             End If
             mNumber = sx_GetString("K_ORCAM")

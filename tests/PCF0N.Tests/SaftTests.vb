@@ -320,6 +320,15 @@ Public Class SaftTests
     End Sub
 
     <Fact>
+    Public Sub Recalc_stops_its_signature_check_at_Cancel()
+        ' Verifica leaves Cancel shown; a click on it during Recalc (handled at the check's first pause) stops the check
+        F.btnVerify.PerformClick()
+        F.BeginInvoke(CType(Sub() F.btnCancel.PerformClick(), MethodInvoker))
+        F.btnRecalc.PerformClick()
+        Assert.Contains("Interrompido pelo Operador", F.sLog.Text)
+    End Sub
+
+    <Fact>
     Public Sub Recalc_of_a_quote_of_a_million()
         Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_SERIE", "ORC25")
         Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 1000.0, "I_UNIT", 1000.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
