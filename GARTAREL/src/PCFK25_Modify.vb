@@ -62,7 +62,7 @@ Public Class PCFK25_Modify
         sTaxaIva.MaxVisible = 4
         ' Each country gets four VAT rates for the list. Any other country gets four zeros.
         If mUserCountry = "POR" Then
-            If DateValue(CStr(mDate)) >= mIva7Changed And DateValue(CStr(mDate)) < mIva7Changed Then
+            If DateValue(CStr(mDate)) >= mIva6Changed And DateValue(CStr(mDate)) < mIva7Changed Then
                 xIva(0) = 0
                 xIva(1) = 6
                 xIva(2) = 13
