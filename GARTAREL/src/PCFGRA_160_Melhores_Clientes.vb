@@ -673,6 +673,7 @@ Public Class PCFGRA_160_Melhores_Clientes
                 End If
                 Call sx_Select(w_umov)
                 Call sx_Skip(1)
+                mData = Format(CDate(xx_GetDateString("A_DATE")), "yyyyMMdd")
             Loop
             Call sx_CloseAll()
 

@@ -547,6 +547,7 @@ Public Class PCFGRA_161_Vendas_por_Familia
             End If
             sx_Select(iMov)
             sx_Skip(1)
+            A_DATE = Format(CDate(xx_GetDateString("A_DATE")), "yyyyMMdd")
         Loop
 
         ' Closes movements, families and temp together. The temp table is then reopened alone for
