@@ -183,11 +183,13 @@ Partial Public Class PCFFOR
         Dim xx
         Me.Cursor = Cursors.WaitCursor
         xUSE(fPCFFOR, "SHARE")
-        Select Case mSeq
+        Select Case mSeqP
             Case 1
                 sx_SetOrder(sx_TagArea("PCFFOR1"))
             Case 2
                 sx_SetOrder(sx_TagArea("PCFFOR2"))
+            Case 3
+                sx_SetOrder(sx_TagArea("PCFFOR3"))
         End Select
         If Trim(mFilter) <> "" Then
             xx = sx_Query(mFilter)
@@ -215,11 +217,13 @@ Partial Public Class PCFFOR
     Private Sub Page_Up()
         Me.Cursor = Cursors.WaitCursor
         xUSE(fPCFFOR, "SHARE")
-        Select Case mSeq
+        Select Case mSeqP
             Case 1
                 sx_SetOrder(sx_TagArea("PCFFOR1"))
             Case 2
                 sx_SetOrder(sx_TagArea("PCFFOR2"))
+            Case 3
+                sx_SetOrder(sx_TagArea("PCFFOR3"))
         End Select
         If Trim(mFilter) <> "" Then
             sx_Query(mFilter)

@@ -126,6 +126,8 @@ Partial Public Class PCFFOR
                 Tag = CodeBase.d4tag(db, "PCFFOR1")
             Case 2
                 Tag = CodeBase.d4tag(db, "PCFFOR2")
+            Case 3
+                Tag = CodeBase.d4tag(db, "PCFFOR3")
         End Select
         CodeBase.d4tagSelect(db, Tag)
         rc = CodeBase.d4positionSet(db, mPointer)
@@ -145,7 +147,7 @@ Partial Public Class PCFFOR
                 ToolTip1.SetToolTip(VScroll1, Trim(mf1))
             Case 3
                 Dim mf1, mf2 As Object
-                mf1 = CodeBase.f4str(CodeBase.d4field(db, "C_SIN"))
+                mf1 = CodeBase.f4str(CodeBase.d4field(db, "F_SIN"))
                 mf2 = CodeBase.f4str(CodeBase.d4field(db, "F_NAME"))
                 ToolTip1.SetToolTip(VScroll1, mf1 & VB.Chr(13) & VB.Chr(10) & Trim(mf2))
         End Select
@@ -168,12 +170,12 @@ Partial Public Class PCFFOR
     Private Sub miSeqFor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqFor.Click, CódigoDeFornecedorToolStripMenuItem1.Click
         ' The start record is reset to 0, so the reload begins at the top of the new order rather
         ' than at a record from the old one.
-        Dranovik1.mSeq = 1
+        Dranovik1.mSeqP = 1
         Dranovik1.mPointerP1 = 0
         Show_Data()
     End Sub
     Private Sub miSeqNome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSeqNome.Click, NomeToolStripMenuItem1.Click
-        Dranovik1.mSeq = 2
+        Dranovik1.mSeqP = 2
         Dranovik1.mPointerP1 = 0
         Show_Data()
     End Sub
