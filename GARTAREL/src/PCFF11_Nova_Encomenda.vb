@@ -189,7 +189,7 @@ Public Class PCFF11_Nova_Encomenda
                 .ShowDialog()
             End With
 
-        ElseIf mModulo = "PCF??? Then" Then
+        ElseIf mModulo = "PCFK80" Then
             With New PCFK21_OrcHdr_Add
                 .ShowDialog()
             End With
