@@ -895,7 +895,7 @@ Public Class PCF510_Cobrança
                     sx_PutDouble("F_RECVD", Round(mTotRecvd, mRound))
                 ElseIf mUserCountry = "ANG" Then
                     If sx_GetString("F_MOEDA") = "USD" And True Then
-                        sx_PutDouble("F_RECVD", Round((mTotRecvd * mTotalGeral / sx_GetDouble("F_CAMBIO")), mRound))
+                        sx_PutDouble("F_RECVD", Round(mTotRecvd, mRound))
                     Else
                         sx_PutDouble("F_RECVD", Round(mTotRecvd, mRound))
                     End If
