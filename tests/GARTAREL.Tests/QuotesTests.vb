@@ -205,6 +205,27 @@ Public Class QuotesTests
         Assert.Equal("BOB", SalesStart.Rows(Lasernet1.fPCFITE, "I_EMBALA").Single()("I_EMBALA"))
     End Sub
 
+    ' M and Enter on a line of October 2010 (between the VAT changes of July 2010 and January 2011): PCFK25 offers
+    ' that period's rates, 0, 6, 13 and 21.
+    <Fact>
+    Public Sub Line_of_2010_offered_the_rates_of_its_period()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 1, "I_UNIT", 10,
+                       "I_IVA", 21, "I_IVA_TP", "+", "I_DATE", "20101015")
+        Dim rates As New List(Of String)
+        OnLines(1, Sub(k23)
+                       Jobs.Answer(Of PCFK25_Modify)(Sub(k25)
+                                                         For i = 0 To 3 : rates.Add(k25.sTaxaIva.ItemText(i, 0)) : Next
+                                                         k25.btnCancel.PerformClick()
+                                                     End Sub)
+                       k23.Grid1.Row = 1
+                       SalesStart.Key(k23.Grid1, Keys.M, "M"c)
+                       SalesStart.Key(k23.Grid1, Keys.Enter, ChrW(13))
+                   End Sub)
+        Assert.True(rates.Count = 4, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"0", "6", "13", "21"}, rates.ToArray())
+    End Sub
+
     ' Muda Situação > X and Enter on the chosen quote: the list shows it as X.
     <Fact>
     Public Sub Status_X_on_the_chosen_quote_shown_in_the_list()
