@@ -331,6 +331,23 @@ Public Class ReportsTests
         Assert.Equal({"FAMILIA UM (61,54%)=80", "FAMILIA DOIS (38,46%)=50"}, pts)
     End Sub
 
+    ' Melhores Clientes (PCFGRA_160) and Vendas por Família (PCFGRA_161), Calcula up to today: a sale dated tomorrow
+    ' is left out of both.
+    <Fact>
+    Public Sub Charts_leave_out_a_sale_after_the_end_date()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C002", "A_PRODUCT", "02001",
+                       "A_QUANT", 1.0, "A_UNIT", 1000.0, "A_DATE", Format(Today.AddDays(1), "yyyy/MM/dd"), "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
+        Dim best = Points(Of PCFGRA_160_Melhores_Clientes)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraMelhores"), Sub(f) Jobs.Click(f.btnCalcula), Function(f) f.Chart1, "Vendas")
+        Dim fams = Points(Of PCFGRA_161_Vendas_por_Familia)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraFam"),
+                                                            Sub(f)
+                                                                f.sFamLen.Text = "2"
+                                                                Jobs.Click(f.btnCalcula)
+                                                            End Sub, Function(f) f.Chart1, "Vendas")
+        Assert.Equal({"C001=80", "C002=50"}, best.Take(2).ToArray())
+        Assert.Equal({"FAMILIA UM (61,54%)=80", "FAMILIA DOIS (38,46%)=50"}, fams)
+    End Sub
+
     ' Gráficos -> Totais de Vendas -> PCFGRA_162 -> Calcula: the net sales of each month of the last three years.
     <Fact>
     Public Sub Sales_totals_chart()
