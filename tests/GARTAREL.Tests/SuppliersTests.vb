@@ -74,6 +74,25 @@ Public Class SuppliersTests
         Assert.Equal({"F001", "FORNECEDOR UM", "LISBOA"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY").Single().Values.ToArray())
     End Sub
 
+    ' Order by tax number (Contribuinte), the scroll bar's thumb dragged to the end: its tip names the last supplier in
+    ' that order, and the list shows it from there.
+    <Fact>
+    Public Sub Supplier_list_scrolled_in_tax_number_order()
+        Dim l = Start()
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F002", "F_NAME", "FORNECEDOR DOIS", "F_STATUS", "A", "F_SIN", "999999990")
+        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F003", "F_NAME", "FORNECEDOR TRES", "F_STATUS", "A", "F_SIN", "500000000")
+        Dim tip = "", first = ""
+        Suppliers(l, Sub(f)
+                         Jobs.Click(f.rbSin)
+                         Jobs.Raise(f.VScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 91))
+                         Jobs.Raise(f.VScroll1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                         tip = f.ToolTip1.GetToolTip(f.VScroll1)
+                         first = Trim(CStr(f.Grid2(1, 3)))
+                     End Sub)
+        Assert.Equal({"999999990", "FORNECEDOR DOIS"}, tip.Split({vbCrLf}, StringSplitOptions.None).Select(Function(x) Trim(x)).ToArray())
+        Assert.Equal("F002", first)
+    End Sub
+
     ' Transacções shows a line priced with VAT included (A_IVA_TP "-", 23%) at its net value; Faturas shows a credit
     ' note's net and VAT negative, as its total.
     <Fact>
