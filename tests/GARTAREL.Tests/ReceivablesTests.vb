@@ -101,6 +101,32 @@ Public Class ReceivablesTests
         Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
     End Sub
 
+    ' The company's country Angola (WELNORIA's company data, read at the start) and a second invoice, in dollars: the
+    ' receipt of 100 through PCF510 for it is the amount received on that invoice.
+    <Fact>
+    Public Sub Dollar_invoice_in_Angola_collected_through_PCF510()
+        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_COUNTRY", "ANG") : sx_Commit() : sx_Close()
+        Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000002", "F_CLIENT", Cli, "F_NAME", "",
+            "F_INV_DT", "16/01/2026", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "USD", "F_CAMBIO", "1")
+        Assert.True(GARTAREL_Start.xInicializa())
+        Dim f590 = DirectCast(Open("A Receber"), PCF590_Lista)
+        Assert.True(Until(Function() f590.Grid1.Rows.Count > 1), String.Join("; ", Dialogs.Seen))
+        Dialogs.Answer(Sub(d)
+                           Dim p = DirectCast(d, PCF510_Cobrança)
+                           p.sValor.Text = "100" : p.sCheque.Text = "123456" : p.sBank.EditText = "BCP"
+                           p.Grid2.ActiveRow = p.Grid2.Rows.Cast(Of Object)().First(Function(r) Trim(CStr(r.Cells("Fatura").Value)) = "F0000002")
+                           Raise(p.Grid1, "OnDragOver", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None))
+                           Raise(p.Grid1, "OnDragDrop", New DragEventArgs(Nothing, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+                           Dialogs.Press("No")
+                           p.btnFecha.PerformClick()
+                       End Sub)
+        Tool(f590.Toolbar1, "Cobrança")
+        f590.Grid1.Row = 1
+        Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
+        Assert.True(Rows(Lasernet1.fPCFREC, "R_VALUE").Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"0", "100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+    End Sub
+
     ' PCF510 paid by credit note (type NC, which greys out the bank): the payment is posted without a bank.
     <Fact>
     Public Sub Payment_by_credit_note_through_PCF510()
