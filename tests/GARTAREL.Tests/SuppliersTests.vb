@@ -74,23 +74,31 @@ Public Class SuppliersTests
         Assert.Equal({"F001", "FORNECEDOR UM", "LISBOA"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY").Single().Values.ToArray())
     End Sub
 
-    ' Order by tax number (Contribuinte), the scroll bar's thumb dragged to the end: its tip names the last supplier in
-    ' that order, and the list shows it from there.
+    ' Order by tax number (Contribuinte), with sixty suppliers whose numbers fall as their codes rise: Pg Dn shows the
+    ' next page of that order; the scroll bar's thumb dragged to the end, its tip names the last supplier in that order
+    ' and the list shows it from there.
     <Fact>
-    Public Sub Supplier_list_scrolled_in_tax_number_order()
+    Public Sub Supplier_list_paged_and_scrolled_in_tax_number_order()
         Dim l = Start()
-        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F002", "F_NAME", "FORNECEDOR DOIS", "F_STATUS", "A", "F_SIN", "999999990")
-        Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F003", "F_NAME", "FORNECEDOR TRES", "F_STATUS", "A", "F_SIN", "500000000")
-        Dim tip = "", first = ""
+        For i = 0 To 59
+            Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F" & (100 + i), "F_NAME", "FORNECEDOR " & (100 + i), "F_STATUS", "A", "F_SIN", CStr(999999999 - i))
+        Next
+        Dim bySin = {"F001"}.Concat(Enumerable.Range(0, 60).Select(Function(i) "F" & (159 - i))).ToArray()
+        Dim paged = "", rows = 0, tip = "", last = ""
         Suppliers(l, Sub(f)
                          Jobs.Click(f.rbSin)
+                         rows = f.Grid2.Rows.Count - 1
+                         Jobs.Tool(f.Toolbar1, "Pg Dn")
+                         paged = Trim(CStr(f.Grid2(1, 3)))
                          Jobs.Raise(f.VScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 91))
                          Jobs.Raise(f.VScroll1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                          tip = f.ToolTip1.GetToolTip(f.VScroll1)
-                         first = Trim(CStr(f.Grid2(1, 3)))
+                         last = Trim(CStr(f.Grid2(1, 3)))
                      End Sub)
-        Assert.Equal({"999999990", "FORNECEDOR DOIS"}, tip.Split({vbCrLf}, StringSplitOptions.None).Select(Function(x) Trim(x)).ToArray())
-        Assert.Equal("F002", first)
+        Assert.True(rows > 1 And rows < 60, rows & " " & String.Join(vbLf, Dialogs.Seen))
+        Assert.Equal(bySin(rows), paged)
+        Assert.Equal({"999999999", "FORNECEDOR 100"}, tip.Split({vbCrLf}, StringSplitOptions.None).Select(Function(x) Trim(x)).ToArray())
+        Assert.Equal("F100", last)
     End Sub
 
     ' Transacções shows a line priced with VAT included (A_IVA_TP "-", 23%) at its net value; Faturas shows a credit
