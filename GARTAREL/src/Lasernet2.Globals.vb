@@ -88,7 +88,7 @@ Partial Module Lasernet2
         mfile3 = mPath3 & "PCFOPP.CDX"
         ' The old index is removed so the tag below is rebuilt from the new empty table.
         System.IO.File.Delete(mfile3)
-        n_indexes = 10
+        n_indexes = 23
         rc = ApolloAPI.sx_CreateNew(w_file, "PCFOPP", SDEFOX, n_indexes)
         ApolloAPI.sx_CreateField("O_OPER", "C", 4, 0)
         ApolloAPI.sx_CreateField("O_NAME", "C", 35, 0)

@@ -279,7 +279,7 @@ Partial Module Lasernet2
         System.IO.File.Delete(w_file1 & ".DBF")
         System.IO.File.Delete(w_file1 & ".CDX")
 
-        Dim w_len As Integer = 26
+        Dim w_len As Integer = 25
         Dim w_ano = sx_CreateNew(w_file1 & ".DBF", "Tmp", SDEFOX, w_len)
 
         Call sx_CreateField("ORGANISMO", "C", 4, 0)

@@ -25,7 +25,7 @@ Partial Module Lasernet2
         ' Any previous table and index are deleted first, so each run starts from empty files.
         System.IO.File.Delete(w_file & ".CDX")
         Dim mTemp, mData, mOrder As Object
-        mTemp = sx_CreateNew((w_file & ".DBF"), "Tmp", SDEFOX, 57)
+        mTemp = sx_CreateNew((w_file & ".DBF"), "Tmp", SDEFOX, 46)
         sx_CreateField("CODE", "C", 8)
         sx_CreateField("NOME", "C", 40)
         sx_CreateField("CONTACT", "C", 40)

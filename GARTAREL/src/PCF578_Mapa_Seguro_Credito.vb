@@ -82,7 +82,7 @@ Public Class PCF578_Mapa_Seguro_Credito
     Dim x As Object
     Dim w_fields As Integer
 
-    w_fields = 19
+    w_fields = 18
 
     x = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, w_fields)
 

@@ -76,7 +76,7 @@ Public Class PCFMAP_CLI_Seguradora
         File.Delete(w_file + ".DBF")
         Dim w_cdx As String = w_file + ".CDX"
         File.Delete(w_cdx)
-        Dim w_nfields As Integer = 29
+        Dim w_nfields As Integer = 25
         Dim r As Object = sx_CreateNew(w_file + ".DBF", "Tmp", SDEFOX, w_nfields)
         sx_CreateField("TIPO", "C", 1, 0)
         sx_CreateField("CLIENTE", "C", 8, 0)

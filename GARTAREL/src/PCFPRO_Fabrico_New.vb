@@ -184,7 +184,7 @@ Public Class PCFPRO_Fabrico_New
         System.IO.File.Delete((w_file & ".DBF"))
         System.IO.File.Delete(CObj(w_file & ".CDX"))
 
-        Dim w_len1 As Integer = 8
+        Dim w_len1 As Integer = 4
         w_ok = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, w_len1)
         Call sx_CreateField("I_PRODUCT", "C", 12, 0)        'Cod.Produto
         Call sx_CreateField("I_NAME", "C", 35, 0)        'Descricao

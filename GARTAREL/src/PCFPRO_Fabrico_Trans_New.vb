@@ -201,7 +201,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
         ' The old DBF and CDX are removed first so that sx_CreateNew starts from an empty table.
         System.IO.File.Delete(w_file & ".DBF")
         System.IO.File.Delete(w_file & ".CDX")
-        wFields = 8
+        wFields = 4
 
         RC = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, wFields)
 

@@ -88,7 +88,7 @@ Public Class PCFS40_Reconciliação
         w_index = w_file2 & ".CDX"
         IO.File.Delete(CStr(w_index))
 
-        Call sx_CreateNew(w_file2 & ".DBF", "Tmp", Dranovik1.SDEFOX, 10)
+        Call sx_CreateNew(w_file2 & ".DBF", "Tmp", Dranovik1.SDEFOX, 11)
         Call sx_CreateField("BANCO", "C", 8, 0)
         Call sx_CreateField("DATA", "D", 8, 0)
         Call sx_CreateField("RECIND", "C", 1, 0)

@@ -183,7 +183,7 @@ Public Class PCF282_Print_Ficha_Tecnica
         System.IO.File.Delete(w_file & ".DBF")
         System.IO.File.Delete(w_file & ".CDX")
 
-        mflags = 0 + 65
+        mflags = 0 + 59
 
         fh = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, mflags)
         sx_CreateField("C_CLIENT", "C", 8, 0)

@@ -674,7 +674,7 @@ Public Class PCFACP_Actualiza_Tallator_Excel
 
         Dim i As Integer
 
-        i = 26
+        i = 22
         n = SX_CREATENEW(w_file & ".DBF", "Tmp", Dranovik1.sDefOx, i)
 
         SX_CREATEFIELD("GRUPO", "C", 22, 0)
