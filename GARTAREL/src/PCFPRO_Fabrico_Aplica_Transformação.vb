@@ -73,6 +73,7 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
         'Descobre o próximo numero
         XUSE(fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mNext As String = sx_GetString("R_TRANSNUM")
 
         'separa a parte numérica

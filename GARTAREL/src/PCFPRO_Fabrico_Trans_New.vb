@@ -304,6 +304,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
 
         XUSE(fPCFCNF2, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo)
         w_transnum = sx_GetString("R_TRANSNUM")
         If Len(Trim(w_transnum)) > 0 Then
             w_num = CInt(Mid(w_transnum, 4, 5))                                       'O numero de Transação 
