@@ -51,15 +51,15 @@ Partial Public Class PCFL80_Lista
         cb = code4init()
         db = d4open(cb, fPCFECL)
 
-        ' The order follows mSeq: 1 (date) and 3 (client) both select PCFECL2, and 2 (number)
-        ' selects PCFECL1. For any other mSeq, Me.Tag keeps its earlier value.
+        ' The order follows mSeq, as the list shows it: 1 (date) selects PCFECL2, 2 (number) PCFECL1
+        ' and 3 (client) PCFECL5. For any other mSeq, Me.Tag keeps its earlier value.
         Select Case mSeq
             Case 1
                 Me.Tag = d4tag(db, "PCFECL2")
             Case 2
                 Me.Tag = d4tag(db, "PCFECL1")
             Case 3
-                Me.Tag = d4tag(db, "PCFECL2")
+                Me.Tag = d4tag(db, "PCFECL5")
         End Select
 
         d4tagSelect(db, CInt(Me.Tag))

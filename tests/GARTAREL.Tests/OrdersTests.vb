@@ -24,6 +24,17 @@ Public Class OrdersTests
         Assert.Equal(2, CInt(Lasernet1.mSeq))
     End Sub
 
+    ' Sequência → Cliente, then the scroll bar dragged to its end: it lands on the last order in client order (its
+    ' tooltip names that client), not on the latest by date.
+    <Fact>
+    Public Sub Scroll_in_client_order_lands_on_the_last_client()
+        Jobs.AddRecord(Lasernet1.fPCFECL, "E_NUMBER", "00000901", "E_CLIENT", "ZZZ", "E_NAME", "ULTIMO", "E_DATE", "2026/01/01", "E_STATUS", "A")
+        Jobs.AddRecord(Lasernet1.fPCFECL, "E_NUMBER", "00000902", "E_CLIENT", "AAA", "E_NAME", "PRIMEIRO", "E_DATE", "2026/12/31", "E_STATUS", "A")
+        FL80.mxSeqCli.PerformClick()
+        Jobs.Raise(FL80.VScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 91))
+        Assert.Equal("ZZZ", Trim(FL80.ToolTip1.GetToolTip(FL80.VScroll1).Split({vbCrLf}, StringSplitOptions.None)(0)))
+    End Sub
+
     ' A, the customer, OK on the header, then A on the lines: the line opens with its product field free, the product's
     ' code and Enter fill the line, 3 units saved; the order's E_TOTAL is the line's 30 plus 23% VAT.
     <Fact>
