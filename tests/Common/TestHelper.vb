@@ -102,6 +102,9 @@ Public Class Dialogs
     End Sub
 
     Private Shared Sub OnTick(sender As Object, e As EventArgs)
+        ' a tick that DoEvents dispatches (a form's Load pumping before its modal loop runs) answers nothing:
+        ' a form closed there is gone before its loop starts
+        If New StackTrace().GetFrames().Select(Function(fr) fr.GetMethod()?.Name).FirstOrDefault(Function(m) m = "DoEvents" OrElse m = "RunLoop") = "DoEvents" Then Return
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             ' answered on its second tick: Mono's ShowDialog resets DialogResult while the form is coming up
             If Not f.Modal OrElse Not f.Visible Then Continue For

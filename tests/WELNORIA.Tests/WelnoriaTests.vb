@@ -101,7 +101,7 @@ Public Class WelnoriaTests
     Private Shared Sub Menu(f As Form, caption As String)
         Dim found As ToolStripItem = Nothing
         Dim look As Action(Of ToolStripItemCollection) = Sub(items)
-                                                             For Each i As ToolStripItem In items
+                                                             For Each i As ToolStripItem In items.Cast(Of ToolStripItem)().ToList()
                                                                  If found Is Nothing AndAlso i.Text.Replace("&", "") = caption Then found = i
                                                                  If TypeOf i Is ToolStripDropDownItem Then look(DirectCast(i, ToolStripDropDownItem).DropDownItems)
                                                              Next
