@@ -317,7 +317,9 @@ Public Class PCFK31_Orçamento_Excel
         ' This closes both the item and the product areas opened above.
         Apollo.ApolloAPI.sx_CloseAll()
 
-        l_Total = LTrim(Str(X1 - 1))
+        ' X1 is now the row after the last item, so the last item's zero-based row X1 - 1 is row X1
+        ' in the formulas.
+        l_Total = LTrim(Str(X1))
 
         XY = "SUM(E" & "15:E" & l_Total & ")"
         X = "SUM(K" & "15:K" & l_Total & ")"
