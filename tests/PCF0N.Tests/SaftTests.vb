@@ -304,7 +304,10 @@ Public Class SaftTests
         ' an open quote keeps its totals
         Rec("PCFORC", "K_ORCAM", "OR-00003", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_STATUS", "A", "K_GROSS", 50.0, "K_TOTDES", 5.0, "K_TOTLIQ", 55.35, "K_SERIE", "ORC25")
         Rec("PCFITE", "I_ORCAM", "OR-00003", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 5.0, "I_UNIT", 10.0, "I_DESCT", 10.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
+        ' a quote of the next year, past the period's end, is left as it was
+        Rec("PCFORC", "K_ORCAM", "OR-00004", "K_CLIENT", "00000001", "K_ORC_DT", New Date(2026, 1, 10), "K_STATUS", "B", "K_SERIE", "ORC26")
         F.btnRecalc.PerformClick()
+        Assert.Equal("", Field("PCFORC", "PCFORC1", "OR-00004", "K_TAXA"))
         Assert.Equal("T", Field("PCFORC", "PCFORC1", "OR-00001", "K_TAXA"))
         ' the first quote keeps the company's 2 decimals
         Assert.Equal("2", Field("PCFORC", "PCFORC1", "OR-00001", "K_ROUND"))
