@@ -28,6 +28,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(-1)
         sx_Seek(M_D1)
         sx_SetSoftSeek(0)
+        If sx_GetString("K_ORC_DT") > M_D2 Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
         M_COUNTINA = 0
         M_CNT = 0
         Do While sx_Eof() = 0

@@ -332,6 +332,15 @@ Public Class SaftTests
     End Sub
 
     <Fact>
+    Public Sub Recalc_of_a_year_without_quotes_leaves_the_later_ones()
+        ' the first quote after the period (2024), with no time and not signed, is left as it was
+        Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10.AddDays(-1), "K_STATUS", "B", "K_SERIE", "ORC25")
+        F.sAno.SelectedIndex = F.sAno.Items.IndexOf("2024")
+        F.btnRecalc.PerformClick()
+        Assert.Equal("", Field("PCFORC", "PCFORC1", "OR-00002", "K_TIME"))
+    End Sub
+
+    <Fact>
     Public Sub Recalc_of_a_quote_of_a_million()
         Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_SERIE", "ORC25")
         Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 1000.0, "I_UNIT", 1000.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
