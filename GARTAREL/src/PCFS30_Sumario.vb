@@ -1,7 +1,7 @@
 Imports Apollo.ApolloAPI
 
 ' Summary of the bank account mBank: opening balance at B_BAL_DT and, month by month, the
-' movements of PCFCBA since then (types DPLZ in, CMLTSJ out) with the balance at each month's end.
+' movements of PCFCBA since then (types DPLZ in, CM$TSJ out) with the balance at each month's end.
 Public Class PCFS30_Sumario
     Dim dataTable1 As New DataTable("Sumario")
 
@@ -36,7 +36,7 @@ Public Class PCFS30_Sumario
                 If Not zMonths.ContainsKey(zKey) Then zMonths(zKey) = New Double() {0, 0}
                 If InStr("DPLZ", sx_GetString("C_TYPE")) > 0 Then
                     zMonths(zKey)(0) += sx_GetDouble("C_AMOUNT")
-                ElseIf InStr("CMLTSJ", sx_GetString("C_TYPE")) > 0 Then
+                ElseIf InStr("CM$TSJ", sx_GetString("C_TYPE")) > 0 Then
                     zMonths(zKey)(1) += sx_GetDouble("C_AMOUNT")
                 End If
             End If

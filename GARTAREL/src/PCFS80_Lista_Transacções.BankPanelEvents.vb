@@ -275,17 +275,18 @@ Partial Public Class PCFS80_Lista_Transacções
             mBalance = sx_GetDouble("B_BAL_INIT")
             sx_Select(xTField)
             ' The inner loop depends on PCFCBA1 keeping each bank's entries together after the
-            ' seek. It stops at the first entry with a different C_BANK or at end of file.
+            ' seek. It stops at the first entry with a different C_BANK or at end of file; the
+            ' codes are compared trimmed, as C_BANK is wider than B_CODE.
             sx_Seek(mBank)
-            Do While mBank = sx_GetString("C_BANK") And sx_Eof() = 0
+            Do While Trim(mBank) = Trim(sx_GetString("C_BANK")) And sx_Eof() = 0
                 If CDate(xx_GetDateString("C_ENTRY_DT")) >= mBalDt Then
                     mValue = sx_GetDouble("C_AMOUNT")
-                    ' Types D, P, L and Z add to the balance and types C, M, L, T, S and J
-                    ' subtract from it. Because "L" is in the first list, it always adds and never
-                    ' reaches the second test. Any other type leaves the balance unchanged.
+                    ' Types D, P, L and Z (deposits, a letra deposit among them) add to the balance
+                    ' and types C, M, $, T, S and J (payments, cash withdrawals) subtract from it.
+                    ' Any other type leaves the balance unchanged.
                     If InStr("DPLZ", sx_GetString("C_TYPE")) > 0 Then
                         mBalance = mBalance + mValue
-                    ElseIf InStr("CMLTSJ", sx_GetString("C_TYPE")) > 0 Then
+                    ElseIf InStr("CM$TSJ", sx_GetString("C_TYPE")) > 0 Then
                         mBalance = mBalance - mValue
                     End If
                 End If

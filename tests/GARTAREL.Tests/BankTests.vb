@@ -92,6 +92,25 @@ Public Class BankTests
         Assert.Equal({"BANCO DOIS", "BANCO UM", "CAIXA"}, {l.BkNm1.Text, l.BkNm2.Text, l.BkNm3.Text})
     End Sub
 
+    ' A deposit (D), a letra deposit (L) and a cash withdrawal ($) on B1: Sumário shows the withdrawal as a debit and
+    ' the balance 600; Fecha Conta, Recalcula Saldos on the start panel: B1's current balance is 600 too.
+    <Fact>
+    Public Sub Bank_summary_and_balances_recalculated()
+        Dim l = OpenBank({"CH001", "D", 500, 2, ""}, {"CH002", "L", 300, 1, ""}, {"CH003", "$", 200, 0, ""})
+        Dim shown As String = Nothing
+        Jobs.Answer(Of PCFS30_Sumario)(Sub(f)
+                                           shown = f.sTotDeb.Text & "/" & f.sSaldo.Text
+                                           Jobs.Click(f.btnReturn)
+                                       End Sub)
+        l.miSumario.PerformClick()
+        Assert.Equal("200,00/600,00", shown)
+        Jobs.Click(l.miClose)
+        Dialogs.Press("OK")
+        Jobs.Click(l.btnRecalcUltraButton1)
+        Assert.Contains("Recalculo de Bancos completo", String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"B1/600", "B2/0"}, Rows(Lasernet1.fPCFBAN, "B_CODE", "#B_BAL_ACT"))
+    End Sub
+
     ' Modifica uma Entrada, a double click on the movement, a new amount in the panel, Salva: PCFCBA's record changed.
     <Fact>
     Public Sub Bank_movement_modified()
