@@ -765,7 +765,7 @@ Public Class PCF510_Cobrança
             mRecibo = Space(8)
         End If
 
-        XUSE(fPCFREC, "RW")
+        mTemp = XUSE(fPCFREC, "RW")
         sx_AppendBlank()
         sx_Rlock(sx_RecNo)
         sx_PutString("R_RECNUM", mRecibo)
@@ -784,6 +784,12 @@ Public Class PCF510_Cobrança
         ' HARDCODED HARDCODED HARDCODED
         Dim mRecCambio As Object
         If mUserCountry = "ANG" Then
+            ' Angola's rate is the company's "Câmbio KZ <-> USD" (PCFCNF R_CAMBIO, set in the
+            ' utilities); the letra and cash records below take it too.
+            XUSE(fPCFCNF, "SHARE")
+            mRecCambio = sx_GetDouble("R_CAMBIO")
+            sx_Close()
+            sx_Select(mTemp)
             sx_PutDouble("R_CAMBIO", mRecCambio)
         Else
             sx_PutDouble("R_CAMBIO", 1)

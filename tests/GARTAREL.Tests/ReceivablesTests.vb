@@ -101,11 +101,12 @@ Public Class ReceivablesTests
         Assert.Empty(Rows(Lasernet1.mTempFolder & "T0000REC", "NOME"))
     End Sub
 
-    ' The company's country Angola (WELNORIA's company data, read at the start) and a second invoice, in dollars: the
-    ' receipt of 100 through PCF510 for it is the amount received on that invoice.
+    ' The company's country Angola and its rate KZ <-> USD 165 (WELNORIA's company data, read at the start) and a second
+    ' invoice, in dollars: the receipt of 100 through PCF510 for it is the amount received on that invoice; the receipt
+    ' and its cash record carry the company's rate.
     <Fact>
     Public Sub Dollar_invoice_in_Angola_collected_through_PCF510()
-        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_COUNTRY", "ANG") : sx_Commit() : sx_Close()
+        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_COUNTRY", "ANG") : sx_PutDouble("R_CAMBIO", 165) : sx_Commit() : sx_Close()
         Add(Lasernet1.fPCFFCT, "F_STATUS", "B", "F_TYPE", "F", "F_NUMBER", "F0000002", "F_CLIENT", Cli, "F_NAME", "",
             "F_INV_DT", "16/01/2026", "F_TOTLIQ", "100", "F_RECVD", "0", "F_MOEDA", "USD", "F_CAMBIO", "1")
         Assert.True(GARTAREL_Start.xInicializa())
@@ -125,6 +126,8 @@ Public Class ReceivablesTests
         Raise(f590.Grid1, "OnDoubleClick", EventArgs.Empty)
         Assert.True(Rows(Lasernet1.fPCFREC, "R_VALUE").Count = 1, String.Join("; ", Dialogs.Seen))
         Assert.Equal({"0", "100"}, Rows(Lasernet1.fPCFFCT, "F_RECVD"))
+        Assert.Equal({"165"}, Rows(Lasernet1.fPCFREC, "R_CAMBIO"))
+        Assert.Equal({"165"}, Rows(Lasernet1.fPCFCUR, "C_CAMBIO"))
     End Sub
 
     ' PCF510 paid by credit note (type NC, which greys out the bank): the payment is posted without a bank.
