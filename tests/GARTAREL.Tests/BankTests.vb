@@ -64,11 +64,18 @@ Public Class BankTests
     End Function
 
     ' Fecha Conta, Nova Conta on the start panel -> PCFS10 (code, name, account type, opening balance) -> Salva: the new
-    ' PCFBAN record with what was typed.
+    ' PCFBAN record with what was typed; a first Nova Conta under the existing code B1 is refused.
     <Fact>
     Public Sub Bank_new_account()
         Dim l = OpenBank()
         Jobs.Click(l.miClose)
+        Jobs.Answer(Of PCFS10_Ficha_Banco)(Sub(f)
+                                               f.sCode.Text = "B1" : f.sName.Text = "BANCO REPETIDO" : f.sAcctTp.EditText = "1"
+                                               Dialogs.Press("OK")
+                                               Jobs.Click(f.btnSave)
+                                           End Sub)
+        Jobs.Click(l.btnAdd1)
+        Assert.Contains("Código de Banco já existe", String.Join("; ", Dialogs.Seen))
         Jobs.Answer(Of PCFS10_Ficha_Banco)(Sub(f)
                                                f.sCode.Text = "B3" : f.sName.Text = "BANCO TRES" : f.sAcctTp.EditText = "1"
                                                f.sBalInit.Text = "500" : f.sBalDt.Text = Today.ToShortDateString()
