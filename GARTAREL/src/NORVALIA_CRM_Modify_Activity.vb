@@ -3,6 +3,7 @@ Imports Apollo.ApolloAPI
 
 Public Class NORVALIA_CRM_Modify_Activity
     Dim mActivityNumber
+    Dim mPedeDate, mEntryDate, mStatDate
     Private Sub NORVALIA_CRM_Modify_Activity_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         sStat.AllHeaderCaptions = "Cód;Situação"
@@ -65,14 +66,14 @@ Public Class NORVALIA_CRM_Modify_Activity
         mActivityNumber = sx_GetString("K_NUMBER")
         sTypeAct.EditText = sx_GetString("K_TYPE_ACT")
         sDate.Text = xx_GetDateString("K_DATE")
-        sDate.Text = xx_GetDateString("K_PEDE_DT")
-        sDate.Text = xx_GetDateString("K_ENTRY_DT")
+        mPedeDate = xx_GetDateString("K_PEDE_DT")
+        mEntryDate = xx_GetDateString("K_ENTRY_DT")
         sDescr.Text = sx_GetString("K_DESCR")
         sContact.Text = sx_GetString("K_CONTACT")
         sPhone.Text = sx_GetString("K_PHONE")
         sEmail.Text = sx_GetString("K_EMAIL")
         sStat.EditText = sx_GetString("K_STATUS")
-        sDate.Text = xx_GetDateString("K_STAT_DT")
+        mStatDate = xx_GetDateString("K_STAT_DT")
         sFollowUpDate.Text = xx_GetDateString("K_FOLLOW")
         ' Only "S" ticks the box, and any other value, including blank, leaves it clear. Save
         ' writes back "S" or "N".
@@ -155,8 +156,8 @@ Public Class NORVALIA_CRM_Modify_Activity
 
 
     ''' <summary>
-    ''' Saving requires a non-blank seller code; a code of only spaces counts as blank. K_DATE,
-    ''' K_PEDE_DT, K_ENTRY_DT and K_STAT_DT all get the same value from sDate.
+    ''' Saving requires a non-blank seller code; a code of only spaces counts as blank. K_DATE
+    ''' gets sDate, and K_PEDE_DT, K_ENTRY_DT and K_STAT_DT keep the dates loaded.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
@@ -175,14 +176,14 @@ Public Class NORVALIA_CRM_Modify_Activity
         sx_PutString("K_NUMBER", sNumber.Text)
         sx_PutString("K_TYPE_ACT", sTypeAct.EditText)
         sx_PutDateString("K_DATE", sDate.Text)
-        sx_PutDateString("K_PEDE_DT", sDate.Text)
-        sx_PutDateString("K_ENTRY_DT", sDate.Text)
+        sx_PutDateString("K_PEDE_DT", mPedeDate)
+        sx_PutDateString("K_ENTRY_DT", mEntryDate)
         sx_PutString("K_DESCR", sDescr.Text)
         sx_PutString("K_CONTACT", sContact.Text)
         sx_PutString("K_PHONE", sPhone.Text)
         sx_PutString("K_EMAIL", sEmail.Text)
         sx_PutString("K_STATUS", sStat.EditText)
-        sx_PutDateString("K_STAT_DT", sDate.Text)
+        sx_PutDateString("K_STAT_DT", mStatDate)
         sx_PutDateString("K_FOLLOW", sFollowUpDate.Text)
         If sFollowUpInd.Checked Then
             sx_PutString("K_FLUP_IND", "S")
