@@ -381,7 +381,7 @@ Partial Public Class NORVALIA_Ficha
         sVend.Enabled = True
         sPrazo.Locked = False
         sPrazo2.Locked = False
-        sMethod.Enabled = False
+        sMethod.Enabled = True
         sDesct.Locked = False
         sPlafond.Locked = False
         sPlafInt.Locked = False

@@ -120,10 +120,10 @@ Public Class CustomersTests
     End Function
 
     ' "Novo Cliente" writes the customer; the search by tax number (mFindInd "Nif") starts the list at it;
-    ' "Ficha" and a double click open its card, where Edita, a change and Guardar save it.
+    ' "Ficha" and a double click open its card, where Edita (which opens the payment method too), a change and Guardar save it.
     <Fact>
     Public Sub New_customer_found_by_NIF_and_its_card_saves()
-        Dim first = ""
+        Dim first = "", method = False
         Customers(Sub(l)
                       AddCustomer(l)
                       FindByNif(l)
@@ -131,6 +131,7 @@ Public Class CustomersTests
                                           Dim c = DirectCast(f, NORVALIA_Ficha)
                                           first = Trim(c.sCliCode.Text)
                                           c.btnEdita.PerformClick()
+                                          method = c.sMethod.Enabled
                                           c.sCity.Text = "Porto"
                                           Dialogs.Press("OK")
                                           c.btnSave.PerformClick()
@@ -138,6 +139,7 @@ Public Class CustomersTests
                   End Sub)
         Assert.Equal("Nif", Lasernet1.mFindInd)
         Assert.Equal(Code, first)
+        Assert.True(method)
         Assert.Equal("Cliente de Teste", Field("NORVALIA1", Code, "C_NAME"))
         Assert.Equal("Porto", Field("NORVALIA3", "123456789", "C_CITY"))
     End Sub
