@@ -16,8 +16,6 @@ Partial Public Class PCF122
         Dim mTotal2
 
         Dim mNumEnc
-        Dim mRegion
-        Dim mDept
 
         Dim mPerc
         Dim mPerc1

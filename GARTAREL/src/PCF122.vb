@@ -72,6 +72,8 @@ Partial Public Class PCF122
     Dim mCliSin As String
     Dim mDocDt As String
     Dim mCabo As String
+    Dim mRegion As String
+    Dim mDept As String
     Dim mPmc As Double
     Dim mEcovalorUnit As Double
     Dim mIvaTp As String

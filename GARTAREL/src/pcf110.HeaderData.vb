@@ -179,9 +179,9 @@ Partial Public Class pcf110
             End If
         End If
 
-        ' This chain runs after the block above and always assigns sDept, so its result is the
-        ' department that stays. For this company the first character of the terminal id picks the
-        ' code: "7" gives 03, "5" gives 02, anything else gives 01.
+        ' This chain runs after the block above and assigns sDept for every other company, so the
+        ' department set above stays. For this company the first character of the terminal id
+        ' picks the code: "7" gives 03, "5" gives 02, anything else gives 01.
         If Trim(mContrib) = "500000027" And Mid(mTermId, 1, 1) = "7" Then
             sDept.EditText = "03"
         ElseIf Trim(mContrib) = "500000027" And Mid(mTermId, 1, 1) = "5" Then
@@ -192,7 +192,7 @@ Partial Public Class pcf110
             sDept.EditText = "01"
         ElseIf Trim(mContrib) = "500000043" Then
             sDept.EditText = "00"
-        Else
+        ElseIf Trim(mContrib) <> "500000019" Then
             sDept.EditText = Space(2)
         End If
         ' Payment days can't be edited for $, C, G and T documents.

@@ -21,7 +21,7 @@ Public Class SalesDocumentTests
         Login.btnEntrar.PerformClick()
         Assert.True(Until(Function() TypeOf Lasernet1.F180 Is PCF180_Lista AndAlso Lasernet1.F180.Visible), Seen())
         AddHandler Application.ThreadException, Sub(o, ev) Dialogs.Seen.Add("EXC " & ev.Exception.ToString())
-        Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "CLIENTE TESTE", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A")
+        Put(Lasernet1.fNORVALIA, "C_CLIENT", "00000001", "C_NAME", "CLIENTE TESTE", "C_SIN", "123456789", "C_COUNTRY", "PORTUGAL", "C_METHOD", "01", "C_STATUS", "A", "C_REGION", "N")
         Put(Lasernet1.fPCFPRO, "P_PRODUCT", Prod, "P_NAME", "PRODUTO UM", "P_IVA_TP", "N", "#P_IVA", "23", "#P_VEN1E", "10")
     End Sub
 
@@ -90,12 +90,18 @@ Public Class SalesDocumentTests
 
     ' List > A (Adiciona) > Fatura / Guia de Remessa > client code (PCF111) > header as it opens (pcf110, OK) > lines
     ' (PCF120, key A) > line (PCF122: the product's code and Enter fill it at quantity 1, changed to 2; Salva) > Retorna:
-    ' the header and its line are in the tables, the totals by xCalcDocCli.
+    ' the header and its line are in the tables, the totals by xCalcDocCli; the line has the header's region (the
+    ' client's) and department (company 500000019 on a terminal other than 50, 51, 60, 61: AR; others none).
     <Theory>
     <InlineData("Fatura", "F")>
     <InlineData("Guia de Remessa", "G")>
     <InlineData("Nota de Crédito", "C")>
-    Public Sub New_document_with_a_line(item As String, type As String)
+    <InlineData("Fatura", "F", "500000019")>
+    Public Sub New_document_with_a_line(item As String, type As String, Optional contrib As String = "")
+        If contrib <> "" Then
+            sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_CONTRIB", contrib) : sx_Commit() : sx_Close()
+            Assert.True(GARTAREL_Start.xInicializa())
+        End If
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
         Dim quant = ""
         Route(GetType(PCF111), CType(Sub(f)
@@ -126,6 +132,8 @@ Public Class SalesDocumentTests
         Assert.Equal("1", quant)
         Assert.Equal({type, "00000001", "A", "24,6", "4,6"}, {h(0)("F_TYPE"), h(0)("F_CLIENT"), h(0)("F_STATUS"), h(0)("#F_TOTLIQ"), h(0)("#F_IVA")})
         Assert.Equal({"2", h(0)("F_NUMBER"), Prod, "2", "10"}, l(0).Values.ToArray())
+        Dim dept = If(contrib = "", "", "AR")
+        Assert.Equal({"N", dept, "N", dept}, Rows(Lasernet1.fPCFFCT, "F_REGION", "F_DEPT")(0).Values.Concat(Rows(Lasernet1.fPCFMOV, "A_REGION", "A_DEPT")(0).Values))
     End Sub
 
     ' List > Detalhes on an open invoice > Enter > lines (PCF120): its Grid3 shows the client's open order line;
