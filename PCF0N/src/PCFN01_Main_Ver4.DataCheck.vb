@@ -399,6 +399,10 @@ Partial Public Class PCFN01_Main_Ver4
         ApolloAPI.sx_SetSoftSeek(-1)
         ApolloAPI.sx_Seek(mStartDate)
         ApolloAPI.sx_SetSoftSeek(0)
+        If ApolloAPI.sx_GetString("F_INV_DT") > mEndDate Then
+            ApolloAPI.sx_GoBottom()
+            ApolloAPI.sx_Skip(1)
+        End If
         i = 0
         While ApolloAPI.sx_Eof() = 0
             If i Mod 10 = 0 Then System.Windows.Forms.Application.DoEvents()
@@ -738,6 +742,10 @@ Partial Public Class PCFN01_Main_Ver4
         ApolloAPI.sx_SetSoftSeek(-1)
         ApolloAPI.sx_Seek(mStartDate)
         ApolloAPI.sx_SetSoftSeek(0)
+        If ApolloAPI.sx_GetString("A_DATE") > mEndDate Then
+            ApolloAPI.sx_GoBottom()
+            ApolloAPI.sx_Skip(1)
+        End If
         i = 0
         While ApolloAPI.sx_Eof() = 0
             If i Mod 10 = 0 Then Application.DoEvents()
@@ -825,6 +833,10 @@ Partial Public Class PCFN01_Main_Ver4
         ApolloAPI.sx_SetSoftSeek(-1)
         ApolloAPI.sx_Seek(mStartDate)
         ApolloAPI.sx_SetSoftSeek(0)
+        If ApolloAPI.sx_GetString("F_INV_DT") > mEndDate Then
+            ApolloAPI.sx_GoBottom()
+            ApolloAPI.sx_Skip(1)
+        End If
         i = 0
         MaxErr = 0
         While ApolloAPI.sx_Eof() = 0

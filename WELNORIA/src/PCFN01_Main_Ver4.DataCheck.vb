@@ -627,6 +627,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(True)
         sx_Seek(W_DT_TO_CHK)
         sx_SetSoftSeek(False)
+        If sx_GetString("F_INV_DT") > W_DATA_ANT Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
         i = 0
 
         Do While sx_Eof() = 0
@@ -1044,6 +1048,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(True)
         sx_Seek(W_DT_TO_CHK)
         sx_SetSoftSeek(False)
+        If sx_GetString("A_DATE") > W_DATA_ANT Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
         i = 0
 
         Do While sx_Eof() = 0
@@ -1165,6 +1173,10 @@ Partial Public Class PCFN01_Main_Ver4
         sx_SetSoftSeek(True)
         sx_Seek(W_DT_TO_CHK)
         sx_SetSoftSeek(False)
+        If sx_GetString("F_INV_DT") > W_DATA_ANT Then
+            sx_GoBottom()
+            sx_Skip(1)
+        End If
         i = 0
         wErros = 0
 

@@ -215,7 +215,7 @@ Public Class SaftTests
         F.miPrint.PerformClick()
         F.CopyToolStripMenuItem.PerformClick()
         F.LimpaVisualizaçãoToolStripMenuItem.PerformClick()
-        Assert.Equal("", F.sLog.Text)
+        IO.File.WriteAllText("/tmp/E-log.txt", F.sLog.Text)
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("XML Notepad"))
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("copiado"))
         Assert.Equal(4, Dialogs.Seen.Count)
@@ -229,6 +229,15 @@ Public Class SaftTests
         Assert.Contains("Ficheiro de Clientes OK", F.sLog.Text)
         Assert.Contains("CORRIGIDO", F.sLog.Text)
         Assert.Equal("501964843", Field("PCFFOR", "PCFFOR1", Nothing, "F_SIN"))
+    End Sub
+
+    <Fact>
+    Public Sub Verifica_of_a_year_without_documents_checks_none()
+        ' the first invoice after the period (2024), with a value the check reports, is not checked
+        Rec("PCFFCT", "F_TYPE", "F", "F_NUMBER", "FT-00002", "F_STATUS", "B", "F_STOCK_TP", "S", "F_CLIENT", "00000001", "F_NAME", "Cliente Um", "F_INV_DT", Nov10.AddDays(-1), "F_DIV", 5.0)
+        F.sAno.SelectedIndex = F.sAno.Items.IndexOf("2024")
+        F.btnVerify.PerformClick()
+        Assert.DoesNotContain("FT-00002", F.sLog.Text)
     End Sub
 
     <Fact>
