@@ -7,7 +7,7 @@ Public Class PCF222_AddItem
     ''' DT1 is built once in Load and reused by every search. xShowProducts clears it before
     ''' refilling.
     ''' </summary>
-    Dim DT1 As New DataTable("Produtos") : Dim mInvDt, mForSin, mIvaTp, mCabo As String
+    Dim DT1 As New DataTable("Produtos") : Dim mInvDt, mForSin, mIvaTp, mCabo, mRegion, mDept As String
 
     ''' <summary>
     ''' Loads the document header and the supplier, fills the pick lists and proposes the next line
@@ -28,6 +28,8 @@ Public Class PCF222_AddItem
         Dranovik1.mType = Apollo.ApolloAPI.sx_GetString("F_TYPE")
         Dranovik1.mStockTp = Apollo.ApolloAPI.sx_GetString("F_STOCK_TP")
         mInvDt = Dranovik4.xx_GetDateString("F_INV_DT")
+        mRegion = Apollo.ApolloAPI.sx_GetString("F_REGION")
+        mDept = Apollo.ApolloAPI.sx_GetString("F_DEPT")
         ii = Apollo.ApolloAPI.sx_GetDouble("F_TOTLIQ")
         Dranovik1.mMoeda = Apollo.ApolloAPI.sx_GetString("F_MOEDA")
         Dranovik1.mRound = Apollo.ApolloAPI.sx_GetInteger("F_ROUND")
@@ -533,7 +535,6 @@ Public Class PCF222_AddItem
         Apollo.ApolloAPI.sx_PutString("A_LOC", sArm.EditText)
         Apollo.ApolloAPI.sx_PutString("A_LINHA", sLinha.Text)
         Apollo.ApolloAPI.sx_PutString("A_STOCK_TP", Dranovik1.mStockTp)
-        Dim mRegion, mDept
         Apollo.ApolloAPI.sx_PutString("A_REGION", mRegion)
         Apollo.ApolloAPI.sx_PutString("A_DEPT", mDept)
         Apollo.ApolloAPI.sx_PutString("A_CLASS", Dranovik1.mCliClass)
