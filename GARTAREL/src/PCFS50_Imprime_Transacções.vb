@@ -310,6 +310,8 @@ Public Class PCFS50_Imprime_Transacções
                     ElseIf (w_creclco = "M") Then
                         ApolloAPI.sx_PutString("TIPO_NM", "PAGAMENTO - MULTIBANCO")
                     ElseIf (w_creclco = "L") Then
+                        ApolloAPI.sx_PutString("TIPO_NM", "DEPOSITO - LETRA")
+                    ElseIf (w_creclco = "$") Then
                         ApolloAPI.sx_PutString("TIPO_NM", "LEVANTAMENTO - CASH")
                     ElseIf (w_creclco = "T") Then
                         ApolloAPI.sx_PutString("TIPO_NM", "TRANSFERENCIA - DEBITO")

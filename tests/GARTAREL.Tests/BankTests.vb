@@ -244,10 +244,10 @@ Public Class BankTests
     End Sub
 
     ' Imprime > Lista de Transacções -> PCFS50 (today only) -> Imprime: T0000S50 holds today's movements (payments as
-    ' debits, deposits as credits), the report exports them.
+    ' debits, deposits as credits; a letra deposit and a cash withdrawal named as such), the report exports them.
     <Fact>
     Public Sub Bank_transactions_list_print()
-        Dim l = OpenBank({"CH000", "D", 1000, 40, ""}, {"CH001", "C", 100, 0, ""}, {"CH002", "D", 250, 0, ""})
+        Dim l = OpenBank({"CH000", "D", 1000, 40, ""}, {"CH001", "C", 100, 0, ""}, {"CH002", "D", 250, 0, ""}, {"CH003", "L", 70, 0, ""}, {"CH004", "$", 30, 0, ""})
         Jobs.Answer(Of PCFS50_Imprime_Transacções)(Sub(f)
                                                         f.sDateFrom.Value = Today : f.sDateTo.Value = Today
                                                         Jobs.Click(f.btnPrint)
@@ -255,7 +255,8 @@ Public Class BankTests
         Dialogs.Press("OK")
         Dim export = ReportExport()
         l.miPrintTrans.PerformClick()
-        Assert.Equal({"CH001/C/100/0", "CH002/D/0/250"}, Rows(Lasernet1.mTempFolder & "T0000S50", "CHEQUE", "TIPO", "#DEBITO", "#CREDITO"))
+        Assert.Equal({"CH001/C/100/0", "CH002/D/0/250", "CH003/L/0/70", "CH004/$/30/0"}, Rows(Lasernet1.mTempFolder & "T0000S50", "CHEQUE", "TIPO", "#DEBITO", "#CREDITO"))
+        Assert.Equal({"DEPOSITO - LETRA", "LEVANTAMENTO - CASH"}, Rows(Lasernet1.mTempFolder & "T0000S50", "TIPO_NM").Skip(2).ToArray())
         Assert.True(File.Exists(export), String.Join(vbLf, Dialogs.Seen))
         Assert.Contains("CH002", File.ReadAllText(export))
     End Sub
