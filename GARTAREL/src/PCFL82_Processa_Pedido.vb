@@ -185,8 +185,10 @@ Public Class PCFL82_Processa_Pedido
 
         ' The order of these calls matters. xGeraGR stamps P_GRNUM and P_GRLIN on the selected
         ' rows, and xTransfer_Itens reads those values. xClear_Items deletes the selected rows, so
-        ' it has to run last.
+        ' it has to run last. A client missing from the client file makes no delivery note, and
+        ' then nothing is transferred or deleted.
         xGeraGR()
+        If mErros = True Then Exit Sub
         xTransfer_Itens()
         xClear_Items()
         MsgBox("Concluiu transferência para Pedidos ao Armazém", MsgBoxStyle.OkOnly)
@@ -470,6 +472,7 @@ Public Class PCFL82_Processa_Pedido
             MsgBox("Erro: Cliente " & mCliCode & " não existe", MsgBoxStyle.Critical, mSystemName)
             sx_Close()
             Me.btnOK.Enabled = False
+            mErros = True
             Exit Function
         End If
 

@@ -134,10 +134,34 @@ Public Class OrdersTests
     ' becomes a delivery note (PCFFCT "G" with its PCFMOV line) and a warehouse request (PCFPED), and leaves the list.
     <Fact>
     Public Sub Deliverable_order_line_sent_to_the_warehouse()
+        Dim listed = Deliver(SalesStart.Cli)
+        Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
+        Assert.True(SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT").Count = 0, String.Join("; ", Dialogs.Seen))
+        Dim gr = SalesStart.Rows(Lasernet1.fPCFFCT, "F_TYPE", "F_CLIENT", "F_NUMBER").Single()
+        Assert.Equal({"G", SalesStart.Cli}, {gr("F_TYPE"), gr("F_CLIENT")})
+        Dim mov = SalesStart.Rows(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "A_QUANT").Single()
+        Assert.Equal({gr("F_NUMBER"), SalesStart.Prod}, {mov("A_NUMBER"), mov("A_PRODUCT")})
+        Assert.Equal(4.0, SalesStart.Num(mov("A_QUANT")))
+        Assert.Single(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT"))
+    End Sub
+
+    ' As above for an order of a client no longer in the client file, its credit let through with the supervisor's
+    ' password: PCFL82 names the missing client and makes no delivery note, so nothing goes to the warehouse and the
+    ' line stays on the list.
+    <Fact>
+    Public Sub Deliverable_line_of_a_client_not_on_file_stays_listed()
+        Deliver("C0009")
+        Assert.True(Dialogs.Seen.Any(Function(d) d.Contains("Erro: Cliente C0009")), String.Join("; ", Dialogs.Seen))
+        Assert.True(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT").Count = 0, String.Join("; ", Dialogs.Seen))
+        Assert.Single(SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT"))
+    End Sub
+
+    ' The job above for an order of client cli (lines of 4 and 20, 10 in stock); gives the lines PCFL81 listed.
+    Private Function Deliver(cli As String) As Integer
         DranovikX.XUSE(Lasernet1.fPCFPRO, "RW") : Apollo.ApolloAPI.sx_GoTop() : Apollo.ApolloAPI.sx_PutDouble("P_STK_INI", 10) : Apollo.ApolloAPI.sx_Commit() : Apollo.ApolloAPI.sx_Close()
-        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", cli, "E_STATUS", "A")
         For Each q In {4.0, 20.0}
-            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"), "I_LOCAL", "00",
+            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"), "I_LOCAL", "00",
                            "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
         Next
         Dim listed = 0
@@ -152,29 +176,33 @@ Public Class OrdersTests
                            l81.Grid2.Row = 1
                            l81.miSelLinha.PerformClick()
                            Jobs.Raise(l81.Grid2, "OnDoubleClick", EventArgs.Empty)
-                           ' PCFL82's Load names the delivery site in a message: OK there, then OK on PCFL82
+                           ' PCFL82's Load names the delivery site in a message: OK there, then OK on PCFL82 (the supervisor's
+                           ' password if it asks, OK on its message, Desiste if it stays open)
                            Dialogs.Answer(Sub(g)
                                               Dim l82 = DirectCast(g, PCFL82_Processa_Pedido)
                                               Later(Function() l82.Enabled AndAlso Dialogs.Seen.Last().StartsWith("GARTAREL | Local:"),
                                                     Sub()
                                                         l82.sPrint.Checked = False : l82.sPrintEti.Checked = False
+                                                        If cli <> SalesStart.Cli Then Dialogs.Answer(AddressOf Supervisor)
+                                                        Dialogs.Press("OK")
                                                         l82.btnOK.PerformClick()
+                                                        If Not l82.IsDisposed Then l82.btnCancel.PerformClick()
                                                     End Sub)
                                           End Sub)
-                           Dialogs.Press("OK") : Dialogs.Press("OK")
+                           Dialogs.Press("OK")
                            l81.miGera.PerformClick()
                            Assert.True(Jobs.Until(Function() l81.Enabled))
                            l81.btnReturn.PerformClick()
                        End Sub)
         Jobs.Tool(FL80.MainMenu0L, "miPedOther")
-        Assert.True(listed = 1, String.Join("; ", Dialogs.Seen))
-        Assert.True(SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT").Count = 0, String.Join("; ", Dialogs.Seen))
-        Dim gr = SalesStart.Rows(Lasernet1.fPCFFCT, "F_TYPE", "F_CLIENT", "F_NUMBER").Single()
-        Assert.Equal({"G", SalesStart.Cli}, {gr("F_TYPE"), gr("F_CLIENT")})
-        Dim mov = SalesStart.Rows(Lasernet1.fPCFMOV, "A_NUMBER", "A_PRODUCT", "A_QUANT").Single()
-        Assert.Equal({gr("F_NUMBER"), SalesStart.Prod}, {mov("A_NUMBER"), mov("A_PRODUCT")})
-        Assert.Equal(4.0, SalesStart.Num(mov("A_QUANT")))
-        Assert.Single(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT"))
+        Return listed
+    End Function
+
+    ' The supervisor's password given where the program asks for it.
+    Private Shared Sub Supervisor(f As Form)
+        Dim pw = DirectCast(f, PCFSYS_Pede_Password)
+        pw.sOper.Text = "ADM" : pw.sPass.Text = "1234"
+        pw.btnOK.PerformClick()
     End Sub
 
     ' I and Enter on the chosen order, confirmed: its total is recalculated from its lines and CR_PCFL70 (exported
