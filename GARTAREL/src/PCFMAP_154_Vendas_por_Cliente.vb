@@ -174,7 +174,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         'Create temporary DBF to hold extract
         Dim j As Integer
         Dim mFox As Object
-        mFox = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, 16)
+        mFox = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, 17)
         j = sx_CreateField("CLIENTE", "C", 8, 0)
         j = sx_CreateField("NOME", "C", 40, 0)
         j = sx_CreateField("VEND", "C", 4, 0)
@@ -191,6 +191,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         j = sx_CreateField("CUSTO", "N", 12, 2)
         j = sx_CreateField("RENTAB", "N", 7, 2)
         j = sx_CreateField("LOGO", "C", 30, 0)
+        j = sx_CreateField("RECVD", "N", 12, 2)
         j = sx_CreateExec()
         sx_Close()
 
@@ -291,10 +292,12 @@ Public Class PCFMAP_154_Vendas_por_Cliente
             ' Amounts not in EUR are divided by the conversion rate and rounded to 2 decimals.
             mIv = sx_GetDouble("F_IVA")
             mCu = sx_GetDouble("F_TOTCUS")
+            mRecvd2 = sx_GetDouble("F_RECVD")
             If mMoeda <> "EUR" Then
                 mVa = Round(mVa / Dranovik1.mEscEcu, 2)
                 mIv = Round(mIv / Dranovik1.mEscEcu, 2)
                 mCu = Round(mCu / Dranovik1.mEscEcu, 2)
+                mRecvd2 = Round(mRecvd2 / Dranovik1.mEscEcu, 2)
             End If
             ' Credit notes are negated so they subtract from the customer's totals. For example,
             ' an invoice of 100 and a credit note of 30 leave 70.
@@ -302,6 +305,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
                 mVa = mVa * -1
                 mIv = mIv * -1
                 mCu = mCu * -1
+                mRecvd2 = mRecvd2 * -1
             End If
 
             mTo1 = True
