@@ -89,11 +89,12 @@ Public Class PCFMAP_191_Vendas_por_Grupo
         Dim w_SeekInicial As String = Format(sDateFrom.Value, "yyyyMMdd")
 
         ' Soft seek lands on the first movement dated on or after the start date, so a start date
-        ' with no movements still begins at the next one. EOF means nothing on or after it.
+        ' with no movements still begins at the next one. EOF means nothing on or after it. It is
+        ' switched off again so the product and group seeks below stay exact.
         sx_SetSoftSeek(-1)
         sx_Seek(w_SeekInicial)
+        sx_SetSoftSeek(0)
         If sx_Eof() = True Then
-            sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_CloseAll()
             lCancel = True

@@ -167,10 +167,12 @@ Public Class ReportsTests
     End Sub
 
     ' Imprime -> Estatísticas por Grupo -> PCFMAP_191 (sales of the year): the lines under their product's group D01
-    ' and subgroup 05.
+    ' and subgroup 05; a sale of a product no longer in the product file has no group and is left out.
     <Fact>
     Public Sub Sales_by_group()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "00999",
+                       "A_QUANT", 1.0, "A_UNIT", 9.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
         Dim text = Print(Of PCFMAP_191_Vendas_por_Grupo)("miPrtStatGrupo", Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"01001", "D01", "05", "100", "01001", "D01", "05", "-20", "02001", "D01", "05", "50"}, Temp("T000019G", "PRODUTO", "GRUPO", "SUBGRUPO", "#LIQ"))
         Assert.Contains("[T000019G] 3 linhas", text)
