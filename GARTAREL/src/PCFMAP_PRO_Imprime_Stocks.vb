@@ -86,7 +86,7 @@ Public Class PCFMAP_PRO_Imprime_Stocks
 
         Else
 
-            ' The summary writes a separate 4-field table, T0000PR6, which matches CR_PCFPRO6 and
+            ' The summary writes a separate 7-field table, T0000PR6, which matches CR_PCFPRO6 and
             ' its FAM_COD sort.
             If sSumario.Checked = False Then
                 w_file = Dranovik1.mTempFolder & "T0000PR2"
@@ -187,12 +187,15 @@ Public Class PCFMAP_PRO_Imprime_Stocks
         w_fileCDX = w_file & ".CDX"
         File.Delete(w_fileCDX)
 
-        w_num_fields = 4
+        w_num_fields = 7
         w_result = sx_CreateNew(w_file & ".DBF", "Tmp", Dranovik1.SDEFOX, CShort(w_num_fields))
         sx_CreateField("FAM_COD", "C", 5, 0)
         sx_CreateField("FAM", "C", 40, 0)
         sx_CreateField("PVP", "N", 12, CShort(Dranovik1.mDec))
         sx_CreateField("PMC", "N", 12, CShort(Dranovik1.mDec))
+        sx_CreateField("PESO_CU", "N", 10, 5)
+        sx_CreateField("REF", "C", 20, 0)
+        sx_CreateField("NAME_ENG", "C", 40, 0)
         sx_CreateExec()
         sx_Close()
 

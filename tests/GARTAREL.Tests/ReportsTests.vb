@@ -514,6 +514,19 @@ Public Class ReportsTests
         Assert.Contains("[T0000PR2] 2 linhas", text)
     End Sub
 
+    ' The same list as a summary: one row a family with its stock valued at price and at average cost, and the weight
+    ' and references of the family's product.
+    <Fact>
+    Public Sub Stock_list_summary()
+        Jobs.OpenList(Of PCF180_Lista)("") : Sales()
+        ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Stocks)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"),
+                                                              Sub(f)
+                                                                  f.sSumario.Checked = True
+                                                                  Jobs.Click(f.btnPrint)
+                                                              End Sub, "OK")
+        Assert.Equal({"01", "600", "50", "2", "REF1", "02", "120", "50", "0,5", "REF2"}, Temp("T0000PR6", "FAM_COD", "#PVP", "#PMC", "#PESO_CU", "REF"))
+    End Sub
+
     ' The same list for warehouse I: a product's stock there is its initial stock in I plus its movements in I.
     <Fact>
     Public Sub Stock_list_of_warehouse_I()
