@@ -140,6 +140,8 @@ Public Class PCFMAP_PRO_Imprime_Stocks
             w_rep.Dispose()
         Else
             Cursor = Cursors.Default
+            Me.btnPrint.Enabled = True
+            Me.btnReturn.Enabled = True
         End If
     End Sub
     Function xCriaTempFile(ByRef w_file As String) As Object

@@ -53,6 +53,11 @@ Public Class PCFMAP_PRO_Stocks_Armazem
                 Crp.Dispose()
                 rpt.Dispose()
             End If
+        Else
+            ' Nothing to print: the buttons that the extraction turned off work again.
+            Cursor = Cursors.Default
+            btnPrint.Enabled = True
+            btnReturn.Enabled = True
         End If
     End Sub
 

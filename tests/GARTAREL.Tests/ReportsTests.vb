@@ -557,6 +557,21 @@ Public Class ReportsTests
         Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Stocks_Armazem)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "A", "10", "B", "0", "02001", "10", "A", "10", "B", "0"}, Temp("T0000PR7", "PRODUTO", "#STOCK_TOT", "ARM1", "#STOCK1", "ARM2", "#STOCK2"))
         Assert.Contains("[T0000PR7] 2 linhas", text)
+        ' warehouses F to J, where nothing is in stock: no rows, and Imprime and Desiste work again
+        Dim enabled = False
+        Jobs.Answer(Of PCFPRO_Lista)(Sub(lst)
+                                         Jobs.Answer(Of PCFMAP_PRO_Stocks_Armazem)(Sub(f)
+                                                                                       f.sArm.CheckedIndex = 1
+                                                                                       Jobs.Click(f.btnPrint)
+                                                                                       enabled = f.btnPrint.Enabled AndAlso f.btnReturn.Enabled
+                                                                                       Jobs.Click(f.btnReturn)
+                                                                                   End Sub)
+                                         Dialogs.Press("OK")
+                                         Jobs.Tool(lst.MainMenuPro, "Lista de Stocks por Armazém")
+                                         If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
+                                     End Sub)
+        Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
+        Assert.True(enabled, String.Join(vbLf, Dialogs.Seen))
     End Sub
 
     ' Prod -> Lista de Ecovalores -> PCFMAP_PRO_Ecovalores: the products with their eco-value and prices.
