@@ -101,6 +101,8 @@ Public Class PCFPRO_Fabrico_Trans_Print
 
     Function xExtraiDados()
 
+        ' mResult turns "1" only at the end, so a range refused below prints nothing.
+        mResult = "0"
         If Len(Trim(sFrom.Text)) > 0 And Len(Trim(sFrom.Text)) <> 8 Then
             MsgBox("Desde tem de ter 8 caracteres", MsgBoxStyle.Exclamation)
             Exit Function

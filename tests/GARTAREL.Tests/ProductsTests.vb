@@ -472,16 +472,25 @@ Public Class ProductsTests
     End Sub
 
     ' The transformations' list printed ("Imprime" in the transformations' menu, Imprime): the report's rows are the
-    ' transformation's movements.
+    ' transformation's movements. Printed again with a "Desde" of 3 characters: the warning, and the screen stays open
+    ' for the correction (no report).
     <Fact>
     Public Sub Transformations_list_printed()
-        Dim text = ""
+        Dim text = "", stays = False
         Products(Sub(l) Kits(l, Sub(fl)
                                     Dialogs.Answer(Sub(f) DirectCast(f, PCFPRO_Fabrico_Trans_Print).btnPrint.PerformClick())
                                     text = Exported(Sub() fl.ImprimeToolStripMenuItem1.PerformClick())
+                                    Dialogs.Answer(Sub(f)
+                                                       Dim p = DirectCast(f, PCFPRO_Fabrico_Trans_Print)
+                                                       p.sFrom.Text = "123" : Dialogs.Press("OK") : p.btnPrint.PerformClick()
+                                                       stays = Not p.IsDisposed
+                                                       If stays Then p.btnDesiste.PerformClick()
+                                                   End Sub)
+                                    fl.ImprimeToolStripMenuItem1.PerformClick()
                                 End Sub))
         Assert.Contains(Code, text)
         Assert.Contains("ABC000000002", text)
+        Assert.True(stays, String.Join("; ", Dialogs.Seen))
     End Sub
 
     ' Runs a job that ends in the report preview (CRPrint) and gives back what the report exports.
