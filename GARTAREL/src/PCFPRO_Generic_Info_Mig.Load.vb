@@ -378,7 +378,7 @@ Partial Public Class PCFPRO_Generic_Info_Mig
         End While
         ' Closes both the item and client tables opened here.
         sx_CloseAll()
-        GridOrc.DataSource = dataTable2
+        GridEncCli.DataSource = dataTable2
         Return Nothing
     End Function
 End Class

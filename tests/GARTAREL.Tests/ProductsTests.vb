@@ -641,6 +641,23 @@ Public Class ProductsTests
         Assert.Equal("Cliente Um 120 380", cuts)
     End Sub
 
+    ' The generic information of the company that has its own screen for it (PCFPRO_Generic_Info_Mig, chosen by the
+    ' company's NIF, read at the start): a client's open order of the product is listed under the client orders.
+    <Fact>
+    Public Sub Generic_information_lists_the_client_orders()
+        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_CONTRIB", "502884347") : sx_Commit() : sx_Close()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Dim rows = -1
+        Products(Sub(l)
+                     AddProduct(l)
+                     Jobs.AddRecord(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", "C0000001", "I_NUMBER", "00000001", "I_PRODUCT", Code, "I_QUANT", 5.0,
+                                    "I_DATE", Format(Today, "yyyy/MM/dd"))
+                     Tool(l.Toolbar1, "Limpa")
+                     Run(l, "GenericProd", Sub(f) rows = DirectCast(f, PCFPRO_Generic_Info_Mig).GridEncCli.Rows.Count)
+                 End Sub)
+        Assert.Equal(1, rows)
+    End Sub
+
     ' "Transacções" on the product: the sale of 3 (AddSale) is listed as an output to the client, the stock after it -3.
     <Fact>
     Public Sub Transactions_list_the_sale()
