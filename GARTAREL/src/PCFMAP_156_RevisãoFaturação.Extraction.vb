@@ -104,6 +104,7 @@ Partial Public Class PCFMAP_156_RevisãoFaturação
         sStartDate = VB.Format(sDateFrom.Value, "yyyyMMdd")
         sx_SetSoftSeek(-1)
         sx_Seek(sStartDate)
+        sx_SetSoftSeek(0)
 
         fNORVALIA = XUSE(Dranovik1.fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))

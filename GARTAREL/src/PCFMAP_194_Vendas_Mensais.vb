@@ -543,6 +543,8 @@ SkipQ:
         End While
 
 
+        ' The movement seeks above leave soft seek on; it is switched off so later seeks are exact.
+        sx_SetSoftSeek(0)
         sx_CloseAll()
 
         '           Eliminar os clientes que não tenham movimento

@@ -145,9 +145,9 @@ Public Class PCFMAP_196_Ecovalores
         ' has that exact yyyyMMdd key.
         Call sx_SetSoftSeek(True)
         Call sx_Seek(dField)
+        Call sx_SetSoftSeek(False)
         ' Eof here means no movement falls on or after the start date.
         If sx_Eof() = True Then
-            Call sx_SetSoftSeek(False)
             MsgBox("Não existem transacções para essa data") : Call sx_Close() : Exit Function
         End If
 

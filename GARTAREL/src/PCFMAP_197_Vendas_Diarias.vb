@@ -163,8 +163,8 @@ Public Class PCFMAP_197_Vendas_Diarias
         sx_SetSoftSeek(-1)
 
         sx_Seek(mDeData2)
+        sx_SetSoftSeek(0)
         If sx_Eof() = True Then
-            sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
             Exit Function

@@ -208,8 +208,8 @@ Public Class PCFMAP_250_Documentos_Fornecedor
         ' document has exactly that date. Eof then means nothing exists from that date on.
         Call sx_SetSoftSeek(-1)
         Call sx_Seek(w_seek)
+        Call sx_SetSoftSeek(0)
         If sx_Eof() = -1 Then
-            Call sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
             lCancel = True

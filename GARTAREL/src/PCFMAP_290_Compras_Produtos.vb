@@ -188,8 +188,8 @@ Public Class PCFMAP_290_Compras_Produtos
         ' has that exact date.
         sx_SetSoftSeek(True)
         sx_Seek(wDateFromx)
+        sx_SetSoftSeek(False)
         If sx_Eof() = True Then
-            sx_SetSoftSeek(False)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
             lCancel = True
