@@ -80,6 +80,7 @@ Public Class PCFMAP_154_Vendas_por_Cliente
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        lCancel = False
         If sCliCode.Width = mWid2 Then Call xPosCli()
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
@@ -88,7 +89,11 @@ Public Class PCFMAP_154_Vendas_por_Cliente
         w_file = mTempFolder & "T0000154"
         Call xCriaTempFile(w_file)
         Call xExtraiDados()
-        If lCancel Then Exit Sub
+        ' With no transactions the form stays open for another choice; a cancel has disposed it.
+        If lCancel Then
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
+            Exit Sub
+        End If
 
         mReport = Dranovik1.mPath8 & "CR_PCF154.rpt"
         mRepName = "Vendas por Cliente entre " & sDateFrom.Text & " e " & sDateTo.Text

@@ -20,6 +20,7 @@ Public Class PCFMAP_191_Vendas_por_Grupo
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        lCancel = False
         mPrtFilter = ""
         mRepName = "Estatísticas por Grupo/Classe entre   " & sDateFrom.Text & " e " & sDateTo.Text
         w_file = mTempFolder & "T000019" & "G"

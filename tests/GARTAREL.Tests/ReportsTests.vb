@@ -8,7 +8,7 @@ Public Class ReportsTests
 
     ' Imprime -> Vendas por Cliente -> PCFMAP_154 (this month) -> Imprime: T0000154 holds one row per client with the
     ' closed invoices less credit notes (an open document is left out) and the amounts received on them; CRPrint's
-    ' export writes those rows.
+    ' export writes those rows. A first try from tomorrow finds nothing; Imprime then works for this month.
     <Fact>
     Public Sub Sales_by_client()
         Dim l = Jobs.OpenList(Of PCF180_Lista)("")
@@ -18,7 +18,12 @@ Public Class ReportsTests
                            "F_INV_DT", d, "F_MOEDA", "EUR", "F_TOTLIQ", r(4), "F_IVA", r(5), "F_RECVD", r(6))
         Next
         Dim export = Lasernet1.mTempFolder & "R154.txt"
-        Jobs.Answer(Of PCFMAP_154_Vendas_por_Cliente)(Sub(f) Jobs.Click(f.btnPrint))
+        Jobs.Answer(Of PCFMAP_154_Vendas_por_Cliente)(Sub(f)
+                                                         f.sDateFrom.Value = Today.AddDays(1) : Jobs.Click(f.btnPrint)
+                                                         f.sDateFrom.Value = DateSerial(Today.Year, Today.Month, 1)
+                                                         If f.btnPrint.Enabled Then Jobs.Click(f.btnPrint)
+                                                     End Sub)
+        Dialogs.Press("OK")
         Jobs.Answer(ExportTo(export))
         Jobs.Tool(l.MainMenu01, "miPrtVendasCli")
         Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000154", "CLIENTE", "#VALOR", "#IVA", "#RECVD")
@@ -167,13 +172,17 @@ Public Class ReportsTests
     End Sub
 
     ' Imprime -> Estatísticas por Grupo -> PCFMAP_191 (sales of the year): the lines under their product's group D01
-    ' and subgroup 05; a sale of a product no longer in the product file has no group and is left out.
+    ' and subgroup 05; a sale of a product no longer in the product file has no group and is left out. A first try
+    ' from tomorrow finds nothing; Imprime then works for the year.
     <Fact>
     Public Sub Sales_by_group()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000005", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "00999",
                        "A_QUANT", 1.0, "A_UNIT", 9.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
-        Dim text = Print(Of PCFMAP_191_Vendas_por_Grupo)("miPrtStatGrupo", Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = Print(Of PCFMAP_191_Vendas_por_Grupo)("miPrtStatGrupo", Sub(f)
+                                                                           f.sDateFrom.Value = Today.AddDays(1) : Jobs.Click(f.btnPrint)
+                                                                           f.sDateFrom.Value = DateSerial(Today.Year, 1, 1) : Jobs.Click(f.btnPrint)
+                                                                       End Sub, "OK")
         Assert.Equal({"01001", "D01", "05", "100", "01001", "D01", "05", "-20", "02001", "D01", "05", "50"}, Temp("T000019G", "PRODUTO", "GRUPO", "SUBGRUPO", "#LIQ"))
         Assert.Contains("[T000019G] 3 linhas", text)
     End Sub
