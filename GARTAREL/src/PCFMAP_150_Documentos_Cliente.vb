@@ -122,14 +122,19 @@ Public Class PCFMAP_150_Documentos_Cliente
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         btnPrint.Enabled = False
+        lCancel = False
         If sCliCode.Width = mWid2 Then xPosCli()
         sCliCode.Width = mWid1
         sVendCode.Width = mWid1
         w_file = mTempFolder + "T0000150"
         xCriaTempFile(w_file)
         xExtraiDados()
-        ' A cancelled extraction, or one that found no transactions, skips the report.
-        If lCancel Then Exit Sub
+        ' A cancelled extraction, or one that found no transactions, skips the report; with no
+        ' transactions the form stays open for another choice, a cancel has disposed it.
+        If lCancel Then
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
+            Exit Sub
+        End If
         mReport = mPath8 + "CR_PCF150.rpt"
         mRepName = "Documentos de Clientes entre " + sDateFrom.Text + " e " + sDateTo.Text
         mSubRep = ""

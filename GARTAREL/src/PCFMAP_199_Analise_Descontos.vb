@@ -87,6 +87,7 @@ Public Class PCFMAP_199_Analise_Descontos
         ' Stays disabled for the rest of the run, because DoEvents during extraction would
         ' otherwise let a second click start another run.
         btnPrint.Enabled = False
+        lCancel = False
         mPrtFilter = ""
 
         mRepName = "Análise de Descontos entre " & sDateFrom.Text & " e " & sDateTo.Text
@@ -96,8 +97,12 @@ Public Class PCFMAP_199_Analise_Descontos
         xCriaTempFile(w_file)
         xExtraiDados()
 
-        ' A cancelled extraction ends here.
-        If lCancel Then Exit Sub
+        ' A cancelled extraction, or one that found no transactions, ends here; with no
+        ' transactions the form stays open for another choice, a cancel has disposed it.
+        If lCancel Then
+            If Not Me.IsDisposed Then btnPrint.Enabled = True
+            Exit Sub
+        End If
 
         mReport = mPath8 & "CR_PCF195.rpt"
         mSubRep = ""

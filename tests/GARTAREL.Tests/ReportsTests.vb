@@ -109,11 +109,16 @@ Public Class ReportsTests
     End Function
 
     ' Imprime -> Lista de Documentos -> PCFMAP_150 (this month, pending and closed): one row a document, a credit
-    ' note negative, the annulled invoice left out.
+    ' note negative, the annulled invoice left out. A first try from tomorrow finds nothing; Imprime then works.
     <Fact>
     Public Sub Documents_of_clients()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = Print(Of PCFMAP_150_Documentos_Cliente)("miPrtDocs", Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = Print(Of PCFMAP_150_Documentos_Cliente)("miPrtDocs", Sub(f)
+                                                                           Dim d = f.sDateFrom.Value
+                                                                           f.sDateFrom.Value = Today.AddDays(1) : Jobs.Click(f.btnPrint)
+                                                                           f.sDateFrom.Value = d
+                                                                           If f.btnPrint.Enabled Then Jobs.Click(f.btnPrint)
+                                                                       End Sub, "OK")
         Assert.Equal({"00000001", "100", "00000002", "-20", "00000003", "50"}, Temp("T0000150", "NUMERO", "#VALOR"))
         Assert.Contains("[T0000150] 3 linhas", text)
     End Sub
@@ -256,11 +261,17 @@ Public Class ReportsTests
         Assert.Contains("[T0000ANF] 2 linhas", text)
     End Sub
 
-    ' Imprime -> Mapa de Descontos -> PCFMAP_199: the sales lines of the month with price and net after discounts.
+    ' Imprime -> Mapa de Descontos -> PCFMAP_199: the sales lines of the month with price and net after discounts. A
+    ' first try from tomorrow finds nothing; Imprime then works.
     <Fact>
     Public Sub Discounts_map()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Dim text = Print(Of PCFMAP_199_Analise_Descontos)("miPrtMapaDesc", Sub(f) Jobs.Click(f.btnPrint))
+        Dim text = Print(Of PCFMAP_199_Analise_Descontos)("miPrtMapaDesc", Sub(f)
+                                                                              Dim d = f.sDateFrom.Value
+                                                                              f.sDateFrom.Value = Today.AddDays(1) : Jobs.Click(f.btnPrint)
+                                                                              f.sDateFrom.Value = d
+                                                                              If f.btnPrint.Enabled Then Jobs.Click(f.btnPrint)
+                                                                          End Sub, "OK")
         Assert.Equal({"01001", "50", "100", "01001", "20", "-20", "02001", "10", "50"}, Temp("T0000190", "PRODUTO", "#UNIT2", "#LIQ"))
         Assert.Contains("[T0000190] 3 linhas", text)
     End Sub
