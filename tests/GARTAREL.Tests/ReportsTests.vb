@@ -529,13 +529,16 @@ Public Class ReportsTests
         Assert.Contains("[T0000PR1] 2 linhas", text)
     End Sub
 
-    ' Prod -> Lista de Stocks -> PCFMAP_PRO_Imprime_Stocks: each product's stock with its price and average cost.
+    ' Prod -> Lista de Stocks -> PCFMAP_PRO_Imprime_Stocks: each product's stock with its price and average cost; then
+    ' for a warehouse with nothing in it.
     <Fact>
     Public Sub Stock_list()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Dim text = ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Imprime_Stocks)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks"), Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"01001", "10", "60", "5", "02001", "10", "12", "5"}, Temp("T0000PR2", "PRODUTO", "#STOCK", "#PVP", "#PMC"))
         Assert.Contains("[T0000PR2] 2 linhas", text)
+        ' warehouse J, where nothing is in stock: no rows, and Imprime and Desiste work again
+        Assert.True(NothingToPrint(Of PCFMAP_PRO_Imprime_Stocks)("Lista de Stocks", Sub(f) f.sArm.CheckedIndex = 10), String.Join(vbLf, Dialogs.Seen))
     End Sub
 
     ' The same list as a summary: one row a family with its stock valued at price and at average cost, and the weight
@@ -582,21 +585,28 @@ Public Class ReportsTests
         Assert.Equal({"01001", "10", "A", "10", "B", "0", "02001", "10", "A", "10", "B", "0"}, Temp("T0000PR7", "PRODUTO", "#STOCK_TOT", "ARM1", "#STOCK1", "ARM2", "#STOCK2"))
         Assert.Contains("[T0000PR7] 2 linhas", text)
         ' warehouses F to J, where nothing is in stock: no rows, and Imprime and Desiste work again
+        Assert.True(NothingToPrint(Of PCFMAP_PRO_Stocks_Armazem)("Lista de Stocks por Armazém", Sub(f) f.sArm.CheckedIndex = 1), String.Join(vbLf, Dialogs.Seen))
+    End Sub
+
+    ' Prod -> the list `item` opens report screen T; `choose` picks what has nothing to print, then Imprime: the count
+    ' (0) is told and no report opens. Returns whether Imprime and Desiste work again (Desiste then closes the screen).
+    Private Function NothingToPrint(Of T As Form)(item As String, choose As Action(Of T)) As Boolean
         Dim enabled = False
         Jobs.Answer(Of PCFPRO_Lista)(Sub(lst)
-                                         Jobs.Answer(Of PCFMAP_PRO_Stocks_Armazem)(Sub(f)
-                                                                                       f.sArm.CheckedIndex = 1
-                                                                                       Jobs.Click(f.btnPrint)
-                                                                                       enabled = f.btnPrint.Enabled AndAlso f.btnReturn.Enabled
-                                                                                       Jobs.Click(f.btnReturn)
-                                                                                   End Sub)
+                                         Jobs.Answer(Of T)(Sub(f)
+                                                               choose(f)
+                                                               Jobs.Click(f.Controls.Find("btnPrint", True)(0))
+                                                               Dim ret = f.Controls.Find("btnReturn", True)(0)
+                                                               enabled = f.Controls.Find("btnPrint", True)(0).Enabled AndAlso ret.Enabled
+                                                               Jobs.Click(ret)
+                                                           End Sub)
                                          Dialogs.Press("OK")
-                                         Jobs.Tool(lst.MainMenuPro, "Lista de Stocks por Armazém")
+                                         Jobs.Tool(lst.MainMenuPro, item)
                                          If Not lst.IsDisposed Then lst.DialogResult = DialogResult.Cancel
                                      End Sub)
         Jobs.Tool(CType(Lasernet1.F180, PCF180_Lista).Toolbar1, "Prod")
-        Assert.True(enabled, String.Join(vbLf, Dialogs.Seen))
-    End Sub
+        Return enabled
+    End Function
 
     ' Prod -> Lista de Ecovalores -> PCFMAP_PRO_Ecovalores: the products with their eco-value and prices.
     <Fact>
