@@ -213,8 +213,8 @@ Public Class PCFMAP_196_Ecovalores
                 If mDocTp = "C" Then : mQuant = mQuant * -1 : End If
                 Call sx_Select(areaCli) : Call sx_Seek(mClient)
                 ' When the client is found, CLIENTE holds the code and the name, for example "code
-                ' - name".
-                If sx_Eof() = False Then : mName = Trim(sx_GetString("C_NAME")) : mClient = mClient & " - " & mName : End If
+                ' - name"; a client not found has no name.
+                If sx_Eof() = False Then : mName = Trim(sx_GetString("C_NAME")) : mClient = mClient & " - " & mName : Else : mName = "" : End If
                 Call sx_Select(areaPro) : Call sx_Seek(mProduct)
                 Dim mPeso As Object
                 ' For products with P_CABO = "S", the weight is P_WEIGHT2 divided by 100, so 250

@@ -227,16 +227,18 @@ Public Class ReportsTests
     End Sub
 
     ' Imprime -> Mapa de Ecovalores -> PCFMAP_196 (clients): the sales lines that carry an eco-value, with their client's
-    ' name; the first line, of a client not in the client file, has none.
+    ' name; the line of a client not in the client file (the first, and the last) has none.
     <Fact>
     Public Sub Eco_values()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
-        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000000", "A_STATUS", "C", "A_CLIENT", "C000", "A_PRODUCT", "02001",
-                       "A_QUANT", 1.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_ECOVALOR", 0.1)
+        For Each n In {"00000000", "00000009"}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", n, "A_STATUS", "C", "A_CLIENT", "C000", "A_PRODUCT", "02001",
+                           "A_QUANT", 1.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_ECOVALOR", 0.1)
+        Next
         Dim text = Print(Of PCFMAP_196_Ecovalores)("miPrtEcovalores", Sub(f) Jobs.Click(f.btnPrint), "OK")
-        Assert.Equal({"02001", "1", "0,1", "", "01001", "2", "0,1", "CLIENTE UM", "01001", "-1", "0,1", "CLIENTE UM", "02001", "5", "0,1", "CLIENTE DOIS"},
+        Assert.Equal({"02001", "1", "0,1", "", "01001", "2", "0,1", "CLIENTE UM", "01001", "-1", "0,1", "CLIENTE UM", "02001", "5", "0,1", "CLIENTE DOIS", "02001", "1", "0,1", ""},
                      Temp("T0000196", "PRODUTO", "#QUANT", "#ECOVALOR", "NOME"))
-        Assert.Contains("[T0000196] 4 linhas", text)
+        Assert.Contains("[T0000196] 5 linhas", text)
     End Sub
 
     ' Imprime -> Vendas Diárias -> PCFMAP_197: a row a day of the month; today's holds the net, VAT and total.
