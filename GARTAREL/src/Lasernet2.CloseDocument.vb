@@ -110,8 +110,14 @@ Partial Module Lasernet2
             End If
             sx_PutString("C_MODO", mMoeda)
             Dim lcCambio
-            ' The trailing space matches the fixed-width currency field.
+            ' The trailing space matches the fixed-width currency field. A kwanza document takes the
+            ' company's rate KZ <-> USD (PCFCNF R_CAMBIO), as its receipts in PCF510 do.
             If mUserCountry = "ANG" And mMoeda = "KZ " Then
+                Dim mArea = sx_Select(0)
+                DranovikX.XUSE(fPCFCNF, "SHARE")
+                lcCambio = sx_GetDouble("R_CAMBIO")
+                sx_Close()
+                sx_Select(mArea)
                 sx_PutDouble("C_CAMBIO", lcCambio)
             Else
                 sx_PutDouble("C_CAMBIO", mCambio)

@@ -285,6 +285,25 @@ Public Class SalesDocumentTests
         Assert.Contains(text.Skip(items), Function(l) l.Contains("| " & number & " |") AndAlso l.Contains("| PROD1 |") AndAlso l.Contains("| PRODUTO UM |"))
     End Sub
 
+    ' The same close under the country Angola (WELNORIA's company data, with its rate KZ <-> USD 165) of an invoice in
+    ' kwanzas: its receivables entry (PCFCUR) carries the company's rate.
+    <Fact>
+    Public Sub Kwanza_invoice_closed_in_Angola()
+        sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_COUNTRY", "ANG") : sx_PutDouble("R_CAMBIO", 165) : sx_Commit() : sx_Close()
+        Assert.True(GARTAREL_Start.xInicializa())
+        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
+            "F_STOCK_TP", "N", "F_MOEDA", "KZ", "#F_CAMBIO", "1", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "24,6", "#F_IVA", "4,6")
+        Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DESC_1", "PRODUTO UM",
+            "A_DOC_TP", "F", "A_STOCK_TP", "N", "#A_QUANT", "2", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "KZ", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
+        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
+        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
+        f180.mxSeqNum.PerformClick()
+        g.Row = 1
+        Dialogs.Press("Yes") : Dialogs.Press("OK")
+        Key(g, "F"c) : Key(g, ChrW(13))
+        Assert.Equal({"165"}, Rows(Lasernet1.fPCFCUR, "#C_CAMBIO").Select(Function(r) r("#C_CAMBIO")).ToArray())
+    End Sub
+
     ' Faturas (the navigator's filter), the scrollbar dragged to the bottom, onto a guide dated after the last invoice:
     ' no invoice is on or after that date, and the list shows its last page instead of an empty one.
     <Fact>
