@@ -252,21 +252,27 @@ Public Class SalesDocumentTests
         Assert.Equal({"1", "1"}, Rows(Lasernet1.fPCFFCT, "#F_PRINT").Select(Function(r) r("#F_PRINT")).ToArray())
     End Sub
 
-    ' A temporary invoice closed from the list (F, Enter: posted to receivables, Yes; its number, OK) and printed
-    ' (I, Enter, the print panel as it opens, Imprime; its messages, OK): the report (CR_PCF170) has the invoice's
-    ' header with its totals, once per copy, and its line.
-    <Fact>
-    Public Sub Invoice_closed_and_printed()
+    ' A temporary invoice of 2 x 10 in the currency given, closed from the list (F, Enter: posted to receivables, Yes;
+    ' its number, OK); the list's grid.
+    Private Function Closed(moeda As String) As C1.Win.C1FlexGrid.C1FlexGrid
         Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
-            "F_STOCK_TP", "N", "F_MOEDA", "EUR", "#F_CAMBIO", "1", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "24,6", "#F_IVA", "4,6")
+            "F_STOCK_TP", "N", "F_MOEDA", moeda, "#F_CAMBIO", "1", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "24,6", "#F_IVA", "4,6")
         Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DESC_1", "PRODUTO UM",
-            "A_DOC_TP", "F", "A_STOCK_TP", "N", "#A_QUANT", "2", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "EUR", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
+            "A_DOC_TP", "F", "A_STOCK_TP", "N", "#A_QUANT", "2", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", moeda, "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
         Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
         Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
         f180.mxSeqNum.PerformClick()
         g.Row = 1
         Dialogs.Press("Yes") : Dialogs.Press("OK")
         Key(g, "F"c) : Key(g, ChrW(13))
+        Return g
+    End Function
+
+    ' A temporary invoice closed and printed (I, Enter, the print panel as it opens, Imprime; its messages, OK): the
+    ' report (CR_PCF170) has the invoice's header with its totals, once per copy, and its line.
+    <Fact>
+    Public Sub Invoice_closed_and_printed()
+        Dim g = Closed("EUR")
         Dim number = Rows(Lasernet1.fPCFFCT, "F_NUMBER").Single()("F_NUMBER")
         Assert.False(number.StartsWith("ZZ"), Seen())
         g.Row = 1
@@ -275,7 +281,7 @@ Public Class SalesDocumentTests
             Dialogs.Press("OK")
         Next
         Dim export = Jobs.ReportExport()
-        f180.btnPrint.PerformClick()
+        DirectCast(Lasernet1.F180, PCF180_Lista).btnPrint.PerformClick()
         Assert.True(File.Exists(export), Seen())
         Assert.DoesNotContain(Dialogs.Seen, Function(x) x.Contains("| Test ")) ' no test box per copy (Lasernet2.InvoiceHeader)
         Dim text = File.ReadAllLines(export).ToList(), items = text.FindIndex(Function(l) l.StartsWith("[F0000MOV]"))
@@ -291,16 +297,7 @@ Public Class SalesDocumentTests
     Public Sub Kwanza_invoice_closed_in_Angola()
         sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_COUNTRY", "ANG") : sx_PutDouble("R_CAMBIO", 165) : sx_Commit() : sx_Close()
         Assert.True(GARTAREL_Start.xInicializa())
-        Put(Lasernet1.fPCFFCT, "F_TYPE", "F", "F_NUMBER", "ZZ000001", "F_CLIENT", "00000001", "F_NAME", "CLIENTE TESTE", "F_STATUS", "A",
-            "F_STOCK_TP", "N", "F_MOEDA", "KZ", "#F_CAMBIO", "1", "=F_INV_DT", Format(Today, "dd/MM/yyyy"), "#F_TOTLIQ", "24,6", "#F_IVA", "4,6")
-        Put(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_NUMBER", "ZZ000001", "A_LINHA", "002", "A_CLIENT", "00000001", "A_PRODUCT", "PROD1", "A_DESC_1", "PRODUTO UM",
-            "A_DOC_TP", "F", "A_STOCK_TP", "N", "#A_QUANT", "2", "#A_UNIT", "10", "#A_IVA", "23", "A_IVA_TP", "N", "A_MOEDA", "KZ", "#A_CAMBIO", "1", "=A_DATE", Format(Today, "dd/MM/yyyy"))
-        Dim f180 = DirectCast(Lasernet1.F180, PCF180_Lista)
-        Dim g = DirectCast(Dialogs.Find(Of Control)(f180, Function(c) c.Name = "Grid1"), C1.Win.C1FlexGrid.C1FlexGrid)
-        f180.mxSeqNum.PerformClick()
-        g.Row = 1
-        Dialogs.Press("Yes") : Dialogs.Press("OK")
-        Key(g, "F"c) : Key(g, ChrW(13))
+        Closed("KZ")
         Assert.Equal({"165"}, Rows(Lasernet1.fPCFCUR, "#C_CAMBIO").Select(Function(r) r("#C_CAMBIO")).ToArray())
     End Sub
 
