@@ -534,6 +534,7 @@ Partial Public Class PCFN01_Main_Ver4
                 xWriterBox(buff)
                 MaxErr += 1
             End If
+            mdesctot = ApolloAPI.sx_GetDouble("F_DOWN")
             ' The line index key is A_TYPE+A_NUMBER, so seeking "2" plus the number lands on this
             ' document's first type-2 line. The loop stops when either part changes or at Eof.
             ApolloAPI.sx_Select(areaMov)

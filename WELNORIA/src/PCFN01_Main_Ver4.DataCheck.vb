@@ -784,6 +784,7 @@ Partial Public Class PCFN01_Main_Ver4
                 wErros = wErros + 1
             End If
 
+            W_SALANT = sx_GetDouble("F_DOWN")
             sx_Select(CShort(W_FILEREGISTA))
 
             ' Lines of the document are found in PCFMOV2 by "2" plus the document number. They are
