@@ -794,7 +794,7 @@ Partial Public Class PCFN01_Main_Ver4
                     MaxErr += 1
                 End If
 
-                If Len(Trim(xProduct)) > 0 And nQt <> 0 And nI <> 0 And Len(Trim((nI))) = 0 Then
+                If Len(Trim(xProduct)) > 0 And nQt <> 0 And nI <> 0 And Len(Trim(ApolloAPI.sx_GetString("A_UN"))) = 0 Then
                     buff = sClient & " " & sNumber & " linha " & sLn & ": Unidades de venda em branco"
                     xWriterBox(buff)
                     MaxErr += 1

@@ -1119,7 +1119,7 @@ Partial Public Class PCFN01_Main_Ver4
                     wErros = wErros + 1
                 End If
 
-                If Len(Trim(W_PRODUTO)) > 0 And W_QUANT <> 0 And W_UNIT <> 0 And Len(Trim(W_UNIT)) = 0 Then
+                If Len(Trim(W_PRODUTO)) > 0 And W_QUANT <> 0 And W_UNIT <> 0 And Len(Trim(sx_GetString("A_UN"))) = 0 Then
                     h = W_CLIENT & " " & W_NUMBER & " linha " & W_LINHA & ": Unidades de venda em branco"
                     xWriterBox(h)
                     wErros = wErros + 1

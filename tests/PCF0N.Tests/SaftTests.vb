@@ -224,15 +224,16 @@ Public Class SaftTests
     <Fact>
     Public Sub Verifica_corrects_the_suppliers()
         Rec("PCFFOR", "F_SUPPLIER", "F0001", "F_NAME", "Fornecedor", "F_SIN", "501 964 843")
-        ' the invoice with a global discount of 5%, its second line with a line discount
+        ' the invoice with a global discount of 5%, its second line with a line discount and no unit
         sx_Use(Data & "PCFFCT", "PCFFCT", 0, 2) : sx_PutDouble("F_DOWN", 5) : sx_Commit() : sx_Close()
-        sx_Use(Data & "PCFMOV", "PCFMOV", 0, 2) : sx_Go(2) : sx_PutDouble("A_DESCT", 10) : sx_Commit() : sx_Close()
+        sx_Use(Data & "PCFMOV", "PCFMOV", 0, 2) : sx_Go(2) : sx_PutDouble("A_DESCT", 10) : sx_PutString("A_UN", "") : sx_Commit() : sx_Close()
         F.btnVerify.PerformClick()
         ' the company's missing fax and registry are its own errors, not the clients'
         Assert.Contains("Ficheiro de Clientes OK", F.sLog.Text)
         Assert.Contains("CORRIGIDO", F.sLog.Text)
         Assert.Equal("501964843", Field("PCFFOR", "PCFFOR1", Nothing, "F_SIN"))
         Assert.Contains("FT-00001/002 P2 Desconto Global e desconto de Linha simultaneos", F.sLog.Text)
+        Assert.Contains("FT-00001 linha 002: Unidades de venda em branco", F.sLog.Text)
     End Sub
 
     <Fact>
