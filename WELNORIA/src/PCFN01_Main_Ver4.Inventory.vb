@@ -125,7 +125,7 @@ Partial Public Class PCFN01_Main_Ver4
             Dim _productCode As String
 
             ' Create Temporary file
-            _temp = Apollo.ApolloAPI.sx_Use("", "Temp", OPEN_EXCLUSIVE, SDEFOX)
+            _temp = Apollo.ApolloAPI.sx_Use(mTempFolder + "F" + "0000" + "IVX", "Temp", OPEN_EXCLUSIVE, SDEFOX)
 
             'START
             Apollo.ApolloAPI.sx_Select(_finv)
@@ -230,7 +230,7 @@ Partial Public Class PCFN01_Main_Ver4
             Dim _avgCost As Object
 
             ' Create Temporary file
-            _temp = Apollo.ApolloAPI.sx_Use("", "Temp", OPEN_EXCLUSIVE, SDEFOX)
+            _temp = Apollo.ApolloAPI.sx_Use(mTempFolder + "F" + "0000" + "IVX", "Temp", OPEN_EXCLUSIVE, SDEFOX)
 
             'START
             Apollo.ApolloAPI.sx_Select(_fpcfpro)
@@ -473,7 +473,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         ' Temp is the table filled by xInventory. It has to be closed there before it can be
         ' opened exclusively here.
-        ftmp = Apollo.ApolloAPI.sx_Use("", "Temp", OPEN_EXCLUSIVE, SDEFOX)
+        ftmp = Apollo.ApolloAPI.sx_Use(mTempFolder + "F" + "0000" + "IVX", "Temp", OPEN_EXCLUSIVE, SDEFOX)
         Apollo.ApolloAPI.sx_GoTop()
         _line = 0
 

@@ -397,7 +397,7 @@ Partial Public Class PCFN01_Main_Ver4
 
         Dim mAt As String
 
-        xCriaInvFile(sResult)
+        xCriaInvFile(mTempFolder + "F" + "0000" + "IVX")
 
         Label34.Text = ""
         ' Reset so that success from an earlier run cannot trigger the export. xInventory sets "1"
@@ -449,6 +449,7 @@ Partial Public Class PCFN01_Main_Ver4
             File.Delete(sFileName)
         End If
 
+        sTab = mTempFolder + "F" + "0000" + "IVX"
         sResult = sx_Use(sTab, "Temp", OPEN_EXCLUSIVE, SDEFOX)
         sx_GoTop()
         Dim sw As IO.StreamWriter = System.IO.File.CreateText(sFileName)
