@@ -357,9 +357,11 @@ Public Class SaftTests
     <Fact>
     Public Sub Recalc_of_a_quote_of_a_million()
         Rec("PCFORC", "K_ORCAM", "OR-00002", "K_CLIENT", "00000001", "K_ORC_DT", Nov10, "K_DATE", Nov10, "K_TIME", "11:00:00", "K_STATUS", "B", "K_SERIE", "ORC25")
-        Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 1000.0, "I_UNIT", 1000.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10)
+        Rec("PCFITE", "I_ORCAM", "OR-00002", "I_LINHA", "001", "I_PRODUCT", "P1", "I_QUANT", 1000.0, "I_UNIT", 1000.0, "I_IVA", 23.0, "I_IVA_TP", "+", "I_DATE", Nov10, "I_OBRA", "OB-1")
         F.btnRecalc.PerformClick()
         Assert.Equal("1000000.00", Field("PCFORC", "PCFORC1", "OR-00002", "K_GROSS"))
+        ' the item keeps its work number
+        Assert.Equal("OB-1", Field("PCFITE", "PCFITE1", "OR-00002", "I_OBRA"))
     End Sub
 
     <Fact>
