@@ -215,7 +215,6 @@ Public Class SaftTests
         F.miPrint.PerformClick()
         F.CopyToolStripMenuItem.PerformClick()
         F.LimpaVisualizaçãoToolStripMenuItem.PerformClick()
-        IO.File.WriteAllText("/tmp/E-log.txt", F.sLog.Text)
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("XML Notepad"))
         Assert.Contains(Dialogs.Seen, Function(d) d.Contains("copiado"))
         Assert.Equal(4, Dialogs.Seen.Count)
