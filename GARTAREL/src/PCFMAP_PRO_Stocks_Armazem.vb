@@ -234,14 +234,14 @@ Public Class PCFMAP_PRO_Stocks_Armazem
             sx_Select(fStk)
             w_conta = True
             If sArm.CheckedIndex = 0 Then
-                ' A product is kept only if at least one of the five warehouses in the chosen
-                ' group has non-zero stock, negative stock included. The total stock is not
-                ' checked here.
-                If stk_A = 0 And stk_B = 0 And stk_C = 0 And stk_D = 0 And stk_E = 0 Then
+                ' With zeros excluded, a product is kept only if at least one of the five
+                ' warehouses in the chosen group has non-zero stock, negative stock included. The
+                ' total stock is not checked here.
+                If sExcluiZeros.Checked And stk_A = 0 And stk_B = 0 And stk_C = 0 And stk_D = 0 And stk_E = 0 Then
                     w_conta = False
                 End If
             Else
-                If stk_F = 0 And stk_G = 0 And stk_H = 0 And stk_I = 0 And stk_J = 0 Then
+                If sExcluiZeros.Checked And stk_F = 0 And stk_G = 0 And stk_H = 0 And stk_I = 0 And stk_J = 0 Then
                     w_conta = False
                 End If
             End If

@@ -579,7 +579,7 @@ Public Class ReportsTests
     End Sub
 
     ' Prod -> Lista de Stocks por Armazém -> PCFMAP_PRO_Stocks_Armazem (warehouses A to E): each product's total and
-    ' per-warehouse stock.
+    ' per-warehouse stock; warehouses F to J, empty, give no rows unless Exclui Zeros is cleared.
     <Fact>
     Public Sub Stocks_by_warehouse()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
@@ -588,6 +588,13 @@ Public Class ReportsTests
         Assert.Contains("[T0000PR7] 2 linhas", text)
         ' warehouses F to J, where nothing is in stock: no rows, and Imprime and Desiste work again
         Assert.True(NothingToPrint(Of PCFMAP_PRO_Stocks_Armazem)("Lista de Stocks por Armazém", Sub(f) f.sArm.CheckedIndex = 1), String.Join(vbLf, Dialogs.Seen))
+        ' the same with Exclui Zeros cleared: both products, with their zeros
+        ListPrint(Of PCFPRO_Lista, PCFMAP_PRO_Stocks_Armazem)("Prod", Sub(l) Jobs.Tool(l.MainMenuPro, "Lista de Stocks por Armazém"),
+                                                              Sub(f)
+                                                                  f.sArm.CheckedIndex = 1 : f.sExcluiZeros.Checked = False
+                                                                  Jobs.Click(f.btnPrint)
+                                                              End Sub, "OK")
+        Assert.Equal({"01001", "F", "0", "02001", "F", "0"}, Temp("T0000PR7", "PRODUTO", "ARM1", "#STOCK1"))
     End Sub
 
     ' Prod -> the list `item` opens report screen T; `choose` picks what has nothing to print, then Imprime: the count
