@@ -162,6 +162,8 @@ Public Class PCFMAP_196_Ecovalores
 
         Call sx_Select(areaMov)
         Dim mName As Object, nLen As Object, mDesc3 As Object, mDesc4 As Object, mOper As Object, mDept As Object
+        ' FAMILIA is the product's first mClassLen characters, the company's family length.
+        nLen = mClassLen
         Dim mRecno As Object = 0 : mSelected = 0
         UltraProgressBar1.Visible = True : UltraProgressBar1.Maximum = 0
         ' The bar advances once per 50 records scanned, so 10,000 records give a maximum of 200.

@@ -227,7 +227,8 @@ Public Class ReportsTests
     End Sub
 
     ' Imprime -> Mapa de Ecovalores -> PCFMAP_196 (clients): the sales lines that carry an eco-value, with their client's
-    ' name; the line of a client not in the client file (the first, and the last) has none.
+    ' name; the line of a client not in the client file (the first, and the last) has none. Each line's family is its
+    ' product's first two characters (the company's family length).
     <Fact>
     Public Sub Eco_values()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
@@ -238,6 +239,7 @@ Public Class ReportsTests
         Dim text = Print(Of PCFMAP_196_Ecovalores)("miPrtEcovalores", Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"02001", "1", "0,1", "", "01001", "2", "0,1", "CLIENTE UM", "01001", "-1", "0,1", "CLIENTE UM", "02001", "5", "0,1", "CLIENTE DOIS", "02001", "1", "0,1", ""},
                      Temp("T0000196", "PRODUTO", "#QUANT", "#ECOVALOR", "NOME"))
+        Assert.Equal({"02", "01", "01", "02", "02"}, Temp("T0000196", "FAMILIA"))
         Assert.Contains("[T0000196] 5 linhas", text)
     End Sub
 
