@@ -100,7 +100,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
         w_fileTmp = w_file & ".CDX"
         System.IO.File.Delete(w_fileTmp)
 
-        Dim xFlags As Integer = 16
+        Dim xFlags As Integer = 17
         '
         n = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, xFlags)
 
@@ -110,6 +110,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
         sx_CreateField("VENDNM", "C", 40, 0)
         sx_CreateField("FAM", "C", 5, 0)
         sx_CreateField("QUANT", "N", 5, 0)
+        sx_CreateField("VALOR", "N", 12, 2)
         sx_CreateField("G1", "C", 10, 0)
         sx_CreateField("Q1", "N", 8, 2)
         sx_CreateField("C1", "N", 8, 2)
@@ -290,6 +291,9 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
                             ' net of returns.
                             Dranovik1.mQuant = Dranovik1.mQuant * -1
                         End If
+                        ' The line's net value, discounts taken off, signed as its quantity.
+                        xCalcItem(Dranovik1.mQuant, sx_GetDouble("A_UNIT"), sx_GetDouble("A_DESCT"), sx_GetDouble("A_DESCT2"), sx_GetDouble("A_DESCT3"), sx_GetDouble("A_DESCT4"), sx_GetString("A_IVA_TP"), sx_GetDouble("A_IVA"), sx_GetString("A_MOEDA"), sx_GetDouble("A_CAMBIO"))
+                        wValor = Dranovik1.mLiq
                         nSel = nSel + 1
                         sx_Select(w2)
                         ' The key is the 4-character vendor plus the 2-character family, matching

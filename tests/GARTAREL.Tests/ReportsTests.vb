@@ -154,16 +154,16 @@ Public Class ReportsTests
         Assert.Contains("[T0000153] 3 linhas", text)
     End Sub
 
-    ' Comissões por Unidades Vendidas -> PCFMAP_155: the units of families MT and SP sold per seller (a credit note's
-    ' units taken off).
+    ' Comissões por Unidades Vendidas -> PCFMAP_155: the units of families MT and SP sold per seller, and their value (a
+    ' credit note's units and value taken off).
     <Fact>
     Public Sub Units_by_seller()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         For Each r In {({"F", "00000001", 6.0}), ({"C", "00000002", 1.0})}
-            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", r(0), "A_NUMBER", r(1), "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "MT001", "A_QUANT", r(2), "A_DATE", Format(Today, "yyyy/MM/dd"))
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", r(0), "A_NUMBER", r(1), "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "MT001", "A_QUANT", r(2), "A_UNIT", 10.0, "A_DATE", Format(Today, "yyyy/MM/dd"))
         Next
         Dim text = Print(Of PCFMAP_155_Unidades_por_Vendedor)("miComUnidade", Sub(f) Jobs.Click(f.btnPrint), "OK")
-        Assert.Equal({"V1", "MT", "5"}, Temp("T0000155", "VEND", "FAM", "#QUANT"))
+        Assert.Equal({"V1", "MT", "5", "50"}, Temp("T0000155", "VEND", "FAM", "#QUANT", "#VALOR"))
         Assert.Contains("[T0000155] 1 linhas", text)
     End Sub
 
