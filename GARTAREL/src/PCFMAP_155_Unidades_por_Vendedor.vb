@@ -138,7 +138,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
 
     Function xExtraiDados() As Object
         Dim mData1 As Date
-        Dim wDataDoc As Object
+        Dim wCliente As Object
         Dim wValor As Object
         Dim mDateFrom As String = Format(sDateFrom.Value, "yyyyMMdd")
         Dim mDateTo As String = Format(sDateTo.Value, "yyyyMMdd")
@@ -244,6 +244,7 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
             Dim mData As String = IIf(mData1.Month < 10, mData1.Year & "/0" & mData1.Month, mData1.Year & "/" & mData1.Month)
             Dranovik1.mStatus = sx_GetString("F_STATUS")
             Dranovik1.mVend = sx_GetString("F_VEND")
+            wCliente = sx_GetString("F_CLIENT")
             If Len(Trim(Dranovik1.mVend)) = 0 Then
                 Dranovik1.mVend = "S/VE"
             End If
@@ -263,11 +264,12 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
                 End If
             End If
             ' This rejects a credit note whenever the credit-note box is clear, even if the type
-            ' string allowed it.
+            ' string allowed it. With the box ticked, a cash sale's credit note (client 99999999,
+            ' as in PCFMAP_151 and PCFMAP_153) is still left out.
             If Dranovik1.mDocTp = "C" Then
-                'nao emitir factura com data de doc = 99999999
+                'nao emitir nota de crédito de VD (cliente = 99999999)
                 If sNC.Checked Then
-                    If wDataDoc = "99999999" Then
+                    If wCliente = "99999999" Then
                         xZZ = False
                     End If
                 Else
