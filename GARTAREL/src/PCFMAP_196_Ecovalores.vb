@@ -208,7 +208,7 @@ Public Class PCFMAP_196_Ecovalores
                 Dim mDate As Date
                 ' A date field that starts with a blank is stored as xNodate.
                 If Mid(sx_GetString("A_DATE"), 1, 1) = Space(1) Then : mDate = xNodate : Else : mDate = xx_GetDateString("A_DATE") : End If
-                mStatus = sx_GetString("A_STATUS") : Dim mClass As Object = sx_GetString("A_CLASS")
+                mStatus = sx_GetString("A_STATUS") : Dim mClass As Object = sx_GetString("A_CLASS") : mDept = sx_GetString("A_DEPT")
                 mMoeda = sx_GetString("A_MOEDA") : mCambio = sx_GetDouble("A_CAMBIO") : mQuant = sx_GetDouble("A_QUANT")
                 ' Credit notes are stored with a negative quantity so that they subtract in the
                 ' report totals.
@@ -225,7 +225,7 @@ Public Class PCFMAP_196_Ecovalores
                 'appendblank
                 Call sx_Select(fTempId)
                 Call sx_AppendBlank()
-                Call sx_PutString("TYPE", mType)
+                Call sx_PutString("TIPO", mType)
                 Call sx_PutString("DOCTP", mDocTp)
                 Call sx_PutString("STOCK_TP", mStockTp)
                 Call sx_PutString("PRODUTO", mProduct)

@@ -229,18 +229,19 @@ Public Class ReportsTests
 
     ' Imprime -> Mapa de Ecovalores -> PCFMAP_196 (clients): the sales lines that carry an eco-value, with their client's
     ' name; the line of a client not in the client file (the first, and the last) has none. Each line's family is its
-    ' product's first two characters (the company's family length).
+    ' product's first two characters (the company's family length); its type and department are the line's.
     <Fact>
     Public Sub Eco_values()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         For Each n In {"00000000", "00000009"}
             Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", n, "A_STATUS", "C", "A_CLIENT", "C000", "A_PRODUCT", "02001",
-                           "A_QUANT", 1.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_ECOVALOR", 0.1)
+                           "A_QUANT", 1.0, "A_DATE", Format(Today, "yyyy/MM/dd"), "A_ECOVALOR", 0.1, "A_DEPT", "D1")
         Next
         Dim text = Print(Of PCFMAP_196_Ecovalores)("miPrtEcovalores", Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"02001", "1", "0,1", "", "01001", "2", "0,1", "CLIENTE UM", "01001", "-1", "0,1", "CLIENTE UM", "02001", "5", "0,1", "CLIENTE DOIS", "02001", "1", "0,1", ""},
                      Temp("T0000196", "PRODUTO", "#QUANT", "#ECOVALOR", "NOME"))
         Assert.Equal({"02", "01", "01", "02", "02"}, Temp("T0000196", "FAMILIA"))
+        Assert.Equal({"2", "D1", "2", "", "2", "", "2", "", "2", "D1"}, Temp("T0000196", "TIPO", "DEPT"))
         Assert.Contains("[T0000196] 5 linhas", text)
     End Sub
 
