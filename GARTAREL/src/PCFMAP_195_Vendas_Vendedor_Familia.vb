@@ -173,6 +173,8 @@ Public Class PCFMAP_195_Vendas_Vendedor_Familia
         Dim XAID As Object, ZAID As Object, PAID As Object, FAID As Object
         Dim mOK As Object
         Dim xDt As Date
+        ' Its own family length, so the company's (Lasernet1.mClassLen) stays for the other reports.
+        Dim mClassLen As Integer
 
         ' A blank upper limit copies the lower one, so a single code selects just that salesperson
         ' or family.

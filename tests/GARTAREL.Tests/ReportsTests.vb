@@ -217,7 +217,8 @@ Public Class ReportsTests
         Assert.Contains("[T0000265] 6 linhas", text)
     End Sub
 
-    ' Imprime -> Vendas por Família de Produto -> PCFMAP_195: the lines under their seller with value and profit.
+    ' Imprime -> Vendas por Família de Produto -> PCFMAP_195: the lines under their seller with value and profit; the
+    ' Mapa de Ecovalores printed after it still takes the company's family length.
     <Fact>
     Public Sub Sales_by_seller_and_family()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
@@ -225,6 +226,8 @@ Public Class ReportsTests
         Assert.Equal({"V1    VENDEDOR UM", "01001", "100", "90", "V1    VENDEDOR UM", "01001", "-20", "-15", "V1    VENDEDOR UM", "02001", "50", "25"},
                      Temp("T0000264", "VEND", "PRODUCT", "#VALOR", "#LUCRO"))
         Assert.Contains("[T0000264] 3 linhas", text)
+        Print(Of PCFMAP_196_Ecovalores)("miPrtEcovalores", Sub(f) Jobs.Click(f.btnPrint), "OK") ' families keep the company's length
+        Assert.Equal({"01", "01", "02"}, Temp("T0000196", "FAMILIA"))
     End Sub
 
     ' Imprime -> Mapa de Ecovalores -> PCFMAP_196 (clients): the sales lines that carry an eco-value, with their client's
