@@ -280,8 +280,10 @@ Public Class PCFMAP_155_Unidades_por_Vendedor
             sx_Select(w_f4)
             If xZZ = True Then
                 sx_Select(zX1)
-                sx_Seek(Dranovik1.mNumber)
-                Do While sx_GetString("A_NUMBER") = Dranovik1.mNumber And sx_Eof() = 0
+                ' PCFMOVA is number + type: only the sales lines (type "2") of the document, not a
+                ' purchase that carries the same number.
+                sx_Seek(Dranovik1.mNumber & "2")
+                Do While sx_GetString("A_NUMBER") = Dranovik1.mNumber And sx_GetString("A_TYPE") = "2" And sx_Eof() = 0
                     Dim aFam As String
                     aFam = Mid(sx_GetString("A_PRODUCT"), 1, 2)
                     ' This is a substring test on the typed list, so with "MT,SP" the prefix "MT"

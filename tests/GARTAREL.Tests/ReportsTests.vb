@@ -155,13 +155,14 @@ Public Class ReportsTests
     End Sub
 
     ' Comissões por Unidades Vendidas -> PCFMAP_155: the units of families MT and SP sold per seller, and their value (a
-    ' credit note's units and value taken off; a cash sale's credit note, of client 99999999, left out).
+    ' credit note's units and value taken off; a cash sale's credit note, of client 99999999, and a purchase that has
+    ' an invoice's number left out).
     <Fact>
     Public Sub Units_by_seller()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
         Jobs.AddRecord(Lasernet1.fPCFFCT, "F_TYPE", "C", "F_NUMBER", "00000007", "F_STATUS", "C", "F_CLIENT", "99999999", "F_INV_DT", Format(Today, "yyyy/MM/dd"), "F_VEND", "V1")
-        For Each r In {({"F", "00000001", 6.0}), ({"C", "00000002", 1.0}), ({"C", "00000007", 2.0})}
-            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", r(0), "A_NUMBER", r(1), "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "MT001", "A_QUANT", r(2), "A_UNIT", 10.0, "A_DATE", Format(Today, "yyyy/MM/dd"))
+        For Each r In {({"2", "F", "00000001", 6.0}), ({"1", "F", "00000001", 3.0}), ({"2", "C", "00000002", 1.0}), ({"2", "C", "00000007", 2.0})}
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", r(0), "A_DOC_TP", r(1), "A_NUMBER", r(2), "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", "MT001", "A_QUANT", r(3), "A_UNIT", 10.0, "A_DATE", Format(Today, "yyyy/MM/dd"))
         Next
         Dim text = Print(Of PCFMAP_155_Unidades_por_Vendedor)("miComUnidade", Sub(f) Jobs.Click(f.btnPrint), "OK")
         Assert.Equal({"V1", "MT", "5", "50"}, Temp("T0000155", "VEND", "FAM", "#QUANT", "#VALOR"))
