@@ -128,7 +128,7 @@ Public Class PCFMAP_290_Compras_Produtos
         ' Old table and index files are removed first so sx_CreateNew starts from an empty table.
         System.IO.File.Delete(w_file & ".DBF")
         System.IO.File.Delete(w_file & ".CDX")
-        Dim w_OK = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, 32)
+        Dim w_OK = sx_CreateNew(w_file & ".DBF", "Tmp", SDEFOX, 33)
         sx_CreateField("TIPO", "C", 1, 0)
         sx_CreateField("DOCTP", "C", 1, 0)
         sx_CreateField("STOCK_TP", "C", 1, 0)
@@ -143,6 +143,7 @@ Public Class PCFMAP_290_Compras_Produtos
         sx_CreateField("NUMERO", "C", 8, 0)
         sx_CreateField("DATA", "D", 8, 0)
         sx_CreateField("MES", "C", 7, 0)
+        sx_CreateField("CLASSE", "C", 3, 0)
         sx_CreateField("OBRA", "C", 8, 0)
         sx_CreateField("MOEDA", "C", 3, 0)
         sx_CreateField("CAMBIO", "N", 12, 5)

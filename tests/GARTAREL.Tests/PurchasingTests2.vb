@@ -155,7 +155,7 @@ Public Class PurchasingTests2
         Dim d = Format(Today, "yyyy/MM/dd")
         Jobs.AddRecord(Lasernet1.fPCFENT, "F_CLIENT", "F001", "F_NUMBER", "FT 1", "F_TYPE", "F", "F_CONTA", "F", "F_INV_DT", d, "F_MOEDA", "EUR", "F_CAMBIO", 1.0, "F_STOCK_TP", "S")
         Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "1", "A_DOC_TP", "F", "A_CLIENT", "F001", "A_NUMBER", "FT 1", "A_LINHA", "001", "A_PRODUCT", "P001",
-                       "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0)
+                       "A_DESC_1", "PRODUTO UM", "A_QUANT", 3.0, "A_UNIT", 10.0, "A_IVA", 23.0, "A_DATE", d, "A_MOEDA", "EUR", "A_CAMBIO", 1.0, "A_CLASS", "B")
     End Sub
 
     ' The lines of the list's first document (Visualiza Documento > Detalhes), answered by a; the dialogs they open are
@@ -577,7 +577,7 @@ Public Class PurchasingTests2
     End Sub
 
     ' Compras -> Imprime > Compras por Produto (valores) -> PCFMAP_290 (this year) -> Imprime: T0000290 holds the
-    ' invoice's line, CR_PCF290 exports it.
+    ' invoice's line with its class, CR_PCF290 exports it.
     <Fact>
     Public Sub Purchases_by_product_list()
         Dim l = Jobs.OpenList(Of PCF280_Lista)("Compras")
@@ -585,7 +585,7 @@ Public Class PurchasingTests2
         Jobs.Answer(Of PCFMAP_290_Compras_Produtos)(Sub(f) Jobs.Click(f.btnPrint))
         Dim export = ReportExport()
         Jobs.Tool(l.MainMenu02, "miPrtCompras1")
-        Assert.Equal({"P001", "FT 1", "3"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT").Single().Values.ToArray())
+        Assert.Equal({"P001", "FT 1", "3", "B"}, Jobs.Records(Lasernet1.mTempFolder & "T0000290", "PRODUTO", "NUMERO", "#QUANT", "CLASSE").Single().Values.ToArray())
         Assert.Contains("PRODUTO UM", Text(export))
     End Sub
 
