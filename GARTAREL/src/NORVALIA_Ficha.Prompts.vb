@@ -56,6 +56,12 @@ Partial Public Class NORVALIA_Ficha
             ' under one lock.
             XUSE(fNORVALIA, "RW")
             sx_Go(mPointerP2) : sx_Rlock(sx_RecNo())
+            ' The header's contact, e-mail and phone and the first contact's name, e-mail and phone
+            ' are the same fields. A first-contact box that differs from the stored value is copied
+            ' into the header's box, else the header's into it, so a change made in either is stored.
+            If Trim(sNome1.Text) <> Trim(sx_GetString("C_CONTACT")) Then sContact.Text = sNome1.Text Else sNome1.Text = sContact.Text
+            If Trim(sEmail1.Text) <> Trim(sx_GetString("C_PHONE3")) Then sEmail.Text = sEmail1.Text Else sEmail1.Text = sEmail.Text
+            If Trim(sPhone1.Text) <> Trim(sx_GetString("C_PHONE1")) Then sPhone.Text = sPhone1.Text Else sPhone1.Text = sPhone.Text
             sx_PutString("C_NAME", sCliNm.Text)
             sx_PutString("C_CONTACT", sContact.Text)
             sx_PutString("C_SIN", sSin.Text)
@@ -88,8 +94,8 @@ Partial Public Class NORVALIA_Ficha
             sx_PutString("C_WARN", sObs.Text)
 
             ' C_CONTACT, C_PHONE3 and C_PHONE1 were already put above from sContact, sEmail and
-            ' sPhone. The first contact on the contacts tab is put after them, so keep the order
-            ' of the two blocks in mind when moving either.
+            ' sPhone. The first contact on the contacts tab puts them again with the same values,
+            ' made equal before the puts.
             sx_PutString("C_CONTACT", sNome1.Text)
             sx_PutString("C_PHONE3", sEmail1.Text)
             sx_PutString("C_DEPT", sDept1.Text)

@@ -472,6 +472,13 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
         ' so the lock is held until the changes are written.
         Call sx_Rlock(sx_RecNo())
 
+        ' The header's contact, e-mail and phone and contact 1's name, e-mail and phone are the same
+        ' fields. A contact 1 box that differs from the stored value is copied into the header's box,
+        ' else the header's into it, so a change made in either is the one stored.
+        If Trim(sNome1.Text) <> Trim(sx_GetString("F_CONTACT")) Then sContact.Text = sNome1.Text Else sNome1.Text = sContact.Text
+        If Trim(sEmail1.Text) <> Trim(sx_GetString("F_PHONE3")) Then sEmail.Text = sEmail1.Text Else sEmail1.Text = sEmail.Text
+        If Trim(sPhone1.Text) <> Trim(sx_GetString("F_PHONE1")) Then sPhone.Text = sPhone1.Text Else sPhone1.Text = sPhone.Text
+
         Call sx_PutString("F_NAME", sFornNm.Text)
         Call sx_PutString("F_CONTACT", sContact.Text)
         Call sx_PutString("F_SIN", sSin.Text)
@@ -511,7 +518,7 @@ Partial Public Class PCFFOR_Ficha_Fornecedor
 
 
         ' F_CONTACT, F_PHONE3 and F_PHONE1 were already written from the header fields above.
-        ' Contact 1 writes them again, so the contact 1 values are what gets stored.
+        ' Contact 1 writes them again with the same values, made equal before the writes.
         Call sx_PutString("F_CONTACT", sNome1.Text)
         Call sx_PutString("F_PHONE3", sEmail1.Text)
         Call sx_PutString("F_DEPT", sDept1.Text)

@@ -120,7 +120,8 @@ Public Class CustomersTests
     End Function
 
     ' "Novo Cliente" writes the customer; the search by tax number (mFindInd "Nif") starts the list at it;
-    ' "Ficha" and a double click open its card, where Edita (which opens the payment method too), a change and Guardar save it.
+    ' "Ficha" and a double click open its card, where Edita (which opens the payment method too), a change (city, contact)
+    ' and Guardar save it.
     <Fact>
     Public Sub New_customer_found_by_NIF_and_its_card_saves()
         Dim first = "", method = False
@@ -132,7 +133,7 @@ Public Class CustomersTests
                                           first = Trim(c.sCliCode.Text)
                                           c.btnEdita.PerformClick()
                                           method = c.sMethod.Enabled
-                                          c.sCity.Text = "Porto"
+                                          c.sCity.Text = "Porto" : c.sContact.Text = "Rui"
                                           Dialogs.Press("OK")
                                           c.btnSave.PerformClick()
                                       End Sub)
@@ -142,6 +143,7 @@ Public Class CustomersTests
         Assert.True(method)
         Assert.Equal("Cliente de Teste", Field("NORVALIA1", Code, "C_NAME"))
         Assert.Equal("Porto", Field("NORVALIA3", "123456789", "C_CITY"))
+        Assert.Equal("Rui", Field("NORVALIA1", Code, "C_CONTACT"))
     End Sub
 
     ' Key "CRM" and a double click open the customer's activities; "Adiciona" adds two (Tipo1 in mode "A"),

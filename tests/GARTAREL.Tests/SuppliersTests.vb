@@ -47,7 +47,8 @@ Public Class SuppliersTests
         Return rows.Select(Function(r) String.Join("/", cols.Select(Function(c) Trim(CStr(r.Cells(c).Value))))).ToArray()
     End Function
 
-    ' Menu > Visualiza (ContextMenuStrip1), double click: the supplier's card; Edita, a new name and city, Salva: PCFFOR changed.
+    ' Menu > Visualiza (ContextMenuStrip1), double click: the supplier's card; Edita, a new name and city, the header's
+    ' contact and contact 1's phone (fields they share), Salva: PCFFOR changed.
     <Fact>
     Public Sub Supplier_card_modified()
         Dim l = Start()
@@ -55,9 +56,11 @@ Public Class SuppliersTests
                                                                      Sub(c)
                                                                          Jobs.Click(c.btnEdita)
                                                                          c.sFornNm.Text = "FORNECEDOR NOVO" : c.sCity.Text = "PORTO"
+                                                                         c.sContact.Text = "RUI" : c.sPhone1.Text = "210000000"
                                                                          Jobs.Click(c.btnSave)
                                                                      End Sub))
-        Assert.Equal({"F001", "FORNECEDOR NOVO", "PORTO", "A"}, Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY", "F_STATUS").Single().Values.ToArray())
+        Assert.Equal({"F001", "FORNECEDOR NOVO", "PORTO", "A", "RUI", "210000000"},
+                     Jobs.Records(Lasernet1.fPCFFOR, "F_SUPPLIER", "F_NAME", "F_CITY", "F_STATUS", "F_CONTACT", "F_PHONE1").Single().Values.ToArray())
     End Sub
 
     ' The card, Edita with the name emptied, Salva: the card says the name is missing and PCFFOR keeps the supplier.
