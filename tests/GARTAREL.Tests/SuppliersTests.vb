@@ -78,8 +78,8 @@ Public Class SuppliersTests
     End Sub
 
     ' Order by tax number (Contribuinte), with sixty suppliers whose numbers fall as their codes rise: Pg Dn shows the
-    ' next page of that order; the scroll bar's thumb dragged to the end, its tip names the last supplier in that order
-    ' and the list shows it from there.
+    ' next page of that order, Pg Up the first again; the scroll bar's thumb dragged to the end, its tip names the last
+    ' supplier in that order and the list shows it from there.
     <Fact>
     Public Sub Supplier_list_paged_and_scrolled_in_tax_number_order()
         Dim l = Start()
@@ -87,12 +87,14 @@ Public Class SuppliersTests
             Jobs.AddRecord(Lasernet1.fPCFFOR, "F_SUPPLIER", "F" & (100 + i), "F_NAME", "FORNECEDOR " & (100 + i), "F_STATUS", "A", "F_SIN", CStr(999999999 - i))
         Next
         Dim bySin = {"F001"}.Concat(Enumerable.Range(0, 60).Select(Function(i) "F" & (159 - i))).ToArray()
-        Dim paged = "", rows = 0, tip = "", last = ""
+        Dim paged = "", back = "", rows = 0, tip = "", last = ""
         Suppliers(l, Sub(f)
                          Jobs.Click(f.rbSin)
                          rows = f.Grid2.Rows.Count - 1
                          Jobs.Tool(f.Toolbar1, "Pg Dn")
                          paged = Trim(CStr(f.Grid2(1, 3)))
+                         Jobs.Tool(f.Toolbar1, "Pg Up")
+                         back = Trim(CStr(f.Grid2(1, 3)))
                          Jobs.Raise(f.VScroll1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 91))
                          Jobs.Raise(f.VScroll1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                          tip = f.ToolTip1.GetToolTip(f.VScroll1)
@@ -100,6 +102,7 @@ Public Class SuppliersTests
                      End Sub)
         Assert.True(rows > 1 And rows < 60, rows & " " & String.Join(vbLf, Dialogs.Seen))
         Assert.Equal(bySin(rows), paged)
+        Assert.Equal("F001", back)
         Assert.Equal({"999999999", "FORNECEDOR 100"}, tip.Split({vbCrLf}, StringSplitOptions.None).Select(Function(x) Trim(x)).ToArray())
         Assert.Equal("F100", last)
     End Sub
