@@ -374,12 +374,12 @@ Public Class CustomersTests
     End Sub
 
     ' Key "Conta Corrente" and a double click open the customer's account: each entry gets its running balance
-    ' (C_BALANCE); Imprime prints the entries (T0000CCF, CR_PCFCCC).
+    ' (C_BALANCE); Imprime prints the entries (T0000CCF, CR_PCFCCC). The receipt is in PTS, 40 euros on both.
     <Fact>
     Public Sub Account_balances_and_print()
         Customer()
         Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "F", "C_DOCUM", "FT1", "C_ENTRY_DT", "2026/01/10", "C_MODO", "EUR", "C_VALUE", 100.0)
-        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "R", "C_DOCUM", "RC1", "C_ENTRY_DT", "2026/01/20", "C_MODO", "EUR", "C_VALUE", 40.0)
+        Jobs.AddRecord(Lasernet1.fPCFCUR, "C_CLIENT", Code, "C_TYPE", "R", "C_DOCUM", "RC1", "C_ENTRY_DT", "2026/01/20", "C_MODO", "PTS", "C_VALUE", 6655.44)
         Dim export = ""
         Customers(Sub(l) Run(l, "Conta Corrente", Sub(f)
                                                       export = ReportExport()
@@ -388,6 +388,7 @@ Public Class CustomersTests
         Assert.Equal({"FT1", "100", "RC1", "60"}, Jobs.Records(Lasernet1.fPCFCUR, "C_DOCUM", "#C_BALANCE").SelectMany(Function(r) r.Values).ToArray())
         Assert.True(File.Exists(export), String.Join("; ", Dialogs.Seen))
         Assert.Contains("RC1", File.ReadAllText(export))
+        Assert.Equal({"100", "60"}, Jobs.Records(Lasernet1.mTempFolder & "T0000CCF", "#BALANCO").Select(Function(r) r.Values.Single()).ToArray())
     End Sub
 
     ' "Conta Corrente" -> Seguinte on the last customer: "Fim do Ficheiro", and Seguinte stays usable.
