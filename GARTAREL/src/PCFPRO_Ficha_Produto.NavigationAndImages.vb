@@ -119,7 +119,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         Else
             sStkVal.Text() = 0
         End If
-        Dim mStkIni, mQtdEnt, mQtdSai As Object
+        Dim mStkIni As Object = CDbl(sStkIni.Text), mQtdEnt As Object = CDbl(sStkIn.Text), mQtdSai As Object = CDbl(sStkOut.Text)
         sStkAct.Text = mStkIni + mQtdEnt - mQtdSai
         Dim mCustP As Object
         Round(sStkAct.Text * mCustP, 2)
@@ -131,7 +131,7 @@ Partial Public Class PCFPRO_Ficha_Produto
         Else
             sStkVal.Text() = 0
         End If
-        Dim mStkIni, mQtdEnt, mQtdSai As Object
+        Dim mStkIni As Object = CDbl(sStkIni.Text), mQtdEnt As Object = CDbl(sStkIn.Text), mQtdSai As Object = CDbl(sStkOut.Text)
         sStkAct.Text = mStkIni + mQtdEnt - mQtdSai
         Dim mCustP As Object
         Round(sStkAct.Text * mCustP, 2)

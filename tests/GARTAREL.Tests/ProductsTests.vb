@@ -98,6 +98,8 @@ Public Class ProductsTests
                                           Assert.Equal("Parafuso", Trim(c.sName.Text))
                                           Assert.False(c.sIvaTp.Checked) ' "IVA incluído": the new product's price is without VAT ("+")
                                           c.sName.Text = "Parafuso M8"
+                                          c.sStkIni.Text = "10" ' the initial stock typed: the current stock follows (10 + 0 in - 0 out)
+                                          Assert.Equal(10.0, CDbl(c.sStkAct.Text))
                                           Dialogs.Press("Yes") : Dialogs.Press("OK")
                                           c.btnSave.PerformClick()
                                           c.btnReturn.PerformClick()
