@@ -104,7 +104,7 @@ Public Class PCFTAB_Tabelas
         sx_PutString("T_DESCR", "Reclamação")
         sx_AppendBlank()
         sx_PutString("T_TABELA", "K")
-        sx_PutString("T_CODE", "PRO")
+        sx_PutString("T_CODE", "PRB")
         sx_PutString("T_DESCR", "Problema")
         sx_AppendBlank()
         sx_PutString("T_TABELA", "K")
