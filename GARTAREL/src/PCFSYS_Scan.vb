@@ -357,6 +357,7 @@ TryAgain:
         Apollo.ApolloAPI.sx_SetOrder(Apollo.ApolloAPI.sx_TagArea("PCFTAB1"))
         '
         sAssunto.AllHeaderCaptions = "Assunto"
+        sAssunto.Items.Clear()
         ' The search starts at the first "U" row on PCFTAB1. The loop stops at the first row of
         ' another table or at the end of the file.
         Apollo.ApolloAPI.sx_Seek("U")
@@ -373,6 +374,7 @@ TryAgain:
         sAssunto.MaxVisible = CInt(nCounter + 1)
         '
         sGrupo.AllHeaderCaptions = "Grupo"
+        sGrupo.Items.Clear()
         Apollo.ApolloAPI.sx_Seek("R")
         nCounter = 0
         Do While Apollo.ApolloAPI.sx_GetString("T_TABELA") = "R" And Apollo.ApolloAPI.sx_Eof() = 0

@@ -249,6 +249,7 @@ Public Class PCFSYS_View_Document
 
         '
         sAssunto.AllHeaderCaptions = "Assunto"
+        sAssunto.Items.Clear()
         Apollo.ApolloAPI.sx_Seek("U")
         Dim x = 0
         Do While Apollo.ApolloAPI.sx_GetString("T_TABELA") = "U" And Apollo.ApolloAPI.sx_Eof = 0
@@ -264,6 +265,7 @@ Public Class PCFSYS_View_Document
 
         '
         sGrupo.AllHeaderCaptions = "Grupo"
+        sGrupo.Items.Clear()
         Apollo.ApolloAPI.sx_Seek("R")
         x = 0
         Do While Apollo.ApolloAPI.sx_GetString("T_TABELA") = "R" And Apollo.ApolloAPI.sx_Eof = 0

@@ -524,14 +524,14 @@ Public Class SystemTests
 
     ' Documents archive (toolbar key "Scanner"): the scanner is asked for and none answers; a PDF taken from a file is
     ' archived under the next document number (the file in the documents folder, a PCFDOC record), viewed (its pages
-    ' counted) and deleted with its file.
+    ' counted; a subject added through Assuntos shows once in its combo) and deleted with its file.
     <Fact>
     Public Sub Document_archived_from_a_pdf_viewed_and_deleted()
         Dim pdf = IO.Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "c", "Temp", "fatura.pdf")
         IO.File.WriteAllText(pdf, "%PDF-1.4" & vbLf & "1 0 obj << /Type /Catalog /Pages 2 0 R >> endobj" & vbLf & "2 0 obj << /Type /Pages /Kids [3 0 R 4 0 R] /Count 2 >> endobj" & vbLf &
                              "3 0 obj << /Type /Page /Parent 2 0 R >> endobj" & vbLf & "4 0 obj << /Type /Page /Parent 2 0 R >> endobj" & vbLf & "%%EOF")
         IO.Directory.CreateDirectory(IO.Path.Combine(Environment.GetEnvironmentVariable("WINROOT"), "e", "Documentos_Legais")) ' the development machine's archive (mEnvironment "Desenvolvimento")
-        Dim listed As New List(Of String), pages As New List(Of String), archived As String = Nothing
+        Dim listed As New List(Of String), pages As New List(Of String), subjects As New List(Of String), archived As String = Nothing
         Dialogs.Answer(Sub(d)
                            Dim l = DirectCast(d, PCFSYS_List_Documents)
                            Dialogs.Answer(Sub(x)
@@ -551,7 +551,18 @@ Public Class SystemTests
                            Raise(l, "OnActivated", EventArgs.Empty)
                            For r = 1 To l.Grid3.Rows.Count - 1 : listed.Add(Trim(CStr(l.Grid3.GetData(r, 1))) & "|" & Trim(CStr(l.Grid3.GetData(r, 4)))) : Next
                            archived = Rows(Lasernet1.fPCFDOC, "FILE").Single()
-                           Dialogs.Answer(Sub(v) DirectCast(v, PCFSYS_View_Document).btnReturn.PerformClick())
+                           Dialogs.Answer(Sub(v)
+                                              Dim f = DirectCast(v, PCFSYS_View_Document)
+                                              Dialogs.Answer(Sub(t)
+                                                                 Dim tb = DirectCast(t, PCFTAB_Tabelas)
+                                                                 tb.AdicionaToolStripMenuItem.PerformClick() : tb.sCode.Text = "CON" : tb.sName.Text = "Contratos"
+                                                                 Raise(tb.sName, "OnKeyDown", New KeyEventArgs(Keys.Return))
+                                                                 tb.btnReturn.PerformClick()
+                                                             End Sub)
+                                              f.btnAssuntos.PerformClick() ' a subject added: the combo lists it once, with its one blank row
+                                              For r = 0 To f.sAssunto.Items.Count - 1 : subjects.Add(Trim(f.sAssunto.ItemText(r, 0))) : Next
+                                              f.btnReturn.PerformClick()
+                                          End Sub)
                            Settle(l) ' as the user's click would
                            l.btnView.PerformClick() : l.Grid3.Row = 1 : Raise(l.Grid3, "OnClick", EventArgs.Empty)
                            pages.AddRange(Rows(Lasernet1.fPCFDOC, "PAGES"))
@@ -566,6 +577,7 @@ Public Class SystemTests
         Assert.Equal({"DOC00001|Fatura do fornecedor"}, listed)
         Assert.Equal("E:\Documentos_Legais\DOC00001.pdf", archived)
         Assert.Equal({"2"}, pages.Select(Function(x) CStr(Val(x))))
+        Assert.Equal({"Contratos", ""}, subjects)
         Assert.Empty(Rows(Lasernet1.fPCFDOC, "DOCNUM"))
         Assert.False(IO.File.Exists(archived))
     End Sub
