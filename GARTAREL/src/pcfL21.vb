@@ -15,6 +15,8 @@ Public Class pcfL21
 
             sx_GoTop()
 
+            sx_Rlock(sx_RecNo())
+
             Dim C As String = sx_GetString("R_ENCNUM")
 
             ' R_ENCNUM holds a three-character prefix and a five-digit counter. The counter is
@@ -472,6 +474,8 @@ Public Class pcfL21
         XUSE(Dranovik1.fPCFCNF, "RW")
 
         sx_GoTop()
+
+        sx_Rlock(sx_RecNo())
 
         Dim C As Object = sx_GetString("R_ENCNUM")
 
