@@ -258,6 +258,12 @@ Public Class pcfL21
 
         Dim ENC_DATE As Date = sDate.Text
 
+        ' CDbl throws on empty or non-numeric text, so the numbers too are converted here, before
+        ' the record is appended.
+        Dim DAYS_PP As Double = CDbl(sPrazoPag.Text)
+
+        Dim CAMBIO As Double = CDbl(sCambio.Text)
+
         ' Only the first 216 characters fit in the three header fields. For example, 200
         ' characters split as 72, 72 and 56. The full text is saved separately by xSaveNotes.
         Dim A1 As Object = Mid(sNotes.Text, 1, 72)
@@ -278,14 +284,13 @@ Public Class pcfL21
         sx_PutString("E_ENCNUM", sEncCli.Text)
         sx_PutString("E_CONTACT", sContact.Text)
         sx_PutString("E_REF", sRef.Text)
-        ' CDbl throws on empty or non-numeric text.
-        sx_PutDouble("E_DAYS_PP", CDbl(sPrazoPag.Text))
+        sx_PutDouble("E_DAYS_PP", DAYS_PP)
         sx_PutString("E_METHOD", sMethod.Text)
         sx_PutString("E_OBS_1", A1)
         sx_PutString("E_OBS_2", A2)
         sx_PutString("E_OBS_3", A3)
         sx_PutString("E_MOEDA", sMoeda.EditText)
-        sx_PutDouble("E_CAMBIO", CDbl(sCambio.Text))
+        sx_PutDouble("E_CAMBIO", CAMBIO)
         sx_PutString("E_TAXA", "C") ' Taxa de câmbio
         sx_PutDateString("E_PREVISTA", sPrevista.Text)
         sx_PutDouble("E_ROUND", 2)

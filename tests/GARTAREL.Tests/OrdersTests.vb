@@ -72,6 +72,24 @@ Public Class OrdersTests
         Assert.Empty(SalesStart.Rows(Lasernet1.fPCFICL, "I_NUMBER"))
     End Sub
 
+    ' A, the customer, "30 dias" typed as the payment days and Salva on the header (pcfL21): the save stops before it
+    ' writes, so no part of an order is left in PCFECL.
+    <Fact>
+    Public Sub New_order_with_payment_days_in_words_writes_nothing()
+        Dim typed = False
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, pcfL21).sPrazoPag.Text = "30 dias" : typed = True
+                           DirectCast(f, pcfL21).btnSave.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
+        Assert.True(typed, String.Join("; ", Dialogs.Seen))
+        Assert.Empty(SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER"))
+    End Sub
+
     ' A on the list, the customer, OK on the header (PCFL11, pcfL21), A on its lines (PCFL23): what line does on the
     ' line form (PCFL24) as it opens, then Retorna on the lines.
     Private Sub NewOrderLine(line As Action(Of PCFL24))
