@@ -228,7 +228,7 @@ Public Class PCFK42_Print_FollowUps
 
                     mCliName = sx_GetString("K_NAME")
                     Dim mContact = sx_GetString("K_CONTACT")
-                    Dim mTel
+                    Dim mTel = sx_GetString("K_PHONE")
                     ' Value without VAT, e.g. total 1230.00 minus VAT 230.00 gives 1000.00.
                     mLiq = sx_GetDouble("K_TOTLIQ") - sx_GetDouble("K_IVA")
 

@@ -404,6 +404,36 @@ Public Class QuotesTests
         Assert.Contains("[T0000K42C] 1 linhas", IO.File.ReadAllText(export))
     End Sub
 
+    ' As above with Orçamentos para Follow Up chosen: T0000K42B holds the quote of 20 days ago with no follow-up, with its
+    ' contact and telephone.
+    <Fact>
+    Public Sub Quotes_for_follow_up_printed()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00008", "K_CLIENT", SalesStart.Cli, "K_STATUS", "B", "K_ORC_DT", Format(Today.AddDays(-20), "yyyyMMdd"),
+                       "K_DATE", Format(Today.AddDays(-20), "yyyyMMdd"), "K_CONTACT", "Sr. Silva", "K_PHONE", "212345678")
+        Using k As New PCFK40_Lista_FollowUps
+            k.xCreateFlu() : k.xIndexFlu()
+        End Using
+        Dialogs.Answer(Sub(f)
+                           Dim k40 = DirectCast(f, PCFK40_Lista_FollowUps)
+                           Dialogs.Answer(Sub(g)
+                                              DirectCast(g, PCFK42_Print_FollowUps).sMapType2.Checked = True
+                                              DirectCast(g, PCFK42_Print_FollowUps).btnPrint.PerformClick()
+                                          End Sub)
+                           Dialogs.Press("OK")
+                           ReportExport()
+                           k40.btnPrint.PerformClick()
+                           Assert.True(Jobs.Until(Function() k40.Enabled))
+                           k40.btnReturn.PerformClick()
+                       End Sub)
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        SalesStart.Key(FK80.Grid1, Keys.F, "F"c)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Dim rows = Jobs.Records(Lasernet1.mTempFolder & "T0000K42B", "NUMERO", "CONTACT", "TEL")
+        Assert.True(rows.Count = 1, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ORC00008", "Sr. Silva", "212345678"}, rows.Single().Values.ToArray())
+    End Sub
+
     ' Imprime > Itens de Orçamentos (PCFMAP_K33, as it opens: this year, every status), Imprime: T0000K33 holds the
     ' quote's line and CR_PCFK33 shows it.
     <Fact>
