@@ -128,42 +128,49 @@ Public Class PCFK31_Orçamento_Excel
         Net.ServicePointManager.DefaultConnectionLimit = 9999
         Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.SystemDefault
 
-        Dim objRequest As Net.WebRequest
-        objRequest = System.Net.WebRequest.Create("https://www.quandl.com/api/v3/datasets/LME/PR_CU/data.json?api_key=YOUR_API_KEY")
-        objRequest.Credentials = System.Net.CredentialCache.DefaultCredentials
-
-        Dim objResponse As Net.WebResponse
-        ' This blocks the form load until the feed answers. A network failure raises out of Load.
-        objResponse = objRequest.GetResponse()
-
-        Dim objStream As IO.Stream
-        objStream = objResponse.GetResponseStream()
-
-        Dim objReader As New IO.StreamReader(objStream)
-        Dim strValues As String = objReader.ReadToEnd()
-
-        objReader.Close()
-        objResponse.Close()
-
-        Dim arrValues() As String = Split(strValues, ",")
-
-        ' This takes the field at a fixed position in the comma-split response. A response with
-        ' fewer than 22 fields throws here, and text that is not numeric throws at CDbl. Neither
-        ' is caught in Load.
-        l_Total = LTrim(arrValues(21))
-
-        ' The feed uses "." as its decimal point. CDbl parses by the current culture, so the point
-        ' is swapped where the separator is ",".
-        l_Decimal = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-
-        If l_Decimal = "," Then _
-            l_Total = Replace(l_Total, ".", ",")
-
-        l_Unit = Mid(LTrim(arrValues(17)), 13, 10)
-
         Dim dT1 As Double
 
-        dT1 = CDbl(l_Total)
+        Try
+
+            Dim objRequest As Net.WebRequest
+            objRequest = System.Net.WebRequest.Create("https://www.quandl.com/api/v3/datasets/LME/PR_CU/data.json?api_key=YOUR_API_KEY")
+            objRequest.Credentials = System.Net.CredentialCache.DefaultCredentials
+
+            Dim objResponse As Net.WebResponse
+            ' This blocks the form load until the feed answers. A network failure ends at the Catch
+            ' below, and the form opens without the current price.
+            objResponse = objRequest.GetResponse()
+
+            Dim objStream As IO.Stream
+            objStream = objResponse.GetResponseStream()
+
+            Dim objReader As New IO.StreamReader(objStream)
+            Dim strValues As String = objReader.ReadToEnd()
+
+            objReader.Close()
+            objResponse.Close()
+
+            Dim arrValues() As String = Split(strValues, ",")
+
+            ' This takes the field at a fixed position in the comma-split response. A response with
+            ' fewer than 22 fields throws here, and text that is not numeric throws at CDbl. Both end
+            ' at the Catch below, as a network failure does.
+            l_Total = LTrim(arrValues(21))
+
+            ' The feed uses "." as its decimal point. CDbl parses by the current culture, so the point
+            ' is swapped where the separator is ",".
+            l_Decimal = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+
+            If l_Decimal = "," Then _
+                l_Total = Replace(l_Total, ".", ",")
+
+            l_Unit = Mid(LTrim(arrValues(17)), 13, 10)
+
+            dT1 = CDbl(l_Total)
+
+        Catch
+            MsgBox("Não foi possível obter o preço actual do cobre", MsgBoxStyle.Exclamation)
+        End Try
 
         With FpSpread1
             .Sheets.Item(0).Cells(7, cB).Value = 7300.0

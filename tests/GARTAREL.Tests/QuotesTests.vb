@@ -373,6 +373,30 @@ Public Class QuotesTests
         Assert.Equal({"50,00", "3,00", "47,00", "10,81", "57,81", "30,00", "36,17 %"}, shown)
     End Sub
 
+    ' On the chosen quote's lines, Orçamento em Excel (Cabos) → PCFK31: with no copper price feed to reach, it says so
+    ' and still opens, its sheet holding the quote and its line.
+    <Fact>
+    Public Sub Excel_sheet_of_the_chosen_quote_opens_without_the_price_feed()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_NAME", "Cliente de Teste", "K_STATUS", "A")
+        SalesStart.Put(Lasernet1.fPCFITE, "I_ORCAM", "ORC00007", "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_QUANT", 4, "I_UNIT", 10)
+        Dim shown As String() = Nothing
+        OnLines(1, Sub(k23)
+                       ' the sheet is answered once its Load has filled the line (the message, unanswered, is closed)
+                       Dialogs.Answer(Sub(f)
+                                          Dim sh = DirectCast(f, PCFK31_Orçamento_Excel).FpSpread1.Sheets.Item(0)
+                                          Later(Function() sh.Cells(14, 0).Text <> "",
+                                                Sub()
+                                                    shown = {Trim(sh.Cells(3, 1).Text), Trim(sh.Cells(14, 0).Text)}
+                                                    DirectCast(f, PCFK31_Orçamento_Excel).btnReturn.PerformClick()
+                                                End Sub)
+                                      End Sub)
+                       k23.m1Excel.PerformClick()
+                   End Sub)
+        Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({"ORC00007", SalesStart.Prod}, shown)
+        Assert.Contains("GARTAREL | Não foi possível obter o preço actual do cobre", Dialogs.Seen)
+    End Sub
+
     ' F and Enter → PCFK40, Imprime → PCFK42 (Lista de Follow Ups, from the first of last month to today), Imprime:
     ' T0000K42C holds the follow-up of the period with its quote's name, the older one is left out; CR_PCFK42C shows it.
     <Fact>
