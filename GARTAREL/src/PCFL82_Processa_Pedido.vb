@@ -636,6 +636,7 @@ Public Class PCFL82_Processa_Pedido
         sx_Select(mPse)
         sx_GoTop()
         mCounter = 0 'Vou contar items para mais tarde confirmar se foi criada uma GR com items!
+        Dim mEncs As New List(Of String) ' the orders of the processed rows, recalculated at the end
         Do While Not sx_Eof()
             If sx_GetString("P_PED_STA") = "x" Then
                 mProduct = sx_GetString("P_PRODUCT")
@@ -645,6 +646,7 @@ Public Class PCFL82_Processa_Pedido
                 mVend = sx_GetString("P_VEND")
                 mQuant = sx_GetDouble("P_QTY_PED")
                 mNumber = sx_GetString("P_ENCNUM")
+                If Not mEncs.Contains(mNumber) Then mEncs.Add(mNumber)
                 Dim w_enclin As Object = sx_GetString("P_ENCLIN")
                 Dim w_embala As Object = sx_GetString("P_EMBALA")
                 mUnit = sx_GetDouble("P_UNIT")
@@ -830,9 +832,8 @@ Public Class PCFL82_Processa_Pedido
             MsgBox("Foi criada uma GR sem items! Pode ter ocorrido um erro de escrita. Por favor verifique.", MsgBoxStyle.Exclamation)
         End If
 
-        ' mNumber holds the order number of the last line processed, so this call uses only that
-        ' order.
-        xCalcEncCli(mNumber)
+        ' The rows may belong to several orders, so each of them is recalculated.
+        For Each mEnc In mEncs : xCalcEncCli(mEnc) : Next
         xCalcDocCli(mGRNum)
 
         ' Reel cuts are created only for Bob and Pec selections.

@@ -163,6 +163,15 @@ Public Class OrdersTests
         Assert.Single(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT"))
     End Sub
 
+    ' As above for the deliverable lines of two orders, chosen together by their client: both go to the warehouse and
+    ' each order's total is recalculated from its lines (4 × 10 + 20 × 10), not only the last one's.
+    <Fact>
+    Public Sub Deliverable_lines_of_two_orders_recalculate_both()
+        Deliver(SalesStart.Cli, "ENC00001", "ENC00002")
+        Assert.True(SalesStart.Rows(Lasernet1.fPCFPED, "P_CLIENT").Count = 2, String.Join("; ", Dialogs.Seen))
+        Assert.Equal({240.0, 240.0}, SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Select(Function(r) SalesStart.Num(r("E_TOTAL"))).ToArray())
+    End Sub
+
     ' As above for an order of a client no longer in the client file, its credit let through with the supervisor's
     ' password: PCFL82 names the missing client and makes no delivery note, so nothing goes to the warehouse and the
     ' line stays on the list.
@@ -174,13 +183,15 @@ Public Class OrdersTests
         Assert.Single(SalesStart.Rows(Lasernet1.fPCFPSO, "P_CLIENT"))
     End Sub
 
-    ' The job above for an order of client cli (lines of 4 and 20, 10 in stock); gives the lines PCFL81 listed.
-    Private Function Deliver(cli As String) As Integer
+    ' The job above for orders of client cli (each with lines of 4 and 20, 10 in stock); gives the lines PCFL81 listed.
+    Private Function Deliver(cli As String, ParamArray orders() As String) As Integer
         DranovikX.XUSE(Lasernet1.fPCFPRO, "RW") : Apollo.ApolloAPI.sx_GoTop() : Apollo.ApolloAPI.sx_PutDouble("P_STK_INI", 10) : Apollo.ApolloAPI.sx_Commit() : Apollo.ApolloAPI.sx_Close()
-        SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", cli, "E_STATUS", "A")
-        For Each q In {4.0, 20.0}
-            SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"), "I_LOCAL", "00",
-                           "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
+        For Each o In If(orders.Length = 0, {"ENC00001"}, orders)
+            SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", o, "E_CLIENT", cli, "E_STATUS", "A")
+            For Each q In {4.0, 20.0}
+                SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", o, "I_CLIENT", cli, "I_PRODUCT", SalesStart.Prod, "I_STATUS", "A", "I_LINHA", If(q = 4, "002", "004"), "I_LOCAL", "00",
+                               "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"), "I_QUANT", q, "I_UNIT", 10)
+            Next
         Next
         Dim listed = 0
         Dialogs.Press("OK")
@@ -190,9 +201,10 @@ Public Class OrdersTests
                            l81.miLoad.PerformClick()
                            Assert.True(Jobs.Until(Function() l81.Enabled))
                            listed = l81.Grid2.Rows.Count - 1
-                           ' the line chosen (Seleciona → Produto, double click), Transfere → PCFL82, OK without printing
+                           ' the line chosen (Seleciona → Produto, or → Cliente for several orders, double click), Transfere →
+                           ' PCFL82, OK without printing
                            l81.Grid2.Row = 1
-                           l81.miSelLinha.PerformClick()
+                           Call If(orders.Length > 1, l81.miSelCli, l81.miSelLinha).PerformClick()
                            Jobs.Raise(l81.Grid2, "OnDoubleClick", EventArgs.Empty)
                            ' PCFL82's Load names the delivery site in a message: OK there, then OK on PCFL82 (the supervisor's
                            ' password if it asks, OK on its message, Desiste if it stays open)
