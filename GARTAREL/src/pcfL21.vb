@@ -370,7 +370,7 @@ Public Class pcfL21
 
     End Sub
 
-    Private Sub sMoeda_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub sMoeda_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sMoeda.SelChange
 
         If sMoeda.Text() = "EUR" Then
 

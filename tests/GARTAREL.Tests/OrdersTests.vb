@@ -90,6 +90,29 @@ Public Class OrdersTests
         Assert.Empty(SalesStart.Rows(Lasernet1.fPCFECL, "E_NUMBER"))
     End Sub
 
+    ' A, the customer, USD chosen as the currency on the header (pcfL21): the exchange rate box shows, and the rate typed
+    ' there (1,1) is saved with the order.
+    <Fact>
+    Public Sub New_order_in_dollars_takes_its_rate()
+        Dim shown = False
+        Dialogs.Answer(Sub(f)
+                           DirectCast(f, PCFL11).sCliCode.Text = SalesStart.Cli
+                           DirectCast(f, PCFL11).btnOK.PerformClick()
+                       End Sub)
+        Dialogs.Answer(Sub(f)
+                           Dim l21 = DirectCast(f, pcfL21)
+                           l21.sMoeda.SelectedIndex = 1
+                           shown = l21.sCambio.Visible
+                           l21.sCambio.Text = "1,1"
+                           l21.btnSave.PerformClick()
+                       End Sub)
+        SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFECL, "E_MOEDA", "E_CAMBIO").Single()
+        Assert.True(shown, String.Join("; ", Dialogs.Seen))
+        Assert.Equal("USD", hdr("E_MOEDA"))
+        Assert.Equal(1.1, SalesStart.Num(hdr("E_CAMBIO")))
+    End Sub
+
     ' A on the list, the customer, OK on the header (PCFL11, pcfL21), A on its lines (PCFL23): what line does on the
     ' line form (PCFL24) as it opens, then Retorna on the lines.
     Private Sub NewOrderLine(line As Action(Of PCFL24))
