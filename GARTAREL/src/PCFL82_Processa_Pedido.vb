@@ -236,6 +236,7 @@ Public Class PCFL82_Processa_Pedido
         Do While w_ok = 1
             XUSE(fPCFCNF, "RW")
             sx_GoTop()
+            sx_Rlock(sx_RecNo)
             mPedNum = sx_GetString("R_PARMNUM")
             ' This has to be numeric text. An empty or non-numeric R_PARMNUM makes CDbl throw
             ' before anything is written.
@@ -485,8 +486,8 @@ Public Class PCFL82_Processa_Pedido
 
         XUSE(fPCFCNF2, "RW")
         sx_GoTop()
-        Dim w_temp As String = sx_GetString("R_TEMPNUM")
         sx_Rlock(sx_RecNo)
+        Dim w_temp As String = sx_GetString("R_TEMPNUM")
         ' An empty counter is seeded with "ZZ000000", so the first delivery note number is
         ' "ZZ000001".
         If Len(Trim(w_temp)) = 0 Then
@@ -881,12 +882,12 @@ Public Class PCFL82_Processa_Pedido
             '--------------------
             XUSE(fPCFCNF, "RW")
             sx_GoTop()
+            sx_Rlock(sx_RecNo)
             Dim w_cor As Object = sx_GetString("R_CORNUM")
             Dim w_val As Double = Mid(w_cor, 1, 8)
             ' This is an 8-digit counter with no prefix: "00000123" + 100000001 = 100000124,
             ' giving "00000124".
             w_cor = Mid(CStr(100000001 + w_val), 2, 8)
-            sx_Rlock(sx_RecNo)
             sx_PutString("R_CORNUM", w_cor)
             sx_Commit()
             sx_Close()
