@@ -16,6 +16,7 @@ Public Class PCFF21_EncHdr_Add
         While ok
             XUSE(Dranovik1.fPCFCNF, "RW")
             sx_GoTop()
+            sx_Rlock(sx_RecNo())
             mLast = sx_GetString("R_ORDENUM")
             ' Characters 4 to 8 of R_ORDENUM hold the counter; the first three are a prefix that
             ' is kept.
@@ -268,6 +269,7 @@ Public Class PCFF21_EncHdr_Add
 mOrdNum:
         XUSE(Dranovik1.fPCFCNF, "RW")
         sx_GoTop()
+        sx_Rlock(sx_RecNo())
         Dim mLast = sx_GetString("R_ORDENUM")
         If Trim(mLast) = Trim(Dranovik1.mNumber) Then
             Dim mTopOrd = CType(Mid(mLast, 4, 5), Integer)
