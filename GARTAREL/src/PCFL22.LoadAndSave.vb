@@ -253,7 +253,7 @@ Partial Public Class PCFL22
         xToolBar1Click(Toolbar1, e.Tool.Key, ToolResult, Me)
     End Sub
 
-    Private Sub sMoeda_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub sMoeda_ValueChanged(sender As Object, e As EventArgs) Handles sMoeda.SelChange
         If sMoeda.Text = "EUR" Then
             sCambio.Visible = False
             lblCambio.Visible = False

@@ -313,23 +313,27 @@ Public Class OrdersTests
     End Sub
 
     ' V → Cabeçalho, Enter on the chosen order → PCFL22: the authoriser and the date saved with the order (E_AUTO_OP,
-    ' E_AUTO_DT, as pcfL21 and PCFL22's Salva write them) are shown; Escape closes it.
+    ' E_AUTO_DT, as pcfL21 and PCFL22's Salva write them) are shown, and for an order in USD its exchange rate box;
+    ' Escape closes it.
     <Fact>
     Public Sub Order_header_shows_its_authoriser()
         SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A",
-                       "E_DATE", Format(Today, "yyyyMMdd"), "E_PREVISTA", Format(Today, "yyyyMMdd"), "E_AUTO_OP", "ADM", "E_AUTO_DT", Format(Today, "yyyyMMdd"))
-        Dim shown As String() = Nothing
+                       "E_DATE", Format(Today, "yyyyMMdd"), "E_PREVISTA", Format(Today, "yyyyMMdd"), "E_AUTO_OP", "ADM", "E_AUTO_DT", Format(Today, "yyyyMMdd"),
+                       "E_MOEDA", "USD", "E_CAMBIO", 1.1)
+        Dim shown As String() = Nothing, rate = False
         FL80.mxSeqNum.PerformClick()
         FL80.Grid1.Row = 1
         FL80.MenuItem6.PerformClick()
         Dialogs.Answer(Sub(f)
                            Dim l22 = DirectCast(f, PCFL22)
                            shown = {Trim(l22.sAuthOp.EditText), CDate(l22.sAuthDt.Text).ToString("dd/MM/yyyy")}
+                           rate = l22.sCambio.Visible
                            SalesStart.Key(l22, Keys.Escape)
                        End Sub)
         SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
         Assert.True(shown IsNot Nothing, String.Join("; ", Dialogs.Seen))
         Assert.Equal({"ADM", Format(Today, "dd/MM/yyyy")}, shown)
+        Assert.True(rate)
     End Sub
 
     ' Lista de Encomendas → Pendentes → PCFL32S, Imprime: T0000L32 holds the open order only, with its ordered value
