@@ -243,7 +243,7 @@ Partial Public Class PCFK22_OrcHdr_Mod
         End If
     End Sub
 
-    Private Sub sMoeda_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub sMoeda_ValueChanged(sender As Object, e As EventArgs) Handles sMoeda.SelChange
         ' EUR is the base currency: the rate is forced to 1 and hidden, so a saved EUR quote
         ' always carries a rate of 1.
         If sMoeda.Text = "EUR" Then

@@ -125,6 +125,33 @@ Public Class QuotesTests
         Assert.Equal({"ORC00001", SalesStart.Cli, "Cliente de Teste", "A", "OBRA 12"}, hdr.Values.ToArray())
     End Sub
 
+    ' V → Cabeçalho, Enter on the chosen quote → PCFK22, Modifica, USD chosen as the currency: the exchange rate box
+    ' shows, and the rate typed there (1,1) is saved with the quote on Salva.
+    <Fact>
+    Public Sub Quote_header_modified_to_dollars_takes_its_rate()
+        SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A", "K_ORC_DT", Format(Today, "yyyyMMdd"),
+                       "K_MOEDA", "EUR", "K_CAMBIO", 1)
+        Dim shown = False
+        FK80.mxSeqNum.PerformClick()
+        FK80.Grid1.Row = 1
+        FK80.MenuItem6.PerformClick()
+        Dialogs.Answer(Sub(f)
+                           Dim k22 = DirectCast(f, PCFK22_OrcHdr_Mod)
+                           k22.btnEdita.PerformClick()
+                           k22.sMoeda.SelectedIndex = 1
+                           shown = k22.sCambio.Visible
+                           k22.sCambio.Text = "1,1"
+                           Dialogs.Press("Yes")
+                           k22.btnSave.PerformClick()
+                           k22.btnReturn.PerformClick()
+                       End Sub)
+        SalesStart.Key(FK80.Grid1, Keys.Enter, ChrW(13))
+        Dim hdr = SalesStart.Rows(Lasernet1.fPCFORC, "K_MOEDA", "K_CAMBIO").Single()
+        Assert.True(shown, String.Join("; ", Dialogs.Seen))
+        Assert.Equal("USD", hdr("K_MOEDA"))
+        Assert.Equal(1.1, SalesStart.Num(hdr("K_CAMBIO")))
+    End Sub
+
     <Fact>
     Public Sub Status_B_on_the_chosen_quote_and_its_lines()
         SalesStart.Put(Lasernet1.fPCFORC, "K_ORCAM", "ORC00007", "K_CLIENT", SalesStart.Cli, "K_STATUS", "A")
