@@ -35,6 +35,7 @@ Public Class PCFORC_Create
     Dim pEmbala
 
     Dim pNotes
+    Dim pSin, pAddr1, pAddr2, pCity, pPostal, pPtlNm, pCountry, pMethod, pResp
 
     Public Sub New()
         MyBase.New()
@@ -221,29 +222,30 @@ Public Class PCFORC_Create
 
     Function xWriteEncHeader()
 
+        xGetCliData() ' the client's tax number, address, method and approver
         XUSE(Lasernet1.fPCFECL, "RW")
         sx_AppendBlank()
         ' The new record is locked before its fields are written and unlocked only after the
         ' commit.
         sx_Rlock(sx_RecNo())
-        Dim n, x
+        Dim n
 
         sx_PutString("E_CLIENT", pCliCode)
         sx_PutString("E_NUMBER", sEncNum.Text)
 
         sx_PutString("E_NAME", pCliName)
-        sx_PutString("E_SIN", x)
-        sx_PutString("E_ADDR_1", x)
-        sx_PutString("E_ADDR_2", x)
-        sx_PutString("E_CITY", x)
-        sx_PutString("E_POSTAL", x)
-        sx_PutString("E_PTL_NM", x)
-        sx_PutString("E_COUNTRY", x)
+        sx_PutString("E_SIN", pSin)
+        sx_PutString("E_ADDR_1", pAddr1)
+        sx_PutString("E_ADDR_2", pAddr2)
+        sx_PutString("E_CITY", pCity)
+        sx_PutString("E_POSTAL", pPostal)
+        sx_PutString("E_PTL_NM", pPtlNm)
+        sx_PutString("E_COUNTRY", pCountry)
         sx_PutDateString("E_DATE", Today)
         sx_PutString("E_ENCNUM", sEncCli.Text)
         sx_PutDouble("E_DAYS_PP", sPrazo.Text)
         sx_PutDateString("E_PREVISTA", sPrevista.Value)
-        sx_PutDouble("E_PRAZO", x)
+        sx_PutDouble("E_PRAZO", DateDiff(DateInterval.Day, Today, sPrevista.Value)) ' days to the expected delivery
         sx_PutString("E_CONTACT", pContact)
         sx_PutString("E_REF", pRef)
         sx_PutString("E_OBS_1", pComm1)
@@ -253,9 +255,9 @@ Public Class PCFORC_Create
         sx_PutDouble("E_CAMBIO", pCambio)
         sx_PutDouble("E_ROUND", pRound)
         sx_PutString("E_TAXA", "C")
-        sx_PutString("E_METHOD", x)
+        sx_PutString("E_METHOD", If(sMethod.Text = "", pMethod, sMethod.Text))
         sx_PutString("E_VEND", pVend)
-        sx_PutString("E_RESP", x)
+        sx_PutString("E_RESP", pResp)
         sx_PutString("E_STATUS", "A")
         ' Both record numbers are saved before the file is closed.
         mEclRec = sx_RecNo()
@@ -317,10 +319,10 @@ Public Class PCFORC_Create
 
         XUSE(Lasernet1.fNORVALIA, "SHARE")
         sx_SetOrder(sx_TagArea("NORVALIA1"))
-        sx_Seek(mCliCode)
+        sx_Seek(pCliCode)
         If sx_Found() = True Then
-            sx_GetString("C_METHOD")
-            sx_GetString("C_RESP")
+            pMethod = sx_GetString("C_METHOD")
+            pResp = sx_GetString("C_RESP")
             sx_GetString("C_ADDR_1") : '                       // morada (do seguro)
             sx_GetString("C_ADDR_2") : '                       // morada (do seguro)
             sx_GetString("C_CITY") : '                         // morada (do seguro)
@@ -329,13 +331,13 @@ Public Class PCFORC_Create
             sx_GetString("C_COUNTRY") : '                      // morada (do seguro)
             sx_GetString("C_VEND") : '                         // vendedor
             pPedeDt = Today
-            sx_GetString("C_SIN") : '                          // numero de contribuinte
-            sx_GetString("C_ADDR_1") : '                       // morada
-            sx_GetString("C_ADDR_2") : '                       // morada
-            sx_GetString("C_CITY") : '                         // morada
-            sx_GetString("C_POSTAL") : '                       // morada
-            sx_GetString("C_PTL_NM") : '                       // morada
-            sx_GetString("C_COUNTRY") : '                      // morada
+            pSin = sx_GetString("C_SIN") : '                   // numero de contribuinte
+            pAddr1 = sx_GetString("C_ADDR_1") : '              // morada
+            pAddr2 = sx_GetString("C_ADDR_2") : '              // morada
+            pCity = sx_GetString("C_CITY") : '                 // morada
+            pPostal = sx_GetString("C_POSTAL") : '             // morada
+            pPtlNm = sx_GetString("C_PTL_NM") : '              // morada
+            pCountry = sx_GetString("C_COUNTRY") : '           // morada
             sx_GetString("C_WARN") : '                         // Observacoes
             sx_GetString("C_PLAF_MOE") : '                     // moeda do plafond desta empresa
             Dim c
