@@ -231,7 +231,9 @@ Public Class PCFPRO_Fabrico_Aplica_Transformação
     End Function
 
     Private Sub sQuant_Change(sender As Object, e As EventArgs) Handles sQuant.Change
-        ' Disabled while it is rebuilt, since every change of quantity redraws the whole list.
+        ' Disabled while it is rebuilt, since every change of quantity redraws the whole list. A
+        ' quantity that is no number leaves no lines, so Aplica refuses it.
+        If Not IsNumeric(sQuant.Text) Then Grid1.Rows.Count = 1 : Exit Sub
         Grid1.Enabled = False
         Show_Data()
         Grid1.Enabled = True

@@ -731,6 +731,7 @@ Public Class ProductsTests
                            fl.btnAdd.PerformClick()
                            Assert.True(Jobs.Until(Function() fl.Enabled)) ' Mono leaves it disabled under the disposed dialog
                            Dialogs.Answer(Sub(a)
+                                              DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "x" ' a slip of the key first
                                               DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).sQuant.Text = "2"
                                               Dialogs.Press("OK")
                                               DirectCast(a, PCFPRO_Fabrico_Aplica_Transformação).btnApply.PerformClick()
