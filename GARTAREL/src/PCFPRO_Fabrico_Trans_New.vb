@@ -566,15 +566,20 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
         '***************************************
         ' Grava todos os items
         '***************************************
-        For i = 1 To Grid1.Rows.Count - 1
-            mType = Grid1.GetData(i, 0) ' Show_Data leaves column 0 blank: every line is consumed ("3")
-            w_product = Grid1.GetData(i, 1)
-            w_pname = Grid1.GetData(i, 2)
-            w_quant = CDbl(Grid1.GetData(i, 3))
-            w_unit = CDbl(Grid1.GetData(i, 4))
+        For i = 1 To Grid1.Rows.Count ' the last pass is the output product dropped on the group box, if any
+            If i = Grid1.Rows.Count Then
+                If Trim(sProd.Text) = "" Then Exit For
+                mType = "Produz" : w_product = sProd.Text : w_pname = sName.Text : w_quant = CDbl(sQuant.Text) : w_unit = CDbl(sUnit.Text)
+            Else
+                mType = Grid1.GetData(i, 0) ' Show_Data leaves column 0 blank: every line is consumed ("3")
+                w_product = Grid1.GetData(i, 1)
+                w_pname = Grid1.GetData(i, 2)
+                w_quant = CDbl(Grid1.GetData(i, 3))
+                w_unit = CDbl(Grid1.GetData(i, 4))
+            End If
             sx_AppendBlank()
             sx_Rlock(sx_RecNo())
-            ' Rows whose first cell trims to "Produz" get A_TYPE "0", and all other rows get "3".
+            ' The output product ("Produz") gets A_TYPE "0" and comes into stock; the lines get "3".
             If Trim(mType) = "Produz" Then
                 sx_PutString("A_TYPE", "0")
             Else
@@ -607,7 +612,7 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
             sx_PutString("A_UTIME", Now.ToShortTimeString)
             sx_PutString("A_UPROG", "W/TRF")
 
-            xUpdatePro("Add", w_product, "3", w_quant, w_lote, w_docdate, 0, "")
+            xUpdatePro("Add", w_product, If(Trim(mType) = "Produz", "0", "3"), w_quant, w_lote, w_docdate, 0, "")
             sx_Select(mMov) ' xUpdatePro closes the product table it opened
             sx_Commit()
         Next i

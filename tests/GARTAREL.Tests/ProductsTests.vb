@@ -526,18 +526,18 @@ Public Class ProductsTests
         Assert.Equal(Code & " ABC000000002 Kit de parafusos", shown)
     End Sub
 
-    ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, "Salva": the
-    ' transformation is kept and the screw goes out of stock.
+    ' A transformation made by hand (transformations' menu "Adiciona"): the screw dragged into its lines, the kit onto
+    ' the output, "Salva": the transformation is kept, the screw goes out of stock and the kit comes in.
     <Fact>
     Public Sub Transformation_by_hand_consumes_the_lines()
         Products(Sub(l)
-                     AddProduct(l)
+                     AddProduct(l) : AddProduct(l, "ABC000000002", "Kit")
                      Dialogs.Answer(Sub(f)
                                         Dialogs.Answer(Sub(n)
                                                            Dim t = DirectCast(n, PCFPRO_Fabrico_Trans_New)
                                                            t.sNomeTransf.Text = "Acerto" : t.sProduct.Text = "ABC"
                                                            Invoke(t.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-                                                           Drop(t.Grid2, 0, t.Grid1)
+                                                           Drop(t.Grid2, 0, t.Grid1) : Drop(t.Grid2, 1, t.GroupBox1)
                                                            Dialogs.Press("OK")
                                                            t.btnApply.PerformClick()
                                                        End Sub)
@@ -548,8 +548,10 @@ Public Class ProductsTests
                  End Sub)
         Dim num = Field(Lasernet1.fPCFTRA, "PCFTRA1", "", "T_NUMBER")
         Assert.Equal("Acerto", Trim(Field(Lasernet1.fPCFTRA, "PCFTRA1", num, "T_DESCR")))
-        Assert.Equal("3", Field(Lasernet1.fPCFMOV, "PCFMOVD", num, "A_TYPE"))
+        Assert.Equal(Code, Trim(Field(Lasernet1.fPCFMOV, "PCFMOVA", num & "3", "A_PRODUCT")))
+        Assert.Equal("ABC000000002", Trim(Field(Lasernet1.fPCFMOV, "PCFMOVA", num & "0", "A_PRODUCT")))
         Assert.Equal(-1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", Code, "P_QUAN_A")))
+        Assert.Equal(1.0, Val(Field(Lasernet1.fPCFPRO, "PCFPRO1", "ABC000000002", "P_QUAN_A")))
     End Sub
 
     ' A client order from a quote (Encomendas Cli, "Adiciona a partir de Orçamento", the quote, Salva): PCFORC_Create
