@@ -659,20 +659,26 @@ Public Class ProductsTests
     End Sub
 
     ' The generic information of the company that has its own screen for it (PCFPRO_Generic_Info_Mig, chosen by the
-    ' company's NIF, read at the start): a client's open order of the product is listed under the client orders.
+    ' company's NIF, read at the start): a client's open order of the product is listed under the client orders, and
+    ' the 5 ordered by clients take the virtual stock to -5.
     <Fact>
     Public Sub Generic_information_lists_the_client_orders()
         sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_CONTRIB", "502884347") : sx_Commit() : sx_Close()
         Assert.True(GARTAREL_Start.xInicializa())
-        Dim rows = -1
+        Dim rows = -1, virt = ""
         Products(Sub(l)
                      AddProduct(l)
+                     XUSE(Lasernet1.fPCFPRO, "RW") : sx_SetOrder(sx_TagArea("PCFPRO1")) : sx_Seek(Code) : sx_PutDouble("P_ENC_CLI", 5.0) : sx_Commit() : sx_Close()
                      Jobs.AddRecord(Lasernet1.fPCFICL, "I_STATUS", "A", "I_CLIENT", "C0000001", "I_NUMBER", "00000001", "I_PRODUCT", Code, "I_QUANT", 5.0,
                                     "I_DATE", Format(Today, "yyyy/MM/dd"))
                      Tool(l.Toolbar1, "Limpa")
-                     Run(l, "GenericProd", Sub(f) rows = DirectCast(f, PCFPRO_Generic_Info_Mig).GridEncCli.Rows.Count)
+                     Run(l, "GenericProd", Sub(f)
+                                               rows = DirectCast(f, PCFPRO_Generic_Info_Mig).GridEncCli.Rows.Count
+                                               virt = DirectCast(f, PCFPRO_Generic_Info_Mig).sStkVirtual.Text
+                                           End Sub)
                  End Sub)
         Assert.Equal(1, rows)
+        Assert.Equal("-5", virt)
     End Sub
 
     ' "Transacções" on the product: the sale of 3 (AddSale) is listed as an output to the client, the stock after it -3.
