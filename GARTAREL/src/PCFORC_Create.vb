@@ -121,7 +121,7 @@ Public Class PCFORC_Create
 
     ''' <summary>
     ''' The warning only informs the user; the header write and item copy still run after it is
-    ''' closed.
+    ''' closed. The form then closes, so Desiste cannot hand back the number of the order saved.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
@@ -134,7 +134,7 @@ Public Class PCFORC_Create
 
         'Transfer Items Here
         xTransfereItens()
-
+        Me.Dispose()
 
     End Sub
 

@@ -585,12 +585,12 @@ Public Class ProductsTests
         Assert.Equal("ENC00001 ORC00007 Cliente Um (C0000001)", shown)
         Assert.Equal("ENC00001", reserved)
         Assert.Equal("ENC00000", encNum())
-        ' OK: the order header takes the client's tax number and address from the client file.
+        ' OK: the order header takes the client's tax number and address from the client file; the number stays taken.
         XUSE(Lasernet1.fNORVALIA, "RW") : sx_AppendBlank() : sx_PutString("C_CLIENT", "C0000001") : sx_PutString("C_SIN", "501234567") : sx_PutString("C_CITY", "Porto") : sx_Commit() : sx_Close()
         Dialogs.Answer(Sub(f)
                            Dialogs.Answer(Sub(o)
                                               DirectCast(o, PCFORC_Create).btnOK.PerformClick()
-                                              o.DialogResult = DialogResult.Cancel
+                                              If Not o.IsDisposed Then DirectCast(o, PCFORC_Create).btnCancel.PerformClick() ' the user leaves with Desiste
                                           End Sub)
                            DirectCast(f, PCF132_Copia_Orçamento).Grid2.ActiveRow = DirectCast(f, PCF132_Copia_Orçamento).Grid2.Rows(0)
                            DirectCast(f, PCF132_Copia_Orçamento).btnSave.PerformClick()
@@ -598,6 +598,7 @@ Public Class ProductsTests
                        End Sub)
         CType(Lasernet1.FL80, PCFL80_Lista).miAdddeOrc.PerformClick()
         Assert.Equal("501234567 Porto", Trim(Field(Lasernet1.fPCFECL, "PCFECL1", "ENC00001", "E_SIN")) & " " & Trim(Field(Lasernet1.fPCFECL, "PCFECL1", "ENC00001", "E_CITY")))
+        Assert.Equal("ENC00001", encNum())
     End Sub
 
     ' PCFACT_New (a new CRM activity; no screen of the program opens it, so the test does): client chosen and Enter,
