@@ -760,7 +760,8 @@ Partial Public Class PCFPRO_Fabrico_Trans_New
     Private Sub sQuant_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles sQuant.Change
 
         ' This keeps the total and recomputes the unit from it, as Show_Data does. Example: a
-        ' total of 22.5 and a quantity of 3 show 7.5.
+        ' total of 22.5 and a quantity of 3 show 7.5. A quantity that is no number becomes 0.
+        If Not IsNumeric(sQuant.Text) Then sQuant.Text = 0 : Exit Sub
         If mLoaded = True Then
             'ACERTO DE CUSTOS
             If sQuant.Text > 0 Then

@@ -536,6 +536,7 @@ Public Class ProductsTests
                                         Dialogs.Answer(Sub(n)
                                                            Dim t = DirectCast(n, PCFPRO_Fabrico_Trans_New)
                                                            t.sNomeTransf.Text = "Acerto" : t.sProduct.Text = "ABC"
+                                                           t.sQuant.Text = "x" : t.sQuant.Text = "1" ' a slip of the key first
                                                            Invoke(t.sProduct, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                                                            Drop(t.Grid2, 0, t.Grid1) : Drop(t.Grid2, 1, t.GroupBox1)
                                                            Dialogs.Press("OK")
