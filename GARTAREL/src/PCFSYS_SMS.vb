@@ -320,7 +320,8 @@ Public Class PCFSYS_SMS
         Dim msmApi As SMS
         Dim failNumbers As Object
         msmApi = New SMS
-        msmApi.QueryCoverage("351" & Trim(sPhone.Text))
+        msmApi.Authenticate(mSMSApi, mSMSConta, mSMSPassword, True)
+        failNumbers = msmApi.QueryCoverage("351" & Trim(sPhone.Text))
         MsgBox(Trim(sPhone.Text) & " " & failNumbers, MsgBoxStyle.Information)
     End Sub
 

@@ -372,8 +372,8 @@ Public Class SystemTests
     End Sub
 
     ' SMS: the first use creates PCFSMS; a company with no gateway account may not send; the list shows the operator's
-    ' own messages, the gateway's balance gives the range of messages, a message with no gateway id has no known cost
-    ' and one is deleted.
+    ' own messages, the gateway's balance gives the range of messages, the number check shows the gateway's answer, a
+    ' message with no gateway id has no known cost and one is deleted.
     <Fact>
     Public Sub SMS_list_balance_cost_and_delete()
         Dim sms = Sub(job As Action(Of PCFSYS_SMS))
@@ -382,9 +382,11 @@ Public Class SystemTests
                   End Sub
         sms(Sub(f)
                 f.btnAdd.PerformClick()
+                f.sPhone.Text = "912345678" : f.VerificaNúmeroToolStripMenuItem.PerformClick()
                 f.btnReturn.PerformClick()
             End Sub)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("necessário criar uma conta Clickatel"))
+        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("912345678 ERR: 001"))
         sx_Use(Lasernet1.fPCFSMS, "S", OPEN_READWRITE, SDEFOX)
         For Each o In {"ADM", "OP2", "ADM"}
             sx_AppendBlank() : sx_PutString("S_OPER", o) : sx_PutString("S_NAME", "Para " & o & sx_RecNo()) : sx_Commit()
