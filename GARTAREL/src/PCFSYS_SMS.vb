@@ -147,10 +147,10 @@ Public Class PCFSYS_SMS
             mCharge = msmApi.GetMsgCharge(True, resp)
             mPos1 = InStr(mCharge, "charge: ", CompareMethod.Binary) + 8
             mPos2 = InStr(mCharge, " status: ", CompareMethod.Binary)
-            ' The charge text is read between "charge: " and " status: ", and that number is
-            ' multiplied by 0.044 to get the stored cost. For example, "charge: 1.5 status: ..."
-            ' gives 1.5 × 0.044 = 0.066.
-            mVal = Mid(mCharge, mPos1, mPos2 - mPos1) * 0.044
+            ' The charge text is read between "charge: " and " status: ", and that number (point as
+            ' decimal, whatever the culture) is multiplied by 0.044 to get the stored cost. For example,
+            ' "charge: 1.5 status: ..." gives 1.5 × 0.044 = 0.066.
+            mVal = Val(Mid(mCharge, mPos1, mPos2 - mPos1)) * 0.044
         Else
             ' A failed send is still recorded, but with an empty id, so the cost menu later shows
             ' "Custo desconhecido" for it. The cost is then fixed by the number's first two
@@ -445,7 +445,7 @@ Public Class PCFSYS_SMS
                     mPos2 = InStr(result, " status: ", CompareMethod.Binary)
                     ' The parsing and the 0.044 factor are the same as in btnSend_Click, so a
                     ' change to one must be made in both.
-                    mVal = Strings.Mid(result, mPos1, mPos2 - mPos1) * 0.044
+                    mVal = Val(Strings.Mid(result, mPos1, mPos2 - mPos1)) * 0.044
                     MsgBox("Custo:" & mVal, MsgBoxStyle.Information)
                 Else
                     MsgBox("Custo desconhecido", MsgBoxStyle.Critical, mSystemName)
