@@ -149,8 +149,9 @@ Public Class PCFSYS_SMS
             mPos2 = InStr(mCharge, " status: ", CompareMethod.Binary)
             ' The charge text is read between "charge: " and " status: ", and that number (point as
             ' decimal, whatever the culture) is multiplied by 0.044 to get the stored cost. For example,
-            ' "charge: 1.5 status: ..." gives 1.5 × 0.044 = 0.066.
-            mVal = Val(Mid(mCharge, mPos1, mPos2 - mPos1)) * 0.044
+            ' "charge: 1.5 status: ..." gives 1.5 × 0.044 = 0.066. A reply with no charge (an error)
+            ' leaves the cost at 0, and the cost menu can ask for it again by the id.
+            If mPos2 > mPos1 Then mVal = Val(Mid(mCharge, mPos1, mPos2 - mPos1)) * 0.044
         Else
             ' A failed send is still recorded, but with an empty id, so the cost menu later shows
             ' "Custo desconhecido" for it. The cost is then fixed by the number's first two
@@ -444,9 +445,14 @@ Public Class PCFSYS_SMS
                     mPos1 = InStr(result, "charge: ", CompareMethod.Binary) + 8
                     mPos2 = InStr(result, " status: ", CompareMethod.Binary)
                     ' The parsing and the 0.044 factor are the same as in btnSend_Click, so a
-                    ' change to one must be made in both.
-                    mVal = Val(Strings.Mid(result, mPos1, mPos2 - mPos1)) * 0.044
-                    MsgBox("Custo:" & mVal, MsgBoxStyle.Information)
+                    ' change to one must be made in both. A reply with no charge (an error) leaves
+                    ' the cost unknown.
+                    If mPos2 > mPos1 Then
+                        mVal = Val(Strings.Mid(result, mPos1, mPos2 - mPos1)) * 0.044
+                        MsgBox("Custo:" & mVal, MsgBoxStyle.Information)
+                    Else
+                        MsgBox("Custo desconhecido", MsgBoxStyle.Critical, mSystemName)
+                    End If
                 Else
                     MsgBox("Custo desconhecido", MsgBoxStyle.Critical, mSystemName)
                 End If

@@ -373,7 +373,7 @@ Public Class SystemTests
 
     ' SMS: the first use creates PCFSMS; a company with no gateway account may not send; the list shows the operator's
     ' own messages, the gateway's balance gives the range of messages, the number check shows the gateway's answer, a
-    ' message with no gateway id has no known cost and one is deleted.
+    ' message with no gateway id, or whose charge the gateway does not give, has no known cost and one is deleted.
     <Fact>
     Public Sub SMS_list_balance_cost_and_delete()
         Dim sms = Sub(job As Action(Of PCFSYS_SMS))
@@ -389,7 +389,7 @@ Public Class SystemTests
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("912345678 ERR: 001"))
         sx_Use(Lasernet1.fPCFSMS, "S", OPEN_READWRITE, SDEFOX)
         For Each o In {"ADM", "OP2", "ADM"}
-            sx_AppendBlank() : sx_PutString("S_OPER", o) : sx_PutString("S_NAME", "Para " & o & sx_RecNo()) : sx_Commit()
+            sx_AppendBlank() : sx_PutString("S_OPER", o) : sx_PutString("S_NAME", "Para " & o & sx_RecNo()) : sx_PutString("S_SMSID", If(sx_RecNo() = 3, "ID3", "")) : sx_Commit()
         Next
         sx_Close()
         Dim names As New List(Of String)
@@ -397,13 +397,14 @@ Public Class SystemTests
                 For r = 1 To f.Grid1.Rows.Count - 1 : names.Add(Trim(CStr(f.Grid1.GetData(r, 6)))) : Next
                 f.VerificaSaldoToolStripMenuItem.PerformClick()
                 f.miCustoSMS.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
+                f.miCustoSMS.PerformClick() : f.Grid1.Row = 2 : Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
                 Dialogs.Press("Yes")
                 f.EliminaSMSToolStripMenuItem.PerformClick() : f.Grid1.Row = 1 : Raise(f.Grid1, "OnDoubleClick", EventArgs.Empty)
                 f.btnReturn.PerformClick()
             End Sub)
         Assert.Equal({"Para ADM1", "Para ADM3"}, names)
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("permite enviar entre 0 e 0 mensagens"))
-        Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Custo desconhecido"))
+        Assert.Equal(2, Dialogs.Seen.Where(Function(x) x.Contains("Custo desconhecido")).Count())
         Assert.Equal({"Para OP22", "Para ADM3"}, Rows(Lasernet1.fPCFSMS, "S_NAME"))
     End Sub
 
