@@ -301,7 +301,7 @@ Public Class PCFOPE_New
         If (imageId <> 0) Then
             Me.Viewer1.SetNativeImage(Me.Imaging1.GetNativeImage())
             Me.Viewer1.ImageClosed()
-            Dim strFile As String
+            Dim strFile As String = Dranovik1.mPath1 + "PIMAGES\IMG_" + Trim(Dranovik1.mProduct) + ".jpg"
             Me.Imaging1.SaveAsJpeg(strFile, 90)
             Me.Imaging1.CloseImage(imageId)
         End If
@@ -311,8 +311,9 @@ Public Class PCFOPE_New
 
         Me.Refresh()
 
-        Dim pPath As String
-        sPhoto.Text = pPath + "\IMG_" + Trim(Dranovik1.mProduct) + ".jpg"
+        ' The photo field names the saved file only when an image was acquired.
+        Dim pPath As String = Dranovik1.mPath1 + "PIMAGES"
+        If (imageId <> 0) Then sPhoto.Text = pPath + "\IMG_" + Trim(Dranovik1.mProduct) + ".jpg"
         sPhoto.Refresh()
 
         Viewer1.ZoomMode = GdPicturePro4.ViewerZoomMode.ZoomModeFitToControl

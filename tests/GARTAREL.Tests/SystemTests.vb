@@ -294,13 +294,14 @@ Public Class SystemTests
     End Sub
 
     ' New operator (PCFOPE_New, opened from WELNORIA's operator list): PCFOPE and PCFOPP records, the next id from PCFCNF
-    ' and the operator's own files copied from the F0000 templates.
+    ' and the operator's own files copied from the F0000 templates; a scan that gave no image leaves no photo.
     <Fact>
     Public Sub New_operator_added()
         sx_Use(Lasernet1.fPCFCNF, "C", OPEN_READWRITE, SDEFOX) : sx_PutString("R_OPER_ID", "0001") : sx_Commit() : sx_Close()
         Dialogs.Answer(Sub(d)
                            Dim f = DirectCast(d, PCFOPE_New)
                            f.sOper.Text = "OP2" : f.sName.Text = "Operador Dois" : f.sPass.Text = "2222" : f.sPassEnc.Text = "3333" : f.sPC.Text = "PC2"
+                           f.UltraTabControl1.SelectedTab = f.UltraTabControl1.Tabs(1) : f.btnSavePic.PerformClick()
                            f.btnSave.PerformClick()
                            f.btnReturn.PerformClick()
                        End Sub)
@@ -309,6 +310,7 @@ Public Class SystemTests
         Assert.Equal({"0002"}, Rows(Lasernet1.fPCFOPE, "O_OPER_ID", "O_OPER='OP2'"))
         Assert.Equal({"Operador Dois"}, Rows(Lasernet1.fPCFOPE, "O_NAME", "O_OPER='OP2'"))
         Assert.Equal({"Operador Dois"}, Rows(Lasernet1.fPCFOPP, "O_NAME", "O_OPER='OP2'"))
+        Assert.Equal({""}, Rows(Lasernet1.fPCFOPP, "O_PHOTO", "O_OPER='OP2'"))
         Assert.Equal({"0002"}, Rows(Lasernet1.fPCFCNF, "R_OPER_ID"))
         Assert.True(IO.File.Exists(Lasernet1.mPath2 & "F0002COL.DBF"))
         Assert.Contains(Dialogs.Seen, Function(x) x.Contains("Novo Operador adicionado ao sistema!"))
