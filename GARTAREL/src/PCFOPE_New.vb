@@ -326,7 +326,7 @@ Public Class PCFOPE_New
         Dim openFileDialog1 As New OpenFileDialog()
 
 
-        openFileDialog1.Filter = "*.jpg|*.bmp"
+        openFileDialog1.Filter = "*.jpg|*.jpg|*.bmp|*.bmp"
         openFileDialog1.Title = "Seleccione um ficheiro"
 
         ' Browsing starts in the PImages folder under mPath1.
