@@ -197,8 +197,10 @@ Public Class SystemTests
     End Sub
 
     ' Barcodes: two added through BAR_Nova, one renamed through Modifica and a double-click (BAR_Modify), one deleted.
+    ' BAR_Modify saves nothing while the product code is not of 8 characters or the barcode not of 13.
     <Fact>
     Public Sub Barcodes_add_modify_delete()
+        Dim kept As New List(Of String)
         Dim nova = Sub(refe As String, barras As String)
                        Dialogs.Answer(Sub(d)
                                           Dim n = DirectCast(d, BAR_Nova)
@@ -211,14 +213,18 @@ Public Class SystemTests
                            nova("REF00001", "5601234500011") : f.AdicionaToolStripMenuItem.PerformClick()
                            nova("REF00002", "5601234500028") : f.AdicionaToolStripMenuItem.PerformClick()
                            Dialogs.Answer(Sub(m)
-                                              DirectCast(m, BAR_Modify).sNome.Text = "Mudado"
-                                              DirectCast(m, BAR_Modify).btnConfirma.PerformClick()
+                                              Dim b = DirectCast(m, BAR_Modify)
+                                              b.sProd.Text = "REF0001" : b.btnConfirma.PerformClick()
+                                              b.sProd.Text = "REF00001" : b.sBarras.Text = "560123450001" : b.btnConfirma.PerformClick()
+                                              kept.AddRange(Rows(Lasernet1.fPSIBAR, "B_REF").Concat(Rows(Lasernet1.fPSIBAR, "B_BARRAS")))
+                                              b.sBarras.Text = "5601234500011" : b.sNome.Text = "Mudado" : b.btnConfirma.PerformClick()
                                           End Sub)
                            f.ModificaToolStripMenuItem.PerformClick() : f.Grid5.Row = 1 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
                            f.EliminaToolStripMenuItem.PerformClick() : f.Grid5.Row = 2 : Raise(f.Grid5, "OnDoubleClick", EventArgs.Empty)
                            f.btnReturn.PerformClick()
                        End Sub)
         Tool(DirectCast(Lasernet1.F180, PCF180_Lista).MainMenu01, "miBarras")
+        Assert.Equal({"REF00001", "REF00002", "5601234500011", "5601234500028"}, kept)
         Assert.Equal({"REF00001"}, Rows(Lasernet1.fPSIBAR, "B_REF"))
         Assert.Equal({"Mudado"}, Rows(Lasernet1.fPSIBAR, "B_NOME"))
         Assert.Equal({"5601234500011"}, Rows(Lasernet1.fPSIBAR, "B_BARRAS"))
