@@ -157,7 +157,7 @@ Public Class PCFOPE_New
         While w_ok = True
             NewOpe = Mid(CStr(Val(CodOpe) + 10001), 2, 4)
             MsgBox(NewOpe)
-            If File.Exists("\pcffiles\user\F" + NewOpe + "COL.dbf") = True Then
+            If File.Exists(Dranovik1.mPath2 + "F" + NewOpe + "COL.dbf") = True Then
                 CodOpe = NewOpe
             Else
                 Call sx_putstring("R_OPER_ID", NewOpe)
