@@ -151,6 +151,10 @@ Inherits System.Windows.Forms.Form
             Exit Sub
         End If
 
+        ' CDbl throws on empty or non-numeric text, so the capital is converted here, before the
+        ' table is opened and its record locked.
+        Dim CAPITAL As Double = CDbl(sCapital.Text)
+
         XUSE(fPCFCNF, "RW")
         sx_GoTop()
         ' The configuration lives in the first record only. It is locked here and released by
@@ -169,9 +173,7 @@ Inherits System.Windows.Forms.Form
         sx_PutString("R_PHONES", sPhones.Text)
         sx_PutString("R_TELEX", sTelex.Text)
         sx_PutString("R_FAX", sFax.Text)
-        ' CDbl raises an exception on empty or non-numeric text, so sx_Commit and the message
-        ' below are not reached.
-        sx_PutDouble("R_CAPITAL", CDbl(sCapital.Text))
+        sx_PutDouble("R_CAPITAL", CAPITAL)
         sx_PutString("R_CAP_MOE", scapMoe.Text)
         sx_PutString("R_REG_1", sReg1.Text)
         sx_PutString("R_REG_2", sReg2.Text)
