@@ -376,7 +376,7 @@ Partial Public Class PCFN01_Main_Ver4
                     xAPPD = Format(CDate(xx_GetDateString("F_PREV_DT")), "yyyy-MM-dd")
                 End If
 
-                If mDocTp = "$" Or mDocTp = "X" Then
+                If (mDocTp = "$" Or mDocTp = "X") And xLoc <> "00" Then
                     sx_Select(xSA2)
                 Else
                     sx_Select(xSA1)
