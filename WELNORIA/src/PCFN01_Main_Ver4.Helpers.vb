@@ -128,8 +128,7 @@ Partial Public Class PCFN01_Main_Ver4
         xml1.WriteEndElement()
 
         xml1.WriteStartElement("TaxPointDate")
-        Dim mDr02
-        xml1.WriteString(mDr02)
+        xml1.WriteString(mDate)
         xml1.WriteEndElement()
 
         xml1.WriteStartElement("References")
