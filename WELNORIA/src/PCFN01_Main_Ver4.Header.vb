@@ -37,6 +37,9 @@ Partial Public Class PCFN01_Main_Ver4
         cADDR = Trim(sx_GetString("R_ADDR_1")) & " " & Trim(sx_GetString("R_ADDR_2"))
         cDISTRIB = Trim(sx_GetString("R_ADDR_3"))
         cLOCAL = Trim(sx_GetString("R_ADDR_2"))
+        mOurAddr = cADDR
+        mOurCity = cDISTRIB
+        mOurPostal = cLOCAL
         ' The country is always written as PT, whatever R_COUNTRY holds.
         cCOUNTRY = "PT"
         cTEL = Trim(sx_GetString("R_PHONES"))

@@ -518,7 +518,7 @@ Partial Public Class PCFN01_Main_Ver4
                 xml1.WriteString("0")
                 xml1.WriteEndElement() '<LocationID></LocationID>
                 xml1.WriteStartElement("Address")
-                GravaAddressDetails(xml1, mWarCity, mWarPctl, mWarAdress, "PT")
+                GravaAddressDetails(xml1, mOurAddr, mOurCity, mOurPostal, "PT")
                 xml1.WriteEndElement() '<Address></Address>
                 xml1.WriteEndElement() '<ShipFrom></ShipFrom>
 
