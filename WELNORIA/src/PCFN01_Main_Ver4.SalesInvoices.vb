@@ -615,7 +615,7 @@ Partial Public Class PCFN01_Main_Ver4
 
                 xml1.WriteStartElement("Address")
 
-                Call GravaAddressDetails(xml1, xFromStreet, xFromCity, xFromPtlNm, "PT")
+                Call GravaAddressDetails(xml1, mOurAddr, mOurCity, mOurPostal, "PT")
 
                 xml1.WriteEndElement()
 
