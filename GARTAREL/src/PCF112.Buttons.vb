@@ -86,7 +86,7 @@ Partial Public Class PCF112
         sx_PutDateString("F_CARG_DT", sCargDt.Text)
         sx_PutString("F_CARG_HR", sCargHr.Text)
         sx_PutString("F_DCARG", sLocDecarg.Text)
-        sx_PutDateString("F_DCARG_DT", sCargDt.Text)
+        sx_PutDateString("F_DCARG_DT", sDcargDt.Text)
         sx_PutString("F_DCARG_HR", sDCargHr.Text)
         sx_PutString("F_PED_MTV", sMotivo.Text)
         sx_PutString("F_PED_OPER", sPedidoPor.Text)
