@@ -609,7 +609,7 @@ Public Class PCFL25_Modify
         ToolTip1.SetToolTip(btnPrev, mText25)
         ToolTip1.SetToolTip(btnNext, mText26)
     End Function
-    Private Sub sDesc1_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles sDesc1.Change
+    Private Sub sDesc1_Change(ByVal sender As Object, ByVal e As System.EventArgs)
         sDesct2.Text = 0
         sDesct3.Text = 0
         sDesct4.Text = 0

@@ -279,14 +279,14 @@ Public Class OrdersTests
         Assert.Equal({24.6, 0}, SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Select(Function(r) SalesStart.Num(r("E_TOTAL"))).ToArray())
     End Sub
 
-    ' The chosen order's lines (V → Detalhes, Enter → PCFL23), M and Enter on the second line → PCFL25, 7 units
-    ' saved: that line changes and the order's total follows ((2 + 7) × 10 + 23%).
+    ' The chosen order's lines (V → Detalhes, Enter → PCFL23), M and Enter on the second line → PCFL25, 7 units and a
+    ' new description saved: that line changes, keeps its 2nd discount, and the order's total follows.
     <Fact>
     Public Sub Modify_the_chosen_order_line()
         SalesStart.Put(Lasernet1.fPCFECL, "E_NUMBER", "ENC00001", "E_CLIENT", SalesStart.Cli, "E_NAME", "Cliente de Teste", "E_STATUS", "A", "E_DATE", Format(Today, "yyyyMMdd"))
         For Each l In {"002", "004"}
             SalesStart.Put(Lasernet1.fPCFICL, "I_NUMBER", "ENC00001", "I_CLIENT", SalesStart.Cli, "I_PRODUCT", SalesStart.Prod, "I_LINHA", l, "I_STATUS", "A",
-                           "I_QUANT", 2, "I_UNIT", 10, "I_IVA", 23, "I_IVA_TP", "+", "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"))
+                           "I_QUANT", 2, "I_UNIT", 10, "I_DESCT2", 10, "I_IVA", 23, "I_IVA_TP", "+", "I_DATE", Format(Today, "yyyyMMdd"), "I_PREVISTA", Format(Today, "yyyyMMdd"))
         Next
         Dim chosen As Integer
         FL80.mxSeqNum.PerformClick()
@@ -298,6 +298,7 @@ Public Class OrdersTests
                            chosen = CInt(l23.Grid1.GetData(2, l23.Grid1.Cols.Count - 1))
                            Dialogs.Answer(Sub(g)
                                               DirectCast(g, PCFL25_Modify).sQuant.Text = "7"
+                                              DirectCast(g, PCFL25_Modify).sDesc1.Text = "CHAPA NOVA"
                                               DirectCast(g, PCFL25_Modify).btnSave.PerformClick()
                                           End Sub)
                            SalesStart.Key(l23.Grid1, Keys.M, "M"c)
@@ -306,9 +307,9 @@ Public Class OrdersTests
                            l23.btnReturn.PerformClick()
                        End Sub)
         SalesStart.Key(FL80.Grid1, Keys.Enter, ChrW(13))
-        Dim q = SalesStart.Rows(Lasernet1.fPCFICL, "I_QUANT").Select(Function(r) SalesStart.Num(r("I_QUANT"))).ToArray()
+        Dim q = SalesStart.Rows(Lasernet1.fPCFICL, "I_QUANT", "I_DESCT2").Select(Function(r) SalesStart.Num(r("I_QUANT")) * 100 + SalesStart.Num(r("I_DESCT2"))).ToArray()
         Assert.True(chosen = 2, String.Join("; ", Dialogs.Seen))
-        Assert.Equal({2.0, 7.0}, q)
+        Assert.Equal({210.0, 710.0}, q)
         Assert.Equal(110.7, SalesStart.Num(SalesStart.Rows(Lasernet1.fPCFECL, "E_TOTAL").Single()("E_TOTAL")))
     End Sub
 
