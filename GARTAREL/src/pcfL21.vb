@@ -203,8 +203,8 @@ Public Class pcfL21
 
         End If
 
-        ' Disabled to block a second save. It is re-enabled only on the duplicate path, because a
-        ' successful save disposes the form.
+        ' Disabled to block a second save. It is re-enabled only on the duplicate and invalid date
+        ' paths, because a successful save disposes the form.
         btnSave.Enabled = False
 
         Dim B As Object, C As Object
@@ -253,7 +253,9 @@ Public Class pcfL21
 
         End If
 
-        ' The implicit Date conversion throws if the text is not a valid date.
+        ' The implicit Date conversion throws if the text is not a valid date, so such a date is
+        ' refused here.
+        If Not IsDate(sPrevista.Text) Or Not IsDate(sDate.Text) Then btnSave.Enabled = True : MsgBox("Data inválida", MsgBoxStyle.Critical, Nothing) : Return
         Dim PED_DATE As Date = sPrevista.Text
 
         Dim ENC_DATE As Date = sDate.Text
@@ -575,9 +577,9 @@ Public Class pcfL21
 
         T = sPrevista.Text
 
-        ' Skips while the expected date is blank or still the mask placeholder. This handler also
-        ' runs when the order date changes.
-        If Mid(T, 1, 1) = " " Or T = "__/__/____" Or T = "" Then
+        ' Skips while the expected date is blank, still the mask placeholder, or either date is
+        ' incomplete or invalid. This handler also runs when the order date changes.
+        If Mid(T, 1, 1) = " " Or T = "__/__/____" Or T = "" Or Not IsDate(T) Or Not IsDate(sDate.Text) Then
 
             Exit Sub
 

@@ -91,7 +91,7 @@ Public Class OrdersTests
     End Sub
 
     ' A, the customer, USD chosen as the currency on the header (pcfL21): the exchange rate box shows, and the rate typed
-    ' there (1,1) is saved with the order.
+    ' there (1,1) is saved with the order; a first Salva with 31/02/2026 as the expected date is refused, saving nothing.
     <Fact>
     Public Sub New_order_in_dollars_takes_its_rate()
         Dim shown = False
@@ -104,6 +104,8 @@ Public Class OrdersTests
                            l21.sMoeda.SelectedIndex = 1
                            shown = l21.sCambio.Visible
                            l21.sCambio.Text = "1,1"
+                           l21.sPrevista.Text = "31/02/2026" : Dialogs.Press("OK") : l21.btnSave.PerformClick()
+                           l21.sPrevista.Text = Today.ToShortDateString()
                            l21.btnSave.PerformClick()
                        End Sub)
         SalesStart.Key(FL80.Grid1, Keys.A, "A"c)
