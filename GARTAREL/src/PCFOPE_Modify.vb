@@ -392,7 +392,7 @@ Public Class PCFOPE_Modify
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Dlg As New OpenFileDialog
-        Dlg.Filter = "*.jpg|*.bmp"
+        Dlg.Filter = "*.jpg|*.jpg|*.bmp|*.bmp"
         Dlg.Title = "Seleccione um ficheiro"
         Dlg.InitialDirectory = mPath1 + "\PImages"
         If Dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
