@@ -93,6 +93,8 @@ Public Class PCFIDE_Dados_Utilizador
             Exit Sub
         End If
 
+        ' The conversion throws on empty or non-numeric text, so it is done before the record lock.
+        Dim CAPITAL As Double = sCapital.Text
         DranovikX.XUSE(Dranovik1.fPCFCNF, "RW")
 
         ' Writes always go to the first record of the table, locked before the puts and committed
@@ -112,7 +114,7 @@ Public Class PCFIDE_Dados_Utilizador
         sx_PutString("R_PHONES", sPhones.Text)
         sx_PutString("R_TELEX", sTelex.Text)
         sx_PutString("R_FAX", sFax.Text)
-        sx_PutDouble("R_CAPITAL", sCapital.Text)
+        sx_PutDouble("R_CAPITAL", CAPITAL)
         sx_PutString("R_CAP_MOE", scapMoe.Text)
         sx_PutString("R_REG_1", sReg1.Text)
         sx_PutString("R_REG_2", sReg2.Text)
