@@ -218,9 +218,9 @@ Public Class NORVALIA_Análise_de_Preços
         sx_CreateExec()
         sx_Close()
         mArea = sx_Use(mTmpName, "Tmp", Lasernet1.OPEN_EXCLUSIVE, Lasernet1.SDEFOX)
-        ' The key CODIGO+DTOS(DATA) keeps each product's lines together in ascending date order.
-        ' The trimming pass relies on this, so it keeps the earliest n lines of each product.
-        mArea = sx_IndexTag(mTmpNtx, "TmpCdx1", "CODIGO+DTOS(DATA)", 0, 0, "")
+        ' The key CODIGO+DTOS(DATA) keeps each product's lines together in descending date order.
+        ' The trimming pass relies on this, so it keeps the latest n lines of each product.
+        mArea = sx_IndexTag(mTmpNtx, "TmpCdx1", "CODIGO+DTOS(DATA)", 0, 1, "")
         sx_Close()
         Dim mGuiasTotal, mOrcatlTotal As Object
         mGuiasTotal = 0
@@ -488,7 +488,7 @@ Public Class NORVALIA_Análise_de_Preços
 
         mTmp = sx_Use(mTmpName, "Temp", Lasernet1.OPEN_EXCLUSIVE, Lasernet1.SDEFOX)
         ' The count runs per product across both GUIA and ORC lines together. With sNumero 3, a
-        ' product with 5 lines has its 4th and 5th lines (by date) marked.
+        ' product with 5 lines has its two oldest lines marked.
         sx_SetOrder(sx_TagArea("TmpCdx1"))
         sx_GoTop()
         While sx_Eof() = 0

@@ -619,13 +619,15 @@ Public Class CustomersTests
         Dim k80 = Jobs.OpenList(Of PCFK80_Lista)("Orçamentos")
         Customer()
         Jobs.AddRecord(Lasernet1.fPCFPRO, "P_PRODUCT", "P001", "P_NAME", "PRODUTO UM", "P_VEN1E", 10.0)
-        Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "G", "A_STATUS", "C", "A_CLIENT", Code, "A_PRODUCT", "P001", "A_NUMBER", "00000001",
-                       "A_DATE", Format(Today, "yyyy/MM/dd"), "A_QUANT", 1.0, "A_UNIT", 9.0)
+        For Each d In {0, 2} ' two lines, 1 to be kept: the newest (9), not the one of two days ago (8)
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "G", "A_STATUS", "C", "A_CLIENT", Code, "A_PRODUCT", "P001", "A_NUMBER", "0000000" & d,
+                           "A_DATE", Format(Today.AddDays(-d), "yyyy/MM/dd"), "A_QUANT", 1.0, "A_UNIT", 9.0 - d / 2)
+        Next
         Dim xls = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Análise_de_Preços.xls")
         If File.Exists(xls) Then File.Delete(xls)
         Dim rows = 0
         Answer(Of NORVALIA_Análise_de_Preços)(Sub(a)
-                                                  a.sCli2.Text = Code.PadRight(8) & "Cliente de Teste" : a.sNumero.Text = "3"
+                                                  a.sCli2.Text = Code.PadRight(8) & "Cliente de Teste" : a.sNumero.Text = "1"
                                                   a.btnCalc.PerformClick()
                                                   rows = a.Grid2.Rows.Count
                                                   Dialogs.Press("No")
