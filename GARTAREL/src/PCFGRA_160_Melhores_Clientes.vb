@@ -714,7 +714,7 @@ Public Class PCFGRA_160_Melhores_Clientes
             btnPrint.Enabled = True
             btnCalcula.Enabled = True
             btnCopy.Enabled = True
-            sMapType.Enabled = True
+            sMapType.Enabled = opRent <> "S"
         End If
     End Function
 

@@ -288,7 +288,7 @@ Public Class ReportsTests
 
     ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula: the sales lines of this year (A_TYPE "2", credit notes
     ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first,
-    ' the other eight slots empty.
+    ' the other eight slots empty; the map type stays locked.
     <Fact>
     Public Sub Best_clients_chart()
         Dim l = Jobs.OpenList(Of PCF180_Lista)("")
@@ -298,8 +298,10 @@ Public Class ReportsTests
                            "A_NUMBER", "00000001", "A_DATE", d, "A_QUANT", r(3), "A_UNIT", r(4), "A_DESCT", r(5))
         Next
         Dim pts As New List(Of String)
+        Dim mapType = True
         Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
                                                          Jobs.Click(f.btnCalcula)
+                                                         mapType = f.sMapType.Enabled ' stays locked for ADM (opRent "S")
                                                          For Each p In f.Chart1.Series("Vendas").Points
                                                              pts.Add(Trim(p.AxisLabel) & "=" & p.YValues(0))
                                                          Next
@@ -308,6 +310,7 @@ Public Class ReportsTests
         Jobs.Tool(l.MainMenu01, "miGraMelhores")
         Assert.True(pts.Count = 10, String.Join(vbLf, Dialogs.Seen))
         Assert.Equal({"C002=270", "C001=80"}.Concat(Enumerable.Repeat("=0", 8)).ToArray(), pts.ToArray())
+        Assert.False(mapType)
     End Sub
 
     ' Imprime -> Controlo de Cortes -> PCFMAP_193 (from 1 Jan, lines without a cut number): the cable lines of delivery
