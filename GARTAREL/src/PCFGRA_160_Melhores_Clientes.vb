@@ -526,6 +526,11 @@ Public Class PCFGRA_160_Melhores_Clientes
             Call sx_SetSoftSeek(False)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
+            lExtract.Visible = False
+            UltraProgressBar1.Visible = False
+            btnCalcula.Enabled = True
+            btnCopy.Enabled = True
+            sMapType.Enabled = opRent <> "S"
         Else
 
             lExtract.Visible = True

@@ -288,7 +288,7 @@ Public Class ReportsTests
 
     ' Gráficos -> Melhores Clientes -> PCFGRA_160 -> Calcula: the sales lines of this year (A_TYPE "2", credit notes
     ' negative, discounts applied; a purchase line left out) summed per client; the "Vendas" series shows them best first,
-    ' the other eight slots empty; the map type stays locked.
+    ' the other eight slots empty. A first try from tomorrow finds nothing; Calcula then works; the map type stays locked.
     <Fact>
     Public Sub Best_clients_chart()
         Dim l = Jobs.OpenList(Of PCF180_Lista)("")
@@ -300,7 +300,10 @@ Public Class ReportsTests
         Dim pts As New List(Of String)
         Dim mapType = True
         Jobs.Answer(Of PCFGRA_160_Melhores_Clientes)(Sub(f)
-                                                         Jobs.Click(f.btnCalcula)
+                                                         Dim from = f.sDateFrom.Value
+                                                         f.sDateFrom.Value = Today.AddDays(1) : Jobs.Click(f.btnCalcula) ' nothing from tomorrow
+                                                         f.sDateFrom.Value = from
+                                                         If f.btnCalcula.Enabled Then Jobs.Click(f.btnCalcula)
                                                          mapType = f.sMapType.Enabled ' stays locked for ADM (opRent "S")
                                                          For Each p In f.Chart1.Series("Vendas").Points
                                                              pts.Add(Trim(p.AxisLabel) & "=" & p.YValues(0))
