@@ -388,8 +388,8 @@ Public Class PCFGRA_161_Vendas_por_Familia
         btnCopy.Enabled = False
         sMapType.Enabled = False
 
-        ' xShowGraph shrinks these arrays, so they are regrown to 100 slots (0..99) before
-        ' xPrepValues refills them. No more than 100 families fit.
+        ' xShowGraph shrinks these arrays, so they are regrown to 100 slots (0..99) here and sized
+        ' to the families found once the extraction ends.
         ReDim xValor(99)
         ReDim xLucro(99)
         ReDim xFam(99)
@@ -586,8 +586,9 @@ Public Class PCFGRA_161_Vendas_por_Familia
         ' Turns the rank counter into the last array index, which every "For ... To mCount" loop
         ' treats as inclusive. After ranking 3 families the counter stops at 4, so mCount becomes
         ' 2 and indexes 0..2 are used. With no families it becomes -1 and those loops run zero
-        ' times.
+        ' times. The arrays are then sized to the families found, however many there are.
         mCount = mCount - 2
+        ReDim xValor(mCount), xLucro(mCount), xFam(mCount), xFam1(mCount), xFam2(mCount), tFam(mCount), xTips(mCount)
     End Function
 
     ''' <summary>

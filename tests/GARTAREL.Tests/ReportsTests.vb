@@ -362,7 +362,7 @@ Public Class ReportsTests
     End Sub
 
     ' Gráficos -> Vendas por Família -> PCFGRA_161, families of 2 characters -> Calcula (1 Jan to today): each family's
-    ' sales and its share, best first (the annulled invoice left out).
+    ' sales and its share, best first (the annulled invoice left out); with families of 3, more than 100 of them.
     <Fact>
     Public Sub Sales_by_family_chart()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
@@ -372,6 +372,15 @@ Public Class ReportsTests
                                                                Jobs.Click(f.btnCalcula)
                                                            End Sub, Function(f) f.Chart1, "Vendas")
         Assert.Equal({"FAMILIA UM (61,54%)=80", "FAMILIA DOIS (38,46%)=50"}, pts)
+        For i = 0 To 100 ' families of 3 characters: 000 to 100 (010 and 020 among them), more than 100
+            Jobs.AddRecord(Lasernet1.fPCFMOV, "A_TYPE", "2", "A_DOC_TP", "F", "A_NUMBER", "00000009", "A_STATUS", "C", "A_CLIENT", "C001", "A_PRODUCT", Format(i, "000") & "99",
+                           "A_QUANT", 1.0, "A_UNIT", 1.0, "A_DATE", Format(Today, "yyyy/MM/dd"))
+        Next
+        Assert.Equal(101, Points(Of PCFGRA_161_Vendas_por_Familia)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraFam"),
+                                                                  Sub(f)
+                                                                      f.sFamLen.Text = "3"
+                                                                      Jobs.Click(f.btnCalcula)
+                                                                  End Sub, Function(f) f.Chart1, "Vendas").Length)
     End Sub
 
     ' Melhores Clientes (PCFGRA_160) and Vendas por Família (PCFGRA_161), Calcula up to today: a sale dated tomorrow
