@@ -522,8 +522,8 @@ Public Class PCFGRA_160_Melhores_Clientes
         ' falls on that day.
         Call sx_SetSoftSeek(True)
         Call sx_Seek(mData)
+        Call sx_SetSoftSeek(False)
         If sx_Eof() = True Then
-            Call sx_SetSoftSeek(False)
             MsgBox("Não existem transacções para essa data")
             Call sx_Close()
             lExtract.Visible = False

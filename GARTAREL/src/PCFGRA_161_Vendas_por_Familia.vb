@@ -409,8 +409,8 @@ Public Class PCFGRA_161_Vendas_por_Familia
         ' With soft seek on, a missing date lands on the next later key. Eof then means no line is
         ' dated on or after the start date.
         sx_Seek(cSeek)
+        sx_SetSoftSeek(0)
         If sx_Eof() = -1 Then
-            sx_SetSoftSeek(0)
             MsgBox("Não existem transacções para essa data")
             sx_Close()
             lExtract.Visible = False

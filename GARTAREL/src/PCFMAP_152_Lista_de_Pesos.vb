@@ -776,6 +776,7 @@ Public Class PCFMAP_152_Lista_de_Pesos
             ' movement on the start date still starts from its next movement.
             Call sx_SetSoftSeek(-1)
             Call sx_Seek(w_seek0)
+            Call sx_SetSoftSeek(0)
 
             Dim w_quant As Double = 0
             Dim w_weight As Double = 0

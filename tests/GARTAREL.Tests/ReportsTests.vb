@@ -714,7 +714,8 @@ Public Class ReportsTests
     End Sub
 
     ' Descontos a Clientes (main menu) -> PCFTAB_Descontos -> Imprime -> PCFMAP_DES_Descontos (clients): the clients'
-    ' discounts with client and family names (a supplier's discount left out).
+    ' discounts with client and family names (a supplier's discount left out); printed again after the Melhores Clientes
+    ' chart, a family not on file has no name.
     <Fact>
     Public Sub Discount_table()
         Jobs.OpenList(Of PCF180_Lista)("") : Sales()
@@ -723,6 +724,10 @@ Public Class ReportsTests
         Dim text = ListPrint(Of PCFTAB_Descontos, PCFMAP_DES_Descontos)(Sub(m) Jobs.Tool(m.MainMenu01, "miBaseDesctCli"), Sub(l) Jobs.Click(l.btnPrint), Sub(f) Jobs.Click(f.btnPrint))
         Assert.Equal({"C001", "CLIENTE UM", "FAMILIA UM", "10"}, Temp("T0000DES", "CLIENTE", "NOME", "FAM", "#DESCT1"))
         Assert.Contains("[T0000DES] 1 linhas", text)
+        Points(Of PCFGRA_160_Melhores_Clientes)(Sub(l) Jobs.Tool(l.MainMenu01, "miGraMelhores"), Sub(f) Jobs.Click(f.btnCalcula), Function(f) f.Chart1, "Vendas")
+        Jobs.AddRecord(Lasernet1.fPCFDES, "D_TYPE", "C", "D_CLIENT", "C002", "D_DESCT_CD", "00", "D_DESCT", 5.0, "D_INICIO", "2026/01/01", "D_FIM", "2026/12/31")
+        ListPrint(Of PCFTAB_Descontos, PCFMAP_DES_Descontos)(Sub(m) Jobs.Tool(m.MainMenu01, "miBaseDesctCli"), Sub(l) Jobs.Click(l.btnPrint), Sub(f) Jobs.Click(f.btnPrint))
+        Assert.Equal({"C001", "FAMILIA UM", "C002", ""}, Temp("T0000DES", "CLIENTE", "FAM")) ' family 00 is not on file
     End Sub
 
     ' Mini report generator (main menu) on a table whose name has seven letters (PCFINVB): its field ticked and the
